@@ -1,0 +1,4 @@
+Partial Class Frm_Cadastro_Barramento
+    Inherits System.Windows.Forms.Form
+
+End Class

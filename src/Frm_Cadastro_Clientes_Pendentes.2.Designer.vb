@@ -1,0 +1,51 @@
+Partial Class Frm_Cadastro_Clientes_Pendentes
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tsp_Barra_Opcoes As System.Windows.Forms.ToolStrip
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Localizar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Fechar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pnl_Clientes_Pendentes As System.Windows.Forms.Panel
+    Friend WithEvents Dwg_Clientes_Pendentes As System.Windows.Forms.DataGridView
+    Friend WithEvents Rbt_Filter_Zona_Livro_Conta As System.Windows.Forms.RadioButton
+    Friend WithEvents Rbt_Fiter_Date_Conection As System.Windows.Forms.RadioButton
+    Friend WithEvents Lbl_Dt_Termino As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Termino As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Dtp_Dt_Inicio As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Txt_Conta As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Zona As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Livro As System.Windows.Forms.TextBox
+    Friend WithEvents Chk_Filter_All As System.Windows.Forms.CheckBox
+    Friend WithEvents Txt_Nome As System.Windows.Forms.TextBox
+    Friend WithEvents Rbt_Fiter_Description As System.Windows.Forms.RadioButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Un_Consumidor As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Chk_Filter_Verify As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Filter_Uc_Situation As System.Windows.Forms.CheckBox
+    Friend WithEvents Cmb_Situacao_Un_Consumidor As System.Windows.Forms.ComboBox
+    Friend WithEvents Pnl_Filter_Zlcs As System.Windows.Forms.Panel
+    Friend WithEvents Txt_Filter_Zlcs As System.Windows.Forms.TextBox
+    Friend WithEvents Chk_Filter_Zlcs As System.Windows.Forms.CheckBox
+    Friend WithEvents Tcl_Dados As System.Windows.Forms.TabControl
+    Friend WithEvents Tcl_Dados_Tpg_Clientes As System.Windows.Forms.TabPage
+    Friend WithEvents Tcl_Dados_Tpg_Medidores As System.Windows.Forms.TabPage
+    Friend WithEvents Pnl_Filtros As System.Windows.Forms.Panel
+    Friend WithEvents Txt_Sg_Eq_Medidor As System.Windows.Forms.TextBox
+    Friend WithEvents Tcl_Dados_Tpg_Desativacao As System.Windows.Forms.TabPage
+    Friend WithEvents Chk_Os_Concluida_Aprovada As System.Windows.Forms.CheckBox
+    Friend WithEvents Txt_Dt_Termino As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Dt_Inicio As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id_Pat As System.Windows.Forms.Label
+    Friend WithEvents Btn_Cadastro_Pat As System.Windows.Forms.Button
+    Friend WithEvents Btn_Localiza_Pat As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Pat As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Pat As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Dt_Fim As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dt_Inicio As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Dwg_Clientes_Medidores_Pendentes As System.Windows.Forms.DataGridView
+    Friend WithEvents Dwg_Clientes_Pendentes_Desativacao As System.Windows.Forms.DataGridView
+    Friend WithEvents Rbt_Filter_Eq_Meterage As System.Windows.Forms.RadioButton
+    Friend WithEvents Sts_Clientes_Pendentes As System.Windows.Forms.StatusStrip
+    Friend WithEvents Sts_Clientes_Pendentes_Tssl_Row_Find As System.Windows.Forms.ToolStripStatusLabel
+End Class

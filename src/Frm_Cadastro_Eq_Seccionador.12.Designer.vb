@@ -1,0 +1,49 @@
+Partial Class Frm_Cadastro_Eq_Seccionador
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btn_Reg_Ant_Distribuidora As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Distribuidora As System.Windows.Forms.Button
+    Friend WithEvents Lbl_Dt_Movimentacao As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dt_Inspencao As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dt_Fabricacao As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dt_Compra As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Movimentacao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Dtp_Dt_Fabricacao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Lbl_Dt_Instalacao As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Inspencao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Dtp_Dt_Compra As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Dtp_Dt_Instalacao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Txt_Qt_Fases As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Qt_Fases As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dt_Manutencao As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Manutencao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Txt_Tempo_Religamento As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tempo_Religamento As System.Windows.Forms.Label
+    Friend WithEvents Chk_Abertura_Carga As System.Windows.Forms.CheckBox
+    Friend WithEvents Tcl_Dados_Tpg_MCPSE As System.Windows.Forms.TabPage
+    Friend WithEvents Btn_Reg_Ult_Tipo_Seccionador As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Seccionador As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Seccionador As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Seccionador As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Tipo_Seccionador As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Tipo_Seccionador As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Seccionador As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Seccionador As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Tipo_Seccionador As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Tipo_Seccionador As System.Windows.Forms.TextBox
+    Friend WithEvents Tcl_Dados_Tpg_Faseamento As System.Windows.Forms.TabPage
+    Friend WithEvents Btn_Reg_Ult_Tipo_Fases_Polos As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Fases_Polos As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Fases_Polos As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Fases_Polos As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Tipo_Fases_Polos As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Tipo_Fases_Polos As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Fases_Polos As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Fases_Polos As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Tipo_Fases_Polos As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Tipo_Fases_Polos As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Reg_Ult_Tipo_Capacidade_Interrupcao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Capacidade_Interrupcao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Capacidade_Interrupcao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Capacidade_Interrupcao As System.Windows.Forms.Button
+End Class

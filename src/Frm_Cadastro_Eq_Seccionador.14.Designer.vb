@@ -1,0 +1,51 @@
+Partial Class Frm_Cadastro_Eq_Seccionador
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btn_Reg_Pri_Un_Regulador As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Un_Regulador As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Un_Regulador As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Un_Regulador As System.Windows.Forms.Button
+    Friend WithEvents Txt_In_Un_Regulador As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Un_Regulador As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Un_Regulador As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Un_Regulador As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Un_Regulador As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Reg_Ult_Tipo_Controle As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Controle As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Controle As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Controle As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Tipo_Controle As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Tipo_Controle As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Controle As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Controle As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Tipo_Controle As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Tipo_Controle As System.Windows.Forms.TextBox
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Salvar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Padrao As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Imprimir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Btn_Reg_Ult_Tipo_Instalacao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Instalacao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Instalacao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Instalacao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Tipo_Instalacao As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Tipo_Instalacao As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Instalacao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Instalacao As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Tipo_Instalacao As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Tipo_Instalacao As System.Windows.Forms.TextBox
+    Friend WithEvents Dtp_Dt_Desativacao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Lbl_Dt_Desativacao As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Imobilizacao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Lbl_Dt_Imobilizacao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Sc As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sc As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Sc As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Uar As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Uar As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Uar As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A6 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A6 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A6 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A5 As System.Windows.Forms.TextBox
+End Class

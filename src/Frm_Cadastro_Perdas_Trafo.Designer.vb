@@ -1,0 +1,931 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm_Cadastro_Perdas_Trafo
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.Tsp_Barra_Opcoes = New System.Windows.Forms.ToolStrip()
+        Me.Tsp_Barra_Opcoes_Tsb_Novo = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tss_Separator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tss_Separator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tss_Separator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tss_Separator4 = New System.Windows.Forms.ToolStripSeparator()
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao = New System.Windows.Forms.ToolStripButton()
+        Me.Sts_Barra_Situacao = New System.Windows.Forms.StatusStrip()
+        Me.Sts_Barra_Situacao_Tssl_Data_Cadastro = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.Sts_Barra_Situacao_Tssl_Ultima_Movimentacao = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.Sts_Barra_Situacao_Tssl_Usuario_Data = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.Ttp_TextoAjuda = New System.Windows.Forms.ToolTip(Me.components)
+        Me.Gbx_Dados = New System.Windows.Forms.GroupBox()
+        Me.Btn_Reg_Ult_Faixa_Tensao = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Pri_Faixa_Tensao = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Prox_Faixa_Tensao = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Ant_Faixa_Tensao = New System.Windows.Forms.Button()
+        Me.Btn_Cadastro_Faixa_Tensao = New System.Windows.Forms.Button()
+        Me.Txt_Sg_Faixa_Tensao = New System.Windows.Forms.TextBox()
+        Me.Txt_Ds_Faixa_Tensao = New System.Windows.Forms.TextBox()
+        Me.Btn_Localiza_Faixa_Tensao = New System.Windows.Forms.Button()
+        Me.Txt_Id_Faixa_Tensao = New System.Windows.Forms.TextBox()
+        Me.Chk_Ativo = New System.Windows.Forms.CheckBox()
+        Me.Txt_Descricao = New System.Windows.Forms.TextBox()
+        Me.Lbl_Descricao = New System.Windows.Forms.Label()
+        Me.Txt_Sigla = New System.Windows.Forms.TextBox()
+        Me.Lbl_Sigla = New System.Windows.Forms.Label()
+        Me.Txt_Id = New System.Windows.Forms.TextBox()
+        Me.Lbl_Id = New System.Windows.Forms.Label()
+        Me.Lbl_Faixa_Tensao = New System.Windows.Forms.Label()
+        Me.Txt_Ds_Tipo_Potencia_Aparente = New System.Windows.Forms.TextBox()
+        Me.Txt_Id_Tipo_Potencia_Aparente = New System.Windows.Forms.TextBox()
+        Me.Btn_Localiza_Tipo_Potencia_Aparente = New System.Windows.Forms.Button()
+        Me.Lbl_Tipo_Potencia_Aparente = New System.Windows.Forms.Label()
+        Me.Txt_Vl_Tipo_Potencia_Aparente = New System.Windows.Forms.TextBox()
+        Me.Btn_Cadastro_Tipo_Potencia_Aparente = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Ant_Tipo_Potencia_Aparente = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Prox_Tipo_Potencia_Aparente = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Pri_Tipo_Potencia_Aparente = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Ult_Tipo_Potencia_Aparente = New System.Windows.Forms.Button()
+        Me.Txt_Qt_Fases = New System.Windows.Forms.TextBox()
+        Me.Lbl_Qt_Fases = New System.Windows.Forms.Label()
+        Me.Txt_Pw_Cobre = New System.Windows.Forms.TextBox()
+        Me.Lbl_Pw_Cobre = New System.Windows.Forms.Label()
+        Me.Txt_Pw_Ferro = New System.Windows.Forms.TextBox()
+        Me.Lbl_Pw_Ferro = New System.Windows.Forms.Label()
+        Me.Txt_Pe_Resistencia = New System.Windows.Forms.TextBox()
+        Me.Txt_Pe_Reatancia = New System.Windows.Forms.TextBox()
+        Me.Lbl_Pe_Reatancia = New System.Windows.Forms.Label()
+        Me.Lbl_Pe_Resistencia = New System.Windows.Forms.Label()
+        Me.Lbl_Pe_Impedacia = New System.Windows.Forms.Label()
+        Me.Txt_Pe_Impedacia = New System.Windows.Forms.TextBox()
+        Me.Txt_Pp_Cobre = New System.Windows.Forms.TextBox()
+        Me.Lbl_Pp_Cobre = New System.Windows.Forms.Label()
+        Me.Txt_Pp_Ferro = New System.Windows.Forms.TextBox()
+        Me.Lbl_Pp_Ferro = New System.Windows.Forms.Label()
+        Me.Tsp_Barra_Opcoes.SuspendLayout()
+        Me.Sts_Barra_Situacao.SuspendLayout()
+        Me.Gbx_Dados.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Tsp_Barra_Opcoes
+        '
+        Me.Tsp_Barra_Opcoes.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.Tsp_Barra_Opcoes.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.Tsp_Barra_Opcoes.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Tsp_Barra_Opcoes_Tsb_Novo, Me.Tsp_Barra_Opcoes_Tsb_Salvar, Me.Tsp_Barra_Opcoes_Tsb_Excluir, Me.Tsp_Barra_Opcoes_Tss_Separator1, Me.Tsp_Barra_Opcoes_Tsb_Localizar, Me.Tsp_Barra_Opcoes_Tsb_Imprimir, Me.Tsp_Barra_Opcoes_Tss_Separator2, Me.Tsp_Barra_Opcoes_Tsb_Primeiro, Me.Tsp_Barra_Opcoes_Tsb_Anterior, Me.Tsp_Barra_Opcoes_Tsb_Proximo, Me.Tsp_Barra_Opcoes_Tsb_Ultimo, Me.Tsp_Barra_Opcoes_Tss_Separator3, Me.Tsp_Barra_Opcoes_Tsb_Fechar, Me.Tsp_Barra_Opcoes_Tss_Separator4, Me.Tsp_Barra_Opcoes_Tsb_Padrao})
+        Me.Tsp_Barra_Opcoes.Location = New System.Drawing.Point(0, 0)
+        Me.Tsp_Barra_Opcoes.Name = "Tsp_Barra_Opcoes"
+        Me.Tsp_Barra_Opcoes.Padding = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.Tsp_Barra_Opcoes.Size = New System.Drawing.Size(879, 54)
+        Me.Tsp_Barra_Opcoes.TabIndex = 0
+        Me.Tsp_Barra_Opcoes.Text = "ToolStrip1"
+        '
+        'Tsp_Barra_Opcoes_Tsb_Novo
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.Image = My.Resources.Resources.add
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.Name = "Tsp_Barra_Opcoes_Tsb_Novo"
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.Size = New System.Drawing.Size(40, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.Text = "&Novo"
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Salvar
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.Enabled = False
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.Image = My.Resources.Resources.accept
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.Name = "Tsp_Barra_Opcoes_Tsb_Salvar"
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.Size = New System.Drawing.Size(42, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.Text = "&Salvar"
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Excluir
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.Enabled = False
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.Image = My.Resources.Resources.remove
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.Name = "Tsp_Barra_Opcoes_Tsb_Excluir"
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.Size = New System.Drawing.Size(46, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.Text = "&Excluir"
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tss_Separator1
+        '
+        Me.Tsp_Barra_Opcoes_Tss_Separator1.Name = "Tsp_Barra_Opcoes_Tss_Separator1"
+        Me.Tsp_Barra_Opcoes_Tss_Separator1.Size = New System.Drawing.Size(6, 54)
+        '
+        'Tsp_Barra_Opcoes_Tsb_Localizar
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.Image = My.Resources.Resources.search
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.Name = "Tsp_Barra_Opcoes_Tsb_Localizar"
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.Size = New System.Drawing.Size(57, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.Text = "&Localizar"
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Imprimir
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.Image = My.Resources.Resources.Impressora32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.Name = "Tsp_Barra_Opcoes_Tsb_Imprimir"
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.Size = New System.Drawing.Size(57, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.Text = "&Imprimir"
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tss_Separator2
+        '
+        Me.Tsp_Barra_Opcoes_Tss_Separator2.Name = "Tsp_Barra_Opcoes_Tss_Separator2"
+        Me.Tsp_Barra_Opcoes_Tss_Separator2.Size = New System.Drawing.Size(6, 54)
+        '
+        'Tsp_Barra_Opcoes_Tsb_Primeiro
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.Image = My.Resources.Resources.seta_primeiro32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.Name = "Tsp_Barra_Opcoes_Tsb_Primeiro"
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.Size = New System.Drawing.Size(36, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.Text = "P&rimeiro"
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Anterior
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.Image = My.Resources.Resources.seta_anterior32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.Name = "Tsp_Barra_Opcoes_Tsb_Anterior"
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.Size = New System.Drawing.Size(36, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.Text = "&Anterior"
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Proximo
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.Image = My.Resources.Resources.seta_proximo32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.Name = "Tsp_Barra_Opcoes_Tsb_Proximo"
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.Size = New System.Drawing.Size(36, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.Text = "Pró&ximo"
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Ultimo
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.Image = My.Resources.Resources.seta_ultimo32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.Name = "Tsp_Barra_Opcoes_Tsb_Ultimo"
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.Size = New System.Drawing.Size(36, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.Text = "Úl&timo"
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tss_Separator3
+        '
+        Me.Tsp_Barra_Opcoes_Tss_Separator3.Name = "Tsp_Barra_Opcoes_Tss_Separator3"
+        Me.Tsp_Barra_Opcoes_Tss_Separator3.Size = New System.Drawing.Size(6, 54)
+        '
+        'Tsp_Barra_Opcoes_Tsb_Fechar
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.Image = My.Resources.Resources.home
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.Name = "Tsp_Barra_Opcoes_Tsb_Fechar"
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.Size = New System.Drawing.Size(46, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.Text = "&Fechar"
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tss_Separator4
+        '
+        Me.Tsp_Barra_Opcoes_Tss_Separator4.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.Tsp_Barra_Opcoes_Tss_Separator4.Name = "Tsp_Barra_Opcoes_Tss_Separator4"
+        Me.Tsp_Barra_Opcoes_Tss_Separator4.Size = New System.Drawing.Size(6, 54)
+        '
+        'Tsp_Barra_Opcoes_Tsb_Padrao
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao.Image = My.Resources.Resources.start32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao.Name = "Tsp_Barra_Opcoes_Tsb_Padrao"
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao.Size = New System.Drawing.Size(48, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao.Text = "Padrão"
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Sts_Barra_Situacao
+        '
+        Me.Sts_Barra_Situacao.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Sts_Barra_Situacao_Tssl_Data_Cadastro, Me.Sts_Barra_Situacao_Tssl_Ultima_Movimentacao, Me.Sts_Barra_Situacao_Tssl_Usuario_Data})
+        Me.Sts_Barra_Situacao.Location = New System.Drawing.Point(0, 286)
+        Me.Sts_Barra_Situacao.Name = "Sts_Barra_Situacao"
+        Me.Sts_Barra_Situacao.Size = New System.Drawing.Size(879, 22)
+        Me.Sts_Barra_Situacao.TabIndex = 2
+        Me.Sts_Barra_Situacao.Text = "StatusStrip1"
+        '
+        'Sts_Barra_Situacao_Tssl_Data_Cadastro
+        '
+        Me.Sts_Barra_Situacao_Tssl_Data_Cadastro.Name = "Sts_Barra_Situacao_Tssl_Data_Cadastro"
+        Me.Sts_Barra_Situacao_Tssl_Data_Cadastro.Size = New System.Drawing.Size(140, 17)
+        Me.Sts_Barra_Situacao_Tssl_Data_Cadastro.Text = "Cadastrado em:__/__/____"
+        '
+        'Sts_Barra_Situacao_Tssl_Ultima_Movimentacao
+        '
+        Me.Sts_Barra_Situacao_Tssl_Ultima_Movimentacao.Name = "Sts_Barra_Situacao_Tssl_Ultima_Movimentacao"
+        Me.Sts_Barra_Situacao_Tssl_Ultima_Movimentacao.Size = New System.Drawing.Size(128, 17)
+        Me.Sts_Barra_Situacao_Tssl_Ultima_Movimentacao.Text = "Última Movimentação:"
+        '
+        'Sts_Barra_Situacao_Tssl_Usuario_Data
+        '
+        Me.Sts_Barra_Situacao_Tssl_Usuario_Data.Name = "Sts_Barra_Situacao_Tssl_Usuario_Data"
+        Me.Sts_Barra_Situacao_Tssl_Usuario_Data.Size = New System.Drawing.Size(0, 17)
+        '
+        'Ttp_TextoAjuda
+        '
+        Me.Ttp_TextoAjuda.AutoPopDelay = 5000
+        Me.Ttp_TextoAjuda.InitialDelay = 1000
+        Me.Ttp_TextoAjuda.ReshowDelay = 500
+        Me.Ttp_TextoAjuda.ShowAlways = True
+        '
+        'Gbx_Dados
+        '
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Pp_Cobre)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Pp_Cobre)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Pp_Ferro)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Pp_Ferro)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Pe_Resistencia)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Pe_Reatancia)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Pe_Reatancia)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Pe_Resistencia)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Pe_Impedacia)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Pe_Impedacia)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Pw_Cobre)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Pw_Cobre)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Pw_Ferro)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Pw_Ferro)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Qt_Fases)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Qt_Fases)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Ds_Tipo_Potencia_Aparente)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Id_Tipo_Potencia_Aparente)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Localiza_Tipo_Potencia_Aparente)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Tipo_Potencia_Aparente)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Vl_Tipo_Potencia_Aparente)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Cadastro_Tipo_Potencia_Aparente)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Ant_Tipo_Potencia_Aparente)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Prox_Tipo_Potencia_Aparente)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Pri_Tipo_Potencia_Aparente)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Ult_Tipo_Potencia_Aparente)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Ult_Faixa_Tensao)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Pri_Faixa_Tensao)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Prox_Faixa_Tensao)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Ant_Faixa_Tensao)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Cadastro_Faixa_Tensao)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Sg_Faixa_Tensao)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Ds_Faixa_Tensao)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Localiza_Faixa_Tensao)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Id_Faixa_Tensao)
+        Me.Gbx_Dados.Controls.Add(Me.Chk_Ativo)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Descricao)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Descricao)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Sigla)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Sigla)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Id)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Id)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Faixa_Tensao)
+        Me.Gbx_Dados.Location = New System.Drawing.Point(12, 57)
+        Me.Gbx_Dados.Name = "Gbx_Dados"
+        Me.Gbx_Dados.Size = New System.Drawing.Size(857, 226)
+        Me.Gbx_Dados.TabIndex = 1
+        Me.Gbx_Dados.TabStop = False
+        Me.Gbx_Dados.Text = "Dados da Faixa de Tensão"
+        '
+        'Btn_Reg_Ult_Faixa_Tensao
+        '
+        Me.Btn_Reg_Ult_Faixa_Tensao.Image = My.Resources.Resources.seta_ultimo
+        Me.Btn_Reg_Ult_Faixa_Tensao.Location = New System.Drawing.Point(322, 78)
+        Me.Btn_Reg_Ult_Faixa_Tensao.Name = "Btn_Reg_Ult_Faixa_Tensao"
+        Me.Btn_Reg_Ult_Faixa_Tensao.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Ult_Faixa_Tensao.TabIndex = 13
+        Me.Btn_Reg_Ult_Faixa_Tensao.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Ult_Faixa_Tensao, "Último Registro")
+        Me.Btn_Reg_Ult_Faixa_Tensao.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Pri_Faixa_Tensao
+        '
+        Me.Btn_Reg_Pri_Faixa_Tensao.Image = My.Resources.Resources.seta_primeiro
+        Me.Btn_Reg_Pri_Faixa_Tensao.Location = New System.Drawing.Point(253, 78)
+        Me.Btn_Reg_Pri_Faixa_Tensao.Name = "Btn_Reg_Pri_Faixa_Tensao"
+        Me.Btn_Reg_Pri_Faixa_Tensao.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Pri_Faixa_Tensao.TabIndex = 10
+        Me.Btn_Reg_Pri_Faixa_Tensao.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Pri_Faixa_Tensao, "Primeiro Registro")
+        Me.Btn_Reg_Pri_Faixa_Tensao.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Prox_Faixa_Tensao
+        '
+        Me.Btn_Reg_Prox_Faixa_Tensao.Image = My.Resources.Resources.seta_proximo
+        Me.Btn_Reg_Prox_Faixa_Tensao.Location = New System.Drawing.Point(299, 78)
+        Me.Btn_Reg_Prox_Faixa_Tensao.Name = "Btn_Reg_Prox_Faixa_Tensao"
+        Me.Btn_Reg_Prox_Faixa_Tensao.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Prox_Faixa_Tensao.TabIndex = 12
+        Me.Btn_Reg_Prox_Faixa_Tensao.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Prox_Faixa_Tensao, "Próximo Registro")
+        Me.Btn_Reg_Prox_Faixa_Tensao.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Ant_Faixa_Tensao
+        '
+        Me.Btn_Reg_Ant_Faixa_Tensao.Image = My.Resources.Resources.seta_anterior
+        Me.Btn_Reg_Ant_Faixa_Tensao.Location = New System.Drawing.Point(276, 78)
+        Me.Btn_Reg_Ant_Faixa_Tensao.Name = "Btn_Reg_Ant_Faixa_Tensao"
+        Me.Btn_Reg_Ant_Faixa_Tensao.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Ant_Faixa_Tensao.TabIndex = 11
+        Me.Btn_Reg_Ant_Faixa_Tensao.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Ant_Faixa_Tensao, "Registro Anterior")
+        Me.Btn_Reg_Ant_Faixa_Tensao.UseVisualStyleBackColor = True
+        '
+        'Btn_Cadastro_Faixa_Tensao
+        '
+        Me.Btn_Cadastro_Faixa_Tensao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Cadastro_Faixa_Tensao.Image = My.Resources.Resources.add1
+        Me.Btn_Cadastro_Faixa_Tensao.Location = New System.Drawing.Point(345, 78)
+        Me.Btn_Cadastro_Faixa_Tensao.Name = "Btn_Cadastro_Faixa_Tensao"
+        Me.Btn_Cadastro_Faixa_Tensao.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Cadastro_Faixa_Tensao.TabIndex = 14
+        Me.Btn_Cadastro_Faixa_Tensao.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Cadastro_Faixa_Tensao, "Cadastro")
+        Me.Btn_Cadastro_Faixa_Tensao.UseVisualStyleBackColor = True
+        '
+        'Txt_Sg_Faixa_Tensao
+        '
+        Me.Txt_Sg_Faixa_Tensao.BackColor = System.Drawing.SystemColors.Control
+        Me.Txt_Sg_Faixa_Tensao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Sg_Faixa_Tensao.Location = New System.Drawing.Point(372, 78)
+        Me.Txt_Sg_Faixa_Tensao.MaxLength = 20
+        Me.Txt_Sg_Faixa_Tensao.Name = "Txt_Sg_Faixa_Tensao"
+        Me.Txt_Sg_Faixa_Tensao.ReadOnly = True
+        Me.Txt_Sg_Faixa_Tensao.Size = New System.Drawing.Size(101, 23)
+        Me.Txt_Sg_Faixa_Tensao.TabIndex = 15
+        Me.Txt_Sg_Faixa_Tensao.TabStop = False
+        Me.Txt_Sg_Faixa_Tensao.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Txt_Ds_Faixa_Tensao
+        '
+        Me.Txt_Ds_Faixa_Tensao.BackColor = System.Drawing.SystemColors.Control
+        Me.Txt_Ds_Faixa_Tensao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Ds_Faixa_Tensao.Location = New System.Drawing.Point(479, 78)
+        Me.Txt_Ds_Faixa_Tensao.MaxLength = 255
+        Me.Txt_Ds_Faixa_Tensao.Name = "Txt_Ds_Faixa_Tensao"
+        Me.Txt_Ds_Faixa_Tensao.ReadOnly = True
+        Me.Txt_Ds_Faixa_Tensao.Size = New System.Drawing.Size(368, 23)
+        Me.Txt_Ds_Faixa_Tensao.TabIndex = 16
+        Me.Txt_Ds_Faixa_Tensao.TabStop = False
+        '
+        'Btn_Localiza_Faixa_Tensao
+        '
+        Me.Btn_Localiza_Faixa_Tensao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Localiza_Faixa_Tensao.Image = My.Resources.Resources.search1
+        Me.Btn_Localiza_Faixa_Tensao.Location = New System.Drawing.Point(230, 78)
+        Me.Btn_Localiza_Faixa_Tensao.Name = "Btn_Localiza_Faixa_Tensao"
+        Me.Btn_Localiza_Faixa_Tensao.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Localiza_Faixa_Tensao.TabIndex = 9
+        Me.Btn_Localiza_Faixa_Tensao.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Localiza_Faixa_Tensao, "Localiza")
+        Me.Btn_Localiza_Faixa_Tensao.UseVisualStyleBackColor = True
+        '
+        'Txt_Id_Faixa_Tensao
+        '
+        Me.Txt_Id_Faixa_Tensao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Id_Faixa_Tensao.Location = New System.Drawing.Point(96, 78)
+        Me.Txt_Id_Faixa_Tensao.MaxLength = 20
+        Me.Txt_Id_Faixa_Tensao.Name = "Txt_Id_Faixa_Tensao"
+        Me.Txt_Id_Faixa_Tensao.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Id_Faixa_Tensao.TabIndex = 8
+        Me.Txt_Id_Faixa_Tensao.Text = "0"
+        Me.Txt_Id_Faixa_Tensao.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Chk_Ativo
+        '
+        Me.Chk_Ativo.AutoSize = True
+        Me.Chk_Ativo.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Chk_Ativo.Checked = True
+        Me.Chk_Ativo.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.Chk_Ativo.Enabled = False
+        Me.Chk_Ativo.Location = New System.Drawing.Point(790, 22)
+        Me.Chk_Ativo.Name = "Chk_Ativo"
+        Me.Chk_Ativo.Size = New System.Drawing.Size(57, 19)
+        Me.Chk_Ativo.TabIndex = 4
+        Me.Chk_Ativo.TabStop = False
+        Me.Chk_Ativo.Text = "Ativo:"
+        Me.Chk_Ativo.UseVisualStyleBackColor = True
+        '
+        'Txt_Descricao
+        '
+        Me.Txt_Descricao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Descricao.Location = New System.Drawing.Point(96, 49)
+        Me.Txt_Descricao.MaxLength = 255
+        Me.Txt_Descricao.Name = "Txt_Descricao"
+        Me.Txt_Descricao.Size = New System.Drawing.Size(751, 23)
+        Me.Txt_Descricao.TabIndex = 6
+        '
+        'Lbl_Descricao
+        '
+        Me.Lbl_Descricao.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.Lbl_Descricao.AutoSize = True
+        Me.Lbl_Descricao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Descricao.Location = New System.Drawing.Point(6, 52)
+        Me.Lbl_Descricao.Name = "Lbl_Descricao"
+        Me.Lbl_Descricao.Size = New System.Drawing.Size(61, 15)
+        Me.Lbl_Descricao.TabIndex = 5
+        Me.Lbl_Descricao.Text = "Descrição:"
+        Me.Lbl_Descricao.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Txt_Sigla
+        '
+        Me.Txt_Sigla.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.Txt_Sigla.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Sigla.Location = New System.Drawing.Point(273, 20)
+        Me.Txt_Sigla.MaxLength = 10
+        Me.Txt_Sigla.Name = "Txt_Sigla"
+        Me.Txt_Sigla.Size = New System.Drawing.Size(105, 23)
+        Me.Txt_Sigla.TabIndex = 3
+        Me.Txt_Sigla.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Lbl_Sigla
+        '
+        Me.Lbl_Sigla.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.Lbl_Sigla.AutoSize = True
+        Me.Lbl_Sigla.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Sigla.Location = New System.Drawing.Point(232, 24)
+        Me.Lbl_Sigla.Name = "Lbl_Sigla"
+        Me.Lbl_Sigla.Size = New System.Drawing.Size(35, 15)
+        Me.Lbl_Sigla.TabIndex = 2
+        Me.Lbl_Sigla.Text = "Sigla:"
+        Me.Lbl_Sigla.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Txt_Id
+        '
+        Me.Txt_Id.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Id.Location = New System.Drawing.Point(96, 20)
+        Me.Txt_Id.MaxLength = 20
+        Me.Txt_Id.Name = "Txt_Id"
+        Me.Txt_Id.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Id.TabIndex = 1
+        Me.Txt_Id.Text = "0"
+        Me.Txt_Id.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Lbl_Id
+        '
+        Me.Lbl_Id.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.Lbl_Id.AutoSize = True
+        Me.Lbl_Id.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Id.Location = New System.Drawing.Point(6, 23)
+        Me.Lbl_Id.Name = "Lbl_Id"
+        Me.Lbl_Id.Size = New System.Drawing.Size(49, 15)
+        Me.Lbl_Id.TabIndex = 0
+        Me.Lbl_Id.Text = "Código:"
+        Me.Lbl_Id.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Lbl_Faixa_Tensao
+        '
+        Me.Lbl_Faixa_Tensao.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.Lbl_Faixa_Tensao.AutoSize = True
+        Me.Lbl_Faixa_Tensao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Faixa_Tensao.Location = New System.Drawing.Point(6, 82)
+        Me.Lbl_Faixa_Tensao.Name = "Lbl_Faixa_Tensao"
+        Me.Lbl_Faixa_Tensao.Size = New System.Drawing.Size(66, 15)
+        Me.Lbl_Faixa_Tensao.TabIndex = 7
+        Me.Lbl_Faixa_Tensao.Text = "Cla.Tensão:"
+        Me.Lbl_Faixa_Tensao.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Txt_Ds_Tipo_Potencia_Aparente
+        '
+        Me.Txt_Ds_Tipo_Potencia_Aparente.BackColor = System.Drawing.SystemColors.Control
+        Me.Txt_Ds_Tipo_Potencia_Aparente.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Ds_Tipo_Potencia_Aparente.Location = New System.Drawing.Point(479, 107)
+        Me.Txt_Ds_Tipo_Potencia_Aparente.MaxLength = 255
+        Me.Txt_Ds_Tipo_Potencia_Aparente.Name = "Txt_Ds_Tipo_Potencia_Aparente"
+        Me.Txt_Ds_Tipo_Potencia_Aparente.ReadOnly = True
+        Me.Txt_Ds_Tipo_Potencia_Aparente.Size = New System.Drawing.Size(368, 23)
+        Me.Txt_Ds_Tipo_Potencia_Aparente.TabIndex = 26
+        Me.Txt_Ds_Tipo_Potencia_Aparente.TabStop = False
+        '
+        'Txt_Id_Tipo_Potencia_Aparente
+        '
+        Me.Txt_Id_Tipo_Potencia_Aparente.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Id_Tipo_Potencia_Aparente.Location = New System.Drawing.Point(96, 107)
+        Me.Txt_Id_Tipo_Potencia_Aparente.MaxLength = 20
+        Me.Txt_Id_Tipo_Potencia_Aparente.Name = "Txt_Id_Tipo_Potencia_Aparente"
+        Me.Txt_Id_Tipo_Potencia_Aparente.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Id_Tipo_Potencia_Aparente.TabIndex = 18
+        Me.Txt_Id_Tipo_Potencia_Aparente.Text = "0"
+        Me.Txt_Id_Tipo_Potencia_Aparente.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Btn_Localiza_Tipo_Potencia_Aparente
+        '
+        Me.Btn_Localiza_Tipo_Potencia_Aparente.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Localiza_Tipo_Potencia_Aparente.Image = My.Resources.Resources.search1
+        Me.Btn_Localiza_Tipo_Potencia_Aparente.Location = New System.Drawing.Point(230, 107)
+        Me.Btn_Localiza_Tipo_Potencia_Aparente.Name = "Btn_Localiza_Tipo_Potencia_Aparente"
+        Me.Btn_Localiza_Tipo_Potencia_Aparente.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Localiza_Tipo_Potencia_Aparente.TabIndex = 19
+        Me.Btn_Localiza_Tipo_Potencia_Aparente.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Localiza_Tipo_Potencia_Aparente, "Localiza")
+        Me.Btn_Localiza_Tipo_Potencia_Aparente.UseVisualStyleBackColor = True
+        '
+        'Lbl_Tipo_Potencia_Aparente
+        '
+        Me.Lbl_Tipo_Potencia_Aparente.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.Lbl_Tipo_Potencia_Aparente.AutoSize = True
+        Me.Lbl_Tipo_Potencia_Aparente.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Tipo_Potencia_Aparente.Location = New System.Drawing.Point(6, 110)
+        Me.Lbl_Tipo_Potencia_Aparente.Name = "Lbl_Tipo_Potencia_Aparente"
+        Me.Lbl_Tipo_Potencia_Aparente.Size = New System.Drawing.Size(66, 15)
+        Me.Lbl_Tipo_Potencia_Aparente.TabIndex = 17
+        Me.Lbl_Tipo_Potencia_Aparente.Text = "P.Nominal:"
+        Me.Lbl_Tipo_Potencia_Aparente.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Txt_Vl_Tipo_Potencia_Aparente
+        '
+        Me.Txt_Vl_Tipo_Potencia_Aparente.BackColor = System.Drawing.SystemColors.Control
+        Me.Txt_Vl_Tipo_Potencia_Aparente.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Vl_Tipo_Potencia_Aparente.Location = New System.Drawing.Point(372, 107)
+        Me.Txt_Vl_Tipo_Potencia_Aparente.MaxLength = 18
+        Me.Txt_Vl_Tipo_Potencia_Aparente.Name = "Txt_Vl_Tipo_Potencia_Aparente"
+        Me.Txt_Vl_Tipo_Potencia_Aparente.ReadOnly = True
+        Me.Txt_Vl_Tipo_Potencia_Aparente.Size = New System.Drawing.Size(101, 23)
+        Me.Txt_Vl_Tipo_Potencia_Aparente.TabIndex = 25
+        Me.Txt_Vl_Tipo_Potencia_Aparente.TabStop = False
+        Me.Txt_Vl_Tipo_Potencia_Aparente.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Btn_Cadastro_Tipo_Potencia_Aparente
+        '
+        Me.Btn_Cadastro_Tipo_Potencia_Aparente.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Cadastro_Tipo_Potencia_Aparente.Image = My.Resources.Resources.add1
+        Me.Btn_Cadastro_Tipo_Potencia_Aparente.Location = New System.Drawing.Point(345, 107)
+        Me.Btn_Cadastro_Tipo_Potencia_Aparente.Name = "Btn_Cadastro_Tipo_Potencia_Aparente"
+        Me.Btn_Cadastro_Tipo_Potencia_Aparente.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Cadastro_Tipo_Potencia_Aparente.TabIndex = 24
+        Me.Btn_Cadastro_Tipo_Potencia_Aparente.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Cadastro_Tipo_Potencia_Aparente, "Cadastro")
+        Me.Btn_Cadastro_Tipo_Potencia_Aparente.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Ant_Tipo_Potencia_Aparente
+        '
+        Me.Btn_Reg_Ant_Tipo_Potencia_Aparente.Image = My.Resources.Resources.seta_anterior
+        Me.Btn_Reg_Ant_Tipo_Potencia_Aparente.Location = New System.Drawing.Point(276, 107)
+        Me.Btn_Reg_Ant_Tipo_Potencia_Aparente.Name = "Btn_Reg_Ant_Tipo_Potencia_Aparente"
+        Me.Btn_Reg_Ant_Tipo_Potencia_Aparente.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Ant_Tipo_Potencia_Aparente.TabIndex = 21
+        Me.Btn_Reg_Ant_Tipo_Potencia_Aparente.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Ant_Tipo_Potencia_Aparente, "Registro Anterior")
+        Me.Btn_Reg_Ant_Tipo_Potencia_Aparente.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Prox_Tipo_Potencia_Aparente
+        '
+        Me.Btn_Reg_Prox_Tipo_Potencia_Aparente.Image = My.Resources.Resources.seta_proximo
+        Me.Btn_Reg_Prox_Tipo_Potencia_Aparente.Location = New System.Drawing.Point(299, 107)
+        Me.Btn_Reg_Prox_Tipo_Potencia_Aparente.Name = "Btn_Reg_Prox_Tipo_Potencia_Aparente"
+        Me.Btn_Reg_Prox_Tipo_Potencia_Aparente.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Prox_Tipo_Potencia_Aparente.TabIndex = 22
+        Me.Btn_Reg_Prox_Tipo_Potencia_Aparente.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Prox_Tipo_Potencia_Aparente, "Próximo Registro")
+        Me.Btn_Reg_Prox_Tipo_Potencia_Aparente.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Pri_Tipo_Potencia_Aparente
+        '
+        Me.Btn_Reg_Pri_Tipo_Potencia_Aparente.Image = My.Resources.Resources.seta_primeiro
+        Me.Btn_Reg_Pri_Tipo_Potencia_Aparente.Location = New System.Drawing.Point(253, 107)
+        Me.Btn_Reg_Pri_Tipo_Potencia_Aparente.Name = "Btn_Reg_Pri_Tipo_Potencia_Aparente"
+        Me.Btn_Reg_Pri_Tipo_Potencia_Aparente.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Pri_Tipo_Potencia_Aparente.TabIndex = 20
+        Me.Btn_Reg_Pri_Tipo_Potencia_Aparente.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Pri_Tipo_Potencia_Aparente, "Primeiro Registro")
+        Me.Btn_Reg_Pri_Tipo_Potencia_Aparente.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Ult_Tipo_Potencia_Aparente
+        '
+        Me.Btn_Reg_Ult_Tipo_Potencia_Aparente.Image = My.Resources.Resources.seta_ultimo
+        Me.Btn_Reg_Ult_Tipo_Potencia_Aparente.Location = New System.Drawing.Point(322, 107)
+        Me.Btn_Reg_Ult_Tipo_Potencia_Aparente.Name = "Btn_Reg_Ult_Tipo_Potencia_Aparente"
+        Me.Btn_Reg_Ult_Tipo_Potencia_Aparente.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Ult_Tipo_Potencia_Aparente.TabIndex = 23
+        Me.Btn_Reg_Ult_Tipo_Potencia_Aparente.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Ult_Tipo_Potencia_Aparente, "Último Registro")
+        Me.Btn_Reg_Ult_Tipo_Potencia_Aparente.UseVisualStyleBackColor = True
+        '
+        'Txt_Qt_Fases
+        '
+        Me.Txt_Qt_Fases.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Qt_Fases.Location = New System.Drawing.Point(478, 194)
+        Me.Txt_Qt_Fases.MaxLength = 1
+        Me.Txt_Qt_Fases.Name = "Txt_Qt_Fases"
+        Me.Txt_Qt_Fases.Size = New System.Drawing.Size(76, 23)
+        Me.Txt_Qt_Fases.TabIndex = 42
+        Me.Txt_Qt_Fases.Text = "0"
+        Me.Txt_Qt_Fases.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Lbl_Qt_Fases
+        '
+        Me.Lbl_Qt_Fases.AutoSize = True
+        Me.Lbl_Qt_Fases.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Qt_Fases.Location = New System.Drawing.Point(411, 198)
+        Me.Lbl_Qt_Fases.Name = "Lbl_Qt_Fases"
+        Me.Lbl_Qt_Fases.Size = New System.Drawing.Size(61, 15)
+        Me.Lbl_Qt_Fases.TabIndex = 41
+        Me.Lbl_Qt_Fases.Text = "Qtd.Fases:"
+        Me.Lbl_Qt_Fases.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Txt_Pw_Cobre
+        '
+        Me.Txt_Pw_Cobre.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Pw_Cobre.Location = New System.Drawing.Point(478, 165)
+        Me.Txt_Pw_Cobre.MaxLength = 20
+        Me.Txt_Pw_Cobre.Name = "Txt_Pw_Cobre"
+        Me.Txt_Pw_Cobre.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Pw_Cobre.TabIndex = 38
+        Me.Txt_Pw_Cobre.Text = "0,00000"
+        Me.Txt_Pw_Cobre.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Txt_Pw_Cobre, "Resistência percentual na base de potência do transformador (%)")
+        '
+        'Lbl_Pw_Cobre
+        '
+        Me.Lbl_Pw_Cobre.AutoSize = True
+        Me.Lbl_Pw_Cobre.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Pw_Cobre.Location = New System.Drawing.Point(376, 169)
+        Me.Lbl_Pw_Cobre.Name = "Lbl_Pw_Cobre"
+        Me.Lbl_Pw_Cobre.Size = New System.Drawing.Size(97, 15)
+        Me.Lbl_Pw_Cobre.TabIndex = 37
+        Me.Lbl_Pw_Cobre.Text = "Perda Cobre (W):"
+        Me.Lbl_Pw_Cobre.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Txt_Pw_Ferro
+        '
+        Me.Txt_Pw_Ferro.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Pw_Ferro.Location = New System.Drawing.Point(478, 136)
+        Me.Txt_Pw_Ferro.MaxLength = 20
+        Me.Txt_Pw_Ferro.Name = "Txt_Pw_Ferro"
+        Me.Txt_Pw_Ferro.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Pw_Ferro.TabIndex = 34
+        Me.Txt_Pw_Ferro.Text = "0,00000"
+        Me.Txt_Pw_Ferro.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Txt_Pw_Ferro, "Resistência percentual na base de potência do transformador (%)")
+        '
+        'Lbl_Pw_Ferro
+        '
+        Me.Lbl_Pw_Ferro.AutoSize = True
+        Me.Lbl_Pw_Ferro.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Pw_Ferro.Location = New System.Drawing.Point(381, 140)
+        Me.Lbl_Pw_Ferro.Name = "Lbl_Pw_Ferro"
+        Me.Lbl_Pw_Ferro.Size = New System.Drawing.Size(92, 15)
+        Me.Lbl_Pw_Ferro.TabIndex = 33
+        Me.Lbl_Pw_Ferro.Text = "Perda Ferro (W):"
+        Me.Lbl_Pw_Ferro.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Txt_Pe_Resistencia
+        '
+        Me.Txt_Pe_Resistencia.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Pe_Resistencia.Location = New System.Drawing.Point(96, 165)
+        Me.Txt_Pe_Resistencia.MaxLength = 20
+        Me.Txt_Pe_Resistencia.Name = "Txt_Pe_Resistencia"
+        Me.Txt_Pe_Resistencia.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Pe_Resistencia.TabIndex = 30
+        Me.Txt_Pe_Resistencia.Text = "0,00000"
+        Me.Txt_Pe_Resistencia.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Txt_Pe_Resistencia, "Resistência percentual na base de potência do transformador (%)")
+        '
+        'Txt_Pe_Reatancia
+        '
+        Me.Txt_Pe_Reatancia.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Pe_Reatancia.Location = New System.Drawing.Point(96, 194)
+        Me.Txt_Pe_Reatancia.MaxLength = 20
+        Me.Txt_Pe_Reatancia.Name = "Txt_Pe_Reatancia"
+        Me.Txt_Pe_Reatancia.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Pe_Reatancia.TabIndex = 32
+        Me.Txt_Pe_Reatancia.Text = "0,00000"
+        Me.Txt_Pe_Reatancia.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Txt_Pe_Reatancia, "Reatância percentual do primário para o secundário(%)")
+        '
+        'Lbl_Pe_Reatancia
+        '
+        Me.Lbl_Pe_Reatancia.AutoSize = True
+        Me.Lbl_Pe_Reatancia.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Pe_Reatancia.Location = New System.Drawing.Point(6, 198)
+        Me.Lbl_Pe_Reatancia.Name = "Lbl_Pe_Reatancia"
+        Me.Lbl_Pe_Reatancia.Size = New System.Drawing.Size(74, 15)
+        Me.Lbl_Pe_Reatancia.TabIndex = 31
+        Me.Lbl_Pe_Reatancia.Text = "% Reatância:"
+        Me.Lbl_Pe_Reatancia.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Lbl_Pe_Resistencia
+        '
+        Me.Lbl_Pe_Resistencia.AutoSize = True
+        Me.Lbl_Pe_Resistencia.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Pe_Resistencia.Location = New System.Drawing.Point(6, 169)
+        Me.Lbl_Pe_Resistencia.Name = "Lbl_Pe_Resistencia"
+        Me.Lbl_Pe_Resistencia.Size = New System.Drawing.Size(81, 15)
+        Me.Lbl_Pe_Resistencia.TabIndex = 29
+        Me.Lbl_Pe_Resistencia.Text = "% Resistência:"
+        Me.Lbl_Pe_Resistencia.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Lbl_Pe_Impedacia
+        '
+        Me.Lbl_Pe_Impedacia.AutoSize = True
+        Me.Lbl_Pe_Impedacia.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Pe_Impedacia.Location = New System.Drawing.Point(6, 140)
+        Me.Lbl_Pe_Impedacia.Name = "Lbl_Pe_Impedacia"
+        Me.Lbl_Pe_Impedacia.Size = New System.Drawing.Size(85, 15)
+        Me.Lbl_Pe_Impedacia.TabIndex = 27
+        Me.Lbl_Pe_Impedacia.Text = "% Impedância:"
+        Me.Lbl_Pe_Impedacia.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Txt_Pe_Impedacia
+        '
+        Me.Txt_Pe_Impedacia.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Pe_Impedacia.Location = New System.Drawing.Point(96, 136)
+        Me.Txt_Pe_Impedacia.MaxLength = 20
+        Me.Txt_Pe_Impedacia.Name = "Txt_Pe_Impedacia"
+        Me.Txt_Pe_Impedacia.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Pe_Impedacia.TabIndex = 28
+        Me.Txt_Pe_Impedacia.Text = "0,00000"
+        Me.Txt_Pe_Impedacia.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Txt_Pe_Impedacia, "Percentual de impedância")
+        '
+        'Txt_Pp_Cobre
+        '
+        Me.Txt_Pp_Cobre.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Pp_Cobre.Location = New System.Drawing.Point(717, 165)
+        Me.Txt_Pp_Cobre.MaxLength = 20
+        Me.Txt_Pp_Cobre.Name = "Txt_Pp_Cobre"
+        Me.Txt_Pp_Cobre.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Pp_Cobre.TabIndex = 40
+        Me.Txt_Pp_Cobre.Text = "0,00000"
+        Me.Txt_Pp_Cobre.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Txt_Pp_Cobre, "Resistência percentual na base de potência do transformador (%)")
+        '
+        'Lbl_Pp_Cobre
+        '
+        Me.Lbl_Pp_Cobre.AutoSize = True
+        Me.Lbl_Pp_Cobre.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Pp_Cobre.Location = New System.Drawing.Point(623, 169)
+        Me.Lbl_Pp_Cobre.Name = "Lbl_Pp_Cobre"
+        Me.Lbl_Pp_Cobre.Size = New System.Drawing.Size(88, 15)
+        Me.Lbl_Pp_Cobre.TabIndex = 39
+        Me.Lbl_Pp_Cobre.Text = "% Perda Cobre:"
+        Me.Lbl_Pp_Cobre.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Txt_Pp_Ferro
+        '
+        Me.Txt_Pp_Ferro.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Pp_Ferro.Location = New System.Drawing.Point(717, 136)
+        Me.Txt_Pp_Ferro.MaxLength = 20
+        Me.Txt_Pp_Ferro.Name = "Txt_Pp_Ferro"
+        Me.Txt_Pp_Ferro.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Pp_Ferro.TabIndex = 36
+        Me.Txt_Pp_Ferro.Text = "0,00000"
+        Me.Txt_Pp_Ferro.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Txt_Pp_Ferro, "Resistência percentual na base de potência do transformador (%)")
+        '
+        'Lbl_Pp_Ferro
+        '
+        Me.Lbl_Pp_Ferro.AutoSize = True
+        Me.Lbl_Pp_Ferro.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Pp_Ferro.Location = New System.Drawing.Point(628, 140)
+        Me.Lbl_Pp_Ferro.Name = "Lbl_Pp_Ferro"
+        Me.Lbl_Pp_Ferro.Size = New System.Drawing.Size(83, 15)
+        Me.Lbl_Pp_Ferro.TabIndex = 35
+        Me.Lbl_Pp_Ferro.Text = "% Perda Ferro:"
+        Me.Lbl_Pp_Ferro.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Frm_Cadastro_Perdas_Trafo
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(879, 308)
+        Me.Controls.Add(Me.Gbx_Dados)
+        Me.Controls.Add(Me.Sts_Barra_Situacao)
+        Me.Controls.Add(Me.Tsp_Barra_Opcoes)
+        Me.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.KeyPreview = True
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "Frm_Cadastro_Perdas_Trafo"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Cadastro de Perdas no Trafo"
+        Me.Tsp_Barra_Opcoes.ResumeLayout(False)
+        Me.Tsp_Barra_Opcoes.PerformLayout()
+        Me.Sts_Barra_Situacao.ResumeLayout(False)
+        Me.Sts_Barra_Situacao.PerformLayout()
+        Me.Gbx_Dados.ResumeLayout(False)
+        Me.Gbx_Dados.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Tsp_Barra_Opcoes As System.Windows.Forms.ToolStrip
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Novo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Salvar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Excluir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Localizar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Imprimir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Primeiro As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Anterior As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Proximo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Ultimo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Fechar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Padrao As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Sts_Barra_Situacao As System.Windows.Forms.StatusStrip
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Data_Cadastro As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Ultima_Movimentacao As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Usuario_Data As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Ttp_TextoAjuda As System.Windows.Forms.ToolTip
+    Friend WithEvents Gbx_Dados As System.Windows.Forms.GroupBox
+    Friend WithEvents Btn_Reg_Ult_Faixa_Tensao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Faixa_Tensao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Faixa_Tensao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Faixa_Tensao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Faixa_Tensao As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Faixa_Tensao As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Faixa_Tensao As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Faixa_Tensao As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Faixa_Tensao As System.Windows.Forms.TextBox
+    Friend WithEvents Chk_Ativo As System.Windows.Forms.CheckBox
+    Friend WithEvents Txt_Descricao As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Descricao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Sigla As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Sigla As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Faixa_Tensao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Potencia_Aparente As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Tipo_Potencia_Aparente As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Tipo_Potencia_Aparente As System.Windows.Forms.Button
+    Friend WithEvents Lbl_Tipo_Potencia_Aparente As System.Windows.Forms.Label
+    Friend WithEvents Txt_Vl_Tipo_Potencia_Aparente As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Cadastro_Tipo_Potencia_Aparente As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Potencia_Aparente As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Potencia_Aparente As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Potencia_Aparente As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ult_Tipo_Potencia_Aparente As System.Windows.Forms.Button
+    Friend WithEvents Txt_Qt_Fases As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Qt_Fases As System.Windows.Forms.Label
+    Friend WithEvents Txt_Pw_Cobre As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Pw_Cobre As System.Windows.Forms.Label
+    Friend WithEvents Txt_Pw_Ferro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Pw_Ferro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Pp_Cobre As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Pp_Cobre As System.Windows.Forms.Label
+    Friend WithEvents Txt_Pp_Ferro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Pp_Ferro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Pe_Resistencia As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Pe_Reatancia As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Pe_Reatancia As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Pe_Resistencia As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Pe_Impedacia As System.Windows.Forms.Label
+    Friend WithEvents Txt_Pe_Impedacia As System.Windows.Forms.TextBox
+End Class

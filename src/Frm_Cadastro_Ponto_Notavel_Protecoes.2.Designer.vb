@@ -1,0 +1,49 @@
+Partial Class Frm_Cadastro_Ponto_Notavel_Protecoes
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Ttp_TextoAjuda As System.Windows.Forms.ToolTip
+    Friend WithEvents Tsp_Barra_Opcoes As System.Windows.Forms.ToolStrip
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Novo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Salvar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Excluir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Localizar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Imprimir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Primeiro As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Anterior As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Proximo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Ultimo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Fechar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Sts_Barra_Situacao As System.Windows.Forms.StatusStrip
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Data_Cadastro As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Ultima_Movimentacao As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Usuario_Data As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Gbx_Dados As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_Ativo As System.Windows.Forms.CheckBox
+    Friend WithEvents Lbl_Dt_Retirada As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Retirada As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Lbl_Dt_Instalacao As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Instalacao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Lbl_Pn_Estruturas As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Pn_Estruturas As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Pn_Estruturas As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Pn_Estruturas As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Pn_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Pn_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Pn_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Pn_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ult_Pn_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Pn_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Ponto_Notavel As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ponto_Notavel As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Ponto_Notavel As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Ponto_Notavel As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id As System.Windows.Forms.Label
+    Friend WithEvents Btn_Reg_Ult_Pn_Estrutura_Protecao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Pn_Estrutura_Protecao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Pn_Estrutura_Protecao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Pn_Estrutura_Protecao As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,52 @@
+Partial Class Frm_Cadastro_Ponto_Notavel_Protecoes
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btn_Cadastro_Pn_Estrutura_Protecao As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Pn_Estrutura_Protecao As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Pn_Estrutura_Protecao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Pn_Estrutura_Protecao As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Pn_Estrutura_Protecao As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Pn_Estrutura_Protecao As System.Windows.Forms.TextBox
+    Friend WithEvents Dtp_Dt_Manutencao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Lbl_Dt_Manutencao As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dt_Movimentacao As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dt_Inspencao As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dt_Fabricacao As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dt_Compra As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Movimentacao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Dtp_Dt_Fabricacao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Dtp_Dt_Inspencao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Dtp_Dt_Compra As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Lbl_Vl_R_Solo As System.Windows.Forms.Label
+    Friend WithEvents Txt_Vl_R_Aterramento As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Vl_R_Solo As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Vl_R_Aterramento As System.Windows.Forms.Label
+    Friend WithEvents Tcl_Dados As System.Windows.Forms.TabControl
+    Friend WithEvents Tcl_Dados_Tpg_Outros As System.Windows.Forms.TabPage
+    Friend WithEvents Tcl_Dados_Tpg_Coordenadas As System.Windows.Forms.TabPage
+    Friend WithEvents Txt_T_Fixar As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_D_Fixar As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_T_Angulo As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_D_Angulo As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_T_Noy As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_T_Noy As System.Windows.Forms.Label
+    Friend WithEvents Txt_T_Nox As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_T_Nox As System.Windows.Forms.Label
+    Friend WithEvents Txt_D_Noy As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_D_Noy As System.Windows.Forms.Label
+    Friend WithEvents Txt_D_Nox As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_D_Nox As System.Windows.Forms.Label
+    Friend WithEvents Txt_R_Noy As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_R_Noy As System.Windows.Forms.Label
+    Friend WithEvents Txt_R_Nox As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_R_Nox As System.Windows.Forms.Label
+    Friend WithEvents Btn_Angulo_Texto As System.Windows.Forms.Button
+    Friend WithEvents Btn_Fixar_Texto As System.Windows.Forms.Button
+    Friend WithEvents Btn_Angulo_Desenho As System.Windows.Forms.Button
+    Friend WithEvents Btn_Fixar_Desenho As System.Windows.Forms.Button
+    Friend WithEvents Btn_No_Real As System.Windows.Forms.Button
+    Friend WithEvents Btn_No_Texto As System.Windows.Forms.Button
+    Friend WithEvents Btn_No_Desenho As System.Windows.Forms.Button
+    Friend WithEvents Txt_Texto As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Arquivo_Simbologia As System.Windows.Forms.TextBox
+End Class

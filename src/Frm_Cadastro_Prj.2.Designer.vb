@@ -1,0 +1,50 @@
+Partial Class Frm_Cadastro_Prj
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Ttp_TextoAjuda As ToolTip
+    Friend WithEvents Tsp_Barra_Opcoes As ToolStrip
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Novo As ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Salvar As ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Excluir As ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator1 As ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Localizar As ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Imprimir As ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Historico As ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator2 As ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Primeiro As ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Anterior As ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Proximo As ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Ultimo As ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator3 As ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Fechar As ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator4 As ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Padrao As ToolStripButton
+    Friend WithEvents Sts_Barra_Situacao As StatusStrip
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Data_Cadastro As ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Ultima_Movimentacao As ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Usuario_Data As ToolStripStatusLabel
+    Friend WithEvents Tsp_Barra_Opcoes_Itens As ToolStrip
+    Friend WithEvents Tsp_Barra_Opcoes_Itens_Tss_Separator1 As ToolStripSeparator
+    Friend WithEvents Gbx_Dados As GroupBox
+    Friend WithEvents Lbl_Dt_Termino As Label
+    Friend WithEvents Dtp_Dt_Termino As DateTimePicker
+    Friend WithEvents Lbl_Prevista As Label
+    Friend WithEvents Dtp_Dt_Prevista As DateTimePicker
+    Friend WithEvents Lbl_Dt_Inicio As Label
+    Friend WithEvents Dtp_Dt_Inicio As DateTimePicker
+    Friend WithEvents Lbl_Id As Label
+    Friend WithEvents Txt_Id As TextBox
+    Friend WithEvents Lbl_Sigla As Label
+    Friend WithEvents Txt_Sigla As TextBox
+    Friend WithEvents Lbl_Descricao As Label
+    Friend WithEvents Txt_Descricao As TextBox
+    Friend WithEvents Chk_Ativo As CheckBox
+    Friend WithEvents Lbl_Tipo_Projeto As Label
+    Friend WithEvents Txt_Id_Tipo_Projeto As TextBox
+    Friend WithEvents Txt_Sg_Tipo_Projeto As TextBox
+    Friend WithEvents Txt_Ds_Tipo_Projeto As TextBox
+    Friend WithEvents Btn_Localiza_Tipo_Projeto As Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Projeto As Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Projeto As Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Projeto As Button
+End Class

@@ -1,0 +1,49 @@
+Partial Class Frm_Cadastro_Ramal_Ligacao
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_Id_Condutor_Material_Fase_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Tcl_Dados_Condutor_Tpg_Isolacao As System.Windows.Forms.TabPage
+    Friend WithEvents Txt_Sg_Condutor_Isolacao_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Isolacao_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Isolacao_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Isolacao_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Condutor_Isolacao_Fase_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Isolacao_Fase_3 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Isolacao_Fase_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Isolacao_Fase_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Condutor_Isolacao_Fase_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Isolacao_Fase_2 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Isolacao_Fase_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Isolacao_Fase_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Condutor_Isolacao_Fase_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Isolacao_Fase_1 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Isolacao_Fase_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Isolacao_Fase_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Tcl_Dados_Condutor_Tpg_Bitola As System.Windows.Forms.TabPage
+    Friend WithEvents Txt_Sg_Condutor_Bitola_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Bitola_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Bitola_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Bitola_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Condutor_Bitola_Fase_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Bitola_Fase_3 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Bitola_Fase_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Bitola_Fase_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Condutor_Bitola_Fase_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Bitola_Fase_2 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Bitola_Fase_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Bitola_Fase_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Condutor_Bitola_Fase_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Bitola_Fase_1 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Bitola_Fase_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Bitola_Fase_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Tcl_Dados_Condutor_Tpg_Outros As System.Windows.Forms.TabPage
+    Friend WithEvents Gbx_Dados_Fator_Conversao As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_Vl_Fator_Conversao_Fase As System.Windows.Forms.Label
+    Friend WithEvents Txt_Vl_Fator_Conversao_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Vl_Fator_Conversao_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Vl_Fator_Conversao_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Gbx_Dados_Tracao_Projeto As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Vl_Tracao_Projeto_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Vl_Tracao_Projeto_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Vl_Tracao_Projeto_Fase As System.Windows.Forms.TextBox
+End Class

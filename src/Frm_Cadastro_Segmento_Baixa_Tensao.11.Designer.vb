@@ -1,0 +1,53 @@
+Partial Class Frm_Cadastro_Segmento_Baixa_Tensao
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tcl_Dados_Condutor_Tpg_Material As System.Windows.Forms.TabPage
+    Friend WithEvents Txt_Sg_Condutor_Material_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Material_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Material_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Material_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Condutor_Material_Fase_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Material_Fase_3 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Material_Fase_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Material_Fase_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Condutor_Material_Fase_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Material_Fase_2 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Material_Fase_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Material_Fase_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Condutor_Material_Fase_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Material_Fase_1 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Material_Fase_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Material_Fase_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Tcl_Dados_Condutor_Tpg_Isolacao As System.Windows.Forms.TabPage
+    Friend WithEvents Txt_Sg_Condutor_Isolacao_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Isolacao_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Isolacao_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Isolacao_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Condutor_Isolacao_Fase_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Isolacao_Fase_3 As System.Windows.Forms.Label
+    Friend WithEvents Btn_Localiza_Regiao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Localiza_Segmento_Condutor As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ult_Un_Transformador As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ult_Segmento_Condutor As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Un_Transformador As System.Windows.Forms.Button
+    Friend WithEvents Sts_Barra_Situacao As System.Windows.Forms.StatusStrip
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Data_Cadastro As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Ultima_Movimentacao As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Usuario_Data As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Tsp_Barra_Opcoes As System.Windows.Forms.ToolStrip
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Novo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Salvar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Excluir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Localizar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Primeiro As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Anterior As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Proximo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Ultimo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Fechar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Btn_Cadastro_Un_Transformador As System.Windows.Forms.Button
+    Friend WithEvents Btn_Localiza_Un_Transformador As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Un_Transformador As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,70 @@
+Partial Class Frm_Cadastro_Segmento_Baixa_Tensao
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_Ds_Ti As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ti As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ti As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Uar As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Uar As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Uar As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Fase As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A6_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A6_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A6_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A5_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A5_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A5_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A4_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A4_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A4_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A3_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A3_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A3_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A2_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A2_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A2_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A1_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A1_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A1_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Cm_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Cm_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Cm_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Cm_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Cm_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Cm_Fase As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A6_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A6_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A6_Fase As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A5_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A5_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A5_Fase As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A4_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A4_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A4_Fase As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A3_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A3_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A3_Fase As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A2_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A2_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A2_Fase As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A1_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A1_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A1_Fase As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tuc_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Tuc_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tuc_Fase As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tuc_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Tuc_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tuc_Neutro As System.Windows.Forms.Label
+
+    Friend WithEvents Txt_Id_Situacao_Segmento_Baixa_Tensao As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Situacao_Segmento_Baixa_Tensao As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Situacao_Segmento_Baixa_Tensao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Situacao_Segmento_Baixa_Tensao As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Situacao_Segmento_Baixa_Tensao As System.Windows.Forms.Button
+
+    Friend WithEvents Btn_Cadastro_Situacao_Segmento_Baixa_Tensao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Situacao_Segmento_Baixa_Tensao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Situacao_Segmento_Baixa_Tensao As System.Windows.Forms.Button
+End Class

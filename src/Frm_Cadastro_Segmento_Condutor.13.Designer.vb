@@ -1,0 +1,55 @@
+Partial Class Frm_Cadastro_Segmento_Condutor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_Cm_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Cm_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A6_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A6_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A6_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A5_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A5_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A5_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A4_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A4_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A4_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A3_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A3_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A3_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A2_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A2_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A2_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_A1_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_A1_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_A1_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Uar As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Uar As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Uar As System.Windows.Forms.Label
+    Friend WithEvents Btn_Reg_Ult_Material_Almox_Neutro As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Material_Almox_Neutro As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Material_Almox_Neutro As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Material_Almox_Neutro As System.Windows.Forms.Button
+    Friend WithEvents Lbl_Material_Almox_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Material_Almox_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Material_Almox_Neutro As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Material_Almox_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Tcl_Principal_Tpg_Caracteristicas As System.Windows.Forms.TabPage
+    Friend WithEvents Txt_Vl_Tipo_Classe_Tensao As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Classe_Tensao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Classe_Tensao As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Tipo_Classe_Tensao As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Reg_Ult_Tipo_Classe_Tensao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Classe_Tensao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Classe_Tensao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Classe_Tensao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Tipo_Classe_Tensao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Localiza_Tipo_Classe_Tensao As System.Windows.Forms.Button
+    Friend WithEvents Chk_Neutro As System.Windows.Forms.CheckBox
+    Friend WithEvents Lbl_Qt_Fios As System.Windows.Forms.Label
+    Friend WithEvents Txt_Qt_Fios As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Reg_Ult_Tipo_Resistencia_Regulatoria As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Resistencia_Regulatoria As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Resistencia_Regulatoria As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Resistencia_Regulatoria As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,49 @@
+Partial Class Frm_Cadastro_Segmento_Media_Tensao
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_Id_Tipo_Jumper_Segmento As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Reg_Ult_Tipo_Fase_Conexao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Fase_Conexao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Fase_Conexao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Fase_Conexao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Tipo_Fase_Conexao As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Tipo_Fase_Conexao As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Fase_Conexao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Fase_Conexao As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Tipo_Fase_Conexao As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Tipo_Fase_Conexao As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Reg_Ult_Segmento_Condutor As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Segmento_Condutor As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Segmento_Condutor As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Segmento_Condutor As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Segmento_Condutor As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Segmento_Condutor As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Segmento_Condutor As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Segmento_Condutor As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Segmento_Condutor As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Segmento_Condutor As System.Windows.Forms.TextBox
+    Friend WithEvents Tcl_Dados_Condutor As System.Windows.Forms.TabControl
+    Friend WithEvents Tcl_Dados_Condutor_Tpg_Material As System.Windows.Forms.TabPage
+    Friend WithEvents Txt_Sg_Condutor_Material_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Material_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Material_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Material_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Condutor_Material_Fase_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Material_Fase_3 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Material_Fase_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Material_Fase_3 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Condutor_Material_Fase_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Material_Fase_2 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Material_Fase_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Material_Fase_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Condutor_Material_Fase_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Material_Fase_1 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Material_Fase_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Material_Fase_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Tcl_Dados_Condutor_Tpg_Isolacao As System.Windows.Forms.TabPage
+    Friend WithEvents Txt_Sg_Condutor_Isolacao_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Condutor_Isolacao_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Condutor_Isolacao_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Condutor_Isolacao_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Condutor_Isolacao_Fase_3 As System.Windows.Forms.TextBox
+End Class

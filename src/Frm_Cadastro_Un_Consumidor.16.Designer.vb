@@ -1,0 +1,56 @@
+Partial Class Frm_Cadastro_Un_Consumidor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_Id_Tipo_Padrao_Medicao As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Cadastro_Eq_Medidor As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Eq_Medidor As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Eq_Medidor As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Eq_Medidor As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Eq_Medidor As System.Windows.Forms.TextBox
+    Friend WithEvents Pnl_Dados_Ramal_Ligacao As System.Windows.Forms.Panel
+    Friend WithEvents Txt_F_Nox As System.Windows.Forms.TextBox
+    Friend WithEvents Chk_Vip_Comercial As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Vip_Tecnico As System.Windows.Forms.CheckBox
+    Friend WithEvents Txt_Id_Uc As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id_Uc As System.Windows.Forms.Label
+    Friend WithEvents Txt_Arquivo_Simbologia As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Ramal_Ligacao_Dmv As System.Windows.Forms.Button
+    Friend WithEvents Dtp_Dt_Corte As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Lbl_Dt_Corte As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Desativacao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Lbl_Dt_Desativacao As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Desligamento As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Lbl_Dt_Desligamento As System.Windows.Forms.Label
+    Friend WithEvents Btn_Eq_Medidor_Dmv As System.Windows.Forms.Button
+    Friend WithEvents Lbl_Vl_Total_Comprimento As System.Windows.Forms.Label
+    Friend WithEvents Txt_Vl_Total_Comprimento As System.Windows.Forms.TextBox
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Atualizar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tcl_Dados_Tpg_Conjunto_Medicao_Tc_Tp As System.Windows.Forms.TabPage
+    Friend WithEvents Btn_Reg_Ult_Conjunto_Medicao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Conjunto_Medicao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Conjunto_Medicao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Conjunto_Medicao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Conjunto_Medicao As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Conjunto_Medicao As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Conjunto_Medicao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Conjunto_Medicao As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Conjunto_Medicao As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Conjunto_Medicao As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Qtd_Uc As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Qtd_Uc As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Ligacao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Lbl_Dt_Ligacao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Distancia As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Distancia As System.Windows.Forms.Label
+    Friend WithEvents Btn_Ramal_Ligacao_Desagrupa_Dmv As System.Windows.Forms.Button
+    Friend WithEvents Lbl_Material_Almox_Neutro As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Material_Almox_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Material_Almox_Neutro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Material_Almox_Fase As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Material_Almox_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Material_Almox_Fase As System.Windows.Forms.TextBox
+    Friend WithEvents Pnl_Dados_Eq_Medidor As System.Windows.Forms.Panel
+    Friend WithEvents Lbl_Material_Almox As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Material_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Material_Almox As System.Windows.Forms.TextBox
+End Class

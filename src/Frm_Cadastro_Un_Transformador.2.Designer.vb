@@ -1,0 +1,48 @@
+Partial Class Frm_Cadastro_Un_Transformador
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btn_Reg_Ult_Proprietario As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Proprietario As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Proprietario As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Proprietario As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Proprietario As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Proprietario As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Proprietario As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Proprietario As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Proprietario As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Proprietario As System.Windows.Forms.Label
+    Friend WithEvents Btn_Reg_Ult_Subestacao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Subestacao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Subestacao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Subestacao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Subestacao As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Subestacao As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Subestacao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Subestacao As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Subestacao As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Subestacao As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Distribuidora As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Distribuidora As System.Windows.Forms.Label
+    Friend WithEvents Txt_Sg_Distribuidora As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Distribuidora As System.Windows.Forms.TextBox
+    Friend WithEvents Chk_Ativo As System.Windows.Forms.CheckBox
+    Friend WithEvents Txt_Descricao As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Descricao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Instalacao As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Instalacao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Tipo_Corrente As System.Windows.Forms.Label
+    Friend WithEvents Btn_Reg_Ult_Regiao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Regiao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Regiao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Regiao As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Regiao As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Regiao As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Regiao As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Regiao As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Regiao As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Regiao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Conjunto_Eletrico As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Reg_Ult_Alimentador As System.Windows.Forms.Button
+End Class

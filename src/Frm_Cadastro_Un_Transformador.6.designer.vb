@@ -1,0 +1,40 @@
+Partial Class Frm_Cadastro_Un_Transformador
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_Indice_Termico As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_F_Noy As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_F_Nox As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_F_Noy As System.Windows.Forms.Label
+    Friend WithEvents Lbl_F_Nox As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Instalacao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Btn_Reg_Ult_Tipo_Corrente As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Corrente As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Corrente As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Corrente As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Tipo_Corrente As System.Windows.Forms.Button
+    Friend WithEvents Txt_Vl_Tipo_Corrente As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Tipo_Corrente As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Tipo_Corrente As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Tipo_Corrente As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Reg_Ult_Tipo_Capacidade_Elo_Fusivel As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Capacidade_Elo_Fusivel As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Capacidade_Elo_Fusivel As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Capacidade_Elo_Fusivel As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Tipo_Capacidade_Elo_Fusivel As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Tipo_Capacidade_Elo_Fusivel As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Capacidade_Elo_Fusivel As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Capacidade_Elo_Fusivel As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Tipo_Capacidade_Elo_Fusivel As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Tipo_Capacidade_Elo_Fusivel As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Reg_Ult_Interrupcao_Assimetrica As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Interrupcao_Assimetrica As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Interrupcao_Assimetrica As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Interrupcao_Assimetrica As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Interrupcao_Assimetrica As System.Windows.Forms.Button
+    Friend WithEvents Txt_Vl_Interrupcao_Assimetrica As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Interrupcao_Assimetrica As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Interrupcao_Assimetrica As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Interrupcao_Assimetrica As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Interrupcao_Assimetrica As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Reg_Ult_Tipo_Unidade_Transformador As System.Windows.Forms.Button
+End Class

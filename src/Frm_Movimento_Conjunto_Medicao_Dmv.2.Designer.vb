@@ -1,0 +1,66 @@
+Partial Class Frm_Movimento_Conjunto_Medicao_Dmv
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Ttp_TextoAjuda As System.Windows.Forms.ToolTip
+    Friend WithEvents Lbl_Ordem_Laudo_Almox As System.Windows.Forms.Label
+    Friend WithEvents Txt_Sub_Ordem_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Tipo_Ordem_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ordem_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Data_Apontamento_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Data_Apontamento_Laudo_Almox As System.Windows.Forms.Label
+    Friend WithEvents Txt_Sg_Fabricante_New As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Fabricante_New As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Fabricante_New As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Fabricante_New As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Tipo_Conjunto_Medicao_New As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Transformador_New As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Conjunto_Medicao_New As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Tipo_Conjunto_Medicao_New As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Material_Almox_New As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Material_Almox_New As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Material_Almox_New As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Relacao_Corrente_New As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Data_Laudo_Almox As System.Windows.Forms.Label
+    Friend WithEvents Gbx_Conjunto_Medicao_Old As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Sg_Fabricante_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Fabricante_Old As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Fabricante_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Fabricante_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Tipo_Conjunto_Medicao_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Transformador_Old As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Conjunto_Medicao_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Tipo_Conjunto_Medicao_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Material_Almox_Old As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Material_Almox_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Material_Almox_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Relacao_Corrente_Old As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Relacao_Corrente_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Relacao_Corrente_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Data_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Tcl_Dados As System.Windows.Forms.TabControl
+    Friend WithEvents Tcl_Dados_Tpg_Principal As System.Windows.Forms.TabPage
+    Friend WithEvents Gbx_Un_Consumidor As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Ds_Un_Consumidor As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ds_Un_Consumidor As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Un_Consumidor As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id_Un_Consumidor As System.Windows.Forms.Label
+    Friend WithEvents Gbx_Pat As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Dt_Termino As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Dt_Inicio As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id_Pat As System.Windows.Forms.Label
+    Friend WithEvents Btn_Cadastro_Pat As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Btn_Localiza_Pat As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Pat As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Pat As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Dt_Termino As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dt_Inicio As System.Windows.Forms.Label
+    Friend WithEvents Gbx_Conjunto_Medicao_Retirar As System.Windows.Forms.GroupBox 'Conjunto de Medição
+    Friend WithEvents Txt_Nr_Serie_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Nr_Serie_Old As System.Windows.Forms.Label
+    Friend WithEvents Btn_Localiza_Outro_Laudo As System.Windows.Forms.Button
+    Friend WithEvents Lbl_Laudo As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Pat_Det_Sub_Ordem_Bd_Vida_Old As System.Windows.Forms.TextBox
+End Class

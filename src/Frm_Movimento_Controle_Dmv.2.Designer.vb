@@ -1,0 +1,49 @@
+Partial Class Frm_Movimento_Controle_Dmv
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Ttp_TextoAjuda As System.Windows.Forms.ToolTip
+    Friend WithEvents Tsp_Barra_Opcoes As System.Windows.Forms.ToolStrip
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Estornar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Exportar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Filtrar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Imprimir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Fechar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Sts_Barra_Situacao As System.Windows.Forms.StatusStrip
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Data_Cadastro As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Ultima_Movimentacao As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Usuario_Data As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Tcl_Dados As System.Windows.Forms.TabControl
+    Friend WithEvents Tcl_Dados_Tpg_Ponto_Notavel As System.Windows.Forms.TabPage
+    Friend WithEvents Tcl_Dados_Tpg_Segmento_Media_Tensao As System.Windows.Forms.TabPage
+    Friend WithEvents Tcl_Dados_Tpg_Segmento_Baixa_Tensao As System.Windows.Forms.TabPage
+    Friend WithEvents Tcl_Dados_Tpg_Ramal_Ligacao As System.Windows.Forms.TabPage
+    Friend WithEvents Tcl_Dados_Tpg_Un_Consumidor As System.Windows.Forms.TabPage
+    Friend WithEvents Tcl_Dados_Tpg_Eq_Medidor As System.Windows.Forms.TabPage
+    Friend WithEvents Tcl_Dados_Tpg_Eq_Transformador As System.Windows.Forms.TabPage
+    Friend WithEvents Tcl_Dados_Tpg_Eq_Seccionador As System.Windows.Forms.TabPage
+    Friend WithEvents Tcl_Dados_Tpg_Eq_Regulador As System.Windows.Forms.TabPage
+    Friend WithEvents Tcl_Dados_Tpg_Eq_Compensador_Reativo As System.Windows.Forms.TabPage
+    Friend WithEvents Dwg_Ponto_Notavel_Dmv As System.Windows.Forms.DataGridView
+    Friend WithEvents Dwg_Segmento_Media_Tensao_Dmv As System.Windows.Forms.DataGridView
+    Friend WithEvents Dwg_Segmento_Baixa_Tensao_Dmv As System.Windows.Forms.DataGridView
+    Friend WithEvents Dwg_Ramal_Ligacao_Dmv As System.Windows.Forms.DataGridView
+    Friend WithEvents Dwg_Un_Consumidor_Dmv As System.Windows.Forms.DataGridView
+    Friend WithEvents Dwg_Eq_Medidor_Dmv As System.Windows.Forms.DataGridView
+    Friend WithEvents Dwg_Eq_Transformador_Dmv As System.Windows.Forms.DataGridView
+    Friend WithEvents Dwg_Eq_Seccionador_Dmv As System.Windows.Forms.DataGridView
+    Friend WithEvents Dwg_Eq_Regulador_Dmv As System.Windows.Forms.DataGridView
+    Friend WithEvents Dwg_Eq_Compensador_Reativo_Dmv As System.Windows.Forms.DataGridView
+    Friend WithEvents Dtp_Dt_Inicio As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Dtp_Dt_Termino As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Lbl_Dt_Inicio As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dt_Termino As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Pat As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id_Pat As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Pat As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Reg_Ult_Pat As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Pat As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Pat As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Pat As System.Windows.Forms.Button
+End Class

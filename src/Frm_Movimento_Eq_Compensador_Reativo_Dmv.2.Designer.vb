@@ -1,0 +1,55 @@
+Partial Class Frm_Movimento_Eq_Compensador_Reativo_Dmv
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl_Regiao_Old As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Regiao_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Regiao_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Regiao_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Dt_Retirada As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Retirada As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Txt_Ds_Eq_Compensador_Reativo_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ds_Eq_Compensador_Reativo_Old As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Eq_Compensador_Reativo_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id_Eq_Compensador_Reativo_Old As System.Windows.Forms.Label
+    Friend WithEvents Gbx_Os_Comercial As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Class_Comercial As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sequencia_Os As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Sub_Os_Comercial As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Os_Comercial As System.Windows.Forms.TextBox
+    Friend WithEvents Gbx_Eq_Compensador_Reativo_Instalar As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Nr_Serie_New As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Nr_Serie_New As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Saida As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Pat_Det_Sub_Ordem_Bd_Vida As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Pat_Det As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Pat_Det As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Pat_Det_Modelo_Ordem_Bd_Vida As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Pat_Det_Cod_Ordem_Bd_Vida As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Regiao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Regiao As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Regiao As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Regiao As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Dt_Instalacao As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Instalacao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Btn_Cadastro_Eq_Compensador_Reativo As System.Windows.Forms.Button
+    Friend WithEvents Btn_Localiza_Eq_Compensador_Reativo As System.Windows.Forms.Button
+    Friend WithEvents Txt_Ds_Eq_Compensador_Reativo As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ds_Eq_Compensador_Reativo_New As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Eq_Compensador_Reativo As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id_Eq_Compensador_Reativo_New As System.Windows.Forms.Label
+    Friend WithEvents Gbx_Tipo_Motivo_Movimento As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_Desativa As System.Windows.Forms.CheckBox
+    Friend WithEvents Lbl_Observacao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Observacao As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Reg_Ult_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Tipo_Motivo_Movimento As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Motivo_Movimento As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Motivo_Movimento As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+End Class

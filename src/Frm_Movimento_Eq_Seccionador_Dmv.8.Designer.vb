@@ -1,0 +1,57 @@
+Partial Class Frm_Movimento_Eq_Seccionador_Dmv
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tcl_Instalacao_Tpg_Un_Regulador As System.Windows.Forms.TabPage
+    Friend WithEvents Tcl_Instalacao_Tpg_Un_Compensador_Reativo As System.Windows.Forms.TabPage
+    Friend WithEvents Txt_Ds_Un_Regulador As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ds_Un_Regulador As System.Windows.Forms.Label
+    Friend WithEvents Txt_In_Un_Regulador As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_In_Un_Regulador As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Un_Regulador As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id_Un_Regulador As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Un_Compensador_Reativo As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ds_Un_Compensador_Reativo As System.Windows.Forms.Label
+    Friend WithEvents Txt_In_Un_Compensador_Reativo As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_In_Un_Compensador_Reativo As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Un_Compensador_Reativo As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id_Un_Compensador_Reativo As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Un_Transformador As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ds_Un_Transformador As System.Windows.Forms.Label
+    Friend WithEvents Txt_In_Un_Transformador As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_In_Un_Transformador As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Un_Transformador As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id_Un_Transformador As System.Windows.Forms.Label
+    Friend WithEvents Txt_Sg_Proprietario_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Proprietario_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Proprietario_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Proprietario_Old As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Posicao_Eq_Seccionador_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Posicao_Eq_Seccionador_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Posicao_Eq_Seccionador_Old As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Posicao_Eq_Seccionador_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Situacao_Eq_Seccionador_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Situacao_Eq_Seccionador_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Situacao_Eq_Seccionador_Old As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Situacao_Eq_Seccionador_Old As System.Windows.Forms.TextBox
+    Friend WithEvents Gbx_Tipo_Pnt_Movimento As System.Windows.Forms.GroupBox
+    Friend WithEvents Btn_Reg_Ult_Tipo_Pnt_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Pnt_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Pnt_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Pnt_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Tipo_Pnt_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Tipo_Pnt_Movimento As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Pnt_Movimento As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Pnt_Movimento As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Tipo_Pnt_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Tipo_Pnt_Movimento As System.Windows.Forms.TextBox
+    Friend WithEvents Gbx_Tipo_Pnt_Causas As System.Windows.Forms.GroupBox
+    Friend WithEvents Btn_Reg_Ult_Tipo_Pnt_Causas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Pnt_Causas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Pnt_Causas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Pnt_Causas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Tipo_Pnt_Causas As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Tipo_Pnt_Causas As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Pnt_Causas As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Pnt_Causas As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Tipo_Pnt_Causas As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,54 @@
+Partial Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btn_Eq_Medidor_Localiza_Outra_Saida As System.Windows.Forms.Button
+    Friend WithEvents Lbl_Eq_Medidor_Saida As System.Windows.Forms.Label
+    Friend WithEvents Txt_Eq_Medidor_Ds_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Eq_Medidor_Id_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Pnl_Ramal_Ligacao_Laudo_Almox As System.Windows.Forms.Panel
+    Friend WithEvents Tlp_Ramal_Ligacao_Laudo_Dmv As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Dwg_Ramal_Ligacao_Laudo_Dmv As System.Windows.Forms.DataGridView
+    Friend WithEvents Tlp_Ramal_Ligacao_Laudo_Dmv_Action As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Btn_Adiciona_Ramal_Ligacao_Laudo_Dmv As System.Windows.Forms.Button
+    Friend WithEvents Btn_Remove_Ramal_Ligacao_Laudo_Dmv As System.Windows.Forms.Button
+    Friend WithEvents Pnl_Ramal_Ligacao_Laudo_Almox_Dados As System.Windows.Forms.Panel
+    Friend WithEvents Txt_Ramal_Ligacao_Id_Ordem_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Ramal_Ligacao_Localiza_Laudo_Almox As System.Windows.Forms.Button
+    Friend WithEvents Lbl_Ramal_Ligacao_Laudo As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Ramal_Ligacao_Tipo_Ordem_Laudo_Almox As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Ramal_Ligacao_Sub_Ordem_Laudo_Almox As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ramal_Ligacao_Tipo_Ordem_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ramal_Ligacao_Sub_Ordem_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ramal_Ligacao_Id_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ramal_Ligacao_Ds_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ramal_Ligacao_Ordem_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ramal_Ligacao_Ordem_Laudo_Almox As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Ramal_Ligacao_Data_Laudo_Almox As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ramal_Ligacao_Data_Apontamento_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ramal_Ligacao_Data_Apontamento_Laudo_Almox As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ramal_Ligacao_Data_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Ramal_Ligacao_Localiza_Outro_Laudo As System.Windows.Forms.Button
+    Friend WithEvents Pnl_Ramal_Ligacao_Laudo_Almox_Total As System.Windows.Forms.Panel
+    Friend WithEvents Txt_Ramal_Ligacao_Laudo_Total_Quilos As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ramal_Ligacao_Laudo_Total_Metros As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ramal_Ligacao_Laudo_Total_Metros As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Ramal_Ligacao_Laudo_Total_Quilos As System.Windows.Forms.Label
+    Friend WithEvents Pnl_Ramal_Ligacao_Saida_Almox As System.Windows.Forms.Panel
+    Friend WithEvents Tlp_Ramal_Ligacao_Saida_Dmv As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Tlp_Ramal_Ligacao_Saida_Dmv_Action As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Btn_Adiciona_Ramal_Ligacao_Saida_Dmv As System.Windows.Forms.Button
+    Friend WithEvents Btn_Remove_Ramal_Ligacao_Saida_Dmv As System.Windows.Forms.Button
+    Friend WithEvents Dwg_Ramal_Ligacao_Saida_Dmv As System.Windows.Forms.DataGridView
+    Friend WithEvents Pnl_Ramal_Ligacao_Saida_Almox_Total As System.Windows.Forms.Panel
+    Friend WithEvents Txt_Ramal_Ligacao_Saida_Total_Quilos As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ramal_Ligacao_Saida_Total_Metros As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ramal_Ligacao_Saida_Total_Metros As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Ramal_Ligacao_Saida_Total_Quilos As System.Windows.Forms.Label
+    Friend WithEvents Pnl_Ramal_Ligacao_Saida_Almox_Dados As System.Windows.Forms.Panel
+    Friend WithEvents Btn_Ramal_Ligacao_Localiza_Outra_Saida As System.Windows.Forms.Button
+    Friend WithEvents Txt_Ramal_Ligacao_Id_Ordem_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ramal_Ligacao_Ds_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ramal_Ligacao_Saida As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Ramal_Ligacao_Data_Requisicao_Almox As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Ramal_Ligacao_Data_Saida_Almox As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,50 @@
+Partial Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btn_Localiza_Tipo_Pnt_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Gbx_Pat As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Dt_Termino As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Dt_Inicio As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id_Pat As System.Windows.Forms.Label
+    Friend WithEvents Btn_Cadastro_Pat As System.Windows.Forms.Button
+    Friend WithEvents Btn_Localiza_Pat As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Pat As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Dt_Termino As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dt_Inicio As System.Windows.Forms.Label
+    Friend WithEvents Gbx_Tipo_Pnt_Mov_Clas As System.Windows.Forms.GroupBox
+    Friend WithEvents Btn_Reg_Ult_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Localiza_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ult_Tipo_Pnt_Mov_Clas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Pnt_Mov_Clas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Pnt_Mov_Clas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Pnt_Mov_Clas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Tipo_Pnt_Mov_Clas As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Tipo_Pnt_Mov_Clas As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Pnt_Mov_Clas As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Pnt_Mov_Clas As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Tipo_Pnt_Mov_Clas As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Tipo_Pnt_Mov_Clas As System.Windows.Forms.TextBox
+    Friend WithEvents Tcl_Dados_Tpg_Almoxarifado As System.Windows.Forms.TabPage
+    Friend WithEvents Tlp_Almoxarifado As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Pnl_Saida_Almox As System.Windows.Forms.Panel
+    Friend WithEvents Tlp_Segmento_Baixa_Tensao_Saida_Dmv As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Tlp_Segmento_Baixa_Tensao_Saida_Dmv_Action As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Btn_Adiciona_Segmento_Baixa_Tensao_Saida_Dmv As System.Windows.Forms.Button
+    Friend WithEvents Btn_Remove_Segmento_Baixa_Tensao_Saida_Dmv As System.Windows.Forms.Button
+    Friend WithEvents Dwg_Segmento_Baixa_Tensao_Saida_Dmv As System.Windows.Forms.DataGridView
+    Friend WithEvents Pnl_Saida_Almox_Total As System.Windows.Forms.Panel
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Pnl_Saida_Almox_Dados As System.Windows.Forms.Panel
+    Friend WithEvents Txt_Id_Ordem_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Saida As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Data_Requisicao_Almox As System.Windows.Forms.Label
+    Friend WithEvents Txt_Data_Requisicao_Almox As System.Windows.Forms.TextBox
+End Class

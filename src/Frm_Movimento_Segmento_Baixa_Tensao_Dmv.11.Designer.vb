@@ -1,0 +1,64 @@
+Partial Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl_Data_Saida_Almox As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Tipo_Ordem_Saida_Almox As System.Windows.Forms.Label
+    Friend WithEvents Txt_Data_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ordem_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Sub_Ordem_Saida_Almox As System.Windows.Forms.Label
+    Friend WithEvents Txt_Tipo_Ordem_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ordem_Saida_Almox As System.Windows.Forms.Label
+    Friend WithEvents Txt_Sub_Ordem_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Pnl_Laudo_Almox As System.Windows.Forms.Panel
+    Friend WithEvents Tlp_Segmento_Baixa_Tensao_Laudo_Dmv As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Dwg_Segmento_Baixa_Tensao_Laudo_Dmv As System.Windows.Forms.DataGridView
+    Friend WithEvents Tlp_Segmento_Baixa_Tensao_Laudo_Dmv_Action As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Btn_Adiciona_Segmento_Baixa_Tensao_Laudo_Dmv As System.Windows.Forms.Button
+    Friend WithEvents Btn_Remove_Segmento_Baixa_Tensao_Laudo_Dmv As System.Windows.Forms.Button
+    Friend WithEvents Pnl_Laudo_Almox_Dados As System.Windows.Forms.Panel
+    Friend WithEvents Txt_Id_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Laudo As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Ordem_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Ordem_Laudo_Almox As System.Windows.Forms.Label
+    Friend WithEvents Btn_Localiza_Outro_Laudo As System.Windows.Forms.Button
+    Friend WithEvents Lbl_Sub_Ordem_Laudo_Almox As System.Windows.Forms.Label
+    Friend WithEvents Txt_Data_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ordem_Laudo_Almox As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Data_Laudo_Almox As System.Windows.Forms.Label
+    Friend WithEvents Txt_Sub_Ordem_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Data_Apontamento_Laudo_Almox As System.Windows.Forms.Label
+    Friend WithEvents Txt_Tipo_Ordem_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Data_Apontamento_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ordem_Laudo_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Pnl_Laudo_Almox_Total As System.Windows.Forms.Panel
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Tcl_Dados_Tpg_Validacao As System.Windows.Forms.TabPage
+    Friend WithEvents Tlp_Validacao As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Tlp_Validacao_Requisicao As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Dwg_Valida_Total_Instalar As System.Windows.Forms.DataGridView
+    Friend WithEvents Txt_Analise_Requisicao As System.Windows.Forms.TextBox
+    Friend WithEvents Tlp_Validacao_Laudo As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Txt_Analise_Laudo As System.Windows.Forms.TextBox
+    Friend WithEvents Dwg_Valida_Total_Retirar As System.Windows.Forms.DataGridView
+    Friend WithEvents Tsp_Barra_Opcoes As System.Windows.Forms.ToolStrip
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Novo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Salvar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Excluir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Localizar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Imprimir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Primeiro As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Anterior As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Proximo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Ultimo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Fechar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Padrao As System.Windows.Forms.ToolStripButton
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class Frm_Movimento_Segmento_Media_Tensao_Dmv
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_Observacao As System.Windows.Forms.TextBox
+    Friend WithEvents Gbx_Segmento_Media_Tensao_Instalar As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_Saida As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Saida_Almox As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Pat_Det_Sub_Ordem_Bd_Vida_New As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Pat_Det_New As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Pat_Det_New As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Pat_Det_Modelo_Ordem_Bd_Vida_New As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Pat_Det_Cod_Ordem_Bd_Vida_New As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Regiao_New As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Regiao_New As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Regiao_New As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Regiao_New As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Segmento_Media_Tensao_New As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Sg_Segmento_Media_Tensao_New As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Dt_Instalacao As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Instalacao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Txt_Ds_Segmento_Media_Tensao_New As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ds_Segmento_Media_Tensao_New As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Segmento_Media_Tensao_New As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id_Segmento_Media_Tensao_New As System.Windows.Forms.Label
+    Friend WithEvents Gbx_Tipo_Pnt_Causas As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_Desativa As System.Windows.Forms.CheckBox
+    Friend WithEvents Txt_Sg_Tipo_Pnt_Causas As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Pnt_Causas As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Pnt_Causas As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Tipo_Pnt_Causas As System.Windows.Forms.TextBox
+    Friend WithEvents Gbx_Os_Comercial As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Id_Os_Comercial As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Reg_Ult_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Tipo_Motivo_Movimento As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Motivo_Movimento As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Motivo_Movimento As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Tipo_Motivo_Movimento As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Tipo_Motivo_Movimento As System.Windows.Forms.TextBox
+    Friend WithEvents Dwg_Segmento_Media_Tensao_Retirar As System.Windows.Forms.DataGridView
+    Friend WithEvents Btn_Adiciona_Segmento_Media_Tensao_Retirar As System.Windows.Forms.Button
+    Friend WithEvents Tlp_Segmento_Media_Tensao_Retirar As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Tlp_Segmento_Media_Tensao_Retirar_Action As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Btn_Remove_Segmento_Media_Tensao_Retirar As System.Windows.Forms.Button
+    Friend WithEvents Tlp_Segmento_Media_Tensao_Instalar As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Tlp_Segmento_Media_Tensao_Instalar_Action As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Btn_Adiciona_Segmento_Media_Tensao_Instalar As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,52 @@
+Partial Class frm_Importa_Dados_Novo
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn_DePara_Tipo_Ligacao_Transformador As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Ligacao_Interna_Transformador As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Situacao_Eq_Transformador As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Posicao_Eq_Transformador As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Tensao_Secundaria As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Tensao_Primaria As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Unidade_Transformador As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Posto_Transformacao As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Corrente_Chave As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Potencia_Aparente_Trafo As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Lampada As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Braco_Luminaria As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Controle_Iluminacao As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Eq_Partida_Iluminacao As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Potencia_Iluminacao As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Tensao_Consumidor As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Classe As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Classe_Sub As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Grupo_Tarifario As System.Windows.Forms.Button
+    Friend WithEvents gbx_Check_Importacao As System.Windows.Forms.GroupBox
+    Friend WithEvents chk_Importa_Cep_Logradouros As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Interrupcao_Assimetrica As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Fabricante As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Conjunto_Eletrico As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Caracteristicas_Poste As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Ponto_Notavel As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Subestacao As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Barramento As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Alimentador As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Segmento_Condutor As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Segmento_Media_Tensao As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Seccionador_Eq_Un As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Regulador_Eq_Un As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Transformador_Eq_Un As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Compensador_Reativo_Eq_Un As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Segmento_Baixa_Tensao As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Eq_Medidor As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Ponto_Iluminacao As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Transformador_Medida As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Ramal_Ligacao As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_Importa_Un_Consumidor As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_DePara_Tipo_Tensao_Medidor As System.Windows.Forms.Button
+    Friend WithEvents btn_DePara_Tipo_Corrente_Medidor As System.Windows.Forms.Button
+    Friend WithEvents chk_Marca_Desmarca_Todos As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_DePara_Tipo_Fase_SMediaTensao As System.Windows.Forms.Button
+    Friend WithEvents chk_Importa_Poligonal As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_DePara_Condutor_Bitola_Neutro As System.Windows.Forms.Button
+    Friend WithEvents Tcl_Principal As TabControl
+End Class

@@ -1,0 +1,4 @@
+Partial Class frm_Relacao_Tabelas
+    Inherits System.Windows.Forms.Form
+
+End Class
