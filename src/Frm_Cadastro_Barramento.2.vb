@@ -232,9 +232,9 @@ Partial Public Class Frm_Cadastro_Barramento
                       CO_Navigate_Previous)
         ElseIf ibln_Search_Default.Contains(CO_Btn_Manager_First) Then
             ' First and Last ignore the current id.
-            Localizar(Navigate:=CO_Navigate_First)
+            Localizar(0, CO_Navigate_First)
         ElseIf ibln_Search_Default.Contains(CO_Btn_Manager_Last) Then
-            Localizar(Navigate:=CO_Navigate_Last)
+            Localizar(0, CO_Navigate_Last)
         End If
         ibln_Search_Default = Nothing
     End Sub

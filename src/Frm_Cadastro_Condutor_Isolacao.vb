@@ -9,7 +9,7 @@ Imports Falcon_Sup.Clas_Main
 Imports Falcon_Sup.Mod_Head
 Imports System.Threading
 
-Public Class Frm_Cadastro_Condutor_Isolacao
+Partial Public Class Frm_Cadastro_Condutor_Isolacao
 
     '==============================================================================================
     Dim istr_Criterion_Owner As String = String.Empty

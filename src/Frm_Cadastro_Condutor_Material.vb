@@ -5,7 +5,7 @@ Imports Falcon_Dic
 Imports Falcon_Rel
 Imports Falcon_Dic.Clas_Forms
 Imports Falcon_Dic.Clas_Objetos
-Public Class Frm_Cadastro_Condutor_Material
+Partial Public Class Frm_Cadastro_Condutor_Material
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
     Private ibln_control_search As Boolean = True

@@ -8,7 +8,7 @@ Imports System.ComponentModel
 ''' This is the registration form for electrical sets. The table name comes from the form's
 ''' Name, so renaming the form changes the table it works on.
 ''' </summary>
-Public Class Frm_Cadastro_Conjunto_Eletrico
+Partial Public Class Frm_Cadastro_Conjunto_Eletrico
 
 
 #Region "DECLARAÇÕES"

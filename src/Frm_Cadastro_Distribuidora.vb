@@ -1,7 +1,7 @@
 Imports Falcon_Dic
 Imports Falcon_Sup
 
-Public Class Frm_Cadastro_Distribuidora
+Partial Public Class Frm_Cadastro_Distribuidora
 
 #Region "Variáveis de classe"
 

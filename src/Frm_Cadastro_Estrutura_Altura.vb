@@ -12,7 +12,7 @@ Imports System.Threading
 ''' Entry form for structure heights. Table and view names come from the form name, and the
 ''' description is always derived from the value.
 ''' </summary>
-Public Class Frm_Cadastro_Estrutura_Altura
+Partial Public Class Frm_Cadastro_Estrutura_Altura
 
 #Region "DECLARAÇÕES GLOBAIS"
 

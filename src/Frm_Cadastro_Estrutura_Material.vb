@@ -2,7 +2,7 @@ Imports Falcon_Dic.Clas_Forms
 Imports Falcon_Sup.Clas_Main
 
 
-Public Class Frm_Cadastro_Estrutura_Material
+Partial Public Class Frm_Cadastro_Estrutura_Material
     Dim istr_Criterion_Owner As String = String.Empty
     Dim idbl_Ctrl_Ids As Double = 0
     Dim ibln_control_search As Boolean = True

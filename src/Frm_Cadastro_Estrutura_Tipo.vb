@@ -6,7 +6,7 @@ Imports Falcon_Rel
 ''' Entry form for structure types. It uses a single table, or a vw_ view of that table when one
 ''' exists, and is driven mostly by keyboard shortcuts.
 ''' </summary>
-Public Class Frm_Cadastro_Estrutura_Tipo
+Partial Public Class Frm_Cadastro_Estrutura_Tipo
 #Region "Atributos"
     ''' <summary>
     ''' When not empty, this restricts searches and locks the code field.

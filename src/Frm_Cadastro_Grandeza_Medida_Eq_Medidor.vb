@@ -13,7 +13,7 @@ Imports Falcon_Rel.mod_Impressao
 ''' which the designer sets differently from the class name, so changing that Name changes the table
 ''' this form reads and writes.
 ''' </summary>
-Public Class Frm_Cadastro_Grandeza_Medida_Eq_Medidor
+Partial Public Class Frm_Cadastro_Grandeza_Medida_Eq_Medidor
 
 #Region "Atributos da Classe"
     Private istr_Criterion_Owner As String = String.Empty

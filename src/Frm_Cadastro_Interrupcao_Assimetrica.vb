@@ -3,7 +3,7 @@ Imports Falcon_Sup
 Imports Falcon_Dic
 Imports System.Threading
 
-Public Class Frm_Cadastro_Interrupcao_Assimetrica
+Partial Public Class Frm_Cadastro_Interrupcao_Assimetrica
 
     'Variaves de Serviço
     Private istr_Criterion_Owner As String = String.Empty

@@ -9,7 +9,7 @@ Imports Falcon_Sup.Clas_Main
 Imports Falcon_Rel.mod_Impressao
 Imports Falcon_Sup.Mod_Head
 
-Public Class Frm_Cadastro_Modulo_Corte_Eq_Medidor
+Partial Public Class Frm_Cadastro_Modulo_Corte_Eq_Medidor
 #Region "Variáveis do Domínio"
     Dim istr_Criterion_Owner As String = String.Empty
     ''' <summary>

@@ -11,7 +11,7 @@ Imports Falcon_Rel.mod_Impressao
 ''' Registration form for a meter's display module: a code, a two-letter abbreviation, a description
 ''' and an active flag, searched through a view when one exists.
 ''' </summary>
-Public Class Frm_Cadastro_Modulo_Display_Eq_Medidor
+Partial Public Class Frm_Cadastro_Modulo_Display_Eq_Medidor
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>
     ''' Id of the record last loaded or captured on entry to Txt_Id; it is compared on LostFocus to

@@ -3,7 +3,7 @@ Imports Falcon_Dic.Clas_Objetos
 Imports Falcon_Sup
 Imports Falcon_Sup.Mod_Head
 
-Public Class Frm_Cadastro_Pat
+Partial Public Class Frm_Cadastro_Pat
 
 #Region "Declaração de Variáveis Locais"
 

@@ -1,6 +1,6 @@
 Imports Falcon_Sup.Clas_Main
 
-Public Class Frm_Cadastro_Pat_Eq_Medidor
+Partial Public Class Frm_Cadastro_Pat_Eq_Medidor
 
     Private istr_method_owner As String = String.Empty
     Private idbl_id_pat As Double = 0.0

@@ -12,7 +12,7 @@ Imports Falcon_Rel.mod_Impressao
 ''' Registration form for transformer loss records. It uses the view when one exists and the table
 ''' otherwise, and keeps a single Id under edit.
 ''' </summary>
-Public Class Frm_Cadastro_Perdas_Trafo
+Partial Public Class Frm_Cadastro_Perdas_Trafo
 
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>

@@ -9,7 +9,7 @@ Imports Falcon_Sup.Clas_Main
 Imports Falcon_Rel.mod_Impressao
 Imports Falcon_Dic.Clas_Pesquisa
 
-Public Class Frm_Cadastro_Pn_Estrutura_Material
+Partial Public Class Frm_Cadastro_Pn_Estrutura_Material
 #Region "Variáveis"
     'Id criterio externo
     Private istr_Criterion_Owner As String = String.Empty

@@ -5,7 +5,7 @@ Imports Falcon_Dic.Mod_Query
 ''' handlers share the ibln_control_search flag so that focus moves caused by code do not start
 ''' lookups.
 ''' </summary>
-Public Class Frm_Cadastro_Pn_Estrutura_Protecao
+Partial Public Class Frm_Cadastro_Pn_Estrutura_Protecao
     ' *************************************************************************************************************
     ' * Classe....: Frm_Cadastro_Pn_Estrutura_Protecao                                                            *
     ' *-----------------------------------------------------------------------------------------------------------*

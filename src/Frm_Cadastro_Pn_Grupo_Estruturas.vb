@@ -1,7 +1,7 @@
 Option Explicit On
 Imports Falcon_Dic
 Imports Falcon_Dic.Clas_Objetos
-Public Class Frm_Cadastro_Pn_Grupo_Estruturas
+Partial Public Class Frm_Cadastro_Pn_Grupo_Estruturas
     Dim istr_Criterion_Owner As String = String.Empty 'Critério Dono: define agrupamento dos dados
     ''' <summary>
     ''' Last code loaded or present when Txt_Id took focus. 0 means none.

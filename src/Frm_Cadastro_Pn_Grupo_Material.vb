@@ -13,7 +13,7 @@ Imports Falcon_Sup.Clas_Data
 ''' Edit screen for one record of the table derived from the form name. Every toolbar action and
 ''' shortcut routes through the shared Save, Search, Exclude and button-rule helpers.
 ''' </summary>
-Public Class Frm_Cadastro_Pn_Grupo_Material
+Partial Public Class Frm_Cadastro_Pn_Grupo_Material
 #Region "Atributos Locais"
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>

@@ -7,7 +7,7 @@ Imports Falcon_Sup.Mod_Head
 Imports Falcon_Rel.mod_Impressao
 Imports Falcon_Sup.Clas_Main
 
-Public Class Frm_Cadastro_Pn_Subgrupo_Estruturas
+Partial Public Class Frm_Cadastro_Pn_Subgrupo_Estruturas
     Dim istr_Criterion_Owner As String = "" 'Determina se o formulário possuirá um critério superior. Exemplo: A tabela "Cidades" tem o estado como critério superior. Variávels: Nome do Formulário e ID do Qual chamou este form
     ''' <summary>
     ''' The code as of the last focus entry or successful load, compared on LostFocus to avoid

@@ -21,7 +21,7 @@ Imports Falcon_Dic.Clas_Forms
 
 #Region " Frm_Cadastro_Pn_Unidade_Material "
 
-Public Class Frm_Cadastro_Pn_Unidade_Material
+Partial Public Class Frm_Cadastro_Pn_Unidade_Material
 
 #Region " Variables "
 

@@ -7,7 +7,7 @@ Imports Falcon_Dic.Mod_Query
 Imports Falcon_Dic.Clas_Pesquisa
 Imports Falcon_Rel.mod_Impressao
 
-Public Class Frm_Cadastro_Posicao_Conjunto_Medicao
+Partial Public Class Frm_Cadastro_Posicao_Conjunto_Medicao
     'Variáveis de instância
     Dim istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0

@@ -9,7 +9,7 @@ Imports Falcon_Sys
 Imports Falcon_Sys.Mod_Connection
 
 
-Public Class Frm_Cadastro_Posicao_Eq_Compensador_Reativo
+Partial Public Class Frm_Cadastro_Posicao_Eq_Compensador_Reativo
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
     Private ibln_control_search As Boolean = True

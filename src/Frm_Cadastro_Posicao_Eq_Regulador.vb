@@ -17,7 +17,7 @@ Imports System.Windows.Forms.ToolStripButton
 ''' Entry form for one table. The table name is derived from the form's Name, and the matching "vw_"
 ''' view is used for reads when it exists.
 ''' </summary>
-Public Class Frm_Cadastro_Posicao_Eq_Regulador
+Partial Public Class Frm_Cadastro_Posicao_Eq_Regulador
 
 #Region " Declarações "
 

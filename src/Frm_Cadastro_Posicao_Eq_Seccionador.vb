@@ -1,7 +1,7 @@
 Imports Falcon_Sys
 Imports Falcon_Sup.Mod_Head
 
-Public Class Frm_Cadastro_Posicao_Eq_Seccionador
+Partial Public Class Frm_Cadastro_Posicao_Eq_Seccionador
 
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0

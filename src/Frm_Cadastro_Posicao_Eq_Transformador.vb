@@ -12,7 +12,7 @@ Imports Falcon_Dic.Clas_Pesquisa
 ''' Data-entry form for transformer equipment positions. It works on the table named after this
 ''' form, and reads through its "vw_" view when one exists.
 ''' </summary>
-Public Class Frm_Cadastro_Posicao_Eq_Transformador
+Partial Public Class Frm_Cadastro_Posicao_Eq_Transformador
     '----------------------------------------------------------------------
     'VARIÁVEIS DE ESCOPO
     '----------------------------------------------------------------------

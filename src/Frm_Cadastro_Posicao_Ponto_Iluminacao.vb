@@ -8,7 +8,7 @@ Imports Falcon_Sup.Mod_Head
 ''' Registration form for lighting-point positions. Reads use the view `vw_&lt;table&gt;` when it
 ''' exists; saves, deletes, printing, defaults and audit always use the table.
 ''' </summary>
-Public Class Frm_Cadastro_Posicao_Ponto_Iluminacao
+Partial Public Class Frm_Cadastro_Posicao_Ponto_Iluminacao
 
 #Region "Declarações"
     Private istr_Criterion_Owner As String = String.Empty

@@ -17,7 +17,7 @@ Imports Falcon_Sup.Enum_Class
 ''' Maintenance form for consumer-unit positions; the table name is derived from the form name and
 ''' every read uses the matching "vw_" view when it exists.
 ''' </summary>
-Public Class Frm_Cadastro_Posicao_Un_Consumidor
+Partial Public Class Frm_Cadastro_Posicao_Un_Consumidor
 
 #Region "Declarações"
     Private istr_Criterion_Owner  As String = String.Empty

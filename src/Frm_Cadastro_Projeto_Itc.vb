@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Controls, layout and disposal come from the designer-generated partial class.
 ''' </summary>
-Public Class Frm_Cadastro_Projeto_Itc
+Partial Public Class Frm_Cadastro_Projeto_Itc
 
 End Class

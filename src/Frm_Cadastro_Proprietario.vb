@@ -4,7 +4,7 @@ Imports Falcon_Dic
 ''' Owner data-entry form. The toolbar, keyboard shortcuts and Id field all drive the same Search,
 ''' Save and Exclude routines against one table, or its view when one exists.
 ''' </summary>
-Public Class Frm_Cadastro_Proprietario
+Partial Public Class Frm_Cadastro_Proprietario
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
     Private ibln_control_search As Boolean = True

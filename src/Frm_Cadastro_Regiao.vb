@@ -8,7 +8,7 @@ Imports Falcon_Rel.mod_Impressao
 ''' Region entry form. Its table name comes from the form name, and searches use a "vw_" view of
 ''' that table when one exists.
 ''' </summary>
-Public Class Frm_Cadastro_Regiao
+Partial Public Class Frm_Cadastro_Regiao
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>
     ''' Code of the record last loaded, or held by Txt_Id when it gained focus. Txt_Id_LostFocus

@@ -8,7 +8,7 @@ Imports Falcon_Sup.Mod_Head
 Imports Falcon_Sup.Clas_Main
 Imports System.Threading
 
-Public Class Frm_Cadastro_Relacao_Corrente
+Partial Public Class Frm_Cadastro_Relacao_Corrente
 
 #Region "Declaração de variáveis públicas e constantes"
     Private istr_Criterion_Owner As String = String.Empty       'Chave estrangeira

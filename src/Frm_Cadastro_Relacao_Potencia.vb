@@ -28,7 +28,7 @@ Imports Falcon_Sup.Mod_Head
 ''' Entry form for power-ratio records. The description is derived from the two values, and all
 ''' reads go through the view when it exists.
 ''' </summary>
-Public Class Frm_Cadastro_Relacao_Potencia
+Partial Public Class Frm_Cadastro_Relacao_Potencia
 
 #Region " Properties's "
 

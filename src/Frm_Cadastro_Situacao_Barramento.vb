@@ -10,7 +10,7 @@ Imports Falcon_Rel.mod_Impressao
 ''' Form for electrical bus line status records. The table name comes from the form name, and the
 ''' view name is "vw_" plus the table name.
 ''' </summary>
-Public Class Frm_Cadastro_Situacao_Barramento
+Partial Public Class Frm_Cadastro_Situacao_Barramento
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
     Private ibln_control_search As Boolean = True
@@ -319,7 +319,7 @@ Public Class Frm_Cadastro_Situacao_Barramento
                     Tsp_Barra_Opcoes_Tsb_Fechar.PerformClick()
                 End If
 
-            Case (Keys.Enter, Keys.Return)
+            Case Keys.Enter, Keys.Return
                 ' The flag is set back to True before focus moves, so leaving Txt_Id with Enter
                 ' does run its lookup.
                 ibln_control_search = True

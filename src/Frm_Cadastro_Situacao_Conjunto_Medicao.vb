@@ -11,7 +11,7 @@ Imports Falcon_Sup.Mod_Head
 
 #End Region
 
-Public Class Frm_Cadastro_Situacao_Conjunto_Medicao
+Partial Public Class Frm_Cadastro_Situacao_Conjunto_Medicao
 
 #Region "Constructor"
 

@@ -1,4 +1,4 @@
-Public Class Frm_Cadastro_Situacao_Eq_Compensador_Reativo
+Partial Public Class Frm_Cadastro_Situacao_Eq_Compensador_Reativo
 
 #Region "[Variaveis]"
 

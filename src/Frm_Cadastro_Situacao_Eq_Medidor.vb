@@ -1,7 +1,7 @@
 Imports Falcon_Dic
 Imports Falcon_Sup
 
-Public Class Frm_Cadastro_Situacao_Eq_Medidor
+Partial Public Class Frm_Cadastro_Situacao_Eq_Medidor
 
 #Region "Constructor"
 

@@ -3,7 +3,7 @@ Imports Falcon_Dic
 Imports Falcon_Rel
 Imports Falcon_Sup
 Imports System.Threading
-Public Class Frm_Cadastro_Situacao_Eq_Seccionador
+Partial Public Class Frm_Cadastro_Situacao_Eq_Seccionador
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
     Private ibln_control_search As Boolean = True

@@ -16,7 +16,7 @@ Imports Falcon_Rel.Clas_Parameters_Reports
 ''' Data-entry form for street-lighting point statuses: code, two-letter abbreviation, description,
 ''' signal icon and active flag.
 ''' </summary>
-Public Class Frm_Cadastro_Situacao_Ponto_Iluminacao
+Partial Public Class Frm_Cadastro_Situacao_Ponto_Iluminacao
     Dim istr_Criterion_Owner As String = String.Empty
     Dim idbl_Ctrl_Ids As Double = 0
     ''' <summary>

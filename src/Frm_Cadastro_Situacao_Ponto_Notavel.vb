@@ -14,7 +14,7 @@ Imports Falcon_Rel
 ''' Data-entry form for notable point statuses. It works on the table named after the form, or on
 ''' its vw_ view when one exists.
 ''' </summary>
-Public Class Frm_Cadastro_Situacao_Ponto_Notavel
+Partial Public Class Frm_Cadastro_Situacao_Ponto_Notavel
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>
     ''' Holds the Id received from the caller, then the last Id loaded or focused. It is used to

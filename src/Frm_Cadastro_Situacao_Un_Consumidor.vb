@@ -3,7 +3,7 @@ Imports Falcon_Sup
 
 Imports Falcon_Rel
 
-Public Class Frm_Cadastro_Situacao_Un_Consumidor
+Partial Public Class Frm_Cadastro_Situacao_Un_Consumidor
 
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>

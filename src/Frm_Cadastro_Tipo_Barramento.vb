@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Permite Incluir, Excluir, Localizar, Navegar, Alterar Dados dos Tipos de Barramento.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Barramento
+Partial Public Class Frm_Cadastro_Tipo_Barramento
 
     ''' <summary>
     ''' Armazena o Critério em uma determinada String. No Carregamento do Formulário o mesmo é analisado como parâmetro. Usado pelo Desenvolvedor.

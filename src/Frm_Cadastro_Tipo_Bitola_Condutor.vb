@@ -17,7 +17,7 @@ Imports Falcon_Sup.Clas_Main
 ''' Registration form for conductor gauge types. The record is bound through a table name taken from
 ''' the form name, and a view named after it is used when that view exists.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Bitola_Condutor
+Partial Public Class Frm_Cadastro_Tipo_Bitola_Condutor
 
     #Region "Atributos"
 

@@ -12,7 +12,7 @@ Imports System.Threading
 ''' Maintenance screen for bypass types. It reads from the view when one exists, otherwise from the
 ''' table, and restricts its toolbar when opened with a criterion from another form.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Bypass
+Partial Public Class Frm_Cadastro_Tipo_Bypass
 
 #Region "Declarations"
 

@@ -12,7 +12,7 @@ Imports Falcon_Sys
 ''' This is the entry screen for fuse-link capacity types. Reads go through the "vw_" view when one
 ''' exists, and writes always go to the table.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Capacidade_Elo_Fusivel
+Partial Public Class Frm_Cadastro_Tipo_Capacidade_Elo_Fusivel
     
 
 #Region "Privates"

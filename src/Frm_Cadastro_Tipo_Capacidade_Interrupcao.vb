@@ -9,7 +9,7 @@ Imports Falcon_Sup.Clas_Main
 Imports System.Convert
 Imports Falcon_Dic.Mod_Structure_Table
 
-Public Class Frm_Cadastro_Tipo_Capacidade_Interrupcao
+Partial Public Class Frm_Cadastro_Tipo_Capacidade_Interrupcao
 
 #Region "Atributos"
 

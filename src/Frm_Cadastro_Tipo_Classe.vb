@@ -6,7 +6,7 @@ Imports System.Threading
 Imports Falcon_Rel.mod_Impressao
 #End Region
 
-Public Class Frm_Cadastro_Tipo_Classe
+Partial Public Class Frm_Cadastro_Tipo_Classe
 
 #Region "Properties"
     Private istr_Criterion_Owner As String = String.Empty

@@ -1,6 +1,6 @@
 Imports Falcon_Rel
 
-Public Class Frm_Cadastro_Tipo_Classe_Exatidao
+Partial Public Class Frm_Cadastro_Tipo_Classe_Exatidao
     Dim istr_Criterion_Owner As String = String.Empty
     ''' <summary>
     ''' Code of the record last loaded or shown when Txt_Id got focus. It is compared on LostFocus

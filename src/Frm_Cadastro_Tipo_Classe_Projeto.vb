@@ -1,5 +1,5 @@
 Imports System.ComponentModel
-Public Class Frm_Cadastro_Tipo_Classe_Projeto
+Partial Public Class Frm_Cadastro_Tipo_Classe_Projeto
 
 #Region "[Class_Declarations]"
 

@@ -5,7 +5,7 @@ Imports Falcon_Dic.Clas_Objetos
 Imports Falcon_Dic.Clas_Pesquisa
 Imports Falcon_Rel
 
-Public Class Frm_Cadastro_Tipo_Classe_Tensao
+Partial Public Class Frm_Cadastro_Tipo_Classe_Tensao
 
 #Region "Definição de Variáveis"
     Private istr_Criterion_Owner As String = String.Empty

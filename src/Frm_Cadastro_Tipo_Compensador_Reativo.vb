@@ -1,4 +1,4 @@
-Public Class Frm_Cadastro_Tipo_Compensador_Reativo
+Partial Public Class Frm_Cadastro_Tipo_Compensador_Reativo
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
     ''' <summary>

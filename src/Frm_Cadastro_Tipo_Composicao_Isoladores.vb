@@ -1,5 +1,5 @@
 Imports Falcon_Dic.Clas_Forms
-Public Class Frm_Cadastro_Tipo_Composicao_Isoladores
+Partial Public Class Frm_Cadastro_Tipo_Composicao_Isoladores
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
     Private ibln_control_search As Boolean = True

@@ -2,7 +2,7 @@ Imports Falcon_Dic
 Imports Falcon_Sup
 Imports Falcon_Rel
 
-Public Class Frm_Cadastro_Tipo_Comunicacao_Eq_Medidor
+Partial Public Class Frm_Cadastro_Tipo_Comunicacao_Eq_Medidor
 
 #Region "Variables"
     Private istr_Criterion_Owner As String = String.Empty

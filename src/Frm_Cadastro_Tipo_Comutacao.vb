@@ -22,7 +22,7 @@ Imports System.String
 Imports ADODB
 Imports Falcon_Sup
 
-Public Class Frm_Cadastro_Tipo_Comutacao
+Partial Public Class Frm_Cadastro_Tipo_Comutacao
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
     Private ibln_control_search As Boolean = True

@@ -8,7 +8,7 @@ Imports Falcon_Dic.Clas_Forms
 ''' ibln_control_search to keep focus events from starting lookups while a search or shortcut is
 ''' running.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Condutor
+Partial Public Class Frm_Cadastro_Tipo_Condutor
     'Define o criterio de controle padrão
     Private istr_Criterion_Owner As String = String.Empty
     'Define a variavel que recebera o valor do ID do formulario caso esta venha por parametro

@@ -10,7 +10,7 @@ Imports Falcon_Rel.mod_Impressao
 ''' <summary>
 ''' Maintenance form for circuit configuration types, bound to the table derived from the form name.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Configuracao_Circuito
+Partial Public Class Frm_Cadastro_Tipo_Configuracao_Circuito
     Private istr_Criterion_Owner As String = String.Empty 'Armazena o critério do owner
     Private idbl_Ctrl_Ids As Double = 0 'Auxilià na performace para não pesquisar o mesmo Id
     Private ibln_control_search As Boolean = True 'Auxilia no bloqueio de pesquisa na controles duplicados

@@ -1,4 +1,4 @@
-Public Class Frm_Cadastro_Tipo_Conjunto_Isoladores
+Partial Public Class Frm_Cadastro_Tipo_Conjunto_Isoladores
     ''' <summary>
     ''' Owner filter passed in by the caller. When it is not empty, the code field stays locked and
     ''' every search is limited by it.

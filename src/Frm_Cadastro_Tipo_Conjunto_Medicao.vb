@@ -8,7 +8,7 @@ Imports Falcon_Sup
 ''' Formulário de Tipo de Conjunto Medição
 ''' </summary>
 ''' ----------------------------------------------------------------------------------------------------
-Public Class Frm_Cadastro_Tipo_Conjunto_Medicao
+Partial Public Class Frm_Cadastro_Tipo_Conjunto_Medicao
 
 #Region " Declarações "
 

@@ -8,7 +8,7 @@ Imports Falcon_Sup.Clas_Main
 Imports Falcon_Sup
 
 
-Public Class Frm_Cadastro_Tipo_Controle
+Partial Public Class Frm_Cadastro_Tipo_Controle
 #Region "Constructor"
     Dim istr_Criterion_Owner As String = String.Empty
     ''' <summary>

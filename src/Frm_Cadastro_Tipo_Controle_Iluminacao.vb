@@ -12,7 +12,7 @@ Imports Falcon_Sup.Mod_Head
 ''' Data-entry form for lighting control types. The table name comes from the form's Name, so
 ''' renaming the form changes the table it uses.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Controle_Iluminacao
+Partial Public Class Frm_Cadastro_Tipo_Controle_Iluminacao
     '-------------------------------------------------------------------------------------
     'Variaveis de Escopo Local
     '--------------------------------------------------------------------------------------

@@ -7,7 +7,7 @@ Imports Falcon_Dic.Clas_Pesquisa
 Imports Falcon_Sup.Clas_Main
 Imports Falcon_Sup.Mod_Head
 
-Public Class Frm_Cadastro_Tipo_Controle_Rele
+Partial Public Class Frm_Cadastro_Tipo_Controle_Rele
 
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0

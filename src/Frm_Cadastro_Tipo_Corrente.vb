@@ -16,7 +16,7 @@ Imports Falcon_Sup.Mod_Head
 Imports Falcon_Rel.mod_Impressao
 Imports System.ComponentModel
 
-Public Class Frm_Cadastro_Tipo_Corrente
+Partial Public Class Frm_Cadastro_Tipo_Corrente
 
 #Region " Declarations Area "
 

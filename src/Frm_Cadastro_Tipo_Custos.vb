@@ -13,7 +13,7 @@ Imports Falcon_Rel.mod_Impressao
 Imports Falcon_Sup.Mod_Head
 Imports Falcon_Sup.Clas_Main
 
-Public Class Frm_Cadastro_Tipo_Custos
+Partial Public Class Frm_Cadastro_Tipo_Custos
 
 #Region "Declaração de Variáveis"
     Private istr_Criterion_Owner As String = String.Empty

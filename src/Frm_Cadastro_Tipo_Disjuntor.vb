@@ -8,7 +8,7 @@ Imports Falcon_Sup.Mod_Head
 Imports Falcon_Dic.Clas_Pesquisa
 Imports System.Threading
 
-Public Class Frm_Cadastro_Tipo_Disjuntor
+Partial Public Class Frm_Cadastro_Tipo_Disjuntor
 
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0

@@ -12,7 +12,7 @@ Imports Falcon_Sup.Mod_Head
 
 Imports Falcon_Rel
 
-Public Class Frm_Cadastro_Tipo_Eq_Compensador_Reativo
+Partial Public Class Frm_Cadastro_Tipo_Eq_Compensador_Reativo
     'Sessão de Variáveis do formulário
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>

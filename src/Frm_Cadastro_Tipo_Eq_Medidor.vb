@@ -7,7 +7,7 @@ Imports Falcon_Rel
 ''' or to its "vw_" view when one exists. When an owner criterion is passed in, the code field is
 ''' locked.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Eq_Medidor
+Partial Public Class Frm_Cadastro_Tipo_Eq_Medidor
 
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>

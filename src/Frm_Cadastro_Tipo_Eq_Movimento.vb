@@ -11,7 +11,7 @@ Imports Falcon_Dic.Mod_Query
 Imports System.Threading
 Imports Falcon_Dic.Mod_Structure_Table
 Imports Falcon_Dic.Clas_Pesquisa
-Public Class Frm_Cadastro_Tipo_Eq_Movimento
+Partial Public Class Frm_Cadastro_Tipo_Eq_Movimento
     ''' <summary>
     ''' Builds the table name from the form name and the view name from the table name, both in
     ''' backticks. A caller may pass Parameters_Forms to open one record and tie the form to an

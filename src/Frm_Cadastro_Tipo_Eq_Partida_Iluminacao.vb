@@ -4,7 +4,7 @@ Imports Falcon_Sup.Mod_Head
 Imports Falcon_Dic.Mod_Structure_Table
 Imports Falcon_Dic.Clas_Objetos
 
-Public Class Frm_Cadastro_Tipo_Eq_Partida_Iluminacao
+Partial Public Class Frm_Cadastro_Tipo_Eq_Partida_Iluminacao
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>
     ''' Code of the record last loaded or focused; used to skip redundant lookups.

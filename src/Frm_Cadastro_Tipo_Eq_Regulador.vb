@@ -17,7 +17,7 @@ Imports System.Threading
 ''' and the table otherwise. Save, delete, reactivate, default, audit and the search dialog always
 ''' use the table.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Eq_Regulador
+Partial Public Class Frm_Cadastro_Tipo_Eq_Regulador
 
 #Region "   Variaveis/Constantes"
 

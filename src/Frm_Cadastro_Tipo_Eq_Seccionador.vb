@@ -5,7 +5,7 @@ Imports Falcon_Dic.Mod_Query
 Imports Falcon_Sup.Mod_Head
 Imports Falcon_Sup.Clas_Main
 
-Public Class Frm_Cadastro_Tipo_Eq_Seccionador
+Partial Public Class Frm_Cadastro_Tipo_Eq_Seccionador
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
     Private ibln_control_search As Boolean = True

@@ -12,7 +12,7 @@ Imports Falcon_Dic.Mod_Structure_Table
 ''' Registration window for transformer equipment types. It is bound to one table, or to its "vw_"
 ''' view when that view exists, and every toolbar action also has a keyboard shortcut.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Eq_Transformador
+Partial Public Class Frm_Cadastro_Tipo_Eq_Transformador
 #Region "Variáveis"
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>

@@ -3,7 +3,7 @@ Imports Falcon_Dic.Clas_Objetos
 Imports Falcon_Dic.Clas_Pesquisa
 Imports Falcon_Sup.Clas_Main
 Imports Falcon_Sup.Mod_Head
-Public Class Frm_Cadastro_Tipo_Estorno_Dmv
+Partial Public Class Frm_Cadastro_Tipo_Estorno_Dmv
 
 #Region "Declaracoes"
   Private istr_Criterion_Owner As String = String.Empty

@@ -3,7 +3,7 @@
 ''' from a list form, which passes an owner criterion, a record id and the name of a callback to run
 ''' on close.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Fases_Polos
+Partial Public Class Frm_Cadastro_Tipo_Fases_Polos
 
 #Region "Atributos"
     'Critério de filtragem da tela de Listagem

@@ -3,7 +3,7 @@ Imports Falcon_Dic
 Imports Falcon_Rel
 Imports Falcon_Dic.Clas_Forms
 
-Public Class Frm_Cadastro_Tipo_Funcao_Alimentador
+Partial Public Class Frm_Cadastro_Tipo_Funcao_Alimentador
 
 #Region "Atributos"
     Private istr_Criterion_Owner As String = String.Empty

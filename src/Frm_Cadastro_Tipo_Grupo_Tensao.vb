@@ -4,7 +4,7 @@ Imports Falcon_Sup
 Imports Falcon_Dic
 Imports Falcon_Rel
 
-Public Class Frm_Cadastro_Tipo_Grupo_Tensao
+Partial Public Class Frm_Cadastro_Tipo_Grupo_Tensao
 
 #Region "Variáveis"
 

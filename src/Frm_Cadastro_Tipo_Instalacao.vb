@@ -8,7 +8,7 @@ Imports Falcon_Dic.Mod_Query
 Imports Falcon_Rel.mod_Impressao
 
 
-Public Class Frm_Cadastro_Tipo_Instalacao
+Partial Public Class Frm_Cadastro_Tipo_Instalacao
 
 #Region "Variables"
 

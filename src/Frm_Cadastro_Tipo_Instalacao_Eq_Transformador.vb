@@ -10,7 +10,7 @@ Imports Falcon_Sup.Clas_Main
 ''' This form maintains installation types of transformer equipment. Its table and view names come
 ''' from the form name, and an optional owner criterion restricts which records it shows.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Instalacao_Eq_Transformador
+Partial Public Class Frm_Cadastro_Tipo_Instalacao_Eq_Transformador
 
 #Region "Declarações"
 

@@ -1,7 +1,7 @@
 Option Explicit On
 Imports System.Windows.Forms
 
-Public Class Frm_Cadastro_Tipo_Isolacao_Barramento
+Partial Public Class Frm_Cadastro_Tipo_Isolacao_Barramento
 
     ''' <summary>
     ''' When not empty, restricts searches and the search dialog, and keeps Txt_Id disabled.

@@ -8,7 +8,7 @@ Imports Falcon_Rel
 ''' Clas_Objetos.Rule_Button_Registration_Default, which gets a button caption as its rule key, so
 ''' renaming a caption in the designer changes what the toolbar does.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Item_Projeto
+Partial Public Class Frm_Cadastro_Tipo_Item_Projeto
 
 #Region "Variaveis do Formulário"
 

@@ -10,7 +10,7 @@ Imports Falcon_Rel.mod_Impressao
 ''' This is the maintenance form for jumper types of network segments. Its table and view names are
 ''' derived from the form's own Name.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Jumper_Segmento
+Partial Public Class Frm_Cadastro_Tipo_Jumper_Segmento
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>
     ''' This has two uses. At startup it holds the Id passed by the caller. Afterwards it holds the

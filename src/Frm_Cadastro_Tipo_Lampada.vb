@@ -10,7 +10,7 @@ Imports Falcon_Rel.mod_Impressao
 ''' Registration form for lamp types. Keyboard shortcuts are caught at form level because KeyPreview
 ''' is on, so they work whichever field has focus.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Lampada
+Partial Public Class Frm_Cadastro_Tipo_Lampada
 
 #Region "Declaration Variables"
 

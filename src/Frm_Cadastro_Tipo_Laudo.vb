@@ -8,7 +8,7 @@ Imports Falcon_Sup.Clas_Main
 Imports Falcon_Sup.Mod_Head
 Imports Falcon_Dic.Mod_Structure_Table
 
-Public Class Frm_Cadastro_Tipo_Laudo
+Partial Public Class Frm_Cadastro_Tipo_Laudo
 
 #Region " Variáveis "
 

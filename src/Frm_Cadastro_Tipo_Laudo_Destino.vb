@@ -3,7 +3,7 @@ Imports ADODB
 Imports Falcon_Sup
 Imports Falcon_Rel
 
-Public Class Frm_Cadastro_Tipo_Laudo_Destino
+Partial Public Class Frm_Cadastro_Tipo_Laudo_Destino
 
 #Region " Private Declarations "
 

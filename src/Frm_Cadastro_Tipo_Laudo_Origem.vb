@@ -2,7 +2,7 @@ Imports System.Threading
 Imports Falcon_Dic
 Imports Falcon_Sup
 Imports Falcon_Rel
-Public Class Frm_Cadastro_Tipo_Laudo_Origem
+Partial Public Class Frm_Cadastro_Tipo_Laudo_Origem
 
     'vaiáveis globais do formulário
     Private istr_Criterion_Owner As String = String.Empty 'se caso crtério pai, adicione no conteúdo

@@ -4,7 +4,7 @@ Imports System.Threading
 ''' delegated to the Falcon_Dic, Falcon_Sup and Falcon_Rel modules; this class wires buttons,
 ''' shortcuts and focus events to them.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Ligacao_Compensador_Reativo
+Partial Public Class Frm_Cadastro_Tipo_Ligacao_Compensador_Reativo
     ''' <summary>
     ''' Variável que controla a pesquisa de campos
     ''' </summary>

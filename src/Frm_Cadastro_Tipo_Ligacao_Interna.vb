@@ -8,7 +8,7 @@ Imports Falcon_Dic.Clas_Pesquisa
 Imports Falcon_Sup.Clas_Main
 Imports Falcon_Sup.Mod_Head
 
-Public Class Frm_Cadastro_Tipo_Ligacao_Interna
+Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna
 
     ''' <summary>
     ''' When this is non-empty, Txt_Id is disabled on Load and after each search, and it is passed

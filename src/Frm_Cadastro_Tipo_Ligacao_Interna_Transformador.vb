@@ -20,7 +20,7 @@ Imports Falcon_Sup.Mod_Msg_Ctrl
 ''' Maintenance form for internal connection types. The sigla and description are derived from the
 ''' primary, secondary and tertiary parts and are not typed.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Ligacao_Interna_Transformador
+Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna_Transformador
 
 #Region "Métodos e Declarações da Classe"
 

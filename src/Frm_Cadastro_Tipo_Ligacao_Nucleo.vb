@@ -6,7 +6,7 @@ Imports Falcon_Sup
 ''' Data-entry form for one table. The table name comes from the form name, and reads go through a
 ''' "vw_" view when that view exists.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Ligacao_Nucleo
+Partial Public Class Frm_Cadastro_Tipo_Ligacao_Nucleo
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
     Private ibln_control_search As Boolean = True

@@ -5,7 +5,7 @@ Option Infer Off
 ''' marking are delegated to the Falcon_Dic routines, keyed by the table name built in the
 ''' constructor.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
+Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
 #Region "Atributos"
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0

@@ -12,7 +12,7 @@ Imports ADODB
 ''' Data-entry form for the kinds of transformer connection. It reads through the view when one
 ''' exists and writes to the table.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Ligacao_Transformador
+Partial Public Class Frm_Cadastro_Tipo_Ligacao_Transformador
     Private istr_Criterion_Owner As String = String.Empty  'Variável para armazenar um critério usado pela rotina quando criterio de pesquisa é "agregador a outra tabela"
     Private idbl_Ctrl_Ids As Double = 0 'Variável para auxiliar a localizar dá pesquisa de cadastro.
     Private ibln_control_search As Boolean = True  'Variável para controlar quando o sistema irá permitir efeutuar ações em componentes que contenham eventos de focos.

@@ -10,7 +10,7 @@ Imports Falcon_Rel.mod_Impressao
 Imports Falcon_Dic.Clas_Forms
 #End Region
 
-Public Class Frm_Cadastro_Tipo_Ligacao_Ventilacao
+Partial Public Class Frm_Cadastro_Tipo_Ligacao_Ventilacao
 
 #Region "Variables and Constants"
 

@@ -9,7 +9,7 @@ Imports Falcon_Sup.Mod_Head
 Imports System.Windows.Forms
 Imports Falcon_Sup
 
-Public Class Frm_Cadastro_Tipo_Local_Eq_Seccionador
+Partial Public Class Frm_Cadastro_Tipo_Local_Eq_Seccionador
 
     Private Sub Initialize_Controls()
         ' The view is preferred over the table, and backticks are stripped because the lookup

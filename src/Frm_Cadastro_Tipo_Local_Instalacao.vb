@@ -2,7 +2,7 @@ Imports Falcon_Sys
 Imports Falcon_Sup
 Imports Falcon_Dic
 Imports Falcon_Rel
-Public Class Frm_Cadastro_Tipo_Local_Instalacao
+Partial Public Class Frm_Cadastro_Tipo_Local_Instalacao
 #Region "Atributos"
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0

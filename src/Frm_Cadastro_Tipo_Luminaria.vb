@@ -8,7 +8,7 @@ Imports Falcon_Sys.Mod_Schema_SQL
 ''' Register screen for light-fitting types. Every read and write goes through the shared query
 ''' helpers, with istr_Table_Name, or the view when one exists, as the source.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Luminaria
+Partial Public Class Frm_Cadastro_Tipo_Luminaria
 #Region "Atributos da Classe"
     'Declaração de variáveis globais de acesso no módulo de classe
 #Region "Atributos"

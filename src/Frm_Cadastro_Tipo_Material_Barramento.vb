@@ -1,6 +1,6 @@
 Imports Falcon_Sup.Mod_Head
 Imports System.Threading
-Public Class Frm_Cadastro_Tipo_Material_Barramento
+Partial Public Class Frm_Cadastro_Tipo_Material_Barramento
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
     Private ibln_control_search As Boolean = True

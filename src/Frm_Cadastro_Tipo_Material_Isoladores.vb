@@ -6,7 +6,7 @@ Imports Falcon_Dic.Mod_Structure_Table
 Imports Falcon_Rel.mod_Impressao
 Imports Falcon_Sup.Mod_Head
 Imports Falcon_Sup.Clas_Main
-Public Class Frm_Cadastro_Tipo_Material_Isoladores
+Partial Public Class Frm_Cadastro_Tipo_Material_Isoladores
     ''' <summary>
     ''' Non-empty when a caller restricts this form to its own records; it also disables Txt_Id.
     ''' </summary>

@@ -10,7 +10,7 @@ Imports Falcon_Sup.Clas_Main
 Imports Falcon_Sup.Frm_Cadastro_Cnf_DDA_Dados
 Imports Falcon_Rel.mod_Impressao
 
-Public Class Frm_Cadastro_Tipo_Meio_Isolante
+Partial Public Class Frm_Cadastro_Tipo_Meio_Isolante
 
     ''' <summary>
     ''' Non-empty when a caller restricts this screen. It is passed to every search, and it keeps

@@ -14,7 +14,7 @@ Imports Falcon_Rel.mod_Impressao
 ''' Maintenance form for movement reason types. It reads through the view when one exists and writes
 ''' to the table.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Motivo_Movimento
+Partial Public Class Frm_Cadastro_Tipo_Motivo_Movimento
    Private istr_Criterion_Owner As String = String.Empty
    Private idbl_Ctrl_Ids As Double = 0
    Private ibln_control_search As Boolean = True

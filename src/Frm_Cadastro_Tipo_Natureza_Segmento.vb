@@ -3,7 +3,7 @@ Imports Falcon_Sup
 Imports Falcon_Sys
 Imports Falcon_Rel
 
-Public Class Frm_Cadastro_Tipo_Natureza_Segmento
+Partial Public Class Frm_Cadastro_Tipo_Natureza_Segmento
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
     Private ibln_control_search As Boolean = True

@@ -1,6 +1,6 @@
 Imports Falcon_Dic
 
-Public Class Frm_Cadastro_Tipo_Operacao_Regulador
+Partial Public Class Frm_Cadastro_Tipo_Operacao_Regulador
 
 #Region "Atributos"
     ''' <summary>

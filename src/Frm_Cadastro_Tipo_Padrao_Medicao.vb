@@ -12,7 +12,7 @@ Imports Falcon_Dic
 ''' Data-entry form for types of measurement standards. Saving, deleting, searching and navigation
 ''' go through shared helpers keyed by the table or view name.
 ''' </summary>
-Public Class  Frm_Cadastro_Tipo_Padrao_Medicao
+Partial Public Class  Frm_Cadastro_Tipo_Padrao_Medicao
 #Region "Init Properties"
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0

@@ -3,7 +3,7 @@ Imports Falcon_Rel
 Imports Falcon_Sup
 Imports Falcon_Sys
 
-Public Class Frm_Cadastro_Tipo_Patrimonio
+Partial Public Class Frm_Cadastro_Tipo_Patrimonio
 
 #Region "Declaração de Atributos Modulo"
 

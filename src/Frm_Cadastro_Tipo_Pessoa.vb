@@ -2,7 +2,7 @@
 ''' Form for maintaining person types. Every query goes through the table and view names derived
 ''' from the form name.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Pessoa
+Partial Public Class Frm_Cadastro_Tipo_Pessoa
     Inherits System.Windows.Forms.Form
 #Region "Variáveis"
     Private istr_Criterion_Owner As String = String.Empty

@@ -14,7 +14,7 @@ Imports Falcon_Dic.Clas_Forms
 ''' Maintenance screen for cause types. Save, delete, search, print, default and audit calls all go
 ''' through istr_Table_Name, while reads use the view when it exists.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Pnt_Causas
+Partial Public Class Frm_Cadastro_Tipo_Pnt_Causas
 
 #Region "Variables"
 

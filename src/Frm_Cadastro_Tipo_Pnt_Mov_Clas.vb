@@ -5,7 +5,7 @@ Imports Falcon_Rel.mod_Impressao
 ''' Data-entry form for one table whose name comes from the form name. An owner criterion, when
 ''' given, locks the Id field and limits searches to that criterion.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Pnt_Mov_Clas
+Partial Public Class Frm_Cadastro_Tipo_Pnt_Mov_Clas
 
 #Region "Variáveis. Declarações"
 

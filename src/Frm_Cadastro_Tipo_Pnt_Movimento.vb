@@ -5,7 +5,7 @@ Imports Falcon_Sup
 ''' Main screen for movement types of notable points. The table and view names come from the form
 ''' Name, so renaming the form changes the table used.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Pnt_Movimento
+Partial Public Class Frm_Cadastro_Tipo_Pnt_Movimento
     '*****************************************************************************************************************
     '*****************************************************************************************************************
     'Descrição: Cadastro (Principal) de tipo de movimentação ponto notável.

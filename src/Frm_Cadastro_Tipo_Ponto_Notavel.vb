@@ -9,7 +9,7 @@ Imports Falcon_Dic.Clas_Pesquisa
 
 Imports Falcon_Rel.mod_Impressao
 
-Public Class Frm_Cadastro_Tipo_Ponto_Notavel
+Partial Public Class Frm_Cadastro_Tipo_Ponto_Notavel
     Dim istr_Criterion_Owner As String = String.Empty
     ''' <summary>
     ''' Last Id loaded, or seen on entering Txt_Id. A value of 0 means none.

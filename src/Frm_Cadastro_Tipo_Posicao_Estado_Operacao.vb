@@ -9,7 +9,7 @@ Imports Falcon_Sys.Clas_Sistema
 Imports Falcon_Rel.mod_Impressao
 
 
-Public Class Frm_Cadastro_Tipo_Posicao_Estado_Operacao
+Partial Public Class Frm_Cadastro_Tipo_Posicao_Estado_Operacao
 
 #Region "DECLARAÇÕES DE VARIÁVEIS"
 

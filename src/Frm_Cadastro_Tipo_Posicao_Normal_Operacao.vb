@@ -7,7 +7,7 @@ Imports Falcon_Sup
 ''' <summary>
 ''' Data-entry form for a single table. Its table and view names are derived from the form name.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Posicao_Normal_Operacao
+Partial Public Class Frm_Cadastro_Tipo_Posicao_Normal_Operacao
 #Region "Parameters Variables"
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>

@@ -1,4 +1,4 @@
-Public Class Frm_Cadastro_Tipo_Posto_Transformacao
+Partial Public Class Frm_Cadastro_Tipo_Posto_Transformacao
 
 #Region "Variaveis"
     ''' <summary>

@@ -2,7 +2,7 @@ Imports Falcon_Dic.Clas_Objetos
 
 Imports Falcon_Sup.Mod_Head
 
-Public Class Frm_Cadastro_Tipo_Potencia_Aparente
+Partial Public Class Frm_Cadastro_Tipo_Potencia_Aparente
 
 #Region "Declarações"
 

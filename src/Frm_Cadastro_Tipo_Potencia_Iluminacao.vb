@@ -1,6 +1,6 @@
 Option Explicit On
 
-Public Class Frm_Cadastro_Tipo_Potencia_Iluminacao
+Partial Public Class Frm_Cadastro_Tipo_Potencia_Iluminacao
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
     Private ibln_control_search As Boolean = True

@@ -8,7 +8,7 @@ Imports Falcon_Rel.mod_Impressao
 Imports System.Windows.Forms
 #End Region
 
-Public Class Frm_Cadastro_Tipo_Potencia_Reativa
+Partial Public Class Frm_Cadastro_Tipo_Potencia_Reativa
 
 #Region " Atributos Privados "
     Private istr_Criterion_Owner As String = String.Empty

@@ -9,7 +9,7 @@ Imports Falcon_Sup
 Imports Falcon_Sys.Clas_Login
 Imports Falcon_Dic.Clas_Pesquisa
 Imports Falcon_Dic.Mod_Structure_Table
-Public Class Frm_Cadastro_Tipo_Potencia_Rele
+Partial Public Class Frm_Cadastro_Tipo_Potencia_Rele
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>
     ''' Holds the record Id passed in, the last Id loaded, or the code read when Txt_Id gained

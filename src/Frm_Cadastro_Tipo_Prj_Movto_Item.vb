@@ -12,7 +12,7 @@ Imports Falcon_Rel.mod_Impressao
 ''' Maintains the item movement types of projects. The table name comes from the form's own name, so
 ''' renaming the form changes which table it reads and writes.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Prj_Movto_Item
+Partial Public Class Frm_Cadastro_Tipo_Prj_Movto_Item
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
     Private ibln_control_search As Boolean = True

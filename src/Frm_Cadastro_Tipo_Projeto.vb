@@ -4,7 +4,7 @@ Imports Falcon_Sup
 Imports Falcon_Rel
 Imports Falcon_Sys
 
-Public Class Frm_Cadastro_Tipo_Projeto
+Partial Public Class Frm_Cadastro_Tipo_Projeto
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
     Private ibln_control_search As Boolean = True

@@ -6,7 +6,7 @@ Imports Falcon_Rel
 ''' Data-entry form for protection type records. The table name is derived from the form's own name,
 ''' so renaming the form changes which table it reads and writes.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Protecao
+Partial Public Class Frm_Cadastro_Tipo_Protecao
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
     Private ibln_control_search As Boolean = True

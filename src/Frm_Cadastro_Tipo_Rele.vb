@@ -15,7 +15,7 @@ Imports Falcon_Rel.mod_Impressao
 ''' Entry form for relay types: code, Sigla, description and active flag, driven by the toolbar and
 ''' keyboard shortcuts.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Rele
+Partial Public Class Frm_Cadastro_Tipo_Rele
 
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0

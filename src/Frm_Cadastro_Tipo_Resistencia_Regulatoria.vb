@@ -6,7 +6,7 @@ Imports Falcon_Rel
 
 
 
-Public Class Frm_Cadastro_Tipo_Resistencia_Regulatoria
+Partial Public Class Frm_Cadastro_Tipo_Resistencia_Regulatoria
 
 #Region "Controles de Alias"
 

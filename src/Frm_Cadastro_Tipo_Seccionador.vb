@@ -12,7 +12,7 @@ Imports Falcon_Rel.mod_Impressao
 ''' Data-entry form for switch types. Table and view names come from the form name, and all saving,
 ''' searching and navigation go through shared helpers that take this form and the table name.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Seccionador
+Partial Public Class Frm_Cadastro_Tipo_Seccionador
 
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>

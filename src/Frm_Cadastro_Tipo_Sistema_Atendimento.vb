@@ -15,7 +15,7 @@ Imports Falcon_Sup.Clas_Main.Menssage_Form
 ''' Data-entry form for service-system types. Table and view names come from the form's own name, so
 ''' renaming the form changes which table it reads and writes.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Sistema_Atendimento
+Partial Public Class Frm_Cadastro_Tipo_Sistema_Atendimento
 
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0 ' AUXILIAR - CONTROLA ALTERAÇÃO DO ID, ENTRE UM REGISTRO E OUTRO

@@ -5,7 +5,7 @@ Imports Falcon_Sup
 Imports Falcon_Dic.Clas_Objetos
 Imports Falcon_Rel
 
-Public Class Frm_Cadastro_Tipo_Situacao_Dmv
+Partial Public Class Frm_Cadastro_Tipo_Situacao_Dmv
 
 #Region "Variáveis - Opcional - Variáveis adicionais da tela."
 

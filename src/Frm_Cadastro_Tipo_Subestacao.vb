@@ -13,7 +13,7 @@ Imports Falcon_Rel.mod_Impressao
 ''' Registration form for one table. Its table and view names come from the form name, and all
 ''' persistence goes through the shared Save, Exclude and Search routines.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Subestacao
+Partial Public Class Frm_Cadastro_Tipo_Subestacao
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>
     ''' Id of the record last loaded, or of the value Txt_Id held when it got focus;

@@ -12,7 +12,7 @@ Imports Falcon_Dic.Mod_Structure_Table
 ''' <summary>
 ''' Formulário de Tipo de Tap.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Tap
+Partial Public Class Frm_Cadastro_Tipo_Tap
 
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>

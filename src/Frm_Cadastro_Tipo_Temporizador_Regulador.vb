@@ -7,7 +7,7 @@ Imports Falcon_Rel
 ''' Maintenance screen for regulator timer types, bound to the table named after the form and to its
 ''' vw_ view when one exists.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Temporizador_Regulador
+Partial Public Class Frm_Cadastro_Tipo_Temporizador_Regulador
 
 #Region " Global Variables "
     Private istr_Criterion_Owner As String = String.Empty

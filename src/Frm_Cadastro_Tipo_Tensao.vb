@@ -10,7 +10,7 @@ Imports Falcon_Sup.Mod_Head
 Imports Falcon_Sup.Clas_Main
 
 Imports Falcon_Rel.mod_Impressao
-Public Class Frm_Cadastro_Tipo_Tensao
+Partial Public Class Frm_Cadastro_Tipo_Tensao
 
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0

@@ -4,7 +4,7 @@ Imports Falcon_Dic.Clas_Forms
 ''' Data-entry form for transformer types. The table name comes from the form's own name, so
 ''' renaming the form changes the table this screen reads and writes.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Transformador
+Partial Public Class Frm_Cadastro_Tipo_Transformador
     '***
     '*** Variáveis internas
     '***

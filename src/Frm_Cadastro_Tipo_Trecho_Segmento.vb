@@ -7,7 +7,7 @@ Imports Falcon_Sup.Mod_Head
 Imports Falcon_Dic.Mod_Query
 Imports Falcon_Rel.mod_Impressao
 
-Public Class Frm_Cadastro_Tipo_Trecho_Segmento
+Partial Public Class Frm_Cadastro_Tipo_Trecho_Segmento
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = Nothing
     Private ibln_control_search As Boolean = True

@@ -7,7 +7,7 @@ Imports Falcon_Rel
 ''' Data-entry form for one table. The table and optional view names come from the form name. The
 ''' controls used by searches are collected on a background thread.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Unc_Movimento
+Partial Public Class Frm_Cadastro_Tipo_Unc_Movimento
     ''' <summary>
     ''' Comma-separated criterion passed in by the owner. When set, the Id field is locked and
     ''' searches are restricted by it.

@@ -2,7 +2,7 @@ Imports Falcon_Dic
 Imports Falcon_Sup
 Imports Falcon_Rel
 
-Public Class Frm_Cadastro_Tipo_Unidade_Consumidor
+Partial Public Class Frm_Cadastro_Tipo_Unidade_Consumidor
     '---------------------------------------------------------------------------------------------------------------------------------------------
     ' Declaração de variáveis da Classe
     '---------------------------------------------------------------------------------------------------------------------------------------------

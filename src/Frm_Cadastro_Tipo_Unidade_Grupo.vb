@@ -1,6 +1,6 @@
 Imports Falcon_Dic
 
-Public Class Frm_Cadastro_Tipo_Unidade_Grupo
+Partial Public Class Frm_Cadastro_Tipo_Unidade_Grupo
 
     Private istr_Criterion_Owner As String = String.Empty
     ''' <summary>

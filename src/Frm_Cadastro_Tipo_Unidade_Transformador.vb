@@ -13,7 +13,7 @@ Imports Falcon_Rel.mod_Impressao
 ''' </summary>
 ''' <remarks></remarks>
 '++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
-Public Class Frm_Cadastro_Tipo_Unidade_Transformador
+Partial Public Class Frm_Cadastro_Tipo_Unidade_Transformador
     'Globais
     Dim istr_Criterion_Owner As String = String.Empty
     ''' <summary>

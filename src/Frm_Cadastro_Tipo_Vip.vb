@@ -8,7 +8,7 @@ Imports Falcon_Sup.Mod_Head
 ''' Maintenance screen for VIP types. Lookups read the view when it exists and the table otherwise,
 ''' and the Id box drives searching when it loses focus.
 ''' </summary>
-Public Class Frm_Cadastro_Tipo_Vip
+Partial Public Class Frm_Cadastro_Tipo_Vip
 
 #Region "Variavies Globais"
 

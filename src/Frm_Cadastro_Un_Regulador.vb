@@ -50,10 +50,6 @@ Partial Public Class Frm_Cadastro_Un_Regulador
 
     '= Variáveis
     ''' <summary>
-    ''' Both names are declared As String on one line. Each starts as Nothing until it is assigned.
-    ''' </summary>
-    Private istr_View_Name As String
-    ''' <summary>
     ''' This array is Nothing until it is assigned. A For Each over it or indexing into it before
     ''' then throws a NullReferenceException.
     ''' </summary>

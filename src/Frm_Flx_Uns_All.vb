@@ -2,7 +2,7 @@
 ''' This read-only screen lists what depends on one disconnecting switch installation. Nothing is
 ''' loaded when the form opens. Each tab fills its grid only when its own Carrega button is pressed.
 ''' </summary>
-Public Class Frm_Flx_Uns_All
+Partial Public Class Frm_Flx_Uns_All
 
 #Region "Declaração de Variavel"
 

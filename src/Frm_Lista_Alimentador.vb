@@ -1,4 +1,4 @@
-Public Class Frm_Lista_Alimentador
+Partial Public Class Frm_Lista_Alimentador
     'Variáveis referentes ao funcionamento do sistema
     Private idbl_id As Double = 0  'Id do Registro
     ''' <summary>

@@ -8,7 +8,7 @@ Imports Falcon_Rel
 ''' Lists the reactive compensator records tied to the owner's record. It must be shown with an
 ''' owner; without one, Load closes it straight away.
 ''' </summary>
-Public Class Frm_Lista_Eq_Compensador_Reativo
+Partial Public Class Frm_Lista_Eq_Compensador_Reativo
 
     '****************************************** Declaração de Variáveis ***************************************************************
     Private idbl_id As Double = 0

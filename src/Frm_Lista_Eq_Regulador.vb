@@ -5,7 +5,7 @@ Imports Falcon_Dic
 Imports Falcon_Sup
 Imports Falcon_Rel
 
-Public Class Frm_Lista_Eq_Regulador
+Partial Public Class Frm_Lista_Eq_Regulador
     ''' <summary>
     ''' Stays 0 when no parameters are passed, which blocks loading.
     ''' </summary>

@@ -1,4 +1,4 @@
-Public Class Frm_Lista_Eq_Seccionador
+Partial Public Class Frm_Lista_Eq_Seccionador
 
     Private idbl_id As Double = 0
     Private istr_table_name As String = String.Empty

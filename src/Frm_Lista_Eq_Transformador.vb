@@ -5,7 +5,7 @@ Imports Falcon_Dic.Clas_Objetos
 ''' Instalar, Retirar and Trocar handlers copy their context fields from the parameters passed to
 ''' the constructor.
 ''' </summary>
-Public Class Frm_Lista_Eq_Transformador
+Partial Public Class Frm_Lista_Eq_Transformador
 
     '####################################################################################################
     '### INICIO - Declaracao das Variaveis

@@ -15,7 +15,7 @@ Imports Falcon_Sys
 ''' List of street-lighting points for the record of the owning form. It is meant to be opened with
 ''' Show(owner), because both the load criterion and the owner id come from Owner.
 ''' </summary>
-Public Class Frm_Lista_Ponto_Iluminacao
+Partial Public Class Frm_Lista_Ponto_Iluminacao
     '==================================================================================================================
     ' Variaveis da Class
     '==================================================================================================================

@@ -12,7 +12,7 @@ Imports Falcon_Dic.Mod_Structure_Table
 Imports System.ComponentModel
 #End Region
 
-Public Class Frm_Lista_Ponto_Notavel
+Partial Public Class Frm_Lista_Ponto_Notavel
 
 #Region "Atributos..."
 

@@ -3,7 +3,7 @@ Imports Falcon_Sup
 Imports Falcon_Sys
 Imports Falcon_Rel
 
-Public Class Frm_Lista_Ponto_Notavel_Usuo_Mutuo
+Partial Public Class Frm_Lista_Ponto_Notavel_Usuo_Mutuo
     ''' <summary>
     ''' Zero means no parent record was passed, and Carregar then loads nothing.
     ''' </summary>

@@ -11,7 +11,7 @@ Imports Falcon_Sup.Clas_Main
 ''' Lists the sub-table rows that depend on the record open in the owner form. The form only works
 ''' with an owner and closes itself without one.
 ''' </summary>
-Public Class Frm_Lista_Ramal_Ligacao
+Partial Public Class Frm_Lista_Ramal_Ligacao
 
 #Region " Declaraciones Globales "
 

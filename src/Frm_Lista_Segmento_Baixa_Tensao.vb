@@ -3,7 +3,7 @@ Imports Falcon_Dic
 Imports Falcon_Dic.Clas_Objetos
 Imports Falcon_Rel
 
-Public Class Frm_Lista_Segmento_Baixa_Tensao
+Partial Public Class Frm_Lista_Segmento_Baixa_Tensao
 
 #Region "Inicio"
 

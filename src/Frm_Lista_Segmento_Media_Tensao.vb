@@ -2,7 +2,7 @@ Imports Falcon_Dic
 Imports Falcon_Rel
 Imports Falcon_Sup
 
-Public Class Frm_Lista_Segmento_Media_Tensao
+Partial Public Class Frm_Lista_Segmento_Media_Tensao
     Private idbl_id As Double = 0
     Dim istr_table_name As String = String.Empty
     Dim icls_Parameters_Forms As Clas_Forms.Call_Forms = Nothing

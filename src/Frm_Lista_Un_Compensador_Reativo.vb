@@ -12,7 +12,7 @@ Imports Falcon_Dic.Clas_Forms
 
 #End Region
 
-Public Class Frm_Lista_Un_Compensador_Reativo
+Partial Public Class Frm_Lista_Un_Compensador_Reativo
 
 #Region "Funções"
     Public Sub Dwg_Sub_Tabelas_Totaliza(sender As Object)

@@ -10,7 +10,7 @@ Imports Falcon_Sys
 ''' Lists the consumer units of the owner's record. It needs an owner: Load closes it at once when
 ''' none is set, and it loads its data as it opens.
 ''' </summary>
-Public Class Frm_Lista_Un_Consumidor
+Partial Public Class Frm_Lista_Un_Consumidor
 
     '***********************************************************************
     ' Formulário : Lista Unidade Consumidor

@@ -6,7 +6,7 @@ Imports Falcon_Sup.Mod_Head
 Imports Falcon_Dic.Mod_Structure_Table
 Imports Falcon_Rel.mod_Impressao
 
-Public Class Frm_Lista_Un_Regulador
+Partial Public Class Frm_Lista_Un_Regulador
 
     Private idbl_id As Double = 0
     Private istr_table_name As String = String.Empty

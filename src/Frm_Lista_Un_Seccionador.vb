@@ -1,4 +1,4 @@
-Public Class Frm_Lista_Un_Seccionador
+Partial Public Class Frm_Lista_Un_Seccionador
 
 #Region "Declaração Variáveis"
 

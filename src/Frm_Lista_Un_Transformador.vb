@@ -6,7 +6,7 @@ Imports Falcon_Cad.Mod_Forms
 ''' <summary>
 ''' Lists the transformer units of the owner's record, with category counts and filters.
 ''' </summary>
-Public Class Frm_Lista_Un_Transformador
+Partial Public Class Frm_Lista_Un_Transformador
 
 #Region "Variaveis"
     Private idbl_id As Double = 0

@@ -116,7 +116,7 @@ Partial Public Module ModConversao
   ''' <summary>
   ''' Função que retorna o valor correspondente ao campo Falcon correspondente a uma tabela que está cadastrada na correspondecia.  
   ''' </summary>
-  Public Function Get_Sub_Tabelas_Conversao(ByVal pTabela As String, ByVal pCriterio As String, ByVal pVlr_Padrao) As Object
+  Public Function Get_Sub_Tabelas_Conversao(ByVal pTabela As String, ByVal pCriterio As String, ByVal pVlr_Padrao As Object) As Object
 
     Dim sCriterio As String = ""
     Dim sCriterio_where As String = ""
@@ -163,7 +163,7 @@ Partial Public Module ModConversao
   ''' <summary>
   ''' Função que retorna a chave primária de uma característica, usando a chave antiga.
   ''' </summary>
-  Public Function Get_Caracteristica_Seldavio(ByVal pId As String, ByVal pVlr_Padrao) As Object
+  Public Function Get_Caracteristica_Seldavio(ByVal pId As String, ByVal pVlr_Padrao As Object) As Object
 
     ' A characteristic is found by its old abbreviation, not by a numeric old id.
     Get_Caracteristica_Seldavio = GetValorCampoTabela("`id`", Integracao.BD_Falcon & "." & CO_Table_Caracteristica, "`id_antigo_sigla` = '" & Set_String_MySql(pId, False) & "'", pVlr_Padrao, False)

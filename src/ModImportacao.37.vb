@@ -6,7 +6,7 @@ Imports Falcon_Sup.Clas_Oracle
 Imports Falcon_Sys
 
 
-Public Module ModImportacao
+Partial Public Module ModImportacao
 
 #Region "Un_Consumidor"
 

@@ -8,12 +8,8 @@ Imports Falcon_Sup.Clas_SQLServer
 Imports Falcon_Sup.Clas_Tratamento
 Imports Falcon_Sup.Mod_Head
 
-Public Module ModImportacao
+Partial Public Module ModImportacao
 
-    Private ReadOnly idbl_id_uf As Double
-    Private ReadOnly idbl_id_distribuidora As Double
-    Private ReadOnly idbl_id_proprietario As Double
-    Private ReadOnly idbl_id_conjunto_eletrico As Double
 
     '*********************************************************************************************************************************************
     Public Sub Atualiza_Ponto_Notavel(ByRef txt_avisos As TextBox,

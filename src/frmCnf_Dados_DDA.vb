@@ -2,7 +2,7 @@ Imports ADODB
 Imports Falcon_Sup
 Imports Falcon_Dic
 
-Public Class frmCnf_Dados_DDA
+Partial Public Class frmCnf_Dados_DDA
 #Region "Variáveis"
     '------------------------------------------------------------------------------
     '-->> Para identificar o ID da linha selecionada no Grid

@@ -2,7 +2,7 @@ Imports ADODB
 Imports Falcon_Dic
 Imports Falcon_Sup
 
-Public Class frm_Converte_Condutor
+Partial Public Class frm_Converte_Condutor
     ''' <summary>
     ''' Sigla da UF da empresa.
     ''' </summary>

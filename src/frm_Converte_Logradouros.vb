@@ -1,7 +1,7 @@
 Imports Falcon_Sup
 Imports Falcon_Dic
 
-Public Class frm_Converte_Logradouros
+Partial Public Class frm_Converte_Logradouros
     ''' <summary>
     ''' Field initializers run in declaration order when the form is constructed, before Load, so
     ''' both lookups hit the database then, and the UF id depends on the UF read on this line.

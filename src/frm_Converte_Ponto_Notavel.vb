@@ -1,7 +1,7 @@
 Imports Falcon_Sup.Clas_Main
 Imports Falcon_Dic.Clas_Pad_Pesq
 
-Public Class frm_Converte_Ponto_Notavel
+Partial Public Class frm_Converte_Ponto_Notavel
     Private istr_UF As String = GetValorCampoTabela("uf", Integracao.BD_Falcon & ".`empresa`", "", "", True)
     ''' <summary>
     ''' Relies on istr_UF being set first, since field initializers run in declaration order. Single

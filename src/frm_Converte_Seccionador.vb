@@ -1,5 +1,5 @@
 Imports Falcon_Sup
-Public Class frm_Converte_Seccionador
+Partial Public Class frm_Converte_Seccionador
     Private istr_UF As String = Clas_Main.GetValorCampoTabela("uf", Clas_Main.Integracao.BD_Falcon & ".`empresa`", "", "", True)
     ''' <summary>
     ''' Needs istr_UF, so keep it declared above, since initializers run in order. Quotes are

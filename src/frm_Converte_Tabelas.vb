@@ -8,7 +8,7 @@ Imports Falcon_Sup.Clas_Main
 Imports Falcon_Sup.Mod_Head
 Imports Falcon_Sup.Clas_MySQL
 
-Public Class frm_Converte_Tabelas
+Partial Public Class frm_Converte_Tabelas
 
 #Region "Variáveis Globais"
     Private istr_Tabela_Falcon As String = ""

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Controls and layout of this form are declared in its Designer partial class.
 ''' </summary>
-Public Class frm_Importa_Dados
+Partial Public Class frm_Importa_Dados
 
 End Class

@@ -10,7 +10,7 @@ Imports Falcon_Sup.Mod_Head
 Imports Falcon_Sup.Clas_Main
 Imports Falcon_Dic.Clas_Pesquisa
 
-Public Class Frm_Cadastro_Tipo_Grupo_Tarifario
+Partial Public Class Frm_Cadastro_Tipo_Grupo_Tarifario
     ''' <summary>
     ''' Owner filter passed by the caller. When set, the code field is locked.
     ''' </summary>

@@ -39,6 +39,141 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+        Public ReadOnly Property Db_Host() As String
+            Get
+                Return CType(Me("Db_Host"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("3306")>  _
+        Public ReadOnly Property Db_Port() As Integer
+            Get
+                Return CType(Me("Db_Port"),Integer)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("falcon")>  _
+        Public ReadOnly Property Db_User() As String
+            Get
+                Return CType(Me("Db_User"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("falcon")>  _
+        Public ReadOnly Property Db_Password() As String
+            Get
+                Return CType(Me("Db_Password"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("falcon")>  _
+        Public ReadOnly Property BD_Falcon() As String
+            Get
+                Return CType(Me("BD_Falcon"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("cep_nss")>  _
+        Public ReadOnly Property BD_Cep_Nss() As String
+            Get
+                Return CType(Me("BD_Cep_Nss"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("almox")>  _
+        Public ReadOnly Property BD_Almox() As String
+            Get
+                Return CType(Me("BD_Almox"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("vida")>  _
+        Public ReadOnly Property BD_Vida() As String
+            Get
+                Return CType(Me("BD_Vida"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("fatwin")>  _
+        Public ReadOnly Property BD_FatWin() As String
+            Get
+                Return CType(Me("BD_FatWin"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("linkcenter")>  _
+        Public ReadOnly Property BD_LinkCenter() As String
+            Get
+                Return CType(Me("BD_LinkCenter"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("dda_nss")>  _
+        Public ReadOnly Property BD_Dda_Nss() As String
+            Get
+                Return CType(Me("BD_Dda_Nss"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("MySqlConnector")>  _
+        Public ReadOnly Property Oracle_Driver() As String
+            Get
+                Return CType(Me("Oracle_Driver"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1:3306")>  _
+        Public ReadOnly Property Oracle_Tnsnames() As String
+            Get
+                Return CType(Me("Oracle_Tnsnames"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("legado")>  _
+        Public ReadOnly Property Oracle_User_Name() As String
+            Get
+                Return CType(Me("Oracle_User_Name"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("legado")>  _
+        Public ReadOnly Property Oracle_Password() As String
+            Get
+                Return CType(Me("Oracle_Password"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -1,4 +1,4 @@
-Partial Class Frm_Movimento_Ponto_Notavel_Elnenor
+Partial Class Frm_Movimento_Ponto_Notavel_Dmv
     Inherits System.Windows.Forms.Form
 
     'OBSERVAÇÃO: O procedimento a seguir é exigido pelo Windows Form Designer
@@ -34,10 +34,10 @@ Partial Class Frm_Movimento_Ponto_Notavel_Elnenor
         Me.Btn_Localiza_Ponto_Notavel_Old = New System.Windows.Forms.Button()
         Me.Btn_Adiciona_Ponto_Notavel_Retirar = New System.Windows.Forms.Button()
         Me.Btn_Remove_Ponto_Notavel_Retirar = New System.Windows.Forms.Button()
-        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor = New System.Windows.Forms.Button()
-        Me.Btn_Remove_Ponto_Notavel_Laudo_Elnenor = New System.Windows.Forms.Button()
-        Me.Btn_Adiciona_Ponto_Notavel_Saida_Elnenor = New System.Windows.Forms.Button()
-        Me.Btn_Remove_Ponto_Notavel_Saida_Elnenor = New System.Windows.Forms.Button()
+        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Dmv = New System.Windows.Forms.Button()
+        Me.Btn_Remove_Ponto_Notavel_Laudo_Dmv = New System.Windows.Forms.Button()
+        Me.Btn_Adiciona_Ponto_Notavel_Saida_Dmv = New System.Windows.Forms.Button()
+        Me.Btn_Remove_Ponto_Notavel_Saida_Dmv = New System.Windows.Forms.Button()
         Me.Btn_Adiciona_Ponto_Notavel_Instalar = New System.Windows.Forms.Button()
         Me.Btn_Remove_Ponto_Notavel_Instalar = New System.Windows.Forms.Button()
         Me.Tsp_Barra_Opcoes = New System.Windows.Forms.ToolStrip()
@@ -208,9 +208,9 @@ Partial Class Frm_Movimento_Ponto_Notavel_Elnenor
         Me.Tcl_Dados_Tpg_Almoxarifado = New System.Windows.Forms.TabPage()
         Me.Tlp_Almoxarifado = New System.Windows.Forms.TableLayoutPanel()
         Me.Pnl_Saida_Almox = New System.Windows.Forms.Panel()
-        Me.Tlp_Ponto_Notavel_Saida_Elnenor = New System.Windows.Forms.TableLayoutPanel()
-        Me.Tlp_Ponto_Notavel_Saida_Elnenor_Action = New System.Windows.Forms.TableLayoutPanel()
-        Me.Dwg_Ponto_Notavel_Saida_Elnenor = New System.Windows.Forms.DataGridView()
+        Me.Tlp_Ponto_Notavel_Saida_Dmv = New System.Windows.Forms.TableLayoutPanel()
+        Me.Tlp_Ponto_Notavel_Saida_Dmv_Action = New System.Windows.Forms.TableLayoutPanel()
+        Me.Dwg_Ponto_Notavel_Saida_Dmv = New System.Windows.Forms.DataGridView()
         Me.Pnl_Saida_Almox_Total = New System.Windows.Forms.Panel()
         Me.TextBox3 = New System.Windows.Forms.TextBox()
         Me.TextBox4 = New System.Windows.Forms.TextBox()
@@ -229,9 +229,9 @@ Partial Class Frm_Movimento_Ponto_Notavel_Elnenor
         Me.Txt_Ordem_Saida_Almox = New System.Windows.Forms.TextBox()
         Me.Txt_Data_Saida_Almox = New System.Windows.Forms.TextBox()
         Me.Pnl_Laudo_Almox = New System.Windows.Forms.Panel()
-        Me.Tlp_Ponto_Notavel_Laudo_Elnenor = New System.Windows.Forms.TableLayoutPanel()
-        Me.Dwg_Ponto_Notavel_Laudo_Elnenor = New System.Windows.Forms.DataGridView()
-        Me.Tlp_Ponto_Notavel_Laudo_Elnenor_Action = New System.Windows.Forms.TableLayoutPanel()
+        Me.Tlp_Ponto_Notavel_Laudo_Dmv = New System.Windows.Forms.TableLayoutPanel()
+        Me.Dwg_Ponto_Notavel_Laudo_Dmv = New System.Windows.Forms.DataGridView()
+        Me.Tlp_Ponto_Notavel_Laudo_Dmv_Action = New System.Windows.Forms.TableLayoutPanel()
         Me.Pnl_Laudo_Almox_Dados = New System.Windows.Forms.Panel()
         Me.Txt_Id_Ordem_Laudo_Almox = New System.Windows.Forms.TextBox()
         Me.Lbl_Tipo_Ordem_Laudo_Almox = New System.Windows.Forms.Label()
@@ -280,15 +280,15 @@ Partial Class Frm_Movimento_Ponto_Notavel_Elnenor
         Me.Tcl_Dados_Tpg_Almoxarifado.SuspendLayout()
         Me.Tlp_Almoxarifado.SuspendLayout()
         Me.Pnl_Saida_Almox.SuspendLayout()
-        Me.Tlp_Ponto_Notavel_Saida_Elnenor.SuspendLayout()
-        Me.Tlp_Ponto_Notavel_Saida_Elnenor_Action.SuspendLayout()
-        CType(Me.Dwg_Ponto_Notavel_Saida_Elnenor, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Tlp_Ponto_Notavel_Saida_Dmv.SuspendLayout()
+        Me.Tlp_Ponto_Notavel_Saida_Dmv_Action.SuspendLayout()
+        CType(Me.Dwg_Ponto_Notavel_Saida_Dmv, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Pnl_Saida_Almox_Total.SuspendLayout()
         Me.Pnl_Saida_Almox_Dados.SuspendLayout()
         Me.Pnl_Laudo_Almox.SuspendLayout()
-        Me.Tlp_Ponto_Notavel_Laudo_Elnenor.SuspendLayout()
-        CType(Me.Dwg_Ponto_Notavel_Laudo_Elnenor, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.Tlp_Ponto_Notavel_Laudo_Elnenor_Action.SuspendLayout()
+        Me.Tlp_Ponto_Notavel_Laudo_Dmv.SuspendLayout()
+        CType(Me.Dwg_Ponto_Notavel_Laudo_Dmv, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Tlp_Ponto_Notavel_Laudo_Dmv_Action.SuspendLayout()
         Me.Pnl_Laudo_Almox_Dados.SuspendLayout()
         Me.Pnl_Laudo_Almox_Total.SuspendLayout()
         Me.Tcl_Dados_Tpg_Validacao.SuspendLayout()
@@ -617,75 +617,75 @@ Partial Class Frm_Movimento_Ponto_Notavel_Elnenor
         Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Remove_Ponto_Notavel_Retirar, "Adicionar")
         Me.Btn_Remove_Ponto_Notavel_Retirar.UseVisualStyleBackColor = True
         '
-        'Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor
+        'Btn_Adiciona_Ponto_Notavel_Laudo_Dmv
         '
-        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor.AutoSize = True
-        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor.FlatAppearance.BorderSize = 0
-        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor.Image = My.Resources.Resources.add
-        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor.Location = New System.Drawing.Point(0, 0)
-        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor.Margin = New System.Windows.Forms.Padding(0)
-        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor.Name = "Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor"
-        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor.Size = New System.Drawing.Size(41, 49)
-        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor.TabIndex = 0
-        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor.TabStop = False
-        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor, "Adicionar")
-        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Elnenor.UseVisualStyleBackColor = True
+        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Dmv.AutoSize = True
+        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Dmv.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Dmv.FlatAppearance.BorderSize = 0
+        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Dmv.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Dmv.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Dmv.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Dmv.Image = My.Resources.Resources.add
+        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Dmv.Location = New System.Drawing.Point(0, 0)
+        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Dmv.Margin = New System.Windows.Forms.Padding(0)
+        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Dmv.Name = "Btn_Adiciona_Ponto_Notavel_Laudo_Dmv"
+        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Dmv.Size = New System.Drawing.Size(41, 49)
+        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Dmv.TabIndex = 0
+        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Dmv.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Adiciona_Ponto_Notavel_Laudo_Dmv, "Adicionar")
+        Me.Btn_Adiciona_Ponto_Notavel_Laudo_Dmv.UseVisualStyleBackColor = True
         '
-        'Btn_Remove_Ponto_Notavel_Laudo_Elnenor
+        'Btn_Remove_Ponto_Notavel_Laudo_Dmv
         '
-        Me.Btn_Remove_Ponto_Notavel_Laudo_Elnenor.AutoSize = True
-        Me.Btn_Remove_Ponto_Notavel_Laudo_Elnenor.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Btn_Remove_Ponto_Notavel_Laudo_Elnenor.FlatAppearance.BorderSize = 0
-        Me.Btn_Remove_Ponto_Notavel_Laudo_Elnenor.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Btn_Remove_Ponto_Notavel_Laudo_Elnenor.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Btn_Remove_Ponto_Notavel_Laudo_Elnenor.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Btn_Remove_Ponto_Notavel_Laudo_Elnenor.Image = My.Resources.Resources.remove
-        Me.Btn_Remove_Ponto_Notavel_Laudo_Elnenor.Location = New System.Drawing.Point(0, 49)
-        Me.Btn_Remove_Ponto_Notavel_Laudo_Elnenor.Margin = New System.Windows.Forms.Padding(0)
-        Me.Btn_Remove_Ponto_Notavel_Laudo_Elnenor.Name = "Btn_Remove_Ponto_Notavel_Laudo_Elnenor"
-        Me.Btn_Remove_Ponto_Notavel_Laudo_Elnenor.Size = New System.Drawing.Size(41, 50)
-        Me.Btn_Remove_Ponto_Notavel_Laudo_Elnenor.TabIndex = 1
-        Me.Btn_Remove_Ponto_Notavel_Laudo_Elnenor.TabStop = False
-        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Remove_Ponto_Notavel_Laudo_Elnenor, "Adicionar")
-        Me.Btn_Remove_Ponto_Notavel_Laudo_Elnenor.UseVisualStyleBackColor = True
+        Me.Btn_Remove_Ponto_Notavel_Laudo_Dmv.AutoSize = True
+        Me.Btn_Remove_Ponto_Notavel_Laudo_Dmv.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Btn_Remove_Ponto_Notavel_Laudo_Dmv.FlatAppearance.BorderSize = 0
+        Me.Btn_Remove_Ponto_Notavel_Laudo_Dmv.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Btn_Remove_Ponto_Notavel_Laudo_Dmv.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Remove_Ponto_Notavel_Laudo_Dmv.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.Btn_Remove_Ponto_Notavel_Laudo_Dmv.Image = My.Resources.Resources.remove
+        Me.Btn_Remove_Ponto_Notavel_Laudo_Dmv.Location = New System.Drawing.Point(0, 49)
+        Me.Btn_Remove_Ponto_Notavel_Laudo_Dmv.Margin = New System.Windows.Forms.Padding(0)
+        Me.Btn_Remove_Ponto_Notavel_Laudo_Dmv.Name = "Btn_Remove_Ponto_Notavel_Laudo_Dmv"
+        Me.Btn_Remove_Ponto_Notavel_Laudo_Dmv.Size = New System.Drawing.Size(41, 50)
+        Me.Btn_Remove_Ponto_Notavel_Laudo_Dmv.TabIndex = 1
+        Me.Btn_Remove_Ponto_Notavel_Laudo_Dmv.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Remove_Ponto_Notavel_Laudo_Dmv, "Adicionar")
+        Me.Btn_Remove_Ponto_Notavel_Laudo_Dmv.UseVisualStyleBackColor = True
         '
-        'Btn_Adiciona_Ponto_Notavel_Saida_Elnenor
+        'Btn_Adiciona_Ponto_Notavel_Saida_Dmv
         '
-        Me.Btn_Adiciona_Ponto_Notavel_Saida_Elnenor.AutoSize = True
-        Me.Btn_Adiciona_Ponto_Notavel_Saida_Elnenor.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Btn_Adiciona_Ponto_Notavel_Saida_Elnenor.FlatAppearance.BorderSize = 0
-        Me.Btn_Adiciona_Ponto_Notavel_Saida_Elnenor.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Btn_Adiciona_Ponto_Notavel_Saida_Elnenor.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Btn_Adiciona_Ponto_Notavel_Saida_Elnenor.Image = My.Resources.Resources.add
-        Me.Btn_Adiciona_Ponto_Notavel_Saida_Elnenor.Location = New System.Drawing.Point(0, 0)
-        Me.Btn_Adiciona_Ponto_Notavel_Saida_Elnenor.Margin = New System.Windows.Forms.Padding(0)
-        Me.Btn_Adiciona_Ponto_Notavel_Saida_Elnenor.Name = "Btn_Adiciona_Ponto_Notavel_Saida_Elnenor"
-        Me.Btn_Adiciona_Ponto_Notavel_Saida_Elnenor.Size = New System.Drawing.Size(41, 49)
-        Me.Btn_Adiciona_Ponto_Notavel_Saida_Elnenor.TabIndex = 0
-        Me.Btn_Adiciona_Ponto_Notavel_Saida_Elnenor.TabStop = False
-        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Adiciona_Ponto_Notavel_Saida_Elnenor, "Adicionar")
-        Me.Btn_Adiciona_Ponto_Notavel_Saida_Elnenor.UseVisualStyleBackColor = True
+        Me.Btn_Adiciona_Ponto_Notavel_Saida_Dmv.AutoSize = True
+        Me.Btn_Adiciona_Ponto_Notavel_Saida_Dmv.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Btn_Adiciona_Ponto_Notavel_Saida_Dmv.FlatAppearance.BorderSize = 0
+        Me.Btn_Adiciona_Ponto_Notavel_Saida_Dmv.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Btn_Adiciona_Ponto_Notavel_Saida_Dmv.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Adiciona_Ponto_Notavel_Saida_Dmv.Image = My.Resources.Resources.add
+        Me.Btn_Adiciona_Ponto_Notavel_Saida_Dmv.Location = New System.Drawing.Point(0, 0)
+        Me.Btn_Adiciona_Ponto_Notavel_Saida_Dmv.Margin = New System.Windows.Forms.Padding(0)
+        Me.Btn_Adiciona_Ponto_Notavel_Saida_Dmv.Name = "Btn_Adiciona_Ponto_Notavel_Saida_Dmv"
+        Me.Btn_Adiciona_Ponto_Notavel_Saida_Dmv.Size = New System.Drawing.Size(41, 49)
+        Me.Btn_Adiciona_Ponto_Notavel_Saida_Dmv.TabIndex = 0
+        Me.Btn_Adiciona_Ponto_Notavel_Saida_Dmv.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Adiciona_Ponto_Notavel_Saida_Dmv, "Adicionar")
+        Me.Btn_Adiciona_Ponto_Notavel_Saida_Dmv.UseVisualStyleBackColor = True
         '
-        'Btn_Remove_Ponto_Notavel_Saida_Elnenor
+        'Btn_Remove_Ponto_Notavel_Saida_Dmv
         '
-        Me.Btn_Remove_Ponto_Notavel_Saida_Elnenor.AutoSize = True
-        Me.Btn_Remove_Ponto_Notavel_Saida_Elnenor.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Btn_Remove_Ponto_Notavel_Saida_Elnenor.FlatAppearance.BorderSize = 0
-        Me.Btn_Remove_Ponto_Notavel_Saida_Elnenor.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Btn_Remove_Ponto_Notavel_Saida_Elnenor.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Btn_Remove_Ponto_Notavel_Saida_Elnenor.Image = My.Resources.Resources.remove
-        Me.Btn_Remove_Ponto_Notavel_Saida_Elnenor.Location = New System.Drawing.Point(0, 49)
-        Me.Btn_Remove_Ponto_Notavel_Saida_Elnenor.Margin = New System.Windows.Forms.Padding(0)
-        Me.Btn_Remove_Ponto_Notavel_Saida_Elnenor.Name = "Btn_Remove_Ponto_Notavel_Saida_Elnenor"
-        Me.Btn_Remove_Ponto_Notavel_Saida_Elnenor.Size = New System.Drawing.Size(41, 50)
-        Me.Btn_Remove_Ponto_Notavel_Saida_Elnenor.TabIndex = 1
-        Me.Btn_Remove_Ponto_Notavel_Saida_Elnenor.TabStop = False
-        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Remove_Ponto_Notavel_Saida_Elnenor, "Adicionar")
-        Me.Btn_Remove_Ponto_Notavel_Saida_Elnenor.UseVisualStyleBackColor = True
+        Me.Btn_Remove_Ponto_Notavel_Saida_Dmv.AutoSize = True
+        Me.Btn_Remove_Ponto_Notavel_Saida_Dmv.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Btn_Remove_Ponto_Notavel_Saida_Dmv.FlatAppearance.BorderSize = 0
+        Me.Btn_Remove_Ponto_Notavel_Saida_Dmv.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Btn_Remove_Ponto_Notavel_Saida_Dmv.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Remove_Ponto_Notavel_Saida_Dmv.Image = My.Resources.Resources.remove
+        Me.Btn_Remove_Ponto_Notavel_Saida_Dmv.Location = New System.Drawing.Point(0, 49)
+        Me.Btn_Remove_Ponto_Notavel_Saida_Dmv.Margin = New System.Windows.Forms.Padding(0)
+        Me.Btn_Remove_Ponto_Notavel_Saida_Dmv.Name = "Btn_Remove_Ponto_Notavel_Saida_Dmv"
+        Me.Btn_Remove_Ponto_Notavel_Saida_Dmv.Size = New System.Drawing.Size(41, 50)
+        Me.Btn_Remove_Ponto_Notavel_Saida_Dmv.TabIndex = 1
+        Me.Btn_Remove_Ponto_Notavel_Saida_Dmv.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Remove_Ponto_Notavel_Saida_Dmv, "Adicionar")
+        Me.Btn_Remove_Ponto_Notavel_Saida_Dmv.UseVisualStyleBackColor = True
         '
         'Btn_Adiciona_Ponto_Notavel_Instalar
         '

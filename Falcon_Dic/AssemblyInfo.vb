@@ -1,0 +1,3 @@
+'// Falcon_Dic: placeholder until its members arrive.
+Friend Module Mod_Falcon_Dic_Assembly
+End Module

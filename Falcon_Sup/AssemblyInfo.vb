@@ -1,0 +1,3 @@
+'// Falcon_Sup: placeholder until its members arrive.
+Friend Module Mod_Falcon_Sup_Assembly
+End Module

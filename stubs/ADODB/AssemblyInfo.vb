@@ -1,0 +1,2 @@
+Friend Module Mod_ADODB_Assembly
+End Module
