@@ -55,7 +55,7 @@ Partial Public Class frm_Converte_Logradouros
                             ' An empty result changes nothing and shows no message, so the button
                             ' stays enabled for another try.
                             If .RecordCount > 0 Then
-                                oleAdapt.Fill(dste, ado, "Tabela")
+                                dste.Tables.Add("Tabela").Merge(ado.ToDataTable)
                                 dwg_Tipo_Rua_U.DataSource = dste
                                 dwg_Tipo_Rua_U.DataMember = "Tabela"
                                 dwg_Tipo_Rua_U.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)

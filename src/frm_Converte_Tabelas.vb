@@ -38,7 +38,7 @@ Partial Public Class frm_Converte_Tabelas
             Me.Icon = Me.Owner.Icon
         End If
 
-        lstr_Comment = Clas_Main.Get_Table_Comment(IIf(istr_Tabela_Falcon_Sinonimo.Trim <> "", istr_Tabela_Falcon_Sinonimo, Normalize_Table_Name(istr_Tabela_Falcon)), Integracao.BD_Falcon)
+        lstr_Comment = Mod_Structure_Table.Get_Table_Comment(IIf(istr_Tabela_Falcon_Sinonimo.Trim <> "", istr_Tabela_Falcon_Sinonimo, Normalize_Table_Name(istr_Tabela_Falcon)), Integracao.BD_Falcon)
         If lstr_Comment.Trim = "" Then
             ' With no table comment and no synonym the title shows empty parentheses.
             lstr_Comment = istr_Tabela_Falcon_Sinonimo
@@ -76,7 +76,7 @@ Partial Public Class frm_Converte_Tabelas
                                 ' The rows are copied into the DataSet here, so the recordset can
                                 ' be released and Oracle disconnected in Finally while the grid
                                 ' keeps its data.
-                                MySQL_DataAdapter.Fill(MySQL_DataSet, ORA_Rs_Consulta, "Tabela")
+                                MySQL_DataSet.Tables.Add("Tabela").Merge(ORA_Rs_Consulta.ToDataTable)
                                 dwg_Tabela_U.DataSource = MySQL_DataSet
                                 dwg_Tabela_U.DataMember = "Tabela"
                                 dwg_Tabela_U.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)

@@ -1,0 +1,138 @@
+Imports Falcon_Sup
+Imports Falcon_Sup.Clas_Main
+
+'// Grades das listas e das sub-tabelas: carga com critério, totais/filtros da barra e exportação.
+Public Module Mod_DataGrid
+
+#Region "Carga"
+    ''' <summary>Carrega a tabela (ou a sua visão vw_) com o critério nas grades; cabeçalhos pelos comentários das colunas. A totalização é chamada pelo nome na janela da grade.</summary>
+    Public Sub Load_Sub_Tables_DataGridView(ByVal Table_Name As String, ByVal DataGridViews() As DataGridView, ByVal Criterion As String,
+                                            Optional ByVal Method_Totalize As String = "", Optional ByVal Clear_Columns As Boolean = True,
+                                            Optional ByVal Status_Bar As StatusStrip = Nothing, Optional ByVal Order As String = "",
+                                            Optional ByVal Show_Inactive As Boolean = False, Optional ByVal Limit As Integer = -1,
+                                            Optional ByVal Show_Id As Boolean = False, Optional ByVal DataBase As String = "")
+        Dim lstr_Table As String = Split_Name(Table_Name, DataBase)(1)
+        Dim lstr_Source As String = If(Valid_Table_Exists("vw_" & lstr_Table, DataBase), "vw_" & lstr_Table, lstr_Table)
+        Dim lstr_Sql As String = "SELECT * FROM " & Sql_Name(lstr_Source, DataBase) & " WHERE " & If(If(Criterion, "").Trim.Length > 0, Criterion, "1 = 1") &
+                                 If(Not Show_Inactive AndAlso Valid_Column_Exists(lstr_Source, "ativo", DataBase), " AND `ativo` = 1", "") &
+                                 " ORDER BY " & If(If(Order, "").Trim.Length > 0, Order, "`id`") & If(Limit > 0, " LIMIT " & Limit, "")
+        Dim ldt As DataTable = Get_Data(lstr_Sql)
+        For Each ldwg As DataGridView In DataGridViews
+            If Clear_Columns Then ldwg.Columns.Clear()
+            ldwg.AutoGenerateColumns = True
+            ldwg.DataSource = ldt
+            Fill_Headers(ldwg, lstr_Source, DataBase)
+            If If(Method_Totalize, "").Trim.Length > 0 AndAlso Not IsNothing(ldwg.FindForm) Then CallByName(ldwg.FindForm, Method_Totalize, CallType.Method, ldwg)
+        Next
+        If Not IsNothing(Status_Bar) AndAlso Status_Bar.Items.Count > 0 Then Status_Bar.Items(Status_Bar.Items.Count - 1).Text = ldt.Rows.Count & " registro(s)"
+    End Sub
+
+    ''' <summary>Preenche a grade com a tabela/visão (todas as linhas ativas).</summary>
+    Public Sub Fill_DataGridView(ByVal Table_Name As String, ByVal DataGridView As DataGridView)
+        Load_Sub_Tables_DataGridView(Table_Name, {DataGridView}, "")
+    End Sub
+
+    ''' <summary>Preenche as grades com as tabelas e troca os cabeçalhos pelos comentários das colunas.</summary>
+    Public Sub Fill_DataGrigView_Replace_Headers(ByVal DataGridView As DataGridView, ByVal Owner As Object, ByVal Tables_Name() As String, ByVal Criterions() As String, ByVal Orders() As String)
+        For i As Integer = 0 To If(Tables_Name, {}).Length - 1
+            Load_Sub_Tables_DataGridView(Tables_Name(i), {DataGridView}, If(Criterions IsNot Nothing AndAlso i < Criterions.Length, Criterions(i), ""), "", True, Nothing,
+                                         If(Orders IsNot Nothing AndAlso i < Orders.Length, Orders(i), ""))
+        Next
+    End Sub
+
+    Private Sub Fill_Headers(ByVal pDwg As DataGridView, ByVal pTable As String, ByVal pDataBase As String)
+        For Each lrow As DataRow In Get_Columns(pTable, pDataBase).Rows
+            Dim lstr_Column As String = lrow("column_name").ToString
+            If pDwg.Columns.Contains(lstr_Column) AndAlso lrow("column_comment").ToString.Length > 0 Then pDwg.Columns(lstr_Column).HeaderText = lrow("column_comment").ToString
+        Next
+    End Sub
+#End Region
+
+#Region "Ordem das colunas do usuário"
+    ''' <summary>Aplica à grade a ordem de colunas guardada para o usuário (cnf_usuario_coluna).</summary>
+    Public Sub Upd_DataGrigView_DisplayIndex(ByRef DataGridView As DataGridView)
+        If Not Valid_Table_Exists("cnf_usuario_coluna") Then Exit Sub
+        For Each lrow As DataRow In Get_Data("SELECT `coluna`, `indice` FROM " & Sql_Name("cnf_usuario_coluna") & " WHERE `id_usuario` = ? AND `grade` = ?", Usuario.Id, DataGridView.Name).Rows
+            Dim lstr_Column As String = lrow("coluna").ToString
+            If DataGridView.Columns.Contains(lstr_Column) AndAlso CInt(lrow("indice")) < DataGridView.Columns.Count Then DataGridView.Columns(lstr_Column).DisplayIndex = CInt(lrow("indice"))
+        Next
+    End Sub
+#End Region
+
+#Region "Totais e filtros da barra"
+    '// Chave da linha para os botões da barra: Urbano/Rural pela região, Distribuidora/Outros pelo proprietário padrão.
+    Private Function Row_Keys(ByVal pRow As DataGridViewRow, ByVal pOwner_Default As String) As String()
+        Return {If(Cell_Text(pRow, "ds_regiao").ToLower.Contains("rur"), "rural", "urbano"), If(Cell_Text(pRow, "id_proprietario") = pOwner_Default, "distribuidora", "outros")}
+    End Function
+
+    Private Function Owner_Default() As String
+        Return If(Get_Scalar("SELECT `id` FROM " & Sql_Name("proprietario") & " WHERE `padrao` = 1 LIMIT 1"), "").ToString
+    End Function
+
+    Private Function Cell_Text(ByVal pRow As DataGridViewRow, ByVal pColumn As String) As String
+        If Not pRow.DataGridView.Columns.Contains(pColumn) Then Return ""
+        Return If(pRow.Cells(pColumn).Value, "").ToString
+    End Function
+
+    ''' <summary>Mostra na barra a quantidade (Qtd_) ou a extensão em km (Km_, coluna comprimento em metros) das linhas por chave.</summary>
+    Public Sub Totalize_Sub_Tables_DataGridView_Toolstrip(ByVal DataGridView As DataGridView, ByVal Tool_Strips() As ToolStrip)
+        Dim lcol_Rows As List(Of DataGridViewRow) = DataGridView.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList
+        Dim lstr_Default As String = Owner_Default()
+        Dim lcol_Keys As List(Of String()) = lcol_Rows.Select(Function(r) Row_Keys(r, lstr_Default)).ToList
+        For Each ltsp As ToolStrip In Tool_Strips
+            For Each litem As ToolStripItem In ltsp.Items
+                Dim lstr_Name As String = litem.Name.ToLower
+                Dim lstr_Key As String = lstr_Name.Substring(lstr_Name.LastIndexOf("_") + 1)
+                If Not (lstr_Name.Contains("_qtd_") OrElse lstr_Name.Contains("_km_")) Then Continue For
+                Dim ldbl_Total As Double = 0
+                For i As Integer = 0 To lcol_Rows.Count - 1
+                    If lcol_Keys(i).Contains(lstr_Key) OrElse lstr_Key = "total" Then ldbl_Total += If(lstr_Name.Contains("_km_"), Val(Cell_Text(lcol_Rows(i), "comprimento")) / 1000, 1)
+                Next
+                litem.Text = litem.ToolTipText & ": " & If(lstr_Name.Contains("_km_"), ldbl_Total.ToString("#,##0.000"), ldbl_Total.ToString("#,##0"))
+            Next
+        Next
+    End Sub
+
+    ''' <summary>Botão de total da barra: mostra só as linhas da sua chave; clicado de novo, todas.</summary>
+    Public Sub Tsp_Sub_Tables_Filter_Tsb_Filter_Click(ByVal sender As Object, ByVal DataGridViews() As DataGridView, ByVal Tool_Strips() As ToolStrip)
+        Dim litem As ToolStripButton = TryCast(sender, ToolStripButton)
+        Dim lstr_Key As String = sender.Name.ToString.ToLower.Substring(sender.Name.ToString.LastIndexOf("_") + 1)
+        Dim lbln_Filter As Boolean = IsNothing(litem) OrElse Not litem.Checked
+        For Each ltsp As ToolStrip In Tool_Strips
+            For Each lbtn As ToolStripButton In ltsp.Items.OfType(Of ToolStripButton)()
+                lbtn.Checked = lbln_Filter AndAlso lbtn Is sender
+            Next
+        Next
+        Dim lstr_Default As String = Owner_Default()
+        For Each ldwg As DataGridView In DataGridViews
+            ldwg.CurrentCell = Nothing
+            For Each lrow As DataGridViewRow In ldwg.Rows
+                If Not lrow.IsNewRow Then lrow.Visible = Not lbln_Filter OrElse Row_Keys(lrow, lstr_Default).Contains(lstr_Key)
+            Next
+        Next
+    End Sub
+#End Region
+
+#Region "Exportação"
+    ''' <summary>Exporta as linhas visíveis da grade para um arquivo CSV (separado por ponto e vírgula) escolhido pelo usuário.</summary>
+    Public Sub Export_DataGridView(ByVal DataGridView As DataGridView)
+        Export_DataGridView({DataGridView})
+    End Sub
+
+    Public Sub Export_DataGridView(ByVal DataGridViews() As DataGridView)
+        Using ldlg As New SaveFileDialog With {.Filter = "Arquivo CSV (*.csv)|*.csv", .FileName = DataGridViews(0).Name.Replace("Dwg_", "") & ".csv"}
+            If ldlg.ShowDialog <> DialogResult.OK Then Exit Sub
+            Dim lcol_Lines As New List(Of String)
+            For Each ldwg As DataGridView In DataGridViews
+                Dim lcol_Columns = ldwg.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList
+                lcol_Lines.Add(String.Join(";", lcol_Columns.Select(Function(c) c.HeaderText)))
+                For Each lrow As DataGridViewRow In ldwg.Rows
+                    If lrow.Visible AndAlso Not lrow.IsNewRow Then lcol_Lines.Add(String.Join(";", lcol_Columns.Select(Function(c) If(lrow.Cells(c.Index).FormattedValue, "").ToString.Replace(";", ","))))
+                Next
+            Next
+            IO.File.WriteAllLines(ldlg.FileName, lcol_Lines, Text.Encoding.UTF8)
+        End Using
+    End Sub
+#End Region
+
+End Module

@@ -1,0 +1,84 @@
+Imports Falcon_Dic.Clas_Forms
+Imports Falcon_Dic.Clas_Objetos
+
+'// The program's main window: its menu opens every window through the program's own routes
+'// (Mod_Forms.Call_Form, Call_Form_List, Call_Form_Mov), and it answers the callbacks that the
+'// windows make on their owner by name.
+Public Class Frm_Gerenciador
+    Inherits Form
+
+    Private ReadOnly iMns_Menu As New MenuStrip
+    Private ReadOnly iTsmi_Janelas As New ToolStripMenuItem("&Janelas")
+    Private iFrm_Aberta As Form
+
+    Public Sub New()
+        Me.Name = CO_Form_Manager
+        Me.Text = "Falcon Cad - " & Integracao.BD_Falcon
+        Me.Size = New Size(1024, 700)
+        Dim lTypes = GetType(Frm_Gerenciador).Assembly.GetTypes().Where(Function(t) t.IsSubclassOf(GetType(Form)) AndAlso t IsNot GetType(Frm_Gerenciador)).OrderBy(Function(t) t.Name).ToList
+        Add_Menu("&Cadastros", lTypes.Where(Function(t) t.Name.StartsWith("Frm_Cadastro_", StringComparison.OrdinalIgnoreCase)), "Frm_Cadastro_", "Btn_Cadastro_", Sub(o, s, p) Mod_Forms.Call_Form(o, s, p))
+        Add_Menu("&Listas", lTypes.Where(Function(t) t.Name.StartsWith("Frm_Lista_")), "Frm_Lista_", "Tsp_Barra_Opcoes_Tsb_", Sub(o, s, p) Mod_Forms.Call_Form_List(o, s, p), False)
+        Add_Menu("&Movimentos", lTypes.Where(Function(t) t.Name.StartsWith("Frm_Movimento_")), "Frm_Movimento_", "Tsp_Barra_Opcoes_Tsb_", Sub(o, s, p) Mod_Forms.Call_Form_Mov(o, s, p))
+        Add_Menu("&Ferramentas", lTypes.Where(Function(t) Not t.Name.StartsWith("Frm_Cadastro_", StringComparison.OrdinalIgnoreCase) AndAlso Not t.Name.StartsWith("Frm_Lista_") AndAlso Not t.Name.StartsWith("Frm_Movimento_")), "", "", Nothing)
+        iMns_Menu.Items.Add(iTsmi_Janelas)
+        Me.MainMenuStrip = iMns_Menu
+        Me.Controls.Add(iMns_Menu)
+    End Sub
+
+    '// One menu item per window; its Name is what Normalize_Table_Name turns into the window's table.
+    Private Sub Add_Menu(pTexto As String, pTypes As IEnumerable(Of Type), pPrefixo As String, pNome As String, pRota As Action(Of Form, Object, Call_Forms), Optional pDireto As Boolean = True)
+        Dim lTsmi_Menu As New ToolStripMenuItem(pTexto)
+        For Each lType As Type In pTypes
+            If lType.GetConstructor({GetType(Call_Forms)}) Is Nothing AndAlso lType.GetConstructor(Type.EmptyTypes) Is Nothing Then Continue For
+            Dim lstr_Janela As String = lType.Name.Substring(pPrefixo.Length)
+            Dim lTsmi_Item As New ToolStripMenuItem(lstr_Janela.Replace("_", " ")) With {.Name = pNome & lstr_Janela, .Tag = lType}
+            AddHandler lTsmi_Item.Click, Sub(sender As Object, e As EventArgs) Open_Form(sender, pRota, pDireto)
+            lTsmi_Menu.DropDownItems.Add(lTsmi_Item)
+        Next
+        iMns_Menu.Items.Add(lTsmi_Menu)
+    End Sub
+
+    '// Opens the window through its route; a window that the route does not list is created directly
+    '// (the list route makes no callback, and Define_Form lists every list window).
+    Public Sub Open_Form(sender As ToolStripMenuItem, pRota As Action(Of Form, Object, Call_Forms), pDireto As Boolean)
+        Dim lCall_Forms As New Call_Forms With {.Method_Add_Form_List = "Method_Add_Form_List", .Method_Exclude_Form_List = "Method_Exclude_Form_List"}
+        iFrm_Aberta = Nothing
+        If pRota IsNot Nothing Then pRota(Me, sender, lCall_Forms)
+        If iFrm_Aberta Is Nothing AndAlso pDireto Then
+            Dim lType As Type = sender.Tag
+            Dim lFrm As Form = If(lType.GetConstructor({GetType(Call_Forms)}) IsNot Nothing, Activator.CreateInstance(lType, lCall_Forms), Activator.CreateInstance(lType))
+            lFrm.Show(Me)
+            Method_Add_Form_List(lFrm)
+        End If
+    End Sub
+
+#Region "Owner callbacks"
+
+    Public Sub Method_Add_Form_List(frm As Form)
+        iFrm_Aberta = frm
+        Dim lTsmi_Janela As New ToolStripMenuItem(frm.Text) With {.Tag = frm}
+        AddHandler lTsmi_Janela.Click, Sub() frm.Activate()
+        iTsmi_Janelas.DropDownItems.Add(lTsmi_Janela)
+    End Sub
+
+    Public Sub Method_Exclude_Form_List(frm As Form)
+        For Each lTsmi_Janela As ToolStripItem In iTsmi_Janelas.DropDownItems
+            If lTsmi_Janela.Tag Is frm Then iTsmi_Janelas.DropDownItems.Remove(lTsmi_Janela) : Exit For
+        Next
+    End Sub
+
+    '// Stand-in for the CAD host's point capture: instead of picking a point on the network drawing, the
+    '// user types X and Y (filled from Captura_NoX/NoY); the window is then called back.
+    Public Sub Plotting(frm As Form)
+        Dim lstr_X As String = InputBox("X:", Default_MessageBox_System, Captura_NoX)
+        If lstr_X.Length = 0 OrElse Not IsNumeric(lstr_X) Then Exit Sub
+        Dim lstr_Y As String = InputBox("Y:", Default_MessageBox_System, Captura_NoY)
+        If lstr_Y.Length = 0 OrElse Not IsNumeric(lstr_Y) Then Exit Sub
+        Captura_NoX = CDbl(lstr_X)
+        Captura_NoY = CDbl(lstr_Y)
+        CallByName(frm, "Capture_NoX_NoY", CallType.Method)
+    End Sub
+
+#End Region
+
+End Class
