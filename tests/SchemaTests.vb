@@ -31,8 +31,8 @@ Public Class SchemaTests
 
     <Fact>
     Public Sub Loader_Files_Create_Every_Database_Table_And_View_On_An_Empty_Server()
-        '// The files run statement by statement (as the program's first start runs them) into scratch
-        '// databases, so the test's own databases start empty and the program's are left alone.
+        '// Each file runs in one Execute (as the program's first start runs it) into scratch databases,
+        '// so the test's own databases start empty and the program's are left alone.
         Dim lcon As New ADODB.Connection
         lcon.Open(Connection_String)
         Try
@@ -42,10 +42,7 @@ Public Class SchemaTests
                 Dim lstr_Test_Db = "schema_test_" & lstr_Db
                 lcon.Execute("DROP DATABASE IF EXISTS " & lstr_Test_Db)
                 lstr_Sql = Regex.Replace(lstr_Sql, "(CREATE DATABASE IF NOT EXISTS |USE )" & lstr_Db & "\b", "$1" & lstr_Test_Db)
-                lstr_Sql = Regex.Replace(lstr_Sql, "(?m)^--.*$", "")
-                For Each lstr_Statement In Regex.Split(lstr_Sql, ";\s*$", RegexOptions.Multiline)
-                    If lstr_Statement.Trim <> "" Then lcon.Execute(lstr_Statement)
-                Next
+                lcon.Execute(lstr_Sql)
                 Dim lrs As New ADODB.Recordset
                 lrs.Open("SELECT SUM(table_type = 'BASE TABLE'), SUM(table_type = 'VIEW') FROM information_schema.tables WHERE table_schema = ?", lcon, lstr_Test_Db)
                 Dim lrow = lrs.ToDataTable.Rows(0)
@@ -104,7 +101,7 @@ Public Class SchemaTests
                     If lmatch.Success AndAlso Not lset_Columns.Contains(lstr_Table & "." & lmatch.Groups(2).Value.ToLower) Then lmissing.Add(ltype.Name & ": " & lstr_Table & "." & lmatch.Groups(2).Value.ToLower)
                 Next
             Loop
-            lfrm.Dispose()
+            '// (not disposed: some windows finish their set-up on a thread of their own)
         Next
         Assert.True(lint_Forms > 150, lint_Forms & " registration windows")
         Assert.Empty(lmissing)
