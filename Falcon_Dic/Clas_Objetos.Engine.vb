@@ -189,9 +189,11 @@ Partial Public Module Clas_Objetos
     End Function
 
     '// Tabela do bloco: o sufixo, ou sem os qualificadores finais (_Primaria, _Fase_1, ...) até existir a tabela.
-    Friend Function Get_Block_Table(ByVal pSuffix As String) As String
+    Friend Function Get_Block_Table(ByVal pSuffix As String, Optional ByVal pDataBase As String = "") As String
         Dim lstr_Table As String = pSuffix.ToLower
-        Do While lstr_Table.Contains("_") AndAlso Not Valid_Table_Exists(lstr_Table)
+        '//Material do almoxarifado (Material_Almox, Material_Almox_Fase, ...): a tabela de material do banco do almoxarifado
+        If lstr_Table.StartsWith("material_almox") Then Return Integracao.BD_Almox & "." & Integration_Config_Other_Database.DB_Almox_Table_Material
+        Do While lstr_Table.Contains("_") AndAlso Not Valid_Table_Exists(lstr_Table, pDataBase)
             lstr_Table = lstr_Table.Substring(0, lstr_Table.LastIndexOf("_"))
         Loop
         Return lstr_Table
@@ -235,11 +237,17 @@ Partial Public Module Clas_Objetos
         Return lcol.ToArray
     End Function
 
-    ''' <summary>Preenche o bloco com o registro padrão (padrao = 1) ativo da sub-tabela.</summary>
+    ''' <summary>Preenche o bloco com o registro do id já posto na caixa (pelo código) ou, sem id, com o registro padrão (padrao = 1) ativo da sub-tabela.</summary>
     Public Sub Fill_Fields_Value_Default(ByVal Txt_Id As TextBox, ByVal Fields() As Control, Optional ByVal Form_Owner As Object = Nothing, Optional ByVal Criterion As String = "")
         Dim lstr_Table As String = Get_Block_Table(If(Fields, {}).Concat({Txt_Id}).ToArray)
-        If Not Valid_Column_Exists(lstr_Table, "padrao") Then Exit Sub
-        Dim lrow As DataRow = Mod_Query.Find_Row(lstr_Table, "", 0, CO_Navigate_First, Mod_Query.Join_Criterion("`padrao` = 1", Criterion), True)
+        Dim lrow As DataRow = Nothing
+        If Val(Txt_Id.Text) > 0 Then
+            lrow = Mod_Query.Find_Row(lstr_Table, "", Val(Txt_Id.Text), "", Criterion, True)
+        ElseIf Valid_Column_Exists(lstr_Table, "padrao") Then
+            lrow = Mod_Query.Find_Row(lstr_Table, "", 0, CO_Navigate_First, Mod_Query.Join_Criterion("`padrao` = 1", Criterion), True)
+        Else
+            Exit Sub
+        End If
         If IsNothing(lrow) Then Clear_Block(Fields) Else Fill_Block(Fields, lrow)
     End Sub
 
@@ -270,7 +278,9 @@ Partial Public Module Clas_Objetos
         Dim lstr_Table As String = Get_Block_Table(lstr_Suffix)
         Dim lstr_Where As String = Mod_Query.Join_Criterion(Criterion, Criterion_Obligatory, If(Valid_Column_Exists(lstr_Table, "ativo", DataBase), "`ativo` = 1", ""))
         '//Bloco qualificado (Tipo_Tensao_Primaria): a janela recebe também o nome da caixa do id
-        Dim larr_Args() As Object = If(lstr_Suffix.ToLower = lstr_Table, {CObj(lstr_Table)}, {CObj(lstr_Table), "Txt_Id_" & lstr_Suffix})
+        '//Bloco de endereço (Cep_Cidade): a janela recebe a tabela do CEP sem o prefixo; do almoxarifado: BD_Almox.<bloco>
+        Dim lobj_Table As Object = If(Valid_Schema_Warehouse(lstr_Table), Integracao.BD_Almox & "." & lstr_Suffix.ToLower, If(Is_Cep_Table(lstr_Table), Split_Name(lstr_Table)(1), lstr_Table))
+        Dim larr_Args() As Object = If(lstr_Suffix.ToLower = lstr_Table OrElse Valid_Schema_Warehouse(lstr_Table), {lobj_Table}, {lobj_Table, "Txt_Id_" & lstr_Suffix})
         Clas_Pesquisa.Show_Search(Form_Owner, CO_Method_Search_Default_Sub_Tables, lstr_Table, lstr_Where, DataBase, larr_Args)
     End Sub
 
@@ -307,6 +317,206 @@ Partial Public Module Clas_Objetos
         Dim lctrl As Control = Find_Control(Form_Owner, Field_Name)
         If Not IsNothing(lctrl) Then Set_Control_Value(lctrl, Value)
     End Sub
+
+    ''' <summary>Valor X/Y (caixa numérica) de outra janela; "0" quando vazio ou não numérico.</summary>
+    Public Function Get_Value_Field_XY(ByVal Form_Owner As Form, ByVal Field_Name As String) As String
+        Dim lobj As Object = Get_Value_Field(Form_Owner, Field_Name)
+        Return If(IsNumeric(lobj), lobj.ToString, "0")
+    End Function
+
+    ''' <summary>Grade da janela pelo nome.</summary>
+    Public Function Get_DataGridView(ByVal Form_Owner As Form, ByVal Name As String) As DataGridView
+        Return TryCast(Find_Control(Form_Owner, Name), DataGridView)
+    End Function
+
+    ''' <summary>Copia para os controles da unidade consumidora a linha do cliente pendente (tabela dada), coluna a coluna pelo nome.</summary>
+    Public Sub Set_Fields_Controls_Clients_Pending_To_Un_Consumidor(ByVal Form_Owner As Form, ByVal Fields() As Control, ByVal Table_Name As Object, ByVal Id As Double)
+        Dim lrow As DataRow = Mod_Query.Find_Row(Table_Name.ToString, "", Id, "", "", False)
+        If IsNothing(lrow) OrElse IsNothing(Fields) Then Exit Sub
+        Mod_Query.Fill_Fields(Fields.Where(Function(c) Get_Column_Name(c) <> "id").ToArray, lrow)
+    End Sub
+
+    ''' <summary>Traz da unidade transformadora para a janela do equipamento os dados que seguem a unidade (tipo, tensões, local).</summary>
+    Public Sub Set_Fields_Unity_Transformer(ByVal Form_Owner As Form, ByVal Id As Double)
+        Set_Fields_Unity(Form_Owner, CO_Table_Un_Transformador, Id)
+    End Sub
+
+    '// Colunas de sub-tabela (id_/sg_/ds_/vl_/in_) da unidade (ou da sua visão) que a janela também tem.
+    Friend Sub Set_Fields_Unity(ByVal pForm As Form, ByVal pTable As String, ByVal pId As Double)
+        Dim lstr_Source As String = If(Valid_Table_Exists("vw_" & pTable), "vw_" & pTable, pTable)
+        Dim lrow As DataRow = Mod_Query.Find_Row(lstr_Source, "", pId, "", "", False)
+        If IsNothing(lrow) Then Exit Sub
+        For Each lctrl As Control In Get_All_Controls(pForm)
+            Dim lstr_Column As String = Get_Column_Name(lctrl)
+            If Not Text.RegularExpressions.Regex.IsMatch(lstr_Column, "^(id|sg|ds|vl|in)_") OrElse lstr_Column.EndsWith("_" & pTable) Then Continue For
+            If lrow.Table.Columns.Contains(lstr_Column) AndAlso Not IsDBNull(lrow(lstr_Column)) Then Set_Control_Value(lctrl, lrow(lstr_Column))
+        Next
+    End Sub
+#End Region
+
+#Region "Captura de coordenadas"
+    '// Estado da captura de um ponto no desenho: o botão que a pediu, a camada, o método de retorno e as
+    '// coordenadas (iniciais, depois as capturadas pelo hospedeiro, que chama de volta Capture_NoX_NoY).
+    Public Captura_Button_Owner As Button
+    Public Captura_Camada As Layer_Index
+    Public Call_Method As String = ""
+    Public Captura_NoX As Double
+    Public Captura_NoY As Double
+    '// Distância máxima (unidades do desenho) entre o ponto capturado e o ponto notável apanhado.
+    Private Const CO_Capture_Tolerance As Double = 1
+
+    ''' <summary>Ponto notável ativo mais próximo das coordenadas capturadas (0 quando nenhum fica dentro da tolerância).</summary>
+    Public ReadOnly Property Captura_Id_Notable_Point As Double
+        Get
+            Return Val(If(Get_Scalar("SELECT `id` FROM " & Sql_Name(CO_Table_Ponto_Notavel) & " WHERE `ativo` = 1 AND ABS(`r_nox` - ?) <= ? AND ABS(`r_noy` - ?) <= ? " &
+                                     "ORDER BY POW(`r_nox` - ?, 2) + POW(`r_noy` - ?, 2) LIMIT 1", Captura_NoX, CO_Capture_Tolerance, Captura_NoY, CO_Capture_Tolerance, Captura_NoX, Captura_NoY), 0))
+        End Get
+    End Property
+
+    ''' <summary>Desfaz o estado de captura deixado pela janela que fecha.</summary>
+    Public Sub MethodRevertAll()
+        Captura_Button_Owner = Nothing
+        Call_Method = ""
+        Captura_NoX = 0
+        Captura_NoY = 0
+    End Sub
+
+    ''' <summary>Coordenadas reais {X, Y} do ponto notável ({0, 0} quando não existe).</summary>
+    Public Function Get_NoX_NoY_Notable_Point(ByVal Id As Double) As Double()
+        Dim lrow As DataRow = Mod_Query.Find_Row(CO_Table_Ponto_Notavel, "", Id, "", "", False)
+        If IsNothing(lrow) Then Return {0, 0}
+        Return {If(IsDBNull(lrow("r_nox")), 0, CDbl(lrow("r_nox"))), If(IsDBNull(lrow("r_noy")), 0, CDbl(lrow("r_noy")))}
+    End Function
+
+    ''' <summary>Coordenadas {X, Y} do endereço: o centro das unidades consumidoras já plotadas no logradouro.</summary>
+    Public Function Get_NoX_NoY_Andress_Un_Consumidor(ByVal Id_Logradouro As Object) As Double()
+        Dim ldt As DataTable = Get_Data("SELECT IFNULL(AVG(`f_nox`), 0), IFNULL(AVG(`f_noy`), 0) FROM " & Sql_Name(CO_Table_Un_Consumidor) &
+                                        " WHERE `id_cep_logradouro` = ? AND `f_nox` > 0 AND `f_noy` > 0", Val(Id_Logradouro))
+        If ldt.Rows.Count = 0 Then Return {0, 0}
+        Return {CDbl(ldt.Rows(0)(0)), CDbl(ldt.Rows(0)(1))}
+    End Function
+
+    ''' <summary>Subestação do segmento de média tensão ligado ao ponto notável na posição (0 = qualquer posição).</summary>
+    Public Function Get_Id_Substation_In_Notable_Point(ByVal Id_Notable_Point As Double, ByVal Position As Integer) As String
+        Return Val(If(Segment_In_Notable_Point("id_subestacao", Id_Notable_Point, Position, 0), 0)).ToString
+    End Function
+
+    ''' <summary>Alimentador do segmento de média tensão ligado ao ponto notável na posição, dentro da subestação.</summary>
+    Public Function Get_Id_Feeder_In_Notable_Point(ByVal Id_Notable_Point As Double, ByVal Position As Integer, ByVal Id_Substation As Long) As String
+        Return Val(If(Segment_In_Notable_Point("id_alimentador", Id_Notable_Point, Position, Id_Substation), 0)).ToString
+    End Function
+
+    '// Coluna do segmento de média tensão (ativo primeiro) com uma ponta no ponto/posição.
+    Private Function Segment_In_Notable_Point(ByVal pColumn As String, ByVal pId As Double, ByVal pPosition As Integer, ByVal pSubstation As Long) As Object
+        Return Get_Scalar("SELECT `" & pColumn & "` FROM " & Sql_Name(CO_Table_Segmento_Media_Tensao) &
+                          " WHERE ((`id_ponto_notavel_1` = ? AND (? = 0 OR `posicao_1` = ?)) OR (`id_ponto_notavel_2` = ? AND (? = 0 OR `posicao_2` = ?)))" &
+                          " AND (? = 0 OR `id_subestacao` = ?) AND `" & pColumn & "` > 0 ORDER BY `ativo` DESC, `id` LIMIT 1",
+                          pId, pPosition, pPosition, pId, pPosition, pPosition, pSubstation, pSubstation)
+    End Function
+
+    ''' <summary>Tipo de simbologia da situação do ponto notável (chave da imagem da situação).</summary>
+    Public Function Get_Type_Simbology_Notable_Point(ByVal Id_Situation As Object) As Object
+        Return If(Get_Scalar("SELECT `imagem_key` FROM " & Sql_Name(CO_Table_Situacao_Ponto_Notavel) & " WHERE `id` = ?", Val(Id_Situation)), "").ToString
+    End Function
+#End Region
+
+#Region "Endereço (CEP)"
+    '// Níveis do endereço, do mais geral ao mais específico.
+    Private ReadOnly iarr_Address() As String = {"cep_uf", "cep_cidade", "cep_distrito", "cep_bairro", "cep_logradouro"}
+
+    ''' <summary>True quando o nome (tabela, cep_tabela ou controle normalizado) é uma tabela de endereço do banco do CEP.</summary>
+    Public Function Valid_Table_Cep(ByVal Table_Name As String) As Boolean
+        Return Is_Cep_Table(Table_Name) AndAlso Valid_Table_Exists(Table_Name)
+    End Function
+
+    '// Nível do endereço citado no nome (Btn_Localiza_Cep_Cidade, Txt_Id_Cep_Bairro, cep_distrito, ...); -1 quando nenhum.
+    Private Function Address_Level(ByVal pName As String) As Integer
+        Dim lstr_Name As String = If(pName, "").ToLower
+        For i As Integer = iarr_Address.Length - 1 To 0 Step -1
+            If lstr_Name.Contains(iarr_Address(i)) Then Return i
+        Next
+        Return -1
+    End Function
+
+    Private Function Address_Id(ByVal pForm As Form, ByVal pLevel As Integer) As Double
+        Return Val(Get_Value_Field(pForm, "Txt_Id_" & iarr_Address(pLevel)).ToString)
+    End Function
+
+    ''' <summary>Critério do nível de endereço pelo nível acima já escolhido: cidades da UF, distritos e bairros da cidade, logradouros do bairro (ou da cidade).</summary>
+    Public Function Get_Criterion_Query_Address(ByVal Form_Owner As Form, ByVal Name As String) As Object
+        Dim lint_Level As Integer = Address_Level(Name)
+        Dim ldbl_Uf As Double = Address_Id(Form_Owner, 0), ldbl_Cidade As Double = Address_Id(Form_Owner, 1), ldbl_Bairro As Double = Address_Id(Form_Owner, 3)
+        Select Case lint_Level
+            Case 1 : If ldbl_Uf > 0 Then Return "`id_uf` = " & ldbl_Uf
+            Case 2, 3 : If ldbl_Cidade > 0 Then Return "`id_cidade` = " & ldbl_Cidade
+            Case 4
+                If ldbl_Bairro > 0 Then Return "`id_bairro` = " & ldbl_Bairro
+                If ldbl_Cidade > 0 Then Return "`id_cidade` = " & ldbl_Cidade
+        End Select
+        Return ""
+    End Function
+
+    ''' <summary>Depois de mudar o nível citado, limpa os níveis abaixo cujo registro não pertence mais ao escolhido.</summary>
+    Public Sub Set_Clear_Fields_Address(ByVal Form_Owner As Form, ByVal Name As String)
+        For i As Integer = Math.Max(Address_Level(Name), 0) + 1 To iarr_Address.Length - 1
+            Dim ldbl_Id As Double = Address_Id(Form_Owner, i)
+            If ldbl_Id = 0 Then Continue For
+            Dim lstr_Criterion As String = Get_Criterion_Query_Address(Form_Owner, iarr_Address(i)).ToString
+            If IsNothing(Mod_Query.Find_Row(iarr_Address(i), "", ldbl_Id, "", lstr_Criterion, False)) Then
+                Clear_Block(Get_Control_Fields_Sub_Tables(Form_Owner, iarr_Address(i)))
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Habilita cada nível de endereço vazio só quando o nível de que depende está preenchido (um nível já preenchido fica editável).</summary>
+    Public Sub Set_Enable_Clear_Address(ByVal Form_Owner As Form)
+        For i As Integer = 1 To iarr_Address.Length - 1
+            Dim lbln_Enabled As Boolean = Address_Id(Form_Owner, If(i = 1, 0, 1)) > 0 OrElse Address_Id(Form_Owner, i) > 0
+            For Each lc As Control In Get_Control_Fields_Sub_Tables(Form_Owner, iarr_Address(i))
+                If lc.Name.StartsWith("Txt_Id_") OrElse TypeOf lc Is ButtonBase Then lc.Enabled = lbln_Enabled
+            Next
+        Next
+    End Sub
+
+    ''' <summary>Depois de trocar a cidade, põe no bloco do distrito o distrito da cidade (o padrão, senão o de mesmo nome da cidade, senão o primeiro).</summary>
+    Public Sub Set_Fields_Distrito(ByVal Form_Owner As Form, ByVal Fields() As Control)
+        Dim ldbl_Cidade As Double = Address_Id(Form_Owner, 1)
+        Dim ldt As DataTable = Get_Data("SELECT * FROM " & Sql_Name(CO_Table_Cep_Distrito, Integracao.BD_Cep_Nss) & " WHERE `id_cidade` = ? AND `ativo` = 1 " &
+                                        "ORDER BY `padrao` DESC, (`descricao` = `ds_cidade`) DESC, `id` LIMIT 1", ldbl_Cidade)
+        If ldt.Rows.Count = 0 Then Clear_Block(Fields) Else Fill_Block(Fields, ldt.Rows(0))
+    End Sub
+#End Region
+
+#Region "Regras diversas"
+    ''' <summary>Tipo de instalação da regra (rule_region_type_install) da tabela e região; "0" sem regra (vale então o padrão).</summary>
+    Public Function Get_Id_Rule_Region_Type_Install(ByVal Table_Name As String, ByVal Id_Region As Double) As String
+        Return Val(If(Get_Scalar("SELECT `id_type_install` FROM " & Sql_Name("rule_region_type_install") & " WHERE `table_name_owner` = ? AND `id_region` = ? AND `ativo` = 1 ORDER BY `id` LIMIT 1",
+                                 Split_Name(Table_Name)(1), Id_Region), 0)).ToString
+    End Function
+
+    ''' <summary>Complemento do título da janela aberta para um projeto.</summary>
+    Public Function Get_Title_Project_In_Form(ByVal Parameters As Clas_Forms.Call_Forms) As String
+        If IsNothing(Parameters) OrElse Parameters.Id_Project <= 0 Then Return ""
+        Return " - Projeto " & If(Parameters.Sg_Project.Trim.Length > 0, Parameters.Sg_Project.Trim, Parameters.Id_Project.ToString) &
+               If(Parameters.Ds_Project.Trim.Length > 0, ": " & Parameters.Ds_Project.Trim, "")
+    End Function
+
+    ''' <summary>True quando o nome é uma tabela do banco do almoxarifado (BD_Almox.tabela).</summary>
+    Public Function Valid_Schema_Warehouse(ByVal Table_Name As String) As Boolean
+        Return If(Table_Name, "").Replace("`", "").Trim.StartsWith(Integracao.BD_Almox & ".", StringComparison.OrdinalIgnoreCase)
+    End Function
+
+    ''' <summary>Caixas de fase (X1..X3): aceita só as fases A, B e C (em maiúscula) e as teclas de edição.</summary>
+    Public Sub Character_Phase_Only_Valid_KeyPress(ByVal e As KeyPressEventArgs)
+        If Char.IsControl(e.KeyChar) Then Exit Sub
+        e.KeyChar = Char.ToUpper(e.KeyChar)
+        e.Handled = Not "ABC".Contains(e.KeyChar)
+    End Sub
+
+    ''' <summary>Valor truncado (sem arredondar) nas casas decimais dadas.</summary>
+    Public Function Truncate_Decimal(ByVal Value As Double, ByVal Decimals As Integer) As Double
+        Return Math.Truncate(Value * 10 ^ Decimals) / 10 ^ Decimals
+    End Function
 #End Region
 
 End Module

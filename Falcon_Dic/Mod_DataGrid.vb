@@ -27,16 +27,15 @@ Public Module Mod_DataGrid
         If Not IsNothing(Status_Bar) AndAlso Status_Bar.Items.Count > 0 Then Status_Bar.Items(Status_Bar.Items.Count - 1).Text = ldt.Rows.Count & " registro(s)"
     End Sub
 
-    ''' <summary>Preenche a grade com a tabela/visão (todas as linhas ativas).</summary>
-    Public Sub Fill_DataGridView(ByVal Table_Name As String, ByVal DataGridView As DataGridView)
-        Load_Sub_Tables_DataGridView(Table_Name, {DataGridView}, "")
+    ''' <summary>Preenche a grade com as linhas do SELECT da janela.</summary>
+    Public Sub Fill_DataGridView(ByVal Sql As String, ByVal DataGridView As DataGridView)
+        DataGridView.DataSource = Get_Data(Sql)
     End Sub
 
-    ''' <summary>Preenche as grades com as tabelas e troca os cabeçalhos pelos comentários das colunas.</summary>
-    Public Sub Fill_DataGrigView_Replace_Headers(ByVal DataGridView As DataGridView, ByVal Owner As Object, ByVal Tables_Name() As String, ByVal Criterions() As String, ByVal Orders() As String)
+    ''' <summary>Troca os cabeçalhos da grade já carregada pelos comentários das colunas das tabelas (cada uma no seu banco).</summary>
+    Public Sub Fill_DataGrigView_Replace_Headers(ByVal DataGridView As DataGridView, ByVal Owner As Object, ByVal Tables_Name() As String, ByVal DataBases() As String, ByVal Alias_Tables() As String)
         For i As Integer = 0 To If(Tables_Name, {}).Length - 1
-            Load_Sub_Tables_DataGridView(Tables_Name(i), {DataGridView}, If(Criterions IsNot Nothing AndAlso i < Criterions.Length, Criterions(i), ""), "", True, Nothing,
-                                         If(Orders IsNot Nothing AndAlso i < Orders.Length, Orders(i), ""))
+            Fill_Headers(DataGridView, Tables_Name(i), If(DataBases IsNot Nothing AndAlso i < DataBases.Length, DataBases(i), ""))
         Next
     End Sub
 

@@ -41,6 +41,8 @@ Partial Public Module Mod_Query
                                         Optional ByVal DataBase As String = "", Optional ByVal Criterion_Obligatory As String = "",
                                         Optional ByVal Form_Owner As Form = Nothing)
         If IsNothing(Fields) Then Exit Sub
+        '//Nome do bloco (material_almox_fase, tipo_tensao_primaria): a tabela de que ele vem
+        If Not Valid_Table_Exists(Table_Name, DataBase) Then Table_Name = Clas_Objetos.Get_Block_Table(Split_Name(Table_Name, DataBase)(1), DataBase)
         Dim lrow As DataRow = Find_Row(Table_Name, DataBase, Id, Navigate_Type, Join_Criterion(Criterion, Criterion_Obligatory), True)
         If Not IsNothing(lrow) Then
             Clas_Objetos.Fill_Block(Fields, lrow)
@@ -255,6 +257,94 @@ Partial Public Module Mod_Query
     Private Function User_Name() As String
         Return If(Usuario.Nome.Length > 0, Usuario.Nome, Environment.UserName)
     End Function
+#End Region
+
+#Region "Rede: posições, fases e simbologia"
+    ''' <summary>
+    ''' Posição, no ponto notável, da ponta do segmento de média tensão que chega nele (posicao_1 ou posicao_2, o segmento
+    ''' ativo primeiro). Com dois argumentos, o primeiro é a unidade seccionadora do segmento (0 = qualquer) e o segundo o ponto.
+    ''' "0" quando nenhum segmento chega no ponto.
+    ''' </summary>
+    Public Function Get_Position_Medium_Voltage_Segment(ByVal Id As Double, Optional ByVal Id_Notable_Point As Long = 0) As String
+        Dim ldbl_Point As Double = If(Id_Notable_Point > 0, Id_Notable_Point, Id)
+        Dim ldbl_Disconnector As Double = If(Id_Notable_Point > 0, Id, 0)
+        Return Val(If(Get_Scalar("SELECT IF(`id_ponto_notavel_1` = ?, `posicao_1`, `posicao_2`) FROM " & Sql_Name(Clas_Objetos.CO_Table_Segmento_Media_Tensao) &
+                                 " WHERE (`id_ponto_notavel_1` = ? OR `id_ponto_notavel_2` = ?) AND (? = 0 OR `id_un_seccionador` = ?) ORDER BY `ativo` DESC, `id` LIMIT 1",
+                                 ldbl_Point, ldbl_Point, ldbl_Point, ldbl_Disconnector, ldbl_Disconnector), 0)).ToString
+    End Function
+
+    ''' <summary>Quantidade de fases do tipo de fase de conexão escolhido na caixa (tipo_fase_conexao.qt_fases).</summary>
+    Public Function Get_Number_Phases(ByVal Txt_Id_Tipo_Fase_Conexao As TextBox) As String
+        Return Val(If(Get_Scalar("SELECT `qt_fases` FROM " & Sql_Name(Clas_Objetos.CO_Table_Tipo_Fase_Conexao) & " WHERE `id` = ?", Val(Txt_Id_Tipo_Fase_Conexao.Text)), 0)).ToString
+    End Function
+
+    ''' <summary>Id da unidade seccionadora pelo código de instalação (0 quando não existe).</summary>
+    Public Function Get_Id_Un_Disconnector_By_Installation(ByVal Installation As Object) As Double
+        Return Val(If(Get_Scalar("SELECT `id` FROM " & Sql_Name(Clas_Objetos.CO_Table_Un_Seccionador) & " WHERE `instalacao` = ? ORDER BY `ativo` DESC, `id` LIMIT 1", If(Installation, "").ToString.Trim), 0))
+    End Function
+
+    ''' <summary>Traz da unidade seccionadora para a janela do equipamento os dados que seguem a unidade.</summary>
+    Public Sub Set_Fields_Unity_Disconnector(ByVal Form_Owner As Form, ByVal Id As String)
+        Clas_Objetos.Set_Fields_Unity(Form_Owner, Clas_Objetos.CO_Table_Un_Seccionador, Val(Id))
+    End Sub
+
+    ''' <summary>True quando outro ponto notável ativo já está nas coordenadas reais (X e Y zerados não são comparados).</summary>
+    Public Function Valid_NoX_NoY_Exists_Notable_Point(ByVal Id As Double, ByVal NoX As Double, ByVal NoY As Double) As Boolean
+        If NoX = 0 AndAlso NoY = 0 Then Return False
+        Return Not IsNothing(Get_Scalar("SELECT `id` FROM " & Sql_Name(Clas_Objetos.CO_Table_Ponto_Notavel) & " WHERE `r_nox` = ? AND `r_noy` = ? AND `id` <> ? AND `ativo` = 1 LIMIT 1", NoX, NoY, Id))
+    End Function
+
+    '// Arquivo de simbologia mais usado pelos registros da tabela com os mesmos tipos (colunas = valores),
+    '// fora o próprio registro; "" quando nenhum registro desses tipos tem símbolo.
+    Private Function Simbology_In_Use(ByVal pTable As String, ByVal pId As Double, ByVal pWhere As String, ParamArray pValues() As Object) As String
+        Return If(Get_Scalar("SELECT `arquivo_simbologia` FROM " & Sql_Name(pTable) & " WHERE `id` <> ? AND IFNULL(`arquivo_simbologia`, '') <> '' AND " & pWhere &
+                             " GROUP BY `arquivo_simbologia` ORDER BY COUNT(*) DESC, MAX(`id`) DESC LIMIT 1", {CObj(pId)}.Concat(pValues).ToArray), "").ToString
+    End Function
+
+    Public Function Get_Simbology_File_Transformer(ByVal Id As Long, ByVal Id_Tipo_Unidade_Transformador As Long, ByVal Id_Tipo_Posto_Transformacao As Long, ByVal Cia As Boolean) As String
+        Return Simbology_In_Use(Clas_Objetos.CO_Table_Un_Transformador, Id, "`id_tipo_unidade_transformador` = ? AND `id_tipo_posto_transformacao` = ? AND IFNULL(`cia`, 0) = ?",
+                                Id_Tipo_Unidade_Transformador, Id_Tipo_Posto_Transformacao, If(Cia, 1, 0))
+    End Function
+
+    Public Function Get_Simbology_File_Compensator_Reactive(ByVal Id_Tipo_Compensador_Reativo As Long, ByVal Id_Tipo_Unidade As Long) As String
+        Return Simbology_In_Use(Clas_Objetos.CO_Table_Un_Compensador_Reativo, 0, "`id_tipo_compensador_reativo` = ? AND `id_tipo_unidade` = ?", Id_Tipo_Compensador_Reativo, Id_Tipo_Unidade)
+    End Function
+
+    Public Function Get_Simbology_File_Disconnector(ByVal Id_Tipo_Unidade As Long) As String
+        Return Simbology_In_Use(Clas_Objetos.CO_Table_Un_Seccionador, 0, "`id_tipo_unidade` = ?", Id_Tipo_Unidade)
+    End Function
+
+    Public Function Get_Simbology_File_Regulator(ByVal Id_Tipo_Unidade As Object) As String
+        Return Simbology_In_Use(Clas_Objetos.CO_Table_Un_Regulador, 0, "`id_tipo_unidade` = ?", Val(Id_Tipo_Unidade))
+    End Function
+
+    Public Function Get_Simbology_File_Consumer_Unit(ByVal Id_Tipo_Padrao_Medicao As Long) As String
+        Return Simbology_In_Use(Clas_Objetos.CO_Table_Un_Consumidor, 0, "`id_tipo_padrao_medicao` = ?", Id_Tipo_Padrao_Medicao)
+    End Function
+
+    Public Function Get_Simbology_File_Notable_Point_Protected(ByVal Id_Pn_Estrutura_Protecao As Object) As String
+        Return Simbology_In_Use(Clas_Objetos.CO_Table_Ponto_Notavel_Protecoes, 0, "`id_pn_estrutura_protecao` = ?", Val(Id_Pn_Estrutura_Protecao))
+    End Function
+
+    ''' <summary>Símbolo do ponto notável pelo tipo, tipo e material da estrutura e tipo de simbologia da situação (Get_Type_Simbology_Notable_Point).</summary>
+    Public Function Get_Simbology_File_Notable_Point(ByVal Id_Tipo_Ponto_Notavel As Long, ByVal Id_Estrutura_Tipo As Long, ByVal Id_Estrutura_Material As Long, ByVal Type_Simbology As Object) As String
+        Return Simbology_In_Use(Clas_Objetos.CO_Table_Ponto_Notavel, 0, "`id_tipo_ponto_notavel` = ? AND `id_estrutura_tipo` = ? AND `id_estrutura_material` = ? AND " &
+                                "IFNULL((SELECT `imagem_key` FROM " & Sql_Name(Clas_Objetos.CO_Table_Situacao_Ponto_Notavel) & " s WHERE s.`id` = `id_situacao_ponto_notavel`), '') = ?",
+                                Id_Tipo_Ponto_Notavel, Id_Estrutura_Tipo, Id_Estrutura_Material, If(Type_Simbology, "").ToString)
+    End Function
+#End Region
+
+#Region "Ordem das colunas do usuário"
+    ''' <summary>Guarda para o usuário a ordem (DisplayIndex) de todas as colunas da grade (cnf_usuario_coluna), que Upd_DataGrigView_DisplayIndex aplica.</summary>
+    Public Sub Save_Cnf_User_Display_Index_All_Columns(ByRef DataGridView As DataGridView)
+        If Not Valid_Table_Exists("cnf_usuario_coluna") Then Exit Sub
+        SyncLock Lock_Db
+            Exec_Sql("DELETE FROM " & Sql_Name("cnf_usuario_coluna") & " WHERE `id_usuario` = ? AND `grade` = ?", Usuario.Id, DataGridView.Name)
+            For Each lcol As DataGridViewColumn In DataGridView.Columns
+                Exec_Sql("INSERT INTO " & Sql_Name("cnf_usuario_coluna") & " (`id_usuario`, `grade`, `coluna`, `indice`) VALUES (?, ?, ?, ?)", Usuario.Id, DataGridView.Name, lcol.Name, lcol.DisplayIndex)
+            Next
+        End SyncLock
+    End Sub
 #End Region
 
 End Module

@@ -47,8 +47,22 @@ Public Module Mod_Structure_Table
             lstr_Db = lstr_Name.Substring(0, lstr_Name.IndexOf("."))
             lstr_Name = lstr_Name.Substring(lstr_Name.IndexOf(".") + 1)
         End If
+        lstr_Name = lstr_Name.ToLower
+        '//Tabelas de endereço (cep_cidade, cidade, ...) ficam no banco do CEP
+        If lstr_Db.Length = 0 AndAlso Is_Cep_Table(lstr_Name) Then
+            lstr_Db = Integracao.BD_Cep_Nss
+            If lstr_Name.StartsWith("cep_") Then lstr_Name = lstr_Name.Substring(4)
+        End If
         If lstr_Db.Length = 0 Then lstr_Db = Integracao.BD_Falcon
-        Return {lstr_Db, lstr_Name.ToLower}
+        Return {lstr_Db, lstr_Name}
+    End Function
+
+    '// uf, cidade, distrito, bairro, logradouro, tplogra, com ou sem o prefixo "cep_" dos controles.
+    Friend Function Is_Cep_Table(ByVal pName As String) As Boolean
+        Dim lstr_Name As String = If(pName, "").Replace("`", "").Trim.ToLower
+        If lstr_Name.StartsWith("cep_") Then lstr_Name = lstr_Name.Substring(4)
+        Return {Clas_Objetos.CO_Table_Cep_Uf, Clas_Objetos.CO_Table_Cep_Cidade, Clas_Objetos.CO_Table_Cep_Distrito, Clas_Objetos.CO_Table_Cep_Bairro,
+                Clas_Objetos.CO_Table_Cep_Logradouro, Clas_Objetos.CO_Table_Cep_TpLogra}.Contains(lstr_Name, StringComparer.OrdinalIgnoreCase)
     End Function
 
     '// Nome qualificado para o texto do SQL: `banco`.`tabela`.

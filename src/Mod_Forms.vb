@@ -289,8 +289,8 @@ Public Module Mod_Forms
 
             '--- Projeto --- 
             Case GetType(Frm_Cadastro_Prj).Name : Form_Define = New Frm_Cadastro_Prj(Parameters_Forms)
-            Case GetType(Frm_Cadastro_Projeto).Name : Form_Define = New Frm_Cadastro_Projeto(Parameters_Forms)
-            Case GetType(Frm_Cadastro_Projeto_Ite).Name : Form_Define = New Frm_Cadastro_Projeto_Ite(Parameters_Forms)
+            Case "Frm_Cadastro_Projeto" : Form_Define = New Frm_Cadastro_Prj(Parameters_Forms)
+            Case "Frm_Cadastro_Projeto_Ite" : Form_Define = New Frm_Cadastro_Projeto_Itc(Parameters_Forms)
             Case GetType(Frm_Cadastro_Projeto_Est).Name : Form_Define = New Frm_Cadastro_Projeto_Est(Parameters_Forms)
 
             '--- Cadastro --- 

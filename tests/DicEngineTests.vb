@@ -51,7 +51,7 @@ Public Class DicEngineTests
     Private Shared Function Db(pSql As String, ParamArray pValues() As Object) As Object
         Dim lrs As New ADODB.Recordset
         Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues)
-        Return lrs.Fields(0).Value
+        Return lrs.ToDataTable().Rows(0)(0)
     End Function
 
     <Fact>
@@ -124,6 +124,44 @@ Public Class DicEngineTests
         Assert.Equal("T2", Ctrl(f, "Txt_Sg_Regiao").Text)
         Assert.Equal("Teste digitada", Ctrl(f, "Txt_Ds_Regiao").Text)
         f.Owner.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Notable_Point_Position_Gives_Substation_And_Feeder_Of_That_Circuit()
+        '//Dois circuitos de média tensão no mesmo poste, nas posições 2 e 4
+        Clas_MySQL.Execute_Parameters("INSERT INTO ponto_notavel (sigla, ativo) VALUES ('T1', 1), ('T2', 1)")
+        Dim ldbl_P2 As Double = CDbl(Db("SELECT MAX(id) FROM ponto_notavel")), ldbl_P1 As Double = ldbl_P2 - 1
+        Clas_MySQL.Execute_Parameters("INSERT INTO segmento_media_tensao (id_ponto_notavel_1, posicao_1, id_ponto_notavel_2, posicao_2, id_subestacao, id_alimentador, id_un_seccionador, ativo) " &
+                                      "VALUES (?, 1, ?, 2, 7, 70, 5, 1), (?, 3, ?, 4, 8, 80, 6, 1)", ldbl_P1, ldbl_P2, ldbl_P1, ldbl_P2)
+        Assert.Equal("4", Falcon_Dic.Mod_Query.Get_Position_Medium_Voltage_Segment(6, CLng(ldbl_P2)))
+        Assert.Equal("8", Falcon_Dic.Clas_Objetos.Get_Id_Substation_In_Notable_Point(ldbl_P2, 4))
+        Assert.Equal("70", Falcon_Dic.Clas_Objetos.Get_Id_Feeder_In_Notable_Point(ldbl_P2, 0, 7))
+        Assert.Equal("0", Falcon_Dic.Mod_Query.Get_Position_Medium_Voltage_Segment(ldbl_P2 + 1000))
+        Clas_MySQL.Execute_Parameters("DELETE FROM segmento_media_tensao WHERE id_ponto_notavel_1 = ?", ldbl_P1)
+        Clas_MySQL.Execute_Parameters("DELETE FROM ponto_notavel WHERE id >= ?", ldbl_P1)
+    End Sub
+
+    <Fact>
+    Public Sub Address_Block_Reads_Cep_Database_And_Drops_Levels_Of_Another_City()
+        Clas_Main.Integracao.BD_Cep_Nss = "cep_nss"
+        Clas_MySQL.Execute_Parameters("INSERT INTO cep_nss.cidade (descricao, id_uf, ativo) VALUES ('Cidade Teste', 1, 1)")
+        Dim ldbl_City As Double = CDbl(Db("SELECT MAX(id) FROM cep_nss.cidade"))
+        Clas_MySQL.Execute_Parameters("INSERT INTO cep_nss.distrito (descricao, id_cidade, ds_cidade, ativo) VALUES ('Sede', ?, 'Cidade Teste', 1)", ldbl_City)
+        Dim f As New Form
+        For Each lstr As String In {"Txt_Id_Cep_Uf", "Txt_Id_Cep_Cidade", "Txt_Ds_Cep_Cidade", "Txt_Id_Cep_Distrito", "Txt_Ds_Cep_Distrito"}
+            f.Controls.Add(New TextBox With {.Name = lstr, .Text = "0"})
+        Next
+        Ctrl(f, "Txt_Id_Cep_Uf").Text = "1"
+        '//A janela pede "cidade"; o bloco Cep_Cidade vem do banco do CEP, só das cidades da UF
+        Falcon_Dic.Mod_Query.Search_Sub_Table_Default(ldbl_City, "cidade", Falcon_Dic.Clas_Objetos.Get_Control_Fields_Sub_Tables(f, "cep_cidade"),
+                                                      Falcon_Dic.Clas_Objetos.Get_Criterion_Query_Address(f, "cep_cidade"), Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
+        Assert.Equal("Cidade Teste", Ctrl(f, "Txt_Ds_Cep_Cidade").Text)
+        Falcon_Dic.Clas_Objetos.Set_Fields_Distrito(f, Falcon_Dic.Clas_Objetos.Get_Control_Fields_Sub_Tables(f, "Txt_Id_Cep_Distrito"))
+        Assert.Equal("Sede", Ctrl(f, "Txt_Ds_Cep_Distrito").Text)
+        '//Outra cidade: o distrito da anterior sai
+        Ctrl(f, "Txt_Id_Cep_Cidade").Text = (ldbl_City + 1000).ToString
+        Falcon_Dic.Clas_Objetos.Set_Clear_Fields_Address(f, "Txt_Id_Cep_Cidade")
+        Assert.Equal("0", Ctrl(f, "Txt_Id_Cep_Distrito").Text)
     End Sub
 
 End Class

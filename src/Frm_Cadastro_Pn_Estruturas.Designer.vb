@@ -1,0 +1,693 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm_Cadastro_Pn_Estruturas
+    Inherits System.Windows.Forms.Form
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.Tsp_Barra_Opcoes = New System.Windows.Forms.ToolStrip()
+        Me.Tsp_Barra_Opcoes_Tsb_Novo = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tss_Separator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tss_Separator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tss_Separator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tss_Separator4 = New System.Windows.Forms.ToolStripSeparator()
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao = New System.Windows.Forms.ToolStripButton()
+        Me.Ttp_TextoAjuda = New System.Windows.Forms.ToolTip(Me.components)
+        Me.Btn_Reg_Ult_Pn_Grupo_Estruturas = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Ult_Pn_Subgrupo_Estruturas = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Pri_Pn_Grupo_Estruturas = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Pri_Pn_Subgrupo_Estruturas = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Prox_Pn_Grupo_Estruturas = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Prox_Pn_Subgrupo_Estruturas = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Ant_Pn_Grupo_Estruturas = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Ant_Pn_Subgrupo_Estruturas = New System.Windows.Forms.Button()
+        Me.Btn_Cadastro_Pn_Grupo_Estruturas = New System.Windows.Forms.Button()
+        Me.Btn_Cadastro_Pn_Subgrupo_Estruturas = New System.Windows.Forms.Button()
+        Me.Btn_Localiza_Pn_Grupo_Estruturas = New System.Windows.Forms.Button()
+        Me.Btn_Localiza_Pn_Subgrupo_Estruturas = New System.Windows.Forms.Button()
+        Me.Gbx_Dados = New System.Windows.Forms.GroupBox()
+        Me.Txt_Sg_Pn_Grupo_Estruturas = New System.Windows.Forms.TextBox()
+        Me.Txt_Sg_Pn_Subgrupo_Estruturas = New System.Windows.Forms.TextBox()
+        Me.Lbl_Pn_Grupo_Estruturas = New System.Windows.Forms.Label()
+        Me.Lbl_Pn_Subgrupo_Estruturas = New System.Windows.Forms.Label()
+        Me.Txt_Ds_Pn_Grupo_Estruturas = New System.Windows.Forms.TextBox()
+        Me.Txt_Ds_Pn_Subgrupo_Estruturas = New System.Windows.Forms.TextBox()
+        Me.Txt_Id_Pn_Grupo_Estruturas = New System.Windows.Forms.TextBox()
+        Me.Txt_Id_Pn_Subgrupo_Estruturas = New System.Windows.Forms.TextBox()
+        Me.Chk_Ativo = New System.Windows.Forms.CheckBox()
+        Me.Txt_Descricao = New System.Windows.Forms.TextBox()
+        Me.Lbl_Descricao = New System.Windows.Forms.Label()
+        Me.Txt_Sigla = New System.Windows.Forms.TextBox()
+        Me.Lbl_Sigla = New System.Windows.Forms.Label()
+        Me.Txt_Id = New System.Windows.Forms.TextBox()
+        Me.Lbl_Id = New System.Windows.Forms.Label()
+        Me.Sts_Barra_Situacao = New System.Windows.Forms.StatusStrip()
+        Me.Sts_Barra_Situacao_Tssl_Data_Cadastro = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.Sts_Barra_Situacao_Tssl_Ultima_Movimentacao = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.Sts_Barra_Situacao_Tssl_Usuario_Data = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.Tsp_Barra_Opcoes.SuspendLayout()
+        Me.Gbx_Dados.SuspendLayout()
+        Me.Sts_Barra_Situacao.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Tsp_Barra_Opcoes
+        '
+        Me.Tsp_Barra_Opcoes.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.Tsp_Barra_Opcoes.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.Tsp_Barra_Opcoes.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Tsp_Barra_Opcoes_Tsb_Novo, Me.Tsp_Barra_Opcoes_Tsb_Salvar, Me.Tsp_Barra_Opcoes_Tsb_Excluir, Me.Tsp_Barra_Opcoes_Tss_Separator1, Me.Tsp_Barra_Opcoes_Tsb_Localizar, Me.Tsp_Barra_Opcoes_Tsb_Imprimir, Me.Tsp_Barra_Opcoes_Tss_Separator2, Me.Tsp_Barra_Opcoes_Tsb_Primeiro, Me.Tsp_Barra_Opcoes_Tsb_Anterior, Me.Tsp_Barra_Opcoes_Tsb_Proximo, Me.Tsp_Barra_Opcoes_Tsb_Ultimo, Me.Tsp_Barra_Opcoes_Tss_Separator3, Me.Tsp_Barra_Opcoes_Tsb_Fechar, Me.Tsp_Barra_Opcoes_Tss_Separator4, Me.Tsp_Barra_Opcoes_Tsb_Padrao})
+        Me.Tsp_Barra_Opcoes.Location = New System.Drawing.Point(0, 0)
+        Me.Tsp_Barra_Opcoes.Name = "Tsp_Barra_Opcoes"
+        Me.Tsp_Barra_Opcoes.Size = New System.Drawing.Size(933, 54)
+        Me.Tsp_Barra_Opcoes.TabIndex = 0
+        Me.Tsp_Barra_Opcoes.Text = "ToolStrip1"
+        '
+        'Tsp_Barra_Opcoes_Tsb_Novo
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.Image = Global.Falcon_Cad.My.Resources.Resources.add
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.Name = "Tsp_Barra_Opcoes_Tsb_Novo"
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.Size = New System.Drawing.Size(40, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.Text = "&Novo"
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Salvar
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.Enabled = False
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.Image = Global.Falcon_Cad.My.Resources.Resources.accept
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.Name = "Tsp_Barra_Opcoes_Tsb_Salvar"
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.Size = New System.Drawing.Size(42, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.Text = "&Salvar"
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Excluir
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.Enabled = False
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.Image = Global.Falcon_Cad.My.Resources.Resources.remove
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.Name = "Tsp_Barra_Opcoes_Tsb_Excluir"
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.Size = New System.Drawing.Size(46, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.Text = "&Excluir"
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tss_Separator1
+        '
+        Me.Tsp_Barra_Opcoes_Tss_Separator1.Name = "Tsp_Barra_Opcoes_Tss_Separator1"
+        Me.Tsp_Barra_Opcoes_Tss_Separator1.Size = New System.Drawing.Size(6, 54)
+        '
+        'Tsp_Barra_Opcoes_Tsb_Localizar
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.Image = Global.Falcon_Cad.My.Resources.Resources.search
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.Name = "Tsp_Barra_Opcoes_Tsb_Localizar"
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.Size = New System.Drawing.Size(57, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.Text = "&Localizar"
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Imprimir
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.Image = Global.Falcon_Cad.My.Resources.Resources.Impressora32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.Name = "Tsp_Barra_Opcoes_Tsb_Imprimir"
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.Size = New System.Drawing.Size(57, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.Text = "&Imprimir"
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tss_Separator2
+        '
+        Me.Tsp_Barra_Opcoes_Tss_Separator2.Name = "Tsp_Barra_Opcoes_Tss_Separator2"
+        Me.Tsp_Barra_Opcoes_Tss_Separator2.Size = New System.Drawing.Size(6, 54)
+        '
+        'Tsp_Barra_Opcoes_Tsb_Primeiro
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.Image = Global.Falcon_Cad.My.Resources.Resources.seta_primeiro32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.Name = "Tsp_Barra_Opcoes_Tsb_Primeiro"
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.Size = New System.Drawing.Size(36, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.Text = "P&rimeiro"
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Anterior
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.Image = Global.Falcon_Cad.My.Resources.Resources.seta_anterior32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.Name = "Tsp_Barra_Opcoes_Tsb_Anterior"
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.Size = New System.Drawing.Size(36, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.Text = "&Anterior"
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Proximo
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.Image = Global.Falcon_Cad.My.Resources.Resources.seta_proximo32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.Name = "Tsp_Barra_Opcoes_Tsb_Proximo"
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.Size = New System.Drawing.Size(36, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.Text = "Pró&ximo"
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Ultimo
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.Image = Global.Falcon_Cad.My.Resources.Resources.seta_ultimo32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.Name = "Tsp_Barra_Opcoes_Tsb_Ultimo"
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.Size = New System.Drawing.Size(36, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.Text = "Úl&timo"
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tss_Separator3
+        '
+        Me.Tsp_Barra_Opcoes_Tss_Separator3.Name = "Tsp_Barra_Opcoes_Tss_Separator3"
+        Me.Tsp_Barra_Opcoes_Tss_Separator3.Size = New System.Drawing.Size(6, 54)
+        '
+        'Tsp_Barra_Opcoes_Tsb_Fechar
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.Image = Global.Falcon_Cad.My.Resources.Resources.home
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.Name = "Tsp_Barra_Opcoes_Tsb_Fechar"
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.Size = New System.Drawing.Size(46, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.Text = "&Fechar"
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tss_Separator4
+        '
+        Me.Tsp_Barra_Opcoes_Tss_Separator4.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.Tsp_Barra_Opcoes_Tss_Separator4.Name = "Tsp_Barra_Opcoes_Tss_Separator4"
+        Me.Tsp_Barra_Opcoes_Tss_Separator4.Size = New System.Drawing.Size(6, 54)
+        '
+        'Tsp_Barra_Opcoes_Tsb_Padrao
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao.Image = Global.Falcon_Cad.My.Resources.Resources.start32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao.Name = "Tsp_Barra_Opcoes_Tsb_Padrao"
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao.Size = New System.Drawing.Size(48, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao.Text = "Padrão"
+        Me.Tsp_Barra_Opcoes_Tsb_Padrao.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Ttp_TextoAjuda
+        '
+        Me.Ttp_TextoAjuda.AutoPopDelay = 5000
+        Me.Ttp_TextoAjuda.InitialDelay = 1000
+        Me.Ttp_TextoAjuda.ReshowDelay = 500
+        Me.Ttp_TextoAjuda.ShowAlways = True
+        '
+        'Btn_Reg_Ult_Pn_Grupo_Estruturas
+        '
+        Me.Btn_Reg_Ult_Pn_Grupo_Estruturas.Image = Global.Falcon_Cad.My.Resources.Resources.seta_ultimo
+        Me.Btn_Reg_Ult_Pn_Grupo_Estruturas.Location = New System.Drawing.Point(297, 78)
+        Me.Btn_Reg_Ult_Pn_Grupo_Estruturas.Name = "Btn_Reg_Ult_Pn_Grupo_Estruturas"
+        Me.Btn_Reg_Ult_Pn_Grupo_Estruturas.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Ult_Pn_Grupo_Estruturas.TabIndex = 13
+        Me.Btn_Reg_Ult_Pn_Grupo_Estruturas.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Ult_Pn_Grupo_Estruturas, "Último Registro do Grupo")
+        Me.Btn_Reg_Ult_Pn_Grupo_Estruturas.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Ult_Pn_Subgrupo_Estruturas
+        '
+        Me.Btn_Reg_Ult_Pn_Subgrupo_Estruturas.Image = Global.Falcon_Cad.My.Resources.Resources.seta_ultimo
+        Me.Btn_Reg_Ult_Pn_Subgrupo_Estruturas.Location = New System.Drawing.Point(297, 107)
+        Me.Btn_Reg_Ult_Pn_Subgrupo_Estruturas.Name = "Btn_Reg_Ult_Pn_Subgrupo_Estruturas"
+        Me.Btn_Reg_Ult_Pn_Subgrupo_Estruturas.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Ult_Pn_Subgrupo_Estruturas.TabIndex = 13
+        Me.Btn_Reg_Ult_Pn_Subgrupo_Estruturas.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Ult_Pn_Subgrupo_Estruturas, "Último Registro do Subgrupo")
+        Me.Btn_Reg_Ult_Pn_Subgrupo_Estruturas.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Pri_Pn_Grupo_Estruturas
+        '
+        Me.Btn_Reg_Pri_Pn_Grupo_Estruturas.Image = Global.Falcon_Cad.My.Resources.Resources.seta_primeiro
+        Me.Btn_Reg_Pri_Pn_Grupo_Estruturas.Location = New System.Drawing.Point(228, 78)
+        Me.Btn_Reg_Pri_Pn_Grupo_Estruturas.Name = "Btn_Reg_Pri_Pn_Grupo_Estruturas"
+        Me.Btn_Reg_Pri_Pn_Grupo_Estruturas.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Pri_Pn_Grupo_Estruturas.TabIndex = 10
+        Me.Btn_Reg_Pri_Pn_Grupo_Estruturas.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Pri_Pn_Grupo_Estruturas, "Primeiro Registro do Grupo")
+        Me.Btn_Reg_Pri_Pn_Grupo_Estruturas.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Pri_Pn_Subgrupo_Estruturas
+        '
+        Me.Btn_Reg_Pri_Pn_Subgrupo_Estruturas.Image = Global.Falcon_Cad.My.Resources.Resources.seta_primeiro
+        Me.Btn_Reg_Pri_Pn_Subgrupo_Estruturas.Location = New System.Drawing.Point(228, 107)
+        Me.Btn_Reg_Pri_Pn_Subgrupo_Estruturas.Name = "Btn_Reg_Pri_Pn_Subgrupo_Estruturas"
+        Me.Btn_Reg_Pri_Pn_Subgrupo_Estruturas.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Pri_Pn_Subgrupo_Estruturas.TabIndex = 10
+        Me.Btn_Reg_Pri_Pn_Subgrupo_Estruturas.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Pri_Pn_Subgrupo_Estruturas, "Primeiro Registro do Subgrupo")
+        Me.Btn_Reg_Pri_Pn_Subgrupo_Estruturas.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Prox_Pn_Grupo_Estruturas
+        '
+        Me.Btn_Reg_Prox_Pn_Grupo_Estruturas.Image = Global.Falcon_Cad.My.Resources.Resources.seta_proximo
+        Me.Btn_Reg_Prox_Pn_Grupo_Estruturas.Location = New System.Drawing.Point(274, 78)
+        Me.Btn_Reg_Prox_Pn_Grupo_Estruturas.Name = "Btn_Reg_Prox_Pn_Grupo_Estruturas"
+        Me.Btn_Reg_Prox_Pn_Grupo_Estruturas.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Prox_Pn_Grupo_Estruturas.TabIndex = 12
+        Me.Btn_Reg_Prox_Pn_Grupo_Estruturas.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Prox_Pn_Grupo_Estruturas, "Próximo Registro do Grupo")
+        Me.Btn_Reg_Prox_Pn_Grupo_Estruturas.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Prox_Pn_Subgrupo_Estruturas
+        '
+        Me.Btn_Reg_Prox_Pn_Subgrupo_Estruturas.Image = Global.Falcon_Cad.My.Resources.Resources.seta_proximo
+        Me.Btn_Reg_Prox_Pn_Subgrupo_Estruturas.Location = New System.Drawing.Point(274, 107)
+        Me.Btn_Reg_Prox_Pn_Subgrupo_Estruturas.Name = "Btn_Reg_Prox_Pn_Subgrupo_Estruturas"
+        Me.Btn_Reg_Prox_Pn_Subgrupo_Estruturas.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Prox_Pn_Subgrupo_Estruturas.TabIndex = 12
+        Me.Btn_Reg_Prox_Pn_Subgrupo_Estruturas.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Prox_Pn_Subgrupo_Estruturas, "Próximo Registro do Subgrupo")
+        Me.Btn_Reg_Prox_Pn_Subgrupo_Estruturas.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Ant_Pn_Grupo_Estruturas
+        '
+        Me.Btn_Reg_Ant_Pn_Grupo_Estruturas.Image = Global.Falcon_Cad.My.Resources.Resources.seta_anterior
+        Me.Btn_Reg_Ant_Pn_Grupo_Estruturas.Location = New System.Drawing.Point(251, 78)
+        Me.Btn_Reg_Ant_Pn_Grupo_Estruturas.Name = "Btn_Reg_Ant_Pn_Grupo_Estruturas"
+        Me.Btn_Reg_Ant_Pn_Grupo_Estruturas.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Ant_Pn_Grupo_Estruturas.TabIndex = 11
+        Me.Btn_Reg_Ant_Pn_Grupo_Estruturas.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Ant_Pn_Grupo_Estruturas, "Registro Anterior do Grupo")
+        Me.Btn_Reg_Ant_Pn_Grupo_Estruturas.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Ant_Pn_Subgrupo_Estruturas
+        '
+        Me.Btn_Reg_Ant_Pn_Subgrupo_Estruturas.Image = Global.Falcon_Cad.My.Resources.Resources.seta_anterior
+        Me.Btn_Reg_Ant_Pn_Subgrupo_Estruturas.Location = New System.Drawing.Point(251, 107)
+        Me.Btn_Reg_Ant_Pn_Subgrupo_Estruturas.Name = "Btn_Reg_Ant_Pn_Subgrupo_Estruturas"
+        Me.Btn_Reg_Ant_Pn_Subgrupo_Estruturas.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Ant_Pn_Subgrupo_Estruturas.TabIndex = 11
+        Me.Btn_Reg_Ant_Pn_Subgrupo_Estruturas.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Ant_Pn_Subgrupo_Estruturas, "Registro Anterior do Subgrupo")
+        Me.Btn_Reg_Ant_Pn_Subgrupo_Estruturas.UseVisualStyleBackColor = True
+        '
+        'Btn_Cadastro_Pn_Grupo_Estruturas
+        '
+        Me.Btn_Cadastro_Pn_Grupo_Estruturas.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Cadastro_Pn_Grupo_Estruturas.Image = Global.Falcon_Cad.My.Resources.Resources.add1
+        Me.Btn_Cadastro_Pn_Grupo_Estruturas.Location = New System.Drawing.Point(320, 78)
+        Me.Btn_Cadastro_Pn_Grupo_Estruturas.Name = "Btn_Cadastro_Pn_Grupo_Estruturas"
+        Me.Btn_Cadastro_Pn_Grupo_Estruturas.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Cadastro_Pn_Grupo_Estruturas.TabIndex = 14
+        Me.Btn_Cadastro_Pn_Grupo_Estruturas.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Cadastro_Pn_Grupo_Estruturas, "Chama Cadastro do Grupo")
+        Me.Btn_Cadastro_Pn_Grupo_Estruturas.UseVisualStyleBackColor = True
+        '
+        'Btn_Cadastro_Pn_Subgrupo_Estruturas
+        '
+        Me.Btn_Cadastro_Pn_Subgrupo_Estruturas.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Cadastro_Pn_Subgrupo_Estruturas.Image = Global.Falcon_Cad.My.Resources.Resources.add1
+        Me.Btn_Cadastro_Pn_Subgrupo_Estruturas.Location = New System.Drawing.Point(320, 107)
+        Me.Btn_Cadastro_Pn_Subgrupo_Estruturas.Name = "Btn_Cadastro_Pn_Subgrupo_Estruturas"
+        Me.Btn_Cadastro_Pn_Subgrupo_Estruturas.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Cadastro_Pn_Subgrupo_Estruturas.TabIndex = 14
+        Me.Btn_Cadastro_Pn_Subgrupo_Estruturas.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Cadastro_Pn_Subgrupo_Estruturas, "Chama Cadastro do Subgrupo")
+        Me.Btn_Cadastro_Pn_Subgrupo_Estruturas.UseVisualStyleBackColor = True
+        '
+        'Btn_Localiza_Pn_Grupo_Estruturas
+        '
+        Me.Btn_Localiza_Pn_Grupo_Estruturas.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Localiza_Pn_Grupo_Estruturas.Image = Global.Falcon_Cad.My.Resources.Resources.search1
+        Me.Btn_Localiza_Pn_Grupo_Estruturas.Location = New System.Drawing.Point(205, 78)
+        Me.Btn_Localiza_Pn_Grupo_Estruturas.Name = "Btn_Localiza_Pn_Grupo_Estruturas"
+        Me.Btn_Localiza_Pn_Grupo_Estruturas.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Localiza_Pn_Grupo_Estruturas.TabIndex = 9
+        Me.Btn_Localiza_Pn_Grupo_Estruturas.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Localiza_Pn_Grupo_Estruturas, "Localiza Grupo")
+        Me.Btn_Localiza_Pn_Grupo_Estruturas.UseVisualStyleBackColor = True
+        '
+        'Btn_Localiza_Pn_Subgrupo_Estruturas
+        '
+        Me.Btn_Localiza_Pn_Subgrupo_Estruturas.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Localiza_Pn_Subgrupo_Estruturas.Image = Global.Falcon_Cad.My.Resources.Resources.search1
+        Me.Btn_Localiza_Pn_Subgrupo_Estruturas.Location = New System.Drawing.Point(205, 107)
+        Me.Btn_Localiza_Pn_Subgrupo_Estruturas.Name = "Btn_Localiza_Pn_Subgrupo_Estruturas"
+        Me.Btn_Localiza_Pn_Subgrupo_Estruturas.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Localiza_Pn_Subgrupo_Estruturas.TabIndex = 9
+        Me.Btn_Localiza_Pn_Subgrupo_Estruturas.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Localiza_Pn_Subgrupo_Estruturas, "Localiza Subgrupo")
+        Me.Btn_Localiza_Pn_Subgrupo_Estruturas.UseVisualStyleBackColor = True
+        '
+        'Gbx_Dados
+        '
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Ult_Pn_Grupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Ult_Pn_Subgrupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Pri_Pn_Grupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Pri_Pn_Subgrupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Prox_Pn_Grupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Prox_Pn_Subgrupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Ant_Pn_Grupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Ant_Pn_Subgrupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Cadastro_Pn_Grupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Cadastro_Pn_Subgrupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Sg_Pn_Grupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Sg_Pn_Subgrupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Pn_Grupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Pn_Subgrupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Ds_Pn_Grupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Ds_Pn_Subgrupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Localiza_Pn_Grupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Localiza_Pn_Subgrupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Id_Pn_Grupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Id_Pn_Subgrupo_Estruturas)
+        Me.Gbx_Dados.Controls.Add(Me.Chk_Ativo)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Descricao)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Descricao)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Sigla)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Sigla)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Id)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Id)
+        Me.Gbx_Dados.Location = New System.Drawing.Point(7, 57)
+        Me.Gbx_Dados.Name = "Gbx_Dados"
+        Me.Gbx_Dados.Size = New System.Drawing.Size(914, 144)
+        Me.Gbx_Dados.TabIndex = 1
+        Me.Gbx_Dados.TabStop = False
+        Me.Gbx_Dados.Text = "Dados da Estrutura"
+        '
+        'Txt_Sg_Pn_Grupo_Estruturas
+        '
+        Me.Txt_Sg_Pn_Grupo_Estruturas.BackColor = System.Drawing.SystemColors.Control
+        Me.Txt_Sg_Pn_Grupo_Estruturas.Enabled = False
+        Me.Txt_Sg_Pn_Grupo_Estruturas.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Sg_Pn_Grupo_Estruturas.Location = New System.Drawing.Point(347, 78)
+        Me.Txt_Sg_Pn_Grupo_Estruturas.MaxLength = 2
+        Me.Txt_Sg_Pn_Grupo_Estruturas.Name = "Txt_Sg_Pn_Grupo_Estruturas"
+        Me.Txt_Sg_Pn_Grupo_Estruturas.Size = New System.Drawing.Size(33, 23)
+        Me.Txt_Sg_Pn_Grupo_Estruturas.TabIndex = 15
+        Me.Txt_Sg_Pn_Grupo_Estruturas.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Txt_Sg_Pn_Subgrupo_Estruturas
+        '
+        Me.Txt_Sg_Pn_Subgrupo_Estruturas.BackColor = System.Drawing.SystemColors.Control
+        Me.Txt_Sg_Pn_Subgrupo_Estruturas.Enabled = False
+        Me.Txt_Sg_Pn_Subgrupo_Estruturas.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Sg_Pn_Subgrupo_Estruturas.Location = New System.Drawing.Point(347, 107)
+        Me.Txt_Sg_Pn_Subgrupo_Estruturas.MaxLength = 2
+        Me.Txt_Sg_Pn_Subgrupo_Estruturas.Name = "Txt_Sg_Pn_Subgrupo_Estruturas"
+        Me.Txt_Sg_Pn_Subgrupo_Estruturas.Size = New System.Drawing.Size(33, 23)
+        Me.Txt_Sg_Pn_Subgrupo_Estruturas.TabIndex = 15
+        Me.Txt_Sg_Pn_Subgrupo_Estruturas.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Lbl_Pn_Grupo_Estruturas
+        '
+        Me.Lbl_Pn_Grupo_Estruturas.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.Lbl_Pn_Grupo_Estruturas.AutoSize = True
+        Me.Lbl_Pn_Grupo_Estruturas.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Pn_Grupo_Estruturas.Location = New System.Drawing.Point(6, 82)
+        Me.Lbl_Pn_Grupo_Estruturas.Name = "Lbl_Pn_Grupo_Estruturas"
+        Me.Lbl_Pn_Grupo_Estruturas.Size = New System.Drawing.Size(43, 15)
+        Me.Lbl_Pn_Grupo_Estruturas.TabIndex = 7
+        Me.Lbl_Pn_Grupo_Estruturas.Text = "Grupo:"
+        Me.Lbl_Pn_Grupo_Estruturas.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Lbl_Pn_Subgrupo_Estruturas
+        '
+        Me.Lbl_Pn_Subgrupo_Estruturas.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.Lbl_Pn_Subgrupo_Estruturas.AutoSize = True
+        Me.Lbl_Pn_Subgrupo_Estruturas.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Pn_Subgrupo_Estruturas.Location = New System.Drawing.Point(6, 111)
+        Me.Lbl_Pn_Subgrupo_Estruturas.Name = "Lbl_Pn_Subgrupo_Estruturas"
+        Me.Lbl_Pn_Subgrupo_Estruturas.Size = New System.Drawing.Size(43, 15)
+        Me.Lbl_Pn_Subgrupo_Estruturas.TabIndex = 7
+        Me.Lbl_Pn_Subgrupo_Estruturas.Text = "Subgrupo:"
+        Me.Lbl_Pn_Subgrupo_Estruturas.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Txt_Ds_Pn_Grupo_Estruturas
+        '
+        Me.Txt_Ds_Pn_Grupo_Estruturas.BackColor = System.Drawing.SystemColors.Control
+        Me.Txt_Ds_Pn_Grupo_Estruturas.Enabled = False
+        Me.Txt_Ds_Pn_Grupo_Estruturas.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Ds_Pn_Grupo_Estruturas.Location = New System.Drawing.Point(386, 78)
+        Me.Txt_Ds_Pn_Grupo_Estruturas.MaxLength = 255
+        Me.Txt_Ds_Pn_Grupo_Estruturas.Name = "Txt_Ds_Pn_Grupo_Estruturas"
+        Me.Txt_Ds_Pn_Grupo_Estruturas.Size = New System.Drawing.Size(522, 23)
+        Me.Txt_Ds_Pn_Grupo_Estruturas.TabIndex = 16
+        '
+        'Txt_Ds_Pn_Subgrupo_Estruturas
+        '
+        Me.Txt_Ds_Pn_Subgrupo_Estruturas.BackColor = System.Drawing.SystemColors.Control
+        Me.Txt_Ds_Pn_Subgrupo_Estruturas.Enabled = False
+        Me.Txt_Ds_Pn_Subgrupo_Estruturas.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Ds_Pn_Subgrupo_Estruturas.Location = New System.Drawing.Point(386, 107)
+        Me.Txt_Ds_Pn_Subgrupo_Estruturas.MaxLength = 255
+        Me.Txt_Ds_Pn_Subgrupo_Estruturas.Name = "Txt_Ds_Pn_Subgrupo_Estruturas"
+        Me.Txt_Ds_Pn_Subgrupo_Estruturas.Size = New System.Drawing.Size(522, 23)
+        Me.Txt_Ds_Pn_Subgrupo_Estruturas.TabIndex = 16
+        '
+        'Txt_Id_Pn_Grupo_Estruturas
+        '
+        Me.Txt_Id_Pn_Grupo_Estruturas.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Id_Pn_Grupo_Estruturas.Location = New System.Drawing.Point(73, 78)
+        Me.Txt_Id_Pn_Grupo_Estruturas.MaxLength = 20
+        Me.Txt_Id_Pn_Grupo_Estruturas.Name = "Txt_Id_Pn_Grupo_Estruturas"
+        Me.Txt_Id_Pn_Grupo_Estruturas.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Id_Pn_Grupo_Estruturas.TabIndex = 8
+        Me.Txt_Id_Pn_Grupo_Estruturas.Text = "0"
+        Me.Txt_Id_Pn_Grupo_Estruturas.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Txt_Id_Pn_Subgrupo_Estruturas
+        '
+        Me.Txt_Id_Pn_Subgrupo_Estruturas.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Id_Pn_Subgrupo_Estruturas.Location = New System.Drawing.Point(73, 107)
+        Me.Txt_Id_Pn_Subgrupo_Estruturas.MaxLength = 20
+        Me.Txt_Id_Pn_Subgrupo_Estruturas.Name = "Txt_Id_Pn_Subgrupo_Estruturas"
+        Me.Txt_Id_Pn_Subgrupo_Estruturas.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Id_Pn_Subgrupo_Estruturas.TabIndex = 8
+        Me.Txt_Id_Pn_Subgrupo_Estruturas.Text = "0"
+        Me.Txt_Id_Pn_Subgrupo_Estruturas.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Chk_Ativo
+        '
+        Me.Chk_Ativo.AutoSize = True
+        Me.Chk_Ativo.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Chk_Ativo.Checked = True
+        Me.Chk_Ativo.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.Chk_Ativo.Enabled = False
+        Me.Chk_Ativo.Location = New System.Drawing.Point(851, 22)
+        Me.Chk_Ativo.Name = "Chk_Ativo"
+        Me.Chk_Ativo.Size = New System.Drawing.Size(57, 19)
+        Me.Chk_Ativo.TabIndex = 4
+        Me.Chk_Ativo.TabStop = False
+        Me.Chk_Ativo.Text = "Ativo:"
+        Me.Chk_Ativo.UseVisualStyleBackColor = True
+        '
+        'Txt_Descricao
+        '
+        Me.Txt_Descricao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Descricao.Location = New System.Drawing.Point(73, 49)
+        Me.Txt_Descricao.MaxLength = 255
+        Me.Txt_Descricao.Name = "Txt_Descricao"
+        Me.Txt_Descricao.Size = New System.Drawing.Size(835, 23)
+        Me.Txt_Descricao.TabIndex = 6
+        '
+        'Lbl_Descricao
+        '
+        Me.Lbl_Descricao.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.Lbl_Descricao.AutoSize = True
+        Me.Lbl_Descricao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Descricao.Location = New System.Drawing.Point(6, 53)
+        Me.Lbl_Descricao.Name = "Lbl_Descricao"
+        Me.Lbl_Descricao.Size = New System.Drawing.Size(61, 15)
+        Me.Lbl_Descricao.TabIndex = 5
+        Me.Lbl_Descricao.Text = "Descrição:"
+        Me.Lbl_Descricao.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Txt_Sigla
+        '
+        Me.Txt_Sigla.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Sigla.Location = New System.Drawing.Point(250, 20)
+        Me.Txt_Sigla.MaxLength = 30
+        Me.Txt_Sigla.Name = "Txt_Sigla"
+        Me.Txt_Sigla.Size = New System.Drawing.Size(321, 23)
+        Me.Txt_Sigla.TabIndex = 3
+        '
+        'Lbl_Sigla
+        '
+        Me.Lbl_Sigla.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.Lbl_Sigla.AutoSize = True
+        Me.Lbl_Sigla.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Sigla.Location = New System.Drawing.Point(209, 24)
+        Me.Lbl_Sigla.Name = "Lbl_Sigla"
+        Me.Lbl_Sigla.Size = New System.Drawing.Size(35, 15)
+        Me.Lbl_Sigla.TabIndex = 2
+        Me.Lbl_Sigla.Text = "Sigla:"
+        Me.Lbl_Sigla.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Txt_Id
+        '
+        Me.Txt_Id.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Id.Location = New System.Drawing.Point(73, 20)
+        Me.Txt_Id.MaxLength = 20
+        Me.Txt_Id.Name = "Txt_Id"
+        Me.Txt_Id.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Id.TabIndex = 1
+        Me.Txt_Id.Text = "0"
+        Me.Txt_Id.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Lbl_Id
+        '
+        Me.Lbl_Id.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.Lbl_Id.AutoSize = True
+        Me.Lbl_Id.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Id.Location = New System.Drawing.Point(6, 24)
+        Me.Lbl_Id.Name = "Lbl_Id"
+        Me.Lbl_Id.Size = New System.Drawing.Size(49, 15)
+        Me.Lbl_Id.TabIndex = 0
+        Me.Lbl_Id.Text = "Código:"
+        Me.Lbl_Id.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Sts_Barra_Situacao
+        '
+        Me.Sts_Barra_Situacao.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Sts_Barra_Situacao_Tssl_Data_Cadastro, Me.Sts_Barra_Situacao_Tssl_Ultima_Movimentacao, Me.Sts_Barra_Situacao_Tssl_Usuario_Data})
+        Me.Sts_Barra_Situacao.Location = New System.Drawing.Point(0, 205)
+        Me.Sts_Barra_Situacao.Name = "Sts_Barra_Situacao"
+        Me.Sts_Barra_Situacao.Size = New System.Drawing.Size(933, 22)
+        Me.Sts_Barra_Situacao.TabIndex = 2
+        Me.Sts_Barra_Situacao.Text = "StatusStrip1"
+        '
+        'Sts_Barra_Situacao_Tssl_Data_Cadastro
+        '
+        Me.Sts_Barra_Situacao_Tssl_Data_Cadastro.Name = "Sts_Barra_Situacao_Tssl_Data_Cadastro"
+        Me.Sts_Barra_Situacao_Tssl_Data_Cadastro.Size = New System.Drawing.Size(140, 17)
+        Me.Sts_Barra_Situacao_Tssl_Data_Cadastro.Text = "Cadastrado em:__/__/____"
+        '
+        'Sts_Barra_Situacao_Tssl_Ultima_Movimentacao
+        '
+        Me.Sts_Barra_Situacao_Tssl_Ultima_Movimentacao.Name = "Sts_Barra_Situacao_Tssl_Ultima_Movimentacao"
+        Me.Sts_Barra_Situacao_Tssl_Ultima_Movimentacao.Size = New System.Drawing.Size(128, 17)
+        Me.Sts_Barra_Situacao_Tssl_Ultima_Movimentacao.Text = "Última Movimentação:"
+        '
+        'Sts_Barra_Situacao_Tssl_Usuario_Data
+        '
+        Me.Sts_Barra_Situacao_Tssl_Usuario_Data.Name = "Sts_Barra_Situacao_Tssl_Usuario_Data"
+        Me.Sts_Barra_Situacao_Tssl_Usuario_Data.Size = New System.Drawing.Size(0, 17)
+        '
+        'Frm_Cadastro_Pn_Estruturas
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(933, 227)
+        Me.Controls.Add(Me.Sts_Barra_Situacao)
+        Me.Controls.Add(Me.Gbx_Dados)
+        Me.Controls.Add(Me.Tsp_Barra_Opcoes)
+        Me.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.KeyPreview = True
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "Frm_Cadastro_Pn_Estruturas"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Cadastro de Estruturas"
+        Me.Tsp_Barra_Opcoes.ResumeLayout(False)
+        Me.Tsp_Barra_Opcoes.PerformLayout()
+        Me.Gbx_Dados.ResumeLayout(False)
+        Me.Gbx_Dados.PerformLayout()
+        Me.Sts_Barra_Situacao.ResumeLayout(False)
+        Me.Sts_Barra_Situacao.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Tsp_Barra_Opcoes As System.Windows.Forms.ToolStrip
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Novo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Salvar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Excluir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Localizar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Fechar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Ttp_TextoAjuda As System.Windows.Forms.ToolTip
+    Friend WithEvents Gbx_Dados As System.Windows.Forms.GroupBox
+    Friend WithEvents Btn_Reg_Ult_Pn_Grupo_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ult_Pn_Subgrupo_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Pn_Grupo_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Pn_Subgrupo_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Pn_Grupo_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Pn_Subgrupo_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Pn_Grupo_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Pn_Subgrupo_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Pn_Grupo_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Pn_Subgrupo_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Pn_Grupo_Estruturas As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Pn_Subgrupo_Estruturas As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Pn_Grupo_Estruturas As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Pn_Subgrupo_Estruturas As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Pn_Grupo_Estruturas As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Pn_Subgrupo_Estruturas As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Pn_Grupo_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Btn_Localiza_Pn_Subgrupo_Estruturas As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Pn_Grupo_Estruturas As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Pn_Subgrupo_Estruturas As System.Windows.Forms.TextBox
+    Friend WithEvents Chk_Ativo As System.Windows.Forms.CheckBox
+    Friend WithEvents Txt_Descricao As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Descricao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Sigla As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Sigla As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id As System.Windows.Forms.Label
+    Friend WithEvents Sts_Barra_Situacao As System.Windows.Forms.StatusStrip
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Ultima_Movimentacao As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Usuario_Data As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Data_Cadastro As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Primeiro As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Anterior As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Proximo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Ultimo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Imprimir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Padrao As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator4 As System.Windows.Forms.ToolStripSeparator
+End Class

@@ -1,0 +1,548 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm_Cadastro_Ponto_Notavel_Usuo_Mutuo
+    Inherits System.Windows.Forms.Form
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.Ttp_TextoAjuda = New System.Windows.Forms.ToolTip(Me.components)
+        Me.Btn_Localiza_Empresa_Usuo_Mutuo = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Pri_Empresa_Usuo_Mutuo = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Ant_Empresa_Usuo_Mutuo = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Prox_Empresa_Usuo_Mutuo = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Ult_Empresa_Usuo_Mutuo = New System.Windows.Forms.Button()
+        Me.Btn_Cadastro_Empresa_Usuo_Mutuo = New System.Windows.Forms.Button()
+        Me.Tsp_Barra_Opcoes = New System.Windows.Forms.ToolStrip()
+        Me.Tsp_Barra_Opcoes_Tsb_Novo = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tss_Separator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tss_Separator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar = New System.Windows.Forms.ToolStripButton()
+        Me.Tsp_Barra_Opcoes_Tss_Separator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.Sts_Barra_Situacao = New System.Windows.Forms.StatusStrip()
+        Me.Sts_Barra_Situacao_Tssl_Data_Cadastro = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.Sts_Barra_Situacao_Tssl_Ultima_Movimentacao = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.Sts_Barra_Situacao_Tssl_Usuario_Data = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.Gbx_Dados = New System.Windows.Forms.GroupBox()
+        Me.Chk_Ativo = New System.Windows.Forms.CheckBox()
+        Me.Lbl_Dt_Instalacao = New System.Windows.Forms.Label()
+        Me.Dtp_Dt_Instalacao = New System.Windows.Forms.DateTimePicker()
+        Me.Lbl_Empresa_Usuo_Mutuo = New System.Windows.Forms.Label()
+        Me.Txt_Id_Empresa_Usuo_Mutuo = New System.Windows.Forms.TextBox()
+        Me.Txt_Sg_Empresa_Usuo_Mutuo = New System.Windows.Forms.TextBox()
+        Me.Txt_Ds_Empresa_Usuo_Mutuo = New System.Windows.Forms.TextBox()
+        Me.Txt_Sg_Ponto_Notavel = New System.Windows.Forms.TextBox()
+        Me.Lbl_Ponto_Notavel = New System.Windows.Forms.Label()
+        Me.Txt_Ds_Ponto_Notavel = New System.Windows.Forms.TextBox()
+        Me.Txt_Id_Ponto_Notavel = New System.Windows.Forms.TextBox()
+        Me.Txt_Id = New System.Windows.Forms.TextBox()
+        Me.Lbl_Id = New System.Windows.Forms.Label()
+        Me.Tsp_Barra_Opcoes.SuspendLayout()
+        Me.Sts_Barra_Situacao.SuspendLayout()
+        Me.Gbx_Dados.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Ttp_TextoAjuda
+        '
+        Me.Ttp_TextoAjuda.AutoPopDelay = 5000
+        Me.Ttp_TextoAjuda.InitialDelay = 1000
+        Me.Ttp_TextoAjuda.ReshowDelay = 500
+        Me.Ttp_TextoAjuda.ShowAlways = True
+        '
+        'Btn_Localiza_Empresa_Usuo_Mutuo
+        '
+        Me.Btn_Localiza_Empresa_Usuo_Mutuo.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Localiza_Empresa_Usuo_Mutuo.Image = My.Resources.Resources.search1
+        Me.Btn_Localiza_Empresa_Usuo_Mutuo.Location = New System.Drawing.Point(230, 107)
+        Me.Btn_Localiza_Empresa_Usuo_Mutuo.Name = "Btn_Localiza_Empresa_Usuo_Mutuo"
+        Me.Btn_Localiza_Empresa_Usuo_Mutuo.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Localiza_Empresa_Usuo_Mutuo.TabIndex = 37
+        Me.Btn_Localiza_Empresa_Usuo_Mutuo.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Localiza_Empresa_Usuo_Mutuo, "Localiza")
+        Me.Btn_Localiza_Empresa_Usuo_Mutuo.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Pri_Empresa_Usuo_Mutuo
+        '
+        Me.Btn_Reg_Pri_Empresa_Usuo_Mutuo.Image = My.Resources.Resources.seta_primeiro
+        Me.Btn_Reg_Pri_Empresa_Usuo_Mutuo.Location = New System.Drawing.Point(253, 107)
+        Me.Btn_Reg_Pri_Empresa_Usuo_Mutuo.Name = "Btn_Reg_Pri_Empresa_Usuo_Mutuo"
+        Me.Btn_Reg_Pri_Empresa_Usuo_Mutuo.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Pri_Empresa_Usuo_Mutuo.TabIndex = 38
+        Me.Btn_Reg_Pri_Empresa_Usuo_Mutuo.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Pri_Empresa_Usuo_Mutuo, "Primeiro Registro")
+        Me.Btn_Reg_Pri_Empresa_Usuo_Mutuo.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Ant_Empresa_Usuo_Mutuo
+        '
+        Me.Btn_Reg_Ant_Empresa_Usuo_Mutuo.Image = My.Resources.Resources.seta_anterior
+        Me.Btn_Reg_Ant_Empresa_Usuo_Mutuo.Location = New System.Drawing.Point(276, 107)
+        Me.Btn_Reg_Ant_Empresa_Usuo_Mutuo.Name = "Btn_Reg_Ant_Empresa_Usuo_Mutuo"
+        Me.Btn_Reg_Ant_Empresa_Usuo_Mutuo.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Ant_Empresa_Usuo_Mutuo.TabIndex = 39
+        Me.Btn_Reg_Ant_Empresa_Usuo_Mutuo.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Ant_Empresa_Usuo_Mutuo, "Registro Anterior")
+        Me.Btn_Reg_Ant_Empresa_Usuo_Mutuo.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Prox_Empresa_Usuo_Mutuo
+        '
+        Me.Btn_Reg_Prox_Empresa_Usuo_Mutuo.Image = My.Resources.Resources.seta_proximo
+        Me.Btn_Reg_Prox_Empresa_Usuo_Mutuo.Location = New System.Drawing.Point(299, 107)
+        Me.Btn_Reg_Prox_Empresa_Usuo_Mutuo.Name = "Btn_Reg_Prox_Empresa_Usuo_Mutuo"
+        Me.Btn_Reg_Prox_Empresa_Usuo_Mutuo.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Prox_Empresa_Usuo_Mutuo.TabIndex = 40
+        Me.Btn_Reg_Prox_Empresa_Usuo_Mutuo.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Prox_Empresa_Usuo_Mutuo, "Próximo Registro")
+        Me.Btn_Reg_Prox_Empresa_Usuo_Mutuo.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Ult_Empresa_Usuo_Mutuo
+        '
+        Me.Btn_Reg_Ult_Empresa_Usuo_Mutuo.Image = My.Resources.Resources.seta_ultimo
+        Me.Btn_Reg_Ult_Empresa_Usuo_Mutuo.Location = New System.Drawing.Point(322, 107)
+        Me.Btn_Reg_Ult_Empresa_Usuo_Mutuo.Name = "Btn_Reg_Ult_Empresa_Usuo_Mutuo"
+        Me.Btn_Reg_Ult_Empresa_Usuo_Mutuo.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Ult_Empresa_Usuo_Mutuo.TabIndex = 41
+        Me.Btn_Reg_Ult_Empresa_Usuo_Mutuo.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Ult_Empresa_Usuo_Mutuo, "Último Registro")
+        Me.Btn_Reg_Ult_Empresa_Usuo_Mutuo.UseVisualStyleBackColor = True
+        '
+        'Btn_Cadastro_Empresa_Usuo_Mutuo
+        '
+        Me.Btn_Cadastro_Empresa_Usuo_Mutuo.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Cadastro_Empresa_Usuo_Mutuo.Image = My.Resources.Resources.add1
+        Me.Btn_Cadastro_Empresa_Usuo_Mutuo.Location = New System.Drawing.Point(345, 107)
+        Me.Btn_Cadastro_Empresa_Usuo_Mutuo.Name = "Btn_Cadastro_Empresa_Usuo_Mutuo"
+        Me.Btn_Cadastro_Empresa_Usuo_Mutuo.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Cadastro_Empresa_Usuo_Mutuo.TabIndex = 42
+        Me.Btn_Cadastro_Empresa_Usuo_Mutuo.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Cadastro_Empresa_Usuo_Mutuo, "Cadastro")
+        Me.Btn_Cadastro_Empresa_Usuo_Mutuo.UseVisualStyleBackColor = True
+        '
+        'Tsp_Barra_Opcoes
+        '
+        Me.Tsp_Barra_Opcoes.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.Tsp_Barra_Opcoes.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.Tsp_Barra_Opcoes.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Tsp_Barra_Opcoes_Tsb_Novo, Me.Tsp_Barra_Opcoes_Tsb_Salvar, Me.Tsp_Barra_Opcoes_Tsb_Excluir, Me.Tsp_Barra_Opcoes_Tss_Separator1, Me.Tsp_Barra_Opcoes_Tsb_Localizar, Me.Tsp_Barra_Opcoes_Tsb_Imprimir, Me.Tsp_Barra_Opcoes_Tss_Separator2, Me.Tsp_Barra_Opcoes_Tsb_Primeiro, Me.Tsp_Barra_Opcoes_Tsb_Anterior, Me.Tsp_Barra_Opcoes_Tsb_Proximo, Me.Tsp_Barra_Opcoes_Tsb_Ultimo, Me.Tsp_Barra_Opcoes_Tsb_Fechar, Me.Tsp_Barra_Opcoes_Tss_Separator3})
+        Me.Tsp_Barra_Opcoes.Location = New System.Drawing.Point(0, 0)
+        Me.Tsp_Barra_Opcoes.Name = "Tsp_Barra_Opcoes"
+        Me.Tsp_Barra_Opcoes.Padding = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.Tsp_Barra_Opcoes.Size = New System.Drawing.Size(925, 54)
+        Me.Tsp_Barra_Opcoes.TabIndex = 2
+        Me.Tsp_Barra_Opcoes.Text = "ToolStrip1"
+        '
+        'Tsp_Barra_Opcoes_Tsb_Novo
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.Image = My.Resources.Resources.add
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.Name = "Tsp_Barra_Opcoes_Tsb_Novo"
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.Size = New System.Drawing.Size(40, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.Text = "&Novo"
+        Me.Tsp_Barra_Opcoes_Tsb_Novo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Salvar
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.Enabled = False
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.Image = My.Resources.Resources.accept
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.Name = "Tsp_Barra_Opcoes_Tsb_Salvar"
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.Size = New System.Drawing.Size(42, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.Text = "&Salvar"
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Excluir
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.Enabled = False
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.Image = My.Resources.Resources.remove
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.Name = "Tsp_Barra_Opcoes_Tsb_Excluir"
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.Size = New System.Drawing.Size(46, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.Text = "&Excluir"
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tss_Separator1
+        '
+        Me.Tsp_Barra_Opcoes_Tss_Separator1.Name = "Tsp_Barra_Opcoes_Tss_Separator1"
+        Me.Tsp_Barra_Opcoes_Tss_Separator1.Size = New System.Drawing.Size(6, 54)
+        '
+        'Tsp_Barra_Opcoes_Tsb_Localizar
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.Image = My.Resources.Resources.search
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.Name = "Tsp_Barra_Opcoes_Tsb_Localizar"
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.Size = New System.Drawing.Size(57, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.Text = "&Localizar"
+        Me.Tsp_Barra_Opcoes_Tsb_Localizar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Imprimir
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.Image = My.Resources.Resources.Impressora32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.Name = "Tsp_Barra_Opcoes_Tsb_Imprimir"
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.Size = New System.Drawing.Size(57, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.Text = "&Imprimir"
+        Me.Tsp_Barra_Opcoes_Tsb_Imprimir.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tss_Separator2
+        '
+        Me.Tsp_Barra_Opcoes_Tss_Separator2.Name = "Tsp_Barra_Opcoes_Tss_Separator2"
+        Me.Tsp_Barra_Opcoes_Tss_Separator2.Size = New System.Drawing.Size(6, 54)
+        '
+        'Tsp_Barra_Opcoes_Tsb_Primeiro
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.Image = My.Resources.Resources.seta_primeiro32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.Name = "Tsp_Barra_Opcoes_Tsb_Primeiro"
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.Size = New System.Drawing.Size(36, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.Text = "P&rimeiro"
+        Me.Tsp_Barra_Opcoes_Tsb_Primeiro.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Anterior
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.Image = My.Resources.Resources.seta_anterior32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.Name = "Tsp_Barra_Opcoes_Tsb_Anterior"
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.Size = New System.Drawing.Size(36, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.Text = "&Anterior"
+        Me.Tsp_Barra_Opcoes_Tsb_Anterior.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Proximo
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.Image = My.Resources.Resources.seta_proximo32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.Name = "Tsp_Barra_Opcoes_Tsb_Proximo"
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.Size = New System.Drawing.Size(36, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.Text = "Pró&ximo"
+        Me.Tsp_Barra_Opcoes_Tsb_Proximo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Ultimo
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.Image = My.Resources.Resources.seta_ultimo32x32
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.Name = "Tsp_Barra_Opcoes_Tsb_Ultimo"
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.Size = New System.Drawing.Size(36, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.Text = "Úl&timo"
+        Me.Tsp_Barra_Opcoes_Tsb_Ultimo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tsb_Fechar
+        '
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.Image = My.Resources.Resources.home
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.Name = "Tsp_Barra_Opcoes_Tsb_Fechar"
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.Size = New System.Drawing.Size(46, 51)
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.Text = "&Fechar"
+        Me.Tsp_Barra_Opcoes_Tsb_Fechar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'Tsp_Barra_Opcoes_Tss_Separator3
+        '
+        Me.Tsp_Barra_Opcoes_Tss_Separator3.Name = "Tsp_Barra_Opcoes_Tss_Separator3"
+        Me.Tsp_Barra_Opcoes_Tss_Separator3.Size = New System.Drawing.Size(6, 54)
+        '
+        'Sts_Barra_Situacao
+        '
+        Me.Sts_Barra_Situacao.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Sts_Barra_Situacao_Tssl_Data_Cadastro, Me.Sts_Barra_Situacao_Tssl_Ultima_Movimentacao, Me.Sts_Barra_Situacao_Tssl_Usuario_Data})
+        Me.Sts_Barra_Situacao.Location = New System.Drawing.Point(0, 416)
+        Me.Sts_Barra_Situacao.Name = "Sts_Barra_Situacao"
+        Me.Sts_Barra_Situacao.Size = New System.Drawing.Size(925, 22)
+        Me.Sts_Barra_Situacao.TabIndex = 5
+        Me.Sts_Barra_Situacao.Text = "StatusStrip1"
+        '
+        'Sts_Barra_Situacao_Tssl_Data_Cadastro
+        '
+        Me.Sts_Barra_Situacao_Tssl_Data_Cadastro.Name = "Sts_Barra_Situacao_Tssl_Data_Cadastro"
+        Me.Sts_Barra_Situacao_Tssl_Data_Cadastro.Size = New System.Drawing.Size(140, 17)
+        Me.Sts_Barra_Situacao_Tssl_Data_Cadastro.Text = "Cadastrado em:__/__/____"
+        '
+        'Sts_Barra_Situacao_Tssl_Ultima_Movimentacao
+        '
+        Me.Sts_Barra_Situacao_Tssl_Ultima_Movimentacao.Name = "Sts_Barra_Situacao_Tssl_Ultima_Movimentacao"
+        Me.Sts_Barra_Situacao_Tssl_Ultima_Movimentacao.Size = New System.Drawing.Size(128, 17)
+        Me.Sts_Barra_Situacao_Tssl_Ultima_Movimentacao.Text = "Última Movimentação:"
+        '
+        'Sts_Barra_Situacao_Tssl_Usuario_Data
+        '
+        Me.Sts_Barra_Situacao_Tssl_Usuario_Data.Name = "Sts_Barra_Situacao_Tssl_Usuario_Data"
+        Me.Sts_Barra_Situacao_Tssl_Usuario_Data.Size = New System.Drawing.Size(0, 17)
+        '
+        'Gbx_Dados
+        '
+        Me.Gbx_Dados.Controls.Add(Me.Chk_Ativo)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Dt_Instalacao)
+        Me.Gbx_Dados.Controls.Add(Me.Dtp_Dt_Instalacao)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Empresa_Usuo_Mutuo)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Id_Empresa_Usuo_Mutuo)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Sg_Empresa_Usuo_Mutuo)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Ds_Empresa_Usuo_Mutuo)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Localiza_Empresa_Usuo_Mutuo)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Pri_Empresa_Usuo_Mutuo)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Ant_Empresa_Usuo_Mutuo)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Prox_Empresa_Usuo_Mutuo)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Ult_Empresa_Usuo_Mutuo)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Cadastro_Empresa_Usuo_Mutuo)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Sg_Ponto_Notavel)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Ponto_Notavel)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Ds_Ponto_Notavel)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Id_Ponto_Notavel)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Id)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Id)
+        Me.Gbx_Dados.Location = New System.Drawing.Point(9, 57)
+        Me.Gbx_Dados.Name = "Gbx_Dados"
+        Me.Gbx_Dados.Size = New System.Drawing.Size(910, 168)
+        Me.Gbx_Dados.TabIndex = 6
+        Me.Gbx_Dados.TabStop = False
+        Me.Gbx_Dados.Text = "Ponto Notável Uso Mútuo"
+        '
+        'Chk_Ativo
+        '
+        Me.Chk_Ativo.AutoSize = True
+        Me.Chk_Ativo.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Chk_Ativo.Checked = True
+        Me.Chk_Ativo.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.Chk_Ativo.Enabled = False
+        Me.Chk_Ativo.Location = New System.Drawing.Point(846, 22)
+        Me.Chk_Ativo.Name = "Chk_Ativo"
+        Me.Chk_Ativo.Size = New System.Drawing.Size(57, 19)
+        Me.Chk_Ativo.TabIndex = 97
+        Me.Chk_Ativo.TabStop = False
+        Me.Chk_Ativo.Text = "Ativo:"
+        Me.Chk_Ativo.UseVisualStyleBackColor = True
+        '
+        'Lbl_Dt_Instalacao
+        '
+        Me.Lbl_Dt_Instalacao.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Lbl_Dt_Instalacao.AutoSize = True
+        Me.Lbl_Dt_Instalacao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Dt_Instalacao.Location = New System.Drawing.Point(480, 24)
+        Me.Lbl_Dt_Instalacao.Name = "Lbl_Dt_Instalacao"
+        Me.Lbl_Dt_Instalacao.Size = New System.Drawing.Size(78, 15)
+        Me.Lbl_Dt_Instalacao.TabIndex = 96
+        Me.Lbl_Dt_Instalacao.Text = "Instalado em:"
+        Me.Lbl_Dt_Instalacao.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Dtp_Dt_Instalacao
+        '
+        Me.Dtp_Dt_Instalacao.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.Dtp_Dt_Instalacao.Location = New System.Drawing.Point(564, 20)
+        Me.Dtp_Dt_Instalacao.Name = "Dtp_Dt_Instalacao"
+        Me.Dtp_Dt_Instalacao.Size = New System.Drawing.Size(95, 23)
+        Me.Dtp_Dt_Instalacao.TabIndex = 95
+        '
+        'Lbl_Empresa_Usuo_Mutuo
+        '
+        Me.Lbl_Empresa_Usuo_Mutuo.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Lbl_Empresa_Usuo_Mutuo.AutoSize = True
+        Me.Lbl_Empresa_Usuo_Mutuo.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Empresa_Usuo_Mutuo.Location = New System.Drawing.Point(6, 111)
+        Me.Lbl_Empresa_Usuo_Mutuo.Name = "Lbl_Empresa_Usuo_Mutuo"
+        Me.Lbl_Empresa_Usuo_Mutuo.Size = New System.Drawing.Size(57, 15)
+        Me.Lbl_Empresa_Usuo_Mutuo.TabIndex = 35
+        Me.Lbl_Empresa_Usuo_Mutuo.Text = "Empresa:"
+        Me.Lbl_Empresa_Usuo_Mutuo.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Txt_Id_Empresa_Usuo_Mutuo
+        '
+        Me.Txt_Id_Empresa_Usuo_Mutuo.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Id_Empresa_Usuo_Mutuo.Location = New System.Drawing.Point(98, 107)
+        Me.Txt_Id_Empresa_Usuo_Mutuo.MaxLength = 20
+        Me.Txt_Id_Empresa_Usuo_Mutuo.Name = "Txt_Id_Empresa_Usuo_Mutuo"
+        Me.Txt_Id_Empresa_Usuo_Mutuo.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Id_Empresa_Usuo_Mutuo.TabIndex = 36
+        Me.Txt_Id_Empresa_Usuo_Mutuo.Text = "0"
+        Me.Txt_Id_Empresa_Usuo_Mutuo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Txt_Sg_Empresa_Usuo_Mutuo
+        '
+        Me.Txt_Sg_Empresa_Usuo_Mutuo.BackColor = System.Drawing.SystemColors.Control
+        Me.Txt_Sg_Empresa_Usuo_Mutuo.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Sg_Empresa_Usuo_Mutuo.Location = New System.Drawing.Point(372, 107)
+        Me.Txt_Sg_Empresa_Usuo_Mutuo.MaxLength = 50
+        Me.Txt_Sg_Empresa_Usuo_Mutuo.Name = "Txt_Sg_Empresa_Usuo_Mutuo"
+        Me.Txt_Sg_Empresa_Usuo_Mutuo.ReadOnly = True
+        Me.Txt_Sg_Empresa_Usuo_Mutuo.Size = New System.Drawing.Size(531, 23)
+        Me.Txt_Sg_Empresa_Usuo_Mutuo.TabIndex = 43
+        Me.Txt_Sg_Empresa_Usuo_Mutuo.TabStop = False
+        '
+        'Txt_Ds_Empresa_Usuo_Mutuo
+        '
+        Me.Txt_Ds_Empresa_Usuo_Mutuo.BackColor = System.Drawing.SystemColors.Control
+        Me.Txt_Ds_Empresa_Usuo_Mutuo.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Ds_Empresa_Usuo_Mutuo.Location = New System.Drawing.Point(9, 136)
+        Me.Txt_Ds_Empresa_Usuo_Mutuo.MaxLength = 255
+        Me.Txt_Ds_Empresa_Usuo_Mutuo.Name = "Txt_Ds_Empresa_Usuo_Mutuo"
+        Me.Txt_Ds_Empresa_Usuo_Mutuo.ReadOnly = True
+        Me.Txt_Ds_Empresa_Usuo_Mutuo.Size = New System.Drawing.Size(894, 23)
+        Me.Txt_Ds_Empresa_Usuo_Mutuo.TabIndex = 44
+        Me.Txt_Ds_Empresa_Usuo_Mutuo.TabStop = False
+        '
+        'Txt_Sg_Ponto_Notavel
+        '
+        Me.Txt_Sg_Ponto_Notavel.BackColor = System.Drawing.SystemColors.Control
+        Me.Txt_Sg_Ponto_Notavel.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Sg_Ponto_Notavel.Location = New System.Drawing.Point(234, 49)
+        Me.Txt_Sg_Ponto_Notavel.MaxLength = 20
+        Me.Txt_Sg_Ponto_Notavel.Name = "Txt_Sg_Ponto_Notavel"
+        Me.Txt_Sg_Ponto_Notavel.ReadOnly = True
+        Me.Txt_Sg_Ponto_Notavel.Size = New System.Drawing.Size(669, 23)
+        Me.Txt_Sg_Ponto_Notavel.TabIndex = 33
+        Me.Txt_Sg_Ponto_Notavel.TabStop = False
+        '
+        'Lbl_Ponto_Notavel
+        '
+        Me.Lbl_Ponto_Notavel.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Lbl_Ponto_Notavel.AutoSize = True
+        Me.Lbl_Ponto_Notavel.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Ponto_Notavel.Location = New System.Drawing.Point(6, 53)
+        Me.Lbl_Ponto_Notavel.Name = "Lbl_Ponto_Notavel"
+        Me.Lbl_Ponto_Notavel.Size = New System.Drawing.Size(86, 15)
+        Me.Lbl_Ponto_Notavel.TabIndex = 29
+        Me.Lbl_Ponto_Notavel.Text = "Ponto Notável:"
+        Me.Lbl_Ponto_Notavel.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Txt_Ds_Ponto_Notavel
+        '
+        Me.Txt_Ds_Ponto_Notavel.BackColor = System.Drawing.SystemColors.Control
+        Me.Txt_Ds_Ponto_Notavel.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Ds_Ponto_Notavel.Location = New System.Drawing.Point(9, 78)
+        Me.Txt_Ds_Ponto_Notavel.MaxLength = 255
+        Me.Txt_Ds_Ponto_Notavel.Name = "Txt_Ds_Ponto_Notavel"
+        Me.Txt_Ds_Ponto_Notavel.ReadOnly = True
+        Me.Txt_Ds_Ponto_Notavel.Size = New System.Drawing.Size(894, 23)
+        Me.Txt_Ds_Ponto_Notavel.TabIndex = 34
+        Me.Txt_Ds_Ponto_Notavel.TabStop = False
+        '
+        'Txt_Id_Ponto_Notavel
+        '
+        Me.Txt_Id_Ponto_Notavel.BackColor = System.Drawing.SystemColors.Control
+        Me.Txt_Id_Ponto_Notavel.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Id_Ponto_Notavel.Location = New System.Drawing.Point(98, 49)
+        Me.Txt_Id_Ponto_Notavel.MaxLength = 20
+        Me.Txt_Id_Ponto_Notavel.Name = "Txt_Id_Ponto_Notavel"
+        Me.Txt_Id_Ponto_Notavel.ReadOnly = True
+        Me.Txt_Id_Ponto_Notavel.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Id_Ponto_Notavel.TabIndex = 30
+        Me.Txt_Id_Ponto_Notavel.TabStop = False
+        Me.Txt_Id_Ponto_Notavel.Text = "0"
+        Me.Txt_Id_Ponto_Notavel.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Txt_Id
+        '
+        Me.Txt_Id.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Id.Location = New System.Drawing.Point(98, 20)
+        Me.Txt_Id.MaxLength = 20
+        Me.Txt_Id.Name = "Txt_Id"
+        Me.Txt_Id.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Id.TabIndex = 3
+        Me.Txt_Id.Text = "0"
+        Me.Txt_Id.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Lbl_Id
+        '
+        Me.Lbl_Id.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Lbl_Id.AutoSize = True
+        Me.Lbl_Id.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Id.Location = New System.Drawing.Point(6, 23)
+        Me.Lbl_Id.Name = "Lbl_Id"
+        Me.Lbl_Id.Size = New System.Drawing.Size(49, 15)
+        Me.Lbl_Id.TabIndex = 2
+        Me.Lbl_Id.Text = "Código:"
+        Me.Lbl_Id.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Frm_Cadastro_Ponto_Notavel_Usuo_Mutuo
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(925, 250)
+        Me.Controls.Add(Me.Gbx_Dados)
+        Me.Controls.Add(Me.Sts_Barra_Situacao)
+        Me.Controls.Add(Me.Tsp_Barra_Opcoes)
+        Me.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.KeyPreview = True
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "Frm_Cadastro_Ponto_Notavel_Usuo_Mutuo"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Cadastro Ponto Notável Uso Mútuo"
+        Me.Tsp_Barra_Opcoes.ResumeLayout(False)
+        Me.Tsp_Barra_Opcoes.PerformLayout()
+        Me.Sts_Barra_Situacao.ResumeLayout(False)
+        Me.Sts_Barra_Situacao.PerformLayout()
+        Me.Gbx_Dados.ResumeLayout(False)
+        Me.Gbx_Dados.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents Ttp_TextoAjuda As System.Windows.Forms.ToolTip
+    Friend WithEvents Tsp_Barra_Opcoes As System.Windows.Forms.ToolStrip
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Novo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Salvar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Excluir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Localizar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Imprimir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Primeiro As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Anterior As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Proximo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Ultimo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Fechar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Sts_Barra_Situacao As System.Windows.Forms.StatusStrip
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Data_Cadastro As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Ultima_Movimentacao As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Usuario_Data As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Gbx_Dados As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_Ativo As System.Windows.Forms.CheckBox
+    Friend WithEvents Lbl_Dt_Instalacao As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Instalacao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Lbl_Empresa_Usuo_Mutuo As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Empresa_Usuo_Mutuo As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Empresa_Usuo_Mutuo As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Empresa_Usuo_Mutuo As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Empresa_Usuo_Mutuo As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Empresa_Usuo_Mutuo As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Empresa_Usuo_Mutuo As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Empresa_Usuo_Mutuo As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ult_Empresa_Usuo_Mutuo As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Empresa_Usuo_Mutuo As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Ponto_Notavel As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Ponto_Notavel As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Ponto_Notavel As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id_Ponto_Notavel As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Id As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id As System.Windows.Forms.Label
+End Class
