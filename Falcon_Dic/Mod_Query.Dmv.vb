@@ -155,6 +155,8 @@ Partial Public Module Mod_Query
             Dim lBase As String = pPrefix & StrConv(lName, VbStrConv.ProperCase)
             For Each lKind As String In {"Txt_", "Dtp_", "Chk_"}
                 If pSuffix.Length > 0 AndAlso Mv_Set(pOwner, lKind & lBase & "_" & pSuffix, pRow(lCol)) Then Exit For
+                '//O item novo não apaga com vazio o que a janela já tem (unidade e local vindos do item antigo)
+                If pSuffix.Length > 0 AndAlso (IsDBNull(pRow(lCol)) OrElse pRow(lCol).ToString = "" OrElse pRow(lCol).ToString = "0") Then Continue For
                 If Not pSuffix.Equals("Old", StringComparison.OrdinalIgnoreCase) AndAlso Mv_Set(pOwner, lKind & lBase, pRow(lCol)) Then Exit For
             Next
         Next

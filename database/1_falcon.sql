@@ -1,5 +1,5 @@
 -- Schema of the main database (setting BD_Falcon): network register, registration tables and the engine's own tables.
--- Plain statements, one per `;` at line end (also run one by one by the program's first start).
+-- Plain statements, no DELIMITER: load.sh runs the file with the mariadb client, the program's first start in one Execute.
 CREATE DATABASE IF NOT EXISTS falcon DEFAULT CHARACTER SET utf8mb4;
 USE falcon;
 
@@ -70,8 +70,9 @@ CREATE TABLE IF NOT EXISTS cf_falcon_dda (
 CREATE TABLE IF NOT EXISTS clientes_medidores_pendentes (
   id INT AUTO_INCREMENT PRIMARY KEY, dt_movimento DATETIME, id_eq_medidor_new INT, id_eq_medidor_old INT,
   id_os_fatd INT, id_seq_fatd INT, id_sub_os_fatd INT, id_tipo_grupo_tensao INT, verifica TINYINT(1) DEFAULT 0,
-  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
-  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  descricao TEXT, zona INT, livro INT, conta VARCHAR(100), os_concluida_aprovada TINYINT(1) DEFAULT 0, id_falcon INT,
+  dt_conexao DATETIME, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
+  dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Clientes Medidores Pendentes';
 CREATE TABLE IF NOT EXISTS clientes_pendentes (
   id INT AUTO_INCREMENT PRIMARY KEY, conta VARCHAR(100), dt_inicio DATETIME, dt_termino DATETIME, id_pat INT,
@@ -80,26 +81,30 @@ CREATE TABLE IF NOT EXISTS clientes_pendentes (
   id_falcon INT, id_os_fatd INT, id_seq_fatd INT, id_sub_os_fatd INT, id_tipo_grupo_tensao INT,
   verifica TINYINT(1) DEFAULT 0, filter_all TINYINT(1) DEFAULT 0, filter_news TINYINT(1) DEFAULT 0,
   filter_uc_situation TINYINT(1) DEFAULT 0, filter_verify TINYINT(1) DEFAULT 0, filter_zlcs TINYINT(1) DEFAULT 0,
-  sg_eq_medidor VARCHAR(100), padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
-  dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  sg_eq_medidor VARCHAR(100), dt_movimento DATETIME, id_situacao_un_consumidor INT, padrao TINYINT(1) DEFAULT 0,
+  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
+  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Clientes Pendentes';
 CREATE TABLE IF NOT EXISTS clientes_pendentes_desativacao (
   id INT AUTO_INCREMENT PRIMARY KEY, conta VARCHAR(100), descricao TEXT, dt_movimento DATETIME, id_eq_medidor INT,
   id_os_fatd INT, id_ramal_ligacao INT, id_seq_fatd INT, id_sub_os_fatd INT, livro INT,
-  verifica TINYINT(1) DEFAULT 0, zona INT, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
+  verifica TINYINT(1) DEFAULT 0, zona INT, os_concluida_aprovada TINYINT(1) DEFAULT 0, id_falcon INT,
+  dt_conexao DATETIME, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
   dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Clientes Pendentes Desativação';
 CREATE TABLE IF NOT EXISTS clientes_pendentes_ligacao (
   id INT AUTO_INCREMENT PRIMARY KEY, conta VARCHAR(100), descricao TEXT, dt_conexao DATETIME, dt_ligacao DATETIME,
   id_eq_medidor INT, id_falcon INT, id_os_fatd INT, id_saida_almox INT, id_seq_fatd INT, id_sub_os_fatd INT,
-  id_tipo_grupo_tensao INT, livro INT, verifica TINYINT(1) DEFAULT 0, zona INT, padrao TINYINT(1) DEFAULT 0,
+  id_tipo_grupo_tensao INT, livro INT, verifica TINYINT(1) DEFAULT 0, zona INT,
+  os_concluida_aprovada TINYINT(1) DEFAULT 0, dt_movimento DATETIME, padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Clientes Pendentes Ligação';
 CREATE TABLE IF NOT EXISTS clientes_pendentes_outros (
   id INT AUTO_INCREMENT PRIMARY KEY, conta VARCHAR(100), descricao TEXT, dt_movimento DATETIME, id_eq_medidor INT,
   id_os_fatd INT, id_saida_almox INT, id_seq_fatd INT, id_sub_os_fatd INT, livro INT, verifica TINYINT(1) DEFAULT 0,
-  zona INT, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
+  zona INT, os_concluida_aprovada TINYINT(1) DEFAULT 0, id_falcon INT, dt_conexao DATETIME,
+  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Clientes Pendentes Outros';
 CREATE TABLE IF NOT EXISTS clientes_pendentes_troca (
@@ -107,15 +112,20 @@ CREATE TABLE IF NOT EXISTS clientes_pendentes_troca (
   id_os_fatd INT, id_regiao INT, id_seq_fatd INT, id_seq_sub_fatd INT, id_sub_os_fatd INT,
   id_tipo_padrao_medicao INT, livro INT, os_ds_class_comercial TEXT, os_ds_class_comercial_sub TEXT,
   os_id_class_comercial TEXT, os_id_class_comercial_sub TEXT, verifica TINYINT(1) DEFAULT 0, zona INT,
-  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
-  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  os_concluida_aprovada TINYINT(1) DEFAULT 0, id_falcon INT, dt_conexao DATETIME, padrao TINYINT(1) DEFAULT 0,
+  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
+  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Clientes Pendentes Troca';
 CREATE TABLE IF NOT EXISTS clientes_ramal_pendentes (
   id INT AUTO_INCREMENT PRIMARY KEY, conta VARCHAR(100), descricao TEXT, dt_movimento DATETIME, id_eq_medidor INT,
   id_os_fatd INT, id_saida_almox INT, id_seq_fatd INT, id_sub_os_fatd INT, livro INT, verifica TINYINT(1) DEFAULT 0,
-  zona INT, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
+  zona INT, os_concluida_aprovada TINYINT(1) DEFAULT 0, id_falcon INT, dt_conexao DATETIME, id_ramal_ligacao INT,
+  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Clientes Ramal Pendentes';
+CREATE TABLE IF NOT EXISTS cnf_usuario_coluna (
+  id INT AUTO_INCREMENT PRIMARY KEY, grade VARCHAR(100), coluna VARCHAR(100), indice INT, id_usuario INT
+) COMMENT='Ordem das Colunas das Grades por Usuário';
 CREATE TABLE IF NOT EXISTS colaborador (
   id INT AUTO_INCREMENT PRIMARY KEY, id_user INT, descricao TEXT, padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
@@ -205,16 +215,20 @@ CREATE TABLE IF NOT EXISTS conjunto_medicao_dmv (
   pat_det_modelo_ordem_bd_vida VARCHAR(100), pat_det_modelo_ordem_bd_vida_old VARCHAR(100),
   pat_det_sub_ordem_bd_vida VARCHAR(100), pat_det_sub_ordem_bd_vida_old VARCHAR(100), sequencia_os INT,
   sub_ordem_laudo_almox INT, sub_ordem_saida_almox INT, tipo_ordem_laudo_almox VARCHAR(100),
-  tipo_ordem_saida_almox VARCHAR(100), padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
-  dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  tipo_ordem_saida_almox VARCHAR(100), id_situacao_conjunto_medicao INT, id_parent INT, id_tipo_eq_movimento INT,
+  id_tipo_situacao_dmv INT, dt_movimento DATETIME, dt_retirado DATETIME, id_seq_fatd INT, id_os_fatd INT,
+  id_sub_os_fatd INT, modelo VARCHAR(100), ordem VARCHAR(100), sub_ordem VARCHAR(100), id_laudo INT DEFAULT 0,
+  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
+  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Movimento Conjunto Medição';
 CREATE TABLE IF NOT EXISTS controle_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, `all` TINYINT(1) DEFAULT 0, class_comercial TEXT, conta VARCHAR(100),
   dt_inicio DATETIME, dt_termino DATETIME, id_material_almox INT, ds_material_almox TEXT, id_os_comercial INT,
   id_pat INT, ds_pat TEXT, id_sub_os_comercial INT, id_tipo_estorno_dmv INT, ds_tipo_estorno_dmv TEXT,
-  id_un_consumidor INT, ds_un_consumidor TEXT, livro INT, observacao TEXT, sequencia_os INT, zona INT,
-  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
-  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  id_un_consumidor INT, ds_un_consumidor TEXT, livro INT, observacao TEXT, sequencia_os INT, zona INT, id_dmv INT,
+  tabela VARCHAR(100), id_tipo_situacao_dmv INT, dt_movimento DATETIME, padrao TINYINT(1) DEFAULT 0,
+  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
+  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Movimento Controle';
 CREATE TABLE IF NOT EXISTS distribuidora (
   id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, gestar_outorgas VARCHAR(100),
@@ -309,7 +323,10 @@ CREATE TABLE IF NOT EXISTS eq_compensador_reativo_dmv (
   pat_det_modelo_ordem_bd_vida VARCHAR(100), pat_det_modelo_ordem_bd_vida_old VARCHAR(100),
   pat_det_sub_ordem_bd_vida VARCHAR(100), pat_det_sub_ordem_bd_vida_old VARCHAR(100), sequencia_os INT,
   sub_ordem_laudo_almox INT, sub_ordem_saida_almox INT, tipo_ordem_laudo_almox VARCHAR(100),
-  tipo_ordem_saida_almox VARCHAR(100), padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
+  tipo_ordem_saida_almox VARCHAR(100), id_situacao_eq_compensador_reativo INT, id_parent INT,
+  id_tipo_eq_movimento INT, id_tipo_situacao_dmv INT, dt_movimento DATETIME, dt_retirado DATETIME, id_seq_fatd INT,
+  id_os_fatd INT, id_sub_os_fatd INT, modelo VARCHAR(100), ordem VARCHAR(100), sub_ordem VARCHAR(100),
+  id_laudo INT DEFAULT 0, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
   dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Movimento Equipamento Compensador Reativo';
 CREATE TABLE IF NOT EXISTS eq_compensador_reativo_pat (
@@ -391,8 +408,14 @@ CREATE TABLE IF NOT EXISTS eq_medidor_dmv (
   pat_det_modelo_ordem_bd_vida VARCHAR(100), pat_det_modelo_ordem_bd_vida_old VARCHAR(100),
   pat_det_sub_ordem_bd_vida VARCHAR(100), pat_det_sub_ordem_bd_vida_old VARCHAR(100), sequencia_os INT,
   sub_ordem_laudo_almox INT, sub_ordem_saida_almox INT, tipo_ordem_laudo_almox VARCHAR(100),
-  tipo_ordem_saida_almox VARCHAR(100), padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
-  dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  tipo_ordem_saida_almox VARCHAR(100), id_situacao_eq_medidor INT, id_parent INT, id_tipo_eq_movimento INT,
+  dt_retirado DATETIME, id_seq_fatd INT, id_os_fatd INT, id_sub_os_fatd INT, modelo VARCHAR(100), ordem VARCHAR(100),
+  sub_ordem VARCHAR(100), zona INT, livro INT, conta VARCHAR(100), id_segmento_condutor INT, qt_fases INT,
+  qt_fios INT, qtd_uc INT, vl_comprimento DECIMAL(15,4), vl_total_comprimento DECIMAL(15,4),
+  vl_total_kg_fase DECIMAL(15,4), vl_total_kg_neutro DECIMAL(15,4), id_material_almox INT,
+  id_material_almox_fase INT, id_material_almox_neutro INT, id_prj INT, id_laudo INT DEFAULT 0,
+  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
+  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Movimento do Equipamento Medidor';
 CREATE TABLE IF NOT EXISTS eq_medidor_pat (
   id INT PRIMARY KEY, a1 DECIMAL(15,4), a2 DECIMAL(15,4), a3 DECIMAL(15,4), a4 DECIMAL(15,4), a5 DECIMAL(15,4),
@@ -471,9 +494,11 @@ CREATE TABLE IF NOT EXISTS eq_regulador_dmv (
   pat_det_cod_ordem_bd_vida_old VARCHAR(100), pat_det_modelo_ordem_bd_vida VARCHAR(100),
   pat_det_modelo_ordem_bd_vida_old VARCHAR(100), pat_det_sub_ordem_bd_vida VARCHAR(100),
   pat_det_sub_ordem_bd_vida_old VARCHAR(100), sequencia_os INT, sub_ordem_laudo_almox INT, sub_ordem_saida_almox INT,
-  tipo_ordem_laudo_almox VARCHAR(100), tipo_ordem_saida_almox VARCHAR(100), padrao TINYINT(1) DEFAULT 0,
-  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
-  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  tipo_ordem_laudo_almox VARCHAR(100), tipo_ordem_saida_almox VARCHAR(100), id_situacao_eq_regulador INT,
+  id_parent INT, id_tipo_eq_movimento INT, id_tipo_situacao_dmv INT, dt_movimento DATETIME, dt_retirado DATETIME,
+  id_seq_fatd INT, id_os_fatd INT, id_sub_os_fatd INT, modelo VARCHAR(100), ordem VARCHAR(100),
+  sub_ordem VARCHAR(100), id_laudo INT DEFAULT 0, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
+  dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Movimento Equipamento Regulador';
 CREATE TABLE IF NOT EXISTS eq_regulador_pat (
   id INT PRIMARY KEY, a1 DECIMAL(15,4), a2 DECIMAL(15,4), a3 DECIMAL(15,4), a4 DECIMAL(15,4), a5 DECIMAL(15,4),
@@ -579,8 +604,13 @@ CREATE TABLE IF NOT EXISTS eq_seccionador_dmv (
   pat_det_sub_ordem_bd_vida_old VARCHAR(100), pat_det_sub_ordem_bd_vida_new VARCHAR(100), sequencia_os INT,
   status_os_comercial VARCHAR(100), status_sub_os_comercial VARCHAR(100), sub_ordem_laudo_almox INT,
   sub_ordem_saida_almox INT, tipo_ordem_laudo_almox VARCHAR(100), tipo_ordem_saida_almox VARCHAR(100),
-  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
-  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  id_eq_seccionador INT, id_situacao_eq_seccionador INT, id_parent INT, id_tipo_eq_movimento INT,
+  id_tipo_situacao_dmv INT, dt_movimento DATETIME, dt_retirado DATETIME, id_regiao INT, id_seq_fatd INT,
+  id_os_fatd INT, id_sub_os_fatd INT, id_pat_det INT, modelo VARCHAR(100), ordem VARCHAR(100),
+  sub_ordem VARCHAR(100), pat_det_modelo_ordem_bd_vida VARCHAR(100), pat_det_cod_ordem_bd_vida VARCHAR(100),
+  pat_det_sub_ordem_bd_vida VARCHAR(100), id_laudo INT DEFAULT 0, padrao TINYINT(1) DEFAULT 0,
+  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
+  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Movimento Equipamento Seccionador';
 CREATE TABLE IF NOT EXISTS eq_seccionador_pat (
   id INT PRIMARY KEY, a1 DECIMAL(15,4), a2 DECIMAL(15,4), a3 DECIMAL(15,4), a4 DECIMAL(15,4), a5 DECIMAL(15,4),
@@ -703,7 +733,12 @@ CREATE TABLE IF NOT EXISTS eq_transformador_dmv (
   pat_det_modelo_ordem_bd_vida_new VARCHAR(100), pat_det_sub_ordem_bd_vida_old VARCHAR(100),
   pat_det_sub_ordem_bd_vida_new VARCHAR(100), sequencia_os INT, status_os_comercial VARCHAR(100),
   status_sub_os_comercial VARCHAR(100), sub_ordem_laudo_almox INT, sub_ordem_saida_almox INT,
-  tipo_ordem_laudo_almox VARCHAR(100), tipo_ordem_saida_almox VARCHAR(100), padrao TINYINT(1) DEFAULT 0,
+  tipo_ordem_laudo_almox VARCHAR(100), tipo_ordem_saida_almox VARCHAR(100), id_eq_transformador INT,
+  id_situacao_eq_transformador INT, id_parent INT, id_tipo_eq_movimento INT, id_tipo_situacao_dmv INT,
+  dt_movimento DATETIME, dt_retirado DATETIME, id_regiao INT, id_seq_fatd INT, id_os_fatd INT, id_sub_os_fatd INT,
+  id_pat_det INT, modelo VARCHAR(100), ordem VARCHAR(100), sub_ordem VARCHAR(100),
+  pat_det_modelo_ordem_bd_vida VARCHAR(100), pat_det_cod_ordem_bd_vida VARCHAR(100),
+  pat_det_sub_ordem_bd_vida VARCHAR(100), id_laudo INT DEFAULT 0, padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Movimento Eq. Transformador';
@@ -758,12 +793,16 @@ CREATE TABLE IF NOT EXISTS interrupcao_assimetrica (
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Interrupção Assimétrica';
+CREATE TABLE IF NOT EXISTS job_fila (
+  id INT AUTO_INCREMENT PRIMARY KEY, tabela VARCHAR(100), id_registro INT, rotina VARCHAR(100), data_hora DATETIME
+) COMMENT='Fila de Tarefas';
 CREATE TABLE IF NOT EXISTS laudo (
   id INT AUTO_INCREMENT PRIMARY KEY, descricao TEXT, ds_tipo_laudo TEXT, ds_tipo_laudo_destino TEXT,
   ds_tipo_laudo_origem TEXT, id_tipo_laudo INT, id_tipo_laudo_destino INT, id_tipo_laudo_origem INT,
   sg_tipo_laudo VARCHAR(100), sg_tipo_laudo_destino VARCHAR(100), sg_tipo_laudo_origem VARCHAR(100),
-  sigla VARCHAR(100), padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
-  dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  sigla VARCHAR(100), dt_laudo DATETIME, tabela VARCHAR(100), quantidade INT, observacao TEXT,
+  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
+  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Laudo';
 CREATE TABLE IF NOT EXISTS modulo_corte_eq_medidor (
   id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0,
@@ -791,8 +830,9 @@ CREATE TABLE IF NOT EXISTS pat (
 ) COMMENT='Cadastro de Patrimônio';
 CREATE TABLE IF NOT EXISTS pat_det (
   id INT AUTO_INCREMENT PRIMARY KEY, cod_ordem_bd_vida VARCHAR(100), id_pat INT, modelo_ordem_bd_vida VARCHAR(100),
-  sub_ordem_bd_vida VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
-  dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  sub_ordem_bd_vida VARCHAR(100), descricao TEXT, id_regiao INT, padrao TINYINT(1) DEFAULT 0,
+  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
+  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Patrimônio Detalhes';
 CREATE TABLE IF NOT EXISTS pat_eq_medidor (
   id INT AUTO_INCREMENT PRIMARY KEY, dt_desativacao DATETIME, dt_imobilizacao DATETIME, id_eq_medidor INT,
@@ -921,7 +961,7 @@ CREATE TABLE IF NOT EXISTS ponto_iluminacao (
   pw_reator DECIMAL(15,4), pw_rele DECIMAL(15,4), t_fixar TINYINT(1) DEFAULT 0, padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME, KEY (id_antigo)
-) COMMENT='Cadastro de Ponto Iluminação';
+) COMMENT='Cadastro de Ponto de Iluminação';
 CREATE TABLE IF NOT EXISTS ponto_iluminacao_del (
   id INT PRIMARY KEY, id_tipo_braco_luminaria INT, sg_tipo_braco_luminaria VARCHAR(100),
   ds_tipo_braco_luminaria TEXT, id_tipo_controle_iluminacao INT, sg_tipo_controle_iluminacao VARCHAR(100),
@@ -931,10 +971,10 @@ CREATE TABLE IF NOT EXISTS ponto_iluminacao_del (
   id_tipo_luminaria INT, sg_tipo_luminaria VARCHAR(100), ds_tipo_luminaria TEXT, id_tipo_potencia_iluminacao INT,
   sg_tipo_potencia_iluminacao VARCHAR(100), ds_tipo_potencia_iluminacao TEXT, id_tipo_tensao INT,
   ds_tipo_tensao TEXT, vl_tipo_tensao DECIMAL(15,4)
-) COMMENT='Cadastro de Ponto Iluminação - Dados Elétricos';
+) COMMENT='Cadastro de Ponto de Iluminação - Dados Elétricos';
 CREATE TABLE IF NOT EXISTS ponto_iluminacao_dft (
   id INT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT
-) COMMENT='Cadastro de Ponto Iluminação - Dados de Faturamento';
+) COMMENT='Cadastro de Ponto de Iluminação - Dados de Faturamento';
 CREATE TABLE IF NOT EXISTS ponto_iluminacao_dlo (
   id INT PRIMARY KEY, ctrl_upd_dlo DECIMAL(15,4), id_alimentador INT, sg_alimentador VARCHAR(100),
   ds_alimentador TEXT, id_bairro INT, ds_bairro TEXT, id_cidade INT, ds_cidade TEXT, id_conjunto_eletrico INT,
@@ -945,7 +985,7 @@ CREATE TABLE IF NOT EXISTS ponto_iluminacao_dlo (
   id_reles INT, sg_reles VARCHAR(100), ds_reles TEXT, id_subestacao INT, sg_subestacao VARCHAR(100),
   ds_subestacao TEXT, id_uf INT, sg_uf VARCHAR(100), ds_uf TEXT, id_un_transformador INT, ds_un_transformador TEXT,
   in_un_transformador TEXT, posicao INT
-) COMMENT='Cadastro de Ponto Iluminação - Dados de Localização';
+) COMMENT='Cadastro de Ponto de Iluminação - Dados de Localização';
 CREATE TABLE IF NOT EXISTS ponto_notavel (
   id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, arquivo_simbologia TEXT, d_angulo DOUBLE,
   d_nox DOUBLE, d_noy DOUBLE, dt_fabricacao DATETIME, dt_instalacao DATETIME, dt_movimentacao DATETIME,
@@ -1008,14 +1048,15 @@ CREATE TABLE IF NOT EXISTS ponto_notavel_dmv (
   tipo_ordem_laudo_almox VARCHAR(100), tipo_ordem_saida_almox VARCHAR(100), ctrl_par VARCHAR(100),
   ds_caracteristica TEXT, ds_material_almox TEXT, ds_ponto_notavel TEXT, ds_prj TEXT, ds_regiao TEXT,
   ds_situacao_ponto_notavel TEXT, ds_tipo_eq_movimento TEXT, ds_tipo_situacao_dmv TEXT, dt_movimento DATETIME,
-  dt_retirado DATETIME, id_caracteristica INT, id_laudo INT, id_material_almox INT, id_os_fatd INT, id_parent INT,
-  id_pat_det INT, id_ponto_notavel INT, id_prj INT, id_regiao INT, id_seq_fatd INT, id_situacao_ponto_notavel INT,
-  id_sub_os_fatd INT, id_tipo_eq_movimento INT, id_tipo_situacao_dmv INT, modelo VARCHAR(100), ordem VARCHAR(100),
-  quantidade DECIMAL(15,4), sg_caracteristica VARCHAR(100), sg_ponto_notavel VARCHAR(100), sg_prj VARCHAR(100),
-  sg_regiao VARCHAR(100), sg_situacao_ponto_notavel VARCHAR(100), sg_tipo_eq_movimento VARCHAR(100),
-  sg_tipo_situacao_dmv VARCHAR(100), sub_ordem VARCHAR(100), validacao TEXT, padrao TINYINT(1) DEFAULT 0,
-  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
-  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  dt_retirado DATETIME, id_caracteristica INT, id_laudo INT DEFAULT 0, id_material_almox INT, id_os_fatd INT,
+  id_parent INT, id_pat_det INT, id_ponto_notavel INT, id_prj INT, id_regiao INT, id_seq_fatd INT,
+  id_situacao_ponto_notavel INT, id_sub_os_fatd INT, id_tipo_eq_movimento INT, id_tipo_situacao_dmv INT,
+  modelo VARCHAR(100), ordem VARCHAR(100), quantidade DECIMAL(15,4), sg_caracteristica VARCHAR(100),
+  sg_ponto_notavel VARCHAR(100), sg_prj VARCHAR(100), sg_regiao VARCHAR(100), sg_situacao_ponto_notavel VARCHAR(100),
+  sg_tipo_eq_movimento VARCHAR(100), sg_tipo_situacao_dmv VARCHAR(100), sub_ordem VARCHAR(100), validacao TEXT,
+  id_tipo_motivo_movimento INT, pat_det_modelo_ordem_bd_vida VARCHAR(100), pat_det_cod_ordem_bd_vida VARCHAR(100),
+  pat_det_sub_ordem_bd_vida VARCHAR(100), padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
+  dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Movimento do Ponto Notável';
 CREATE TABLE IF NOT EXISTS ponto_notavel_estais (
   id INT AUTO_INCREMENT PRIMARY KEY, arquivo_simbologia TEXT, d_angulo DOUBLE, d_nox DOUBLE, d_noy DOUBLE,
@@ -1033,7 +1074,7 @@ CREATE TABLE IF NOT EXISTS ponto_notavel_estruturas (
 ) COMMENT='Cadastro Ponto Notável Estruturas';
 CREATE TABLE IF NOT EXISTS ponto_notavel_laudo_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, id_laudo_almox INT, ds_laudo_almox TEXT, id_material_origem INT, id_parent INT,
-  quantidade_origem DECIMAL(15,4), padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
+  quantidade_origem DECIMAL(15,4), id_ponto_notavel_dmv INT, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
   dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Ponto Notável Laudo Movimento';
 CREATE TABLE IF NOT EXISTS ponto_notavel_pat (
@@ -1061,7 +1102,7 @@ CREATE TABLE IF NOT EXISTS ponto_notavel_rel (
 ) COMMENT='Ponto Notável Relacionamento';
 CREATE TABLE IF NOT EXISTS ponto_notavel_saida_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, id_saida_almox INT, ds_saida_almox TEXT, id_material INT, id_parent INT,
-  quantidade_saida DECIMAL(15,4), padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
+  quantidade_saida DECIMAL(15,4), id_ponto_notavel_dmv INT, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
   dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Ponto Notável Saida Movimento';
 CREATE TABLE IF NOT EXISTS ponto_notavel_usuo_mutuo (
@@ -1071,37 +1112,37 @@ CREATE TABLE IF NOT EXISTS ponto_notavel_usuo_mutuo (
   dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro Ponto Notável Uso Mútuo';
 CREATE TABLE IF NOT EXISTS posicao_conjunto_medicao (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro da Posição do Conjunto de Medição';
 CREATE TABLE IF NOT EXISTS posicao_eq_compensador_reativo (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Posição do Equipamento Compensador de Reativo';
 CREATE TABLE IF NOT EXISTS posicao_eq_regulador (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro da Posição de Equipamento Regulador';
 CREATE TABLE IF NOT EXISTS posicao_eq_seccionador (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro da Posição de Equipamento Seccionador';
 CREATE TABLE IF NOT EXISTS posicao_eq_transformador (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro da Posição do Equipamento Transformador';
 CREATE TABLE IF NOT EXISTS posicao_ponto_iluminacao (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Posição do Ponto de Iluminação';
 CREATE TABLE IF NOT EXISTS posicao_un_consumidor (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro da Posição da Unidade Consumidor';
@@ -1136,6 +1177,11 @@ CREATE TABLE IF NOT EXISTS prj_segmento_media_tensao (
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Projeto Segmento Média Tensão';
+CREATE TABLE IF NOT EXISTS prj_situacao (
+  id INT AUTO_INCREMENT PRIMARY KEY, id_prj INT, id_situacao_projeto INT, dt_situacao DATETIME, observacao TEXT,
+  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
+  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+) COMMENT='Situações do Projeto';
 CREATE TABLE IF NOT EXISTS projeto (
   id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
@@ -1243,8 +1289,15 @@ CREATE TABLE IF NOT EXISTS ramal_ligacao_dmv (
   tipo_ordem_saida_almox VARCHAR(100), vl_comprimento_old DECIMAL(15,4), vl_comprimento_new DECIMAL(15,4),
   vl_total_comprimento_old DECIMAL(15,4), vl_total_comprimento_new DECIMAL(15,4), vl_total_kg_fase_old DECIMAL(15,4),
   vl_total_kg_fase_new DECIMAL(15,4), vl_total_kg_neutro_old DECIMAL(15,4), vl_total_kg_neutro_new DECIMAL(15,4),
-  zona INT, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
-  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  zona INT, id_ramal_ligacao INT, id_situacao_ramal_ligacao INT, id_parent INT, id_tipo_eq_movimento INT,
+  id_tipo_situacao_dmv INT, dt_movimento DATETIME, dt_retirado DATETIME, id_regiao INT, id_seq_fatd INT,
+  id_os_fatd INT, id_sub_os_fatd INT, id_pat_det INT, modelo VARCHAR(100), ordem VARCHAR(100),
+  sub_ordem VARCHAR(100), pat_det_modelo_ordem_bd_vida VARCHAR(100), pat_det_cod_ordem_bd_vida VARCHAR(100),
+  pat_det_sub_ordem_bd_vida VARCHAR(100), zlc VARCHAR(100), id_segmento_condutor INT, qt_fases INT, qt_fios INT,
+  qtd_uc INT, vl_comprimento DECIMAL(15,4), vl_total_comprimento DECIMAL(15,4), vl_total_kg_fase DECIMAL(15,4),
+  vl_total_kg_neutro DECIMAL(15,4), id_material_almox INT, id_material_almox_fase INT, id_material_almox_neutro INT,
+  id_prj INT, id_laudo INT DEFAULT 0, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
+  dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Movimento do Ramal de Ligação';
 CREATE TABLE IF NOT EXISTS ramal_ligacao_eq_medidor_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, analise_laudo TEXT, analise_requisicao TEXT, class_comercial TEXT,
@@ -1294,8 +1347,8 @@ CREATE TABLE IF NOT EXISTS ramal_ligacao_eq_medidor_dmv (
 CREATE TABLE IF NOT EXISTS ramal_ligacao_laudo_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, id_laudo_almox INT, ds_laudo_almox TEXT, ds_prj TEXT, id_material_origem INT,
   id_parent INT, id_prj INT, sg_prj VARCHAR(100), vl_total_comprimento DECIMAL(15,4), vl_total_kg DECIMAL(15,4),
-  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
-  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  id_ramal_ligacao_dmv INT, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
+  dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Ramal Ligação Laudo Movimento';
 CREATE TABLE IF NOT EXISTS ramal_ligacao_pat (
   id INT PRIMARY KEY, a1_fase DECIMAL(15,4), a1_neutro DECIMAL(15,4), a2_fase DECIMAL(15,4), a2_neutro DECIMAL(15,4),
@@ -1311,8 +1364,8 @@ CREATE TABLE IF NOT EXISTS ramal_ligacao_pat (
 CREATE TABLE IF NOT EXISTS ramal_ligacao_saida_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, id_saida_almox INT, ds_prj TEXT, ds_saida_almox TEXT, id_material INT,
   id_parent INT, id_prj INT, sg_prj VARCHAR(100), vl_total_comprimento DECIMAL(15,4), vl_total_kg DECIMAL(15,4),
-  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
-  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  id_ramal_ligacao_dmv INT, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
+  dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Ramal Ligação Saida Movimento';
 CREATE TABLE IF NOT EXISTS regiao (
   id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0,
@@ -1445,23 +1498,25 @@ CREATE TABLE IF NOT EXISTS segmento_baixa_tensao_dmv (
   vl_total_kg_fase_new DECIMAL(15,4), vl_total_kg_neutro_old DECIMAL(15,4), vl_total_kg_neutro_new DECIMAL(15,4),
   ctrl_par VARCHAR(100), ds_material_almox_fase TEXT, ds_material_almox_neutro TEXT, ds_prj TEXT, ds_regiao TEXT,
   ds_segmento_baixa_tensao TEXT, ds_segmento_condutor TEXT, ds_situacao_segmento_baixa_tensao TEXT,
-  ds_tipo_eq_movimento TEXT, ds_tipo_situacao_dmv TEXT, dt_movimento DATETIME, dt_retirado DATETIME, id_laudo INT,
-  id_material_almox_fase INT, id_material_almox_neutro INT, id_os_fatd INT, id_parent INT, id_pat_det INT,
-  id_prj INT, id_regiao INT, id_segmento_baixa_tensao INT, id_segmento_condutor INT, id_seq_fatd INT,
+  ds_tipo_eq_movimento TEXT, ds_tipo_situacao_dmv TEXT, dt_movimento DATETIME, dt_retirado DATETIME,
+  id_laudo INT DEFAULT 0, id_material_almox_fase INT, id_material_almox_neutro INT, id_os_fatd INT, id_parent INT,
+  id_pat_det INT, id_prj INT, id_regiao INT, id_segmento_baixa_tensao INT, id_segmento_condutor INT, id_seq_fatd INT,
   id_situacao_segmento_baixa_tensao INT, id_sub_os_fatd INT, id_tipo_eq_movimento INT, id_tipo_situacao_dmv INT,
   modelo VARCHAR(100), ordem VARCHAR(100), sg_prj VARCHAR(100), sg_regiao VARCHAR(100),
   sg_segmento_baixa_tensao VARCHAR(100), sg_segmento_condutor VARCHAR(100),
   sg_situacao_segmento_baixa_tensao VARCHAR(100), sg_tipo_eq_movimento VARCHAR(100),
   sg_tipo_situacao_dmv VARCHAR(100), sub_ordem VARCHAR(100), validacao TEXT, vl_comprimento DECIMAL(15,4),
   vl_comprimento_extra DECIMAL(15,4), vl_total_comprimento DECIMAL(15,4), vl_total_kg_fase DECIMAL(15,4),
-  vl_total_kg_neutro DECIMAL(15,4), padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
-  dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  vl_total_kg_neutro DECIMAL(15,4), pat_det_modelo_ordem_bd_vida VARCHAR(100),
+  pat_det_cod_ordem_bd_vida VARCHAR(100), pat_det_sub_ordem_bd_vida VARCHAR(100), padrao TINYINT(1) DEFAULT 0,
+  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
+  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Movimento Segmento de Baixa Tensão';
 CREATE TABLE IF NOT EXISTS segmento_baixa_tensao_laudo_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, id_laudo_almox INT, ds_laudo_almox TEXT, id_material_origem INT, id_parent INT,
-  vl_total_comprimento DECIMAL(15,4), vl_total_kg DECIMAL(15,4), padrao TINYINT(1) DEFAULT 0,
-  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
-  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  vl_total_comprimento DECIMAL(15,4), vl_total_kg DECIMAL(15,4), id_segmento_baixa_tensao_dmv INT,
+  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
+  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Segmento Baixa Tensão Laudo Movimento';
 CREATE TABLE IF NOT EXISTS segmento_baixa_tensao_pat (
   id INT PRIMARY KEY, a1_fase DECIMAL(15,4), a1_neutro DECIMAL(15,4), a2_fase DECIMAL(15,4), a2_neutro DECIMAL(15,4),
@@ -1476,9 +1531,9 @@ CREATE TABLE IF NOT EXISTS segmento_baixa_tensao_pat (
 ) COMMENT='Cadastro de Segmento de Baixa Tensão - Dados Patrimoniais';
 CREATE TABLE IF NOT EXISTS segmento_baixa_tensao_saida_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, id_saida_almox INT, ds_saida_almox TEXT, id_material INT, id_parent INT,
-  vl_total_comprimento DECIMAL(15,4), vl_total_kg DECIMAL(15,4), padrao TINYINT(1) DEFAULT 0,
-  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
-  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  vl_total_comprimento DECIMAL(15,4), vl_total_kg DECIMAL(15,4), id_segmento_baixa_tensao_dmv INT,
+  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
+  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Segmento Baixa Tensão Saida Movimento';
 CREATE TABLE IF NOT EXISTS segmento_condutor (
   id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, id_antigo BIGINT,
@@ -1638,23 +1693,25 @@ CREATE TABLE IF NOT EXISTS segmento_media_tensao_dmv (
   vl_total_kg_fase_new DECIMAL(15,4), vl_total_kg_neutro_old DECIMAL(15,4), vl_total_kg_neutro_new DECIMAL(15,4),
   ctrl_par VARCHAR(100), ds_material_almox_fase TEXT, ds_material_almox_neutro TEXT, ds_prj TEXT, ds_regiao TEXT,
   ds_segmento_condutor TEXT, ds_segmento_media_tensao TEXT, ds_situacao_segmento_media_tensao TEXT,
-  ds_tipo_eq_movimento TEXT, ds_tipo_situacao_dmv TEXT, dt_movimento DATETIME, dt_retirado DATETIME, id_laudo INT,
-  id_material_almox_fase INT, id_material_almox_neutro INT, id_os_fatd INT, id_parent INT, id_pat_det INT,
-  id_prj INT, id_regiao INT, id_segmento_condutor INT, id_segmento_media_tensao INT, id_seq_fatd INT,
+  ds_tipo_eq_movimento TEXT, ds_tipo_situacao_dmv TEXT, dt_movimento DATETIME, dt_retirado DATETIME,
+  id_laudo INT DEFAULT 0, id_material_almox_fase INT, id_material_almox_neutro INT, id_os_fatd INT, id_parent INT,
+  id_pat_det INT, id_prj INT, id_regiao INT, id_segmento_condutor INT, id_segmento_media_tensao INT, id_seq_fatd INT,
   id_situacao_segmento_media_tensao INT, id_sub_os_fatd INT, id_tipo_eq_movimento INT, id_tipo_situacao_dmv INT,
   modelo VARCHAR(100), ordem VARCHAR(100), sg_prj VARCHAR(100), sg_regiao VARCHAR(100),
   sg_segmento_condutor VARCHAR(100), sg_segmento_media_tensao VARCHAR(100),
   sg_situacao_segmento_media_tensao VARCHAR(100), sg_tipo_eq_movimento VARCHAR(100),
   sg_tipo_situacao_dmv VARCHAR(100), sub_ordem VARCHAR(100), validacao TEXT, vl_comprimento DECIMAL(15,4),
   vl_comprimento_extra DECIMAL(15,4), vl_total_comprimento DECIMAL(15,4), vl_total_kg_fase DECIMAL(15,4),
-  vl_total_kg_neutro DECIMAL(15,4), padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
-  dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  vl_total_kg_neutro DECIMAL(15,4), pat_det_modelo_ordem_bd_vida VARCHAR(100),
+  pat_det_cod_ordem_bd_vida VARCHAR(100), pat_det_sub_ordem_bd_vida VARCHAR(100), padrao TINYINT(1) DEFAULT 0,
+  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
+  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Movimento Segmento de Média Tensão';
 CREATE TABLE IF NOT EXISTS segmento_media_tensao_laudo_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, id_laudo_almox INT, ds_laudo_almox TEXT, id_material_origem INT, id_parent INT,
-  vl_total_comprimento DECIMAL(15,4), vl_total_kg DECIMAL(15,4), padrao TINYINT(1) DEFAULT 0,
-  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
-  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  vl_total_comprimento DECIMAL(15,4), vl_total_kg DECIMAL(15,4), id_segmento_media_tensao_dmv INT,
+  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
+  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Segmento Média Tensão Laudo Movimento';
 CREATE TABLE IF NOT EXISTS segmento_media_tensao_pat (
   id INT PRIMARY KEY, a1_fase DECIMAL(15,4), a1_neutro DECIMAL(15,4), a2_fase DECIMAL(15,4), a2_neutro DECIMAL(15,4),
@@ -1669,9 +1726,9 @@ CREATE TABLE IF NOT EXISTS segmento_media_tensao_pat (
 ) COMMENT='Cadastro do Segmento de Média Tensão - Dados Patrimoniais';
 CREATE TABLE IF NOT EXISTS segmento_media_tensao_saida_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, id_saida_almox INT, ds_saida_almox TEXT, id_material INT, id_parent INT,
-  vl_total_comprimento DECIMAL(15,4), vl_total_kg DECIMAL(15,4), padrao TINYINT(1) DEFAULT 0,
-  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
-  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  vl_total_comprimento DECIMAL(15,4), vl_total_kg DECIMAL(15,4), id_segmento_media_tensao_dmv INT,
+  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
+  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Segmento Média Tensão Saida Movimento';
 CREATE TABLE IF NOT EXISTS sistema_medicao (
   id INT AUTO_INCREMENT PRIMARY KEY, descricao TEXT, id_ramal INT, id_tipo_padrao INT, padrao TINYINT(1) DEFAULT 0,
@@ -1684,102 +1741,102 @@ CREATE TABLE IF NOT EXISTS sistema_medicao_instalacao (
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Sistema Medição Instalação';
 CREATE TABLE IF NOT EXISTS situacao_alimentador (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key TEXT,
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key TEXT, imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Situação de Alimentador';
 CREATE TABLE IF NOT EXISTS situacao_barramento (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Situação de Barramento';
 CREATE TABLE IF NOT EXISTS situacao_conjunto_medicao (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro da Situação do Conjunto de Medição';
 CREATE TABLE IF NOT EXISTS situacao_eq_compensador_reativo (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro da Situação do Equipamento Compensador de Reativo';
 CREATE TABLE IF NOT EXISTS situacao_eq_medidor (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro da Situação do Equipamento Medidor';
 CREATE TABLE IF NOT EXISTS situacao_eq_regulador (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro da Situação do Equipamento Regulador';
 CREATE TABLE IF NOT EXISTS situacao_eq_seccionador (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Situação do Equipamento Seccionador';
 CREATE TABLE IF NOT EXISTS situacao_eq_transformador (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Situação do Equipamento Transformador';
 CREATE TABLE IF NOT EXISTS situacao_ponto_iluminacao (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro da Situação do Ponto Iluminação';
 CREATE TABLE IF NOT EXISTS situacao_ponto_notavel (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro da Situação do Ponto Notável';
 CREATE TABLE IF NOT EXISTS situacao_projeto (
-  id INT AUTO_INCREMENT PRIMARY KEY, imagem_key TEXT, descricao TEXT, sigla VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, imagem_key TEXT, descricao TEXT, sigla VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Situação de Projeto';
 CREATE TABLE IF NOT EXISTS situacao_ramal_ligacao (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key TEXT,
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key TEXT, imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Situação de Ramal de Ligação';
 CREATE TABLE IF NOT EXISTS situacao_segmento_baixa_tensao (
-  id INT AUTO_INCREMENT PRIMARY KEY, imagem_key TEXT, descricao TEXT, sigla VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, imagem_key TEXT, descricao TEXT, sigla VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Situação de Segmento de Baixa Tensão';
 CREATE TABLE IF NOT EXISTS situacao_segmento_media_tensao (
-  id INT AUTO_INCREMENT PRIMARY KEY, imagem_key TEXT, descricao TEXT, sigla VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, imagem_key TEXT, descricao TEXT, sigla VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Situação de Segmento de Média Tensão';
 CREATE TABLE IF NOT EXISTS situacao_subestacao (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key TEXT,
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key TEXT, imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Situação de Subestação';
 CREATE TABLE IF NOT EXISTS situacao_un_compensador_reativo (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key TEXT,
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key TEXT, imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro da Situação da Unidade Compensador de Reativo';
 CREATE TABLE IF NOT EXISTS situacao_un_consumidor (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro da Situação da Unidade Consumidor';
 CREATE TABLE IF NOT EXISTS situacao_un_regulador (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key TEXT,
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key TEXT, imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro da Situação da Unidade Regulador';
 CREATE TABLE IF NOT EXISTS situacao_un_seccionador (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key TEXT,
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key TEXT, imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Situação da Unidade Seccionador';
 CREATE TABLE IF NOT EXISTS situacao_un_transformador (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key TEXT,
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key TEXT, imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Situação da Unidade Transformador';
@@ -1952,7 +2009,8 @@ CREATE TABLE IF NOT EXISTS tipo_eq_seccionador (
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro do Tipo de Equipamento Seccionador';
 CREATE TABLE IF NOT EXISTS tipo_eq_transformador (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0,
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, id_tipo_fase_conexao_primaria INT,
+  id_tipo_fase_conexao_secundaria INT, id_tipo_fase_conexao_terciaria INT, padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Tipos de Equipamento Transformador';
@@ -1966,7 +2024,7 @@ CREATE TABLE IF NOT EXISTS tipo_fase_conexao (
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Tipo de Fase Conexão';
 CREATE TABLE IF NOT EXISTS tipo_fases_polos (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0,
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, qt_fases INT, padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Tipo de Fases / Polos';
@@ -1981,9 +2039,9 @@ CREATE TABLE IF NOT EXISTS tipo_grupo_pol (
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Tipo Grupo Poligonal';
 CREATE TABLE IF NOT EXISTS tipo_grupo_tarifario (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0,
-  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
-  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, id_tipo_grupo_tensao INT,
+  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
+  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Tipo de Grupo Tarifário';
 CREATE TABLE IF NOT EXISTS tipo_grupo_tensao (
   id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0,
@@ -2052,8 +2110,8 @@ CREATE TABLE IF NOT EXISTS tipo_ligacao_interna_transformador (
   sg_tipo_ligacao_interna_secundario VARCHAR(100), ds_tipo_ligacao_interna_secundario TEXT,
   id_tipo_ligacao_interna_terciario INT, sg_tipo_ligacao_interna_terciario VARCHAR(100),
   ds_tipo_ligacao_interna_terciario TEXT, observacao TEXT, qt_enrolamentos INT, qt_fases INT,
-  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
-  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  imagem_esquema LONGBLOB, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
+  dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Tipo de Ligação Interna do Transformador';
 CREATE TABLE IF NOT EXISTS tipo_ligacao_nucleo (
   id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0,
@@ -2146,9 +2204,9 @@ CREATE TABLE IF NOT EXISTS tipo_pnt_mov_clas (
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Tipo de Movimento Classificação - Ponto Notável';
 CREATE TABLE IF NOT EXISTS tipo_pnt_movimento (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0,
-  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
-  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, id_tipo_patrimonio INT,
+  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
+  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Tipo de Movimento - Ponto Notável';
 CREATE TABLE IF NOT EXISTS tipo_ponto_notavel (
   id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0,
@@ -2233,7 +2291,7 @@ CREATE TABLE IF NOT EXISTS tipo_sistema_atendimento (
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Tipo de Sistema de Atendimento';
 CREATE TABLE IF NOT EXISTS tipo_situacao_dmv (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Tipo da Situação Movimento';
@@ -2284,9 +2342,9 @@ CREATE TABLE IF NOT EXISTS tipo_unc_movimento (
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Tipo de Movimento da Un.Consumidor';
 CREATE TABLE IF NOT EXISTS tipo_unidade (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0,
-  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
-  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, id_tipo_unidade_grupo INT,
+  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
+  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Tipo de Unidade';
 CREATE TABLE IF NOT EXISTS tipo_unidade_consumidor (
   id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0,
@@ -2304,7 +2362,7 @@ CREATE TABLE IF NOT EXISTS tipo_unidade_transformador (
   dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Tipo Unidade Transformador';
 CREATE TABLE IF NOT EXISTS tipo_vip (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, imagem_key VARCHAR(100), imagem LONGBLOB,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Tipo de Vip';
@@ -2334,8 +2392,9 @@ CREATE TABLE IF NOT EXISTS trecho_segmento_media_tensao_dmv (
   tipo_ordem_saida_almox VARCHAR(100), vl_comprimento_old DECIMAL(15,4), vl_comprimento_new DECIMAL(15,4),
   vl_total_comprimento_old DECIMAL(15,4), vl_total_comprimento_new DECIMAL(15,4), vl_total_kg_fase_old DECIMAL(15,4),
   vl_total_kg_fase_new DECIMAL(15,4), vl_total_kg_neutro_old DECIMAL(15,4), vl_total_kg_neutro_new DECIMAL(15,4),
-  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
-  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  dt_movimento DATETIME, id_tipo_situacao_dmv INT, id_laudo INT DEFAULT 0, padrao TINYINT(1) DEFAULT 0,
+  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
+  ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Movimento Segmento de Média Tensão';
 CREATE TABLE IF NOT EXISTS un_compensador_reativo (
   id INT AUTO_INCREMENT PRIMARY KEY, descricao TEXT, arquivo_simbologia TEXT, banco_compensador TINYINT(1) DEFAULT 0,
@@ -2467,6 +2526,11 @@ CREATE TABLE IF NOT EXISTS un_consumidor_dmv (
   qtd_uc INT, sequencia_os INT, sub_ordem_laudo_almox_eq INT, sub_ordem_laudo_almox_rl INT,
   tipo_ordem_laudo_almox_eq VARCHAR(100), tipo_ordem_laudo_almox_rl VARCHAR(100), vl_comprimento DECIMAL(15,4),
   vl_total_comprimento DECIMAL(15,4), vl_total_kg_fase DECIMAL(15,4), vl_total_kg_neutro DECIMAL(15,4), zona INT,
+  zlc VARCHAR(100), id_situacao_un_consumidor INT, id_tipo_situacao_dmv INT, desativa TINYINT(1) DEFAULT 0,
+  id_parent INT, id_tipo_eq_movimento INT, dt_instalacao DATETIME, dt_retirado DATETIME, dt_retirada DATETIME,
+  id_tipo_motivo_movimento INT, id_seq_fatd INT, id_os_fatd INT, id_sub_os_fatd INT, id_laudo_almox INT,
+  ds_laudo_almox TEXT, id_saida_almox INT, ds_saida_almox TEXT, analise_laudo TEXT, parecer TEXT,
+  modelo VARCHAR(100), ordem VARCHAR(100), sub_ordem VARCHAR(100), id_laudo INT DEFAULT 0,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Movimento Unidade Consumidor';
@@ -2552,7 +2616,7 @@ CREATE TABLE IF NOT EXISTS un_seccionador (
   vl_tipo_corrente DECIMAL(15,4), id_tipo_fase_conexao INT, sg_tipo_fase_conexao VARCHAR(100),
   ds_tipo_fase_conexao TEXT, id_tipo_meio_isolante INT, sg_tipo_meio_isolante VARCHAR(100),
   ds_tipo_meio_isolante TEXT, nr_placa INT, posicao_1 INT, posicao_2 INT, qt_fases INT, t_fixar TINYINT(1) DEFAULT 0,
-  t_nox DOUBLE, t_noy DOUBLE, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
+  t_nox DOUBLE, t_noy DOUBLE, id_un_seccionador_pai INT, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
   dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255),
   data_hora_usuario DATETIME, KEY (id_antigo)
 ) COMMENT='Cadastro de Unidade Seccionador';
@@ -2611,9 +2675,9 @@ CREATE TABLE IF NOT EXISTS un_transformador (
   ds_tipo_ligacao_interna_transformador TEXT, id_tipo_potencia_aparente INT, ds_tipo_potencia_aparente TEXT,
   vl_tipo_potencia_aparente DECIMAL(15,4), id_un_seccionador INT, ds_un_seccionador TEXT, in_un_seccionador TEXT,
   nr_placa INT, posicao INT, qt_fases INT, t_fixar TINYINT(1) DEFAULT 0, t_nox DOUBLE, t_noy DOUBLE,
-  x1 DECIMAL(15,4), x2 DECIMAL(15,4), x3 DECIMAL(15,4), padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
-  dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255),
-  data_hora_usuario DATETIME, KEY (id_antigo)
+  x1 DECIMAL(15,4), x2 DECIMAL(15,4), x3 DECIMAL(15,4), id_tipo_tensao_secundaria INT, padrao TINYINT(1) DEFAULT 0,
+  ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
+  ds_usuario VARCHAR(255), data_hora_usuario DATETIME, KEY (id_antigo)
 ) COMMENT='Cadastro de Unidade Transformador';
 CREATE TABLE IF NOT EXISTS un_transformador_del (
   id INT PRIMARY KEY, id_capacidade_elo_fusivel INT, sg_capacidade_elo_fusivel VARCHAR(100),
@@ -2657,6 +2721,41 @@ CREATE OR REPLACE VIEW modulo_corte_equipamento_medidor AS SELECT * FROM modulo_
 INSERT IGNORE INTO empresa (id, sigla, descricao, uf) VALUES (1, 'EMPRESA', 'Empresa', '');
 INSERT IGNORE INTO usuario (id, login, nome, rule_remove) VALUES (1, 'admin', 'Administrador', '*');
 INSERT IGNORE INTO colaborador (id, id_user, descricao) VALUES (1, 1, 'Administrador');
+
+-- The fixed ids of situations, positions and movement types the movement rules use (Falcon_Dic Mod_Business_Rules).
+INSERT IGNORE INTO situacao_eq_medidor (id, sigla, descricao) VALUES (1, 'INS', 'Instalado'), (2, 'ALM', 'Almoxarifado/Reserva'), (3, 'DES', 'Desativado'), (4, 'RET', 'Retirado'),
+  (5, 'CON', 'Em construção'), (6, 'PRJ', 'Projeto');
+INSERT IGNORE INTO situacao_alimentador (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor;
+INSERT IGNORE INTO situacao_barramento (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor;
+INSERT IGNORE INTO situacao_conjunto_medicao (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor;
+INSERT IGNORE INTO situacao_eq_compensador_reativo (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor;
+INSERT IGNORE INTO situacao_eq_regulador (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor;
+INSERT IGNORE INTO situacao_eq_seccionador (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor;
+INSERT IGNORE INTO situacao_eq_transformador (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor;
+INSERT IGNORE INTO situacao_ponto_iluminacao (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor;
+INSERT IGNORE INTO situacao_ponto_notavel (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor;
+INSERT IGNORE INTO situacao_segmento_baixa_tensao (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor;
+INSERT IGNORE INTO situacao_segmento_media_tensao (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor;
+INSERT IGNORE INTO situacao_subestacao (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor;
+INSERT IGNORE INTO situacao_un_compensador_reativo (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor;
+INSERT IGNORE INTO situacao_un_regulador (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor;
+INSERT IGNORE INTO situacao_un_seccionador (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor;
+INSERT IGNORE INTO situacao_un_transformador (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor;
+INSERT IGNORE INTO situacao_ramal_ligacao (id, sigla, descricao) SELECT id, sigla, descricao FROM situacao_eq_medidor WHERE id <> 2;
+INSERT IGNORE INTO situacao_ramal_ligacao (id, sigla, descricao) VALUES (2, 'SVI', 'Sem vínculo'), (7, 'INE', 'Inexistente');
+INSERT IGNORE INTO situacao_un_consumidor (id, sigla, descricao) VALUES (1, 'LIG', 'Ligada'), (2, 'DSL', 'Desligada'),
+  (3, 'DST', 'Desligada temporariamente');
+INSERT IGNORE INTO posicao_un_consumidor (id, sigla, descricao) VALUES (1, 'LIG', 'Em ligação'), (2, 'DSL', 'Em desligamento'),
+  (3, 'PEN', 'Ponto pendente');
+INSERT IGNORE INTO posicao_eq_seccionador (id, sigla, descricao) VALUES (1, 'INS', 'Instalado'), (2, 'PRV', 'Previsão de instalação'),
+  (3, 'ALM', 'Almoxarifado');
+INSERT IGNORE INTO posicao_eq_transformador (id, sigla, descricao) SELECT id, sigla, descricao FROM posicao_eq_seccionador;
+INSERT IGNORE INTO situacao_projeto (id, sigla, descricao) VALUES (1, 'INC', 'Incluído');
+INSERT IGNORE INTO tipo_situacao_dmv (id, sigla, descricao) VALUES (1, 'INC', 'Incluído'), (2, 'EST', 'Estornado');
+INSERT IGNORE INTO tipo_pnt_movimento (id, sigla, descricao) VALUES (1, 'OBR', 'Obra'), (2, 'EMG', 'Emergência'), (3, 'PRJ', 'Projeto');
+INSERT IGNORE INTO tipo_eq_movimento (id, sigla, descricao) VALUES (1, 'INS', 'Instalação'), (2, 'RET', 'Retirada'),
+  (3, 'RTD', 'Retirada com desativação');
+INSERT IGNORE INTO tipo_grupo_tensao (id, sigla, descricao) VALUES (1, 'MT', 'Média tensão'), (2, 'BT', 'Baixa tensão');
 
 -- Views the code reads directly: the table with its extension data (table values first).
 CREATE OR REPLACE VIEW vw_eq_compensador_reativo AS SELECT
@@ -3452,8 +3551,8 @@ CREATE OR REPLACE VIEW vw_un_transformador AS SELECT
   IFNULL(a.ds_un_seccionador, dlo.ds_un_seccionador) ds_un_seccionador,
   IFNULL(a.in_un_seccionador, dlo.in_un_seccionador) in_un_seccionador, IFNULL(a.nr_placa, dlo.nr_placa) nr_placa,
   IFNULL(a.posicao, dlo.posicao) posicao, IFNULL(a.qt_fases, del.qt_fases) qt_fases, a.t_fixar, a.t_nox, a.t_noy,
-  IFNULL(a.x1, del.x1) x1, IFNULL(a.x2, del.x2) x2, IFNULL(a.x3, del.x3) x3, a.padrao, a.ativo, a.dt_cadastro,
-  a.id_usuario, a.ds_usuario, a.data_hora_usuario
+  IFNULL(a.x1, del.x1) x1, IFNULL(a.x2, del.x2) x2, IFNULL(a.x3, del.x3) x3, a.id_tipo_tensao_secundaria, a.padrao,
+  a.ativo, a.dt_cadastro, a.id_usuario, a.ds_usuario, a.data_hora_usuario
 FROM un_transformador a
   LEFT JOIN un_transformador_del del ON del.id = a.id
   LEFT JOIN un_transformador_dlo dlo ON dlo.id = a.id;

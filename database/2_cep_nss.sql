@@ -1,5 +1,5 @@
 -- Schema of CEP / address database (setting BD_Cep_Nss).
--- Plain statements, one per `;` at line end (also run one by one by the program's first start).
+-- Plain statements, no DELIMITER: load.sh runs the file with the mariadb client, the program's first start in one Execute.
 CREATE DATABASE IF NOT EXISTS cep_nss DEFAULT CHARACTER SET utf8mb4;
 USE cep_nss;
 

@@ -1,5 +1,5 @@
 -- Schema of BDGD/DDA code database (setting BD_Dda_Nss); its tables are named by cf_falcon_dda rows.
--- Plain statements, one per `;` at line end (also run one by one by the program's first start).
+-- Plain statements, no DELIMITER: load.sh runs the file with the mariadb client, the program's first start in one Execute.
 CREATE DATABASE IF NOT EXISTS dda_nss DEFAULT CHARACTER SET utf8mb4;
 USE dda_nss;
 

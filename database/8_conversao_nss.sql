@@ -1,5 +1,5 @@
 -- Schema of legacy-to-new id maps (literal name conversao_nss in the code).
--- Plain statements, one per `;` at line end (also run one by one by the program's first start).
+-- Plain statements, no DELIMITER: load.sh runs the file with the mariadb client, the program's first start in one Execute.
 CREATE DATABASE IF NOT EXISTS conversao_nss DEFAULT CHARACTER SET utf8mb4;
 USE conversao_nss;
 

@@ -9,8 +9,7 @@ Public Class DicEngineTests
 
     '//O timer fica na thread do teste, a que roda as caixas modais.
     Public Sub New()
-        If Clas_MySQL.Adodb_Connection.State <> 1 Then Clas_MySQL.Connect_MySql("127.0.0.1", 3306, "falcon", "falcon", "falcon")
-        Clas_Main.Integracao.BD_Falcon = "falcon"
+        Test_Connection.Connect()
         Dim ltmr As New Timer With {.Interval = 150}
         AddHandler ltmr.Tick, Sub()
                                   For Each lfrm As Form In Application.OpenForms.Cast(Of Form).ToList

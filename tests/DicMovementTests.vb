@@ -6,8 +6,7 @@ Imports Falcon_Dic
 Public Class DicMovementTests
 
     Public Sub New()
-        If Clas_MySQL.Adodb_Connection.State <> 1 Then Clas_MySQL.Connect_MySql("127.0.0.1", 3306, "falcon", "falcon", "falcon")
-        Clas_Main.Integracao.BD_Falcon = "falcon"
+        Test_Connection.Connect()
     End Sub
 
     Private Shared Function Db(pSql As String, ParamArray pValues() As Object) As Object

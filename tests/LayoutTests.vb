@@ -6,8 +6,7 @@ Public Class LayoutTests
 
     <Fact(Skip:="enabled by the lead when the windows' code and the engine are in the build")>
     Public Sub Windows_Without_Designer_Create_And_Place_Every_Declared_Control()
-        If Clas_MySQL.Adodb_Connection.State <> 1 Then Clas_MySQL.Connect_MySql("127.0.0.1", 3306, "falcon", "falcon", "falcon")
-        Clas_Main.Integracao.BD_Falcon = "falcon"
+        Test_Connection.Connect()
         Dim lasm As Assembly = GetType(Falcon_Cad.Frm_Cadastro_Ponto_Iluminacao).Assembly
         Dim lcfg As New Falcon_Dic.Clas_Forms.Call_Forms
         For Each larg As Object() In {New Object() {"Frm_Cadastro_Alimentador", lcfg}, New Object() {"Frm_Cadastro_Un_Regulador", lcfg},

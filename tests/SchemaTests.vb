@@ -2,6 +2,7 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Text.RegularExpressions
 Imports Falcon_Sup
+Imports Falcon_Dic
 
 '// The MariaDB schema (database/*.sql, loaded by database/load.sh and by the program's first start).
 Public Class SchemaTests
@@ -59,6 +60,14 @@ Public Class SchemaTests
                     lrs = New ADODB.Recordset
                     lrs.Open("SELECT (SELECT COUNT(*) FROM " & lstr_Test_Db & ".empresa) + (SELECT COUNT(*) FROM " & lstr_Test_Db & ".usuario) + (SELECT COUNT(*) FROM " & lstr_Test_Db & ".ponto_notavel)", lcon)
                     Assert.Equal(2, CInt(lrs.ToDataTable.Rows(0)(0)))
+                    '// and the fixed-id rows the movement rules name
+                    For Each lpair In {("situacao_eq_medidor", CDbl(Mod_Business_Rules.Id_Eq_Meterage_Situation_Deactive)), ("situacao_ramal_ligacao", Mod_Business_Rules.Id_Call_Extension_Situation_Inexistent),
+                                       ("situacao_un_consumidor", Mod_Business_Rules.Id_Un_Consumer_Situation_Temporarily_Off), ("posicao_un_consumidor", Mod_Business_Rules.Id_Un_Consumer_Position_Pending_Point),
+                                       ("tipo_situacao_dmv", Mod_Business_Rules.Id_Type_Movement_Situation_Reverse), ("tipo_pnt_movimento", Mod_Business_Rules.Id_Type_Pnt_Moviment_Project)}
+                        lrs = New ADODB.Recordset
+                        lrs.Open("SELECT COUNT(*) FROM " & lstr_Test_Db & "." & lpair.Item1 & " WHERE id = ?", lcon, lpair.Item2)
+                        Assert.True(CInt(lrs.ToDataTable.Rows(0)(0)) = 1, lpair.Item1 & " " & lpair.Item2)
+                    Next
                 End If
                 '// the loader itself (run by the test command before the tests) made the same tables
                 Assert.Superset(Columns_Of(lcon, lstr_Test_Db), Columns_Of(lcon, lstr_Db))
@@ -69,7 +78,7 @@ Public Class SchemaTests
         End Try
     End Sub
 
-    <Fact(Skip:="Enable when src/ (the Falcon_Cad assembly) builds")>
+    <Fact>
     Public Sub Registration_Windows_Find_The_Columns_Their_Controls_Map_To()
         '// Frm_Cadastro_<X> edits table <x> (Normalize_Table_Name(Me.Name)); its data controls
         '// Txt_<Col>, Chk_<Col>, Dtp_<Col>, Cbx_<Col> map to column <col>.
@@ -77,7 +86,7 @@ Public Class SchemaTests
         lcon.Open(Connection_String)
         Dim lset_Columns = Columns_Of(lcon, "falcon")
         lcon.Close()
-        If Clas_MySQL.Adodb_Connection.State <> ADODB.ObjectStateEnum.adStateOpen Then Clas_MySQL.Connect_MySql("127.0.0.1", 3306, "falcon", "falcon")
+        Test_Connection.Connect()
         Dim lasm = Assembly.Load("Falcon_Cad")
         Dim lmissing As New List(Of String)
         Dim lint_Forms = 0

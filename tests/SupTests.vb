@@ -8,9 +8,8 @@ Public Class SupTests
     Private Const Test_Db As String = "falcon_test_sup"
 
     Public Sub New()
-        If Clas_MySQL.Adodb_Connection.State <> ADODB.ObjectStateEnum.adStateOpen Then Assert.True(Clas_MySQL.Connect_MySql("127.0.0.1", 3306, "falcon", "falcon"))
+        Test_Connection.Connect()
         Clas_MySQL.Adodb_Connection.Execute("CREATE DATABASE IF NOT EXISTS " & Test_Db)
-        Clas_Main.Integracao.BD_Falcon = Test_Db
     End Sub
 
     <Fact>

@@ -7,7 +7,7 @@ Public Class SysRelTests
     Private Const DB As String = "falcon_test_sysrel"
 
     Public Sub New()
-        If Clas_MySQL.Adodb_Connection.State <> 1 Then Assert.True(Clas_MySQL.Connect_MySql("127.0.0.1", 3306, "falcon", "falcon"))
+        Test_Connection.Connect()
         Clas_MySQL.Adodb_Connection.Execute("CREATE DATABASE IF NOT EXISTS `" & DB & "`")
     End Sub
 

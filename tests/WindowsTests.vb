@@ -6,8 +6,7 @@ Public Class WindowsTests
 
     <Fact>
     Public Sub Tipo_Fase_Conexao_Opened_By_Call_Form_Saves_Finds_And_Deletes()
-        If Clas_MySQL.Adodb_Connection.State <> 1 Then Clas_MySQL.Connect_MySql("127.0.0.1", 3306, "falcon", "falcon", "falcon")
-        Clas_Main.Integracao.BD_Falcon = "falcon"
+        Test_Connection.Connect()
         Dim ltmr As New Timer With {.Interval = 150}
         AddHandler ltmr.Tick, Sub()
                                   For Each lfrm As Form In Application.OpenForms.Cast(Of Form).ToList
