@@ -31,6 +31,8 @@ Public Module Mod_Head
 
     Private Function Normalize(pName As String, pPrefixes As String) As String
         Dim lstr_Name = Regex.Replace(pName.Replace("`", "").Trim, "^Tsp_(\w+?)_Tsddb_Opcao_Tsmi_\w+$", "$1", RegexOptions.IgnoreCase)
+        '// Item menus: Tsp_Barra_Opcoes_Itens_Tsddb_<Table>_Tsmi_<Action>
+        lstr_Name = Regex.Replace(lstr_Name, "^Tsp_Barra_Opcoes_Itens_Tsddb_(\w+?)_Tsmi_\w+$", "$1", RegexOptions.IgnoreCase)
         Return Regex.Replace(lstr_Name, pPrefixes, "", RegexOptions.IgnoreCase).ToLower
     End Function
 

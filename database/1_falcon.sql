@@ -1153,27 +1153,27 @@ CREATE TABLE IF NOT EXISTS prj (
   dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Projeto';
 CREATE TABLE IF NOT EXISTS prj_eq_seccionador (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0,
+  id INT AUTO_INCREMENT PRIMARY KEY, id_prj INT, sg_prj VARCHAR(100), ds_prj TEXT, id_eq_seccionador INT, id_tipo_prj_movto_item INT, ds_tipo_prj_movto_item TEXT, sigla VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Projeto Equipamento Seccionador';
 CREATE TABLE IF NOT EXISTS prj_eq_transformador (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0,
+  id INT AUTO_INCREMENT PRIMARY KEY, id_prj INT, sg_prj VARCHAR(100), ds_prj TEXT, id_eq_transformador INT, id_tipo_prj_movto_item INT, ds_tipo_prj_movto_item TEXT, sigla VARCHAR(100), descricao TEXT, padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Projeto Equipamento Transformador';
 CREATE TABLE IF NOT EXISTS prj_ponto_notavel (
-  id INT AUTO_INCREMENT PRIMARY KEY, id_ponto_notavel INT, id_prj INT, padrao TINYINT(1) DEFAULT 0,
+  id INT AUTO_INCREMENT PRIMARY KEY, sg_prj VARCHAR(100), ds_prj TEXT, id_tipo_prj_movto_item INT, ds_tipo_prj_movto_item TEXT, id_ponto_notavel INT, id_prj INT, padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Projeto Ponto Notável';
 CREATE TABLE IF NOT EXISTS prj_segmento_baixa_tensao (
-  id INT AUTO_INCREMENT PRIMARY KEY, id_prj INT, id_segmento_baixa_tensao INT, padrao TINYINT(1) DEFAULT 0,
+  id INT AUTO_INCREMENT PRIMARY KEY, sg_prj VARCHAR(100), ds_prj TEXT, id_tipo_prj_movto_item INT, ds_tipo_prj_movto_item TEXT, id_prj INT, id_segmento_baixa_tensao INT, padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Projeto Segmento Baixa Tensão';
 CREATE TABLE IF NOT EXISTS prj_segmento_media_tensao (
-  id INT AUTO_INCREMENT PRIMARY KEY, id_prj INT, id_segmento_media_tensao INT, padrao TINYINT(1) DEFAULT 0,
+  id INT AUTO_INCREMENT PRIMARY KEY, sg_prj VARCHAR(100), ds_prj TEXT, id_tipo_prj_movto_item INT, ds_tipo_prj_movto_item TEXT, id_prj INT, id_segmento_media_tensao INT, padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Projeto Segmento Média Tensão';

@@ -31,7 +31,7 @@ Partial Public Class Frm_Cadastro_Eq_Transformador
         Btn_Reg_Ult_Tipo_Tensao_Terciaria.Enabled = Id_Type_Phase_Conection_Tertiary > 1L
 
     End Sub
-    Private Sub Btn_Refresh_Mcpse_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Refresh_Mcpse_Click(sender As Object, e As EventArgs) Handles Btn_Refresh_Mcpse.Click
         ' The view name is used when it is not blank, otherwise the table name. Trim is called on
         ' the view name first, so it must not be Nothing here.
         Call Falcon_Dic.Clas_Patrimony.Set_Field_Mcpse(Me, CStr(IIf(istr_view_name.Trim.Length > 0, istr_view_name, istr_table_name)))

@@ -12,9 +12,9 @@ Partial Public Module ModConversao
 
         Seta_Avisos(txt_avisos, "Atualizando dados de tipo_capacidade_elo_fusivel da tabela " & CO_Table_Un_Compensador_Reativo & "_del na tabela " & CO_Table_Eq_Compensador_Reativo & "_del")
 
-        Sql_Upd = "UPDATE " & Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & "_dela," &
-            " " & Integracao.BD_Falcon & "." & CO_Table_Un_Compensador_Reativo & "_delb," &
-            " " & Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & "c" &
+        Sql_Upd = "UPDATE " & Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & "_del a," &
+            " " & Integracao.BD_Falcon & "." & CO_Table_Un_Compensador_Reativo & "_del b," &
+            " " & Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & " c" &
             " SET " &
             " a.`id_tipo_capacidade_elo_fusivel` = b.`id_tipo_capacidade_elo_fusivel`," &
             "a.`sg_tipo_capacidade_elo_fusivel` = b.`sg_tipo_capacidade_elo_fusivel`," &
@@ -32,8 +32,8 @@ Partial Public Module ModConversao
 
         ' Each equipment row takes the control type of its unit. Equipment rows without a matching
         ' unit are left unchanged.
-        Sql_Upd = "UPDATE " & Integracao.BD_Falcon & "." & CO_Table_Un_Compensador_Reativo & "a," &
-                " " & Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & "b" &
+        Sql_Upd = "UPDATE " & Integracao.BD_Falcon & "." & CO_Table_Un_Compensador_Reativo & " a," &
+                " " & Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & " b" &
                 " SET " &
                 " b.`id_tipo_controle` = a.`id_tipo_controle`," &
                 "b.`sg_tipo_controle` = a.`sg_tipo_controle`," &
@@ -249,9 +249,9 @@ Partial Public Module ModConversao
 
         ' Same join as the fuse-link update: voltage id, value and description move from unit _del
         ' to equipment _del through the base equipment table.
-        Sql_Upd = "UPDATE " & Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & "_dela," &
-            " " & Integracao.BD_Falcon & "." & CO_Table_Un_Compensador_Reativo & "_delb," &
-            " " & Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & "c" &
+        Sql_Upd = "UPDATE " & Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & "_del a," &
+            " " & Integracao.BD_Falcon & "." & CO_Table_Un_Compensador_Reativo & "_del b," &
+            " " & Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & " c" &
             " SET " &
             " a.`id_tipo_tensao` = b.`id_tipo_tensao`," &
             "a.`vl_tipo_tensao` = b.`vl_tipo_tensao`," &
@@ -279,7 +279,7 @@ Partial Public Module ModConversao
         Try
             'atualiza campos da tabela _del
             Sql = "SELECT a.`id`" &
-                " FROM " & Integracao.BD_Falcon & "." & CO_Table_Un_Compensador_Reativo & "a, " & Integracao.BD_Falcon & "." & CO_Table_Un_Compensador_Reativo & "_delb" &
+                " FROM " & Integracao.BD_Falcon & "." & CO_Table_Un_Compensador_Reativo & " a, " & Integracao.BD_Falcon & "." & CO_Table_Un_Compensador_Reativo & "_del b" &
                 " WHERE b.`id` = a.`id`" &
                 " ORDER BY `id` ASC"
 

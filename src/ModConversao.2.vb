@@ -127,11 +127,11 @@ Partial Public Module ModConversao
     If IsNumeric(pCriterio) Then
       sCriterio = Replace(Convert.ToDouble(pCriterio), ".", ",")
 
-      sCriterio_where = "(replace(id_seldavio,',','.')+0) = " & Set_Double_MySql(Convert.ToDouble(pCriterio))
+      sCriterio_where = "(replace(id_useall,',','.')+0) = " & Set_Double_MySql(Convert.ToDouble(pCriterio))
 
     Else
       ' A code that is not numeric must match the stored text exactly.
-      sCriterio_where = "`id_seldavio` = '" & Set_String_MySql(pCriterio, False) & "'"
+      sCriterio_where = "`id_useall` = '" & Set_String_MySql(pCriterio, False) & "'"
     End If
 
     ' The conversion table is named cv_<pTabela>_u in the conversao_nss schema. Backticks are
@@ -397,7 +397,7 @@ Partial Public Module ModConversao
     ' This is the same conversion-table layout that Get_Sub_Tabelas_Conversao reads. Here the code
     ' is always compared as text, so a numeric code written with a different decimal form will not
     ' match.
-    Get_Segmento_Condutor = GetValorCampoTabela("`id_falcon`", "`conversao_nss`.`cv_segmento_condutor_u`", "`id_seldavio` = '" & Set_String_MySql(pId_Seldavio, False) & "'", 0, False)
+    Get_Segmento_Condutor = GetValorCampoTabela("`id_falcon`", "`conversao_nss`.`cv_segmento_condutor_u`", "`id_useall` = '" & Set_String_MySql(pId_Seldavio, False) & "'", 0, False)
 
   End Function
 

@@ -145,12 +145,12 @@ Partial Public Module ModImportacao
                                     ' region id, together with the UF id. A region that maps to
                                     ' neither will pass on whatever those lookups return for a
                                     ' miss.
-                                    ldb_id_cidade = Get_Cidade(ldb_id_regiao, ldb_id_uf)
-                                    ldb_id_distrito = Get_Distrito(ldb_id_regiao, ldb_id_uf)
+                                    ldb_id_cidade = Get_Cidade(ldb_id_regiao, ldb_id_uf, 0)
+                                    ldb_id_distrito = Get_Distrito(ldb_id_regiao, ldb_id_uf, 0)
                                     ' The neighbourhood is resolved from the legacy neighbourhood
                                     ' id within its region and UF, because legacy neighbourhood
                                     ' ids are joined to the street per region in the query.
-                                    ldb_id_bairro_novo = Get_Bairro(ldb_id_bairro, ldb_id_regiao, ldb_id_regiao, ldb_id_uf)
+                                    ldb_id_bairro_novo = Get_Bairro(ldb_id_bairro, ldb_id_regiao, ldb_id_regiao, ldb_id_uf, 0)
                                     ldb_id_tplogra = Get_Conversao_TpLogra(lstr_tplogra)
                                     ' A result above zero is taken as an existing street to reuse.
                                     ' Zero or less means a new row is inserted with the resolved

@@ -357,9 +357,9 @@ Partial Public Module ModImportacao
                                     ' The transformer key is "IDITRANSFOR-region". The
                                     ' installation's region is tried first, then the unit's
                                     ' IDREGIAO, for example "1234-5".
-                                    Un_transformdor = Get_Un_Transformador_Useall(Idt_it & "-" & Idt_ri)
+                                    Un_transformdor = Get_Un_Transformador_Seldavio(Idt_it & "-" & Idt_ri)
                                     If Un_transformdor = 0 Then
-                                        Un_transformdor = Get_Un_Transformador_Useall(Idt_it & "-" & Idt_regiao)
+                                        Un_transformdor = Get_Un_Transformador_Seldavio(Idt_it & "-" & Idt_regiao)
                                     End If
 
                                     Id_conjunto_eletrico = Get_Id_Conjunto_Eletrico_Un_Transformador(Un_transformdor)

@@ -301,7 +301,7 @@ Partial Public Module ModImportacao
                                     ' joined by a hyphen. For example, 1520 and 3 give "1520-3".
                                     ' The electric set, substation and feeder are all read from
                                     ' that transformer.
-                                    id_un_Transformador = Get_Un_Transformador_Useall(iditransfor & "-" & idregiao)
+                                    id_un_Transformador = Get_Un_Transformador_Seldavio(iditransfor & "-" & idregiao)
                                     Id_Conjunto_Eletrico = Get_Id_Conjunto_Eletrico_Un_Transformador(id_un_Transformador)
                                     Id_Subestacao = Get_Id_Subestacao_Un_Transformador(id_un_Transformador)
                                     Id_Alimentador = Get_id_alimentador_Un_Transformador(id_un_Transformador)

@@ -110,7 +110,7 @@ Partial Public Module ModImportacao
                                     ' otherwise that column gets NULL, and its sigla and
                                     ' description are passed with the same id to
                                     ' Set_String_MySql_Id.
-                                    new_Id_Caracteristica = Get_Caracteristica_Useall(C_IDCARACPOSTES, 0)
+                                    new_Id_Caracteristica = Get_Caracteristica_Seldavio(C_IDCARACPOSTES, 0)
 
                                     new_Sg_Caracteristica = GetValorCampoTabela("sigla", _
                                                                               Integracao.BD_Falcon & "." & CO_Table_Caracteristica, _

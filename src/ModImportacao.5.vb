@@ -135,7 +135,7 @@ Partial Public Module ModImportacao
                                     str_arquivo = IIf(IsDBNull(.Fields("ARQ_SIMBOLO").Value), "", .Fields("ARQ_SIMBOLO").Value)
 
                                     ' Pega próximos dados
-                                    dbl_pn_nox = Get_Caracteristica_Useall(str_id_caracteristica_poste, 0)
+                                    dbl_pn_nox = Get_Caracteristica_Seldavio(str_id_caracteristica_poste, 0)
                                     dbl_pn_noy = 1
                                     dbl_id_regiao_n = Get_Regiao(str_perimetro)
                                     ' Region 3 gives situation 9, and every other region,

@@ -216,7 +216,7 @@ Partial Public Module ModImportacao
                                     str_sigla_barramento = ""
 
                                     'subestação
-                                    dbl_id_subestacao = Get_Subestacao_Useall(str_id_antigo_subestacao)
+                                    dbl_id_subestacao = Get_Subestacao_Seldavio(str_id_antigo_subestacao)
 
                                     'região
                                     dbl_id_ponto_notavel = Get_Ponto_Notavel_Subestacao(dbl_id_subestacao)

@@ -19,7 +19,7 @@ Partial Public Class frm_Relacao_Tabelas
     ''' handler.
     ''' </summary>
     Private Sub btn_Eq_Transformador_Click(sender As Object, e As EventArgs) Handles btn_Eq_Transformador.Click
-        Importar_Eq_Transformador_Ixrora()
+        Importar_Eq_Transformador_Indra()
     End Sub
 
 #End Region

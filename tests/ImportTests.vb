@@ -1,0 +1,85 @@
+Imports System.Reflection
+Imports Falcon_Sup
+Imports Falcon_Cad
+
+'// The legacy migration (frm_Importa_Dados_Novo, "sequence" button) against the Oracle stand-in (stubs/oracle):
+'// the test writes a few E2 rows, runs one step twice and reads the MariaDB rows back.
+Public Class ImportTests
+
+    Public Sub New()
+        If Clas_MySQL.Adodb_Connection.State <> 1 Then Assert.Equal("", Mod_Start.Connect_Database())
+    End Sub
+
+    '// Runs the sequence with only pStep checked and the mapping checks skipped (Chk_Secreto), as a user
+    '// would; returns the warnings box.
+    Private Shared Function Run_Step(pStep As String) As String
+        Using lfrm As New frm_Importa_Dados_Novo
+            CType(lfrm.Controls.Find("chk_Marca_Desmarca_Todos", True)(0), CheckBox).Checked = False
+            For Each lstr_Name In {pStep, "Chk_Secreto"}
+                CType(lfrm.Controls.Find(lstr_Name, True)(0), CheckBox).Checked = True
+            Next
+            GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lfrm.Controls.Find("btn_Inicia_Importacao_Na_Sequencia", True)(0), {EventArgs.Empty})
+            Dim lstr_Avisos = lfrm.Controls.Find("txt_Erro_Importacao", True)(0).Text
+            Assert.True(lstr_Avisos.Contains("Conversão Finaliza!"), lstr_Avisos)
+            Return lstr_Avisos
+        End Using
+    End Function
+
+    Private Shared Function Rows(pSql As String, ParamArray pValues() As Object) As DataTable
+        Dim lrs As New ADODB.Recordset
+        Assert.True(Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues))
+        Return lrs.ToDataTable
+    End Function
+
+    '// A legacy code map as frm_Converte_Tabelas makes it: conversao_nss.cv_<key>_u (id_falcon, id_useall).
+    Private Shared Sub Map(pKey As String, pId_Falcon As Integer, pCode As String)
+        Clas_MySQL.Adodb_Connection.Execute("CREATE TABLE IF NOT EXISTS `conversao_nss`.`cv_" & pKey & "_u` (`id` int(11) NOT NULL AUTO_INCREMENT, `id_falcon` bigint(1) NOT NULL DEFAULT '0', `id_useall` varchar(100) NOT NULL DEFAULT '', PRIMARY KEY (`id`), UNIQUE KEY `iuk_id_useall` (`id_useall`))")
+        Clas_MySQL.Execute_Parameters("REPLACE INTO `conversao_nss`.`cv_" & pKey & "_u` (`id_falcon`, `id_useall`) VALUES (?, ?)", pId_Falcon, pCode)
+    End Sub
+
+    <Fact>
+    Public Sub Lookup_Table_Manufacturers_Are_Imported_And_Replaced_On_A_Second_Run()
+        Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.FABRICANTES")
+        Clas_MySQL.Execute_Parameters("INSERT INTO E2.FABRICANTES (IDFABRICANTE, NOME) VALUES ('WEG', ?), ('ITB', 'Itaipu')", "WEG Equipamentos")
+        Run_Step("chk_Importa_Fabricante")
+        Clas_MySQL.Execute_Parameters("UPDATE E2.FABRICANTES SET NOME = ? WHERE IDFABRICANTE = 'WEG'", "WEG S.A.")
+        Run_Step("chk_Importa_Fabricante")
+        Dim ltbl = Rows("SELECT `sigla`, `descricao`, `id_tipo_pessoa` FROM `fabricante` ORDER BY `sigla`")
+        Assert.Equal(2, ltbl.Rows.Count)
+        Assert.Equal("WEG S.A.", ltbl.Rows(1)("descricao"))
+        Assert.Equal(2, CInt(ltbl.Rows(0)("id_tipo_pessoa")))
+    End Sub
+
+    <Fact>
+    Public Sub Network_Substation_Takes_Its_Type_Through_The_Code_Map()
+        Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.SUBESTACOES")
+        Clas_MySQL.Execute_Parameters("INSERT INTO E2.SUBESTACOES (GID, IDSUBESTACAO, TIPO, NOME, IDREGIAO, RESISTENCIA_MALHA) VALUES (1, 'SE01', 7, ?, 1, 2.5)", "Centro")
+        Map("tipo_subestacao", 3, "7")
+        Run_Step("chk_Importa_Subestacao")
+        Run_Step("chk_Importa_Subestacao")
+        Dim ltbl = Rows("SELECT `sigla`, `descricao`, `id_antigo`, `id_tipo_subestacao`, `vl_r1` FROM `subestacao`")
+        Assert.Equal(1, ltbl.Rows.Count)
+        Assert.Equal("Centro", ltbl.Rows(0)("descricao"))
+        Assert.Equal("SE01", CStr(ltbl.Rows(0)("id_antigo")))
+        Assert.Equal(3, CInt(ltbl.Rows(0)("id_tipo_subestacao")))
+        Assert.Equal(2.5, CDbl(ltbl.Rows(0)("vl_r1")))
+    End Sub
+
+    <Fact>
+    Public Sub Equipment_Capacitor_Fills_Its_Extension_Tables()
+        Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.EQ_CAPACITOR")
+        Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.ICAPACITORA")
+        Clas_MySQL.Execute_Parameters("INSERT INTO E2.EQ_CAPACITOR (IDEQCAPACITOR, IDICAPACITORA, IDREGIAO, LOCALEQUIPTO, SERIAL, MODELO, DATA_FABRICACAO, POTENCIA, ATIVO) VALUES (40, 9, 1, 'R', ?, 'BC-300', '2015-06-01 10:00:00', 300, 'S')", "4711")
+        Map("posicao_eq_compensador_reativo", 2, "R")
+        Run_Step("chk_Importa_Compensador_Reativo_Eq_Un")
+        Run_Step("chk_Importa_Compensador_Reativo_Eq_Un")
+        Dim ltbl = Rows("SELECT e.`id`, e.`id_antigo`, e.`id_antigo_un_compensador_reativo`, e.`id_posicao_eq_compensador_reativo`, o.`modelo`, o.`nr_serie`, o.`dt_fabricacao`" &
+                        " FROM `eq_compensador_reativo` e JOIN `eq_compensador_reativo_del` d ON d.`id` = e.`id` JOIN `eq_compensador_reativo_dlo` o ON o.`id` = e.`id` JOIN `eq_compensador_reativo_pat` p ON p.`id` = e.`id`")
+        Assert.Equal(1, ltbl.Rows.Count)
+        Assert.Equal("9-1", CStr(ltbl.Rows(0)("id_antigo_un_compensador_reativo")))
+        Assert.Equal(2, CInt(ltbl.Rows(0)("id_posicao_eq_compensador_reativo")))
+        Assert.Equal(4711, CInt(ltbl.Rows(0)("nr_serie")))
+        Assert.Equal(#6/1/2015 10:00:00 AM#, CDate(ltbl.Rows(0)("dt_fabricacao")))
+    End Sub
+
+End Class
