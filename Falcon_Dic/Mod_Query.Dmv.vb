@@ -53,8 +53,8 @@ Partial Public Module Mod_Query
         Next
         If lCols.Contains("id_usuario") Then lOut("id_usuario") = Val(Clas_Main.Usuario.Id & "")
         If lCols.Contains("data_hora_usuario") Then lOut("data_hora_usuario") = Now
-        If pInsert AndAlso lCols.Contains("dt_cadastro") AndAlso Not lOut.ContainsKey("dt_cadastro") Then lOut("dt_cadastro") = Now
-        If pInsert AndAlso lCols.Contains("ativo") AndAlso Not lOut.ContainsKey("ativo") Then lOut("ativo") = 1
+        If pInsert AndAlso lCols.Contains("dt_cadastro") AndAlso IsDBNull(If(Mv_Get(lOut, "dt_cadastro"), DBNull.Value)) Then lOut("dt_cadastro") = Now
+        If pInsert AndAlso lCols.Contains("ativo") AndAlso IsDBNull(If(Mv_Get(lOut, "ativo"), DBNull.Value)) Then lOut("ativo") = 1
         Return lOut
     End Function
 
@@ -104,6 +104,12 @@ Partial Public Module Mod_Query
         If pValue Is Nothing OrElse IsDBNull(pValue) OrElse Not IsDate(pValue) Then Return Nothing
         If Year(CDate(pValue)) <= 1900 Then Return Nothing
         Return CDate(pValue)
+    End Function
+
+    '// Valor de célula das grades, que vem do texto da janela: vazio = não informado; data dd/MM/yyyy (01/01/1900 = não informada).
+    Private Function Mv_Cell(ByVal pCell As DataGridViewCell) As Object
+        If pCell.OwningColumn.Name.StartsWith("dt_") Then Return Mv_Date(pCell.Value)
+        Return If(TypeOf pCell.Value Is String AndAlso CStr(pCell.Value).Trim = "", Nothing, pCell.Value)
     End Function
 
     Private Sub Mv_Begin()
@@ -283,7 +289,7 @@ Partial Public Module Mod_Query
             If lRow.IsNewRow Then Continue For
             Dim lValues As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
             For Each lCell As DataGridViewCell In lRow.Cells
-                If lCell.OwningColumn.Name.ToLower <> "id" Then lValues(lCell.OwningColumn.Name) = lCell.Value
+                If lCell.OwningColumn.Name.ToLower <> "id" Then lValues(lCell.OwningColumn.Name) = Mv_Cell(lCell)
             Next
             lValues("id_" & pItem & "_dmv") = pIdDmv
             Mv_Insert(pTable, lValues)
@@ -301,7 +307,7 @@ Partial Public Module Mod_Query
                     If lRow.IsNewRow OrElse Mv_Num(lRow.Cells("id_" & pItem).Value) <= 0 Then Continue For
                     Dim lValues As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
                     For Each lCell As DataGridViewCell In lRow.Cells
-                        lValues(lCell.OwningColumn.Name) = lCell.Value
+                        lValues(lCell.OwningColumn.Name) = Mv_Cell(lCell)
                     Next
                     lValues.Remove("id")
                     Dim lIsInstall As Boolean = lGrid Is pInstall

@@ -95,17 +95,21 @@ Public Class DicEngineTests
 
     <Fact>
     Public Sub Search_Table_Dinamic_Returns_The_Chosen_Row()
+        '//Linha própria, com descrição que só ela tem: o filtro deixa só ela na grade
+        Dim lstr_Desc As String = "Pesquisa " & Guid.NewGuid.ToString("N")
+        Clas_MySQL.Execute_Parameters("INSERT INTO tipo_tensao (descricao, valor, ativo) VALUES (?, 13.8, 1)", lstr_Desc)
         Dim f As Form = Open("Tipo_Tensao")
-        Dim ldbl_Id As Double = CDbl(Db("SELECT MAX(id) FROM tipo_tensao"))
+        Dim ldbl_Id As Double = CDbl(Db("SELECT id FROM tipo_tensao WHERE descricao = ?", lstr_Desc))
         iobj_Answers.Enqueue(Function(s)
                                  If s.Controls.Find("Txt_Filtro", True).Length = 0 Then Return False
-                                 s.Controls.Find("Txt_Filtro", True)(0).Text = ldbl_Id.ToString
+                                 s.Controls.Find("Txt_Filtro", True)(0).Text = lstr_Desc
                                  CType(s.Controls.Find("Btn_Ok", True)(0), Button).PerformClick()
                                  Return True
                              End Function)
         Click(f, "Localizar")
         Assert.Equal(ldbl_Id, Val(Ctrl(f, "Txt_Id").Text))
         f.Owner.Close()
+        Clas_MySQL.Execute_Parameters("DELETE FROM tipo_tensao WHERE id = ?", ldbl_Id)
     End Sub
 
     <Fact>
@@ -119,6 +123,8 @@ Public Class DicEngineTests
         '//Id digitado: ao sair da caixa o bloco traz sigla e descrição
         Dim ltxt As Control = Ctrl(f, "Txt_Id_Regiao")
         ltxt.Text = ldbl_Typed.ToString
+        '//A tecla digitada passa pela janela (KeyPreview), que religa a pesquisa ao sair da caixa
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(Keys.D0)})
         GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ltxt, {EventArgs.Empty})
         Assert.Equal("T2", Ctrl(f, "Txt_Sg_Regiao").Text)
         Assert.Equal("Teste digitada", Ctrl(f, "Txt_Ds_Regiao").Text)

@@ -54,7 +54,9 @@ Public Class DicMovementTests
         Dim lUnit, lOld, lNew, lPat_Det As Double
         Meters(lUnit, lOld, lNew, lPat_Det)
         Mod_Query.Add_Eq_Meterage_Dmv(lNew, lOld, lUnit, #3/10/2024#, #3/10/2024#, Clas_Objetos.CO_Rule_Mov_Eq_Replace, 1, 1, False, 1, 1, "", 0)
-        Dim lId As Double = CDbl(Db("SELECT `id` FROM `eq_medidor_dmv` WHERE `id_eq_medidor` = ?", lNew))
+        Dim lId As Double = CDbl(Db("SELECT MAX(`id`) FROM `eq_medidor_dmv` WHERE `id_eq_medidor` = ?", lNew))
+        '// Estornos de uma execução anterior a uma recarga de eq_medidor_dmv apontariam para o mesmo id.
+        Clas_MySQL.Execute_Parameters("DELETE FROM `controle_dmv` WHERE `id_dmv` = ? AND `tabela` = 'eq_medidor_dmv'", lId)
 
         '// Os passos de Frm_Movimento_Controle_Dmv.Reverse_Dmv para o medidor.
         Assert.True(Mod_Query.Add_Control_Dmv(lId, "eq_medidor_dmv", Mod_Business_Rules.Id_Type_Movement_Situation_Reverse, 1, "estorno", 0))
@@ -86,7 +88,7 @@ Public Class DicMovementTests
 
         Assert.Equal(Mod_Business_Rules.Id_Segment_Lower_Voltage_Situation_Installed, CDbl(Db("SELECT `id_situacao_segmento_baixa_tensao` FROM `segmento_baixa_tensao` WHERE `id` = ?", lNew)))
         Assert.Equal(4.0, CDbl(Db("SELECT `id_situacao_segmento_baixa_tensao` FROM `segmento_baixa_tensao` WHERE `id` = ?", lOld)))
-        Assert.Equal(CDbl(lGrids(0).Rows(0).Cells("id").Value), CDbl(Db("SELECT `id_parent` FROM `segmento_baixa_tensao_dmv` WHERE `id_segmento_baixa_tensao` = ?", lOld)))
+        Assert.Equal(CDbl(lGrids(0).Rows(0).Cells("id").Value), CDbl(Db("SELECT `id_parent` FROM `segmento_baixa_tensao_dmv` WHERE `id` = ? AND `id_segmento_baixa_tensao` = ?", lGrids(1).Rows(0).Cells("id").Value, lOld)))
     End Sub
 
     <Fact>

@@ -48,8 +48,9 @@ Public Class EventsMovementTests
         Return iobj_Owner.OwnedForms.Last
     End Function
 
-    '// Como o usuário ao sair da caixa depois de digitar.
+    '// Como o usuário: entra na caixa, digita e sai dela.
     Private Shared Sub Type(pBox As TextBox, pText As Object)
+        GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pBox, {EventArgs.Empty})
         pBox.Text = CStr(pText)
         GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pBox, {EventArgs.Empty})
     End Sub
@@ -96,6 +97,7 @@ Public Class EventsMovementTests
         lfrm.Txt_Id_Tipo_Pnt_Movimento.Text = Mod_Business_Rules.Id_Type_Pnt_Moviment_Emergency
         lfrm.Txt_Id_Tipo_Pnt_Mov_Clas.Text = "1"
         lfrm.Txt_Id_Tipo_Pnt_Causas.Text = "1"
+        lfrm.Txt_Id_Tipo_Motivo_Movimento.Text = "1"
         lfrm.Btn_Adiciona_Segmento_Media_Tensao_Retirar.PerformClick()
         lfrm.Tsp_Barra_Opcoes_Tsb_Salvar.PerformClick()
 

@@ -4,7 +4,7 @@ Imports Falcon_Sup
 '// Issue 9: the windows whose designer part was missing open with every declared control created and placed.
 Public Class LayoutTests
 
-    <Fact(Skip:="enabled by the lead when the windows' code and the engine are in the build")>
+    <Fact>
     Public Sub Windows_Without_Designer_Create_And_Place_Every_Declared_Control()
         Test_Connection.Connect()
         Dim lasm As Assembly = GetType(Falcon_Cad.Frm_Cadastro_Ponto_Iluminacao).Assembly
