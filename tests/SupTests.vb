@@ -50,7 +50,9 @@ Public Class SupTests
     <Fact>
     Public Sub Oracle_Read_Runs_The_Vertices_Query_On_The_Stand_In()
         Clas_MySQL.Adodb_Connection.Execute("CREATE DATABASE IF NOT EXISTS E2")
-        Assert.True(Clas_Oracle.Connect_Oracle("MySqlConnector", "127.0.0.1:3306", "falcon", "falcon"))
+        With Clas_Oracle
+            Assert.True(.Connect_Oracle(.Oracle_Driver, .Oracle_Tnsnames, .Oracle_User_Name, .Oracle_Password))
+        End With
         Try
             '// Oracle text as the importers write it: || concatenation, DUAL, and the vertices of SIMBOLO
             Dim lrs As New ADODB.Recordset
