@@ -50,9 +50,7 @@ Public Class SupTests
     <Fact>
     Public Sub Oracle_Read_Runs_The_Vertices_Query_On_The_Stand_In()
         Clas_MySQL.Adodb_Connection.Execute("CREATE DATABASE IF NOT EXISTS E2")
-        With Clas_Oracle
-            Assert.True(.Connect_Oracle(.Oracle_Driver, .Oracle_Tnsnames, .Oracle_User_Name, .Oracle_Password))
-        End With
+        Assert.True(Clas_Oracle.Connect_Oracle(Clas_Oracle.Oracle_Driver, Clas_Oracle.Oracle_Tnsnames, Clas_Oracle.Oracle_User_Name, Clas_Oracle.Oracle_Password))
         Try
             '// Oracle text as the importers write it: || concatenation, DUAL, and the vertices of SIMBOLO
             Dim lrs As New ADODB.Recordset
