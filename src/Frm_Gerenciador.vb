@@ -10,6 +10,8 @@ Public Class Frm_Gerenciador
     Private ReadOnly iMns_Menu As New MenuStrip
     Private ReadOnly iTsmi_Janelas As New ToolStripMenuItem("&Janelas")
     Private iFrm_Aberta As Form
+    '// Windows that edit rows of their owner's record: they open from Frm_Cadastro_Ponto_Notavel's toolbar.
+    Private ReadOnly iarr_Janelas_Do_Dono() As String = {"Frm_Cadastro_Ponto_Notavel_Estruturas", "Frm_Cadastro_Ponto_Notavel_Protecoes", "Frm_Cadastro_Ponto_Notavel_Usuo_Mutuo"}
 
     Public Sub New()
         Me.Name = CO_Form_Manager
@@ -29,10 +31,18 @@ Public Class Frm_Gerenciador
     Private Sub Add_Menu(pTexto As String, pTypes As IEnumerable(Of Type), pPrefixo As String, pNome As String, pRota As Action(Of Form, Object, Call_Forms), Optional pDireto As Boolean = True)
         Dim lTsmi_Menu As New ToolStripMenuItem(pTexto)
         For Each lType As Type In pTypes
-            If lType.GetConstructor({GetType(Call_Forms)}) Is Nothing AndAlso lType.GetConstructor(Type.EmptyTypes) Is Nothing Then Continue For
+            If lType.GetConstructor({GetType(Call_Forms)}) Is Nothing AndAlso lType.GetConstructor(Type.EmptyTypes) Is Nothing OrElse iarr_Janelas_Do_Dono.Contains(lType.Name) Then Continue For
             Dim lstr_Janela As String = lType.Name.Substring(pPrefixo.Length)
             Dim lTsmi_Item As New ToolStripMenuItem(lstr_Janela.Replace("_", " ")) With {.Name = pNome & lstr_Janela, .Tag = lType}
-            AddHandler lTsmi_Item.Click, Sub(sender As Object, e As EventArgs) Open_Form(sender, pRota, pDireto)
+            '// A movement window does the movement that its Rule_Mov names: one sub-item per rule.
+            Dim larr_Regras() As String = If(Not lType.Name.EndsWith("_Dmv") OrElse lType Is GetType(Frm_Movimento_Controle_Dmv), {""},
+                                           If(lType Is GetType(Frm_Movimento_Un_Consumidor_Dmv), {CO_Rule_Mov_Un_Consumer_Turn_On, CO_Rule_Mov_Un_Consumer_Turn_Off},
+                                              {CO_Rule_Mov_Eq_Install, CO_Rule_Mov_Eq_Remove, CO_Rule_Mov_Eq_Replace}))
+            For Each lstr_Regra As String In larr_Regras
+                Dim lTsmi_Regra As ToolStripMenuItem = If(lstr_Regra.Length = 0, lTsmi_Item, New ToolStripMenuItem(Get_First_ToUpper(lstr_Regra)))
+                AddHandler lTsmi_Regra.Click, Sub(sender As Object, e As EventArgs) Open_Form(lTsmi_Item, pRota, pDireto, lstr_Regra)
+                If lTsmi_Regra IsNot lTsmi_Item Then lTsmi_Item.DropDownItems.Add(lTsmi_Regra)
+            Next
             lTsmi_Menu.DropDownItems.Add(lTsmi_Item)
         Next
         iMns_Menu.Items.Add(lTsmi_Menu)
@@ -40,8 +50,8 @@ Public Class Frm_Gerenciador
 
     '// Opens the window through its route; a window that the route does not list is created directly
     '// (the list route makes no callback, and Define_Form lists every list window).
-    Public Sub Open_Form(sender As ToolStripMenuItem, pRota As Action(Of Form, Object, Call_Forms), pDireto As Boolean)
-        Dim lCall_Forms As New Call_Forms With {.Method_Add_Form_List = "Method_Add_Form_List", .Method_Exclude_Form_List = "Method_Exclude_Form_List"}
+    Public Sub Open_Form(sender As ToolStripMenuItem, pRota As Action(Of Form, Object, Call_Forms), pDireto As Boolean, Optional pRegra As String = "")
+        Dim lCall_Forms As New Call_Forms With {.Method_Add_Form_List = "Method_Add_Form_List", .Method_Exclude_Form_List = "Method_Exclude_Form_List", .Rule_Mov = pRegra}
         iFrm_Aberta = Nothing
         If pRota IsNot Nothing Then pRota(Me, sender, lCall_Forms)
         If iFrm_Aberta Is Nothing AndAlso pDireto Then
