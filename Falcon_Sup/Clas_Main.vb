@@ -82,10 +82,10 @@ Public Module Clas_Main
 #End Region
 
 #Region "Lookups"
-    '// One column of the first row matching the WHERE text (table text as given, e.g. "db.`table`"); the
+    '// One column of the first row matching the WHERE text (none when empty; table text as given, e.g. "db.`table`"); the
     '// default when there is no row, the value is NULL or the query failed (pShow_Message: the error is shown).
     Public Function GetValorCampoTabela(pField As String, pTable As String, pCriterion As String, pDefault As Object, Optional pShow_Message As Boolean = False) As Object
-        Return Clas_MySQL.Get_Scalar("SELECT " & pField & " FROM " & pTable & " WHERE " & pCriterion & " LIMIT 1", pDefault, pShow_Message)
+        Return Clas_MySQL.Get_Scalar("SELECT " & pField & " FROM " & pTable & If((pCriterion & "").Trim.Length = 0, "", " WHERE " & pCriterion) & " LIMIT 1", pDefault, pShow_Message)
     End Function
 
     '// True when a row matches the WHERE text.

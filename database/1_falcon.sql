@@ -189,7 +189,7 @@ CREATE TABLE IF NOT EXISTS conjunto_medicao (
   sg_tipo_local_instalacao VARCHAR(100), ds_tipo_local_instalacao TEXT, id_tipo_meio_isolante INT,
   sg_tipo_meio_isolante VARCHAR(100), ds_tipo_meio_isolante TEXT, id_tipo_tensao INT, ds_tipo_tensao TEXT,
   vl_tipo_tensao DECIMAL(15,4), id_tipo_unidade INT, sg_tipo_unidade VARCHAR(100), ds_tipo_unidade TEXT,
-  massa DECIMAL(15,4), modelo VARCHAR(100), nr_serie INT, posicao INT, t_angulo DOUBLE, t_fixar TINYINT(1) DEFAULT 0,
+  massa DECIMAL(15,4), modelo VARCHAR(100), nr_serie VARCHAR(100), posicao INT, t_angulo DOUBLE, t_fixar TINYINT(1) DEFAULT 0,
   t_nox DOUBLE, t_noy DOUBLE, texto TEXT, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
   dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Conjunto de Medição';
@@ -210,7 +210,7 @@ CREATE TABLE IF NOT EXISTS conjunto_medicao_dmv (
   sg_tipo_conjunto_medicao_old VARCHAR(100), ds_tipo_conjunto_medicao_old TEXT, id_tipo_conjunto_medicao_new INT,
   sg_tipo_conjunto_medicao_new VARCHAR(100), ds_tipo_conjunto_medicao_new TEXT, id_tipo_motivo_movimento INT,
   sg_tipo_motivo_movimento VARCHAR(100), ds_tipo_motivo_movimento TEXT, id_un_consumidor INT, ds_un_consumidor TEXT,
-  nr_serie_old INT, nr_serie_new INT, observacao TEXT, ordem_laudo_almox INT, ordem_saida_almox INT, parecer TEXT,
+  nr_serie_old VARCHAR(100), nr_serie_new VARCHAR(100), observacao TEXT, ordem_laudo_almox INT, ordem_saida_almox INT, parecer TEXT,
   pat_det_cod_ordem_bd_vida VARCHAR(100), pat_det_cod_ordem_bd_vida_old VARCHAR(100),
   pat_det_modelo_ordem_bd_vida VARCHAR(100), pat_det_modelo_ordem_bd_vida_old VARCHAR(100),
   pat_det_sub_ordem_bd_vida VARCHAR(100), pat_det_sub_ordem_bd_vida_old VARCHAR(100), sequencia_os INT,
@@ -276,7 +276,7 @@ CREATE TABLE IF NOT EXISTS eq_compensador_reativo (
   ds_tipo_classe_tensao TEXT, vl_tipo_classe_tensao DECIMAL(15,4), id_tipo_fase_conexao INT,
   sg_tipo_fase_conexao VARCHAR(100), ds_tipo_fase_conexao TEXT, id_tipo_potencia_reativa INT,
   ds_tipo_potencia_reativa TEXT, vl_tipo_potencia_reativa DECIMAL(15,4), id_tipo_tensao INT, ds_tipo_tensao TEXT,
-  vl_tipo_tensao DECIMAL(15,4), modelo VARCHAR(100), nr_serie INT, odi VARCHAR(100), qt_fases INT, sc VARCHAR(100),
+  vl_tipo_tensao DECIMAL(15,4), modelo VARCHAR(100), nr_serie VARCHAR(100), odi VARCHAR(100), qt_fases INT, sc VARCHAR(100),
   ti VARCHAR(100), tuc VARCHAR(100), uar VARCHAR(100), nf_serie VARCHAR(100), padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME, KEY (id_antigo)
@@ -296,7 +296,7 @@ CREATE TABLE IF NOT EXISTS eq_compensador_reativo_dlo (
   ds_conjunto_eletrico TEXT, id_distribuidora INT, sg_distribuidora VARCHAR(100), ds_distribuidora TEXT,
   id_fabricante INT, sg_fabricante VARCHAR(100), ds_fabricante TEXT, id_material_almox INT, ds_material_almox TEXT,
   id_proprietario INT, sg_proprietario VARCHAR(100), ds_proprietario TEXT, id_regiao INT, id_subestacao INT,
-  sg_subestacao VARCHAR(100), ds_subestacao TEXT, modelo VARCHAR(100), nr_serie INT
+  sg_subestacao VARCHAR(100), ds_subestacao TEXT, modelo VARCHAR(100), nr_serie VARCHAR(100)
 ) COMMENT='Cadastro de Equipamento de Compensador Reativo - Dados de Localização';
 CREATE TABLE IF NOT EXISTS eq_compensador_reativo_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, analise_laudo TEXT, analise_requisicao TEXT, class_comercial TEXT,
@@ -317,7 +317,7 @@ CREATE TABLE IF NOT EXISTS eq_compensador_reativo_dmv (
   sg_tipo_motivo_movimento VARCHAR(100), ds_tipo_motivo_movimento TEXT, id_tipo_potencia_reativa_old INT,
   ds_tipo_potencia_reativa_old TEXT, vl_tipo_potencia_reativa_old DECIMAL(15,4), id_tipo_potencia_reativa_new INT,
   ds_tipo_potencia_reativa_new TEXT, vl_tipo_potencia_reativa_new DECIMAL(15,4), id_un_compensador_reativo INT,
-  ds_un_compensador_reativo TEXT, in_un_compensador_reativo TEXT, nr_serie_old INT, nr_serie_new INT,
+  ds_un_compensador_reativo TEXT, in_un_compensador_reativo TEXT, nr_serie_old VARCHAR(100), nr_serie_new VARCHAR(100),
   observacao TEXT, ordem_laudo_almox INT, ordem_saida_almox INT, parecer TEXT,
   pat_det_cod_ordem_bd_vida VARCHAR(100), pat_det_cod_ordem_bd_vida_old VARCHAR(100),
   pat_det_modelo_ordem_bd_vida VARCHAR(100), pat_det_modelo_ordem_bd_vida_old VARCHAR(100),
@@ -363,7 +363,7 @@ CREATE TABLE IF NOT EXISTS eq_medidor (
   id_conjunto_eletrico INT, sg_conjunto_eletrico VARCHAR(100), ds_conjunto_eletrico TEXT, id_distribuidora INT,
   sg_distribuidora VARCHAR(100), ds_distribuidora TEXT, id_regiao INT, sg_regiao VARCHAR(100), ds_regiao TEXT,
   id_subestacao INT, sg_subestacao VARCHAR(100), ds_subestacao TEXT, modelo VARCHAR(100),
-  novo_medicao_del TINYINT(1) DEFAULT 0, novo_medicao_dlo TINYINT(1) DEFAULT 0, nr_digitos INT, nr_serie INT,
+  novo_medicao_del TINYINT(1) DEFAULT 0, novo_medicao_dlo TINYINT(1) DEFAULT 0, nr_digitos INT, nr_serie VARCHAR(100),
   odi VARCHAR(100), sc VARCHAR(100), ti VARCHAR(100), tuc VARCHAR(100), uar VARCHAR(100),
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME, KEY (id_antigo)
@@ -381,7 +381,7 @@ CREATE TABLE IF NOT EXISTS eq_medidor_dlo (
   dt_compra DATETIME, dt_fabricacao DATETIME, dt_inspencao DATETIME, dt_instalacao DATETIME,
   dt_movimentacao DATETIME, dt_retirado DATETIME, id_alimentador INT, id_conjunto_eletrico INT, id_distribuidora INT,
   id_fabricante INT, id_material_almox INT, id_proprietario INT, id_regiao INT, id_subestacao INT,
-  modelo VARCHAR(100), novo_medicao_dlo TINYINT(1) DEFAULT 0, nr_digitos INT, nr_serie INT
+  modelo VARCHAR(100), novo_medicao_dlo TINYINT(1) DEFAULT 0, nr_digitos INT, nr_serie VARCHAR(100)
 ) COMMENT='Cadastro de Equipamento Medidor - Dados de Localização';
 CREATE TABLE IF NOT EXISTS eq_medidor_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, dt_movimento DATETIME, id_eq_medidor INT, sg_eq_medidor VARCHAR(100),
@@ -446,7 +446,7 @@ CREATE TABLE IF NOT EXISTS eq_regulador (
   id_tipo_fase_conexao_secundaria INT, sg_tipo_fase_conexao_secundaria VARCHAR(100),
   ds_tipo_fase_conexao_secundaria TEXT, id_tipo_fases_polos INT, sg_tipo_fases_polos VARCHAR(100),
   ds_tipo_fases_polos TEXT, id_tipo_potencia_aparente INT, ds_tipo_potencia_aparente TEXT,
-  vl_tipo_potencia_aparente DECIMAL(15,4), modelo VARCHAR(100), nr_serie INT, odi VARCHAR(100),
+  vl_tipo_potencia_aparente DECIMAL(15,4), modelo VARCHAR(100), nr_serie VARCHAR(100), odi VARCHAR(100),
   pw_cobre DECIMAL(15,4), pw_ferro DECIMAL(15,4), qt_fases INT, sc VARCHAR(100), ti VARCHAR(100), tuc VARCHAR(100),
   uar VARCHAR(100), vl_r DECIMAL(15,4), vl_tr DECIMAL(15,4), vl_xhl DECIMAL(15,4), nf_serie VARCHAR(100),
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
@@ -470,7 +470,7 @@ CREATE TABLE IF NOT EXISTS eq_regulador_dlo (
   ds_conjunto_eletrico TEXT, id_distribuidora INT, sg_distribuidora VARCHAR(100), ds_distribuidora TEXT,
   id_fabricante INT, sg_fabricante VARCHAR(100), ds_fabricante TEXT, id_material_almox INT, ds_material_almox TEXT,
   id_proprietario INT, sg_proprietario VARCHAR(100), ds_proprietario TEXT, id_regiao INT, id_subestacao INT,
-  sg_subestacao VARCHAR(100), ds_subestacao TEXT, modelo VARCHAR(100), nr_serie INT
+  sg_subestacao VARCHAR(100), ds_subestacao TEXT, modelo VARCHAR(100), nr_serie VARCHAR(100)
 ) COMMENT='Cadastro de Equipamento Regulador - Dados de Localização';
 CREATE TABLE IF NOT EXISTS eq_regulador_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, analise_laudo TEXT, analise_requisicao TEXT, class_comercial TEXT,
@@ -489,7 +489,7 @@ CREATE TABLE IF NOT EXISTS eq_regulador_dmv (
   sg_tipo_motivo_movimento VARCHAR(100), ds_tipo_motivo_movimento TEXT, id_tipo_potencia_aparente_old INT,
   ds_tipo_potencia_aparente_old TEXT, vl_tipo_potencia_aparente_old DECIMAL(15,4), id_tipo_potencia_aparente_new INT,
   ds_tipo_potencia_aparente_new TEXT, vl_tipo_potencia_aparente_new DECIMAL(15,4), id_un_regulador INT,
-  ds_un_regulador TEXT, in_un_regulador TEXT, nr_serie_old INT, nr_serie_new INT, observacao TEXT,
+  ds_un_regulador TEXT, in_un_regulador TEXT, nr_serie_old VARCHAR(100), nr_serie_new VARCHAR(100), observacao TEXT,
   ordem_laudo_almox INT, ordem_saida_almox INT, parecer TEXT, pat_det_cod_ordem_bd_vida VARCHAR(100),
   pat_det_cod_ordem_bd_vida_old VARCHAR(100), pat_det_modelo_ordem_bd_vida VARCHAR(100),
   pat_det_modelo_ordem_bd_vida_old VARCHAR(100), pat_det_sub_ordem_bd_vida VARCHAR(100),
@@ -539,7 +539,7 @@ CREATE TABLE IF NOT EXISTS eq_seccionador (
   id_tipo_corrente INT, ds_tipo_corrente TEXT, vl_tipo_corrente DECIMAL(15,4), id_tipo_fase_conexao INT,
   sg_tipo_fase_conexao VARCHAR(100), ds_tipo_fase_conexao TEXT, id_tipo_fases_polos INT,
   sg_tipo_fases_polos VARCHAR(100), ds_tipo_fases_polos TEXT, id_tipo_meio_isolante INT,
-  sg_tipo_meio_isolante VARCHAR(100), ds_tipo_meio_isolante TEXT, modelo VARCHAR(100), nr_serie INT,
+  sg_tipo_meio_isolante VARCHAR(100), ds_tipo_meio_isolante TEXT, modelo VARCHAR(100), nr_serie VARCHAR(100),
   odi VARCHAR(100), qt_fases INT, sc VARCHAR(100), ti VARCHAR(100), tuc VARCHAR(100), uar VARCHAR(100),
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME, KEY (id_antigo)
@@ -565,7 +565,7 @@ CREATE TABLE IF NOT EXISTS eq_seccionador_dlo (
   ds_conjunto_eletrico TEXT, id_distribuidora INT, sg_distribuidora VARCHAR(100), ds_distribuidora TEXT,
   id_fabricante INT, sg_fabricante VARCHAR(100), ds_fabricante TEXT, id_material_almox INT, ds_material_almox TEXT,
   id_proprietario INT, sg_proprietario VARCHAR(100), ds_proprietario TEXT, id_regiao INT, id_subestacao INT,
-  sg_subestacao VARCHAR(100), ds_subestacao TEXT, modelo VARCHAR(100), nr_serie INT, numero_serie INT
+  sg_subestacao VARCHAR(100), ds_subestacao TEXT, modelo VARCHAR(100), nr_serie VARCHAR(100), numero_serie INT
 ) COMMENT='Cadastro de Equipamento Seccionador - Dados de Localização';
 CREATE TABLE IF NOT EXISTS eq_seccionador_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, analise_laudo TEXT, analise_requisicao TEXT, class_comercial TEXT,
@@ -597,7 +597,7 @@ CREATE TABLE IF NOT EXISTS eq_seccionador_dmv (
   sg_tipo_pnt_movimento VARCHAR(100), ds_tipo_pnt_movimento TEXT, id_un_compensador_reativo INT,
   ds_un_compensador_reativo TEXT, in_un_compensador_reativo TEXT, id_un_regulador INT, ds_un_regulador TEXT,
   in_un_regulador TEXT, id_un_seccionador INT, ds_un_seccionador TEXT, in_un_seccionador TEXT,
-  id_un_transformador INT, ds_un_transformador TEXT, in_un_transformador TEXT, nr_serie_old INT, nr_serie_new INT,
+  id_un_transformador INT, ds_un_transformador TEXT, in_un_transformador TEXT, nr_serie_old VARCHAR(100), nr_serie_new VARCHAR(100),
   observacao TEXT, ordem_laudo_almox INT, ordem_saida_almox INT, parecer TEXT,
   pat_det_cod_ordem_bd_vida_old VARCHAR(100), pat_det_cod_ordem_bd_vida_new VARCHAR(100),
   pat_det_modelo_ordem_bd_vida_old VARCHAR(100), pat_det_modelo_ordem_bd_vida_new VARCHAR(100),
@@ -660,7 +660,7 @@ CREATE TABLE IF NOT EXISTS eq_transformador (
   sg_tipo_protecao VARCHAR(100), ds_tipo_protecao TEXT, id_tipo_tensao_primaria INT, ds_tipo_tensao_primaria TEXT,
   vl_tipo_tensao_primaria DECIMAL(15,4), id_tipo_tensao_secundaria INT, ds_tipo_tensao_secundaria TEXT,
   vl_tipo_tensao_secundaria DECIMAL(15,4), id_tipo_tensao_terciaria INT, ds_tipo_tensao_terciaria TEXT,
-  vl_tipo_tensao_terciaria DECIMAL(15,4), massa DECIMAL(15,4), modelo VARCHAR(100), nr_serie INT, odi VARCHAR(100),
+  vl_tipo_tensao_terciaria DECIMAL(15,4), massa DECIMAL(15,4), modelo VARCHAR(100), nr_serie VARCHAR(100), odi VARCHAR(100),
   pw_cobre DECIMAL(15,4), pw_ferro DECIMAL(15,4), qt_fases INT, sc VARCHAR(100), ti VARCHAR(100), tuc VARCHAR(100),
   uar VARCHAR(100), vl_impedancia DECIMAL(15,4), vl_r DECIMAL(15,4), vl_xhl DECIMAL(15,4), vl_xht DECIMAL(15,4),
   vl_xlt DECIMAL(15,4), x1 DECIMAL(15,4), x2 DECIMAL(15,4), x3 DECIMAL(15,4), padrao TINYINT(1) DEFAULT 0,
@@ -695,7 +695,7 @@ CREATE TABLE IF NOT EXISTS eq_transformador_dlo (
   ds_conjunto_eletrico TEXT, id_distribuidora INT, sg_distribuidora VARCHAR(100), ds_distribuidora TEXT,
   id_fabricante INT, sg_fabricante VARCHAR(100), ds_fabricante TEXT, id_material_almox INT, ds_material_almox TEXT,
   id_proprietario INT, sg_proprietario VARCHAR(100), ds_proprietario TEXT, id_regiao INT, id_subestacao INT,
-  sg_subestacao VARCHAR(100), ds_subestacao TEXT, massa DECIMAL(15,4), modelo VARCHAR(100), nr_serie INT,
+  sg_subestacao VARCHAR(100), ds_subestacao TEXT, massa DECIMAL(15,4), modelo VARCHAR(100), nr_serie VARCHAR(100),
   numero_serie INT
 ) COMMENT='Cadastro de Equipamento Transformador - Dados de Localização';
 CREATE TABLE IF NOT EXISTS eq_transformador_dmv (
@@ -727,7 +727,7 @@ CREATE TABLE IF NOT EXISTS eq_transformador_dmv (
   ds_tipo_potencia_aparente_new TEXT, vl_tipo_potencia_aparente_new DECIMAL(15,4), id_tipo_transformador_old INT,
   sg_tipo_transformador_old VARCHAR(100), ds_tipo_transformador_old TEXT, id_tipo_transformador_new INT,
   sg_tipo_transformador_new VARCHAR(100), ds_tipo_transformador_new TEXT, id_un_transformador INT,
-  ds_un_transformador TEXT, in_un_transformador TEXT, nr_serie_old INT, nr_serie_new INT, observacao TEXT,
+  ds_un_transformador TEXT, in_un_transformador TEXT, nr_serie_old VARCHAR(100), nr_serie_new VARCHAR(100), observacao TEXT,
   ordem_laudo_almox INT, ordem_saida_almox INT, parecer TEXT, pat_det_cod_ordem_bd_vida_old VARCHAR(100),
   pat_det_cod_ordem_bd_vida_new VARCHAR(100), pat_det_modelo_ordem_bd_vida_old VARCHAR(100),
   pat_det_modelo_ordem_bd_vida_new VARCHAR(100), pat_det_sub_ordem_bd_vida_old VARCHAR(100),
@@ -998,7 +998,7 @@ CREATE TABLE IF NOT EXISTS ponto_notavel (
   sg_situacao_ponto_notavel VARCHAR(100), ds_situacao_ponto_notavel TEXT, id_tipo_instalacao INT,
   sg_tipo_instalacao VARCHAR(100), ds_tipo_instalacao TEXT, id_tipo_ponto_notavel INT,
   sg_tipo_ponto_notavel VARCHAR(100), ds_tipo_ponto_notavel TEXT, id_uf INT, sg_uf VARCHAR(100), ds_uf TEXT,
-  nr_serie INT, numero_serie INT, qt_uso_mutuo INT, r_nox DOUBLE, r_noy DOUBLE, t_angulo DOUBLE, texto TEXT,
+  nr_serie VARCHAR(100), numero_serie INT, qt_uso_mutuo INT, r_nox DOUBLE, r_noy DOUBLE, t_angulo DOUBLE, texto TEXT,
   v_nox DOUBLE, v_noy DOUBLE, a1 DECIMAL(15,4), a2 DECIMAL(15,4), a3 DECIMAL(15,4), a4 DECIMAL(15,4),
   a5 DECIMAL(15,4), a6 DECIMAL(15,4), cm VARCHAR(100), d_fixar TINYINT(1) DEFAULT 0, ds_a1 TEXT, ds_a2 TEXT,
   ds_a3 TEXT, ds_a4 TEXT, ds_a5 TEXT, ds_a6 TEXT, ds_cm TEXT, ds_sc TEXT, ds_ti TEXT, ds_tuc TEXT, ds_uar TEXT,

@@ -39,7 +39,7 @@ Public Class Frm_Gerenciador
                                            If(lType Is GetType(Frm_Movimento_Un_Consumidor_Dmv), {CO_Rule_Mov_Un_Consumer_Turn_On, CO_Rule_Mov_Un_Consumer_Turn_Off},
                                               {CO_Rule_Mov_Eq_Install, CO_Rule_Mov_Eq_Remove, CO_Rule_Mov_Eq_Replace}))
             For Each lstr_Regra As String In larr_Regras
-                Dim lTsmi_Regra As ToolStripMenuItem = If(lstr_Regra.Length = 0, lTsmi_Item, New ToolStripMenuItem(Get_First_ToUpper(lstr_Regra)))
+                Dim lTsmi_Regra As ToolStripMenuItem = If(lstr_Regra.Length = 0, lTsmi_Item, New ToolStripMenuItem(Get_First_ToUpper(lstr_Regra)) With {.Name = lTsmi_Item.Name & "_" & lstr_Regra})
                 AddHandler lTsmi_Regra.Click, Sub(sender As Object, e As EventArgs) Open_Form(lTsmi_Item, pRota, pDireto, lstr_Regra)
                 If lTsmi_Regra IsNot lTsmi_Item Then lTsmi_Item.DropDownItems.Add(lTsmi_Regra)
             Next
