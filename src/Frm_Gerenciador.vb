@@ -51,7 +51,7 @@ Public Class Frm_Gerenciador
     '// Opens the window through its route; a window that the route does not list is created directly
     '// (the list route makes no callback, and Define_Form lists every list window).
     Public Sub Open_Form(sender As ToolStripMenuItem, pRota As Action(Of Form, Object, Call_Forms), pDireto As Boolean, Optional pRegra As String = "")
-        Dim lCall_Forms As New Call_Forms With {.Method_Add_Form_List = "Method_Add_Form_List", .Method_Exclude_Form_List = "Method_Exclude_Form_List", .Rule_Mov = pRegra, .Dt_Movimento = Date.Today}
+        Dim lCall_Forms As New Call_Forms With {.Method_Add_Form_List = "Method_Add_Form_List", .Method_Exclude_Form_List = "Method_Exclude_Form_List", .Rule_Mov = pRegra, .Dt_Movimento = Date.Today, .Dt_Conection = Date.Today}
         iFrm_Aberta = Nothing
         If pRota IsNot Nothing Then pRota(Me, sender, lCall_Forms)
         If iFrm_Aberta Is Nothing AndAlso pDireto Then
