@@ -253,14 +253,14 @@ Partial Class Frm_Lista_Eq_Seccionador
         'Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Instalar
         '
         Me.Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Instalar.Image = My.Resources.Resources.add1
-        Me.Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Instalar.Name = "Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Instalar"
+        Me.Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Instalar.Name = "Tsp_Eq_Seccionador_Dmv_Tsddb_Opcao_Tsmi_Instalar"
         Me.Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Instalar.Size = New System.Drawing.Size(120, 22)
         Me.Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Instalar.Text = "Instalar"
         '
         'Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Retirar
         '
         Me.Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Retirar.Image = My.Resources.Resources.remove16x16
-        Me.Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Retirar.Name = "Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Retirar"
+        Me.Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Retirar.Name = "Tsp_Eq_Seccionador_Dmv_Tsddb_Opcao_Tsmi_Retirar"
         Me.Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Retirar.Size = New System.Drawing.Size(120, 22)
         Me.Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Retirar.Text = "Retirar"
         '
@@ -272,7 +272,7 @@ Partial Class Frm_Lista_Eq_Seccionador
         'Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Trocar
         '
         Me.Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Trocar.Image = My.Resources.Resources.seta_left_right_16x16
-        Me.Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Trocar.Name = "Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Trocar"
+        Me.Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Trocar.Name = "Tsp_Eq_Seccionador_Dmv_Tsddb_Opcao_Tsmi_Trocar"
         Me.Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Trocar.Size = New System.Drawing.Size(120, 22)
         Me.Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Trocar.Text = "Trocar"
         '
