@@ -8,20 +8,27 @@ Public Module Mod_DataGrid
     ''' <summary>Carrega a tabela (ou a sua visão vw_) com o critério nas grades; cabeçalhos pelos comentários das colunas. A totalização é chamada pelo nome na janela da grade.</summary>
     Public Sub Load_Sub_Tables_DataGridView(ByVal Table_Name As String, ByVal DataGridViews() As DataGridView, ByVal Criterion As String,
                                             Optional ByVal Method_Totalize As String = "", Optional ByVal Clear_Columns As Boolean = True,
-                                            Optional ByVal Status_Bar As StatusStrip = Nothing, Optional ByVal Order As String = "",
-                                            Optional ByVal Show_Inactive As Boolean = False, Optional ByVal Limit As Integer = -1,
-                                            Optional ByVal Show_Id As Boolean = False, Optional ByVal DataBase As String = "")
+                                            Optional ByVal Status_Bar As StatusStrip = Nothing, Optional ByVal DataBase As String = "",
+                                            Optional ByVal Show_Inactive As Boolean = False, Optional ByVal Search_Setting As Integer = -1,
+                                            Optional ByVal Show_Id As Boolean = False)
         Dim lstr_Table As String = Split_Name(Table_Name, DataBase)(1)
         Dim lstr_Source As String = If(Valid_Table_Exists("vw_" & lstr_Table, DataBase), "vw_" & lstr_Table, lstr_Table)
         Dim lstr_Sql As String = "SELECT * FROM " & Sql_Name(lstr_Source, DataBase) & " WHERE " & If(If(Criterion, "").Trim.Length > 0, Criterion, "1 = 1") &
                                  If(Not Show_Inactive AndAlso Valid_Column_Exists(lstr_Source, "ativo", DataBase), " AND `ativo` = 1", "") &
-                                 " ORDER BY " & If(If(Order, "").Trim.Length > 0, Order, "`id`") & If(Limit > 0, " LIMIT " & Limit, "")
+                                 " ORDER BY `id`"
         Dim ldt As DataTable = Get_Data(lstr_Sql)
         For Each ldwg As DataGridView In DataGridViews
             If Clear_Columns Then ldwg.Columns.Clear()
             ldwg.AutoGenerateColumns = True
             ldwg.DataSource = ldt
             Fill_Headers(ldwg, lstr_Source, DataBase)
+            '//Colunas que a configuração de pesquisa não mostra ficam ocultas (continuam na grade para a janela)
+            If Search_Setting >= 0 Then
+                Dim lcol_Shown As List(Of String) = Get_Columns_Setting(lstr_Source, Search_Setting, DataBase).Select(Function(r) r("column_name").ToString).ToList
+                For Each lcol As DataGridViewColumn In ldwg.Columns
+                    If Not lcol_Shown.Contains(lcol.Name) Then lcol.Visible = False
+                Next
+            End If
             If If(Method_Totalize, "").Trim.Length > 0 AndAlso Not IsNothing(ldwg.FindForm) Then CallByName(ldwg.FindForm, Method_Totalize, CallType.Method, ldwg)
         Next
         If Not IsNothing(Status_Bar) AndAlso Status_Bar.Items.Count > 0 Then Status_Bar.Items(Status_Bar.Items.Count - 1).Text = ldt.Rows.Count & " registro(s)"
@@ -59,9 +66,18 @@ Public Module Mod_DataGrid
 #End Region
 
 #Region "Totais e filtros da barra"
-    '// Chave da linha para os botões da barra: Urbano/Rural pela região, Distribuidora/Outros pelo proprietário padrão.
+    '// Chaves da linha para os botões da barra: Urbano/Rural pela região, Distribuidora/Outros pelo proprietário padrão,
+    '// Grupo_Media_Tensao/Grupo_Baixa_Tensao pelo tipo de grupo de tensão.
     Private Function Row_Keys(ByVal pRow As DataGridViewRow, ByVal pOwner_Default As String) As String()
-        Return {If(Cell_Text(pRow, "ds_regiao").ToLower.Contains("rur"), "rural", "urbano"), If(Cell_Text(pRow, "id_proprietario") = pOwner_Default, "distribuidora", "outros")}
+        Return {If(Cell_Text(pRow, "ds_regiao").ToLower.Contains("rur"), "rural", "urbano"), If(Cell_Text(pRow, "id_proprietario") = pOwner_Default, "distribuidora", "outros"),
+                "grupo_" & Cell_Text(pRow, "ds_tipo_grupo_tensao").ToLower.Replace("é", "e").Replace(" ", "_")}
+    End Function
+
+    '// Chave do item da barra: o que vem depois de _Qtd_ ou _Km_ (Tsp_X_Tst_Qtd_Grupo_Media_Tensao -> grupo_media_tensao).
+    Private Function Item_Key(ByVal pName As String) As String
+        Dim lstr_Name As String = pName.ToLower
+        Dim lint As Integer = Math.Max(lstr_Name.IndexOf("_qtd_") + 5, lstr_Name.IndexOf("_km_") + 4)
+        Return If(lint < 5, "", lstr_Name.Substring(lint))
     End Function
 
     Private Function Owner_Default() As String
@@ -73,21 +89,21 @@ Public Module Mod_DataGrid
         Return If(pRow.Cells(pColumn).Value, "").ToString
     End Function
 
-    ''' <summary>Mostra na barra a quantidade (Qtd_) ou a extensão em km (Km_, coluna comprimento em metros) das linhas por chave.</summary>
+    ''' <summary>Mostra nas caixas da barra (Tst_Qtd_/Tst_Km_) a quantidade ou a extensão em km (vl_comprimento em metros) das linhas por chave.</summary>
     Public Sub Totalize_Sub_Tables_DataGridView_Toolstrip(ByVal DataGridView As DataGridView, ByVal Tool_Strips() As ToolStrip)
         Dim lcol_Rows As List(Of DataGridViewRow) = DataGridView.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).ToList
         Dim lstr_Default As String = Owner_Default()
         Dim lcol_Keys As List(Of String()) = lcol_Rows.Select(Function(r) Row_Keys(r, lstr_Default)).ToList
         For Each ltsp As ToolStrip In Tool_Strips
-            For Each litem As ToolStripItem In ltsp.Items
-                Dim lstr_Name As String = litem.Name.ToLower
-                Dim lstr_Key As String = lstr_Name.Substring(lstr_Name.LastIndexOf("_") + 1)
-                If Not (lstr_Name.Contains("_qtd_") OrElse lstr_Name.Contains("_km_")) Then Continue For
+            For Each litem As ToolStripTextBox In ltsp.Items.OfType(Of ToolStripTextBox)()
+                Dim lstr_Key As String = Item_Key(litem.Name)
+                Dim lbln_Km As Boolean = litem.Name.ToLower.Contains("_km_")
+                If lstr_Key.Length = 0 Then Continue For
                 Dim ldbl_Total As Double = 0
                 For i As Integer = 0 To lcol_Rows.Count - 1
-                    If lcol_Keys(i).Contains(lstr_Key) OrElse lstr_Key = "total" Then ldbl_Total += If(lstr_Name.Contains("_km_"), Val(Cell_Text(lcol_Rows(i), "comprimento")) / 1000, 1)
+                    If lcol_Keys(i).Contains(lstr_Key) OrElse lstr_Key = "total" Then ldbl_Total += If(lbln_Km, CDbl(Val(Cell_Text(lcol_Rows(i), "vl_comprimento").Replace(",", "."))) / 1000, 1)
                 Next
-                litem.Text = litem.ToolTipText & ": " & If(lstr_Name.Contains("_km_"), ldbl_Total.ToString("#,##0.000"), ldbl_Total.ToString("#,##0"))
+                litem.Text = If(lbln_Km, ldbl_Total.ToString("#,##0.000"), ldbl_Total.ToString("#,##0"))
             Next
         Next
     End Sub
@@ -95,8 +111,9 @@ Public Module Mod_DataGrid
     ''' <summary>Botão de total da barra: mostra só as linhas da sua chave; clicado de novo, todas.</summary>
     Public Sub Tsp_Sub_Tables_Filter_Tsb_Filter_Click(ByVal sender As Object, ByVal DataGridViews() As DataGridView, ByVal Tool_Strips() As ToolStrip)
         Dim litem As ToolStripButton = TryCast(sender, ToolStripButton)
-        Dim lstr_Key As String = sender.Name.ToString.ToLower.Substring(sender.Name.ToString.LastIndexOf("_") + 1)
-        Dim lbln_Filter As Boolean = IsNothing(litem) OrElse Not litem.Checked
+        Dim lstr_Key As String = Item_Key(sender.Name.ToString)
+        '//Com CheckOnClick a marca já foi trocada antes do Click
+        Dim lbln_Filter As Boolean = IsNothing(litem) OrElse litem.Checked = litem.CheckOnClick
         For Each ltsp As ToolStrip In Tool_Strips
             For Each lbtn As ToolStripButton In ltsp.Items.OfType(Of ToolStripButton)()
                 lbtn.Checked = lbln_Filter AndAlso lbtn Is sender
@@ -104,6 +121,15 @@ Public Module Mod_DataGrid
         Next
         Dim lstr_Default As String = Owner_Default()
         For Each ldwg As DataGridView In DataGridViews
+            '//Grade ligada a tabela: filtra pela visão (a linha da posição da ligação não pode ser escondida)
+            Dim ldt As DataTable = TryCast(ldwg.DataSource, DataTable)
+            If Not IsNothing(ldt) AndAlso ldt.Columns.Contains("id") Then
+                ldt.DefaultView.RowFilter = ""
+                If Not lbln_Filter Then Continue For
+                Dim lcol_Ids As List(Of String) = ldwg.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow AndAlso Row_Keys(r, lstr_Default).Contains(lstr_Key)).Select(Function(r) CStr(r.Cells("id").Value)).ToList
+                ldt.DefaultView.RowFilter = If(lcol_Ids.Count > 0, "id IN (" & String.Join(",", lcol_Ids) & ")", "1 = 0")
+                Continue For
+            End If
             ldwg.CurrentCell = Nothing
             For Each lrow As DataGridViewRow In ldwg.Rows
                 If Not lrow.IsNewRow Then lrow.Visible = Not lbln_Filter OrElse Row_Keys(lrow, lstr_Default).Contains(lstr_Key)

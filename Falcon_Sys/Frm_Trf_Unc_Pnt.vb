@@ -1,7 +1,7 @@
 '//*************************************************************************************************
 '// Transfers consumer units (Frm_Trf_Unc_Pnt) or lighting points (Frm_Trf_Pip_Pnt) of a notable
-'// point to another notable point: lists the items whose <table>_dlo row points at the origin,
-'// and moves the ticked ones (id_ponto_notavel with its sigla and description) to the destination.
+'// point to another notable point: lists the items of the origin, and moves the ticked ones
+'// (id_ponto_notavel with its sigla and description, in <table> and <table>_dlo) to the destination.
 '//*************************************************************************************************
 Imports Falcon_Sup
 
@@ -73,8 +73,8 @@ Public Class Frm_Trf_Unc_Pnt
     End Sub
 
     Private Shared Function Get_Items_Notable_Point(pDataBase As String, pTable As String, pId_Ponto_Notavel As Double, Optional pCriterion As String = "") As DataTable
-        Return Sys_Get_Data("SELECT a.`id`, a.`descricao` FROM " & Sys_Table(pDataBase, pTable) & " a INNER JOIN " & Sys_Table(pDataBase, pTable & "_dlo") & " b ON b.`id` = a.`id` " &
-                            "WHERE b.`id_ponto_notavel` = ?" & IIf(pCriterion.Trim.Length > 0, " AND (" & pCriterion & ")", "").ToString & " ORDER BY a.`id`", pId_Ponto_Notavel)
+        Return Sys_Get_Data("SELECT a.`id`, a.`descricao` FROM " & Sys_Table(pDataBase, pTable) & " a " &
+                            "WHERE a.`id_ponto_notavel` = ?" & IIf(pCriterion.Trim.Length > 0, " AND (" & pCriterion & ")", "").ToString & " ORDER BY a.`id`", pId_Ponto_Notavel)
     End Function
 
     '// Moves items pIds from notable point pId_Origin to pId_Destination; returns how many moved
@@ -83,9 +83,12 @@ Public Class Frm_Trf_Unc_Pnt
         Dim lobj_Values As New List(Of Object) From {pId_Destination, pId_Origin}
 
         lobj_Values.AddRange(pIds)
-        Return Sys_Execute("UPDATE " & Sys_Table(pDataBase, pTable & "_dlo") & " b INNER JOIN " & Sys_Table(pDataBase, "ponto_notavel") & " p ON p.`id` = ? " &
-                           "SET b.`id_ponto_notavel` = p.`id`, b.`sg_ponto_notavel` = p.`sigla`, b.`ds_ponto_notavel` = p.`descricao` " &
-                           "WHERE b.`id_ponto_notavel` = ? AND b.`id` IN (" & String.Join(",", pIds.Select(Function(o) "?")) & ")", lobj_Values.ToArray)
+        '//O cadastro e a sua cópia de localização (_dlo) passam juntos ao destino
+        Dim lstr_Update As String = " b INNER JOIN " & Sys_Table(pDataBase, "ponto_notavel") & " p ON p.`id` = ? " &
+                                    "SET b.`id_ponto_notavel` = p.`id`, b.`sg_ponto_notavel` = p.`sigla`, b.`ds_ponto_notavel` = p.`descricao` " &
+                                    "WHERE b.`id_ponto_notavel` = ? AND b.`id` IN (" & String.Join(",", pIds.Select(Function(o) "?")) & ")"
+        Sys_Execute("UPDATE " & Sys_Table(pDataBase, pTable & "_dlo") & lstr_Update, lobj_Values.ToArray)
+        Return Sys_Execute("UPDATE " & Sys_Table(pDataBase, pTable) & lstr_Update, lobj_Values.ToArray)
     End Function
 
 End Class

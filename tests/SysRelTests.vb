@@ -99,4 +99,30 @@ Public Class SysRelTests
         Assert.Equal("", Falcon_Sys.Frm_Filters_DataGridView.Build_Filter_Query("zona", GetType(Integer), "=", "abc"))
     End Sub
 
+    <Fact>
+    Public Sub List_Window_Totals_And_Filter_Buttons_Show_The_Owner_Rows_Of_Their_Key()
+        Dim lfrm_Owner As New Form With {.Name = "Frm_Cadastro_Barramento"}
+        Dim ltxt_Id As New TextBox With {.Name = "Txt_Id", .Text = "987654"}
+        lfrm_Owner.Controls.Add(ltxt_Id) : lfrm_Owner.Show()
+        Run("DELETE FROM `alimentador` WHERE `id_barramento` = 987654",
+            "INSERT INTO `alimentador` (`descricao`, `id_barramento`, `ds_regiao`, `ativo`) VALUES ('urbano', 987654, 'Centro', 1), ('rural', 987654, 'Zona Rural', 1)")
+        Try
+            Falcon_Cad.Mod_Forms.Call_Form_List(lfrm_Owner, New ToolStripButton With {.Name = "Tsp_Barra_Opcoes_Tsb_Alimentador"}, New Falcon_Dic.Clas_Forms.Call_Forms With {.Id = 987654})
+            Dim lfrm As Falcon_Cad.Frm_Lista_Alimentador = lfrm_Owner.OwnedForms.OfType(Of Falcon_Cad.Frm_Lista_Alimentador).Single
+            Assert.Equal(2, lfrm.Dwg_Alimentador.Rows.Count)
+            Assert.Equal("1", lfrm.Tsp_Alimentador_Tst_Qtd_Rural.Text)
+            Assert.Equal("Rurais:", lfrm.Tsp_Alimentador_Tsb_Qtd_Rural.Text)
+
+            '// the button (CheckOnClick) shows only its rows, and a second click shows all again
+            lfrm.Tsp_Alimentador_Tsb_Qtd_Rural.PerformClick()
+            Assert.Equal({"rural"}, lfrm.Dwg_Alimentador.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("descricao").Value.ToString).ToArray)
+            lfrm.Tsp_Alimentador_Tsb_Qtd_Rural.PerformClick()
+            Assert.Equal(2, lfrm.Dwg_Alimentador.Rows.Count)
+            lfrm.Close()
+        Finally
+            Run("DELETE FROM `alimentador` WHERE `id_barramento` = 987654")
+            lfrm_Owner.Close()
+        End Try
+    End Sub
+
 End Class
