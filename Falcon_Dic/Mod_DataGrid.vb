@@ -20,7 +20,11 @@ Public Module Mod_DataGrid
         For Each ldwg As DataGridView In DataGridViews
             If Clear_Columns Then ldwg.Columns.Clear()
             ldwg.AutoGenerateColumns = True
+            '//Sem auto-ajuste durante a troca: o Mono mede as colunas novas em linhas que ainda não têm as suas células
+            Dim lAuto As DataGridViewAutoSizeColumnsMode = ldwg.AutoSizeColumnsMode
+            ldwg.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
             ldwg.DataSource = ldt
+            ldwg.AutoSizeColumnsMode = lAuto
             Fill_Headers(ldwg, lstr_Source, DataBase)
             '//Colunas que a configuração de pesquisa não mostra ficam ocultas (continuam na grade para a janela)
             If Search_Setting >= 0 Then

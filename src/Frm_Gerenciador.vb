@@ -31,7 +31,7 @@ Public Class Frm_Gerenciador
     Private Sub Add_Menu(pTexto As String, pTypes As IEnumerable(Of Type), pPrefixo As String, pNome As String, pRota As Action(Of Form, Object, Call_Forms), Optional pDireto As Boolean = True)
         Dim lTsmi_Menu As New ToolStripMenuItem(pTexto)
         For Each lType As Type In pTypes
-            If lType.GetConstructor({GetType(Call_Forms)}) Is Nothing AndAlso lType.GetConstructor(Type.EmptyTypes) Is Nothing OrElse iarr_Janelas_Do_Dono.Contains(lType.Name) Then Continue For
+            If lType.GetConstructor({GetType(Call_Forms)}) Is Nothing AndAlso Constructor_Without_Arguments(lType) Is Nothing OrElse iarr_Janelas_Do_Dono.Contains(lType.Name) Then Continue For
             Dim lstr_Janela As String = lType.Name.Substring(pPrefixo.Length)
             Dim lTsmi_Item As New ToolStripMenuItem(lstr_Janela.Replace("_", " ")) With {.Name = pNome & lstr_Janela, .Tag = lType}
             '// A movement window does the movement that its Rule_Mov names: one sub-item per rule.
@@ -56,11 +56,17 @@ Public Class Frm_Gerenciador
         If pRota IsNot Nothing Then pRota(Me, sender, lCall_Forms)
         If iFrm_Aberta Is Nothing AndAlso pDireto Then
             Dim lType As Type = sender.Tag
-            Dim lFrm As Form = If(lType.GetConstructor({GetType(Call_Forms)}) IsNot Nothing, Activator.CreateInstance(lType, lCall_Forms), Activator.CreateInstance(lType))
+            Dim lCtor As Reflection.ConstructorInfo = If(lType.GetConstructor({GetType(Call_Forms)}), Constructor_Without_Arguments(lType))
+            Dim lFrm As Form = lCtor.Invoke(If(lCtor.GetParameters.Length = 1 AndAlso lCtor.GetParameters(0).ParameterType Is GetType(Call_Forms), {lCall_Forms}, lCtor.GetParameters.Select(Function(p) p.DefaultValue).ToArray))
             lFrm.Show(Me)
             Method_Add_Form_List(lFrm)
         End If
     End Sub
+
+    '// A constructor that every parameter of is optional (or none).
+    Private Shared Function Constructor_Without_Arguments(pType As Type) As Reflection.ConstructorInfo
+        Return pType.GetConstructors.FirstOrDefault(Function(c) c.GetParameters.All(Function(p) p.IsOptional))
+    End Function
 
 #Region "Owner callbacks"
 

@@ -93,6 +93,18 @@ Public Class DicEngineTests
         f.Owner.Close()
     End Sub
 
+    '//A janela de projeto recarrega as sub-tabelas a cada registro com as colunas em auto-ajuste (AllCells).
+    <Fact>
+    Public Sub Sub_Table_Grid_Reloads_With_Columns_Auto_Sized()
+        Dim lfrm As New Form, ldwg As New DataGridView With {.Name = "Dwg_Prj_Ponto_Notavel", .ReadOnly = True}
+        lfrm.Controls.Add(ldwg) : lfrm.Show()
+        Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView("prj_ponto_notavel", {ldwg}, "", "", False)
+        ldwg.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+        Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView("prj_ponto_notavel", {ldwg}, "", "", False)
+        Assert.True(ldwg.Columns.Contains("id_prj"))
+        lfrm.Close()
+    End Sub
+
     <Fact>
     Public Sub Search_Table_Dinamic_Returns_The_Chosen_Row()
         '//Linha própria, com descrição que só ela tem: o filtro deixa só ela na grade
