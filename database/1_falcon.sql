@@ -663,7 +663,7 @@ CREATE TABLE IF NOT EXISTS eq_transformador (
   vl_tipo_tensao_terciaria DECIMAL(15,4), massa DECIMAL(15,4), modelo VARCHAR(100), nr_serie VARCHAR(100), odi VARCHAR(100),
   pw_cobre DECIMAL(15,4), pw_ferro DECIMAL(15,4), qt_fases INT, sc VARCHAR(100), ti VARCHAR(100), tuc VARCHAR(100),
   uar VARCHAR(100), vl_impedancia DECIMAL(15,4), vl_r DECIMAL(15,4), vl_xhl DECIMAL(15,4), vl_xht DECIMAL(15,4),
-  vl_xlt DECIMAL(15,4), x1 DECIMAL(15,4), x2 DECIMAL(15,4), x3 DECIMAL(15,4), padrao TINYINT(1) DEFAULT 0,
+  vl_xlt DECIMAL(15,4), x1 VARCHAR(1), x2 VARCHAR(1), x3 VARCHAR(1), padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME, KEY (id_antigo)
 ) COMMENT='Cadastro de Equipamento Transformador';
@@ -686,7 +686,7 @@ CREATE TABLE IF NOT EXISTS eq_transformador_del (
   vl_tipo_tensao_secundaria DECIMAL(15,4), id_tipo_tensao_terciaria INT, ds_tipo_tensao_terciaria TEXT,
   vl_tipo_tensao_terciaria DECIMAL(15,4), pw_cobre DECIMAL(15,4), pw_ferro DECIMAL(15,4), qt_fases INT,
   vl_impedancia DECIMAL(15,4), vl_r DECIMAL(15,4), vl_xhl DECIMAL(15,4), vl_xht DECIMAL(15,4), vl_xlt DECIMAL(15,4),
-  x1 DECIMAL(15,4), x2 DECIMAL(15,4), x3 DECIMAL(15,4)
+  x1 VARCHAR(1), x2 VARCHAR(1), x3 VARCHAR(1)
 ) COMMENT='Cadastro de Equipamento Transformador - Dados Elétricos';
 CREATE TABLE IF NOT EXISTS eq_transformador_dlo (
   id INT PRIMARY KEY, codbnc DECIMAL(15,4), dt_compra DATETIME, dt_fabricacao DATETIME, dt_inspencao DATETIME,
@@ -1260,6 +1260,10 @@ CREATE TABLE IF NOT EXISTS ramal_ligacao_antigo (
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME, KEY (id_antigo)
 ) COMMENT='Ramal Ligação Antigo';
+CREATE TABLE IF NOT EXISTS ramal_ligacao_dlo (
+  id INT PRIMARY KEY, id_ponto_notavel_1 INT, posicao_1 INT, id_distribuidora INT, id_conjunto_eletrico INT,
+  id_subestacao INT, id_alimentador INT, id_un_transformador INT, id_proprietario INT, id_regiao INT
+) COMMENT='Ramal de Ligação - Localização';
 CREATE TABLE IF NOT EXISTS ramal_ligacao_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, analise_laudo TEXT, analise_requisicao TEXT, class_comercial TEXT,
   conta VARCHAR(100), data_apontamento_laudo_almox DATETIME, data_laudo_almox DATETIME,
@@ -1424,8 +1428,8 @@ CREATE TABLE IF NOT EXISTS segmento_baixa_tensao (
   id_tipo_trecho_segmento INT, sg_tipo_trecho_segmento VARCHAR(100), ds_tipo_trecho_segmento TEXT,
   id_un_transformador INT, ds_un_transformador TEXT, in_un_transformador TEXT, nivel INT, nivel_poste INT,
   nr_barra INT, posicao_1 INT, qt_fases INT, qt_fios INT, s_nox DOUBLE, s_noy DOUBLE, texto TEXT,
-  vl_comprimento DECIMAL(15,4), vl_comprimento_extra DECIMAL(15,4), x1 DECIMAL(15,4), x2 DECIMAL(15,4),
-  x3 DECIMAL(15,4), a1_fase DECIMAL(15,4), a1_neutro DECIMAL(15,4), a2_fase DECIMAL(15,4), a2_neutro DECIMAL(15,4),
+  vl_comprimento DECIMAL(15,4), vl_comprimento_extra DECIMAL(15,4), x1 VARCHAR(1), x2 VARCHAR(1),
+  x3 VARCHAR(1), a1_fase DECIMAL(15,4), a1_neutro DECIMAL(15,4), a2_fase DECIMAL(15,4), a2_neutro DECIMAL(15,4),
   a3_fase DECIMAL(15,4), a3_neutro DECIMAL(15,4), a4_fase DECIMAL(15,4), a4_neutro DECIMAL(15,4),
   a5_fase DECIMAL(15,4), a5_neutro DECIMAL(15,4), a6_fase DECIMAL(15,4), a6_neutro DECIMAL(15,4),
   cm_fase VARCHAR(100), cm_neutro VARCHAR(100), distancia DECIMAL(15,4), ds_a1_fase TEXT, ds_a1_neutro TEXT,
@@ -1618,7 +1622,7 @@ CREATE TABLE IF NOT EXISTS segmento_media_tensao (
   sg_tipo_trecho_segmento VARCHAR(100), ds_tipo_trecho_segmento TEXT, id_un_seccionador INT, ds_un_seccionador TEXT,
   in_un_seccionador TEXT, km_rede DECIMAL(15,4), nivel INT, nivel_poste INT, nr_barra INT, posicao_1 INT,
   qt_fases INT, qt_fios INT, s_nox DOUBLE, s_noy DOUBLE, texto TEXT, vl_comprimento DECIMAL(15,4),
-  vl_comprimento_extra DECIMAL(15,4), x1 DECIMAL(15,4), x2 DECIMAL(15,4), x3 DECIMAL(15,4), a1_fase DECIMAL(15,4),
+  vl_comprimento_extra DECIMAL(15,4), x1 VARCHAR(1), x2 VARCHAR(1), x3 VARCHAR(1), a1_fase DECIMAL(15,4),
   a1_neutro DECIMAL(15,4), a2_fase DECIMAL(15,4), a2_neutro DECIMAL(15,4), a3_fase DECIMAL(15,4),
   a3_neutro DECIMAL(15,4), a4_fase DECIMAL(15,4), a4_neutro DECIMAL(15,4), a5_fase DECIMAL(15,4),
   a5_neutro DECIMAL(15,4), a6_fase DECIMAL(15,4), a6_neutro DECIMAL(15,4), cm_fase VARCHAR(100),
@@ -2675,7 +2679,7 @@ CREATE TABLE IF NOT EXISTS un_transformador (
   ds_tipo_ligacao_interna_transformador TEXT, id_tipo_potencia_aparente INT, ds_tipo_potencia_aparente TEXT,
   vl_tipo_potencia_aparente DECIMAL(15,4), id_un_seccionador INT, ds_un_seccionador TEXT, in_un_seccionador TEXT,
   nr_placa INT, posicao INT, qt_fases INT, t_fixar TINYINT(1) DEFAULT 0, t_nox DOUBLE, t_noy DOUBLE,
-  x1 DECIMAL(15,4), x2 DECIMAL(15,4), x3 DECIMAL(15,4), id_tipo_tensao_secundaria INT, padrao TINYINT(1) DEFAULT 0,
+  x1 VARCHAR(1), x2 VARCHAR(1), x3 VARCHAR(1), id_tipo_tensao_secundaria INT, padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME, KEY (id_antigo)
 ) COMMENT='Cadastro de Unidade Transformador';
@@ -2696,8 +2700,8 @@ CREATE TABLE IF NOT EXISTS un_transformador_del (
   sg_tipo_ligacao_interna_transformador VARCHAR(100), ds_tipo_ligacao_interna_transformador TEXT,
   id_tipo_potencia_aparente INT, ds_tipo_potencia_aparente TEXT, vl_tipo_potencia_aparente DECIMAL(15,4),
   indice_termico DECIMAL(15,4), qt_fases INT, vl_r_at_primaria DECIMAL(15,4), vl_r_at_secundaria DECIMAL(15,4),
-  vl_x_at_primaria DECIMAL(15,4), vl_x_at_secundaria DECIMAL(15,4), x1 DECIMAL(15,4), x2 DECIMAL(15,4),
-  x3 DECIMAL(15,4)
+  vl_x_at_primaria DECIMAL(15,4), vl_x_at_secundaria DECIMAL(15,4), x1 VARCHAR(1), x2 VARCHAR(1),
+  x3 VARCHAR(1)
 ) COMMENT='Cadastro de Unidade Transformador - Dados Elétricos';
 CREATE TABLE IF NOT EXISTS un_transformador_dlo (
   id INT PRIMARY KEY, id_alimentador INT, sg_alimentador VARCHAR(100), ds_alimentador TEXT, id_conjunto_eletrico INT,

@@ -45,7 +45,7 @@ CREATE TABLE IF NOT EXISTS cv_ramal_ligacao_u (
   KEY idx_id_falcon (id_falcon), KEY idx_id_useall (id_useall)
 ) COMMENT='Conversão de Ramal Ligação';
 CREATE TABLE IF NOT EXISTS cv_segmento_condutor_u (
-  id INT AUTO_INCREMENT PRIMARY KEY, id_falcon BIGINT, id_seldavio VARCHAR(100), id_useall VARCHAR(100),
+  id INT AUTO_INCREMENT PRIMARY KEY, id_falcon BIGINT, id_useall VARCHAR(100),
   KEY idx_id_falcon (id_falcon), KEY idx_id_useall (id_useall)
 ) COMMENT='Conversão de Segmento Condutor';
 CREATE TABLE IF NOT EXISTS interrupcao_assimetrica (

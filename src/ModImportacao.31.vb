@@ -257,7 +257,6 @@ Partial Public Module ModImportacao
                                     str_scripts += "`id_tipo_fase_conexao`, "
                                     str_scripts += "`id_tipo_fases_polos`, "
                                     str_scripts += "`id_tipo_instalacao`,"
-                                    str_scripts += "`id_situacao_segmento_baixa_tensao`, "
                                     str_scripts += "`qt_fios`, "
                                     str_scripts += "`qt_fases`, "
                                     str_scripts += "`dt_instalacao`, "

@@ -202,7 +202,7 @@ Partial Module ModImportacao
                                     _Sql += "'','',"                                                                                'sigla, descricao
                                     ' A missing implantation date leaves dt_conexao NULL.
                                     If _Data_Implantacao <> Nothing Then _Sql += "'" & Clas_Main.Set_Date_MySql(_Data_Implantacao, True) & "'," _
-                                    Else : _Sql += "NULL,"                                                                          'dt_conexao
+                                    Else _Sql += "NULL,"                                                                          'dt_conexao
                                     ' Each id that is zero or negative is written as SQL NULL
                                     ' instead of a foreign key value.
                                     _Sql += IIf(_Id_Tipo_Grupo_Tensao > 0, _Id_Tipo_Grupo_Tensao, "NULL") & ","                     'id_tipo_grupo_tensao
@@ -231,7 +231,7 @@ Partial Module ModImportacao
                                     ' A missing date falls back to the server's current time for
                                     ' dt_cadastro.
                                     If _Data_Hora <> Nothing Then _Sql += "'" & Clas_Main.Set_Date_MySql(_Data_Hora, True) & "'," _
-                                    Else : _Sql += "CURRENT_TIMESTAMP()," 'dt_cadastro
+                                    Else _Sql += "CURRENT_TIMESTAMP()," 'dt_cadastro
                                     ' The source IDLAMPADA is stored as id_antigo so each register
                                     ' row can be traced back to its source row.
                                     _Sql += _Idlampada & ","                                                                        'id_tabela_antiga int DEFAULT NULL

@@ -336,9 +336,9 @@ Partial Public Module ModImportacao
 									Str_Sql = Str_Sql & "0,"	'`id_medicao`, 
 									Str_Sql = Str_Sql & "0,1,"	'`padrao`, `ativo`, 
 									If Not IsNothing(dt_cadastro) Then
-										Str_Sql = Str_Sql & "'" & Set_Date_MySql(dt_cadastro, True) & "',"	'`dt_cadastro`, 
+										Str_Sql = Str_Sql & "'" & Set_Date_MySql(dt_cadastro, True) & "'"	'`dt_cadastro`, 
 									Else
-										Str_Sql = Str_Sql & "CURRENT_TIMESTAMP(),"	'`dt_cadastro`, 
+										Str_Sql = Str_Sql & "CURRENT_TIMESTAMP()"	'`dt_cadastro`, 
 									End If
 
 									Str_Sql = Str_Sql & Set_User_Table_Name(User_Table_Insert, "") & ");"

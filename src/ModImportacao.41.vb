@@ -429,7 +429,7 @@ Partial Public Module ModImportacao
                                     ' the insert above.
                                     id_ramal_ligacao = Get_Last_Insert_ID(CO_Table_Ramal_Ligacao, "")
 
-                                    sql_AdoDados_Oracle = "INSERT INTO " & CO_Table_Ramal_Ligacao
+                                    sql_AdoDados_Oracle = "INSERT INTO " & CO_Table_Ramal_Ligacao & "_dlo"
                                     sql_AdoDados_Oracle += "(`id`, `id_ponto_notavel_1`, `posicao_1`, `id_distribuidora`, `id_conjunto_eletrico`, `id_subestacao`, `id_alimentador`, `id_un_transformador`, `id_proprietario`, `id_regiao`) VALUES ("
                                     sql_AdoDados_Oracle += IIf(id_ramal_ligacao > 0, id_ramal_ligacao, "NULL") & "," 'id, 
                                     sql_AdoDados_Oracle += IIf(id_ponto_notavel_1 > 0, id_ponto_notavel_1, "NULL") & "," 'id_ponto_notavel_1, 

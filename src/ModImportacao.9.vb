@@ -352,8 +352,8 @@ Partial Public Module ModImportacao
                                     vID_FALCON = Falcon_Sup.Clas_Main.GetValorCampoTabela("id", Falcon_Sup.Clas_Main.Integracao.BD_Falcon & "." & Falcon_Dic.Clas_Objetos.CO_Table_Segmento_Condutor, "id_antigo_sigla='" & Falcon_Sup.Clas_Main.Set_String_MySql(vSloga_Importar, False) & "' AND `id_condutor_geometria` = " & vID_FALCON_GEOMETRIA, 0, False)
                                     ' An existing segment is matched by the generated sigla and
                                     ' the geometry. The same sigla under another geometry
-                                    ' therefore inserts a new segment. The _pat and conversion
-                                    ' rows below are written whether the id was found or just
+                                    ' therefore inserts a new segment. The _pat row goes with a
+                                    ' new segment; the conversion row is written whether the id was found or just
                                     ' created.
                                     If vID_FALCON = 0 Then
 
@@ -441,7 +441,6 @@ Partial Public Module ModImportacao
                                         '...retorna id da estrutura
                                         vID_FALCON = Falcon_Sup.Mod_Hand.Get_Last_Insert_ID(Falcon_Dic.Clas_Objetos.CO_Table_Segmento_Condutor, "")
 
-                                    End If
 
                                     '...criando na tabela patrimonial MySql
                                     v_txt_sql = "INSERT INTO " & Falcon_Sup.Clas_Main.Integracao.BD_Falcon & "." & Falcon_Dic.Clas_Objetos.CO_Table_Segmento_Condutor & "_pat ( `id`, `cm_fase`, `ds_cm_fase`, `tuc_fase`, `ds_tuc_fase`, `a1_fase`, `ds_a1_fase`, `a2_fase`, `ds_a2_fase`, `a3_fase`, `ds_a3_fase`, `a4_fase`, `ds_a4_fase`, `a5_fase`, `ds_a5_fase`, `a6_fase`, `ds_a6_fase`, `cm_neutro`, `ds_cm_neutro`, `tuc_neutro`, `ds_tuc_neutro`, `a1_neutro`, `ds_a1_neutro`, `a2_neutro`, `ds_a2_neutro`, `a3_neutro`, `ds_a3_neutro`, `a4_neutro`, `ds_a4_neutro`, `a5_neutro`, `ds_a5_neutro`, `a6_neutro`, `ds_a6_neutro`, `uar`, `ds_uar`) VALUES ("
@@ -452,6 +451,7 @@ Partial Public Module ModImportacao
 
                                     '...executa repasse
                                     Falcon_Sup.Clas_MySQL.Adodb_Connection.Execute(v_txt_sql)
+                                    End If
 
                                     'tabela conversao
 

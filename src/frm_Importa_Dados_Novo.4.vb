@@ -53,7 +53,6 @@ Partial Public Class frm_Importa_Dados_Novo
                 ' The street-type check is the only lookup check that receives progress controls,
                 ' and it reports on the Update_* set.
                 Resultado = Valida_Cv_TpLogra_U(txt_avisos, Update_Barra_Progresso, Update_Percentural, Update_Informativo)
-                Controla_Import_Tabelas = Resultado
             End If
             ' This check has to stay ahead of the block below, which clears
             ' Controla_Import_Tabelas. If the two blocks swap, the warning is never written.

@@ -48,7 +48,7 @@ Partial Public Class frm_Montar_Atributos
     ''' Nothing on this line attaches this sub to the form's Load event, so it runs only if it is
     ''' wired up elsewhere or called directly.
     ''' </summary>
-    Private Sub frm_Montar_Atributos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frm_Montar_Atributos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Initialization runs only while idts_Dados holds no tables, so loading the form again
         ' does not repeat it once tables are present.

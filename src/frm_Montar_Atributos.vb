@@ -109,8 +109,8 @@ Partial Public Class frm_Montar_Atributos
     ''' three are shared across the form's own code only. None has an initializer, so each is
     ''' Nothing until assigned, and reading one earlier throws NullReferenceException.
     ''' </summary>
-    Dim idtb_Tabela As DataTable
-    Dim idts_Dados As DataSet
+    Dim idtb_Tabela As New DataTable
+    Dim idts_Dados As New DataSet
     ''' <summary>
     ''' A DataRow can belong to only one DataTable. To keep this row in step with idtb_Tabela, take
     ''' it from that table or create it with that table's NewRow.

@@ -5,9 +5,15 @@ Imports Falcon_Cad
 '// The legacy migration (frm_Importa_Dados_Novo, "sequence" button) against the Oracle stand-in (stubs/oracle):
 '// the test writes a few E2 rows, runs one step twice and reads the MariaDB rows back.
 Public Class ImportTests
+    Implements IDisposable
 
     Public Sub New()
         If Clas_MySQL.Adodb_Connection.State <> 1 Then Assert.Equal("", Mod_Start.Connect_Database())
+    End Sub
+
+    '// The code maps the tests make go again: the loader's conversao_nss has none (SchemaTests).
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Clas_MySQL.Adodb_Connection.Execute("DROP TABLE IF EXISTS `conversao_nss`.`cv_tipo_subestacao_u`, `conversao_nss`.`cv_posicao_eq_compensador_reativo_u`")
     End Sub
 
     '// Runs the sequence with only pStep checked and the mapping checks skipped (Chk_Secreto), as a user
@@ -35,6 +41,24 @@ Public Class ImportTests
     Private Shared Sub Map(pKey As String, pId_Falcon As Integer, pCode As String)
         Clas_MySQL.Adodb_Connection.Execute("CREATE TABLE IF NOT EXISTS `conversao_nss`.`cv_" & pKey & "_u` (`id` int(11) NOT NULL AUTO_INCREMENT, `id_falcon` bigint(1) NOT NULL DEFAULT '0', `id_useall` varchar(100) NOT NULL DEFAULT '', PRIMARY KEY (`id`), UNIQUE KEY `iuk_id_useall` (`id_useall`))")
         Clas_MySQL.Execute_Parameters("REPLACE INTO `conversao_nss`.`cv_" & pKey & "_u` (`id_falcon`, `id_useall`) VALUES (?, ?)", pId_Falcon, pCode)
+    End Sub
+
+    <Fact>
+    Public Sub Mapping_Check_Stops_At_An_Unmapped_Street_Type_And_Opens_Its_Map()
+        Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.RUAS")
+        Clas_MySQL.Execute_Parameters("INSERT INTO E2.RUAS (IDRUA, TIPO, NOME) VALUES (1, 'TRAVESSA', ?)", "Sete")
+        Clas_MySQL.Execute_Parameters("INSERT INTO `distribuidora` (`sigla`, `descricao`, `padrao`) SELECT `sigla`, ?, 1 FROM `empresa` LIMIT 1", "Padrão")
+        Try
+            Using lfrm As New frm_Importa_Dados_Novo
+                lfrm.Show()
+                CType(lfrm.Controls.Find("chk_Marca_Desmarca_Todos", True)(0), CheckBox).Checked = False
+                GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lfrm.Controls.Find("btn_Inicia_Importacao_Na_Sequencia", True)(0), {EventArgs.Empty})
+                Assert.Contains("Existe tipo de ruas que não foram mapeadas!", lfrm.Controls.Find("txt_Erro_Importacao", True)(0).Text)
+                Assert.IsType(Of frm_Converte_Logradouros)(Assert.Single(lfrm.OwnedForms))
+            End Using
+        Finally
+            Clas_MySQL.Execute_Parameters("DELETE FROM `distribuidora` WHERE `padrao` = 1 AND `descricao` = ?", "Padrão")
+        End Try
     End Sub
 
     <Fact>
