@@ -28,7 +28,7 @@ Public Module Mod_Start
                 Dim lrs_Bancos As New ADODB.Recordset
                 Query_Consult_Parameters("SELECT `SCHEMA_NAME` FROM `information_schema`.`SCHEMATA` WHERE `SCHEMA_NAME` = ?", lrs_Bancos, .BD_Falcon)
                 If lrs_Bancos.RecordCount = 0 Then
-                    For Each lstr_Arquivo As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "database"), "*.sql").OrderBy(Function(f) f)
+                    For Each lstr_Arquivo As String In Directory.GetFiles(Path.Combine(Path.GetDirectoryName(GetType(Mod_Start).Assembly.Location), "database"), "*.sql").OrderBy(Function(f) f)
                         Adodb_Connection.Execute(File.ReadAllText(lstr_Arquivo))
                     Next
                 End If

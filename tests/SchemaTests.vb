@@ -10,8 +10,10 @@ Public Class SchemaTests
     Private Const Connection_String As String = "Server=127.0.0.1;Port=3306;User ID=falcon;Password=falcon;CharSet=utf8mb4;TreatTinyAsBoolean=False"
 
     '// database/ of the work tree (the tests run from tests/bin/...).
+    Private Shared ReadOnly iobj_Windows As New List(Of Form)
+
     Private Shared Function Database_Folder() As String
-        Dim ldir = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Dim ldir = New DirectoryInfo(Path.GetDirectoryName(GetType(SchemaTests).Assembly.Location))
         Do Until ldir Is Nothing OrElse File.Exists(Path.Combine(ldir.FullName, "database", "load.sh"))
             ldir = ldir.Parent
         Loop
@@ -110,7 +112,9 @@ Public Class SchemaTests
                     If lmatch.Success AndAlso Not lset_Columns.Contains(lstr_Table & "." & lmatch.Groups(2).Value.ToLower) Then lmissing.Add(ltype.Name & ": " & lstr_Table & "." & lmatch.Groups(2).Value.ToLower)
                 Next
             Loop
-            '// (not disposed: some windows finish their set-up on a thread of their own)
+            '// not disposed (some windows finish their set-up on a thread of their own), and kept alive until the
+            '// run ends: Mono's WinForms can't finalize a window's tool strip text boxes during the run
+            iobj_Windows.Add(lfrm)
         Next
         Assert.True(lint_Forms > 150, lint_Forms & " registration windows")
         Assert.Empty(lmissing)

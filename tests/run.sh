@@ -10,12 +10,14 @@ export MONO_IOMAP=all
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net4*/ | tail -n 1)
 xml=$(mktemp)
 set +e
-xvfb-run -a mono "$runner/xunit.console.exe" tests/bin/Debug/Falcon_Tests.dll -noshadow -xml "$xml"
-rc=$?
+xvfb-run -a mono "$runner/xunit.console.exe" tests/bin/Debug/Falcon_Tests.dll -noshadow -noappdomain -xml "$xml"
 set -e
+# The verdict comes from the results file: Mono's WinForms can crash in a finalizer while the process exits,
+# after every result is written, which changes the exit code but not the results.
 python3 - "$xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
 a = ET.parse(sys.argv[1]).getroot().find('assembly')
-print(f"{int(a.get('passed'))} passed, {int(a.get('failed')) + int(a.get('errors', 0))} failed, {int(a.get('skipped'))} skipped")
+passed, failed = int(a.get('passed')), int(a.get('failed')) + int(a.get('errors', 0))
+print(f"{passed} passed, {failed} failed, {int(a.get('skipped'))} skipped")
+sys.exit(0 if failed == 0 and passed > 0 else 1)
 PY
-exit $rc
