@@ -11,13 +11,13 @@ Public Module Clas_Dmv
         Public Id_Table As String, Sg_Table As String, Ds_Table As String
         Public Id_Unity As Double, Ds_Unity As String, Amount_Unity As Integer
         Public Dt_Moviment As Date, Dt_Install As Date, Dt_Retired As Date
-        Public Dt_Conection As Date?, Dt_Turn_Off As Date?, Dt_Deactivates As Date?
+        Public Dt_Conection As Object, Dt_Turn_Off As Object, Dt_Deactivates As Object
         Public Id_Type_Eq_Movement As Object, Sg_Type_Eq_Movement As String, Ds_Type_Eq_Movement As String
         Public Id_Type_Unc_Movement As String, Sg_Type_Unc_Movement As String, Ds_Type_Unc_Movement As String
         Public Id_Type_Motive_Moviment As Object, Sg_Type_Motive_Moviment As String, Ds_Type_Motive_Moviment As String
         Public Id_Type_Situation_Dmv As String, Sg_Type_Situation_Dmv As String, Ds_Type_Situation_Dmv As String
         Public Id_Situation_Table As Object, Sg_Situation_Table As String, Ds_Situation_Table As String
-        Public Id_Position_Table As Double?, Sg_Position_Table As String, Ds_Position_Table As String
+        Public Id_Position_Table As Object, Sg_Position_Table As String, Ds_Position_Table As String
         Public Observation As String, Validation As String, Notion As String, Rule_Mov As String
         Public Deactivates As Boolean
         Public Id_Pat As Double, Ds_Pat As String, Id_Pat_Det As Object
@@ -27,7 +27,7 @@ Public Module Clas_Dmv
         Public Id_Region As Double, Sg_Region As String, Ds_Region As String
         Public Id_Report_Warehouse As Integer, Ds_Report_Warehouse As String
         Public Id_Out_Warehouse As Integer, Ds_Out_Warehouse As String
-        Public Id_Material_Warehouse As Double?, Ds_Material_Warehouse As String
+        Public Id_Material_Warehouse As Object, Ds_Material_Warehouse As String
         Public Id_Material_Warehouse_Phase As Double, Ds_Material_Warehouse_Phase As String
         Public Id_Material_Warehouse_Neutral As Double, Ds_Material_Warehouse_Neutral As String
         Public Id_Segment_Conductor As Double, Sg_Segment_Conductor As String, Ds_Segment_Conductor As String

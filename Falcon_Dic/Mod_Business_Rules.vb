@@ -203,7 +203,7 @@ Public Module Mod_Business_Rules
         Return Mv_Belongs("alimentador", Mv_Id(pFeeder), "subestacao", Mv_Id(pSubstation))
     End Function
 
-    Public Function IsValid_Region_Notable_Point(ByVal pNotable_Point As TextBox, ByVal pRegion As TextBox) As Boolean
+    Public Function IsValid_Region_Notable_Point(ByVal pRegion As TextBox, ByVal pNotable_Point As TextBox) As Boolean
         Return Mv_Belongs("ponto_notavel", Mv_Id(pNotable_Point), "regiao", Mv_Id(pRegion))
     End Function
 
@@ -223,8 +223,9 @@ Public Module Mod_Business_Rules
         Return Mv_Id(pGroup_Voltage) = Id_Type_Group_Voltage_Medium OrElse Mv_Id(pTransformer) > 0
     End Function
 
+    '// A instalação do seccionador é texto (in_un_seccionador).
     Public Function IsValid_Information_Disconnector_Installation(ByVal pDisconnector As TextBox) As Boolean
-        Return Mv_Id(pDisconnector) > 0
+        Return pDisconnector.Text.Trim.Length > 0
     End Function
 
     Public Function IsValid_Information_Distance_Total_Length(ByVal pDistance As Double, ByVal pTotal_Length As Double) As Boolean
@@ -281,20 +282,17 @@ Public Module Mod_Business_Rules
         Return lGroup <= 0 OrElse Mv_Id(pGroup_Voltage) <= 0 OrElse lGroup = Mv_Id(pGroup_Voltage)
     End Function
 
-    '// Ponto notável com segmento de média tensão ligado (grupo A).
+    '// True quando o ponto notável não tem segmento de média tensão ligado (o chamador recusa o grupo A).
     Public Function IsValid_Notable_Point_Not_Segment_Medium_Voltage(ByVal pNotable_Point As Object, ByVal pGroup As String) As Boolean
-        If Mv_Num(pGroup) <> Id_Type_Group_Voltage_Medium Then Return True
-        Return Mv_Num(Mv_Value("SELECT COUNT(*) AS `v` FROM `segmento_media_tensao` WHERE `id_ponto_notavel_1` = ? OR `id_ponto_notavel_2` = ?", Mv_Id(pNotable_Point), Mv_Id(pNotable_Point))) > 0
+        Return Mv_Num(Mv_Value("SELECT COUNT(*) AS `v` FROM `segmento_media_tensao` WHERE `id_ponto_notavel_1` = ? OR `id_ponto_notavel_2` = ?", Mv_Id(pNotable_Point), Mv_Id(pNotable_Point))) = 0
     End Function
 
     Public Function IsValid_Notable_Point_Not_Segment_Low_Voltage(ByVal pNotable_Point As Object, ByVal pGroup As String) As Boolean
-        If Mv_Num(pGroup) <> Id_Type_Group_Voltage_Lower Then Return True
-        Return Mv_Num(Mv_Value("SELECT COUNT(*) AS `v` FROM `segmento_baixa_tensao` WHERE `id_ponto_notavel_1` = ? OR `id_ponto_notavel_2` = ?", Mv_Id(pNotable_Point), Mv_Id(pNotable_Point))) > 0
+        Return Mv_Num(Mv_Value("SELECT COUNT(*) AS `v` FROM `segmento_baixa_tensao` WHERE `id_ponto_notavel_1` = ? OR `id_ponto_notavel_2` = ?", Mv_Id(pNotable_Point), Mv_Id(pNotable_Point))) = 0
     End Function
 
     Public Function IsValid_Notable_Point_Tranformer_Unit(ByVal pNotable_Point As Object, ByVal pGroup As String) As Boolean
-        If Mv_Num(pGroup) <> Id_Type_Group_Voltage_Lower Then Return True
-        Return Mv_Num(Get_Id_Un_Transformer_In_Notable_Point(Mv_Id(pNotable_Point), 0, 0, 0)) > 0 OrElse IsValid_Notable_Point_Not_Segment_Low_Voltage(pNotable_Point, pGroup)
+        Return Mv_Num(Get_Id_Un_Transformer_In_Notable_Point(Mv_Id(pNotable_Point), 0, 0, 0)) > 0
     End Function
 
     Public Function IsValid_Notable_Point_Not_Segment_Medium_Voltage_Previous_Next(ByVal pPrevious As Double, ByVal pNext As Double) As Boolean

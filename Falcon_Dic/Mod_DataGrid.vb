@@ -13,7 +13,9 @@ Public Module Mod_DataGrid
                                             Optional ByVal Show_Id As Boolean = False)
         Dim lstr_Table As String = Split_Name(Table_Name, DataBase)(1)
         Dim lstr_Source As String = If(Valid_Table_Exists("vw_" & lstr_Table, DataBase), "vw_" & lstr_Table, lstr_Table)
-        Dim lstr_Sql As String = "SELECT * FROM " & Sql_Name(lstr_Source, DataBase) & " WHERE " & If(If(Criterion, "").Trim.Length > 0, Criterion, "1 = 1") &
+        '//Critérios montados por partes podem começar com o " AND " da parte que faltou
+        Criterion = Text.RegularExpressions.Regex.Replace(If(Criterion, ""), "^\s*AND\s+", "", Text.RegularExpressions.RegexOptions.IgnoreCase)
+        Dim lstr_Sql As String = "SELECT * FROM " & Sql_Name(lstr_Source, DataBase) & " WHERE " & If(Criterion.Trim.Length > 0, Criterion, "1 = 1") &
                                  If(Not Show_Inactive AndAlso Valid_Column_Exists(lstr_Source, "ativo", DataBase), " AND `ativo` = 1", "") &
                                  " ORDER BY `id`"
         Dim ldt As DataTable = Get_Data(lstr_Sql)

@@ -109,6 +109,8 @@ Partial Public Module Mod_Query
     '// Valor de célula das grades, que vem do texto da janela: vazio = não informado; data dd/MM/yyyy (01/01/1900 = não informada).
     Private Function Mv_Cell(ByVal pCell As DataGridViewCell) As Object
         If pCell.OwningColumn.Name.StartsWith("dt_") Then Return Mv_Date(pCell.Value)
+        '// Valores (vl_/qt_) vêm das caixas de texto já formatados na cultura do usuário (ex.: "10,00").
+        If (pCell.OwningColumn.Name.StartsWith("vl_") OrElse pCell.OwningColumn.Name.StartsWith("qt_")) AndAlso TypeOf pCell.Value Is String AndAlso IsNumeric(pCell.Value) Then Return CDbl(pCell.Value)
         Return If(TypeOf pCell.Value Is String AndAlso CStr(pCell.Value).Trim = "", Nothing, pCell.Value)
     End Function
 
@@ -204,7 +206,11 @@ Partial Public Module Mod_Query
         lRow("id_parent") = pIdParent
         lRow("id_" & pItem) = pIdItem
         If pUnit.Length > 0 Then lRow("id_" & pUnit) = pIdUnit
-        lRow("id_situacao_" & pItem) = lSituation
+        '// A linha guarda o item como estava antes (situação e datas): o estorno (Frm_Movimento_Controle_Dmv) o restaura dela.
+        Dim lBefore As DataTable = Mv_Table("SELECT * FROM `" & pItem & "` WHERE `id` = ?", pIdItem)
+        Dim lOld As Func(Of String, Object) = Function(c) If(lBefore.Rows.Count > 0 AndAlso lBefore.Columns.Contains(c), lBefore.Rows(0)(c), DBNull.Value)
+        lRow("id_situacao_" & pItem) = If(Mv_Num(lOld("id_situacao_" & pItem)) > 0, lOld("id_situacao_" & pItem), lSituation)
+        lRow(If(pInstall, "dt_retirado", "dt_instalacao")) = If(Mv_Date(lOld(If(pInstall, "dt_retirado", "dt_instalacao"))), #1/1/1900#)
         lRow("id_tipo_situacao_dmv") = Id_Type_Movement_Situation_Include
         lRow("id_tipo_eq_movimento") = If(pInstall, 1, If(pDeactivates, 3, 2))
         lRow("desativa") = If(pDeactivates, 1, 0)
@@ -263,17 +269,18 @@ Partial Public Module Mod_Query
                                Optional ByVal pExtra As Dictionary(Of String, Object) = Nothing) As Boolean
         Mv_Begin()
         Try
+            '// A retirada é a linha pai (id_parent = 0) e a instalação a filha: é a linha que o estorno seleciona.
             Dim lParent As Double = 0
             Dim lValues As Dictionary(Of String, Object)
-            If Mv_Num(pNew) > 0 Then
-                lValues = Mv_Common(pMotive_New, pRegion_New, pObservation, pSequence_Os, pOs, pSub_Os, pPat, pPat_Det_New, pLaudo, pDs_Laudo, pSaida, pDs_Saida, pAnalise, pParecer)
-                If pExtra IsNot Nothing Then For Each lKv In pExtra : lValues(lKv.Key) = lKv.Value : Next
-                lParent = Mv_Item_Dmv(pItem, pUnit, Mv_Num(pNew), Mv_Num(pUnitId), True, pDt_Install, False, 0, lValues)
-            End If
             If Mv_Num(pOld) > 0 Then
                 lValues = Mv_Common(pMotive_Old, pRegion_Old, pObservation, pSequence_Os, pOs, pSub_Os, pPat, pPat_Det_Old, pLaudo, pDs_Laudo, pSaida, pDs_Saida, pAnalise, pParecer)
                 If pExtra IsNot Nothing Then For Each lKv In pExtra : lValues(lKv.Key) = lKv.Value : Next
-                Mv_Item_Dmv(pItem, pUnit, Mv_Num(pOld), Mv_Num(pUnitId), False, pDt_Retired, pDeactivates, lParent, lValues)
+                lParent = Mv_Item_Dmv(pItem, pUnit, Mv_Num(pOld), Mv_Num(pUnitId), False, pDt_Retired, pDeactivates, 0, lValues)
+            End If
+            If Mv_Num(pNew) > 0 Then
+                lValues = Mv_Common(pMotive_New, pRegion_New, pObservation, pSequence_Os, pOs, pSub_Os, pPat, pPat_Det_New, pLaudo, pDs_Laudo, pSaida, pDs_Saida, pAnalise, pParecer)
+                If pExtra IsNot Nothing Then For Each lKv In pExtra : lValues(lKv.Key) = lKv.Value : Next
+                Mv_Item_Dmv(pItem, pUnit, Mv_Num(pNew), Mv_Num(pUnitId), True, pDt_Install, False, lParent, lValues)
             End If
             Return Mv_End(Mv_Num(pNew) > 0 OrElse Mv_Num(pOld) > 0)
         Catch ex As Exception
@@ -301,7 +308,7 @@ Partial Public Module Mod_Query
         Mv_Begin()
         Try
             Dim lParent As Double = 0
-            For Each lGrid As DataGridView In {pInstall, pRemove}
+            For Each lGrid As DataGridView In {pRemove, pInstall}
                 If lGrid Is Nothing Then Continue For
                 For Each lRow As DataGridViewRow In lGrid.Rows
                     If lRow.IsNewRow OrElse Mv_Num(lRow.Cells("id_" & pItem).Value) <= 0 Then Continue For
@@ -315,7 +322,7 @@ Partial Public Module Mod_Query
                     If Not lIsInstall Then lValues("id_situacao_" & pItem) = Id_Situation_Retired
                     Dim lId As Double = Mv_Item_Dmv(pItem, "", Mv_Num(lValues("id_" & pItem)), 0, lIsInstall,
                                                     If(Mv_Date(Mv_Get(lValues, If(lIsInstall, "dt_instalacao", "dt_retirado"))), Mv_Get(lValues, "dt_movimento")),
-                                                    lDeactivates, If(lIsInstall, 0, lParent), lValues)
+                                                    lDeactivates, lParent, lValues)
                     If lParent = 0 Then lParent = lId
                     lRow.Cells("id").Value = lId
                 Next
@@ -335,13 +342,14 @@ Partial Public Module Mod_Query
         Try
             Dim lParent As Double = 0
             For lIndex As Integer = 0 To 1
-                Dim lPar As Dmv_Parameters = If(lIndex = 0, pNew, pOld)
-                Dim lInstall As Boolean = lIndex = 0
+                Dim lPar As Dmv_Parameters = If(lIndex = 0, pOld, pNew)
+                Dim lInstall As Boolean = lIndex = 1
                 If Mv_Num(lPar.Id_Table) <= 0 Then Continue For
                 Dim lValues As Dictionary(Of String, Object) = Mv_Common(lPar.Id_Type_Motive_Moviment, lPar.Id_Region, lPar.Observation, lPar.Id_Sequence_Os, lPar.Protocol,
                                                                          lPar.SubProtocol, lPar.Id_Pat, lPar.Id_Pat_Det, lPar.Id_Report_Warehouse, lPar.Ds_Report_Warehouse,
                                                                          lPar.Id_Out_Warehouse, lPar.Ds_Out_Warehouse, lPar.Validation, lPar.Notion)
-                lValues("id_situacao_" & pItem) = Mv_Num(lPar.Id_Situation_Table)
+                '// Id_Situation_Table traz a situação atual do item: o item passa a instalado / retirado.
+                lValues("id_situacao_" & pItem) = If(pItem = "ramal_ligacao", If(lInstall, Id_Call_Extension_Situation_Installed, Id_Call_Extension_Situation_Retired), 0)
                 lValues("id_segmento_condutor") = lPar.Id_Segment_Conductor : lValues("qt_fases") = lPar.Amount_Phases : lValues("qt_fios") = lPar.Amount_Yarn
                 lValues("qtd_uc") = lPar.Amount_Unity : lValues("vl_comprimento") = lPar.Vl_Length : lValues("vl_total_comprimento") = lPar.Vl_Total_Length
                 lValues("vl_total_kg_fase") = lPar.Vl_Total_Kilo_Phase : lValues("vl_total_kg_neutro") = lPar.Vl_Total_Kilo_Neutral
@@ -349,7 +357,7 @@ Partial Public Module Mod_Query
                 lValues("id_material_almox") = lPar.Id_Material_Warehouse : lValues("zona") = lPar.Identifier_Zone : lValues("livro") = lPar.Identifier_Book
                 lValues("conta") = lPar.Identifier_Account : lValues("id_prj") = lPar.Id_Prj
                 Dim lId As Double = Mv_Item_Dmv(pItem, "un_consumidor", Mv_Num(lPar.Id_Table), lPar.Id_Unity, lInstall, lPar.Dt_Moviment, lPar.Deactivates,
-                                                If(lInstall, 0, lParent), lValues)
+                                                lParent, lValues)
                 If lParent = 0 Then lParent = lId
             Next
             Mv_Details(pLaudo, pItem & "_laudo_dmv", pItem, lParent)
@@ -452,8 +460,10 @@ Partial Public Module Mod_Query
     End Function
 
     Public Function Add_Un_consumer_Dmv(ByVal pParameters As Dmv_Parameters) As Boolean
+        '// A janela de ramal/medidor dá a unidade em Id_Table e a regra do equipamento (instalar liga, retirar desliga).
         With pParameters
-            Return Add_Un_consumer_Dmv(.Id_Unity, .Dt_Moviment, .Rule_Mov, .Id_Type_Unc_Movement, .Deactivates, .Id_Region, .Id_Region, .Observation, .Id_Sequence_Os,
+            Return Add_Un_consumer_Dmv(If(Mv_Num(.Id_Table) > 0, Mv_Num(.Id_Table), .Id_Unity), .Dt_Moviment,
+                                       If(.Rule_Mov = Clas_Objetos.CO_Rule_Mov_Eq_Install, Clas_Objetos.CO_Rule_Mov_Un_Consumer_Turn_On, .Rule_Mov), .Id_Type_Unc_Movement, .Deactivates, .Id_Region, .Id_Region, .Observation, .Id_Sequence_Os,
                                        .Protocol, .SubProtocol, .Id_Pat, .Id_Pat_Det, .Id_Pat_Det, .Id_Report_Warehouse, .Ds_Report_Warehouse, .Id_Out_Warehouse, .Ds_Out_Warehouse)
         End With
     End Function

@@ -160,7 +160,7 @@ Partial Public Class Frm_Cadastro_Segmento_Baixa_Tensao
 
         Dim Call_Forms As Call_Forms
 
-        Call_Forms.Rule_Mov = CO_Rule_Mov_Pnt_Replace
+        Call_Forms.Rule_Mov = CO_Rule_Mov_Pnt_Remove
 
         If IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0) > 0 Then
             Dim Frm_Movimento_Segmento_Baixa_Tensao_Dmv = New Frm_Movimento_Segmento_Baixa_Tensao_Dmv(Call_Forms)

@@ -149,7 +149,7 @@ Partial Public Class Frm_Cadastro_Segmento_Media_Tensao
         'DECLARACAO DE VARIAVEIS
         Dim lstc_Parameters_Form As Call_Forms = Nothing
 
-        lstc_Parameters_Form.Rule_Mov = CO_Rule_Mov_Pnt_Replace
+        lstc_Parameters_Form.Rule_Mov = CO_Rule_Mov_Pnt_Remove
 
         'VERIFICA SE O CODIGO ESTA PREENCHIDO
         If IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0) > 0 Then

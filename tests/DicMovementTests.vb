@@ -42,8 +42,10 @@ Public Class DicMovementTests
         Assert.True(Mod_Query.Add_Eq_Meterage_Dmv(lNew, lOld, lUnit, #3/10/2024#, #3/10/2024#, Clas_Objetos.CO_Rule_Mov_Eq_Replace, 1, 1, False, 1, 1, "troca", 0,
                                                   0, 0, 0, lPat_Det, 0, 0, "", 0, "", "", ""))
 
-        Dim lParent As Double = CDbl(Db("SELECT `id` FROM `eq_medidor_dmv` WHERE `id_eq_medidor` = ?", lNew))
-        Assert.Equal(lParent, CDbl(Db("SELECT `id_parent` FROM `eq_medidor_dmv` WHERE `id_eq_medidor` = ?", lOld)))
+        '// A retirada é a linha pai e guarda a situação de antes, que o estorno restaura.
+        Dim lParent As Double = CDbl(Db("SELECT `id` FROM `eq_medidor_dmv` WHERE `id_eq_medidor` = ?", lOld))
+        Assert.Equal(lParent, CDbl(Db("SELECT `id_parent` FROM `eq_medidor_dmv` WHERE `id_eq_medidor` = ?", lNew)))
+        Assert.Equal(Mod_Business_Rules.Id_Eq_Meterage_Situation_Installed, CDbl(Db("SELECT `id_situacao_eq_medidor` FROM `eq_medidor_dmv` WHERE `id` = ?", lParent)))
         Assert.Equal(lNew, CDbl(Db("SELECT `id_eq_medidor` FROM `un_consumidor` WHERE `id` = ?", lUnit)))
         Assert.Equal(Mod_Business_Rules.Id_Eq_Meterage_Situation_In_Warehouse, CDbl(Db("SELECT `id_situacao_eq_medidor` FROM `eq_medidor` WHERE `id` = ?", lOld)))
         Assert.Equal("ODI-77", Db("SELECT `odi` FROM `eq_medidor_pat` WHERE `id` = ?", lNew))
@@ -54,7 +56,7 @@ Public Class DicMovementTests
         Dim lUnit, lOld, lNew, lPat_Det As Double
         Meters(lUnit, lOld, lNew, lPat_Det)
         Mod_Query.Add_Eq_Meterage_Dmv(lNew, lOld, lUnit, #3/10/2024#, #3/10/2024#, Clas_Objetos.CO_Rule_Mov_Eq_Replace, 1, 1, False, 1, 1, "", 0)
-        Dim lId As Double = CDbl(Db("SELECT MAX(`id`) FROM `eq_medidor_dmv` WHERE `id_eq_medidor` = ?", lNew))
+        Dim lId As Double = CDbl(Db("SELECT MAX(`id`) FROM `eq_medidor_dmv` WHERE `id_eq_medidor` = ?", lOld))
         '// Estornos de uma execução anterior a uma recarga de eq_medidor_dmv apontariam para o mesmo id.
         Clas_MySQL.Execute_Parameters("DELETE FROM `controle_dmv` WHERE `id_dmv` = ? AND `tabela` = 'eq_medidor_dmv'", lId)
 
@@ -88,7 +90,7 @@ Public Class DicMovementTests
 
         Assert.Equal(Mod_Business_Rules.Id_Segment_Lower_Voltage_Situation_Installed, CDbl(Db("SELECT `id_situacao_segmento_baixa_tensao` FROM `segmento_baixa_tensao` WHERE `id` = ?", lNew)))
         Assert.Equal(4.0, CDbl(Db("SELECT `id_situacao_segmento_baixa_tensao` FROM `segmento_baixa_tensao` WHERE `id` = ?", lOld)))
-        Assert.Equal(CDbl(lGrids(0).Rows(0).Cells("id").Value), CDbl(Db("SELECT `id_parent` FROM `segmento_baixa_tensao_dmv` WHERE `id` = ? AND `id_segmento_baixa_tensao` = ?", lGrids(1).Rows(0).Cells("id").Value, lOld)))
+        Assert.Equal(CDbl(lGrids(1).Rows(0).Cells("id").Value), CDbl(Db("SELECT `id_parent` FROM `segmento_baixa_tensao_dmv` WHERE `id` = ? AND `id_segmento_baixa_tensao` = ?", lGrids(0).Rows(0).Cells("id").Value, lNew)))
     End Sub
 
     <Fact>
@@ -109,4 +111,13 @@ Public Class DicMovementTests
         Assert.True(Mod_Business_Rules.IsValid_Acess_Profile_Mov(Clas_Objetos.CO_Rule_Mov_Eq_Install))
     End Sub
 
+    '// As regras da unidade consumidora, com os argumentos na ordem em que a janela os passa.
+    <Fact>
+    Public Sub Consumer_Unit_Rules_Read_Region_Then_Point_And_A_Text_Installation()
+        Dim lPoint As Double = Add("ponto_notavel", "descricao", "PN", "id_regiao", 1)
+        Assert.True(Mod_Business_Rules.IsValid_Region_Notable_Point(New TextBox With {.Text = "1"}, New TextBox With {.Text = lPoint.ToString}))
+        Assert.False(Mod_Business_Rules.IsValid_Region_Notable_Point(New TextBox With {.Text = "2"}, New TextBox With {.Text = lPoint.ToString}))
+        Assert.True(Mod_Business_Rules.IsValid_Information_Disconnector_Installation(New TextBox With {.Text = "S1"}))
+        Assert.True(Mod_Business_Rules.IsValid_Notable_Point_Not_Segment_Medium_Voltage(lPoint, ""))
+    End Sub
 End Class
