@@ -1464,7 +1464,8 @@ CREATE TABLE IF NOT EXISTS segmento_baixa_tensao (
 CREATE TABLE IF NOT EXISTS segmento_baixa_tensao_dlo (
   id INT PRIMARY KEY, id_alimentador INT, id_conjunto_eletrico INT, id_distribuidora INT, id_ponto_notavel_1 INT,
   id_ponto_notavel_2 INT, id_proprietario INT, id_regiao INT, id_subestacao INT, id_un_transformador INT,
-  posicao_1 INT, posicao_2 INT
+  posicao_1 INT, posicao_2 INT,
+  FOREIGN KEY (id) REFERENCES segmento_baixa_tensao (id) ON DELETE CASCADE
 ) COMMENT='Cadastro de Segmento de Baixa Tensão - Dados de Localização';
 CREATE TABLE IF NOT EXISTS segmento_baixa_tensao_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, analise_laudo TEXT, analise_requisicao TEXT, class_comercial TEXT,
@@ -1659,7 +1660,8 @@ CREATE TABLE IF NOT EXISTS segmento_media_tensao (
 CREATE TABLE IF NOT EXISTS segmento_media_tensao_dlo (
   id INT PRIMARY KEY, id_alimentador INT, id_conjunto_eletrico INT, id_distribuidora INT, id_ponto_notavel_1 INT,
   id_ponto_notavel_2 INT, id_proprietario INT, id_regiao INT, id_subestacao INT, id_un_seccionador INT,
-  posicao_1 INT, posicao_2 INT
+  posicao_1 INT, posicao_2 INT,
+  FOREIGN KEY (id) REFERENCES segmento_media_tensao (id) ON DELETE CASCADE
 ) COMMENT='Cadastro do Segmento de Média Tensão - Dados de Localização';
 CREATE TABLE IF NOT EXISTS segmento_media_tensao_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, analise_laudo TEXT, analise_requisicao TEXT, class_comercial TEXT,
@@ -1726,7 +1728,8 @@ CREATE TABLE IF NOT EXISTS segmento_media_tensao_pat (
   ds_a5_neutro TEXT, ds_a6_fase TEXT, ds_a6_neutro TEXT, ds_cm_fase TEXT, ds_cm_neutro TEXT, ds_sc TEXT, ds_ti TEXT,
   ds_tuc_fase TEXT, ds_tuc_neutro TEXT, ds_uar TEXT, dt_desativacao DATETIME, dt_imobilizacao DATETIME,
   odi VARCHAR(100), sc VARCHAR(100), ti VARCHAR(100), tuc_fase VARCHAR(100), tuc_neutro VARCHAR(100),
-  uar VARCHAR(100)
+  uar VARCHAR(100),
+  FOREIGN KEY (id) REFERENCES segmento_media_tensao (id) ON DELETE CASCADE
 ) COMMENT='Cadastro do Segmento de Média Tensão - Dados Patrimoniais';
 CREATE TABLE IF NOT EXISTS segmento_media_tensao_saida_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, id_saida_almox INT, ds_saida_almox TEXT, id_material INT, id_parent INT,
