@@ -338,7 +338,7 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel_Protecoes
         If Not IsNothing(Owner) Then
             ' Without an owner window, nothing is plotted or picked, though the capture state
             ' above is still set.
-            CallByName(Owner, CO_Method_Call_Plotting, CallType.Method, Me)
+            CallByName(If(Owner.Name = CO_Form_Manager, Owner, Owner.Owner), CO_Method_Call_Plotting, CallType.Method, Me)
         End If
 
     End Sub

@@ -144,6 +144,18 @@ Public Class DicEngineTests
     End Sub
 
     <Fact>
+    Public Sub Unit_Lookup_Block_Shows_The_Installation()
+        Clas_MySQL.Execute_Parameters("INSERT INTO un_seccionador (descricao, instalacao, ativo) VALUES ('Teste', 'S-77', 1)")
+        Dim f As Form = Open("Un_Consumidor")
+        Click(f, "Novo")
+        Dim ltxt As Control = Ctrl(f, "Txt_Id_Un_Seccionador")
+        ltxt.Text = Db("SELECT MAX(id) FROM un_seccionador").ToString
+        GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ltxt, {EventArgs.Empty})
+        Assert.Equal("S-77", Ctrl(f, "Txt_In_Un_Seccionador").Text)
+        f.Owner.Close()
+    End Sub
+
+    <Fact>
     Public Sub Notable_Point_Position_Gives_Substation_And_Feeder_Of_That_Circuit()
         '//Dois circuitos de média tensão no mesmo poste, nas posições 2 e 4
         Clas_MySQL.Execute_Parameters("INSERT INTO ponto_notavel (sigla, ativo) VALUES ('T1', 1), ('T2', 1)")
