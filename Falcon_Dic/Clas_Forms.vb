@@ -3,8 +3,8 @@ Public Class Clas_Forms
 
     '//Parâmetros de abertura de uma janela: registro a exibir, critério do dono, métodos de retorno do dono
     '//(chamados por nome) e os dados de projeto, patrimônio e movimentação que a janela aberta herda.
-    '//Estrutura: as janelas declaram Dim x As Call_Forms (ou = Nothing) e preenchem os campos direto; os textos
-    '//nunca voltam Nothing.
+    '//Estrutura: as janelas declaram Dim x As Call_Forms (ou = Nothing) e preenchem os campos direto; textos e
+    '//ids nunca voltam Nothing (vazio e 0).
     Public Structure Call_Forms
 
         Public Property Id As Double
@@ -102,7 +102,15 @@ Public Class Clas_Forms
                 i_Ds_Tipo_Prj_Movto_Item = value
             End Set
         End Property
+        Private i_Id_Pat As Object
         Public Property Id_Pat As Object
+            Get
+                Return If(i_Id_Pat, 0)
+            End Get
+            Set(value As Object)
+                i_Id_Pat = value
+            End Set
+        End Property
         Private i_Ds_Pat As String
         Public Property Ds_Pat As String
             Get
@@ -117,12 +125,52 @@ Public Class Clas_Forms
         Public Property Id_Pat_Det As Integer
         Public Property Id_Pat_Det_Old As Integer
         Public Property Id_Ordem As Double
+        Private i_Id_Old As Object
         Public Property Id_Old As Object
+            Get
+                Return If(i_Id_Old, 0)
+            End Get
+            Set(value As Object)
+                i_Id_Old = value
+            End Set
+        End Property
         Public Property Dt_Movimento As Date
+        Private i_Id_Sequencia_Os As Object
         Public Property Id_Sequencia_Os As Object
+            Get
+                Return If(i_Id_Sequencia_Os, 0)
+            End Get
+            Set(value As Object)
+                i_Id_Sequencia_Os = value
+            End Set
+        End Property
+        Private i_Id_Sub_Sequencia_Os As Object
         Public Property Id_Sub_Sequencia_Os As Object
+            Get
+                Return If(i_Id_Sub_Sequencia_Os, 0)
+            End Get
+            Set(value As Object)
+                i_Id_Sub_Sequencia_Os = value
+            End Set
+        End Property
+        Private i_Protocol As Object
         Public Property Protocol As Object
+            Get
+                Return If(i_Protocol, 0)
+            End Get
+            Set(value As Object)
+                i_Protocol = value
+            End Set
+        End Property
+        Private i_SubProtocol As Object
         Public Property SubProtocol As Object
+            Get
+                Return If(i_SubProtocol, 0)
+            End Get
+            Set(value As Object)
+                i_SubProtocol = value
+            End Set
+        End Property
         Public Property Id_Saida_Almox As Double
         Private i_Ds_Saida_Almox As String
         Public Property Ds_Saida_Almox As String
@@ -133,7 +181,15 @@ Public Class Clas_Forms
                 i_Ds_Saida_Almox = value
             End Set
         End Property
+        Private i_Id_Situation_Table As Object
         Public Property Id_Situation_Table As Object
+            Get
+                Return If(i_Id_Situation_Table, 0)
+            End Get
+            Set(value As Object)
+                i_Id_Situation_Table = value
+            End Set
+        End Property
         Private i_Id_Position_Table As String
         Public Property Id_Position_Table As String
             Get
@@ -143,7 +199,15 @@ Public Class Clas_Forms
                 i_Id_Position_Table = value
             End Set
         End Property
+        Private i_Id_Region As Object
         Public Property Id_Region As Object
+            Get
+                Return If(i_Id_Region, 0)
+            End Get
+            Set(value As Object)
+                i_Id_Region = value
+            End Set
+        End Property
         Private i_Sg_Region As String
         Public Property Sg_Region As String
             Get
@@ -162,7 +226,15 @@ Public Class Clas_Forms
                 i_Ds_Region = value
             End Set
         End Property
+        Private i_Id_Un_Consumer As Object
         Public Property Id_Un_Consumer As Object
+            Get
+                Return If(i_Id_Un_Consumer, 0)
+            End Get
+            Set(value As Object)
+                i_Id_Un_Consumer = value
+            End Set
+        End Property
         Private i_Ds_Un_Consumer As String
         Public Property Ds_Un_Consumer As String
             Get
@@ -279,7 +351,15 @@ Public Class Clas_Forms
                 i_Ds_Eq_Meterage_New = value
             End Set
         End Property
+        Private i_Id_Type_Default_Meterage As Object
         Public Property Id_Type_Default_Meterage As Object
+            Get
+                Return If(i_Id_Type_Default_Meterage, 0)
+            End Get
+            Set(value As Object)
+                i_Id_Type_Default_Meterage = value
+            End Set
+        End Property
         Private i_Sg_Type_Default_Meterage As String
         Public Property Sg_Type_Default_Meterage As String
             Get
@@ -299,7 +379,15 @@ Public Class Clas_Forms
             End Set
         End Property
         Public Property Change_Call_Extension As Boolean
+        Private i_Id_Call_Extension_Old As Object
         Public Property Id_Call_Extension_Old As Object
+            Get
+                Return If(i_Id_Call_Extension_Old, 0)
+            End Get
+            Set(value As Object)
+                i_Id_Call_Extension_Old = value
+            End Set
+        End Property
         Private i_Sg_Call_Extension_Old As String
         Public Property Sg_Call_Extension_Old As String
             Get
@@ -338,7 +426,15 @@ Public Class Clas_Forms
             End Set
         End Property
         Public Property Coodernada_xy As String()
+        Private i_Id_Un_Disconnector As Object
         Public Property Id_Un_Disconnector As Object
+            Get
+                Return If(i_Id_Un_Disconnector, 0)
+            End Get
+            Set(value As Object)
+                i_Id_Un_Disconnector = value
+            End Set
+        End Property
         Private i_In_Un_Disconnector As String
         Public Property In_Un_Disconnector As String
             Get
@@ -357,7 +453,15 @@ Public Class Clas_Forms
                 i_Ds_Un_Disconnector = value
             End Set
         End Property
+        Private i_Id_Un_Transformador As Object
         Public Property Id_Un_Transformador As Object
+            Get
+                Return If(i_Id_Un_Transformador, 0)
+            End Get
+            Set(value As Object)
+                i_Id_Un_Transformador = value
+            End Set
+        End Property
         Private i_In_Un_Transformador As String
         Public Property In_Un_Transformador As String
             Get

@@ -554,18 +554,19 @@ Partial Public Module Mod_Query
                                       If(pChecked, 1, 0), pDate, pId_Un_Consumer, pId_Old, pId_New)
     End Sub
 
-    '// Desativação pendente executada (ordem de serviço do comercial).
-    Public Sub Upd_Clients_Pending_Disable(ByVal pId_Sequence_Os As Double, ByVal pId_Os As Long, ByVal pId_Sub_Os As Long, ByVal pDate As Date)
-        Clas_MySQL.Execute_Parameters("UPDATE `clientes_pendentes_desativacao` SET `verifica` = 1, `dt_movimento` = ? WHERE `id_seq_fatd` = ? AND `id_os_fatd` = ? AND `id_sub_os_fatd` = ?",
-                                      pDate, pId_Sequence_Os, pId_Os, pId_Sub_Os)
+    '// Desativação pendente executada: a linha da unidade com o seu medidor e ramal.
+    Public Sub Upd_Clients_Pending_Disable(ByVal pId As Double, ByVal pId_Eq_Meterage As Long, ByVal pId_Call_Extension As Long, ByVal pDate As Object)
+        Clas_MySQL.Execute_Parameters("UPDATE `clientes_pendentes_desativacao` SET `verifica` = 1, `dt_movimento` = ? WHERE `id` = ? AND IFNULL(`id_eq_medidor`, 0) = ? AND IFNULL(`id_ramal_ligacao`, 0) = ?",
+                                      If(Mv_Date(pDate), DBNull.Value), pId, pId_Eq_Meterage, pId_Call_Extension)
     End Sub
 
     Public Sub Upd_Clients_Call_Extension_Pending(ByVal pId_Un_Consumer As Double, ByVal pId_Call_Extension As Object)
         Clas_MySQL.Execute_Parameters("UPDATE `clientes_ramal_pendentes` SET `verifica` = 1, `id_ramal_ligacao` = ? WHERE `id_falcon` = ?", Mv_Num(pId_Call_Extension), pId_Un_Consumer)
     End Sub
 
-    Public Sub Upd_Clients_Pending(ByVal pId_Un_Consumer As Double, ByVal pId_Eq_Meterage As Double)
-        Clas_MySQL.Execute_Parameters("UPDATE `clientes_pendentes` SET `verifica` = 1 WHERE `id_falcon` = ? AND `id_eq_medidor` = ?", pId_Un_Consumer, pId_Eq_Meterage)
+    '// A pendência vira a unidade consumidora gravada a partir dela.
+    Public Sub Upd_Clients_Pending(ByVal pId_Clients_Pending As Double, ByVal pId_Un_Consumer As Double)
+        Clas_MySQL.Execute_Parameters("UPDATE `clientes_pendentes` SET `id_falcon` = ?, `verifica` = 1 WHERE `id` = ?", pId_Un_Consumer, pId_Clients_Pending)
     End Sub
 
     Public Sub Upd_Clients_Pending_Change(ByVal pId_Un_Consumer As Double, ByVal pId_Old As Object, ByVal pId_New As Object)
