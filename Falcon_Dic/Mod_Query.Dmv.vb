@@ -319,7 +319,7 @@ Partial Public Module Mod_Query
                     lValues.Remove("id")
                     Dim lIsInstall As Boolean = lGrid Is pInstall
                     Dim lDeactivates As Boolean = Mv_Num(Mv_Get(lValues, "id_tipo_eq_movimento")) = 3
-                    If Not lIsInstall Then lValues("id_situacao_" & pItem) = Id_Situation_Retired
+                    lValues("id_situacao_" & pItem) = If(lIsInstall, Mv_Situation(True, False), Id_Situation_Retired)
                     Dim lId As Double = Mv_Item_Dmv(pItem, "", Mv_Num(lValues("id_" & pItem)), 0, lIsInstall,
                                                     If(Mv_Date(Mv_Get(lValues, If(lIsInstall, "dt_instalacao", "dt_retirado"))), Mv_Get(lValues, "dt_movimento")),
                                                     lDeactivates, lParent, lValues)

@@ -204,8 +204,8 @@ Partial Public Module Mod_Query
     End Function
 
     ''' <summary>Pergunta e desativa (ativo = 0) o registro Id; True quando desativou.</summary>
-    Public Function Exclude(ByVal Form_Owner As Form, ByVal Table_Name As String, ByVal Id As Double, Optional ByVal Criterion As String = "",
-                            Optional ByVal DataBase As String = "", Optional ByVal Show_Message As Boolean = True) As Boolean
+    Public Function Exclude(ByVal Form_Owner As Form, ByVal Table_Name As String, ByVal Id As Double, Optional ByVal DataBase As String = "",
+                            Optional ByVal Criterion As String = "", Optional ByVal Show_Message As Boolean = True) As Boolean
         If Id <= 0 Then Return False
         If MessageBox.Show("Deseja excluir o registro " & Id & " de " & Get_Table_Comment(Table_Name, DataBase).ToLower & "?", Default_MessageBox_System,
                            MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then Return False

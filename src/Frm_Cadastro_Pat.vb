@@ -543,7 +543,7 @@ Partial Public Class Frm_Cadastro_Pat
     Private Sub Btn_Reg_Navega_Sub_Tabelas_Click(sender As Object, e As EventArgs) Handles Btn_Reg_Pri_Regiao.Click, Btn_Reg_Ant_Regiao.Click, Btn_Reg_Prox_Regiao.Click, Btn_Reg_Ult_Regiao.Click, Btn_Reg_Ult_Tipo_Patrimonio.Click, Btn_Reg_Pri_Tipo_Patrimonio.Click, Btn_Reg_Prox_Tipo_Patrimonio.Click, Btn_Reg_Ant_Tipo_Patrimonio.Click
         ' One handler serves both the region and the asset-type navigation buttons, with fields
         ' taken from Gbx_Pat_Det.
-        Navigate_Sub_Tables(sender, Get_Control_Fields_Sub_Tables(Gbx_Pat_Det, sender.name, False, "", True, True, False, False, ""), "", "", Nothing)
+        Navigate_Sub_Tables(sender, Get_Control_Fields_Sub_Tables(Me, sender.name, False, "", True, True, False, False, ""), "", "", Nothing)
     End Sub
     Private Sub Btn_Cadastro_Sub_Tabelas_Click(sender As Object, e As EventArgs) Handles Btn_Cadastro_Regiao.Click, Btn_Cadastro_Tipo_Patrimonio.Click
 
@@ -656,10 +656,10 @@ Partial Public Class Frm_Cadastro_Pat
         SendKeys.Send("{Right}")
     End Sub
 
-    Private Sub Txt_Id_Sub_Tabelas_LostFocus(sender As Object, e As EventArgs) Handles Txt_Id_Regiao.LostFocus, Txt_Id_Tipo_Patrimonio.LocationChanged
+    Private Sub Txt_Id_Sub_Tabelas_LostFocus(sender As Object, e As EventArgs) Handles Txt_Id_Regiao.LostFocus, Txt_Id_Tipo_Patrimonio.LostFocus
         If ibln_control_search Then
             If CDbl(IIf(IsNumeric(sender.Text), sender.Text, 0)) > 0 AndAlso Not idbl_Ctrl_Ids = CDbl(sender.Text) Then
-                Search_Sub_Table_LostFocus(Me, sender, Get_Control_Fields_Sub_Tables(Gbx_Pat_Det, sender.name, True, "", True, True, False, False, ""), "", "")
+                Search_Sub_Table_LostFocus(Me, sender, Get_Control_Fields_Sub_Tables(Me, sender.name, True, "", True, True, False, False, ""), "", "")
             End If
         End If
     End Sub

@@ -79,10 +79,10 @@ Public Class DicMovementTests
         Dim lGrids As New List(Of DataGridView)
         For Each lId As Double In {lNew, lOld}
             Dim lGrid As New DataGridView With {.AllowUserToAddRows = False}
-            For Each lCol As String In {"id", "id_segmento_baixa_tensao", "dt_movimento", "id_tipo_eq_movimento", "id_regiao"}
+            For Each lCol As String In {"id", "id_segmento_baixa_tensao", "dt_movimento", "id_tipo_eq_movimento", "id_regiao", "id_situacao_segmento_baixa_tensao"}
                 lGrid.Columns.Add(lCol, lCol)
             Next
-            lGrid.Rows.Add(0, lId, #5/2/2024#, If(lId = lNew, 1, 3), 1)
+            lGrid.Rows.Add(0, lId, #5/2/2024#, If(lId = lNew, 1, 3), 1, If(lId = lNew, 5, 1))
             lGrids.Add(lGrid)
         Next
 
