@@ -1387,9 +1387,9 @@ CREATE TABLE IF NOT EXISTS relacao_potencia (
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Relação de Potência';
 CREATE TABLE IF NOT EXISTS relacao_transformacao (
-  id INT AUTO_INCREMENT PRIMARY KEY, descricao TEXT, valor_a TEXT, valor_b TEXT, valor_c TEXT, valor_d TEXT,
-  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
-  id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
+  id INT AUTO_INCREMENT PRIMARY KEY, descricao TEXT, valor_a DECIMAL(15,4), valor_b DECIMAL(15,4),
+  valor_c DECIMAL(15,4), valor_d DECIMAL(15,4), padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
+  dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Relação de Transformação';
 CREATE TABLE IF NOT EXISTS reles (
   id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, arquivo_simbologia TEXT, d_angulo DOUBLE,
@@ -2350,7 +2350,7 @@ CREATE TABLE IF NOT EXISTS tipo_unc_movimento (
 ) COMMENT='Cadastro de Tipo de Movimento da Un.Consumidor';
 CREATE TABLE IF NOT EXISTS tipo_unidade (
   id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, id_tipo_unidade_grupo INT,
-  padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
+  sg_tipo_unidade_grupo VARCHAR(100), ds_tipo_unidade_grupo TEXT, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
 ) COMMENT='Cadastro de Tipo de Unidade';
 CREATE TABLE IF NOT EXISTS tipo_unidade_consumidor (

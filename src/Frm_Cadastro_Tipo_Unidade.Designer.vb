@@ -22,6 +22,7 @@ Partial Class Frm_Cadastro_Tipo_Unidade
     'Não o modifique usando o editor de códigos.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Me.Tsp_Barra_Opcoes = New System.Windows.Forms.ToolStrip()
         Me.Tsp_Barra_Opcoes_Tsb_Novo = New System.Windows.Forms.ToolStripButton()
         Me.Tsp_Barra_Opcoes_Tsb_Salvar = New System.Windows.Forms.ToolStripButton()
@@ -50,6 +51,17 @@ Partial Class Frm_Cadastro_Tipo_Unidade
         Me.Txt_Id = New System.Windows.Forms.TextBox()
         Me.Lbl_Id = New System.Windows.Forms.Label()
         Me.Tsp_Barra_Opcoes_Tss_Separator4 = New System.Windows.Forms.ToolStripSeparator()
+        Me.Lbl_Tipo_Unidade_Grupo = New System.Windows.Forms.Label()
+        Me.Txt_Id_Tipo_Unidade_Grupo = New System.Windows.Forms.TextBox()
+        Me.Txt_Sg_Tipo_Unidade_Grupo = New System.Windows.Forms.TextBox()
+        Me.Txt_Ds_Tipo_Unidade_Grupo = New System.Windows.Forms.TextBox()
+        Me.Btn_Localiza_Tipo_Unidade_Grupo = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Pri_Tipo_Unidade_Grupo = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Ant_Tipo_Unidade_Grupo = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Prox_Tipo_Unidade_Grupo = New System.Windows.Forms.Button()
+        Me.Btn_Reg_Ult_Tipo_Unidade_Grupo = New System.Windows.Forms.Button()
+        Me.Btn_Cadastro_Tipo_Unidade_Grupo = New System.Windows.Forms.Button()
+        Me.Ttp_TextoAjuda = New System.Windows.Forms.ToolTip(Me.components)
         Me.Tsp_Barra_Opcoes.SuspendLayout()
         Me.Sts_Barra_Situacao.SuspendLayout()
         Me.Gbx_Dados.SuspendLayout()
@@ -203,7 +215,7 @@ Partial Class Frm_Cadastro_Tipo_Unidade
         'Sts_Barra_Situacao
         '
         Me.Sts_Barra_Situacao.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Sts_Barra_Situacao_Tssl_Data_Cadastro, Me.Sts_Barra_Situacao_Tssl_Ultima_Movimentacao, Me.Sts_Barra_Situacao_Tssl_Usuario_Data})
-        Me.Sts_Barra_Situacao.Location = New System.Drawing.Point(0, 141)
+        Me.Sts_Barra_Situacao.Location = New System.Drawing.Point(0, 171)
         Me.Sts_Barra_Situacao.Name = "Sts_Barra_Situacao"
         Me.Sts_Barra_Situacao.Size = New System.Drawing.Size(846, 22)
         Me.Sts_Barra_Situacao.TabIndex = 2
@@ -235,9 +247,19 @@ Partial Class Frm_Cadastro_Tipo_Unidade
         Me.Gbx_Dados.Controls.Add(Me.Lbl_Sigla)
         Me.Gbx_Dados.Controls.Add(Me.Txt_Id)
         Me.Gbx_Dados.Controls.Add(Me.Lbl_Id)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Tipo_Unidade_Grupo)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Id_Tipo_Unidade_Grupo)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Sg_Tipo_Unidade_Grupo)
+        Me.Gbx_Dados.Controls.Add(Me.Txt_Ds_Tipo_Unidade_Grupo)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Localiza_Tipo_Unidade_Grupo)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Pri_Tipo_Unidade_Grupo)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Ant_Tipo_Unidade_Grupo)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Prox_Tipo_Unidade_Grupo)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Ult_Tipo_Unidade_Grupo)
+        Me.Gbx_Dados.Controls.Add(Me.Btn_Cadastro_Tipo_Unidade_Grupo)
         Me.Gbx_Dados.Location = New System.Drawing.Point(7, 57)
         Me.Gbx_Dados.Name = "Gbx_Dados"
-        Me.Gbx_Dados.Size = New System.Drawing.Size(830, 81)
+        Me.Gbx_Dados.Size = New System.Drawing.Size(830, 111)
         Me.Gbx_Dados.TabIndex = 1
         Me.Gbx_Dados.TabStop = False
         Me.Gbx_Dados.Text = "Dados do Tipo de Unidade"
@@ -336,11 +358,129 @@ Partial Class Frm_Cadastro_Tipo_Unidade
         Me.Tsp_Barra_Opcoes_Tss_Separator4.Name = "Tsp_Barra_Opcoes_Tss_Separator4"
         Me.Tsp_Barra_Opcoes_Tss_Separator4.Size = New System.Drawing.Size(6, 54)
         '
+        'Lbl_Tipo_Unidade_Grupo
+        '
+        Me.Lbl_Tipo_Unidade_Grupo.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Lbl_Tipo_Unidade_Grupo.AutoSize = True
+        Me.Lbl_Tipo_Unidade_Grupo.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Tipo_Unidade_Grupo.Location = New System.Drawing.Point(6, 81)
+        Me.Lbl_Tipo_Unidade_Grupo.Name = "Lbl_Tipo_Unidade_Grupo"
+        Me.Lbl_Tipo_Unidade_Grupo.Size = New System.Drawing.Size(43, 15)
+        Me.Lbl_Tipo_Unidade_Grupo.TabIndex = 7
+        Me.Lbl_Tipo_Unidade_Grupo.Text = "Grupo:"
+        Me.Lbl_Tipo_Unidade_Grupo.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Txt_Id_Tipo_Unidade_Grupo
+        '
+        Me.Txt_Id_Tipo_Unidade_Grupo.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Id_Tipo_Unidade_Grupo.Location = New System.Drawing.Point(73, 78)
+        Me.Txt_Id_Tipo_Unidade_Grupo.MaxLength = 20
+        Me.Txt_Id_Tipo_Unidade_Grupo.Name = "Txt_Id_Tipo_Unidade_Grupo"
+        Me.Txt_Id_Tipo_Unidade_Grupo.Size = New System.Drawing.Size(130, 23)
+        Me.Txt_Id_Tipo_Unidade_Grupo.TabIndex = 8
+        Me.Txt_Id_Tipo_Unidade_Grupo.Text = "0"
+        Me.Txt_Id_Tipo_Unidade_Grupo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Txt_Sg_Tipo_Unidade_Grupo
+        '
+        Me.Txt_Sg_Tipo_Unidade_Grupo.BackColor = System.Drawing.SystemColors.Control
+        Me.Txt_Sg_Tipo_Unidade_Grupo.Enabled = False
+        Me.Txt_Sg_Tipo_Unidade_Grupo.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Sg_Tipo_Unidade_Grupo.Location = New System.Drawing.Point(349, 78)
+        Me.Txt_Sg_Tipo_Unidade_Grupo.MaxLength = 12
+        Me.Txt_Sg_Tipo_Unidade_Grupo.Name = "Txt_Sg_Tipo_Unidade_Grupo"
+        Me.Txt_Sg_Tipo_Unidade_Grupo.Size = New System.Drawing.Size(99, 23)
+        Me.Txt_Sg_Tipo_Unidade_Grupo.TabIndex = 15
+        Me.Txt_Sg_Tipo_Unidade_Grupo.TabStop = False
+        Me.Txt_Sg_Tipo_Unidade_Grupo.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Txt_Ds_Tipo_Unidade_Grupo
+        '
+        Me.Txt_Ds_Tipo_Unidade_Grupo.BackColor = System.Drawing.SystemColors.Control
+        Me.Txt_Ds_Tipo_Unidade_Grupo.Enabled = False
+        Me.Txt_Ds_Tipo_Unidade_Grupo.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Ds_Tipo_Unidade_Grupo.Location = New System.Drawing.Point(454, 78)
+        Me.Txt_Ds_Tipo_Unidade_Grupo.MaxLength = 255
+        Me.Txt_Ds_Tipo_Unidade_Grupo.Name = "Txt_Ds_Tipo_Unidade_Grupo"
+        Me.Txt_Ds_Tipo_Unidade_Grupo.Size = New System.Drawing.Size(370, 23)
+        Me.Txt_Ds_Tipo_Unidade_Grupo.TabIndex = 16
+        Me.Txt_Ds_Tipo_Unidade_Grupo.TabStop = False
+        '
+        'Btn_Localiza_Tipo_Unidade_Grupo
+        '
+        Me.Btn_Localiza_Tipo_Unidade_Grupo.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Localiza_Tipo_Unidade_Grupo.Image = Global.Falcon_Cad.My.Resources.Resources.search1
+        Me.Btn_Localiza_Tipo_Unidade_Grupo.Location = New System.Drawing.Point(207, 78)
+        Me.Btn_Localiza_Tipo_Unidade_Grupo.Name = "Btn_Localiza_Tipo_Unidade_Grupo"
+        Me.Btn_Localiza_Tipo_Unidade_Grupo.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Localiza_Tipo_Unidade_Grupo.TabIndex = 9
+        Me.Btn_Localiza_Tipo_Unidade_Grupo.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Localiza_Tipo_Unidade_Grupo, "Localiza")
+        Me.Btn_Localiza_Tipo_Unidade_Grupo.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Pri_Tipo_Unidade_Grupo
+        '
+        Me.Btn_Reg_Pri_Tipo_Unidade_Grupo.Image = Global.Falcon_Cad.My.Resources.Resources.seta_primeiro
+        Me.Btn_Reg_Pri_Tipo_Unidade_Grupo.Location = New System.Drawing.Point(230, 78)
+        Me.Btn_Reg_Pri_Tipo_Unidade_Grupo.Name = "Btn_Reg_Pri_Tipo_Unidade_Grupo"
+        Me.Btn_Reg_Pri_Tipo_Unidade_Grupo.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Pri_Tipo_Unidade_Grupo.TabIndex = 10
+        Me.Btn_Reg_Pri_Tipo_Unidade_Grupo.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Pri_Tipo_Unidade_Grupo, "Primeiro Registro")
+        Me.Btn_Reg_Pri_Tipo_Unidade_Grupo.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Ant_Tipo_Unidade_Grupo
+        '
+        Me.Btn_Reg_Ant_Tipo_Unidade_Grupo.Image = Global.Falcon_Cad.My.Resources.Resources.seta_anterior
+        Me.Btn_Reg_Ant_Tipo_Unidade_Grupo.Location = New System.Drawing.Point(253, 78)
+        Me.Btn_Reg_Ant_Tipo_Unidade_Grupo.Name = "Btn_Reg_Ant_Tipo_Unidade_Grupo"
+        Me.Btn_Reg_Ant_Tipo_Unidade_Grupo.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Ant_Tipo_Unidade_Grupo.TabIndex = 11
+        Me.Btn_Reg_Ant_Tipo_Unidade_Grupo.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Ant_Tipo_Unidade_Grupo, "Registro Anterior")
+        Me.Btn_Reg_Ant_Tipo_Unidade_Grupo.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Prox_Tipo_Unidade_Grupo
+        '
+        Me.Btn_Reg_Prox_Tipo_Unidade_Grupo.Image = Global.Falcon_Cad.My.Resources.Resources.seta_proximo
+        Me.Btn_Reg_Prox_Tipo_Unidade_Grupo.Location = New System.Drawing.Point(276, 78)
+        Me.Btn_Reg_Prox_Tipo_Unidade_Grupo.Name = "Btn_Reg_Prox_Tipo_Unidade_Grupo"
+        Me.Btn_Reg_Prox_Tipo_Unidade_Grupo.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Prox_Tipo_Unidade_Grupo.TabIndex = 12
+        Me.Btn_Reg_Prox_Tipo_Unidade_Grupo.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Prox_Tipo_Unidade_Grupo, "Próximo Registro")
+        Me.Btn_Reg_Prox_Tipo_Unidade_Grupo.UseVisualStyleBackColor = True
+        '
+        'Btn_Reg_Ult_Tipo_Unidade_Grupo
+        '
+        Me.Btn_Reg_Ult_Tipo_Unidade_Grupo.Image = Global.Falcon_Cad.My.Resources.Resources.seta_ultimo
+        Me.Btn_Reg_Ult_Tipo_Unidade_Grupo.Location = New System.Drawing.Point(299, 78)
+        Me.Btn_Reg_Ult_Tipo_Unidade_Grupo.Name = "Btn_Reg_Ult_Tipo_Unidade_Grupo"
+        Me.Btn_Reg_Ult_Tipo_Unidade_Grupo.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Reg_Ult_Tipo_Unidade_Grupo.TabIndex = 13
+        Me.Btn_Reg_Ult_Tipo_Unidade_Grupo.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Reg_Ult_Tipo_Unidade_Grupo, "Último Registro")
+        Me.Btn_Reg_Ult_Tipo_Unidade_Grupo.UseVisualStyleBackColor = True
+        '
+        'Btn_Cadastro_Tipo_Unidade_Grupo
+        '
+        Me.Btn_Cadastro_Tipo_Unidade_Grupo.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_Cadastro_Tipo_Unidade_Grupo.Image = Global.Falcon_Cad.My.Resources.Resources.add1
+        Me.Btn_Cadastro_Tipo_Unidade_Grupo.Location = New System.Drawing.Point(322, 78)
+        Me.Btn_Cadastro_Tipo_Unidade_Grupo.Name = "Btn_Cadastro_Tipo_Unidade_Grupo"
+        Me.Btn_Cadastro_Tipo_Unidade_Grupo.Size = New System.Drawing.Size(23, 23)
+        Me.Btn_Cadastro_Tipo_Unidade_Grupo.TabIndex = 14
+        Me.Btn_Cadastro_Tipo_Unidade_Grupo.TabStop = False
+        Me.Ttp_TextoAjuda.SetToolTip(Me.Btn_Cadastro_Tipo_Unidade_Grupo, "Cadastro")
+        Me.Btn_Cadastro_Tipo_Unidade_Grupo.UseVisualStyleBackColor = True
+        '
         'Frm_Cadastro_Tipo_Unidade
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(846, 163)
+        Me.ClientSize = New System.Drawing.Size(846, 193)
         Me.Controls.Add(Me.Gbx_Dados)
         Me.Controls.Add(Me.Sts_Barra_Situacao)
         Me.Controls.Add(Me.Tsp_Barra_Opcoes)
@@ -391,4 +531,15 @@ Partial Class Frm_Cadastro_Tipo_Unidade
     Friend WithEvents Tsp_Barra_Opcoes_Tsb_Padrao As System.Windows.Forms.ToolStripButton
     Friend WithEvents Tsp_Barra_Opcoes_Tsb_Imprimir As System.Windows.Forms.ToolStripButton
     Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Lbl_Tipo_Unidade_Grupo As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Tipo_Unidade_Grupo As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sg_Tipo_Unidade_Grupo As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Ds_Tipo_Unidade_Grupo As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Tipo_Unidade_Grupo As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Unidade_Grupo As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Unidade_Grupo As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Unidade_Grupo As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ult_Tipo_Unidade_Grupo As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Tipo_Unidade_Grupo As System.Windows.Forms.Button
+    Friend WithEvents Ttp_TextoAjuda As System.Windows.Forms.ToolTip
 End Class

@@ -347,7 +347,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unidade
         End If
     End Sub
 
-    Private Sub Txt_Id_GotFocus(sender As Object, e As EventArgs) Handles Txt_Id.GotFocus
+    Private Sub Txt_Id_GotFocus(sender As Object, e As EventArgs) Handles Txt_Id.GotFocus, Txt_Id_Tipo_Unidade_Grupo.GotFocus
         If ibln_control_search Then
             sender.SelectAll()
             ' The code on entry is kept so that LostFocus searches only when the user has changed
@@ -356,7 +356,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unidade
         End If
     End Sub
 
-    Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress
+    Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress, Txt_Id_Tipo_Unidade_Grupo.KeyPress
         ' Key filtering for the code box is left to Integer_Only.
         Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
@@ -366,6 +366,37 @@ Partial Public Class Frm_Cadastro_Tipo_Unidade
             e.SuppressKeyPress = True
             Tsp_Barra_Opcoes_Tsb_Localizar.PerformClick()
         End If
+    End Sub
+
+    '//Bloco do grupo do tipo de unidade: o engine procura, navega e preenche o bloco pelo nome dos controles
+    Public Sub Btn_Localiza_Sub_Tabelas_Click(sender As Object, e As EventArgs) Handles Btn_Localiza_Tipo_Unidade_Grupo.Click
+        Clas_Objetos.Search_Sub_Table_Click(Me, sender)
+    End Sub
+
+    Private Sub Btn_Cadastro_Sub_Tabelas_Click(sender As Object, e As EventArgs) Handles Btn_Cadastro_Tipo_Unidade_Grupo.Click
+        Mod_Forms.Call_Form(Me, sender, New Clas_Forms.Call_Forms With {.Id = Val(Txt_Id_Tipo_Unidade_Grupo.Text)})
+    End Sub
+
+    Private Sub Btn_Reg_Navega_Sub_Tabelas_Click(sender As Object, e As EventArgs) Handles Btn_Reg_Pri_Tipo_Unidade_Grupo.Click, Btn_Reg_Ant_Tipo_Unidade_Grupo.Click, Btn_Reg_Prox_Tipo_Unidade_Grupo.Click, Btn_Reg_Ult_Tipo_Unidade_Grupo.Click
+        Clas_Objetos.Navigate_Sub_Tables(sender, Clas_Objetos.Get_Control_Fields_Sub_Tables(Me, sender.Name))
+    End Sub
+
+    Private Sub Txt_Id_Sub_Tabelas_LostFocus(sender As Object, e As EventArgs) Handles Txt_Id_Tipo_Unidade_Grupo.LostFocus
+        If ibln_control_search AndAlso Val(sender.Text) > 0 AndAlso idbl_Ctrl_Ids <> Val(sender.Text) Then
+            Clas_Objetos.Search_Sub_Table_LostFocus(Me, sender, Clas_Objetos.Get_Control_Fields_Sub_Tables(Me, sender.Name))
+        End If
+    End Sub
+
+    Private Sub Txt_Id_Sub_Tabelas_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id_Tipo_Unidade_Grupo.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Btn_Localiza_Tipo_Unidade_Grupo.PerformClick()
+        End If
+    End Sub
+
+    '//Volta da pesquisa do bloco (CO_Method_Search_Default_Sub_Tables)
+    Public Sub Localizar_Sub_Tabelas(Id As Double, Table_Name As String)
+        Mod_Query.Search_Sub_Table_Default(Id, Table_Name, Clas_Objetos.Get_Control_Fields_Sub_Tables(Me, Table_Name.Replace("`", "")), "", Clas_Objetos.CO_Navigate_Broad)
     End Sub
 
     Private Sub Other_Fields_GotFocus(sender As Object, e As EventArgs) Handles Txt_Sigla.GotFocus, Txt_Descricao.GotFocus
