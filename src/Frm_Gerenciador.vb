@@ -10,14 +10,11 @@ Public Class Frm_Gerenciador
     Private ReadOnly iMns_Menu As New MenuStrip
     Private ReadOnly iTsmi_Janelas As New ToolStripMenuItem("&Janelas")
     Private iFrm_Aberta As Form
-    '// Windows that edit rows of their owner's record: they open from Frm_Cadastro_Ponto_Notavel's toolbar.
-    Private ReadOnly iarr_Janelas_Do_Dono() As String = {"Frm_Cadastro_Ponto_Notavel_Estruturas", "Frm_Cadastro_Ponto_Notavel_Protecoes", "Frm_Cadastro_Ponto_Notavel_Usuo_Mutuo"}
-    '// Movement windows that take the items of some movements from their owner (a list's Trocar/Retirar/Instalar,
-    '// a unit window's button): the menu offers only the movements whose items the window lets the user choose;
-    '// with none the window is left out (Trecho_Segmento_Media_Tensao has only its layout).
-    Private ReadOnly idic_Regras_Do_Menu As New Dictionary(Of Type, String()) From {
-        {GetType(Frm_Movimento_Ramal_Ligacao_Dmv), {CO_Rule_Mov_Eq_Install}}, {GetType(Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv), {}},
-        {GetType(Frm_Movimento_Un_Consumidor_Dmv), {}}, {GetType(Frm_Movimento_Trecho_Segmento_Media_Tensao_Dmv), {}}}
+    '// Windows that edit rows of their owner's record or take their items from it: they open from the owner
+    '// (Frm_Cadastro_Ponto_Notavel's toolbar; the unit window's button and the pending clients' rows give the movement
+    '// windows their unit, drop and meter). Trecho_Segmento_Media_Tensao has only its layout: Segmento_Media_Tensao does that job.
+    Private ReadOnly iarr_Janelas_Do_Dono() As String = {"Frm_Cadastro_Ponto_Notavel_Estruturas", "Frm_Cadastro_Ponto_Notavel_Protecoes", "Frm_Cadastro_Ponto_Notavel_Usuo_Mutuo",
+                                                         "Frm_Movimento_Ramal_Ligacao_Dmv", "Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv", "Frm_Movimento_Un_Consumidor_Dmv", "Frm_Movimento_Trecho_Segmento_Media_Tensao_Dmv"}
 
     Public Sub New()
         Me.Name = CO_Form_Manager
@@ -38,12 +35,10 @@ Public Class Frm_Gerenciador
         Dim lTsmi_Menu As New ToolStripMenuItem(pTexto)
         For Each lType As Type In pTypes
             If lType.GetConstructor({GetType(Call_Forms)}) Is Nothing AndAlso Constructor_Without_Arguments(lType) Is Nothing OrElse iarr_Janelas_Do_Dono.Contains(lType.Name) Then Continue For
-            '// A movement window does the movement that its Rule_Mov names: one sub-item per rule.
-            Dim larr_Regras() As String = If(pPrefixo <> "Frm_Movimento_" OrElse lType Is GetType(Frm_Movimento_Controle_Dmv), {""},
-                                           If(idic_Regras_Do_Menu.ContainsKey(lType), idic_Regras_Do_Menu(lType), {CO_Rule_Mov_Eq_Install, CO_Rule_Mov_Eq_Remove, CO_Rule_Mov_Eq_Replace}))
-            If larr_Regras.Length = 0 Then Continue For
             Dim lstr_Janela As String = lType.Name.Substring(pPrefixo.Length)
             Dim lTsmi_Item As New ToolStripMenuItem(lstr_Janela.Replace("_", " ")) With {.Name = pNome & lstr_Janela, .Tag = lType}
+            '// A movement window does the movement that its Rule_Mov names: one sub-item per rule.
+            Dim larr_Regras() As String = If(pPrefixo <> "Frm_Movimento_" OrElse lType Is GetType(Frm_Movimento_Controle_Dmv), {""}, {CO_Rule_Mov_Eq_Install, CO_Rule_Mov_Eq_Remove, CO_Rule_Mov_Eq_Replace})
             For Each lstr_Regra As String In larr_Regras
                 Dim lTsmi_Regra As ToolStripMenuItem = If(lstr_Regra.Length = 0, lTsmi_Item, New ToolStripMenuItem(Get_First_ToUpper(lstr_Regra)) With {.Name = lTsmi_Item.Name & "_" & lstr_Regra})
                 AddHandler lTsmi_Regra.Click, Sub(sender As Object, e As EventArgs) Open_Form(lTsmi_Item, pRota, pDireto, lstr_Regra)

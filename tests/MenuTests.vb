@@ -12,6 +12,7 @@ Public Class MenuTests
 
     Public Sub New()
         Test_Connection.Connect()
+        Clas_Main.Load_User()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         AddHandler itmr.Tick, Sub()
                                   For Each lfrm As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
@@ -66,11 +67,11 @@ Public Class MenuTests
     End Sub
 
     '// A removal or replacement offered from the menu lets the user search the old item (the metering set window,
-    '// whose modes are another job, aside); windows whose items come from their owner are not offered.
+    '// whose modes are another job, aside); windows whose unit, drop or meter come from their owner are not offered.
     <Fact>
     Public Sub Movement_Items_Open_Windows_In_Their_Mode_With_Their_Items_To_Choose()
         Dim lcol_Items = Menu(2).DropDownItems.Cast(Of ToolStripMenuItem).ToList
-        For Each lstr_Out In {"Trecho_Segmento_Media_Tensao_Dmv", "Un_Consumidor_Dmv", "Ramal_Ligacao_Eq_Medidor_Dmv"}
+        For Each lstr_Out In {"Trecho_Segmento_Media_Tensao_Dmv", "Un_Consumidor_Dmv", "Ramal_Ligacao_Dmv", "Ramal_Ligacao_Eq_Medidor_Dmv"}
             Assert.DoesNotContain(lcol_Items, Function(i) i.Name.EndsWith("_Tsb_" & lstr_Out))
         Next
         For Each ltsmi In lcol_Items.Where(Function(i) i.DropDownItems.Count > 0 AndAlso Not i.Name.Contains("Conjunto_Medicao"))
