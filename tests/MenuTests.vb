@@ -99,6 +99,9 @@ Public Class MenuTests
         lts.Items("Tsp_Barra_Opcoes_Tsb_Salvar").PerformClick()
         Dim ldbl_Tipo As Double = Val(Fld(lfrm, "Txt_Id").Text)
         Assert.Equal(ldbl_Grupo, CDbl(Db("SELECT id_tipo_unidade_grupo FROM tipo_unidade WHERE id = ?", ldbl_Tipo)))
+        lts.Items("Tsp_Barra_Opcoes_Tsb_Novo").PerformClick()
+        CallByName(lfrm, "Localizar", CallType.Method, ldbl_Tipo, "")
+        Assert.Equal("Grupo Transformador", Fld(lfrm, "Txt_Ds_Tipo_Unidade_Grupo").Text)
 
         Dim lfrm_Trafo As Form = Open("Btn_Cadastro_Tipo_Unidade_Transformador")
         Leave(Fld(lfrm_Trafo, "Txt_Id_Tipo_Unidade"), ldbl_Tipo.ToString)
