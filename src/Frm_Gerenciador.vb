@@ -10,8 +10,11 @@ Public Class Frm_Gerenciador
     Private ReadOnly iMns_Menu As New MenuStrip
     Private ReadOnly iTsmi_Janelas As New ToolStripMenuItem("&Janelas")
     Private iFrm_Aberta As Form
-    '// Windows that edit rows of their owner's record: they open from Frm_Cadastro_Ponto_Notavel's toolbar.
-    Private ReadOnly iarr_Janelas_Do_Dono() As String = {"Frm_Cadastro_Ponto_Notavel_Estruturas", "Frm_Cadastro_Ponto_Notavel_Protecoes", "Frm_Cadastro_Ponto_Notavel_Usuo_Mutuo"}
+    '// Windows that edit rows of their owner's record or take their items from it: they open from the owner
+    '// (Frm_Cadastro_Ponto_Notavel's toolbar; the unit window's button and the pending clients' rows give the movement
+    '// windows their unit, drop and meter). Trecho_Segmento_Media_Tensao has only its layout: Segmento_Media_Tensao does that job.
+    Private ReadOnly iarr_Janelas_Do_Dono() As String = {"Frm_Cadastro_Ponto_Notavel_Estruturas", "Frm_Cadastro_Ponto_Notavel_Protecoes", "Frm_Cadastro_Ponto_Notavel_Usuo_Mutuo",
+                                                         "Frm_Movimento_Ramal_Ligacao_Dmv", "Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv", "Frm_Movimento_Un_Consumidor_Dmv", "Frm_Movimento_Trecho_Segmento_Media_Tensao_Dmv"}
 
     Public Sub New()
         Me.Name = CO_Form_Manager
@@ -35,9 +38,7 @@ Public Class Frm_Gerenciador
             Dim lstr_Janela As String = lType.Name.Substring(pPrefixo.Length)
             Dim lTsmi_Item As New ToolStripMenuItem(lstr_Janela.Replace("_", " ")) With {.Name = pNome & lstr_Janela, .Tag = lType}
             '// A movement window does the movement that its Rule_Mov names: one sub-item per rule.
-            Dim larr_Regras() As String = If(Not lType.Name.EndsWith("_Dmv") OrElse lType Is GetType(Frm_Movimento_Controle_Dmv), {""},
-                                           If(lType Is GetType(Frm_Movimento_Un_Consumidor_Dmv), {CO_Rule_Mov_Un_Consumer_Turn_On, CO_Rule_Mov_Un_Consumer_Turn_Off},
-                                              {CO_Rule_Mov_Eq_Install, CO_Rule_Mov_Eq_Remove, CO_Rule_Mov_Eq_Replace}))
+            Dim larr_Regras() As String = If(pPrefixo <> "Frm_Movimento_" OrElse lType Is GetType(Frm_Movimento_Controle_Dmv), {""}, {CO_Rule_Mov_Eq_Install, CO_Rule_Mov_Eq_Remove, CO_Rule_Mov_Eq_Replace})
             For Each lstr_Regra As String In larr_Regras
                 Dim lTsmi_Regra As ToolStripMenuItem = If(lstr_Regra.Length = 0, lTsmi_Item, New ToolStripMenuItem(Get_First_ToUpper(lstr_Regra)) With {.Name = lTsmi_Item.Name & "_" & lstr_Regra})
                 AddHandler lTsmi_Regra.Click, Sub(sender As Object, e As EventArgs) Open_Form(lTsmi_Item, pRota, pDireto, lstr_Regra)
@@ -57,7 +58,7 @@ Public Class Frm_Gerenciador
         If iFrm_Aberta Is Nothing AndAlso pDireto Then
             Dim lType As Type = sender.Tag
             Dim lCtor As Reflection.ConstructorInfo = If(lType.GetConstructor({GetType(Call_Forms)}), Constructor_Without_Arguments(lType))
-            Dim lFrm As Form = lCtor.Invoke(If(lCtor.GetParameters.Length = 1 AndAlso lCtor.GetParameters(0).ParameterType Is GetType(Call_Forms), {lCall_Forms}, lCtor.GetParameters.Select(Function(p) p.DefaultValue).ToArray))
+            Dim lFrm As Form = lCtor.Invoke(If(lCtor.GetParameters.Length = 1 AndAlso lCtor.GetParameters(0).ParameterType Is GetType(Call_Forms), {lCall_Forms}, lCtor.GetParameters.Select(Function(p) If(p.Name = "Method_Exclude_Form_List", lCall_Forms.Method_Exclude_Form_List, p.DefaultValue)).ToArray))
             lFrm.Show(Me)
             Method_Add_Form_List(lFrm)
         End If
