@@ -246,6 +246,8 @@ Partial Public Class Frm_Movimento_Controle_Dmv
         Dim ibl_Situation_Call_Extension_Prior As Double = 0
 
         Dim lbln_Executado_Sucesso As Boolean = True
+        Dim lbln_Turn_On As Boolean = False
+        Dim lstr_Unit As String = String.Empty
 
         Dim iStable_Name As String = String.Empty
 
@@ -343,11 +345,11 @@ Partial Public Class Frm_Movimento_Controle_Dmv
                             Else
                                 MessageBox.Show("Ocorreu problemaa no processo de estorno!" & Chr(13) & Chr(10) & _
                                                 "Entre em contato com a WELDAVIK.", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                                ' On failure the movement row is set back to the include
+                                ' On failure both movement rows are set back to the include
                                 ' situation. Both assets are then set back using the movement
                                 ' date.
                                 Upd_Situation_Tables_Dmv(iStable_Name, lbl_Ctrl_Ids_Dmv, Id_Type_Movement_Situation_Include)
-                                Upd_Situation_Tables_Dmv(iStable_Name, lbl_Ctrl_Ids_Dmv, Id_Type_Movement_Situation_Include)
+                                Upd_Situation_Tables_Dmv(iStable_Name, lbl_Ctrl_Ids_Sub_Dmv, Id_Type_Movement_Situation_Include)
 
                                 Call Upd_Call_Extension_Situation(ibl_Id_Sub_Sub_Prj_Call_Date, ibl_Situation_Call_Extension_Prior, dt_Dt_Movimento, 0, False)
                                 Call Upd_Call_Extension_Situation(ibl_Id_Sub_Sub_Prj, ibl_Id_Call_Extension_Situation, dt_Dt_Movimento, 0, False)
@@ -397,7 +399,7 @@ Partial Public Class Frm_Movimento_Controle_Dmv
                                 MessageBox.Show("Ocorreu problemaa no processo de estorno!" & Chr(13) & Chr(10) & _
                                                 "Entre em contato com a WELDAVIK.", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
                                 Upd_Situation_Tables_Dmv(iStable_Name, lbl_Ctrl_Ids_Dmv, Id_Type_Movement_Situation_Include)
-                                Upd_Situation_Tables_Dmv(iStable_Name, lbl_Ctrl_Ids_Dmv, Id_Type_Movement_Situation_Include)
+                                Upd_Situation_Tables_Dmv(iStable_Name, lbl_Ctrl_Ids_Sub_Dmv, Id_Type_Movement_Situation_Include)
 
                                 Call Upd_Eq_Meterage_Situation(ibl_Id_Sub_Sub_Prj_Call_Date, ibl_Situation_Call_Extension_Prior, dt_Dt_Movimento, 0, False)
                                 Call Upd_Eq_Meterage_Situation(ibl_Id_Sub_Sub_Prj, ibl_Id_Call_Extension_Situation, dt_Dt_Movimento, 0, False)
@@ -405,9 +407,41 @@ Partial Public Class Frm_Movimento_Controle_Dmv
                             End If
 
                         Case CO_Table_Ponto_Notavel.Replace("`", "") & "_dmv"
-                            MessageBox.Show("Em implementação", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+                            ibl_Id_Sub_Sub_Prj = .SelectedRows.Item(0).Cells(CO_Column_Id_Ponto_Notavel).Value
+                            ibl_Id_Sub_Prj = IIf(IsNumeric(.SelectedRows.Item(0).Cells("id_prj").Value), .SelectedRows.Item(0).Cells("id_prj").Value, 0)
+                            ibl_Id_Sub_Sub_Prj_Call_Date = Get_Id_Sub_Owner_Dmv(DataGridView_Owner, lbl_Ctrl_Ids_Sub_Dmv, CO_Column_Id_Ponto_Notavel)
+
+                            lbln_Executado_Sucesso = Reverse_Dmv_Item(DataGridView_Owner, lbl_Ctrl_Ids_Sub_Dmv, "ponto_notavel", Id_Notable_Point_Situation_Installed, Id_Notable_Point_Situation_Construction, AddressOf Upd_Notable_Point_Situation)
+
+                            If lbln_Executado_Sucesso Then
+                                lbln_Executado_Sucesso = Upd_Prj_Notable_Point_Active(ibl_Id_Sub_Prj, ibl_Id_Sub_Sub_Prj, False)
+                            End If
+
+                            If lbln_Executado_Sucesso Then
+                                lbln_Executado_Sucesso = Upd_Prj_Notable_Point_Active(ibl_Id_Sub_Prj, ibl_Id_Sub_Sub_Prj_Call_Date, False)
+                            End If
+
+                            Call Reverse_Dmv_Message(lbln_Executado_Sucesso, iStable_Name, lbl_Ctrl_Ids_Dmv, lbl_Ctrl_Ids_Sub_Dmv)
+
                         Case CO_Table_Segmento_Media_Tensao.Replace("`", "") & "_dmv"
-                            MessageBox.Show("Em implementação", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+                            ibl_Id_Sub_Sub_Prj = .SelectedRows.Item(0).Cells(CO_Column_Id_Segmento_Media_Tensao).Value
+                            ibl_Id_Sub_Prj = IIf(IsNumeric(.SelectedRows.Item(0).Cells("id_prj").Value), .SelectedRows.Item(0).Cells("id_prj").Value, 0)
+                            ibl_Id_Sub_Sub_Prj_Call_Date = Get_Id_Sub_Owner_Dmv(DataGridView_Owner, lbl_Ctrl_Ids_Sub_Dmv, CO_Column_Id_Segmento_Media_Tensao)
+
+                            lbln_Executado_Sucesso = Reverse_Dmv_Item(DataGridView_Owner, lbl_Ctrl_Ids_Sub_Dmv, "segmento_media_tensao", Id_Segment_Medium_Voltage_Situation_Installed, Id_Segment_Medium_Voltage_Situation_Construction, AddressOf Upd_Segment_Medium_Voltage_Situation)
+
+                            If lbln_Executado_Sucesso Then
+                                lbln_Executado_Sucesso = Upd_Prj_Segment_Medium_Voltage_Active(ibl_Id_Sub_Prj, ibl_Id_Sub_Sub_Prj, False)
+                            End If
+
+                            If lbln_Executado_Sucesso Then
+                                lbln_Executado_Sucesso = Upd_Prj_Segment_Medium_Voltage_Active(ibl_Id_Sub_Prj, ibl_Id_Sub_Sub_Prj_Call_Date, False)
+                            End If
+
+                            Call Reverse_Dmv_Message(lbln_Executado_Sucesso, iStable_Name, lbl_Ctrl_Ids_Dmv, lbl_Ctrl_Ids_Sub_Dmv)
+
                         Case CO_Table_Segmento_Baixa_Tensao.Replace("`", "") & "_dmv"
 
                             ibl_Id_Sub_Sub_Prj = .SelectedRows.Item(0).Cells(CO_Column_Id_Segmento_Baixa_Tensao.ToLower.Replace("`", "")).Value
@@ -453,7 +487,7 @@ Partial Public Class Frm_Movimento_Controle_Dmv
                                 MessageBox.Show("Ocorreu problemaa no processo de estorno!" & Chr(13) & Chr(10) & _
                                                 "Entre em contato com a WELDAVIK.", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
                                 Upd_Situation_Tables_Dmv(iStable_Name, lbl_Ctrl_Ids_Dmv, Id_Type_Movement_Situation_Include)
-                                Upd_Situation_Tables_Dmv(iStable_Name, lbl_Ctrl_Ids_Dmv, Id_Type_Movement_Situation_Include)
+                                Upd_Situation_Tables_Dmv(iStable_Name, lbl_Ctrl_Ids_Sub_Dmv, Id_Type_Movement_Situation_Include)
 
                                 Call Upd_Segment_Lower_Voltage_Situation(ibl_Id_Sub_Sub_Prj_Call_Date, ibl_Situation_Call_Extension_Prior, dt_Dt_Movimento, False)
                                 Call Upd_Segment_Lower_Voltage_Situation(ibl_Id_Sub_Sub_Prj, ibl_Id_Call_Extension_Situation, dt_Dt_Movimento, False)
@@ -461,29 +495,73 @@ Partial Public Class Frm_Movimento_Controle_Dmv
                             End If
 
                         Case CO_Table_Un_Consumidor.Replace("`", "") & "_dmv"
-                            MessageBox.Show("Em implementação", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+                            ibl_Id_Un_Consumer = .SelectedRows.Item(0).Cells(CO_Column_Id_Un_Consumidor).Value
+
+                            ' The unit goes back to the situation opposite to the one the movement gave it: a turn-off
+                            ' is undone by turning the unit on again, and its turn-off dates are cleared.
+                            lbln_Turn_On = (Val(.SelectedRows.Item(0).Cells("id_situacao_un_consumidor").Value & "") = Id_Un_Consumer_Situation_Turn_Off)
+                            lbln_Executado_Sucesso = Upd_Un_Consumer_Situation(ibl_Id_Un_Consumer, IIf(lbln_Turn_On, Id_Un_Consumer_Situation_Turn_On, Id_Un_Consumer_Situation_Turn_Off), CDate(Nothing), IIf(lbln_Turn_On, Id_Un_Consumer_Position_In_Turn_On, Id_Un_Consumer_Position_In_Turn_Off), lbln_Turn_On)
+
+                            ' After a turn-off the meter and the service drop the row kept go back to the unit.
+                            If lbln_Executado_Sucesso AndAlso lbln_Turn_On AndAlso Val(.SelectedRows.Item(0).Cells(CO_Column_Id_Eq_Medidor).Value & "") > 0 Then
+                                lbln_Executado_Sucesso = Upd_Un_Consumer_Eq_Meterage(.SelectedRows.Item(0).Cells(CO_Column_Id_Eq_Medidor).Value, ibl_Id_Un_Consumer)
+                            End If
+
+                            If lbln_Executado_Sucesso AndAlso lbln_Turn_On AndAlso Val(.SelectedRows.Item(0).Cells(CO_Column_Id_Ramal_Ligacao).Value & "") > 0 Then
+                                lbln_Executado_Sucesso = Upd_Un_Consumer_Call_Extension(.SelectedRows.Item(0).Cells(CO_Column_Id_Ramal_Ligacao).Value, ibl_Id_Un_Consumer)
+                            End If
+
+                            Call Reverse_Dmv_Message(lbln_Executado_Sucesso, iStable_Name, lbl_Ctrl_Ids_Dmv, lbl_Ctrl_Ids_Sub_Dmv)
+
                         Case CO_Table_Eq_Transformador.Replace("`", "") & "_dmv"
 
                             ibl_Id_Un_Consumer = .SelectedRows.Item(0).Cells(CO_Column_Id_Un_Transformador).Value
 
-                            MessageBox.Show("Em implementação", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            lbln_Executado_Sucesso = Reverse_Dmv_Item(DataGridView_Owner, lbl_Ctrl_Ids_Sub_Dmv, "eq_transformador", Id_Eq_Meterage_Situation_Installed, Id_Eq_Meterage_Situation_In_Warehouse,
+                                                                      Function(Id, Situation, Data, Installed) Upd_Eq_Transformer_Situation(Id, Situation, Data, Installed, ibl_Id_Un_Consumer))
+
+                            Call Reverse_Dmv_Message(lbln_Executado_Sucesso, iStable_Name, lbl_Ctrl_Ids_Dmv, lbl_Ctrl_Ids_Sub_Dmv)
                         Case CO_Table_Eq_Seccionador.Replace("`", "") & "_dmv"
 
-                            ibl_Id_Un_Consumer = .SelectedRows.Item(0).Cells(CO_Column_Id_Un_Seccionador).Value
+                            ' The disconnector goes back to the unit its row names, whichever kind of unit that is.
+                            For Each Column_Unit As String In {CO_Column_Id_Un_Seccionador, CO_Column_Id_Un_Transformador, CO_Column_Id_Un_Regulador, CO_Column_Id_Un_Compensador_Reativo}
+                                ibl_Id_Un_Consumer = Val(.SelectedRows.Item(0).Cells(Column_Unit).Value & "")
+                                lstr_Unit = Column_Unit.Replace("id_", "")
+                                If ibl_Id_Un_Consumer > 0 Then Exit For
+                            Next
 
-                            MessageBox.Show("Em implementação", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            lbln_Executado_Sucesso = Reverse_Dmv_Item(DataGridView_Owner, lbl_Ctrl_Ids_Sub_Dmv, "eq_seccionador", Id_Eq_Meterage_Situation_Installed, Id_Eq_Meterage_Situation_In_Warehouse,
+                                                                      Function(Id, Situation, Data, Installed) Upd_Eq_Disconnector_Situation(Id, Situation, Data, Installed, ibl_Id_Un_Consumer, lstr_Unit))
+
+                            Call Reverse_Dmv_Message(lbln_Executado_Sucesso, iStable_Name, lbl_Ctrl_Ids_Dmv, lbl_Ctrl_Ids_Sub_Dmv)
 
                         Case CO_Table_Eq_Regulador.Replace("`", "") & "_dmv"
 
                             ibl_Id_Un_Consumer = .SelectedRows.Item(0).Cells(CO_Column_Id_Un_Regulador).Value
 
-                            MessageBox.Show("Em implementação", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            lbln_Executado_Sucesso = Reverse_Dmv_Item(DataGridView_Owner, lbl_Ctrl_Ids_Sub_Dmv, "eq_regulador", Id_Eq_Meterage_Situation_Installed, Id_Eq_Meterage_Situation_In_Warehouse,
+                                                                      Function(Id, Situation, Data, Installed) Upd_Eq_Regulator_Situation(Id, Situation, Data, Installed, ibl_Id_Un_Consumer))
+
+                            Call Reverse_Dmv_Message(lbln_Executado_Sucesso, iStable_Name, lbl_Ctrl_Ids_Dmv, lbl_Ctrl_Ids_Sub_Dmv)
 
                         Case CO_Table_Eq_Compensador_Reativo.Replace("`", "") & "_dmv"
 
                             ibl_Id_Un_Consumer = .SelectedRows.Item(0).Cells(CO_Column_Id_Un_Compensador_Reativo).Value
 
-                            MessageBox.Show("Em implementação", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            lbln_Executado_Sucesso = Reverse_Dmv_Item(DataGridView_Owner, lbl_Ctrl_Ids_Sub_Dmv, "eq_compensador_reativo", Id_Eq_Meterage_Situation_Installed, Id_Eq_Meterage_Situation_In_Warehouse,
+                                                                      Function(Id, Situation, Data, Installed) Upd_Eq_Compensator_Reactive_Situation(Id, Situation, Data, Installed, ibl_Id_Un_Consumer))
+
+                            Call Reverse_Dmv_Message(lbln_Executado_Sucesso, iStable_Name, lbl_Ctrl_Ids_Dmv, lbl_Ctrl_Ids_Sub_Dmv)
+
+                        Case CO_Table_Conjunto_Medicao.Replace("`", "") & "_dmv"
+
+                            ibl_Id_Un_Consumer = .SelectedRows.Item(0).Cells(CO_Column_Id_Un_Consumidor).Value
+
+                            lbln_Executado_Sucesso = Reverse_Dmv_Item(DataGridView_Owner, lbl_Ctrl_Ids_Sub_Dmv, "conjunto_medicao", Id_Eq_Meterage_Situation_Installed, Id_Eq_Meterage_Situation_In_Warehouse,
+                                                                      Function(Id, Situation, Data, Installed) Upd_Conjunct_Meterage_Situation(Id, Situation, Data, Installed, ibl_Id_Un_Consumer))
+
+                            Call Reverse_Dmv_Message(lbln_Executado_Sucesso, iStable_Name, lbl_Ctrl_Ids_Dmv, lbl_Ctrl_Ids_Sub_Dmv)
 
                     End Select
 
@@ -511,7 +589,7 @@ Partial Public Class Frm_Movimento_Controle_Dmv
         With DataGridView_Owner
             If .Rows.Count > 0 Then
                 For Each Row As DataGridViewRow In .Rows
-                    If Row.Cells("id_parent").Value = Id Then
+                    If IIf(IsNumeric(Row.Cells("id_parent").Value), Row.Cells("id_parent").Value, 0) = Id Then
                         Get_Id_Sub_Dmv = Row.Cells("id").Value
                         ' The first matching row wins, and any later children are ignored.
                         Exit For

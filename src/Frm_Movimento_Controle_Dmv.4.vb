@@ -21,6 +21,45 @@ Partial Public Class Frm_Movimento_Controle_Dmv
         End With
     End Function
 
+    ''' <summary>
+    ''' Reverses the items of the selected movement row and of its child row (Id_Sub) through Upd_Situation
+    ''' (id, situation, date, installed). The child's item, installed by the movement, leaves the unit with the
+    ''' situation its row kept. The selected row's item takes back the situation and installation date its row
+    ''' kept, installed again when that row was a removal (an installation alone has movement type 1). A kept
+    ''' situation of 0 falls back to Situation_Installed or Situation_Prior. Returns False at the first failure.
+    ''' </summary>
+    Private Function Reverse_Dmv_Item(ByRef DataGridView_Owner As DataGridView, ByVal Id_Sub As Double, ByVal Item As String, ByVal Situation_Installed As Double,
+                                      ByVal Situation_Prior As Double, ByVal Upd_Situation As Func(Of Double, Double, Date, Boolean, Boolean)) As Boolean
+        Dim Situation_Sub As Double = Get_Id_Sub_Owner_Dmv(DataGridView_Owner, Id_Sub, "id_situacao_" & Item)
+
+        With DataGridView_Owner.SelectedRows(0)
+            Dim Installed As Boolean = Val(.Cells("id_tipo_eq_movimento").Value & "") <> 1
+            Dim Situation As Double = Val(.Cells("id_situacao_" & Item).Value & "")
+
+            If Situation = 0 Then Situation = IIf(Installed, Situation_Installed, Situation_Prior)
+            If Situation_Sub = 0 Then Situation_Sub = Situation_Prior
+
+            Reverse_Dmv_Item = Upd_Situation(Get_Id_Sub_Owner_Dmv(DataGridView_Owner, Id_Sub, "id_" & Item), Situation_Sub, Nothing, False)
+            If Reverse_Dmv_Item Then
+                Reverse_Dmv_Item = Upd_Situation(Val(.Cells("id_" & Item).Value & ""), Situation, IIf(Installed AndAlso IsDate(.Cells("dt_instalacao").Value), .Cells("dt_instalacao").Value, Nothing), Installed)
+            End If
+        End With
+    End Function
+
+    ''' <summary>
+    ''' Tells how the reversal ended. On failure both movement rows go back to included, so the movement is
+    ''' not counted as reversed and can be reversed again.
+    ''' </summary>
+    Private Sub Reverse_Dmv_Message(ByVal Executado_Sucesso As Boolean, ByVal Table_Name As String, ByVal Id As Double, ByVal Id_Sub As Double)
+        If Executado_Sucesso Then
+            MessageBox.Show("Estorno realizado com sucesso.", Falcon_Sup.Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            Falcon_Dic.Mod_Query.Upd_Situation_Tables_Dmv(Table_Name, Id, Falcon_Dic.Mod_Business_Rules.Id_Type_Movement_Situation_Include)
+            Falcon_Dic.Mod_Query.Upd_Situation_Tables_Dmv(Table_Name, Id_Sub, Falcon_Dic.Mod_Business_Rules.Id_Type_Movement_Situation_Include)
+            MessageBox.Show("Ocorreu problema no processo de estorno!" & vbNewLine & "A movimentação não foi estornada e continua incluída.", Falcon_Sup.Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+    End Sub
+
     Private Function Valid_Sequence_Os(ByVal Sequence_Os As Double) As DataGridView()
         Dim Value As String = String.Empty
 
