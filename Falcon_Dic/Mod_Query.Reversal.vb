@@ -6,14 +6,16 @@ Partial Public Module Mod_Query
 
 #Region "Upd_* do estorno"
 
-    '// Situação e data do item: pInstalled grava a data de instalação e liga o item à unidade (e a unidade que guarda
-    '// o item, ex.: un_consumidor.id_conjunto_medicao, volta a apontá-lo); senão grava a de retirada e o tira da unidade.
+    '// Situação e data do item: pInstalled grava a data de instalação (sem a de retirada) e liga o item à unidade (e a
+    '// unidade que guarda o item, ex.: un_consumidor.id_conjunto_medicao, volta a apontá-lo); senão grava a de retirada
+    '// (sem a de instalação) e o tira da unidade.
     Private Function Mv_Upd_Item_Unit_Situation(ByVal pItem As String, ByVal pUnit As String, ByVal pId As Double, ByVal pId_Unit As Double,
                                                 ByVal pSituation As Double, ByVal pDate As Date, ByVal pInstalled As Boolean) As Boolean
         If pId <= 0 Then Return True
         Dim lDate As Object = If(Mv_Date(pDate), DBNull.Value)
         Dim lValues As Dictionary(Of String, Object) = Mv_Dic("id_situacao_" & pItem, pSituation, "dt_movimentacao", lDate)
-        If pInstalled Then lValues("dt_instalacao") = lDate Else lValues("dt_retirado") = lDate
+        lValues("dt_instalacao") = If(pInstalled, lDate, DBNull.Value)
+        lValues("dt_retirado") = If(pInstalled, DBNull.Value, lDate)
         If pUnit.Length > 0 Then lValues("id_" & pUnit) = If(pInstalled AndAlso pId_Unit > 0, CObj(pId_Unit), DBNull.Value)
         If Not Mv_Update(pItem, pId, lValues) Then Return False
         If Mv_Columns(pItem & "_dlo").Count > 0 AndAlso Not Mv_Update(pItem & "_dlo", pId, lValues) Then Return False

@@ -23,27 +23,26 @@ Partial Public Class Frm_Movimento_Controle_Dmv
 
     ''' <summary>
     ''' Reverses the items of the selected movement row and of its child row (Id_Sub) through Upd_Situation
-    ''' (id, situation, date, installed). The child's item, installed by the movement, leaves the unit with the
-    ''' situation its row kept. The selected row's item takes back the situation and installation date its row
-    ''' kept, installed again when that row was a removal (an installation alone has movement type 1). A kept
-    ''' situation of 0 falls back to Situation_Installed or Situation_Prior. Returns False at the first failure.
+    ''' (id, situation, date, installed), each from what its row kept of the item before the movement. The
+    ''' child's item, installed by the movement, leaves the unit with its kept situation and removal date. The
+    ''' selected row's item takes back its kept situation and installation date, installed again when that row
+    ''' was a removal (an installation alone has movement type 1). A kept situation of 0 falls back to
+    ''' Situation_Installed or Situation_Prior. Returns False at the first failure.
     ''' </summary>
     Private Function Reverse_Dmv_Item(ByRef DataGridView_Owner As DataGridView, ByVal Id_Sub As Double, ByVal Item As String, ByVal Situation_Installed As Double,
                                       ByVal Situation_Prior As Double, ByVal Upd_Situation As Func(Of Double, Double, Date, Boolean, Boolean)) As Boolean
-        Dim Situation_Sub As Double = Get_Id_Sub_Owner_Dmv(DataGridView_Owner, Id_Sub, "id_situacao_" & Item)
+        Dim Restore = Function(Row As DataGridViewRow, Installed As Boolean) As Boolean
+                          Dim Situation As Double = Val(Row.Cells("id_situacao_" & Item).Value & "")
+                          Dim Data As Object = Row.Cells(IIf(Installed, "dt_instalacao", "dt_retirado")).Value
+                          If Situation = 0 Then Situation = IIf(Installed, Situation_Installed, Situation_Prior)
+                          Return Upd_Situation(Val(Row.Cells("id_" & Item).Value & ""), Situation, IIf(IsDate(Data), Data, Nothing), Installed)
+                      End Function
+        Dim Row_Sub As DataGridViewRow = DataGridView_Owner.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(Row) Id_Sub > 0 AndAlso Val(Row.Cells("id").Value & "") = Id_Sub)
 
-        With DataGridView_Owner.SelectedRows(0)
-            Dim Installed As Boolean = Val(.Cells("id_tipo_eq_movimento").Value & "") <> 1
-            Dim Situation As Double = Val(.Cells("id_situacao_" & Item).Value & "")
-
-            If Situation = 0 Then Situation = IIf(Installed, Situation_Installed, Situation_Prior)
-            If Situation_Sub = 0 Then Situation_Sub = Situation_Prior
-
-            Reverse_Dmv_Item = Upd_Situation(Get_Id_Sub_Owner_Dmv(DataGridView_Owner, Id_Sub, "id_" & Item), Situation_Sub, Nothing, False)
-            If Reverse_Dmv_Item Then
-                Reverse_Dmv_Item = Upd_Situation(Val(.Cells("id_" & Item).Value & ""), Situation, IIf(Installed AndAlso IsDate(.Cells("dt_instalacao").Value), .Cells("dt_instalacao").Value, Nothing), Installed)
-            End If
-        End With
+        Reverse_Dmv_Item = Row_Sub Is Nothing OrElse Restore(Row_Sub, False)
+        If Reverse_Dmv_Item Then
+            Reverse_Dmv_Item = Restore(DataGridView_Owner.SelectedRows(0), Val(DataGridView_Owner.SelectedRows(0).Cells("id_tipo_eq_movimento").Value & "") <> 1)
+        End If
     End Function
 
     ''' <summary>

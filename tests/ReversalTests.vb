@@ -105,6 +105,7 @@ Public Class ReversalTests
         Assert.Equal(lUnit, CDbl(Db("SELECT `id_un_transformador` FROM `eq_transformador` WHERE `id` = ?", lOld)))
         Assert.Equal(1.0, CDbl(Db("SELECT `id_situacao_eq_transformador` FROM `eq_transformador` WHERE `id` = ?", lOld)))
         Assert.Equal(#1/5/2020#, CDate(Db("SELECT `dt_instalacao` FROM `eq_transformador` WHERE `id` = ?", lOld)))
+        Assert.True(IsDBNull(Db("SELECT `dt_retirado` FROM `eq_transformador` WHERE `id` = ?", lOld)))
         Assert.True(IsDBNull(Db("SELECT `id_un_transformador` FROM `eq_transformador` WHERE `id` = ?", lNew)))
         Assert.Equal(2.0, CDbl(Db("SELECT `id_situacao_eq_transformador` FROM `eq_transformador` WHERE `id` = ?", lNew)))
         Assert.Equal(0.0, CDbl(Db("SELECT COUNT(*) FROM `eq_transformador_dmv` WHERE (`id` = ? OR `id_parent` = ?) AND `id_tipo_situacao_dmv` <> 2", lId, lId)))
