@@ -20,8 +20,11 @@ Partial Public Module Mod_Query
         If Not Mv_Update(pItem, pId, lValues) Then Return False
         If Mv_Columns(pItem & "_dlo").Count > 0 AndAlso Not Mv_Update(pItem & "_dlo", pId, lValues) Then Return False
         If pUnit.Length > 0 AndAlso pId_Unit > 0 AndAlso Mv_Columns(pUnit).Contains("id_" & pItem) Then
-            Clas_MySQL.Execute_Parameters("UPDATE `" & pUnit & "` SET `id_" & pItem & "` = ? WHERE `id` = ?" & If(pInstalled, "", " AND `id_" & pItem & "` = ?"),
-                                          If(pInstalled, pId, 0), pId_Unit, pId)
+            If pInstalled Then
+                Clas_MySQL.Execute_Parameters("UPDATE `" & pUnit & "` SET `id_" & pItem & "` = ? WHERE `id` = ?", pId, pId_Unit)
+            Else
+                Clas_MySQL.Execute_Parameters("UPDATE `" & pUnit & "` SET `id_" & pItem & "` = 0 WHERE `id` = ? AND `id_" & pItem & "` = ?", pId_Unit, pId)
+            End If
         End If
         Return True
     End Function
