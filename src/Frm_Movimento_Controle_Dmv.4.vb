@@ -21,6 +21,44 @@ Partial Public Class Frm_Movimento_Controle_Dmv
         End With
     End Function
 
+    ''' <summary>
+    ''' Reverses the items of the selected movement row and of its child row (Id_Sub) through Upd_Situation
+    ''' (id, situation, date, installed), each from what its row kept of the item before the movement. The
+    ''' child's item, installed by the movement, leaves the unit with its kept situation and removal date. The
+    ''' selected row's item takes back its kept situation and installation date, installed again when that row
+    ''' was a removal (an installation alone has movement type 1). A kept situation of 0 falls back to
+    ''' Situation_Installed or Situation_Prior. Returns False at the first failure.
+    ''' </summary>
+    Private Function Reverse_Dmv_Item(ByRef DataGridView_Owner As DataGridView, ByVal Id_Sub As Double, ByVal Item As String, ByVal Situation_Installed As Double,
+                                      ByVal Situation_Prior As Double, ByVal Upd_Situation As Func(Of Double, Double, Date, Boolean, Boolean)) As Boolean
+        Dim Restore = Function(Row As DataGridViewRow, Installed As Boolean) As Boolean
+                          Dim Situation As Double = Val(Row.Cells("id_situacao_" & Item).Value & "")
+                          Dim Data As Object = Row.Cells(IIf(Installed, "dt_instalacao", "dt_retirado")).Value
+                          If Situation = 0 Then Situation = IIf(Installed, Situation_Installed, Situation_Prior)
+                          Return Upd_Situation(Val(Row.Cells("id_" & Item).Value & ""), Situation, IIf(IsDate(Data), Data, Nothing), Installed)
+                      End Function
+        Dim Row_Sub As DataGridViewRow = DataGridView_Owner.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(Row) Id_Sub > 0 AndAlso Val(Row.Cells("id").Value & "") = Id_Sub)
+
+        Reverse_Dmv_Item = Row_Sub Is Nothing OrElse Restore(Row_Sub, False)
+        If Reverse_Dmv_Item Then
+            Reverse_Dmv_Item = Restore(DataGridView_Owner.SelectedRows(0), Val(DataGridView_Owner.SelectedRows(0).Cells("id_tipo_eq_movimento").Value & "") <> 1)
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Tells how the reversal ended. On failure both movement rows go back to included, so the movement is
+    ''' not counted as reversed and can be reversed again.
+    ''' </summary>
+    Private Sub Reverse_Dmv_Message(ByVal Executado_Sucesso As Boolean, ByVal Table_Name As String, ByVal Id As Double, ByVal Id_Sub As Double)
+        If Executado_Sucesso Then
+            MessageBox.Show("Estorno realizado com sucesso.", Falcon_Sup.Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            Falcon_Dic.Mod_Query.Upd_Situation_Tables_Dmv(Table_Name, Id, Falcon_Dic.Mod_Business_Rules.Id_Type_Movement_Situation_Include)
+            Falcon_Dic.Mod_Query.Upd_Situation_Tables_Dmv(Table_Name, Id_Sub, Falcon_Dic.Mod_Business_Rules.Id_Type_Movement_Situation_Include)
+            MessageBox.Show("Ocorreu problema no processo de estorno!" & vbNewLine & "A movimentação não foi estornada e continua incluída.", Falcon_Sup.Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+    End Sub
+
     Private Function Valid_Sequence_Os(ByVal Sequence_Os As Double) As DataGridView()
         Dim Value As String = String.Empty
 
