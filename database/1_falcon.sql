@@ -336,7 +336,7 @@ CREATE TABLE IF NOT EXISTS eq_compensador_reativo_pat (
   odi VARCHAR(100), sc VARCHAR(100), ti VARCHAR(100), tuc VARCHAR(100), uar VARCHAR(100)
 ) COMMENT='Cadastro de Equipamento de Compensador Reativo - Dados Patrimoniais';
 CREATE TABLE IF NOT EXISTS eq_medidor (
-  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, ctrl_upd DECIMAL(15,4), id_antigo BIGINT,
+  id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, ctrl_upd DECIMAL(15,4), id_antigo VARCHAR(100),
   id_fabricante INT, sg_fabricante VARCHAR(100), ds_fabricante TEXT, id_grandeza_medida_eq_medidor INT,
   sg_grandeza_medida_eq_medidor VARCHAR(100), ds_grandeza_medida_eq_medidor TEXT, id_material_almox INT,
   ds_material_almox TEXT, id_medicao INT, id_modulo_corte_eq_medidor INT, sg_modulo_corte_eq_medidor VARCHAR(100),
@@ -565,7 +565,7 @@ CREATE TABLE IF NOT EXISTS eq_seccionador_dlo (
   ds_conjunto_eletrico TEXT, id_distribuidora INT, sg_distribuidora VARCHAR(100), ds_distribuidora TEXT,
   id_fabricante INT, sg_fabricante VARCHAR(100), ds_fabricante TEXT, id_material_almox INT, ds_material_almox TEXT,
   id_proprietario INT, sg_proprietario VARCHAR(100), ds_proprietario TEXT, id_regiao INT, id_subestacao INT,
-  sg_subestacao VARCHAR(100), ds_subestacao TEXT, modelo VARCHAR(100), nr_serie VARCHAR(100), numero_serie INT
+  sg_subestacao VARCHAR(100), ds_subestacao TEXT, modelo VARCHAR(100), nr_serie VARCHAR(100), numero_serie VARCHAR(100)
 ) COMMENT='Cadastro de Equipamento Seccionador - Dados de Localização';
 CREATE TABLE IF NOT EXISTS eq_seccionador_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, analise_laudo TEXT, analise_requisicao TEXT, class_comercial TEXT,
@@ -696,7 +696,7 @@ CREATE TABLE IF NOT EXISTS eq_transformador_dlo (
   id_fabricante INT, sg_fabricante VARCHAR(100), ds_fabricante TEXT, id_material_almox INT, ds_material_almox TEXT,
   id_proprietario INT, sg_proprietario VARCHAR(100), ds_proprietario TEXT, id_regiao INT, id_subestacao INT,
   sg_subestacao VARCHAR(100), ds_subestacao TEXT, massa DECIMAL(15,4), modelo VARCHAR(100), nr_serie VARCHAR(100),
-  numero_serie INT
+  numero_serie VARCHAR(100)
 ) COMMENT='Cadastro de Equipamento Transformador - Dados de Localização';
 CREATE TABLE IF NOT EXISTS eq_transformador_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, analise_laudo TEXT, analise_requisicao TEXT, class_comercial TEXT,
@@ -1262,7 +1262,8 @@ CREATE TABLE IF NOT EXISTS ramal_ligacao_antigo (
 ) COMMENT='Ramal Ligação Antigo';
 CREATE TABLE IF NOT EXISTS ramal_ligacao_dlo (
   id INT PRIMARY KEY, id_ponto_notavel_1 INT, posicao_1 INT, id_distribuidora INT, id_conjunto_eletrico INT,
-  id_subestacao INT, id_alimentador INT, id_un_transformador INT, id_proprietario INT, id_regiao INT
+  id_subestacao INT, id_alimentador INT, id_un_transformador INT, id_proprietario INT, id_regiao INT,
+  FOREIGN KEY (id) REFERENCES ramal_ligacao (id) ON DELETE CASCADE
 ) COMMENT='Ramal de Ligação - Localização';
 CREATE TABLE IF NOT EXISTS ramal_ligacao_dmv (
   id INT AUTO_INCREMENT PRIMARY KEY, analise_laudo TEXT, analise_requisicao TEXT, class_comercial TEXT,
@@ -1606,7 +1607,7 @@ CREATE TABLE IF NOT EXISTS segmento_media_tensao (
   id INT AUTO_INCREMENT PRIMARY KEY, sigla VARCHAR(100), descricao TEXT, arquivo_simbologia TEXT,
   dt_instalacao DATETIME, energizada TINYINT(1) DEFAULT 0, espacador TINYINT(1) DEFAULT 0, f_nox DOUBLE,
   f_noy DOUBLE, id_alimentador INT, sg_alimentador VARCHAR(100), ds_alimentador TEXT, id_antigo VARCHAR(100),
-  id_antigo_tipo_condutor BIGINT, id_antigo_un_seccionador VARCHAR(100), id_conjunto_eletrico INT,
+  id_antigo_tipo_condutor VARCHAR(100), id_antigo_un_seccionador VARCHAR(100), id_conjunto_eletrico INT,
   sg_conjunto_eletrico VARCHAR(100), ds_conjunto_eletrico TEXT, id_distribuidora INT, sg_distribuidora VARCHAR(100),
   ds_distribuidora TEXT, id_ponto_notavel_1 INT, sg_ponto_notavel_1 VARCHAR(100), ds_ponto_notavel_1 TEXT,
   id_ponto_notavel_2 INT, sg_ponto_notavel_2 VARCHAR(100), ds_ponto_notavel_2 TEXT, id_proprietario INT,
@@ -2425,7 +2426,7 @@ CREATE TABLE IF NOT EXISTS un_compensador_reativo (
   sg_tipo_ligacao_compensador_reativo VARCHAR(100), ds_tipo_ligacao_compensador_reativo TEXT,
   id_tipo_potencia_reativa INT, ds_tipo_potencia_reativa TEXT, vl_tipo_potencia_reativa DECIMAL(15,4),
   id_tipo_tensao INT, ds_tipo_tensao TEXT, vl_tipo_tensao DECIMAL(15,4), id_un_transformador INT,
-  ds_un_transformador TEXT, in_un_transformador TEXT, nr_placa INT, posicao INT, qt_fases INT,
+  ds_un_transformador TEXT, in_un_transformador TEXT, nr_placa VARCHAR(100), posicao INT, qt_fases INT,
   t_fixar TINYINT(1) DEFAULT 0, t_nox DOUBLE, t_noy DOUBLE, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
   dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255),
   data_hora_usuario DATETIME, KEY (id_antigo)
@@ -2565,7 +2566,7 @@ CREATE TABLE IF NOT EXISTS un_regulador (
   ds_tipo_ligacao_regulador TEXT, id_tipo_potencia_aparente INT, ds_tipo_potencia_aparente TEXT,
   vl_tipo_potencia_aparente DECIMAL(15,4), id_tipo_temporizador_regulador INT,
   sg_tipo_temporizador_regulador VARCHAR(100), ds_tipo_temporizador_regulador TEXT, id_tipo_tensao INT,
-  ds_tipo_tensao TEXT, vl_tipo_tensao DECIMAL(15,4), insensibilidade DECIMAL(15,4), nr_placa INT, posicao_1 INT,
+  ds_tipo_tensao TEXT, vl_tipo_tensao DECIMAL(15,4), insensibilidade DECIMAL(15,4), nr_placa VARCHAR(100), posicao_1 INT,
   posicao_2 INT, qt_degraus INT, qt_fases INT, t_fixar TINYINT(1) DEFAULT 0, t_nox DOUBLE, t_noy DOUBLE,
   temporizacao DECIMAL(15,4), utiliza_limitador_tensao TINYINT(1) DEFAULT 0, vl_maxima_tensao DECIMAL(15,4),
   vl_minima_tensao DECIMAL(15,4), vl_r DECIMAL(15,4), vl_xhl DECIMAL(15,4), padrao TINYINT(1) DEFAULT 0,
@@ -2594,7 +2595,7 @@ CREATE TABLE IF NOT EXISTS un_regulador_dlo (
   ds_distribuidora TEXT, id_ponto_notavel_1 INT, sg_ponto_notavel_1 VARCHAR(100), ds_ponto_notavel_1 TEXT,
   id_ponto_notavel_2 INT, sg_ponto_notavel_2 VARCHAR(100), ds_ponto_notavel_2 TEXT, id_proprietario INT,
   sg_proprietario VARCHAR(100), ds_proprietario TEXT, id_regiao INT, sg_regiao VARCHAR(100), ds_regiao TEXT,
-  id_subestacao INT, sg_subestacao VARCHAR(100), ds_subestacao TEXT, nr_placa INT, posicao_1 INT, posicao_2 INT
+  id_subestacao INT, sg_subestacao VARCHAR(100), ds_subestacao TEXT, nr_placa VARCHAR(100), posicao_1 INT, posicao_2 INT
 ) COMMENT='Cadastro de Unidade Regulador - Dados de Localização';
 CREATE TABLE IF NOT EXISTS un_seccionador (
   id INT AUTO_INCREMENT PRIMARY KEY, descricao TEXT, arquivo_simbologia TEXT, d_angulo DOUBLE,
@@ -2622,7 +2623,7 @@ CREATE TABLE IF NOT EXISTS un_seccionador (
   ds_tipo_classe_tensao TEXT, vl_tipo_classe_tensao DECIMAL(15,4), id_tipo_corrente INT, ds_tipo_corrente TEXT,
   vl_tipo_corrente DECIMAL(15,4), id_tipo_fase_conexao INT, sg_tipo_fase_conexao VARCHAR(100),
   ds_tipo_fase_conexao TEXT, id_tipo_meio_isolante INT, sg_tipo_meio_isolante VARCHAR(100),
-  ds_tipo_meio_isolante TEXT, nr_placa INT, posicao_1 INT, posicao_2 INT, qt_fases INT, t_fixar TINYINT(1) DEFAULT 0,
+  ds_tipo_meio_isolante TEXT, nr_placa VARCHAR(100), posicao_1 INT, posicao_2 INT, qt_fases INT, t_fixar TINYINT(1) DEFAULT 0,
   t_nox DOUBLE, t_noy DOUBLE, id_un_seccionador_pai INT, padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1,
   dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT, ds_usuario VARCHAR(255),
   data_hora_usuario DATETIME, KEY (id_antigo)
@@ -2647,7 +2648,7 @@ CREATE TABLE IF NOT EXISTS un_seccionador_dlo (
   id_ponto_notavel_1 INT, sg_ponto_notavel_1 VARCHAR(100), ds_ponto_notavel_1 TEXT, id_ponto_notavel_2 INT,
   sg_ponto_notavel_2 VARCHAR(100), ds_ponto_notavel_2 TEXT, id_proprietario INT, sg_proprietario VARCHAR(100),
   ds_proprietario TEXT, id_regiao INT, sg_regiao VARCHAR(100), ds_regiao TEXT, id_subestacao INT,
-  sg_subestacao VARCHAR(100), ds_subestacao TEXT, nr_placa INT, posicao_1 INT, posicao_2 INT
+  sg_subestacao VARCHAR(100), ds_subestacao TEXT, nr_placa VARCHAR(100), posicao_1 INT, posicao_2 INT
 ) COMMENT='Cadastro de Unidade Seccionador - Dados de Localização';
 CREATE TABLE IF NOT EXISTS un_transformador (
   id INT AUTO_INCREMENT PRIMARY KEY, descricao TEXT, arquivo_simbologia TEXT,
@@ -2681,7 +2682,7 @@ CREATE TABLE IF NOT EXISTS un_transformador (
   id_tipo_ligacao_interna_transformador INT, sg_tipo_ligacao_interna_transformador VARCHAR(100),
   ds_tipo_ligacao_interna_transformador TEXT, id_tipo_potencia_aparente INT, ds_tipo_potencia_aparente TEXT,
   vl_tipo_potencia_aparente DECIMAL(15,4), id_un_seccionador INT, ds_un_seccionador TEXT, in_un_seccionador TEXT,
-  nr_placa INT, posicao INT, qt_fases INT, t_fixar TINYINT(1) DEFAULT 0, t_nox DOUBLE, t_noy DOUBLE,
+  nr_placa VARCHAR(100), posicao INT, qt_fases INT, t_fixar TINYINT(1) DEFAULT 0, t_nox DOUBLE, t_noy DOUBLE,
   x1 VARCHAR(1), x2 VARCHAR(1), x3 VARCHAR(1), id_tipo_tensao_secundaria INT, padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
   ds_usuario VARCHAR(255), data_hora_usuario DATETIME, KEY (id_antigo)
@@ -2712,7 +2713,7 @@ CREATE TABLE IF NOT EXISTS un_transformador_dlo (
   ds_distribuidora TEXT, id_ponto_notavel INT, sg_ponto_notavel VARCHAR(100), ds_ponto_notavel TEXT,
   id_proprietario INT, sg_proprietario VARCHAR(100), ds_proprietario TEXT, id_regiao INT, sg_regiao VARCHAR(100),
   ds_regiao TEXT, id_subestacao INT, sg_subestacao VARCHAR(100), ds_subestacao TEXT, id_un_seccionador INT,
-  ds_un_seccionador TEXT, in_un_seccionador TEXT, nr_placa INT, posicao INT
+  ds_un_seccionador TEXT, in_un_seccionador TEXT, nr_placa VARCHAR(100), posicao INT
 ) COMMENT='Cadastro de Unidade Transformador - Dados de Localização';
 CREATE TABLE IF NOT EXISTS usuario (
   id INT AUTO_INCREMENT PRIMARY KEY, login VARCHAR(100), nome TEXT, rule_remove VARCHAR(100),

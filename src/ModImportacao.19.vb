@@ -423,15 +423,14 @@ Partial Module ModImportacao
                                     SQL &= Set_Double_MySql(Insensibilidade) & ","
                                     SQL &= CStr(Qt_degraus) & ","
                                     SQL &= Set_Double_MySql(FX_Regulacao) & ","
-                                    SQL &= Set_Double_MySql(Cq_resistivo) & ","
-                                    SQL &= Set_Double_MySql(Cq_reativo) & ","
+                                    '// vl_r e vl_xhl: a unidade legada não os traz.
+                                    SQL &= "0,0,"
                                     SQL &= CStr(Utiliza_limitador_tensao) & ","
                                     SQL &= Set_Double_MySql(Vl_minima_tensao) & ","
                                     SQL &= Set_Double_MySql(Vl_maxima_tensao) & ","
-                                    SQL &= CStr(Id_situacao) & ","
-                                    SQL &= "'" & Set_String_MySql(Ds_situacao, False) & "',"
-                                    SQL &= CStr(Id_estagio_validacao) & ","
-                                    SQL &= "'" & Set_String_MySql(Ds_estagio_validacao, False) & "',"
+                                    '// cq_resistivo e cq_reativo, cada um seguido do seu polo (sem origem).
+                                    SQL &= Set_Double_MySql(Cq_resistivo) & ",0,"
+                                    SQL &= Set_Double_MySql(Cq_reativo) & ",0,"
                                     SQL &= CStr(Qt_fases) & ");"
                                     'executa comando
                                     Adodb_Connection.Execute(SQL)

@@ -332,7 +332,7 @@ Partial Public Module ModImportacao
 									Str_Sql = Str_Sql & IIf(id_tipo_instalacao > 0, id_tipo_instalacao, "NULL") & ","	'`id_tipo_instalacao`, 
 									Str_Sql = Str_Sql & "0,"	'`novo_medicao`, 
 									Str_Sql = Str_Sql & "1,"	'`ctrl_upd`, 
-									Str_Sql = Str_Sql & Set_String_MySql(CStr(id_medidor) & ds_marca, False) & ","	'`id_antigo`, 
+									Str_Sql = Str_Sql & "'" & Set_String_MySql(CStr(id_medidor) & ds_marca, False) & "',"	'`id_antigo`, 
 									Str_Sql = Str_Sql & "0,"	'`id_medicao`, 
 									Str_Sql = Str_Sql & "0,1,"	'`padrao`, `ativo`, 
 									If Not IsNothing(dt_cadastro) Then

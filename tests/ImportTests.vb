@@ -18,7 +18,7 @@ Public Class ImportTests
 
     '// Runs the sequence with only pStep checked and the mapping checks skipped (Chk_Secreto), as a user
     '// would; returns the warnings box.
-    Private Shared Function Run_Step(pStep As String) As String
+    Friend Shared Function Run_Step(pStep As String) As String
         Using lfrm As New frm_Importa_Dados_Novo
             CType(lfrm.Controls.Find("chk_Marca_Desmarca_Todos", True)(0), CheckBox).Checked = False
             For Each lstr_Name In {pStep, "Chk_Secreto"}
@@ -31,14 +31,14 @@ Public Class ImportTests
         End Using
     End Function
 
-    Private Shared Function Rows(pSql As String, ParamArray pValues() As Object) As DataTable
+    Friend Shared Function Rows(pSql As String, ParamArray pValues() As Object) As DataTable
         Dim lrs As New ADODB.Recordset
         Assert.True(Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues))
         Return lrs.ToDataTable
     End Function
 
     '// A legacy code map as frm_Converte_Tabelas makes it: conversao_nss.cv_<key>_u (id_falcon, id_useall).
-    Private Shared Sub Map(pKey As String, pId_Falcon As Integer, pCode As String)
+    Friend Shared Sub Map(pKey As String, pId_Falcon As Integer, pCode As String)
         Clas_MySQL.Adodb_Connection.Execute("CREATE TABLE IF NOT EXISTS `conversao_nss`.`cv_" & pKey & "_u` (`id` int(11) NOT NULL AUTO_INCREMENT, `id_falcon` bigint(1) NOT NULL DEFAULT '0', `id_useall` varchar(100) NOT NULL DEFAULT '', PRIMARY KEY (`id`), UNIQUE KEY `iuk_id_useall` (`id_useall`))")
         Clas_MySQL.Execute_Parameters("REPLACE INTO `conversao_nss`.`cv_" & pKey & "_u` (`id_falcon`, `id_useall`) VALUES (?, ?)", pId_Falcon, pCode)
     End Sub

@@ -1,0 +1,82 @@
+Imports Falcon_Sup
+Imports Falcon_Cad
+
+'// Import steps that failed on good legacy rows (stubs/oracle), run twice through frm_Importa_Dados_Novo
+'// (ImportTests.Run_Step) or by the buttons of frm_Relacao_Tabelas, reading the MariaDB rows back.
+Public Class ImportRepairTests
+
+    Public Sub New()
+        If Clas_MySQL.Adodb_Connection.State <> 1 Then Assert.Equal("", Mod_Start.Connect_Database())
+    End Sub
+
+    Private Shared Sub Exec(pSql As String, ParamArray pValues() As Object)
+        Clas_MySQL.Execute_Parameters(pSql, pValues)
+    End Sub
+
+    Private Shared Function Rows(pSql As String, ParamArray pValues() As Object) As DataTable
+        Return ImportTests.Rows(pSql, pValues)
+    End Function
+
+    <Fact>
+    Public Sub Regulator_Installations_Keep_Their_Drop_Compensation_On_Both_Runs()
+        Exec("DELETE FROM E2.IREGULADORA")
+        Exec("DELETE FROM E2.EQ_REGULADOR")
+        Exec("INSERT INTO E2.EQ_REGULADOR (IDEQREGULADOR, IDIREGULADORA, IDREGIAO, SERIAL, ATIVO) VALUES (1, 7, 1, 'R-1', 'S'), (2, 8, 1, 'R-2', 'S')")
+        Exec("INSERT INTO E2.IREGULADORA (IDIREGULADORA, IDREGIAO, TIPO, RESISTENCIA, REATANCIA, TENSAO_MIN, TENSAO_MAX, SIMBOLO) VALUES (7, 1, 1, 4.5, 6.25, 118, 126, '[[10,20]]'), (8, 1, 2, 3, 2, 117, 127, '[[30,40]]')")
+        ImportTests.Run_Step("chk_Importa_Regulador_Eq_Un")
+        ImportTests.Run_Step("chk_Importa_Regulador_Eq_Un")
+        Dim ltbl = Rows("SELECT u.`id_antigo`, d.`vl_r`, d.`cq_resistivo`, d.`cq_reativo`, d.`vl_maxima_tensao` FROM `un_regulador` u JOIN `un_regulador_del` d ON d.`id` = u.`id` ORDER BY u.`id_antigo`")
+        Assert.Equal(2, ltbl.Rows.Count)
+        Assert.Equal("7-1", CStr(ltbl.Rows(0)("id_antigo")))
+        Assert.Equal(4.5, CDbl(ltbl.Rows(0)("cq_resistivo")))
+        Assert.Equal(6.25, CDbl(ltbl.Rows(0)("cq_reativo")))
+        Assert.Equal(0, CDbl(ltbl.Rows(0)("vl_r")))
+        Assert.Equal(127, CDbl(ltbl.Rows(1)("vl_maxima_tensao")))
+    End Sub
+
+    <Fact>
+    Public Sub Service_Drops_Are_Imported_Again_With_Their_Location_Rows()
+        Exec("DELETE FROM E2.UC_MIG")
+        Exec("INSERT INTO E2.UC_MIG (IDUC, SEQUENCIAL, IDITRANSFOR, IDREGIAO, IDPONTOSC, POSICAO, DATA_INST_RAMAL, FASE_RAMAL, IDDISPOSICAO, IDFORMACAOCABO, IDISOLACAO, IDISOLACAO_NEUTRO, IDBITOLACABO, IDBITOLACABO_NEUTRO, IDMATERIALCABO, IDMATERIALCABO_NEUTRO, QTDE_UC, DIST_RAMAL_LIG) VALUES " &
+             "(501, 1, 3, 1, 11, 1, '2016-04-02', 'ABN', '1', '2', '3', '3', '10', '10', '1', '1', 1, 12.5), (502, 1, 3, 1, 12, 1, '2016-04-02', 'AN', '1', '2', '3', '3', '6', '6', '2', '2', 1, 8)")
+        ImportTests.Run_Step("chk_Importa_Ramal_Ligacao")
+        ImportTests.Run_Step("chk_Importa_Ramal_Ligacao")
+        Dim ltbl = Rows("SELECT r.`vl_comprimento` FROM `ramal_ligacao` r JOIN `ramal_ligacao_dlo` o ON o.`id` = r.`id` ORDER BY r.`vl_comprimento`")
+        Assert.Equal(2, ltbl.Rows.Count)
+        Assert.Equal(8, CDbl(ltbl.Rows(0)(0)))
+        Assert.Equal(12.5, CDbl(ltbl.Rows(1)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub Medium_Voltage_Segments_Keep_Their_Legacy_Conductor_Code_Even_Empty()
+        Exec("DELETE FROM E2.REDEPRIM")
+        Exec("INSERT INTO E2.REDEPRIM (IDREDEPRIM, COMPRIMENTO, FASES, TIPO_CONDUTOR, IDPONTOSC, IDPONTOSC_FONTE) VALUES (71, 40, 'ABC', '', 1, 2), (72, 25, 'ABC', '336AL', 2, 3)")
+        ImportTests.Run_Step("chk_Importa_Segmento_Media_Tensao")
+        ImportTests.Run_Step("chk_Importa_Segmento_Media_Tensao")
+        Dim ltbl = Rows("SELECT `id_antigo_tipo_condutor` FROM `segmento_media_tensao` ORDER BY `id_antigo`")
+        Assert.Equal({"", "336AL"}, ltbl.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray)
+    End Sub
+
+    <Fact>
+    Public Sub Meters_Keep_A_Legacy_Key_Made_Of_Id_And_Brand_Letters()
+        Exec("DELETE FROM E2.MEDIDORES")
+        Exec("INSERT INTO E2.MEDIDORES (IDMEDIDOR, IDMARCA, IDUC) VALUES (2001, 'LGVF', NULL), (2002, '07', NULL)")
+        ImportTests.Run_Step("chk_Importa_Eq_Medidor")
+        ImportTests.Run_Step("chk_Importa_Eq_Medidor")
+        Dim ltbl = Rows("SELECT `sigla`, `id_antigo` FROM `eq_medidor` ORDER BY `id`")
+        Assert.Equal({"2001LGVF", "200207"}, ltbl.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("id_antigo"))).ToArray)
+        Assert.Equal("LGVF2001", CStr(ltbl.Rows(0)("sigla")))
+    End Sub
+
+    <Fact>
+    Public Sub Switch_Installations_Keep_A_Plate_Number_With_Letters()
+        Exec("DELETE FROM E2.ISECCIONADORA")
+        Exec("DELETE FROM E2.EQ_SECCIONADOR")
+        Exec("INSERT INTO E2.ISECCIONADORA (IDISECCIONADORA, IDREGIAO, TIPO, FASES, NUM_PLACA, SIMBOLO) VALUES (31, 1, 'F', 'ABC', 'P701', '[[1,2]]'), (32, 1, 'F', 'ABC', '702', '[[3,4]]')")
+        ImportTests.Run_Step("chk_Importa_Seccionador_Eq_Un")
+        ImportTests.Run_Step("chk_Importa_Seccionador_Eq_Un")
+        Dim ltbl = Rows("SELECT o.`nr_placa` FROM `un_seccionador` u JOIN `un_seccionador_dlo` o ON o.`id` = u.`id` ORDER BY u.`id`")
+        Assert.Equal({"P701", "702"}, ltbl.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray)
+    End Sub
+
+End Class
