@@ -212,9 +212,9 @@ Partial Public Module ModImportacao
                                     str_sql += ");"
                                     Adodb_Connection.Execute(str_sql)
 
-                                    ' The id must be read right after the point insert and before
-                                    ' the next one, because it keys the _pat record.
-                                    dbl_id_tabela_acte = Get_Last_Insert_ID(CO_Table_Ponto_Notavel, "")
+                                    ' The point was written with its source id, which keys the
+                                    ' _pat record (an explicit id generates no LAST_INSERT_ID).
+                                    dbl_id_tabela_acte = dbl_id_pontosc
 
                                     str_sql = "INSERT INTO " & Integracao.BD_Falcon & "."
                                     str_sql += CO_Table_Ponto_Notavel + "_pat "

@@ -17,6 +17,21 @@ Public Class ImportRepairTests
         Return ImportTests.Rows(pSql, pValues)
     End Function
 
+    '// Opens frm_Relacao_Tabelas as the Ferramentas menu does and clicks the button; a timer closes the message
+    '// boxes it shows ("OK" at the end, the error otherwise).
+    Private Shared Sub Click(pButton As String)
+        Using ltmr As New Timer With {.Interval = 100}, lfrm As New frm_Relacao_Tabelas
+            AddHandler ltmr.Tick, Sub()
+                                      For Each lbox As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Name.Contains("MessageBox")).ToList
+                                          lbox.DialogResult = DialogResult.OK
+                                      Next
+                                  End Sub
+            ltmr.Start()
+            lfrm.Show()
+            CType(lfrm.Controls.Find(pButton, True)(0), Button).PerformClick()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Regulator_Installations_Keep_Their_Drop_Compensation_On_Both_Runs()
         Exec("DELETE FROM E2.IREGULADORA")
@@ -77,6 +92,28 @@ Public Class ImportRepairTests
         ImportTests.Run_Step("chk_Importa_Seccionador_Eq_Un")
         Dim ltbl = Rows("SELECT o.`nr_placa` FROM `un_seccionador` u JOIN `un_seccionador_dlo` o ON o.`id` = u.`id` ORDER BY u.`id`")
         Assert.Equal({"P701", "702"}, ltbl.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray)
+    End Sub
+
+    <Fact>
+    Public Sub Transformer_Equipment_Rows_Take_The_Id_Just_Inserted_And_A_Text_Serial()
+        Exec("DELETE FROM LEGADO.EQTRANSFORMADOR_LT")
+        Exec("INSERT INTO LEGADO.EQTRANSFORMADOR_LT (NUMID, NOME_PART, SERIE, KVAN, RESISTENCIA, QTDFASES) VALUES ('61', 'Trafo A', 'SER-61A', '45', '1.5', '3'), ('62', 'Trafo B', '6200', '75', '2', '3')")
+        Click("btn_Eq_Transformador")
+        Click("btn_Eq_Transformador")
+        Dim ltbl = Rows("SELECT e.`id_antigo`, d.`vl_r`, o.`numero_serie` FROM `eq_transformador` e JOIN `eq_transformador_del` d ON d.`id` = e.`id` JOIN `eq_transformador_dlo` o ON o.`id` = e.`id` ORDER BY e.`id_antigo`")
+        Assert.Equal(2, ltbl.Rows.Count)
+        Assert.Equal("SER-61A", CStr(ltbl.Rows(0)("numero_serie")))
+        Assert.Equal(2, CDbl(ltbl.Rows(1)("vl_r")))
+    End Sub
+
+    <Fact>
+    Public Sub Network_Points_Key_Their_Asset_Row_By_Their_Legacy_Id()
+        Exec("DELETE FROM E2.PONTOSC")
+        Exec("INSERT INTO E2.PONTOSC (IDPONTOSC, IDREGIAO, COORDENADAX, COORDENADAY) VALUES (905, 1, 10, 20), (907, 1, 30, 40)")
+        ImportTests.Run_Step("chk_Importa_Ponto_Notavel")
+        ImportTests.Run_Step("chk_Importa_Ponto_Notavel")
+        Dim ltbl = Rows("SELECT p.`id` FROM `ponto_notavel` p JOIN `ponto_notavel_pat` t ON t.`id` = p.`id` ORDER BY p.`id`")
+        Assert.Equal({905, 907}, ltbl.Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray)
     End Sub
 
 End Class
