@@ -2488,7 +2488,7 @@ CREATE TABLE IF NOT EXISTS un_consumidor (
   data_hora_usuario DATETIME, KEY (id_antigo)
 ) COMMENT='Cadastro de Unidade Consumidor';
 CREATE TABLE IF NOT EXISTS un_consumidor_dft (
-  id INT PRIMARY KEY, ano_mes_referencia INT, branca DECIMAL(15,4), dt_leitura_inicial DATETIME,
+  id INT AUTO_INCREMENT PRIMARY KEY, ano_mes_referencia INT, branca DECIMAL(15,4), dt_leitura_inicial DATETIME,
   dt_leitura_termino DATETIME, id_tipo_classe INT, sg_tipo_classe VARCHAR(100), ds_tipo_classe TEXT,
   id_tipo_classe_sub INT, sg_tipo_classe_sub VARCHAR(100), ds_tipo_classe_sub TEXT, id_un_consumidor INT,
   id_un_transformador INT, inj_fora_ponta DECIMAL(15,4), inj_intermediario DECIMAL(15,4), inj_ponta DECIMAL(15,4),

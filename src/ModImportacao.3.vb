@@ -329,9 +329,9 @@ Partial Public Module ModImportacao
 
                                     ' sigla takes CODIGO_ANEEL as text, with null becoming '0'.
                                     ' padrao is 1 only when the query returned exactly one set.
-                                    ' ativo is always written as 1. There is no existence check,
-                                    ' so a rerun inserts every set again.
-                                    ls_sql = "INSERT INTO " & Integracao.BD_Falcon & "." & CO_Table_Conjunto_Eletrico & " (`sigla`, `descricao`, `id_distribuidora`, `id_antigo`, `padrao`, `ativo`, `dt_cadastro`, `id_usuario`, `ds_usuario`, `data_hora_usuario`) VALUES ('" & dbl_codigo_aneel & "','" & Set_String_MySql(ls_nome, False) & "'," & idbl_id_distribuidora & "," & dsn_id_conjunto & "," & IIf(.RecordCount = 1, 1, 0) & ",1,CURRENT_TIMESTAMP()"
+                                    ' ativo is 1 only for ATIVO 'S' (null reads as 'S'). There is
+                                    ' no existence check, so a rerun inserts every set again.
+                                    ls_sql = "INSERT INTO " & Integracao.BD_Falcon & "." & CO_Table_Conjunto_Eletrico & " (`sigla`, `descricao`, `id_distribuidora`, `id_antigo`, `padrao`, `ativo`, `dt_cadastro`, `id_usuario`, `ds_usuario`, `data_hora_usuario`) VALUES ('" & dbl_codigo_aneel & "','" & Set_String_MySql(ls_nome, False) & "'," & idbl_id_distribuidora & "," & dsn_id_conjunto & "," & IIf(.RecordCount = 1, 1, 0) & "," & IIf(ls_status = "S", 1, 0) & ",CURRENT_TIMESTAMP()"
 
                                     ls_sql += Set_User_Table_Name(User_Table_Insert, "") & ");"
 

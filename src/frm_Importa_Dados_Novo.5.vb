@@ -27,14 +27,14 @@ Partial Public Class frm_Importa_Dados_Novo
         Dim str_Comando As String = String.Empty
 
         'PONTO DE ILUMINAÇÃO TRIFÁSICO
-        str_Comando = "UPDATE `ponto_iluminacao`, `ponto_iluminacao_del` SET `sigla` = CONCAT(`sg_tipo_braco_luminaria`,'-', `sg_tipo_lampada`, '/P(',REPLACE((SELECT `potencia_lampada` FROM `tipo_potencia_iluminacao` WHERE `tipo_potencia_iluminacao`.`id` = `ponto_iluminacao_del`.`id_tipo_potencia_iluminacao`),'.',','),')-QL(',`qt_lampadas`,')#F(',`sg_tipo_fase_conexao`,')') WHERE `ponto_iluminacao_del`.`id` = `ponto_iluminacao`.`id`;"
+        str_Comando = "UPDATE `ponto_iluminacao`, `ponto_iluminacao_del` SET `sigla` = CONCAT(`ponto_iluminacao_del`.`sg_tipo_braco_luminaria`,'-', `ponto_iluminacao_del`.`sg_tipo_lampada`, '/P(',REPLACE((SELECT `potencia_lampada` FROM `tipo_potencia_iluminacao` WHERE `tipo_potencia_iluminacao`.`id` = `ponto_iluminacao_del`.`id_tipo_potencia_iluminacao`),'.',','),')-QL(',`qt_lampadas`,')#F(',`ponto_iluminacao_del`.`sg_tipo_fase_conexao`,')') WHERE `ponto_iluminacao_del`.`id` = `ponto_iluminacao`.`id`;"
 
         'Executa a Instrução SQL
         Clas_MySQL.Adodb_Connection.Execute(str_Comando)
         ' The description uses the same parts as the code above. Power has '.' replaced by ',', so
         ' 70.5 becomes '70,5'. MySQL CONCAT returns NULL if any part is NULL, so a light point
         ' with no matching power type gets a NULL code and description.
-        str_Comando = "UPDATE `ponto_iluminacao`, `ponto_iluminacao_del` SET `descricao` = CONCAT(`ds_tipo_braco_luminaria`,' / ', `ds_tipo_lampada`, ' / ',REPLACE((SELECT `potencia_lampada` FROM `tipo_potencia_iluminacao` WHERE `tipo_potencia_iluminacao`.`id` = `ponto_iluminacao_del`.`id_tipo_potencia_iluminacao`),'.',','),' / ',`qt_lampadas`,' / ',`sg_tipo_fase_conexao`) WHERE `ponto_iluminacao_del`.`id` = `ponto_iluminacao`.`id`;"
+        str_Comando = "UPDATE `ponto_iluminacao`, `ponto_iluminacao_del` SET `descricao` = CONCAT(`ponto_iluminacao_del`.`ds_tipo_braco_luminaria`,' / ', `ponto_iluminacao_del`.`ds_tipo_lampada`, ' / ',REPLACE((SELECT `potencia_lampada` FROM `tipo_potencia_iluminacao` WHERE `tipo_potencia_iluminacao`.`id` = `ponto_iluminacao_del`.`id_tipo_potencia_iluminacao`),'.',','),' / ',`qt_lampadas`,' / ',`ponto_iluminacao_del`.`sg_tipo_fase_conexao`) WHERE `ponto_iluminacao_del`.`id` = `ponto_iluminacao`.`id`;"
         'Executa a Instrução SQL
         Clas_MySQL.Adodb_Connection.Execute(str_Comando)
 

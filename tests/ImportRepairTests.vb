@@ -116,4 +116,74 @@ Public Class ImportRepairTests
         Assert.Equal({905, 907}, ltbl.Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray)
     End Sub
 
+    <Fact>
+    Public Sub Consumer_Bills_Are_Rebuilt_One_Row_Per_Bill()
+        Exec("DELETE FROM `fatwin`.`nf`")
+        Exec("INSERT INTO `un_consumidor` (`zona`, `livro`, `conta`, `id_grupo_tensao`, `descricao`) VALUES (97, 1, 'C-1', 3, 'Conta 1'), (97, 1, 'C-2', 3, 'Conta 2')")
+        Try
+            Exec("INSERT INTO `fatwin`.`nf` (`grupo`, `mesano_ref`, `zona`, `livro`, `conta`, `itensserv`) VALUES ('B', 201703, '97', '1', 'C-1', '030201008=120'), ('B', 201703, '97', '1', 'C-2', '030201008=80'), ('B', 201704, '97', '1', 'C-1', '030201008=95,5')")
+            Click("btn_Un_Consumidor_Faturamento")
+            Click("btn_Un_Consumidor_Faturamento")
+            Dim ltbl = Rows("SELECT c.`conta`, f.`ano_mes_referencia`, f.`kwh_total` FROM `un_consumidor_dft` f JOIN `un_consumidor` c ON c.`id` = f.`id_un_consumidor` ORDER BY f.`id`")
+            Assert.Equal({"C-1", "C-2", "C-1"}, ltbl.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("conta"))).ToArray)
+            Assert.Equal(95.5, CDbl(ltbl.Rows(2)("kwh_total")))
+        Finally
+            Exec("DELETE FROM `un_consumidor` WHERE `zona` = 97")
+            Exec("DELETE FROM `fatwin`.`nf`")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Light_Point_Codes_Are_Built_From_Their_Electrical_Data()
+        Exec("DELETE FROM `ponto_iluminacao_del`")
+        Exec("DELETE FROM `ponto_iluminacao`")
+        Exec("INSERT INTO `tipo_potencia_iluminacao` (`descricao`, `potencia_lampada`) VALUES ('Teste', 70.5)")
+        Dim lint_Potencia = CInt(Rows("SELECT LAST_INSERT_ID()").Rows(0)(0))
+        Try
+            Exec("INSERT INTO `ponto_iluminacao` (`id`, `qt_lampadas`) VALUES (1, 2), (2, 1)")
+            Exec("INSERT INTO `ponto_iluminacao_del` (`id`, `id_tipo_potencia_iluminacao`, `sg_tipo_braco_luminaria`, `ds_tipo_braco_luminaria`, `sg_tipo_lampada`, `ds_tipo_lampada`, `sg_tipo_fase_conexao`) VALUES " &
+                 "(1, ?, 'BC', 'Braço curto', 'VS', 'Vapor de sódio', 'AN'), (2, ?, 'BL', 'Braço longo', 'LED', 'Led', 'BN')", lint_Potencia, lint_Potencia)
+            Using lfrm As New frm_Importa_Dados_Novo
+                lfrm.Show()
+                CType(lfrm.Controls.Find("Btn_Ajusta_Siglas_Descricao", True)(0), Button).PerformClick()
+            End Using
+            Dim ltbl = Rows("SELECT `sigla`, `descricao` FROM `ponto_iluminacao` ORDER BY `id`")
+            Assert.Equal("BC-VS/P(70,5000)-QL(2)#F(AN)", CStr(ltbl.Rows(0)("sigla")))
+            Assert.Equal("Braço longo / Led / 70,5000 / 1 / BN", CStr(ltbl.Rows(1)("descricao")))
+        Finally
+            Exec("DELETE FROM `ponto_iluminacao_del`")
+            Exec("DELETE FROM `ponto_iluminacao`")
+            Exec("DELETE FROM `tipo_potencia_iluminacao` WHERE `id` = ?", lint_Potencia)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Electrical_Sets_Marked_Inactive_Are_Stored_Inactive()
+        Exec("DELETE FROM E2.CONJUNTOS")
+        Exec("INSERT INTO E2.CONJUNTOS (IDCONJUNTO, NOME, CODIGO_ANEEL, ATIVO) VALUES (1, 'Norte', '12001', 'S'), (2, 'Sul', '12002', 'N'), (3, 'Leste', '12003', NULL)")
+        ImportTests.Run_Step("chk_Importa_Conjunto_Eletrico")
+        ImportTests.Run_Step("chk_Importa_Conjunto_Eletrico")
+        Dim ltbl = Rows("SELECT `ativo` FROM `conjunto_eletrico` ORDER BY `id_antigo`")
+        Assert.Equal({True, False, True}, ltbl.Rows.Cast(Of DataRow).Select(Function(r) CBool(r(0))).ToArray)
+    End Sub
+
+    '// The feeder's kV (TENSAO_OPERACIONAL) selects its operating voltage type, which keeps the 13.2.
+    <Fact>
+    Public Sub Feeders_Keep_Their_Operating_Voltage_In_Its_Voltage_Type()
+        Exec("DELETE FROM E2.ALIMENTADORES")
+        Exec("INSERT INTO E2.ALIMENTADORES (IDALIMENTADOR, IDSUBESTACAO, NOME, TENSAO_NOMINAL, TENSAO_OPERACIONAL) VALUES (1, 'SE01', 'AL-01', 13.8, 13.2), (2, 'SE01', 'AL-02', 13.8, 13.2)")
+        Exec("INSERT INTO `tipo_tensao` (`descricao`, `valor`) VALUES ('13,2 kV', 13.2)")
+        Dim lint_Tipo = CInt(Rows("SELECT LAST_INSERT_ID()").Rows(0)(0))
+        Try
+            ImportTests.Run_Step("chk_Importa_Alimentador")
+            ImportTests.Run_Step("chk_Importa_Alimentador")
+            Dim ltbl = Rows("SELECT `id_tipo_tensao_operacao`, `vl_tipo_tensao_operacao` FROM `alimentador` ORDER BY `id`")
+            Assert.Equal(2, ltbl.Rows.Count)
+            Assert.Equal(lint_Tipo, CInt(ltbl.Rows(1)("id_tipo_tensao_operacao")))
+            Assert.Equal(13.2, CDbl(ltbl.Rows(1)("vl_tipo_tensao_operacao")))
+        Finally
+            Exec("DELETE FROM `tipo_tensao` WHERE `id` = ?", lint_Tipo)
+        End Try
+    End Sub
+
 End Class
