@@ -271,6 +271,7 @@ Public Module Mod_Forms
 
             '--- Lista --- 
             Case GetType(Frm_Lista_Alimentador).Name : Form_Define = New Frm_Lista_Alimentador(Parameters_Forms)
+            Case GetType(Frm_Lista_Barramento).Name : Form_Define = New Frm_Lista_Barramento(Parameters_Forms)
             Case GetType(Frm_Lista_Eq_Compensador_Reativo).Name : Form_Define = New Frm_Lista_Eq_Compensador_Reativo(Parameters_Forms)
             Case GetType(Frm_Lista_Eq_Regulador).Name : Form_Define = New Frm_Lista_Eq_Regulador(Parameters_Forms)
             Case GetType(Frm_Lista_Eq_Seccionador).Name : Form_Define = New Frm_Lista_Eq_Seccionador(Parameters_Forms)

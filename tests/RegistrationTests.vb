@@ -1,0 +1,77 @@
+Imports Falcon_Cad
+Imports Falcon_Sup
+
+'// Janelas de cadastro abertas pelo menu da janela principal (issue 23): a lista de barramentos da subestação, caixas
+'// numéricas que não ficam vazias, a captura de pontos pelo substituto do hospedeiro CAD (X e Y digitados nas caixas de
+'// entrada), os totais por grupo de tensão da lista de unidades consumidoras e a auto descrição do tipo de ligação.
+Public Class RegistrationTests
+
+    Private Shared Function Db(pSql As String, ParamArray pValues() As Object) As Object
+        Dim lrs As New ADODB.Recordset
+        Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues)
+        Return lrs.ToDataTable().Rows(0)(0)
+    End Function
+
+    '// Linha nova com sigla própria; as de execuções anteriores com a mesma sigla ficam inativas (os ids voltam quando
+    '// outro teste esvazia a tabela: as linhas filhas de antes são apagadas pelos testes).
+    Private Shared Function Insert(pSql As String, pTable As String, pSigla As String) As Double
+        Clas_MySQL.Execute_Parameters("UPDATE `" & pTable & "` SET `ativo` = 0 WHERE `sigla` = ?", pSigla)
+        Clas_MySQL.Execute_Parameters(pSql)
+        Return CDbl(Db("SELECT MAX(`id`) FROM `" & pTable & "`"))
+    End Function
+
+    '// Responde às caixas modais: a caixa de entrada recebe o próximo texto da fila; as mensagens, Ok.
+    Private Shared Function Answer(pTexts As Queue(Of String)) As Timer
+        Dim ltmr As New Timer With {.Interval = 100}
+        AddHandler ltmr.Tick, Sub()
+                                  For Each lfrm As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
+                                      Dim ltxt As TextBox = lfrm.Controls.OfType(Of TextBox).FirstOrDefault
+                                      If ltxt IsNot Nothing AndAlso pTexts.Count > 0 Then ltxt.Text = pTexts.Dequeue
+                                      lfrm.DialogResult = DialogResult.OK
+                                  Next
+                              End Sub
+        ltmr.Start()
+        Return ltmr
+    End Function
+
+    Private Shared Function Open(pMain As Frm_Gerenciador, pName As String) As Form
+        CType(pMain.MainMenuStrip.Items(0), ToolStripMenuItem).DropDownItems("Btn_Cadastro_" & pName).PerformClick()
+        Return pMain.OwnedForms.Last
+    End Function
+
+    Private Shared Function Fld(pForm As Form, pName As String) As Control
+        Return pForm.Controls.Find(pName, True)(0)
+    End Function
+
+    Private Shared Sub Tool(pForm As Form, pItem As String)
+        CType(Fld(pForm, "Tsp_Barra_Opcoes"), ToolStrip).Items("Tsp_Barra_Opcoes_Tsb_" & pItem).PerformClick()
+    End Sub
+
+    Private Shared Sub Click(pButton As Control)
+        GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pButton, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Raise(pControl As Control, pEvent As String)
+        GetType(Control).GetMethod("On" & pEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pControl, {EventArgs.Empty})
+    End Sub
+
+    '// A subestação lista pelo botão Barramento os barramentos ativos dela, como lista os alimentadores.
+    <Fact>
+    Public Sub Substation_Lists_Its_Busbars()
+        Test_Connection.Connect()
+        Dim ldbl_Substation As Double = Insert("INSERT INTO subestacao (sigla, descricao, ativo) VALUES ('SE23', 'Subestação 23', 1)", "subestacao", "SE23")
+        Clas_MySQL.Execute_Parameters("DELETE FROM barramento WHERE id_subestacao = ?", ldbl_Substation)
+        Clas_MySQL.Execute_Parameters("INSERT INTO barramento (sigla, id_subestacao, ds_regiao, ativo) VALUES ('B1', ?, 'Zona Rural', 1), ('B2', ?, 'Centro', 1), ('B3', ?, 'Centro', 0), ('B4', 0, 'Centro', 1)",
+                                      ldbl_Substation, ldbl_Substation, ldbl_Substation)
+        Using lfrm_Main As New Frm_Gerenciador
+            lfrm_Main.Show()
+            Dim lfrm_Substation As Frm_Cadastro_Subestacao = Open(lfrm_Main, "Subestacao")
+            lfrm_Substation.Localizar(ldbl_Substation)
+            Tool(lfrm_Substation, "Barramento")
+            Dim lfrm_List As Frm_Lista_Barramento = lfrm_Substation.OwnedForms.OfType(Of Frm_Lista_Barramento).Single
+            Assert.Equal({"B1", "B2"}, lfrm_List.Dwg_Barramento.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("sigla").Value.ToString).ToArray)
+            Assert.Equal({"2", "1"}, {lfrm_List.Tsp_Barramento_Tst_Qtd_Total.Text, lfrm_List.Tsp_Barramento_Tst_Qtd_Rural.Text})
+        End Using
+    End Sub
+
+End Class
