@@ -76,7 +76,7 @@ Public Module Mod_DataGrid
     '// Grupo_Media_Tensao/Grupo_Baixa_Tensao pelo tipo de grupo de tensão.
     Private Function Row_Keys(ByVal pRow As DataGridViewRow, ByVal pOwner_Default As String) As String()
         Return {If(Cell_Text(pRow, "ds_regiao").ToLower.Contains("rur"), "rural", "urbano"), If(Cell_Text(pRow, "id_proprietario") = pOwner_Default, "distribuidora", "outros"),
-                "grupo_" & Cell_Text(pRow, "ds_tipo_grupo_tensao").ToLower.Replace("é", "e").Replace(" ", "_")}
+                "grupo_" & New String(Cell_Text(pRow, "ds_tipo_grupo_tensao").ToLower.Normalize(Text.NormalizationForm.FormD).Where(Function(c) Globalization.CharUnicodeInfo.GetUnicodeCategory(c) <> Globalization.UnicodeCategory.NonSpacingMark).ToArray).Replace(" ", "_")}
     End Function
 
     '// Chave do item da barra: o que vem depois de _Qtd_ ou _Km_ (Tsp_X_Tst_Qtd_Grupo_Media_Tensao -> grupo_media_tensao).

@@ -74,4 +74,23 @@ Public Class RegistrationTests
         End Using
     End Sub
 
+    '// Os totais e filtros por grupo de tensão da lista de unidades consumidoras casam "Média tensão" e "Baixa tensão".
+    <Fact>
+    Public Sub Consumer_Unit_List_Totals_And_Filters_Voltage_Groups()
+        Test_Connection.Connect()
+        Dim ldbl_Feeder As Double = Insert("INSERT INTO alimentador (sigla, descricao, ativo) VALUES ('AL23', 'Alimentador 23', 1)", "alimentador", "AL23")
+        Clas_MySQL.Execute_Parameters("DELETE FROM un_consumidor WHERE id_alimentador = ?", ldbl_Feeder)
+        Clas_MySQL.Execute_Parameters("INSERT INTO un_consumidor (descricao, id_alimentador, ds_tipo_grupo_tensao, ativo) VALUES ('UC MT', ?, 'Média tensão', 1), ('UC BT', ?, 'Baixa tensão', 1)", ldbl_Feeder, ldbl_Feeder)
+        Using lfrm_Main As New Frm_Gerenciador
+            lfrm_Main.Show()
+            Dim lfrm_Feeder As Frm_Cadastro_Alimentador = Open(lfrm_Main, "Alimentador")
+            lfrm_Feeder.Localizar(ldbl_Feeder)
+            Tool(lfrm_Feeder, "Un_Consumidor")
+            Dim lfrm_List As Frm_Lista_Un_Consumidor = lfrm_Feeder.OwnedForms.OfType(Of Frm_Lista_Un_Consumidor).Single
+            Assert.Equal({"1", "1"}, {lfrm_List.Tsp_Un_Consumidor_Tst_Qtd_Grupo_Media_Tensao.Text, lfrm_List.Tsp_Un_Consumidor_Tst_Qtd_Grupo_Baixa_Tensao.Text})
+            lfrm_List.Tsp_Un_Consumidor_Tsb_Qtd_Grupo_Media_Tensao.PerformClick()
+            Assert.Equal({"UC MT"}, lfrm_List.Dwg_Un_Consumidor.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("descricao").Value.ToString).ToArray)
+        End Using
+    End Sub
+
 End Class
