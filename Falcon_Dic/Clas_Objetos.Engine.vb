@@ -122,6 +122,14 @@ Partial Public Module Clas_Objetos
         Return If(lstr_Text.Length = 0, Nothing, lstr_Text)
     End Function
 
+    '// Texto numérico do desenho de cada caixa ("0", "3"), guardado da primeira vez que o motor a limpa: a caixa
+    '// limpa ou com a coluna NULL volta a ele, como esperam as rotinas que leem essas caixas.
+    Private ReadOnly icol_Design_Text As New Runtime.CompilerServices.ConditionalWeakTable(Of Control, String)
+
+    Private Function Get_Design_Text(ByVal pCtrl As Control) As String
+        Return icol_Design_Text.GetValue(pCtrl, Function(c) If(IsNumeric(c.Text), c.Text, ""))
+    End Function
+
     '// Mostra o valor da coluna no controle.
     Friend Sub Set_Control_Value(ByVal pCtrl As Control, ByVal pValue As Object)
         Dim lbln_Null As Boolean = IsDBNull(pValue) OrElse IsNothing(pValue)
@@ -156,7 +164,7 @@ Partial Public Module Clas_Objetos
         ElseIf TypeOf pCtrl Is ComboBox Then
             CType(pCtrl, ComboBox).SelectedIndex = -1
         ElseIf TypeOf pCtrl Is TextBoxBase Then
-            pCtrl.Text = If(pCtrl.Name.ToLower.StartsWith("txt_id"), "0", If(TypeOf pCtrl.Tag Is String, Format(0, pCtrl.Tag.ToString), ""))
+            pCtrl.Text = If(pCtrl.Name.ToLower.StartsWith("txt_id"), "0", If(TypeOf pCtrl.Tag Is String, Format(0, pCtrl.Tag.ToString), Get_Design_Text(pCtrl)))
         End If
     End Sub
 

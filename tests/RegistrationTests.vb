@@ -55,6 +55,39 @@ Public Class RegistrationTests
         GetType(Control).GetMethod("On" & pEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pControl, {EventArgs.Empty})
     End Sub
 
+    '// Uma caixa cujo texto de desenho é um número (Txt_D_Fixar, "3") fica com ele depois do Novo: as Proteções de um ponto notável
+    '// novo abrem lendo do dono o ângulo e o fixar.
+    <Fact>
+    Public Sub Protections_Open_From_A_New_Notable_Point()
+        Test_Connection.Connect()
+        Dim ltmr As Timer = Answer(New Queue(Of String))
+        Try
+            Using lfrm_Main As New Frm_Gerenciador
+                lfrm_Main.Show()
+                Dim lfrm_Point As Form = Open(lfrm_Main, "Ponto_Notavel")
+                Tool(lfrm_Point, "Novo")
+                Fld(lfrm_Point, "Txt_Sigla").Text = "PN23E"
+                Fld(lfrm_Point, "Txt_Descricao").Text = "Ponto 23"
+                Tool(lfrm_Point, "Salvar")
+                Tool(lfrm_Point, "Ponto_Notavel_Protecoes")
+                Dim lfrm_Prot As Form = lfrm_Point.OwnedForms.OfType(Of Frm_Cadastro_Ponto_Notavel_Protecoes).Single
+                Assert.Equal({"0", "3"}, {Fld(lfrm_Prot, "Txt_D_Angulo").Text, Fld(lfrm_Prot, "Txt_D_Fixar").Text})
+                lfrm_Prot.Close()
+                lfrm_Point.Close()
+
+                '// Carregada uma coluna NULL depois de outro registro, a caixa volta ao número do desenho, não ao do registro anterior.
+                Dim ldbl_Fixed As Double = Insert("INSERT INTO ponto_notavel (sigla, d_angulo, d_fixar, ativo) VALUES ('PN23F', 12, 1, 1)", "ponto_notavel", "PN23F")
+                Dim ldbl_Null As Double = Insert("INSERT INTO ponto_notavel (sigla, d_angulo, d_fixar, ativo) VALUES ('PN23G', NULL, NULL, 1)", "ponto_notavel", "PN23G")
+                lfrm_Point = Open(lfrm_Main, "Ponto_Notavel")
+                CType(lfrm_Point, Frm_Cadastro_Ponto_Notavel).Localizar(ldbl_Fixed)
+                CType(lfrm_Point, Frm_Cadastro_Ponto_Notavel).Localizar(ldbl_Null)
+                Assert.Equal("3", Fld(lfrm_Point, "Txt_D_Fixar").Text)
+            End Using
+        Finally
+            ltmr.Stop()
+        End Try
+    End Sub
+
     '// A subestação lista pelo botão Barramento os barramentos ativos dela, como lista os alimentadores.
     <Fact>
     Public Sub Substation_Lists_Its_Busbars()
