@@ -370,16 +370,8 @@ Partial Public Module Clas_Objetos
     Public Call_Method As String = ""
     Public Captura_NoX As Double
     Public Captura_NoY As Double
-    '// Distância máxima (unidades do desenho) entre o ponto capturado e o ponto notável apanhado.
-    Private Const CO_Capture_Tolerance As Double = 1
-
-    ''' <summary>Ponto notável ativo mais próximo das coordenadas capturadas (0 quando nenhum fica dentro da tolerância).</summary>
-    Public ReadOnly Property Captura_Id_Notable_Point As Double
-        Get
-            Return Val(If(Get_Scalar("SELECT `id` FROM " & Sql_Name(CO_Table_Ponto_Notavel) & " WHERE `ativo` = 1 AND ABS(`r_nox` - ?) <= ? AND ABS(`r_noy` - ?) <= ? " &
-                                     "ORDER BY POW(`r_nox` - ?, 2) + POW(`r_noy` - ?, 2) LIMIT 1", Captura_NoX, CO_Capture_Tolerance, Captura_NoY, CO_Capture_Tolerance, Captura_NoX, Captura_NoY), 0))
-        End Get
-    End Property
+    '// Ponto notável apanhado pelo hospedeiro na captura (0 = nenhum).
+    Public Captura_Id_Notable_Point As Double
 
     ''' <summary>Desfaz o estado de captura deixado pela janela que fecha.</summary>
     Public Sub MethodRevertAll()
@@ -387,6 +379,7 @@ Partial Public Module Clas_Objetos
         Call_Method = ""
         Captura_NoX = 0
         Captura_NoY = 0
+        Captura_Id_Notable_Point = 0
     End Sub
 
     ''' <summary>Coordenadas reais {X, Y} do ponto notável ({0, 0} quando não existe).</summary>

@@ -433,6 +433,27 @@ Partial Public Class Frm_Cadastro_Ponto_Iluminacao
         End If
     End Sub
 
+    '// Called back by the owner after the capture: the source button takes the notable point picked and its
+    '// coordinates; the drawing and text buttons take the captured coordinates.
+    Public Sub Capture_NoX_NoY()
+        If Captura_Button_Owner Is Nothing Then Exit Sub
+        If Captura_Button_Owner.Name = Btn_No_Fonte.Name Then
+            If Captura_Id_Notable_Point > 0 Then
+                Dim lxy() As Double = Get_NoX_NoY_Notable_Point(Captura_Id_Notable_Point)
+                Txt_Id_Ponto_Notavel.Text = Captura_Id_Notable_Point
+                Txt_F_Nox.Text = lxy(0) : Txt_F_Noy.Text = lxy(1)
+                Format_Number_Tag(Txt_F_Nox) : Format_Number_Tag(Txt_F_Noy)
+                Search_Sub_Table_LostFocus(Me, Txt_Id_Ponto_Notavel, Get_Control_Fields_Sub_Tables(Me, Txt_Id_Ponto_Notavel.Name))
+            End If
+        ElseIf Captura_Button_Owner.Name = Btn_No_Desenho.Name Then
+            Txt_D_Nox.Text = Captura_NoX : Txt_D_Noy.Text = Captura_NoY
+            Format_Number_Tag(Txt_D_Nox) : Format_Number_Tag(Txt_D_Noy)
+        ElseIf Captura_Button_Owner.Name = Btn_No_Texto.Name Then
+            Txt_T_Nox.Text = Captura_NoX : Txt_T_Noy.Text = Captura_NoY
+            Format_Number_Tag(Txt_T_Nox) : Format_Number_Tag(Txt_T_Noy)
+        End If
+    End Sub
+
     '// fills the region and substation of the lighting point from its notable point
     Private Sub Btn_Update_Address_Notable_Point_Click(sender As Object, e As EventArgs) Handles Btn_Update_Address_Notable_Point.Click
         Dim ldbl_Ponto As Double = CDbl(IIf(IsNumeric(Txt_Id_Ponto_Notavel.Text), Txt_Id_Ponto_Notavel.Text, 0))

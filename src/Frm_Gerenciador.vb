@@ -84,7 +84,8 @@ Public Class Frm_Gerenciador
     End Sub
 
     '// Stand-in for the CAD host's point capture: instead of picking a point on the network drawing, the
-    '// user types X and Y (filled from Captura_NoX/NoY); the window is then called back.
+    '// user types X and Y (filled from Captura_NoX/NoY); the point picked is the active notable point
+    '// nearest to them (Captura_Id_Notable_Point, 0 when there is none); the window is then called back.
     Public Sub Plotting(frm As Form)
         Dim lstr_X As String = InputBox("X:", Default_MessageBox_System, Captura_NoX)
         If lstr_X.Length = 0 OrElse Not IsNumeric(lstr_X) Then Exit Sub
@@ -92,6 +93,10 @@ Public Class Frm_Gerenciador
         If lstr_Y.Length = 0 OrElse Not IsNumeric(lstr_Y) Then Exit Sub
         Captura_NoX = CDbl(lstr_X)
         Captura_NoY = CDbl(lstr_Y)
+        Dim lrs As New ADODB.Recordset
+        Falcon_Sup.Clas_MySQL.Query_Consult_Parameters("SELECT `id` FROM `" & Integracao.BD_Falcon & "`.`ponto_notavel` WHERE `ativo` = 1 AND `r_nox` IS NOT NULL AND `r_noy` IS NOT NULL " &
+                                                       "ORDER BY POW(`r_nox` - ?, 2) + POW(`r_noy` - ?, 2) LIMIT 1", lrs, Captura_NoX, Captura_NoY)
+        Captura_Id_Notable_Point = If(lrs.EOF, 0, CDbl(lrs.Fields("id").Value))
         CallByName(frm, "Capture_NoX_NoY", CallType.Method)
     End Sub
 

@@ -55,6 +55,70 @@ Public Class RegistrationTests
         GetType(Control).GetMethod("On" & pEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pControl, {EventArgs.Empty})
     End Sub
 
+    '// Os botões de nó do segmento de média tensão e do ramal de ligação apanham o ponto notável mais próximo do X/Y digitado.
+    <Fact>
+    Public Sub Node_Buttons_Of_Segment_And_Service_Drop_Pick_The_Notable_Point_At_The_Typed_XY()
+        Test_Connection.Connect()
+        Dim ldbl_Source As Double = Insert("INSERT INTO ponto_notavel (sigla, r_nox, r_noy, ativo) VALUES ('PN23A', 723001.5, 9723001.25, 1)", "ponto_notavel", "PN23A")
+        Dim ldbl_Load As Double = Insert("INSERT INTO ponto_notavel (sigla, r_nox, r_noy, ativo) VALUES ('PN23B', 723090, 9723090, 1)", "ponto_notavel", "PN23B")
+        Dim ltmr As Timer = Answer(New Queue(Of String)({"723003", "9723002", "723087", "9723095", "723003", "9723002", "723087", "9723095"}))
+        Try
+            Using lfrm_Main As New Frm_Gerenciador
+                lfrm_Main.Show()
+                For Each lstr_Window As String In {"Segmento_Media_Tensao", "Ramal_Ligacao"}
+                    Dim f As Form = Open(lfrm_Main, lstr_Window)
+                    Tool(f, "Novo")
+                    Click(Fld(f, "Btn_No_Fonte"))
+                    Click(Fld(f, "Btn_No_Carga"))
+                    Assert.Equal({ldbl_Source, ldbl_Load}, {Val(Fld(f, "Txt_Id_Ponto_Notavel_1").Text), Val(Fld(f, "Txt_Id_Ponto_Notavel_2").Text)})
+                    Assert.Equal("PN23A", Fld(f, "Txt_Sg_Ponto_Notavel_1").Text)
+                    f.Close()
+                Next
+            End Using
+        Finally
+            ltmr.Stop()
+        End Try
+    End Sub
+
+    '// O ponto de iluminação apanha o seu ponto notável pelo botão do nó fonte e o endereço dele; gravado, aparece na lista
+    '// do ponto notável e na transferência; o botão do desenho toma as coordenadas digitadas.
+    <Fact>
+    Public Sub Lighting_Point_Gets_Its_Notable_Point_Address_And_Is_Listed_And_Transferable()
+        Test_Connection.Connect()
+        Dim ldbl_Region As Double = Insert("INSERT INTO regiao (sigla, descricao, ativo) VALUES ('RG23', 'Região 23', 1)", "regiao", "RG23")
+        Dim ldbl_Point As Double = Insert("INSERT INTO ponto_notavel (sigla, r_nox, r_noy, id_regiao, ativo) VALUES ('PN23C', 724001, 9724001, " & ldbl_Region & ", 1)", "ponto_notavel", "PN23C")
+        Clas_MySQL.Execute_Parameters("DELETE FROM ponto_iluminacao WHERE id_ponto_notavel = ?", ldbl_Point)
+        Dim ltmr As Timer = Answer(New Queue(Of String)({"724002", "9724000", "724010", "9724011"}))
+        Try
+            Using lfrm_Main As New Frm_Gerenciador
+                lfrm_Main.Show()
+                Dim f As Form = Open(lfrm_Main, "Ponto_Iluminacao")
+                Tool(f, "Novo")
+                Fld(f, "Txt_Descricao").Text = "Luminária 23"
+                Click(Fld(f, "Btn_No_Fonte"))
+                Assert.Equal(ldbl_Point, Val(Fld(f, "Txt_Id_Ponto_Notavel").Text))
+                Click(Fld(f, "Btn_No_Desenho"))
+                Assert.Equal(724010.0, CDbl(Fld(f, "Txt_D_Nox").Text))
+                Click(Fld(f, "Btn_Update_Address_Notable_Point"))
+                Assert.Equal("Região 23", Fld(f, "Txt_Ds_Regiao").Text)
+                Tool(f, "Salvar")
+                Dim ldbl_Id As Double = Val(Fld(f, "Txt_Id").Text)
+                Assert.Equal(ldbl_Point, CDbl(Db("SELECT id_ponto_notavel FROM ponto_iluminacao WHERE id = ?", ldbl_Id)))
+
+                Dim lfrm_Point As Frm_Cadastro_Ponto_Notavel = Open(lfrm_Main, "Ponto_Notavel")
+                lfrm_Point.Localizar(ldbl_Point)
+                Tool(lfrm_Point, "Ponto_Iluminacao")
+                Dim lfrm_List As Frm_Lista_Ponto_Iluminacao = lfrm_Point.OwnedForms.OfType(Of Frm_Lista_Ponto_Iluminacao).Single
+                Assert.Equal({ldbl_Id}, lfrm_List.Dwg_Ponto_Iluminacao.Rows.Cast(Of DataGridViewRow).Select(Function(r) CDbl(r.Cells("id").Value)).ToArray)
+                lfrm_List.Tsp_Ponto_Iluminacao_Tsddb_Opcao_Tsmi_Transferir.PerformClick()
+                Dim lfrm_Trf As Form = lfrm_List.OwnedForms.OfType(Of Falcon_Sys.Frm_Trf_Pip_Pnt).Single
+                Assert.Equal(1, lfrm_Trf.Controls.OfType(Of DataGridView).Single.Rows.Count)
+            End Using
+        Finally
+            ltmr.Stop()
+        End Try
+    End Sub
+
     '// Uma caixa cujo texto de desenho é um número (Txt_D_Fixar, "3") fica com ele depois do Novo: as Proteções de um ponto notável
     '// novo abrem lendo do dono o ângulo e o fixar.
     <Fact>
