@@ -217,9 +217,10 @@ Partial Public Module Clas_Objetos
         Return If(IsNothing(lctrl), "", Get_Block_Table(Get_Block_Suffix(lctrl.Name)))
     End Function
 
-    '// Id, sigla, descrição, valor e instalação do registro da sub-tabela nas caixas do bloco.
+    '// Sigla, descrição, valor, instalação e, por último, o id do registro da sub-tabela nas caixas do bloco (quem
+    '// acompanha a troca do id já acha o bloco preenchido).
     Friend Sub Fill_Block(ByVal pFields() As Control, ByVal pRow As DataRow)
-        For Each lpair In {({"Txt_Id_", "id"}), ({"Txt_Sg_", "sigla"}), ({"Txt_Ds_", "descricao"}), ({"Txt_Vl_", "valor"}), ({"Txt_In_", "instalacao"})}
+        For Each lpair In {({"Txt_Sg_", "sigla"}), ({"Txt_Ds_", "descricao"}), ({"Txt_Vl_", "valor"}), ({"Txt_In_", "instalacao"}), ({"Txt_Id_", "id"})}
             Dim lctrl As Control = Get_Block_Control(pFields, lpair(0))
             If Not IsNothing(lctrl) AndAlso pRow.Table.Columns.Contains(lpair(1)) Then Set_Control_Value(lctrl, pRow(lpair(1)))
         Next

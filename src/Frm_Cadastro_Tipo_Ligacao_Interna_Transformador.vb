@@ -529,6 +529,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna_Transformador
                 ' that changed while the box had focus.
                 If Not idbl_Ctrl_Ids = CDbl(sender.Text) Then
                     Search_Sub_Table_LostFocus(Me, sender, Get_Control_Fields_Sub_Tables(Me, sender.name, True, "", True, True, False, False, ""), "", "")
+                    Self_Description()
                 End If
             End If
         End If

@@ -190,4 +190,35 @@ Public Class RegistrationTests
         End Using
     End Sub
 
+    '// O tipo de ligação interna do transformador descreve-se pelos três blocos depois de buscados ao sair das caixas.
+    <Fact>
+    Public Sub Internal_Connection_Type_Describes_All_Three_Blocks()
+        Test_Connection.Connect()
+        Dim ldbl_Ids() As Double = {Insert("INSERT INTO tipo_ligacao_interna (sigla, descricao, ativo) VALUES ('D23', 'Delta', 1)", "tipo_ligacao_interna", "D23"),
+                                    Insert("INSERT INTO tipo_ligacao_interna (sigla, descricao, ativo) VALUES ('Y23', 'Estrela', 1)", "tipo_ligacao_interna", "Y23"),
+                                    Insert("INSERT INTO tipo_ligacao_interna (sigla, descricao, ativo) VALUES ('Z23', 'Zigue', 1)", "tipo_ligacao_interna", "Z23")}
+        Dim ltmr As Timer = Answer(New Queue(Of String))
+        Try
+            Using lfrm_Main As New Frm_Gerenciador
+                lfrm_Main.Show()
+                Dim f As Form = Open(lfrm_Main, "Tipo_Ligacao_Interna_Transformador")
+                Tool(f, "Novo")
+                For i As Integer = 0 To 2
+                    Dim ltxt As Control = Fld(f, "Txt_Id_Tipo_Ligacao_Interna_" & {"Primario", "Secundario", "Terciario"}(i))
+                    Raise(ltxt, "GotFocus")
+                    ltxt.Text = ldbl_Ids(i)
+                    Raise(ltxt, "LostFocus")
+                Next
+                Tool(f, "Salvar")
+                Dim ldbl_Id As Double = Val(Fld(f, "Txt_Id").Text)
+                Assert.Equal("Delta / Estrela / Zigue|D23_Y23_Z23", Db("SELECT CONCAT(descricao, '|', sigla) FROM tipo_ligacao_interna_transformador WHERE id = ?", ldbl_Id))
+                '// O botão de registro anterior do bloco troca o id depois da sigla e da descrição: a descrição acompanha.
+                Click(Fld(f, "Btn_Reg_Ant_Tipo_Ligacao_Interna_Terciario"))
+                Assert.Equal("Delta / Estrela / Estrela", Fld(f, "Txt_Descricao").Text)
+            End Using
+        Finally
+            ltmr.Stop()
+        End Try
+    End Sub
+
 End Class
