@@ -122,6 +122,14 @@ Partial Public Module Clas_Objetos
         Return If(lstr_Text.Length = 0, Nothing, lstr_Text)
     End Function
 
+    '// Texto numérico do desenho de cada caixa ("0", "3"), guardado da primeira vez que o motor a limpa: a caixa
+    '// limpa ou com a coluna NULL volta a ele, como esperam as rotinas que leem essas caixas.
+    Private ReadOnly icol_Design_Text As New Runtime.CompilerServices.ConditionalWeakTable(Of Control, String)
+
+    Private Function Get_Design_Text(ByVal pCtrl As Control) As String
+        Return icol_Design_Text.GetValue(pCtrl, Function(c) If(IsNumeric(c.Text), c.Text, ""))
+    End Function
+
     '// Mostra o valor da coluna no controle.
     Friend Sub Set_Control_Value(ByVal pCtrl As Control, ByVal pValue As Object)
         Dim lbln_Null As Boolean = IsDBNull(pValue) OrElse IsNothing(pValue)
@@ -156,7 +164,7 @@ Partial Public Module Clas_Objetos
         ElseIf TypeOf pCtrl Is ComboBox Then
             CType(pCtrl, ComboBox).SelectedIndex = -1
         ElseIf TypeOf pCtrl Is TextBoxBase Then
-            pCtrl.Text = If(pCtrl.Name.ToLower.StartsWith("txt_id"), "0", If(TypeOf pCtrl.Tag Is String, Format(0, pCtrl.Tag.ToString), ""))
+            pCtrl.Text = If(pCtrl.Name.ToLower.StartsWith("txt_id"), "0", If(TypeOf pCtrl.Tag Is String, Format(0, pCtrl.Tag.ToString), Get_Design_Text(pCtrl)))
         End If
     End Sub
 
@@ -209,9 +217,10 @@ Partial Public Module Clas_Objetos
         Return If(IsNothing(lctrl), "", Get_Block_Table(Get_Block_Suffix(lctrl.Name)))
     End Function
 
-    '// Id, sigla, descrição, valor e instalação do registro da sub-tabela nas caixas do bloco.
+    '// Sigla, descrição, valor, instalação e, por último, o id do registro da sub-tabela nas caixas do bloco (quem
+    '// acompanha a troca do id já acha o bloco preenchido).
     Friend Sub Fill_Block(ByVal pFields() As Control, ByVal pRow As DataRow)
-        For Each lpair In {({"Txt_Id_", "id"}), ({"Txt_Sg_", "sigla"}), ({"Txt_Ds_", "descricao"}), ({"Txt_Vl_", "valor"}), ({"Txt_In_", "instalacao"})}
+        For Each lpair In {({"Txt_Sg_", "sigla"}), ({"Txt_Ds_", "descricao"}), ({"Txt_Vl_", "valor"}), ({"Txt_In_", "instalacao"}), ({"Txt_Id_", "id"})}
             Dim lctrl As Control = Get_Block_Control(pFields, lpair(0))
             If Not IsNothing(lctrl) AndAlso pRow.Table.Columns.Contains(lpair(1)) Then Set_Control_Value(lctrl, pRow(lpair(1)))
         Next
@@ -362,16 +371,8 @@ Partial Public Module Clas_Objetos
     Public Call_Method As String = ""
     Public Captura_NoX As Double
     Public Captura_NoY As Double
-    '// Distância máxima (unidades do desenho) entre o ponto capturado e o ponto notável apanhado.
-    Private Const CO_Capture_Tolerance As Double = 1
-
-    ''' <summary>Ponto notável ativo mais próximo das coordenadas capturadas (0 quando nenhum fica dentro da tolerância).</summary>
-    Public ReadOnly Property Captura_Id_Notable_Point As Double
-        Get
-            Return Val(If(Get_Scalar("SELECT `id` FROM " & Sql_Name(CO_Table_Ponto_Notavel) & " WHERE `ativo` = 1 AND ABS(`r_nox` - ?) <= ? AND ABS(`r_noy` - ?) <= ? " &
-                                     "ORDER BY POW(`r_nox` - ?, 2) + POW(`r_noy` - ?, 2) LIMIT 1", Captura_NoX, CO_Capture_Tolerance, Captura_NoY, CO_Capture_Tolerance, Captura_NoX, Captura_NoY), 0))
-        End Get
-    End Property
+    '// Ponto notável apanhado pelo hospedeiro na captura (0 = nenhum).
+    Public Captura_Id_Notable_Point As Double
 
     ''' <summary>Desfaz o estado de captura deixado pela janela que fecha.</summary>
     Public Sub MethodRevertAll()
@@ -379,6 +380,7 @@ Partial Public Module Clas_Objetos
         Call_Method = ""
         Captura_NoX = 0
         Captura_NoY = 0
+        Captura_Id_Notable_Point = 0
     End Sub
 
     ''' <summary>Coordenadas reais {X, Y} do ponto notável ({0, 0} quando não existe).</summary>
