@@ -56,19 +56,33 @@ Partial Public Class Frm_Cadastro_Clientes_Pendentes
     End Sub
 
     Private Sub Tsddb_Medidor_Tsmi_Medidor_Executada_Click(sender As Object, e As EventArgs) Handles Tsddb_Medidor_Tsmi_Medidor_Executada.Click
-        MessageBox.Show("Em implementação!", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Call Upd_Pending_Executed(Dwg_Clientes_Medidores_Pendentes)
     End Sub
 
     Private Sub Tsddb_Troca_Tsmi_Troca_Executada_Click(sender As Object, e As EventArgs) Handles Tsddb_Troca_Tsmi_Troca_Executada.Click
-        MessageBox.Show("Em implementação!", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Call Upd_Pending_Executed(Dwg_Clientes_Pendentes_Troca)
     End Sub
 
     Private Sub Tsddb_Outros_Tsmi_Outros_Executada_Click(sender As Object, e As EventArgs) Handles Tsddb_Outros_Tsmi_Outros_Executada.Click
-        MessageBox.Show("Em implementação!", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Call Upd_Pending_Executed(Dwg_Clientes_Pendentes_Outros)
     End Sub
 
     Private Sub Tsddb_Ramal_Tsmi_Ramal_Executada_Click(sender As Object, e As EventArgs) Handles Tsddb_Ramal_Tsmi_Ramal_Executada.Click
-        MessageBox.Show("Em implementação!", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Call Upd_Pending_Executed(Dwg_Clientes_Ramal_Pendentes)
+    End Sub
+
+    ''' <summary>
+    ''' Executada de uma aba: com uma linha selecionada, baixa essa pendência na tabela da grade.
+    ''' </summary>
+    Private Sub Upd_Pending_Executed(ByVal DataGridView_Owner As DataGridView)
+        With DataGridView_Owner
+            If .SelectedRows.Count = 1 Then                                     'Somente se o usuário selecionou apenas 1 linha
+                Clas_MySQL.Execute_Parameters("UPDATE `" & Integracao.BD_Falcon.Replace("`", "") & "`.`" & Normalize_Table_Name(.Name) & "` SET `verifica` = 1 WHERE `id` = ?", CDbl(.SelectedRows(0).Cells("id").Value))
+                MessageBox.Show("Baixa efetuada", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Else
+                MessageBox.Show("Você precisa selecionar uma linha para baixar!", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+        End With
     End Sub
 
     Private Sub Txt_Id_Sub_Tabelas_LostFocus(sender As Object, e As EventArgs) Handles Txt_Id_Pat.LostFocus

@@ -19,6 +19,9 @@ Partial Public Class Frm_Cadastro_Clientes_Pendentes
                                        "",
                                        Clas_Objetos.CO_Navigate_Broad)
 
+        '//O período digitado traz também as suas datas, com que o Localizar valida a data
+        If Table_Name.Replace("`", "") = Clas_Objetos.CO_Table_Pat Then Mod_Query.Set_Pat_Period(Me, Id, True, False)
+
     End Sub
 
 #End Region
