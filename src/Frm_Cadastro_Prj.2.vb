@@ -335,6 +335,11 @@ Partial Public Class Frm_Cadastro_Prj
 
     End Sub
 
+    '//Histórico: o projeto com as situações (prj_situacao) que as gravações escreveram para ele
+    Private Sub Tsp_Barra_Opcoes_Tsb_Historico_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Historico.Click
+        Call mod_Impressao.Print_Prj(Me, Clas_Main.Integracao.BD_Falcon, "prj", "`id` = " & CLng(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)).ToString, "prj_situacao", "id_prj")
+    End Sub
+
     Private Sub Tsp_Barra_Opcoes_Tsb_Atualizar_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Atualizar.Click
         ' A reload happens only for a positive numeric id. Otherwise only the message is shown.
         If CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)) > 0 Then

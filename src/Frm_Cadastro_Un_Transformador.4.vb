@@ -18,7 +18,9 @@ Partial Public Class Frm_Cadastro_Un_Transformador
 #Region "File Menu"
 #Region "Imprimir Arquivo"
     Private Sub Tsp_Un_Consumidor_Tsb_Imprime_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tsp_Un_Consumidor_Tsb_Imprime.Click
-        MessageBox.Show("Em implementação", Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        ' Prints, through the listing print, the rows the loading grid sums: the installation's
+        ' billing rows in the months of the two pickers.
+        Falcon_Rel.mod_Impressao.Imprimir_Listagem_Cadastros(Me, Clas_Main.Integracao.BD_Falcon, "un_consumidor_dft", "`id_un_transformador` = " & CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)) & " AND `ano_mes_referencia` BETWEEN " & Format(Dtp_Carregamento_Ini.Value, "yyyyMM") & " AND " & Format(Dtp_Carregamento_Fim.Value, "yyyyMM"))
     End Sub
 #End Region
 

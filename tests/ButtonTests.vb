@@ -90,6 +90,20 @@ Public Class ButtonTests
         Return pGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CDbl(r.Cells("id").Value)).OrderBy(Function(d) d).ToArray
     End Function
 
+    <Fact>
+    Public Sub Pat_Imprimir_Prints_The_Listing_And_The_Status_Bar_Shows_The_Audit()
+        Dim lPat As Double = Add("pat", "descricao", "Período impresso", "dt_inicio", #1/1/2032#, "dt_termino", #1/31/2032#, "ativo", 1)
+        Dim f As Form = Open("Pat")
+        Threading.Thread.Sleep(300)     '//a janela monta a lista dos seus campos numa thread
+        Type(Fld(f, "Txt_Id"), lPat)
+        Assert.Equal("Período impresso", Fld(f, "Txt_Descricao").Text)
+
+        Click(f, "Tsp_Barra_Opcoes_Tsb_Imprimir")
+        Assert.Contains(lPat, Ids(iobj_Previews.Single()(0)))
+        Raise(Fld(f, "Sts_Barra_Situacao"), "OnDoubleClick")
+        Assert.Equal("Frm_Visualiza_Auditoria: Auditoria - pat - registro " & lPat, iobj_Dialogs.Last)
+    End Sub
+
     '// Executada de cada aba baixa a linha selecionada na tabela da grade; sem linha selecionada, só pede uma.
     <Fact>
     Public Sub Pending_Clients_Executada_Marks_The_Selected_Row_Of_Its_Tab()
@@ -133,6 +147,63 @@ Public Class ButtonTests
         '// 10/05 fica fora de junho: o Localizar recusa a data
         Click(f, "Tsp_Barra_Opcoes_Tsb_Localizar")
         Assert.Equal(1, iobj_Dialogs.Where(Function(s) s.Contains("MessageBox")).Count)
+    End Sub
+
+    <Fact>
+    Public Sub Dependents_Imprime_Prints_The_Rows_Each_Tab_Loads()
+        Dim lSw As Double = Add("un_seccionador", "descricao", "Chave mãe", "id_situacao_un_seccionador", 1, "ativo", 1)
+        Add("un_consumidor", "id_un_seccionador", lSw, "id_situacao_un_consumidor", 1, "ativo", 1)
+        Add("un_consumidor", "id_un_seccionador", lSw, "id_situacao_un_consumidor", 2, "ativo", 1)
+        Add("un_transformador", "id_un_seccionador", lSw, "id_situacao_un_transformador", 1, "ativo", 1)
+        Add("un_seccionador", "id_un_seccionador_pai", lSw, "id_situacao_un_seccionador", 1, "ativo", 1)
+        Dim f As Form = Open("Un_Seccionador")
+        Fld(f, "Txt_Id").Text = lSw
+        Click(f, "Tsp_Barra_Opcoes_Tsb_Flx_Uns_All")
+        Dim lfrm_Flx As Form = f.OwnedForms.OfType(Of Frm_Flx_Uns_All).Single
+
+        For Each lTab As String In {"Un_Consumidor", "Un_Transformador", "Un_Seccionador"}
+            Click(lfrm_Flx, "Tsp_" & lTab & "_Tsb_Carrega")
+            Click(lfrm_Flx, "Tsp_" & lTab & "_Tsb_Imprime")
+            Dim ldbl_Grid As Double() = Ids(CType(Fld(lfrm_Flx, "Dwg_" & lTab), DataGridView))
+            Assert.Equal(1, ldbl_Grid.Length)
+            Assert.Equal(ldbl_Grid, Ids(iobj_Previews.Last()(0)))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Transformer_Loading_Imprime_Prints_The_Rows_The_Grid_Sums()
+        Dim lUnit As Double = Add("un_transformador", "descricao", "Trafo carregamento", "ativo", 1)
+        Clas_MySQL.Execute_Parameters("DELETE FROM `un_consumidor_dft` WHERE `id` BETWEEN 9210001 AND 9210004")
+        For Each lRow As Double() In {({9210001, lUnit, 203401}), ({9210002, lUnit, 203402}), ({9210003, lUnit, 203406}), ({9210004, lUnit + 1, 203401})}
+            Add("un_consumidor_dft", "id", lRow(0), "id_un_transformador", lRow(1), "ano_mes_referencia", lRow(2), "kwh_total", 100)
+        Next
+        Dim f As Form = Open("Un_Transformador")
+        Type(Fld(f, "Txt_Id"), lUnit)
+        CType(Fld(f, "Dtp_Carregamento_Ini"), DateTimePicker).Value = #1/1/2034#
+        CType(Fld(f, "Dtp_Carregamento_Fim"), DateTimePicker).Value = #3/31/2034#
+        Click(f, "Tsp_Un_Consumidor_Tsb_Carrega")
+        Assert.Equal(2, CType(Fld(f, "Dwg_Carregamento"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+
+        Click(f, "Tsp_Un_Consumidor_Tsb_Imprime")
+        Assert.Equal({9210001.0, 9210002.0}, Ids(iobj_Previews.Single()(0)))
+    End Sub
+
+    '// Histórico imprime o projeto com as situações que a gravação escreveu para ele.
+    <Fact>
+    Public Sub Project_Historico_Prints_The_Situations_The_Save_Wrote()
+        Dim f As Form = Open("Prj")
+        Click(f, "Tsp_Barra_Opcoes_Tsb_Novo")
+        Fld(f, "Txt_Sigla").Text = "PH1"
+        Fld(f, "Txt_Descricao").Text = "Projeto histórico"
+        Click(f, "Tsp_Barra_Opcoes_Tsb_Salvar")
+        Dim lPrj As Double = Val(Fld(f, "Txt_Id").Text)
+        Assert.True(lPrj > 0)
+
+        Click(f, "Tsp_Barra_Opcoes_Tsb_Historico")
+        Dim ldt() As DataTable = iobj_Previews.Single()
+        Assert.Equal({lPrj}, Ids(ldt(0)))
+        Assert.Equal("prj_situacao", ldt(1).TableName)
+        Assert.Equal({lPrj}, Ids(ldt(1), "id_prj"))
     End Sub
 
 End Class
