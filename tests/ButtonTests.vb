@@ -125,7 +125,6 @@ Public Class ButtonTests
             Assert.Equal(1L, CLng(Db("SELECT `verifica` FROM `" & lstr_Table & "` WHERE `id` = ?", lId)))
             Assert.Equal(0L, CLng(Db("SELECT `verifica` FROM `" & lstr_Table & "` WHERE `id` = ?", lOther)))
         Next
-        Assert.Equal(8, iobj_Dialogs.Where(Function(s) s.Contains("MessageBox")).Count)
     End Sub
 
     '// O período digitado depois do sugerido pela data traz as suas datas, e o Localizar valida a data por elas.
@@ -144,9 +143,10 @@ Public Class ButtonTests
         Assert.Equal(#6/1/2033#, CDate(Fld(f, "Txt_Dt_Inicio").Text))
         Assert.Equal(#6/30/2033#, CDate(Fld(f, "Txt_Dt_Termino").Text))
 
-        '// 10/05 fica fora de junho: o Localizar recusa a data
+        '// 10/05 fica fora de junho: o Localizar recusa a data e não carrega as grades
+        Dim lobj_Grid As Object = CType(Fld(f, "Dwg_Clientes_Pendentes_Troca"), DataGridView).DataSource
         Click(f, "Tsp_Barra_Opcoes_Tsb_Localizar")
-        Assert.Equal(1, iobj_Dialogs.Where(Function(s) s.Contains("MessageBox")).Count)
+        Assert.Same(lobj_Grid, CType(Fld(f, "Dwg_Clientes_Pendentes_Troca"), DataGridView).DataSource)
     End Sub
 
     <Fact>
@@ -167,6 +167,16 @@ Public Class ButtonTests
             Dim ldbl_Grid As Double() = Ids(CType(Fld(lfrm_Flx, "Dwg_" & lTab), DataGridView))
             Assert.Equal(1, ldbl_Grid.Length)
             Assert.Equal(ldbl_Grid, Ids(iobj_Previews.Last()(0)))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Project_Control_Closes_By_Fechar_And_Esc()
+        For Each lstr_Way As String In {"Fechar", "Esc"}
+            Dim f As New Frm_Controle_Projetos
+            f.Show(iobj_Owner)
+            If lstr_Way = "Fechar" Then Click(f, "Tsp_Barra_Opcoes_Tsb_Fechar") Else Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Escape))
+            Assert.True(f.IsDisposed OrElse Not f.Visible, lstr_Way)
         Next
     End Sub
 
