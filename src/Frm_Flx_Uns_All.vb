@@ -152,22 +152,22 @@ Partial Public Class Frm_Flx_Uns_All
 
     ''' <summary>
     ''' The three Imprime buttons print through the listing print the rows their tab's search reads:
-    ''' the grid's table with the grid's criterion.
+    ''' the grid's table with the grid's criterion, and only active rows, as the grid shows them.
     ''' </summary>
     Private Sub Tsp_Un_Consumidor_Tsb_Imprime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tsp_Un_Consumidor_Tsb_Imprime.Click
         Falcon_Rel.mod_Impressao.Imprimir_Listagem_Cadastros(Me, Falcon_Sup.Clas_Main.Integracao.BD_Falcon, Falcon_Sup.Mod_Head.Normalize_Table_Name(Dwg_Un_Consumidor.Name.ToString), Falcon_Dic.Mod_Business_Rules.Get_Criterion_Plot_Un_Consumer_Situation_Position_Turn_On() & " AND " &
-                                                                                                                 Falcon_Dic.Mod_Business_Rules.Get_Criterion_Flx_Uns_All(CDbl(Txt_Id_Un_Seccionador.Text), True))
+                                                                                                                 Falcon_Dic.Mod_Business_Rules.Get_Criterion_Flx_Uns_All(CDbl(Txt_Id_Un_Seccionador.Text), True) & " AND `ativo` = 1")
     End Sub
 
     Private Sub Tsp_Un_Transformador_Tsb_Imprime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tsp_Un_Transformador_Tsb_Imprime.Click
         Falcon_Rel.mod_Impressao.Imprimir_Listagem_Cadastros(Me, Falcon_Sup.Clas_Main.Integracao.BD_Falcon, Falcon_Sup.Mod_Head.Normalize_Table_Name(Dwg_Un_Transformador.Name.ToString), Falcon_Dic.Mod_Business_Rules.Get_Criterion_Plot_Unity_Transformer_Turn_On() & " AND " &
-                                                                                                                 Falcon_Dic.Mod_Business_Rules.Get_Criterion_Flx_Uns_All(CDbl(Txt_Id_Un_Seccionador.Text), True))
+                                                                                                                 Falcon_Dic.Mod_Business_Rules.Get_Criterion_Flx_Uns_All(CDbl(Txt_Id_Un_Seccionador.Text), True) & " AND `ativo` = 1")
     End Sub
 
     Private Sub Tsp_Un_Seccionador_Tsb_Imprime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tsp_Un_Seccionador_Tsb_Imprime.Click
         Falcon_Rel.mod_Impressao.Imprimir_Listagem_Cadastros(Me, Falcon_Sup.Clas_Main.Integracao.BD_Falcon, Falcon_Sup.Mod_Head.Normalize_Table_Name(Dwg_Un_Seccionador.Name.ToString), Falcon_Dic.Mod_Business_Rules.Get_Criterion_Plot_Unity_Diconnector_Turn_On() & " AND " &
                                                                                                                  Falcon_Dic.Mod_Business_Rules.Get_Criterion_Flx_Uns_All(CDbl(Txt_Id_Un_Seccionador.Text), False) & " AND " &
-                                                                                                                 Falcon_Dic.Mod_Business_Rules.Get_Criterion_Flx_Uns_All_Not_Father(CDbl(Txt_Id_Un_Seccionador.Text), False))
+                                                                                                                 Falcon_Dic.Mod_Business_Rules.Get_Criterion_Flx_Uns_All_Not_Father(CDbl(Txt_Id_Un_Seccionador.Text), False) & " AND `ativo` = 1")
     End Sub
 
 #End Region

@@ -154,6 +154,7 @@ Public Class ButtonTests
         Dim lSw As Double = Add("un_seccionador", "descricao", "Chave mãe", "id_situacao_un_seccionador", 1, "ativo", 1)
         Add("un_consumidor", "id_un_seccionador", lSw, "id_situacao_un_consumidor", 1, "ativo", 1)
         Add("un_consumidor", "id_un_seccionador", lSw, "id_situacao_un_consumidor", 2, "ativo", 1)
+        Add("un_consumidor", "id_un_seccionador", lSw, "id_situacao_un_consumidor", 1, "ativo", 0)
         Add("un_transformador", "id_un_seccionador", lSw, "id_situacao_un_transformador", 1, "ativo", 1)
         Add("un_seccionador", "id_un_seccionador_pai", lSw, "id_situacao_un_seccionador", 1, "ativo", 1)
         Dim f As Form = Open("Un_Seccionador")
