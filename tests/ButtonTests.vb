@@ -1,0 +1,220 @@
+Imports Falcon_Sup
+Imports Falcon_Dic
+Imports Falcon_Cad
+
+'// Botões das janelas de patrimônio, clientes pendentes, dependentes, instalação transformadora e projetos, pelas
+'// janelas abertas como o programa as abre. As janelas modais são fechadas por um timer que guarda o que viu: as
+'// tabelas da prévia de impressão (Falcon_Rel), o título da auditoria e as caixas de mensagem.
+Public Class ButtonTests
+    Implements IDisposable
+
+    Private ReadOnly iobj_Owner As New Form With {.Name = "Frm_Teste_Botoes"}
+    Private ReadOnly itmr As New Timer With {.Interval = 100}
+    Private ReadOnly iobj_Previews As New List(Of DataTable())
+    Private ReadOnly iobj_Dialogs As New List(Of String)
+
+    Public Sub New()
+        Test_Connection.Connect()
+        Dim lobj_Seen As New HashSet(Of Form)
+        AddHandler itmr.Tick, Sub()
+                                  For Each lfrm As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso lobj_Seen.Add(f)).ToList
+                                      iobj_Dialogs.Add(lfrm.GetType.Name & ": " & lfrm.Text)
+                                      If lfrm.GetType.Name = "Frm_Preview_Report" Then iobj_Previews.Add(lfrm.GetType.GetField("idt_Data", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(lfrm))
+                                      lfrm.DialogResult = DialogResult.OK
+                                  Next
+                              End Sub
+        itmr.Start()
+        iobj_Owner.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        itmr.Stop()
+        iobj_Owner.Close()
+    End Sub
+
+    Private Shared Function Db(pSql As String, ParamArray pValues() As Object) As Object
+        Dim lrs As New ADODB.Recordset
+        Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues)
+        Return lrs.ToDataTable().Rows(0)(0)
+    End Function
+
+    Private Shared Function Add(pTable As String, ParamArray pPairs() As Object) As Double
+        Dim lCols As New List(Of String), lVals As New List(Of Object)
+        For lI As Integer = 0 To pPairs.Length - 1 Step 2
+            lCols.Add("`" & CStr(pPairs(lI)) & "`") : lVals.Add(pPairs(lI + 1))
+        Next
+        Clas_MySQL.Execute_Parameters("INSERT INTO `" & pTable & "` (" & String.Join(",", lCols) & ") VALUES (" & String.Join(",", lCols.Select(Function(c) "?")) & ")", lVals.ToArray())
+        Return CDbl(Db("SELECT LAST_INSERT_ID()"))
+    End Function
+
+    Private Function Open(pName As String) As Form
+        Mod_Forms.Call_Form(iobj_Owner, New Button With {.Name = "Btn_Cadastro_" & pName}, New Clas_Forms.Call_Forms)
+        Application.DoEvents()
+        Return iobj_Owner.OwnedForms.Last
+    End Function
+
+    Private Shared Function Fld(pForm As Form, pName As String) As Control
+        Return pForm.Controls.Find(pName, True)(0)
+    End Function
+
+    '// Clica no botão de uma barra da janela, achado pelo nome.
+    Private Shared Sub Click(pForm As Form, pName As String)
+        Items(All(pForm).OfType(Of ToolStrip).SelectMany(Function(t) t.Items.Cast(Of ToolStripItem))).First(Function(i) i.Name = pName).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Items(pItems As IEnumerable(Of ToolStripItem)) As IEnumerable(Of ToolStripItem)
+        Return pItems.SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripDropDownItem, Items(CType(i, ToolStripDropDownItem).DropDownItems.Cast(Of ToolStripItem)), {})))
+    End Function
+
+    Private Shared Function All(pParent As Control) As IEnumerable(Of Control)
+        Return pParent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(All(c)))
+    End Function
+
+    Private Shared Sub Raise(pControl As Control, pEvent As String, Optional pArgs As EventArgs = Nothing)
+        pControl.GetType.GetMethod(pEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pControl, {If(pArgs, EventArgs.Empty)})
+    End Sub
+
+    '// Como o usuário: entra na caixa, digita e sai dela.
+    Private Shared Sub Type(pBox As Control, pText As Object)
+        Raise(pBox, "OnGotFocus")
+        pBox.Text = CStr(pText)
+        Raise(pBox, "OnLostFocus")
+    End Sub
+
+    Private Shared Function Ids(pTable As DataTable, Optional pColumn As String = "id") As Double()
+        Return pTable.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(pColumn))).OrderBy(Function(d) d).ToArray
+    End Function
+
+    Private Shared Function Ids(pGrid As DataGridView) As Double()
+        Return pGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CDbl(r.Cells("id").Value)).OrderBy(Function(d) d).ToArray
+    End Function
+
+    <Fact>
+    Public Sub Pat_Imprimir_Prints_The_Listing_And_The_Status_Bar_Shows_The_Audit()
+        Dim lPat As Double = Add("pat", "descricao", "Período impresso", "dt_inicio", #1/1/2032#, "dt_termino", #1/31/2032#, "ativo", 1)
+        Dim f As Form = Open("Pat")
+        Threading.Thread.Sleep(300)     '//a janela monta a lista dos seus campos numa thread
+        Type(Fld(f, "Txt_Id"), lPat)
+        Assert.Equal("Período impresso", Fld(f, "Txt_Descricao").Text)
+
+        Click(f, "Tsp_Barra_Opcoes_Tsb_Imprimir")
+        Assert.Contains(lPat, Ids(iobj_Previews.Single()(0)))
+        Raise(Fld(f, "Sts_Barra_Situacao"), "OnDoubleClick")
+        Assert.Equal("Frm_Visualiza_Auditoria: Auditoria - pat - registro " & lPat, iobj_Dialogs.Last)
+    End Sub
+
+    '// Executada de cada aba baixa a linha selecionada na tabela da grade; sem linha selecionada, só pede uma.
+    <Fact>
+    Public Sub Pending_Clients_Executada_Marks_The_Selected_Row_Of_Its_Tab()
+        Dim f As Form = Open("Clientes_Pendentes")
+        CType(Fld(f, "Chk_Filter_All"), CheckBox).Checked = True
+        For Each lTab As String() In {({"Medidor", "Dwg_Clientes_Medidores_Pendentes"}), ({"Troca", "Dwg_Clientes_Pendentes_Troca"}),
+                                      ({"Outros", "Dwg_Clientes_Pendentes_Outros"}), ({"Ramal", "Dwg_Clientes_Ramal_Pendentes"})}
+            Dim lstr_Table As String = Mod_Head.Normalize_Table_Name(lTab(1))
+            Dim lOther As Double = Add(lstr_Table, "verifica", 0, "descricao", "outra")
+            Dim lId As Double = Add(lstr_Table, "verifica", 0, "descricao", "baixar")
+            Dim ldwg As DataGridView = Fld(f, lTab(1))
+            CallByName(f, "Filter_DataGridView", CallType.Method, "`pri`.`id` IN (" & lOther & ", " & lId & ")", ldwg)
+            ldwg.ClearSelection()
+            Click(f, "Tsddb_" & lTab(0) & "_Tsmi_" & lTab(0) & "_Executada")
+            Assert.Equal(0L, CLng(Db("SELECT SUM(`verifica`) FROM `" & lstr_Table & "` WHERE `id` IN (?, ?)", lOther, lId)))
+
+            ldwg.Rows.Cast(Of DataGridViewRow).Single(Function(r) CDbl(r.Cells("id").Value) = lId).Selected = True
+            Click(f, "Tsddb_" & lTab(0) & "_Tsmi_" & lTab(0) & "_Executada")
+            Assert.Equal(1L, CLng(Db("SELECT `verifica` FROM `" & lstr_Table & "` WHERE `id` = ?", lId)))
+            Assert.Equal(0L, CLng(Db("SELECT `verifica` FROM `" & lstr_Table & "` WHERE `id` = ?", lOther)))
+        Next
+    End Sub
+
+    '// O período digitado depois do sugerido pela data traz as suas datas, e o Localizar valida a data por elas.
+    <Fact>
+    Public Sub Pending_Clients_Typed_Period_Brings_Its_Dates_For_The_Search()
+        Clas_MySQL.Execute_Parameters("DELETE FROM `pat` WHERE `dt_inicio` BETWEEN ? AND ?", #1/1/2033#, #12/31/2033#)
+        Dim lSuggested As Double = Add("pat", "descricao", "Maio", "dt_inicio", #5/1/2033#, "dt_termino", #5/31/2033#, "ativo", 1)
+        Dim lTyped As Double = Add("pat", "descricao", "Junho", "dt_inicio", #6/1/2033#, "dt_termino", #6/30/2033#, "ativo", 1)
+        Dim f As Form = Open("Clientes_Pendentes")
+        CType(Fld(f, "Dtp_Dt_Inicio"), DateTimePicker).Value = #5/10/2033#
+        Raise(Fld(f, "Dtp_Dt_Inicio"), "OnLostFocus")
+        Assert.Equal(lSuggested, Val(Fld(f, "Txt_Id_Pat").Text))
+
+        Type(Fld(f, "Txt_Id_Pat"), lTyped)
+        Assert.Equal("Junho", Fld(f, "Txt_Ds_Pat").Text)
+        Assert.Equal(#6/1/2033#, CDate(Fld(f, "Txt_Dt_Inicio").Text))
+        Assert.Equal(#6/30/2033#, CDate(Fld(f, "Txt_Dt_Termino").Text))
+
+        '// 10/05 fica fora de junho: o Localizar recusa a data e não carrega as grades
+        Dim lobj_Grid As Object = CType(Fld(f, "Dwg_Clientes_Pendentes_Troca"), DataGridView).DataSource
+        Click(f, "Tsp_Barra_Opcoes_Tsb_Localizar")
+        Assert.Same(lobj_Grid, CType(Fld(f, "Dwg_Clientes_Pendentes_Troca"), DataGridView).DataSource)
+    End Sub
+
+    <Fact>
+    Public Sub Dependents_Imprime_Prints_The_Rows_Each_Tab_Loads()
+        Dim lSw As Double = Add("un_seccionador", "descricao", "Chave mãe", "id_situacao_un_seccionador", 1, "ativo", 1)
+        Add("un_consumidor", "id_un_seccionador", lSw, "id_situacao_un_consumidor", 1, "ativo", 1)
+        Add("un_consumidor", "id_un_seccionador", lSw, "id_situacao_un_consumidor", 2, "ativo", 1)
+        Add("un_consumidor", "id_un_seccionador", lSw, "id_situacao_un_consumidor", 1, "ativo", 0)
+        Add("un_transformador", "id_un_seccionador", lSw, "id_situacao_un_transformador", 1, "ativo", 1)
+        Add("un_seccionador", "id_un_seccionador_pai", lSw, "id_situacao_un_seccionador", 1, "ativo", 1)
+        Dim f As Form = Open("Un_Seccionador")
+        Fld(f, "Txt_Id").Text = lSw
+        Click(f, "Tsp_Barra_Opcoes_Tsb_Flx_Uns_All")
+        Dim lfrm_Flx As Form = f.OwnedForms.OfType(Of Frm_Flx_Uns_All).Single
+
+        For Each lTab As String In {"Un_Consumidor", "Un_Transformador", "Un_Seccionador"}
+            Click(lfrm_Flx, "Tsp_" & lTab & "_Tsb_Carrega")
+            Click(lfrm_Flx, "Tsp_" & lTab & "_Tsb_Imprime")
+            Dim ldbl_Grid As Double() = Ids(CType(Fld(lfrm_Flx, "Dwg_" & lTab), DataGridView))
+            Assert.Equal(1, ldbl_Grid.Length)
+            Assert.Equal(ldbl_Grid, Ids(iobj_Previews.Last()(0)))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Project_Control_Closes_By_Fechar_And_Esc()
+        For Each lstr_Way As String In {"Fechar", "Esc"}
+            Dim f As New Frm_Controle_Projetos
+            f.Show(iobj_Owner)
+            If lstr_Way = "Fechar" Then Click(f, "Tsp_Barra_Opcoes_Tsb_Fechar") Else Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Escape))
+            Assert.True(f.IsDisposed OrElse Not f.Visible, lstr_Way)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Transformer_Loading_Imprime_Prints_The_Rows_The_Grid_Sums()
+        Dim lUnit As Double = Add("un_transformador", "descricao", "Trafo carregamento", "ativo", 1)
+        Clas_MySQL.Execute_Parameters("DELETE FROM `un_consumidor_dft` WHERE `id` BETWEEN 9210001 AND 9210004")
+        For Each lRow As Double() In {({9210001, lUnit, 203401}), ({9210002, lUnit, 203402}), ({9210003, lUnit, 203406}), ({9210004, lUnit + 1, 203401})}
+            Add("un_consumidor_dft", "id", lRow(0), "id_un_transformador", lRow(1), "ano_mes_referencia", lRow(2), "kwh_total", 100)
+        Next
+        Dim f As Form = Open("Un_Transformador")
+        Type(Fld(f, "Txt_Id"), lUnit)
+        CType(Fld(f, "Dtp_Carregamento_Ini"), DateTimePicker).Value = #1/1/2034#
+        CType(Fld(f, "Dtp_Carregamento_Fim"), DateTimePicker).Value = #3/31/2034#
+        Click(f, "Tsp_Un_Consumidor_Tsb_Carrega")
+        Assert.Equal(2, CType(Fld(f, "Dwg_Carregamento"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+
+        Click(f, "Tsp_Un_Consumidor_Tsb_Imprime")
+        Assert.Equal({9210001.0, 9210002.0}, Ids(iobj_Previews.Single()(0)))
+    End Sub
+
+    '// Histórico imprime o projeto com as situações que a gravação escreveu para ele.
+    <Fact>
+    Public Sub Project_Historico_Prints_The_Situations_The_Save_Wrote()
+        Dim f As Form = Open("Prj")
+        Click(f, "Tsp_Barra_Opcoes_Tsb_Novo")
+        Fld(f, "Txt_Sigla").Text = "PH1"
+        Fld(f, "Txt_Descricao").Text = "Projeto histórico"
+        Click(f, "Tsp_Barra_Opcoes_Tsb_Salvar")
+        Dim lPrj As Double = Val(Fld(f, "Txt_Id").Text)
+        Assert.True(lPrj > 0)
+
+        Click(f, "Tsp_Barra_Opcoes_Tsb_Historico")
+        Dim ldt() As DataTable = iobj_Previews.Single()
+        Assert.Equal({lPrj}, Ids(ldt(0)))
+        Assert.Equal("prj_situacao", ldt(1).TableName)
+        Assert.Equal({lPrj}, Ids(ldt(1), "id_prj"))
+    End Sub
+
+End Class
