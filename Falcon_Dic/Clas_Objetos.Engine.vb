@@ -78,10 +78,9 @@ Partial Public Module Clas_Objetos
         Return If(lctrl.Length = 0, Nothing, lctrl(0))
     End Function
 
-    ''' <summary>Controles do contêiner ligados às colunas da tabela ou visão (nome sem crases).</summary>
+    ''' <summary>Controles do contêiner ligados às colunas da tabela ou visão (nome sem crases) do banco dado.</summary>
     Public Function Get_Fields_Control(ByVal Ctrl_Owner As Control, ByVal Table_Name As String, Optional ByVal Search_Setting As Integer = 0,
-                                       Optional ByVal Criterion As String = "", Optional ByVal Only_Enabled As Boolean = False,
-                                       Optional ByVal DataBase As String = "") As Control()
+                                       Optional ByVal DataBase As String = "", Optional ByVal Only_Enabled As Boolean = False) As Control()
         Dim lcol_Columns As New HashSet(Of String)(Get_Columns(Table_Name, DataBase).Rows.Cast(Of DataRow).Select(Function(r) r("column_name").ToString))
         Return Get_All_Controls(Ctrl_Owner).Where(Function(c) lcol_Columns.Contains(Get_Column_Name(c)) AndAlso (Not Only_Enabled OrElse c.Enabled)).ToArray
     End Function
@@ -251,13 +250,23 @@ Partial Public Module Clas_Objetos
         If IsNothing(lrow) Then Clear_Block(Fields) Else Fill_Block(Fields, lrow)
     End Sub
 
-    ''' <summary>Ao sair da caixa do id: procura o id digitado na sub-tabela (ativos, critério opcional) e preenche o bloco; sem registro o bloco é limpo.</summary>
+    ''' <summary>
+    ''' Ao sair da caixa do id: procura o id digitado na sub-tabela (ativos, critério opcional) e preenche o bloco; sem registro o bloco é limpo.
+    ''' Bloco do banco de ordens (Ordem_Bd_Vida): a tabela vem desse banco e as caixas recebem as colunas de mesmo nome.
+    ''' </summary>
     Public Sub Search_Sub_Table_LostFocus(ByVal Form_Owner As Form, ByVal Txt_Id As TextBox, ByVal Fields() As Control,
                                           Optional ByVal Criterion As String = "", Optional ByVal Criterion_Obligatory As String = "")
         Dim lflds() As Control = If(Fields, {}).Concat({Txt_Id}).Distinct.ToArray
         Dim ldbl_Id As Double = Val(Txt_Id.Text)
-        Dim lrow As DataRow = If(ldbl_Id > 0, Mod_Query.Find_Row(Get_Block_Table(lflds), "", ldbl_Id, "", Mod_Query.Join_Criterion(Criterion, Criterion_Obligatory), True), Nothing)
-        If IsNothing(lrow) Then Clear_Block(lflds) Else Fill_Block(lflds, lrow)
+        Dim lstr_DataBase As String = If(Valid_Table_Life(Get_Block_Suffix(Txt_Id.Name)), Integracao.BD_Vida, "")
+        Dim lrow As DataRow = If(ldbl_Id > 0, Mod_Query.Find_Row(Get_Block_Table(Get_Block_Suffix(Txt_Id.Name), lstr_DataBase), lstr_DataBase, ldbl_Id, "", Mod_Query.Join_Criterion(Criterion, Criterion_Obligatory), True), Nothing)
+        If IsNothing(lrow) Then
+            Clear_Block(lflds)
+        ElseIf lstr_DataBase.Length > 0 Then
+            Mod_Query.Fill_Fields(lflds, lrow)
+        Else
+            Fill_Block(lflds, lrow)
+        End If
     End Sub
 
     ''' <summary>Botões Btn_Reg_Pri/Ant/Prox/Ult_X: leva o bloco ao primeiro/anterior/próximo/último registro ativo da sub-tabela.</summary>
@@ -273,14 +282,17 @@ Partial Public Module Clas_Objetos
 
     ''' <summary>Botão Btn_Localiza_X: abre a pesquisa da sub-tabela; o escolhido volta pelo método CO_Method_Search_Default_Sub_Tables da janela.</summary>
     Public Sub Search_Sub_Table_Click(ByVal Form_Owner As Form, ByVal sender As Object, Optional ByVal Criterion As String = "",
-                                      Optional ByVal Criterion_Obligatory As String = "", Optional ByVal DataBase As String = "", Optional ByVal Show_All As Boolean = False)
-        Dim lstr_Suffix As String = Get_Block_Suffix(sender.Name.ToString)
-        Dim lstr_Table As String = Get_Block_Table(lstr_Suffix)
-        Dim lstr_Where As String = Mod_Query.Join_Criterion(Criterion, Criterion_Obligatory, If(Valid_Column_Exists(lstr_Table, "ativo", DataBase), "`ativo` = 1", ""))
-        '//Bloco qualificado (Tipo_Tensao_Primaria): a janela recebe também o nome da caixa do id
-        '//Bloco de endereço (Cep_Cidade): a janela recebe a tabela do CEP sem o prefixo; do almoxarifado: BD_Almox.<bloco>
-        Dim lobj_Table As Object = If(Valid_Schema_Warehouse(lstr_Table), Integracao.BD_Almox & "." & lstr_Suffix.ToLower, If(Is_Cep_Table(lstr_Table), Split_Name(lstr_Table)(1), lstr_Table))
-        Dim larr_Args() As Object = If(lstr_Suffix.ToLower = lstr_Table OrElse Valid_Schema_Warehouse(lstr_Table), {lobj_Table}, {lobj_Table, "Txt_Id_" & lstr_Suffix})
+                                      Optional ByVal DataBase As String = "", Optional ByVal Field_Name As String = "", Optional ByVal Show_All As Boolean = False)
+        '//O bloco vem do nome dado (o do botão sem _Old/_New) ou do botão
+        Dim lstr_Suffix As String = Get_Block_Suffix(If(If(Field_Name, "").Trim.Length > 0, Field_Name, sender.Name.ToString))
+        Dim lstr_Table As String = Get_Block_Table(lstr_Suffix, DataBase)
+        Dim lstr_Where As String = Mod_Query.Join_Criterion(Criterion, If(Valid_Column_Exists(lstr_Table, "ativo", DataBase), "`ativo` = 1", ""))
+        '//Bloco qualificado (Tipo_Tensao_Primaria): a janela recebe também o nome da caixa do id, quando o seu método o recebe
+        '//Bloco de endereço (Cep_Cidade): a janela recebe a tabela do CEP sem o prefixo; do almoxarifado: BD_Almox.<bloco>; do banco de ordens: BD_Vida.<tabela>
+        Dim lobj_Table As Object = If(Valid_Schema_Warehouse(lstr_Table), Integracao.BD_Almox & "." & lstr_Suffix.ToLower, If(Is_Cep_Table(lstr_Table), Split_Name(lstr_Table)(1),
+                                      If(Valid_Table_Life(lstr_Suffix), Integracao.BD_Vida & "." & lstr_Table, lstr_Table)))
+        Dim lbln_Column As Boolean = Form_Owner.GetType.GetMethods.Any(Function(m) m.Name = CO_Method_Search_Default_Sub_Tables AndAlso m.GetParameters.Length > 2)
+        Dim larr_Args() As Object = If(lstr_Suffix.ToLower = lstr_Table OrElse Valid_Schema_Warehouse(lstr_Table) OrElse Not lbln_Column, {lobj_Table}, {lobj_Table, "Txt_Id_" & lstr_Suffix})
         Clas_Pesquisa.Show_Search(Form_Owner, CO_Method_Search_Default_Sub_Tables, lstr_Table, lstr_Where, DataBase, larr_Args)
     End Sub
 

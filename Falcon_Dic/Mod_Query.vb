@@ -44,7 +44,10 @@ Partial Public Module Mod_Query
         '//Nome do bloco (material_almox_fase, tipo_tensao_primaria): a tabela de que ele vem
         If Not Valid_Table_Exists(Table_Name, DataBase) Then Table_Name = Clas_Objetos.Get_Block_Table(Split_Name(Table_Name, DataBase)(1), DataBase)
         Dim lrow As DataRow = Find_Row(Table_Name, DataBase, Id, Navigate_Type, Join_Criterion(Criterion, Criterion_Obligatory), True)
-        If Not IsNothing(lrow) Then
+        If Not IsNothing(lrow) AndAlso If(DataBase, "").Length > 0 AndAlso Valida_Schema_Life(DataBase & ".") Then
+            '//Bloco do banco de ordens (Ordem_Bd_Vida): as caixas recebem as colunas de mesmo nome
+            Fill_Fields(Fields, lrow)
+        ElseIf Not IsNothing(lrow) Then
             Clas_Objetos.Fill_Block(Fields, lrow)
         ElseIf Not Is_Step(Navigate_Type) Then
             Clas_Objetos.Clear_Block(Fields)
@@ -136,7 +139,7 @@ Partial Public Module Mod_Query
         '//Colunas vindas dos controles
         Dim lcol_Names As New List(Of String)
         Dim lcol_Values As New List(Of Object)
-        For Each lctrl As Control In Clas_Objetos.Get_Fields_Control(Form_Owner, Split_Name(Table_Name, DataBase)(1), 0, "", False, DataBase)
+        For Each lctrl As Control In Clas_Objetos.Get_Fields_Control(Form_Owner, Split_Name(Table_Name, DataBase)(1), 0, DataBase, False)
             Dim lstr_Column As String = Get_Column_Name(lctrl)
             If lstr_Column = "id" OrElse iarr_Common_Columns.Contains(lstr_Column) OrElse lcol_Names.Contains(lstr_Column) Then Continue For
             Dim lrow_Column As DataRow = Get_Column(Table_Name, lstr_Column, DataBase)
