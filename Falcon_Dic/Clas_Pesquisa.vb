@@ -17,13 +17,15 @@ Public Module Clas_Pesquisa
         If Show_Search(Form_Owner, Method.ToString, Table_Name, Criterion, DataBase, {}, Fields, Order, Search_Setting, Multi_Select, Show_Inactive, Title) AndAlso Close_Owner Then Form_Owner.Close()
     End Sub
 
-    '// Janela de pesquisa; Extra_Args segue o id na chamada de volta (ex.: a tabela, para Localizar_Sub_Tabelas).
+    '// Janela de pesquisa; Extra_Args segue o id na chamada de volta (ex.: a tabela, para Localizar_Sub_Tabelas); Id_Box recebe antes o id.
     Friend Function Show_Search(ByVal pForm_Owner As Form, ByVal pMethod As String, ByVal pTable As String, ByVal pCriterion As String, ByVal pDataBase As String, ByVal pExtra_Args() As Object,
                                 Optional ByVal pFields As Object = Nothing, Optional ByVal pOrder As String = "", Optional ByVal pSearch_Setting As Integer = 0,
-                                Optional ByVal pMulti_Select As Boolean = False, Optional ByVal pShow_Inactive As Boolean = False, Optional ByVal pTitle As String = "") As Boolean
+                                Optional ByVal pMulti_Select As Boolean = False, Optional ByVal pShow_Inactive As Boolean = False, Optional ByVal pTitle As String = "",
+                                Optional ByVal pId_Box As Control = Nothing) As Boolean
         Using lfrm As New Frm_Search_Table(pTable, pCriterion, pDataBase, pFields, pOrder, pSearch_Setting, pMulti_Select, pShow_Inactive, pTitle)
             If lfrm.ShowDialog(pForm_Owner) <> DialogResult.OK OrElse lfrm.Ids_Selected.Count = 0 Then Return False
             For Each ldbl_Id As Double In lfrm.Ids_Selected
+                If Not IsNothing(pId_Box) Then pId_Box.Text = ldbl_Id.ToString
                 CallByName(pForm_Owner, pMethod, CallType.Method, New Object() {ldbl_Id}.Concat(pExtra_Args).ToArray)
             Next
             Return True

@@ -188,4 +188,25 @@ Public Class SearchTests
         lfrm_All.Close()
     End Sub
 
+    '//Instalação de ramal e medidor (aberta como a janela de clientes pendentes a abre): a janela lê o ramal escolhido da caixa do id.
+    <Fact>
+    Public Sub Drop_And_Meter_Install_Search_Puts_The_Chosen_Drop_In_Its_Box()
+        Dim lstr_Tag As String = "RM" & New Random().Next(100000, 999999)
+        Dim lNew As Double = Add("ramal_ligacao", "descricao", "Ramal " & lstr_Tag, "id_situacao_ramal_ligacao", Mod_Business_Rules.Id_Call_Extension_Situation_No_Bong, "ativo", 1)
+        Dim lfrm_Owner As New Form With {.Name = "Frm_Cadastro_Clientes_Pendentes"}
+        lfrm_Owner.Show()
+        Dim lmov As New Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv(New Clas_Forms.Call_Forms With {.Rule_Mov = Clas_Objetos.CO_Rule_Mov_Eq_Install, .Dt_Movimento = Today})
+        lmov.Show(lfrm_Owner)
+        For Each ltpg As TabPage In {Ctrl(lmov, "Tcl_Dados_Tpg_Ramal_Ligacao"), Ctrl(lmov, "Tcl_Ramal_Ligacao_Tpg_Dados")}
+            CType(ltpg.Parent, TabControl).SelectedTab = ltpg
+        Next
+        Dim lcol_Listed As New List(Of Double)
+        Choose_In_Search("Ramal " & lstr_Tag, lcol_Listed)
+        CType(Ctrl(lmov, "Btn_Localiza_Ramal_Ligacao"), Button).PerformClick()
+        Assert.Equal({lNew}, lcol_Listed)
+        Assert.Equal(lNew, Val(Ctrl(lmov, "Txt_Id_Ramal_Ligacao").Text))
+        Assert.Equal("Ramal " & lstr_Tag, Ctrl(lmov, "Txt_Ds_Ramal_Ligacao").Text)
+        lfrm_Owner.Close()
+    End Sub
+
 End Class
