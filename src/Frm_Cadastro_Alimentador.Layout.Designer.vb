@@ -187,7 +187,7 @@ Partial Class Frm_Cadastro_Alimentador
         Me.Lbl_Vl_R_F3 = Lay(New Label With {.Text = "R F3:"}, Me.Gbx_Dados_Impedancia_Positiva, "Lbl_Vl_R_F3", 376, 24, 0, 15)
         Me.Txt_Vl_R_F3 = Lay(New TextBox With {.TextAlign = HorizontalAlignment.Right}, Me.Gbx_Dados_Impedancia_Positiva, "Txt_Vl_R_F3", 416, 20, 70, 23)
         Me.Gbx_Outros = Lay(New GroupBox With {.Text = "Outros"}, Me.Tcl_Dados_Tpg_Principal, "Gbx_Outros", 476, 210, 463, 53)
-        Me.Lbl_Vl_Tensao_Operacao = Lay(New Label With {.Text = "Tensão Operação (kV):"}, Me.Gbx_Outros, "Lbl_Vl_Tensao_Operacao", 10, 24, 0, 15)
+        Me.Lbl_Vl_Tensao_Operacao = Lay(New Label With {.Text = "Tensão Operação (pu):"}, Me.Gbx_Outros, "Lbl_Vl_Tensao_Operacao", 10, 24, 0, 15)
         Me.Txt_Vl_Tensao_Operacao = Lay(New TextBox With {.TextAlign = HorizontalAlignment.Right}, Me.Gbx_Outros, "Txt_Vl_Tensao_Operacao", 152, 20, 111, 23)
         Me.Tcl_Dados_Tpg_Localizacao = Lay(New TabPage With {.BackColor = SystemColors.Control, .Text = "Localização"}, Me.Tcl_Dados, "Tcl_Dados_Tpg_Localizacao", 4, 24, 947, 271)
         Me.Lbl_Distribuidora = Lay(New Label With {.Text = "Distrib.:"}, Me.Tcl_Dados_Tpg_Localizacao, "Lbl_Distribuidora", 7, 11, 0, 15)
