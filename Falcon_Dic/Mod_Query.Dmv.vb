@@ -189,8 +189,9 @@ Partial Public Module Mod_Query
 
 #Region "Gravação genérica de movimentos"
 
-    '// Situação do item conforme a movimentação: instalado, ou (retirado) em almoxarifado / desativado.
-    Private Function Mv_Situation(ByVal pInstall As Boolean, ByVal pDeactivates As Boolean) As Double
+    '// Situação do item conforme a movimentação: instalado, ou (retirado) em almoxarifado / desativado; o ramal retirado fica retirado.
+    Private Function Mv_Situation(ByVal pItem As String, ByVal pInstall As Boolean, ByVal pDeactivates As Boolean) As Double
+        If pItem = "ramal_ligacao" Then Return If(pInstall, Id_Call_Extension_Situation_Installed, Id_Call_Extension_Situation_Retired)
         If pInstall Then Return Id_Eq_Meterage_Situation_Installed
         Return If(pDeactivates, Id_Eq_Meterage_Situation_Deactive, Id_Eq_Meterage_Situation_In_Warehouse)
     End Function
@@ -201,7 +202,7 @@ Partial Public Module Mod_Query
         If pIdItem <= 0 Then Return 0
         Dim lDate As Date = If(Mv_Date(pDate), Now.Date)
         Dim lSituation As Double = Mv_Num(Mv_Get(pValues, "id_situacao_" & pItem))
-        If lSituation <= 0 Then lSituation = Mv_Situation(pInstall, pDeactivates)
+        If lSituation <= 0 Then lSituation = Mv_Situation(pItem, pInstall, pDeactivates)
         Dim lRow As New Dictionary(Of String, Object)(pValues, StringComparer.OrdinalIgnoreCase)
         lRow("id_parent") = pIdParent
         lRow("id_" & pItem) = pIdItem
@@ -226,10 +227,12 @@ Partial Public Module Mod_Query
         If pInstall Then lItem("dt_instalacao") = lDate : lItem("id_regiao") = Mv_Get(pValues, "id_regiao") Else lItem("dt_retirado") = lDate
         Mv_Update(pItem, pIdItem, lItem)
         Mv_Update(pItem & "_dlo", pIdItem, lItem)
-        If pUnit.Length > 0 AndAlso pIdUnit > 0 AndAlso Mv_Columns(pUnit).Contains("id_" & pItem) Then
-            Clas_MySQL.Execute_Parameters("UPDATE `" & pUnit & "` SET `id_" & pItem & "` = ? WHERE `id` = ?" & If(pInstall, "", " AND `id_" & pItem & "` = ?"),
-                                          If(pInstall, pIdItem, 0), pIdUnit, pIdItem)
-        End If
+        For Each lUnitTable As String In If(pUnit.Length > 0 AndAlso pIdUnit > 0, {pUnit, pUnit & "_dlo"}, {})
+            If Mv_Columns(lUnitTable).Contains("id_" & pItem) Then
+                Clas_MySQL.Execute_Parameters("UPDATE `" & lUnitTable & "` SET `id_" & pItem & "` = ? WHERE `id` = ?" & If(pInstall, "", " AND `id_" & pItem & "` = ?"),
+                                              If(pInstall, pIdItem, 0), pIdUnit, pIdItem)
+            End If
+        Next
 
         '// Detalhe do patrimônio: ordem de imobilização na instalação, desativação na retirada com baixa.
         Dim lOrder As Object = Mv_Value("SELECT `cod_ordem_bd_vida` AS `v` FROM `pat_det` WHERE `id` = ?", Mv_Num(Mv_Get(pValues, "id_pat_det")))
@@ -319,7 +322,7 @@ Partial Public Module Mod_Query
                     lValues.Remove("id")
                     Dim lIsInstall As Boolean = lGrid Is pInstall
                     Dim lDeactivates As Boolean = Mv_Num(Mv_Get(lValues, "id_tipo_eq_movimento")) = 3
-                    lValues("id_situacao_" & pItem) = If(lIsInstall, Mv_Situation(True, False), Id_Situation_Retired)
+                    lValues("id_situacao_" & pItem) = If(lIsInstall, Mv_Situation(pItem, True, False), Id_Situation_Retired)
                     Dim lId As Double = Mv_Item_Dmv(pItem, "", Mv_Num(lValues("id_" & pItem)), 0, lIsInstall,
                                                     If(Mv_Date(Mv_Get(lValues, If(lIsInstall, "dt_instalacao", "dt_retirado"))), Mv_Get(lValues, "dt_movimento")),
                                                     lDeactivates, lParent, lValues)
@@ -440,6 +443,11 @@ Partial Public Module Mod_Query
             If lUnit.Rows.Count = 0 Then Return Mv_End(False)
             For Each lCol As String In {"zlc", "zona", "livro", "conta", "id_eq_medidor", "id_ramal_ligacao"}
                 If lUnit.Columns.Contains(lCol) Then lValues(lCol) = lUnit.Rows(0)(lCol)
+            Next
+            '// No desligamento a janela já desvinculou ramal e medidor: vale o último movimento do item na unidade (instalação, ou a retirada desta data).
+            For Each lItem As String In If(lOn, {}, {"eq_medidor", "ramal_ligacao"})
+                Dim lLast As DataTable = Mv_Table("SELECT `id_" & lItem & "`, `id_tipo_eq_movimento` = 1 OR DATE(`dt_movimento`) = ? FROM `" & lItem & "_dmv` WHERE `id_un_consumidor` = ? AND `id_tipo_situacao_dmv` = ? ORDER BY `id` DESC LIMIT 1", lDate.Date, pId, Id_Type_Movement_Situation_Include)
+                If Mv_Num(lValues("id_" & lItem)) <= 0 AndAlso lLast.Rows.Count > 0 AndAlso Mv_Num(lLast.Rows(0)(1)) = 1 Then lValues("id_" & lItem) = lLast.Rows(0)(0)
             Next
             lValues("id_un_consumidor") = pId : lValues("id_tipo_unc_movimento") = Mv_Num(pType_Unc)
             lValues("id_tipo_situacao_dmv") = Id_Type_Movement_Situation_Include : lValues("dt_movimento") = lDate

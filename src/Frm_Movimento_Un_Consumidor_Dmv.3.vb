@@ -77,6 +77,8 @@ Partial Public Class Frm_Movimento_Un_Consumidor_Dmv
 
             ' Runs only after the caller's ids have been copied into the text boxes.
             Localizar()
+            '// The caller's asset period is looked up as a typed one is (dates and orders).
+            If CDbl(IIf(IsNumeric(Me.Txt_Id_Pat.Text), Me.Txt_Id_Pat.Text, 0)) > 0 Then Localizar_Sub_Tabelas(Me.Txt_Id_Pat.Text, Clas_Objetos.CO_Table_Pat)
 
             ' A turn-on locks both warehouse report fields and their search buttons, so the report
             ' cannot be changed.

@@ -1,0 +1,103 @@
+Imports Falcon_Sup
+Imports Falcon_Dic
+Imports Falcon_Cad
+
+'// Janelas de movimento de seccionador, conjunto de medição, medidor, ramal e unidade consumidora, abertas como o
+'// programa as abre: cada linha _dmv guarda o item como estava antes do movimento (o estorno precisa dela).
+Public Class MovementWindowTests
+
+    Private ReadOnly iobj_Owner As New Form With {.Name = "Frm_Teste_Movimento_Janela"}
+
+    Public Sub New()
+        If Clas_MySQL.Adodb_Connection Is Nothing OrElse Clas_MySQL.Adodb_Connection.State <> 1 Then Mod_Start.Connect_Database()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        Clas_Main.Usuario.Id = 9001 : Clas_Main.Usuario.Rule_Remove = "*"
+        If CDbl(Db("SELECT COUNT(*) FROM `colaborador` WHERE `id_user` = ?", 9001)) = 0 Then Add("colaborador", "id_user", 9001, "descricao", "Teste")
+        '// Responde "Sim" às caixas de mensagem das janelas.
+        Dim ltmr As New Timer With {.Interval = 100}
+        AddHandler ltmr.Tick, Sub()
+                                  For Each lfrm As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Name.Contains("MessageBox")).ToList
+                                      lfrm.DialogResult = DialogResult.Yes
+                                  Next
+                              End Sub
+        ltmr.Start()
+        iobj_Owner.Show()
+    End Sub
+
+    Private Shared Function Db(pSql As String, ParamArray pValues() As Object) As Object
+        Dim lrs As New ADODB.Recordset
+        Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues)
+        Return lrs.ToDataTable().Rows(0)(0)
+    End Function
+
+    Private Shared Function Add(pTable As String, ParamArray pPairs() As Object) As Double
+        Dim lCols As New List(Of String), lVals As New List(Of Object)
+        For lI As Integer = 0 To pPairs.Length - 1 Step 2
+            lCols.Add("`" & CStr(pPairs(lI)) & "`") : lVals.Add(pPairs(lI + 1))
+        Next
+        Clas_MySQL.Execute_Parameters("INSERT INTO " & pTable & " (" & String.Join(",", lCols) & ") VALUES (" & String.Join(",", lCols.Select(Function(c) "?")) & ")", lVals.ToArray())
+        Return CDbl(Db("SELECT LAST_INSERT_ID()"))
+    End Function
+
+    Private Shared Sub Type(pBox As TextBox, pText As Object)
+        GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pBox, {EventArgs.Empty})
+        pBox.Text = CStr(pText)
+        GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pBox, {EventArgs.Empty})
+    End Sub
+
+    '// Período do patrimônio cobrindo hoje, com as ordens ODI e ODD da região 1.
+    Private Shared Function Pat() As Double
+        Dim lPat As Double = Add("pat", "descricao", "Período", "dt_inicio", Today.AddMonths(-1), "dt_termino", Today.AddMonths(1), "ativo", 1)
+        Add("pat_det", "id_pat", lPat, "id_regiao", 1, "modelo_ordem_bd_vida", "ODI", "cod_ordem_bd_vida", "ODI-1")
+        Add("pat_det", "id_pat", lPat, "id_regiao", 1, "modelo_ordem_bd_vida", "ODD", "cod_ordem_bd_vida", "ODD-1")
+        Return lPat
+    End Function
+
+    '// Unidade ligada, com ramal e medidor instalados.
+    Private Shared Sub Unit(ByRef pUnit As Double, ByRef pDrop As Double, ByRef pMeter As Double)
+        pDrop = Add("ramal_ligacao", "descricao", "ramal", "id_regiao", 1, "id_situacao_ramal_ligacao", Mod_Business_Rules.Id_Call_Extension_Situation_Installed)
+        pMeter = Add("eq_medidor", "descricao", "medidor", "sigla", "M1", "id_regiao", 1, "id_situacao_eq_medidor", Mod_Business_Rules.Id_Eq_Meterage_Situation_Installed)
+        pUnit = Add("un_consumidor", "descricao", "UC", "zlc", "00303000003", "id_regiao", 1, "id_ramal_ligacao", pDrop, "id_eq_medidor", pMeter,
+                    "id_situacao_un_consumidor", Mod_Business_Rules.Id_Un_Consumer_Situation_Turn_On)
+        Add("un_consumidor_dlo", "id", pUnit, "id_ramal_ligacao", pDrop, "id_eq_medidor", pMeter)
+    End Sub
+
+    <Fact>
+    Public Sub Turn_Off_From_A_Pending_Row_Reads_Its_Period_And_Records_The_Drop_And_Meter_It_Removed()
+        Dim lPat As Double = Pat()
+        Dim lUnit, lDrop, lMeter As Double
+        Unit(lUnit, lDrop, lMeter)
+
+        '// Como a linha de Desativação de Frm_Cadastro_Clientes_Pendentes a abre: só o id do período.
+        Dim lcls As New Clas_Forms.Call_Forms With {.Id = lUnit, .Id_Un_Consumer = lUnit, .Id_Eq_Meterage_Old = lMeter, .Id_Call_Extension_Old = lDrop,
+                                                    .Dt_Movimento = Today, .Id_Pat = lPat, .Rule_Mov = Clas_Objetos.CO_Rule_Mov_Un_Consumer_Turn_Off}
+        Dim lfrm As New Frm_Movimento_Un_Consumidor_Dmv(lcls)
+        lfrm.Show(iobj_Owner)
+        Assert.Equal(Today.AddMonths(-1).ToShortDateString, lfrm.Txt_Dt_Inicio.Text)
+        lfrm.Txt_Id_Tipo_Unc_Movimento.Text = "1"
+        lfrm.Tsp_Barra_Opcoes_Tsb_Salvar.PerformClick()
+
+        Assert.Equal(lMeter, CDbl(Db("SELECT `id_eq_medidor` FROM `un_consumidor_dmv` WHERE `id_un_consumidor` = ?", lUnit)))
+        Assert.Equal(lDrop, CDbl(Db("SELECT `id_ramal_ligacao` FROM `un_consumidor_dmv` WHERE `id_un_consumidor` = ?", lUnit)))
+        '// O ramal retirado fica "retirado", como na retirada pela janela do ramal; o medidor vai ao almoxarifado.
+        Assert.Equal(Mod_Business_Rules.Id_Call_Extension_Situation_Retired, CDbl(Db("SELECT `id_situacao_ramal_ligacao` FROM `ramal_ligacao` WHERE `id` = ?", lDrop)))
+        Assert.Equal(Mod_Business_Rules.Id_Eq_Meterage_Situation_In_Warehouse, CDbl(Db("SELECT `id_situacao_eq_medidor` FROM `eq_medidor` WHERE `id` = ?", lMeter)))
+        Assert.Equal(Mod_Business_Rules.Id_Un_Consumer_Situation_Turn_Off, CDbl(Db("SELECT `id_situacao_un_consumidor` FROM `un_consumidor` WHERE `id` = ?", lUnit)))
+    End Sub
+
+    <Fact>
+    Public Sub Drop_Replacement_Moves_The_Unit_And_Its_Location_Row_To_The_New_Drop()
+        Dim lUnit, lDrop, lMeter As Double
+        Unit(lUnit, lDrop, lMeter)
+        Dim lNew As Double = Add("ramal_ligacao", "descricao", "novo", "id_situacao_ramal_ligacao", 2)
+
+        Assert.True(Mod_Query.Add_Call_Extension_Dmv(lNew, lDrop, lUnit, Today, Today, Clas_Objetos.CO_Rule_Mov_Eq_Replace, 1, 1, False, 1, 1, 1, "troca"))
+
+        Assert.Equal(lNew, CDbl(Db("SELECT `id_ramal_ligacao` FROM `un_consumidor` WHERE `id` = ?", lUnit)))
+        Assert.Equal(lNew, CDbl(Db("SELECT `id_ramal_ligacao` FROM `un_consumidor_dlo` WHERE `id` = ?", lUnit)))
+        Assert.Equal(Mod_Business_Rules.Id_Call_Extension_Situation_Retired, CDbl(Db("SELECT `id_situacao_ramal_ligacao` FROM `ramal_ligacao` WHERE `id` = ?", lDrop)))
+        '// A linha da retirada guarda a situação de antes, que o estorno restaura.
+        Assert.Equal(Mod_Business_Rules.Id_Call_Extension_Situation_Installed, CDbl(Db("SELECT `id_situacao_ramal_ligacao` FROM `ramal_ligacao_dmv` WHERE `id_ramal_ligacao` = ?", lDrop)))
+    End Sub
+
+End Class
