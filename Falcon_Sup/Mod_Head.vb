@@ -72,10 +72,10 @@ Public Module Mod_Head
         pTextBox.Text = CDbl(pTextBox.Text).ToString(lstr_Format)
     End Sub
 
-    '// Only the digits of the text (0 when there are none).
-    Public Function Numeric_Only(pText As String) As Object
+    '// Only the digits of the text, as text ("0" when there are none).
+    Public Function Numeric_Only(pText As String) As String
         Dim lstr_Digits = Regex.Replace(If(pText, ""), "\D", "")
-        Return If(lstr_Digits = "", CObj(0), lstr_Digits)
+        Return If(lstr_Digits = "", "0", lstr_Digits)
     End Function
 #End Region
 

@@ -44,6 +44,15 @@ Partial Public Class Frm_Movimento_Eq_Seccionador_Dmv
                 Txt_Id_Un_Seccionador.Text = .Id_Un_Disconnector
                 Txt_In_Un_Seccionador.Text = .In_Un_Disconnector
                 Txt_Ds_Un_Seccionador.Text = .Ds_Un_Disconnector
+                '// Aberta pela lista de chaves de uma unidade (transformadora, reguladora, compensador), a unidade de destino é a dessa janela.
+                Dim lobj_Unit As Form = Owner?.Owner
+                Dim lstr_Unit As String = If(lobj_Unit Is Nothing, "", lobj_Unit.Name.Replace("Frm_Cadastro_", ""))
+                If lstr_Unit <> "Un_Seccionador" AndAlso Tcl_Instalacao.TabPages.ContainsKey("Tcl_Instalacao_Tpg_" & lstr_Unit) Then
+                    Controls.Find("Txt_Id_" & lstr_Unit, True)(0).Text = lobj_Unit.Controls.Find("Txt_Id", True)(0).Text
+                    Controls.Find("Txt_In_" & lstr_Unit, True)(0).Text = lobj_Unit.Controls.Find("Txt_Instalacao", True)(0).Text
+                    Controls.Find("Txt_Ds_" & lstr_Unit, True)(0).Text = lobj_Unit.Controls.Find("Txt_Descricao", True)(0).Text
+                    Tcl_Instalacao.SelectedTab = Tcl_Instalacao.TabPages("Tcl_Instalacao_Tpg_" & lstr_Unit)
+                End If
 
                 '// Instalação: sem chave a retirar nem laudo; retirada: sem chave nova nem saída; troca: as duas.
                 Dim lbln_Install As Boolean = .Rule_Mov <> CO_Rule_Mov_Eq_Remove
@@ -77,10 +86,7 @@ Partial Public Class Frm_Movimento_Eq_Seccionador_Dmv
             Dtp_Dt_Instalacao.Value = IIf(Year(idte_moviment) > 1900, idte_moviment, ldte_Server_Date)
             Dtp_Dt_Retirada.Value = IIf(Year(idte_moviment) > 1900, idte_moviment, ldte_Server_Date)
 
-            If Val(Txt_Id_Eq_Seccionador_Old.Text) > 0 Then
-                istr_aux_search = "Old"
-                Localizar_Sub_Tabelas(Txt_Id_Eq_Seccionador_Old.Text, CO_Table_Eq_Seccionador)
-            End If
+            Search_Old_With_Period()
             If Val(Txt_Sequencia_Os.Text) > 0 Then Search_Service_Order_Commercial(Val(Txt_Sequencia_Os.Text), 0, 0)
 
             Initialize_Value_Default()
@@ -268,8 +274,17 @@ Partial Public Class Frm_Movimento_Eq_Seccionador_Dmv
             If Convert.ToDouble(IIf(IsNumeric(sender.Text), sender.Text, 0)) > 0 AndAlso idbl_ctrl_ids <> Convert.ToDouble(sender.Text) AndAlso
                Not sender.ReadOnly AndAlso sender.Enabled Then
                 Localizar_Sub_Tabelas(sender.Text, Normalize_Table_Name(sender.Name))
+                If sender Is Txt_Id_Pat Then Search_Old_With_Period()
             End If
         End If
+    End Sub
+
+    '// A chave a retirar só é lida com o período definido (a busca o exige): na carga, se veio, e ao digitá-lo.
+    Private Sub Search_Old_With_Period()
+        If Val(Txt_Id_Eq_Seccionador_Old.Text) <= 0 OrElse Val(Txt_Id_Pat.Text) <= 0 Then Exit Sub
+        istr_aux_search = "Old"
+        Localizar_Sub_Tabelas(Txt_Id_Eq_Seccionador_Old.Text, CO_Table_Eq_Seccionador)
+        istr_aux_search = String.Empty
     End Sub
 
     '// F3 abre a pesquisa e F2 o cadastro do bloco da caixa (a chave pelo seu próprio botão).

@@ -100,4 +100,34 @@ Public Class MovementWindowTests
         Assert.Equal(Mod_Business_Rules.Id_Call_Extension_Situation_Installed, CDbl(Db("SELECT `id_situacao_ramal_ligacao` FROM `ramal_ligacao_dmv` WHERE `id_ramal_ligacao` = ?", lDrop)))
     End Sub
 
+    <Fact>
+    Public Sub Switch_Replacement_From_A_Transformer_Unit_Reads_The_Old_Switch_Once_The_Period_Is_Typed_And_Targets_That_Unit()
+        Dim lPat As Double = Pat()
+        Dim lUnit As Double = Add("un_transformador", "descricao", "UT chave", "instalacao", "T-77", "id_regiao", 1)
+        Dim lOld As Double = Add("eq_seccionador", "descricao", "chave antiga", "id_situacao_eq_seccionador", 1, "id_un_transformador", lUnit, "id_regiao", 1)
+        Dim lNew As Double = Add("eq_seccionador", "descricao", "chave nova", "id_situacao_eq_seccionador", 2)
+
+        '// A unidade transformadora abre a lista de chaves, que abre a troca da chave escolhida.
+        Mod_Forms.Call_Form(iobj_Owner, New Button With {.Name = "Btn_Cadastro_Un_Transformador"}, New Clas_Forms.Call_Forms)
+        Dim lfrm_Unit As Frm_Cadastro_Un_Transformador = iobj_Owner.OwnedForms.Last
+        Type(lfrm_Unit.Txt_Id, lUnit)
+        lfrm_Unit.Tsp_Barra_Opcoes_Tsb_Eq_Seccionador.PerformClick()
+        Dim lfrm_List As Frm_Lista_Eq_Seccionador = lfrm_Unit.OwnedForms.Last
+        Dim lRow As DataGridViewRow = lfrm_List.Dwg_Eq_Seccionador.Rows.Cast(Of DataGridViewRow).First(Function(r) CDbl(r.Cells("id").Value) = lOld)
+        lRow.Selected = True
+        lfrm_List.Tsp_Eq_Seccionador_Tsddb_Opcao_Tsmi_Trocar.PerformClick()
+        Dim lfrm As Frm_Movimento_Eq_Seccionador_Dmv = lfrm_List.OwnedForms.Last
+
+        Assert.Same(lfrm.Tcl_Instalacao_Tpg_Un_Transformador, lfrm.Tcl_Instalacao.SelectedTab)
+        Assert.Equal(lUnit.ToString, lfrm.Txt_Id_Un_Transformador.Text)
+        Assert.Equal("", lfrm.Txt_Ds_Eq_Seccionador_Old.Text)
+        Type(lfrm.Txt_Id_Pat, lPat)
+        Assert.Equal("chave antiga", lfrm.Txt_Ds_Eq_Seccionador_Old.Text)
+
+        '// Com o motivo escolhido, a chave nova refaz o parecer, da chave antiga sem número de série.
+        Type(lfrm.Txt_Id_Tipo_Motivo_Movimento, Add("tipo_motivo_movimento", "descricao", "Manutenção"))
+        Type(lfrm.Txt_Id_Eq_Seccionador_New, lNew)
+        Assert.Contains("número de série 0 ( chave antiga )", lfrm.Txt_Parecer.Text)
+    End Sub
+
 End Class
