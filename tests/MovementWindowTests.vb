@@ -57,7 +57,7 @@ Public Class MovementWindowTests
     Private Shared Sub Unit(ByRef pUnit As Double, ByRef pDrop As Double, ByRef pMeter As Double)
         pDrop = Add("ramal_ligacao", "descricao", "ramal", "id_regiao", 1, "id_situacao_ramal_ligacao", Mod_Business_Rules.Id_Call_Extension_Situation_Installed)
         pMeter = Add("eq_medidor", "descricao", "medidor", "sigla", "M1", "id_regiao", 1, "id_situacao_eq_medidor", Mod_Business_Rules.Id_Eq_Meterage_Situation_Installed)
-        pUnit = Add("un_consumidor", "descricao", "UC", "zlc", "00303000003", "id_regiao", 1, "id_ramal_ligacao", pDrop, "id_eq_medidor", pMeter,
+        pUnit = Add("un_consumidor", "descricao", "UC", "zlc", "333", "id_regiao", 1, "id_ramal_ligacao", pDrop, "id_eq_medidor", pMeter,
                     "id_situacao_un_consumidor", Mod_Business_Rules.Id_Un_Consumer_Situation_Turn_On)
         Add("un_consumidor_dlo", "id", pUnit, "id_ramal_ligacao", pDrop, "id_eq_medidor", pMeter)
     End Sub
@@ -128,6 +128,29 @@ Public Class MovementWindowTests
         Type(lfrm.Txt_Id_Tipo_Motivo_Movimento, Add("tipo_motivo_movimento", "descricao", "Manutenção"))
         Type(lfrm.Txt_Id_Eq_Seccionador_New, lNew)
         Assert.Contains("número de série 0 ( chave antiga )", lfrm.Txt_Parecer.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Pending_Exchange_Row_Opens_The_Meter_Removal_With_The_Meter_And_Region_Names()
+        Dim lPat As Double = Pat()
+        Dim lUnit, lDrop, lMeter As Double
+        Unit(lUnit, lDrop, lMeter)
+        Add("clientes_pendentes_troca", "id", lUnit, "descricao", "UC troca", "zona", 3, "livro", 3, "conta", "3", "id_eq_medidor", lMeter, "sg_eq_medidor", "M1",
+            "id_regiao", 1, "dt_movimento", Today, "os_id_class_comercial_sub", "30.12.06")
+
+        Mod_Forms.Call_Form(iobj_Owner, New Button With {.Name = "Btn_Cadastro_Clientes_Pendentes"}, New Clas_Forms.Call_Forms)
+        Dim lfrm As Frm_Cadastro_Clientes_Pendentes = iobj_Owner.OwnedForms.Last
+        Type(lfrm.Txt_Id_Pat, lPat)
+        Mod_Query.Set_Pat_Period(lfrm, lPat, True, False)
+        lfrm.Chk_Filter_All.Checked = True
+        lfrm.Tsp_Barra_Opcoes_Tsb_Localizar.PerformClick()
+        Dim lGrid As DataGridView = lfrm.Dwg_Clientes_Pendentes_Troca
+        Dim lRow As DataGridViewRow = lGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) CDbl(r.Cells("id").Value) = lUnit)
+        lRow.Selected = True
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lGrid, {New DataGridViewCellEventArgs(0, lRow.Index)})
+
+        Dim lfrm_Mov As Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv = lfrm.OwnedForms.OfType(Of Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv).Single
+        Assert.Equal("M1", lfrm_Mov.Txt_Sg_Eq_Medidor.Text)
     End Sub
 
 End Class
