@@ -485,8 +485,8 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
 
                     ' When neither Old nor New is set, the current meter becomes Old and the type
                     ' is forced to Replace. Example: current meter 5 gives Old 5 and Replace. This
-                    ' writes to the form-level parameters, so a later click with New still 0 takes
-                    ' the Remove branch instead.
+                    ' writes to the form-level parameters until a finished movement clears them
+                    ' (Upd_Id_Eq_Medidor), so the next one starts from the meter then installed.
                     If icls_Parameters_Forms.Id_Eq_Meterage_Old = 0 AndAlso icls_Parameters_Forms.Id_Eq_Meterage_New = 0 Then
                         ' CLng cannot fail here because the check above already required a numeric
                         ' id above 0.

@@ -121,6 +121,8 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
         Txt_Ds_Eq_Medidor.Text = Descricao
 
         Call Localizar_Dados_Medidor()
+        '// The next meter movement starts from the meter now installed; a pending exchange keeps its meters to close its row.
+        If Not icls_Parameters_Forms.Change_Eq_Meterage Then icls_Parameters_Forms.Id_Eq_Meterage_Old = 0 : icls_Parameters_Forms.Id_Eq_Meterage_New = 0
     End Sub
     Public Sub Upd_Id_Conjuto_Medicao(Id As Long, Sigla As String, Descricao As String)
         Txt_Id_Conjunto_Medicao.Text = Id

@@ -63,6 +63,13 @@ Partial Public Class Frm_Movimento_Eq_Medidor_Dmv
         Search_Sub_Table_Default(Id, Table_Name, _
                                  Get_Control_Fields_Sub_Tables(Me, Table_Name.Replace("`", ""), True), , CO_Navigate_Broad, , , Nothing)
 
+        '// A typed period also brings its dates and its ODI/ODD orders, as the service order path does.
+        If Table_Name.Replace("`", "") = CO_Table_Pat AndAlso Id > 0 Then
+            Set_Pat_Period(Me, Id, True, False)
+            If CDbl(IIf(IsNumeric(Txt_Id_Regiao.Text), Txt_Id_Regiao.Text, 0)) > 0 Then Set_Pat_Det_Movement(Me, Id, CLng(Txt_Id_Regiao.Text), Dtp_Dt_Instalacao.Value, "ODI", "Old")
+            If CDbl(IIf(IsNumeric(Txt_Id_Regiao_Old.Text), Txt_Id_Regiao_Old.Text, 0)) > 0 Then Set_Pat_Det_Movement(Me, Id, CLng(Txt_Id_Regiao_Old.Text), Dtp_Dt_Retirada.Value, "ODD", "Old")
+        End If
+
         ' Backticks, case and surrounding spaces are ignored, so a quoted and a plain table name
         ' compare equal.
         If Table_Name.Trim.ToLower.Replace("`", "") = CO_Table_Eq_Medidor.Trim.ToLower.Replace("`", "") Then

@@ -153,4 +153,31 @@ Public Class MovementWindowTests
         Assert.Equal("M1", lfrm_Mov.Txt_Sg_Eq_Medidor.Text)
     End Sub
 
+    <Fact>
+    Public Sub Meter_Replacement_From_The_Unit_Reads_A_Typed_Period_And_The_Next_Movement_Starts_From_The_New_Meter()
+        Dim lPat As Double = Pat()
+        Dim lUnit, lDrop, lMeter As Double
+        Unit(lUnit, lDrop, lMeter)
+        '// Uma unidade que passa nas regras da janela: ponto, transformador, seccionador e coordenadas.
+        Clas_MySQL.Execute_Parameters("UPDATE `un_consumidor` SET `id_tipo_padrao_medicao` = 1, `id_ponto_notavel` = ?, `id_un_transformador` = ?, `in_un_seccionador` = 'S1', `f_nox` = 1, `f_noy` = 1 WHERE `id` = ?",
+                                      Add("ponto_notavel", "descricao", "PN", "id_regiao", 1), Add("un_transformador", "descricao", "UT"), lUnit)
+        Dim lNew As Double = Add("eq_medidor", "descricao", "medidor novo", "sigla", "M2", "id_situacao_eq_medidor", Mod_Business_Rules.Id_Eq_Meterage_Situation_In_Warehouse)
+
+        Mod_Forms.Call_Form(iobj_Owner, New Button With {.Name = "Btn_Cadastro_Un_Consumidor"}, New Clas_Forms.Call_Forms)
+        Dim lfrm_Unit As Frm_Cadastro_Un_Consumidor = iobj_Owner.OwnedForms.Last
+        Type(lfrm_Unit.Txt_Id, lUnit)
+        lfrm_Unit.Tcl_Dados.SelectedTab = lfrm_Unit.Tcl_Dados_Tpg_Ramal_Ligacao_Eq_Medidor
+        lfrm_Unit.Btn_Eq_Medidor_Dmv.PerformClick()
+        Dim lfrm As Frm_Movimento_Eq_Medidor_Dmv = lfrm_Unit.OwnedForms.OfType(Of Frm_Movimento_Eq_Medidor_Dmv).Last
+        Type(lfrm.Txt_Id_Pat, lPat)
+        Assert.Equal(Today.AddMonths(-1).ToShortDateString, lfrm.Txt_Dt_Inicio.Text)
+        Type(lfrm.Txt_Id_Eq_Medidor, lNew)
+        lfrm.Tsp_Barra_Opcoes_Tsb_Salvar.PerformClick()
+        Assert.Equal(lNew, CDbl(Db("SELECT `id_eq_medidor` FROM `un_consumidor` WHERE `id` = ?", lUnit)))
+
+        '// Depois da troca, o próximo movimento parte do medidor novo.
+        lfrm_Unit.Btn_Eq_Medidor_Dmv.PerformClick()
+        Assert.Equal(lNew.ToString, lfrm_Unit.OwnedForms.OfType(Of Frm_Movimento_Eq_Medidor_Dmv).Last.Txt_Id_Eq_Medidor_Old.Text)
+    End Sub
+
 End Class
