@@ -19,6 +19,13 @@ Partial Public Class Frm_Movimento_Conjunto_Medicao_Dmv
 
         Call Search_Sub_Table_Default(Id, Table_Name, Controls)
 
+        '// A typed period also brings its dates and its ODI/ODD orders, as Localizar_Patrimonio does.
+        If Table_Name.Replace("`", "") = CO_Table_Pat AndAlso Id > 0 Then
+            Call Set_Pat_Period(Me, Id, True, False)
+            If CDbl(IIf(IsNumeric(Txt_Id_Regiao.Text), Txt_Id_Regiao.Text, 0)) > 0 Then Call Set_Pat_Det_Movement(Me, Id, Txt_Id_Regiao.Text, Dtp_Dt_Instalacao.Value, "ODI", "Old")
+            If CDbl(IIf(IsNumeric(Txt_Id_Regiao_Old.Text), Txt_Id_Regiao_Old.Text, 0)) > 0 Then Call Set_Pat_Det_Movement(Me, Id, Txt_Id_Regiao_Old.Text, Dtp_Dt_Retirada.Value, "ODD", "Old")
+        End If
+
         ' Case, surrounding spaces and backticks are ignored, so a quoted table name still
         ' matches.
         If Table_Name.Trim.ToLower.Replace("`", "") = CO_Table_Conjunto_Medicao.Trim.ToLower.Replace("`", "") Then

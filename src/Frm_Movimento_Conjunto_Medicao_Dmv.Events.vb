@@ -73,12 +73,9 @@ Partial Public Class Frm_Movimento_Conjunto_Medicao_Dmv
         End Select
         Dtp_Dt_Instalacao.Enabled = istr_type_mov_eq <> CO_Rule_Mov_Eq_Remove
         Dtp_Dt_Retirada.Enabled = istr_type_mov_eq <> CO_Rule_Mov_Eq_Install
-
-        If istr_type_mov_eq = CO_Rule_Mov_Eq_Replace AndAlso ilng_id_conjunct_meterage_old = 0 Then
-            MessageBox.Show("Você precisa selecionar um equipamento para poder realizar a troca!", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Tsp_Barra_Opcoes_Tsb_Fechar.PerformClick()
-            Exit Sub
-        End If
+        '// Aberta pelo menu, sem conjunto dado, o conjunto a retirar (retirada e troca) é digitado.
+        Txt_Id_Conjunto_Medicao_Old.ReadOnly = istr_type_mov_eq = CO_Rule_Mov_Eq_Install
+        Txt_Id_Conjunto_Medicao_Old.TabStop = Not Txt_Id_Conjunto_Medicao_Old.ReadOnly
 
         Dtp_Dt_Instalacao.Value = IIf(Year(idte_moviment) > 1900, idte_moviment, ldte_Now)
         Dtp_Dt_Retirada.Value = IIf(Year(idte_moviment) > 1900, idte_moviment, ldte_Now)
@@ -296,6 +293,14 @@ Partial Public Class Frm_Movimento_Conjunto_Medicao_Dmv
     Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id_Pat.KeyPress, Txt_Id_Laudo_Almox.KeyPress, Txt_Sequencia_Os.KeyPress, Txt_Id_Saida_Almox.KeyPress,
         Txt_Id_Conjunto_Medicao.KeyPress, Txt_Id_Tipo_Motivo_Movimento.KeyPress
         Integer_Only(e.KeyChar)
+    End Sub
+
+    '// O conjunto a retirar digitado é lido como em Localizar_Dados_Conjunto_Medicao.
+    Private Sub Txt_Id_Conjunto_Medicao_Old_LostFocus(sender As Object, e As EventArgs) Handles Txt_Id_Conjunto_Medicao_Old.LostFocus
+        If ibln_control_search AndAlso Not sender.ReadOnly AndAlso Val(sender.Text) > 0 Then
+            Set_Dmv_Conjunct_Meterage(Me, sender.Text, "Old")
+            Valida_Informacao()
+        End If
     End Sub
 
     '// O motivo marcado como "desativa" marca a desativação.

@@ -180,4 +180,23 @@ Public Class MovementWindowTests
         Assert.Equal(lNew.ToString, lfrm_Unit.OwnedForms.OfType(Of Frm_Movimento_Eq_Medidor_Dmv).Last.Txt_Id_Eq_Medidor_Old.Text)
     End Sub
 
+    <Fact>
+    Public Sub Metering_Set_Removal_From_The_Menu_Takes_A_Typed_Set_And_Period_And_Saves()
+        Dim lPat As Double = Pat()
+        Dim lSet As Double = Add("conjunto_medicao", "descricao", "conjunto", "id_situacao_conjunto_medicao", 1, "id_regiao", 1)
+
+        '// Como o menu de movimentos a abre: só a regra e a data.
+        Dim lfrm As New Frm_Movimento_Conjunto_Medicao_Dmv(New Clas_Forms.Call_Forms With {.Rule_Mov = Clas_Objetos.CO_Rule_Mov_Eq_Remove, .Dt_Movimento = Today})
+        lfrm.Show(iobj_Owner)
+        Type(lfrm.Txt_Id_Conjunto_Medicao_Old, lSet)
+        Assert.Equal("conjunto", lfrm.Txt_Ds_Conjunto_Medicao_Old.Text)
+        Type(lfrm.Txt_Id_Pat, lPat)
+        Assert.Equal(Today.AddMonths(1).ToShortDateString, lfrm.Txt_Dt_Termino.Text)
+        Assert.Equal("ODD-1", lfrm.Txt_Pat_Det_Cod_Ordem_Bd_Vida_Old.Text)
+        lfrm.Tsp_Barra_Opcoes_Tsb_Salvar.PerformClick()
+
+        Assert.Equal(1.0, CDbl(Db("SELECT COUNT(*) FROM `conjunto_medicao_dmv` WHERE `id_conjunto_medicao` = ?", lSet)))
+        Assert.Equal(Mod_Business_Rules.Id_Eq_Meterage_Situation_In_Warehouse, CDbl(Db("SELECT `id_situacao_conjunto_medicao` FROM `conjunto_medicao` WHERE `id` = ?", lSet)))
+    End Sub
+
 End Class
