@@ -47,12 +47,6 @@ Public Class DicEngineTests
         Application.DoEvents()
     End Sub
 
-    Private Shared Function Db(pSql As String, ParamArray pValues() As Object) As Object
-        Dim lrs As New ADODB.Recordset
-        Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues)
-        Return lrs.ToDataTable().Rows(0)(0)
-    End Function
-
     <Fact>
     Public Sub Tipo_Tensao_Save_Find_Navigate_Delete_Reactivate_Default()
         Dim f As Form = Open("Tipo_Tensao")

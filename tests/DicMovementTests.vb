@@ -9,21 +9,6 @@ Public Class DicMovementTests
         Test_Connection.Connect()
     End Sub
 
-    Private Shared Function Db(pSql As String, ParamArray pValues() As Object) As Object
-        Dim lrs As New ADODB.Recordset
-        Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues)
-        Return lrs.ToDataTable().Rows(0)(0)
-    End Function
-
-    Private Shared Function Add(pTable As String, ParamArray pPairs() As Object) As Double
-        Dim lCols As New List(Of String), lVals As New List(Of Object)
-        For lI As Integer = 0 To pPairs.Length - 1 Step 2
-            lCols.Add("`" & CStr(pPairs(lI)) & "`") : lVals.Add(pPairs(lI + 1))
-        Next
-        Clas_MySQL.Execute_Parameters("INSERT INTO `" & pTable & "` (" & String.Join(",", lCols) & ") VALUES (" & String.Join(",", lCols.Select(Function(c) "?")) & ")", lVals.ToArray())
-        Return CDbl(Db("SELECT LAST_INSERT_ID()"))
-    End Function
-
     '// Medidor antigo instalado na unidade, medidor novo no almoxarifado e a ordem ODI do patrimônio.
     Private Shared Sub Meters(ByRef pUnit As Double, ByRef pOld As Double, ByRef pNew As Double, ByRef pPat_Det As Double)
         pUnit = Add("un_consumidor", "descricao", "UC teste", "zlc", "00101000001")

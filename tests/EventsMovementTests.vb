@@ -9,36 +9,9 @@ Public Class EventsMovementTests
     Private ReadOnly iobj_Owner As New Form With {.Name = "Frm_Teste_Movimento"}
 
     Public Sub New()
-        If Clas_MySQL.Adodb_Connection Is Nothing OrElse Clas_MySQL.Adodb_Connection.State <> 1 Then Mod_Start.Connect_Database()
-        '// As janelas leem e escrevem datas no formato do programa (dd/MM/yyyy).
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
-        Clas_Main.Usuario.Id = 9001 : Clas_Main.Usuario.Rule_Remove = "*"
-        If CDbl(Db("SELECT COUNT(*) FROM `colaborador` WHERE `id_user` = ?", 9001)) = 0 Then Add("colaborador", "id_user", 9001, "descricao", "Teste")
-        '// Responde "Sim" às caixas de mensagem das janelas (o Mono as lista em Application.OpenForms).
-        Dim ltmr As New Timer With {.Interval = 100}
-        AddHandler ltmr.Tick, Sub()
-                                  For Each lfrm As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Name.Contains("MessageBox")).ToList
-                                      lfrm.DialogResult = DialogResult.Yes
-                                  Next
-                              End Sub
-        ltmr.Start()
+        Test_Connection.Start_User()
         iobj_Owner.Show()
     End Sub
-
-    Private Shared Function Db(pSql As String, ParamArray pValues() As Object) As Object
-        Dim lrs As New ADODB.Recordset
-        Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues)
-        Return lrs.ToDataTable().Rows(0)(0)
-    End Function
-
-    Private Shared Function Add(pTable As String, ParamArray pPairs() As Object) As Double
-        Dim lCols As New List(Of String), lVals As New List(Of Object)
-        For lI As Integer = 0 To pPairs.Length - 1 Step 2
-            lCols.Add("`" & CStr(pPairs(lI)) & "`") : lVals.Add(pPairs(lI + 1))
-        Next
-        Clas_MySQL.Execute_Parameters("INSERT INTO " & pTable & " (" & String.Join(",", lCols) & ") VALUES (" & String.Join(",", lCols.Select(Function(c) "?")) & ")", lVals.ToArray())
-        Return CDbl(Db("SELECT LAST_INSERT_ID()"))
-    End Function
 
     '// Abre a janela de movimento como o menu da lista faz e devolve a instância aberta.
     Private Function Open(pMenu As String, pPat As Double, pRule As String, pOld As Double, Optional pUnit As Double = 0) As Form
@@ -46,19 +19,6 @@ Public Class EventsMovementTests
                                                     .Dt_Pat_Start = #1/1/2024#, .Dt_Pat_Finish = #12/31/2024#, .Dt_Movimento = #3/10/2024#}
         Mod_Forms.Call_Form_Mov(iobj_Owner, New ToolStripMenuItem With {.Name = pMenu}, lcls)
         Return iobj_Owner.OwnedForms.Last
-    End Function
-
-    '// Como o usuário: entra na caixa, digita e sai dela.
-    Private Shared Sub Type(pBox As TextBox, pText As Object)
-        GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pBox, {EventArgs.Empty})
-        pBox.Text = CStr(pText)
-        GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pBox, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Function Pat(pModel As String) As Double
-        Dim lPat As Double = Add("pat", "descricao", "Período", "dt_inicio", #1/1/2024#, "dt_termino", #12/31/2024#, "ativo", 1)
-        Add("pat_det", "id_pat", lPat, "id_regiao", 1, "modelo_ordem_bd_vida", pModel, "cod_ordem_bd_vida", pModel & "-1")
-        Return lPat
     End Function
 
     <Fact>

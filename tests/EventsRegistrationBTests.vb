@@ -5,12 +5,6 @@ Imports Falcon_Dic
 '// o id digitado no bloco da sub-tabela traz sigla e descrição e a barra grava e acha o registro.
 Public Class EventsRegistrationBTests
 
-    Private Shared Function Db(pSql As String, ParamArray pValues() As Object) As Object
-        Dim lrs As New ADODB.Recordset
-        Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues)
-        Return lrs.ToDataTable().Rows(0)(0)
-    End Function
-
     <Fact>
     Public Sub Subestacao_Lookup_Fills_The_Block_And_The_Toolbar_Saves_And_Finds()
         If Clas_MySQL.Adodb_Connection Is Nothing OrElse Clas_MySQL.Adodb_Connection.State <> 1 Then Falcon_Cad.Mod_Start.Connect_Database()

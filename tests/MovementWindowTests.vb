@@ -9,40 +9,8 @@ Public Class MovementWindowTests
     Private ReadOnly iobj_Owner As New Form With {.Name = "Frm_Teste_Movimento_Janela"}
 
     Public Sub New()
-        If Clas_MySQL.Adodb_Connection Is Nothing OrElse Clas_MySQL.Adodb_Connection.State <> 1 Then Mod_Start.Connect_Database()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
-        Clas_Main.Usuario.Id = 9001 : Clas_Main.Usuario.Rule_Remove = "*"
-        If CDbl(Db("SELECT COUNT(*) FROM `colaborador` WHERE `id_user` = ?", 9001)) = 0 Then Add("colaborador", "id_user", 9001, "descricao", "Teste")
-        '// Responde "Sim" às caixas de mensagem das janelas.
-        Dim ltmr As New Timer With {.Interval = 100}
-        AddHandler ltmr.Tick, Sub()
-                                  For Each lfrm As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Name.Contains("MessageBox")).ToList
-                                      lfrm.DialogResult = DialogResult.Yes
-                                  Next
-                              End Sub
-        ltmr.Start()
+        Test_Connection.Start_User()
         iobj_Owner.Show()
-    End Sub
-
-    Private Shared Function Db(pSql As String, ParamArray pValues() As Object) As Object
-        Dim lrs As New ADODB.Recordset
-        Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues)
-        Return lrs.ToDataTable().Rows(0)(0)
-    End Function
-
-    Private Shared Function Add(pTable As String, ParamArray pPairs() As Object) As Double
-        Dim lCols As New List(Of String), lVals As New List(Of Object)
-        For lI As Integer = 0 To pPairs.Length - 1 Step 2
-            lCols.Add("`" & CStr(pPairs(lI)) & "`") : lVals.Add(pPairs(lI + 1))
-        Next
-        Clas_MySQL.Execute_Parameters("INSERT INTO " & pTable & " (" & String.Join(",", lCols) & ") VALUES (" & String.Join(",", lCols.Select(Function(c) "?")) & ")", lVals.ToArray())
-        Return CDbl(Db("SELECT LAST_INSERT_ID()"))
-    End Function
-
-    Private Shared Sub Type(pBox As TextBox, pText As Object)
-        GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pBox, {EventArgs.Empty})
-        pBox.Text = CStr(pText)
-        GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pBox, {EventArgs.Empty})
     End Sub
 
     '// Período do patrimônio cobrindo hoje, com as ordens ODI e ODD da região 1.

@@ -10,47 +10,9 @@ Public Class ReversalTests
     Private ReadOnly iobj_Owner As New Form With {.Name = "Frm_Teste_Estorno"}
 
     Public Sub New()
-        If Clas_MySQL.Adodb_Connection Is Nothing OrElse Clas_MySQL.Adodb_Connection.State <> 1 Then Mod_Start.Connect_Database()
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
-        Clas_Main.Usuario.Id = 9001 : Clas_Main.Usuario.Rule_Remove = "*"
-        If CDbl(Db("SELECT COUNT(*) FROM `colaborador` WHERE `id_user` = ?", 9001)) = 0 Then Add("colaborador", "id_user", 9001, "descricao", "Teste")
-        '// Responde "Sim" às caixas de mensagem das janelas (o Mono as lista em Application.OpenForms).
-        Dim ltmr As New Timer With {.Interval = 100}
-        AddHandler ltmr.Tick, Sub()
-                                  For Each lfrm As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Name.Contains("MessageBox")).ToList
-                                      lfrm.DialogResult = DialogResult.Yes
-                                  Next
-                              End Sub
-        ltmr.Start()
+        Test_Connection.Start_User()
         iobj_Owner.Show()
     End Sub
-
-    Private Shared Function Db(pSql As String, ParamArray pValues() As Object) As Object
-        Dim lrs As New ADODB.Recordset
-        Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues)
-        Return lrs.ToDataTable().Rows(0)(0)
-    End Function
-
-    Private Shared Function Add(pTable As String, ParamArray pPairs() As Object) As Double
-        Dim lCols As New List(Of String), lVals As New List(Of Object)
-        For lI As Integer = 0 To pPairs.Length - 1 Step 2
-            lCols.Add("`" & CStr(pPairs(lI)) & "`") : lVals.Add(pPairs(lI + 1))
-        Next
-        Clas_MySQL.Execute_Parameters("INSERT INTO " & pTable & " (" & String.Join(",", lCols) & ") VALUES (" & String.Join(",", lCols.Select(Function(c) "?")) & ")", lVals.ToArray())
-        Return CDbl(Db("SELECT LAST_INSERT_ID()"))
-    End Function
-
-    Private Shared Sub Type(pBox As TextBox, pText As Object)
-        GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pBox, {EventArgs.Empty})
-        pBox.Text = CStr(pText)
-        GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pBox, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Function Pat(pModel As String) As Double
-        Dim lPat As Double = Add("pat", "descricao", "Período", "dt_inicio", #1/1/2024#, "dt_termino", #12/31/2024#, "ativo", 1, "id_regiao", 1)
-        Add("pat_det", "id_pat", lPat, "id_regiao", 1, "modelo_ordem_bd_vida", pModel, "cod_ordem_bd_vida", pModel & "-1")
-        Return lPat
-    End Function
 
     '// Abre a janela de movimento pela rota do menu (as que a rota não lista o programa cria direto, como
     '// Frm_Gerenciador.Open_Form), com o período do patrimônio e a data do movimento.
@@ -82,7 +44,7 @@ Public Class ReversalTests
 
     '// Troca de transformador pela janela (como em EventsMovementTests) e devolve a linha pai (a retirada).
     Private Function Replace_Transformer(ByRef pUnit As Double, ByRef pOld As Double, ByRef pNew As Double) As Double
-        Dim lPat As Double = Pat("ODI")
+        Dim lPat As Double = Pat("ODI", "id_regiao", 1)
         pUnit = Add("un_transformador", "descricao", "UT estorno", "id_regiao", 1)
         pOld = Add("eq_transformador", "descricao", "antigo", "id_situacao_eq_transformador", 1, "id_un_transformador", pUnit, "id_regiao", 1, "dt_instalacao", #1/5/2020#)
         pNew = Add("eq_transformador", "descricao", "novo", "id_situacao_eq_transformador", 2, "id_posicao_eq_transformador", 3, "id_material_almox", 77)
@@ -124,7 +86,7 @@ Public Class ReversalTests
 
     <Fact>
     Public Sub Medium_Voltage_Span_Removal_Reversed_Installs_The_Span_Again()
-        Dim lPat As Double = Pat("ODD")
+        Dim lPat As Double = Pat("ODD", "id_regiao", 1)
         Dim lSpan As Double = Add("segmento_media_tensao", "descricao", "vão estorno", "id_situacao_segmento_media_tensao", Mod_Business_Rules.Id_Segment_Medium_Voltage_Situation_Installed, "id_regiao", 1)
         Dim lfrm As Frm_Movimento_Segmento_Media_Tensao_Dmv = Open(GetType(Frm_Movimento_Segmento_Media_Tensao_Dmv), lPat, Clas_Objetos.CO_Rule_Mov_Pnt_Remove,
                                                                   New Clas_Forms.Call_Forms With {.Id_Old = lSpan})
@@ -142,7 +104,7 @@ Public Class ReversalTests
 
     <Fact>
     Public Sub Consumer_Unit_Turn_Off_Reversed_Turns_The_Unit_On_Again()
-        Dim lPat As Double = Pat("ODD")
+        Dim lPat As Double = Pat("ODD", "id_regiao", 1)
         Dim lMeter As Double = Add("eq_medidor", "descricao", "medidor", "id_situacao_eq_medidor", 1, "id_regiao", 1)
         Dim lDrop As Double = Add("ramal_ligacao", "descricao", "ramal", "id_situacao_ramal_ligacao", 1, "id_regiao", 1)
         Dim lUnit As Double = Add("un_consumidor", "descricao", "UC estorno", "zlc", "00303000003", "id_regiao", 1, "id_eq_medidor", lMeter, "id_ramal_ligacao", lDrop,
@@ -162,7 +124,7 @@ Public Class ReversalTests
 
     <Fact>
     Public Sub Metering_Set_Removal_Reversed_Puts_The_Set_Back_In_The_Unit()
-        Dim lPat As Double = Pat("ODD")
+        Dim lPat As Double = Pat("ODD", "id_regiao", 1)
         Dim lSet As Double = Add("conjunto_medicao", "descricao", "conjunto", "id_situacao_conjunto_medicao", 1)
         Dim lUnit As Double = Add("un_consumidor", "descricao", "UC conjunto", "zlc", "00404000004", "id_regiao", 1, "id_conjunto_medicao", lSet)
         Dim lfrm As Frm_Movimento_Conjunto_Medicao_Dmv = Open(GetType(Frm_Movimento_Conjunto_Medicao_Dmv), lPat, Clas_Objetos.CO_Rule_Mov_Eq_Remove,
