@@ -400,7 +400,7 @@ Partial Class Frm_Cadastro_Un_Transformador
         Me.Dtp_Carregamento_Ini = Lay(New DateTimePicker With {.Format = DateTimePickerFormat.[Short]}, Me.Pnl_Un_Consumidor, "Dtp_Carregamento_Ini", 81, 3, 95, 23)
         Me.Lbl_Carregamento_Fim = Lay(New Label With {.Text = "até:"}, Me.Pnl_Un_Consumidor, "Lbl_Carregamento_Fim", 188, 7, 0, 15)
         Me.Dtp_Carregamento_Fim = Lay(New DateTimePicker With {.Format = DateTimePickerFormat.[Short]}, Me.Pnl_Un_Consumidor, "Dtp_Carregamento_Fim", 221, 3, 95, 23)
-        Me.Dwg_Carregamento = Lay(New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .ReadOnly = True, .RowHeadersVisible = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize}, Me.Tlp_Un_Consumidor, "Dwg_Carregamento", 0, 0, 941, 100)
+        Me.Dwg_Carregamento = Lay(New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToDeleteRows = False, .ReadOnly = True, .RowHeadersVisible = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize}, Me.Tlp_Un_Consumidor, "Dwg_Carregamento", 0, 0, 941, 100)
         Me.Tlp_Un_Consumidor.SetCellPosition(Me.Dwg_Carregamento, New TableLayoutPanelCellPosition(0, 2))
         Me.Controls.Add(Me.Sts_Barra_Situacao)
         Me.Controls.Add(Me.Tsp_Barra_Opcoes)

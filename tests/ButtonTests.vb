@@ -193,7 +193,8 @@ Public Class ButtonTests
         CType(Fld(f, "Dtp_Carregamento_Ini"), DateTimePicker).Value = #1/1/2034#
         CType(Fld(f, "Dtp_Carregamento_Fim"), DateTimePicker).Value = #3/31/2034#
         Click(f, "Tsp_Un_Consumidor_Tsb_Carrega")
-        Assert.Equal(2, CType(Fld(f, "Dwg_Carregamento"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Dim ldwg As DataGridView = Fld(f, "Dwg_Carregamento")
+        Assert.Equal({"203401;100", "203402;100"}, ldwg.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("ano_mes_referencia").Value & ";" & r.Cells("kwh").Value))
 
         Click(f, "Tsp_Un_Consumidor_Tsb_Imprime")
         Assert.Equal({9210001.0, 9210002.0}, Ids(iobj_Previews.Single()(0)))
