@@ -94,7 +94,7 @@ CREATE TABLE IF NOT EXISTS clientes_pendentes_desativacao (
 ) COMMENT='Clientes Pendentes Desativação';
 CREATE TABLE IF NOT EXISTS clientes_pendentes_ligacao (
   id INT AUTO_INCREMENT PRIMARY KEY, conta VARCHAR(100), descricao TEXT, dt_conexao DATETIME, dt_ligacao DATETIME,
-  id_eq_medidor INT, id_falcon INT, id_os_fatd INT, id_saida_almox INT, id_seq_fatd INT, id_sub_os_fatd INT,
+  id_eq_medidor INT, id_falcon INT, id_os_fatd INT, id_saida_almox INT, ds_saida_almox TEXT, id_seq_fatd INT, id_sub_os_fatd INT,
   id_tipo_grupo_tensao INT, livro INT, verifica TINYINT(1) DEFAULT 0, zona INT,
   os_concluida_aprovada TINYINT(1) DEFAULT 0, dt_movimento DATETIME, padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,
@@ -102,7 +102,7 @@ CREATE TABLE IF NOT EXISTS clientes_pendentes_ligacao (
 ) COMMENT='Clientes Pendentes Ligação';
 CREATE TABLE IF NOT EXISTS clientes_pendentes_outros (
   id INT AUTO_INCREMENT PRIMARY KEY, conta VARCHAR(100), descricao TEXT, dt_movimento DATETIME, id_eq_medidor INT,
-  id_os_fatd INT, id_saida_almox INT, id_seq_fatd INT, id_sub_os_fatd INT, livro INT, verifica TINYINT(1) DEFAULT 0,
+  id_os_fatd INT, id_saida_almox INT, ds_saida_almox TEXT, id_seq_fatd INT, id_sub_os_fatd INT, livro INT, verifica TINYINT(1) DEFAULT 0,
   zona INT, os_concluida_aprovada TINYINT(1) DEFAULT 0, id_falcon INT, dt_conexao DATETIME,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME
@@ -118,7 +118,7 @@ CREATE TABLE IF NOT EXISTS clientes_pendentes_troca (
 ) COMMENT='Clientes Pendentes Troca';
 CREATE TABLE IF NOT EXISTS clientes_ramal_pendentes (
   id INT AUTO_INCREMENT PRIMARY KEY, conta VARCHAR(100), descricao TEXT, dt_movimento DATETIME, id_eq_medidor INT,
-  id_os_fatd INT, id_saida_almox INT, id_seq_fatd INT, id_sub_os_fatd INT, livro INT, verifica TINYINT(1) DEFAULT 0,
+  id_os_fatd INT, id_saida_almox INT, ds_saida_almox TEXT, id_seq_fatd INT, id_sub_os_fatd INT, livro INT, verifica TINYINT(1) DEFAULT 0,
   zona INT, os_concluida_aprovada TINYINT(1) DEFAULT 0, id_falcon INT, dt_conexao DATETIME, id_ramal_ligacao INT,
   padrao TINYINT(1) DEFAULT 0, ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP,
   id_usuario INT, ds_usuario VARCHAR(255), data_hora_usuario DATETIME

@@ -117,12 +117,25 @@ Public Class SearchTests
         Add("un_consumidor_dlo", "id", lUnit, "id_ramal_ligacao", lOld)
         Add("un_consumidor_dlo", "id", Add("un_consumidor", "descricao", "UC2 " & lstr_Tag, "ativo", 1), "id_ramal_ligacao", lOld)
 
-        '//A unidade aberta como a janela de clientes pendentes a abre para a troca de ramal; o desagrupamento abre a movimentação
-        Dim lfrm_Owner As New Form With {.Name = "Frm_Cadastro_Clientes_Pendentes"}
+        Add("clientes_ramal_pendentes", "id", lUnit, "descricao", "UC " & lstr_Tag, "dt_movimento", Today, "zona", 1, "livro", 2, "conta", "3")
+
+        '//A linha da troca de ramal dos clientes pendentes abre a unidade (confirmada a saída do almoxarifado); o desagrupamento abre a movimentação
+        Dim lfrm_Owner As New Form With {.Name = "Frm_Teste_Pesquisa"}
         lfrm_Owner.Show()
-        Mod_Forms.Call_Form(lfrm_Owner, New Button With {.Name = "Btn_Cadastro_Un_Consumidor"},
-                            New Clas_Forms.Call_Forms With {.Id = lUnit, .Criterion_Owner = "1 = 1", .Change_Call_Extension = True, .Dt_Movimento = Today, .Dt_Conection = Today})
-        Dim f As Form = lfrm_Owner.OwnedForms(0)
+        Mod_Forms.Call_Form(lfrm_Owner, New Button With {.Name = "Btn_Cadastro_Clientes_Pendentes"}, New Clas_Forms.Call_Forms)
+        Dim lpend As Form = lfrm_Owner.OwnedForms(0)
+        Type(Ctrl(lpend, "Txt_Id_Pat"), lPat)
+        CType(Ctrl(lpend, "Tsp_Barra_Opcoes"), ToolStrip).Items("Tsp_Barra_Opcoes_Tsb_Localizar").PerformClick()
+        Dim ldwg As DataGridView = Ctrl(lpend, "Dwg_Clientes_Ramal_Pendentes")
+        Dim lrow As DataGridViewRow = ldwg.Rows.Cast(Of DataGridViewRow).Single(Function(r) CDbl(r.Cells("id").Value) = lUnit)
+        ldwg.ClearSelection() : lrow.Selected = True
+        iobj_Answers.Enqueue(Function(s)
+                                 If TypeOf s IsNot Falcon_Sys.Frm_Seleciona_Saida_Almox Then Return False
+                                 s.DialogResult = DialogResult.OK
+                                 Return True
+                             End Function)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ldwg, {New DataGridViewCellEventArgs(0, lrow.Index)})
+        Dim f As Form = lpend.OwnedForms.Single(Function(o) o.Name = "Frm_Cadastro_Un_Consumidor")
         Dim ltpg As TabPage = CType(Ctrl(f, "Tcl_Dados_Tpg_Ramal_Ligacao_Eq_Medidor"), TabPage)
         CType(ltpg.Parent, TabControl).SelectedTab = ltpg
         CType(Ctrl(f, "Btn_Ramal_Ligacao_Desagrupa_Dmv"), Button).PerformClick()
