@@ -109,8 +109,9 @@ CREATE TABLE IF NOT EXISTS clientes_pendentes_outros (
 ) COMMENT='Clientes Pendentes Outros';
 CREATE TABLE IF NOT EXISTS clientes_pendentes_troca (
   id INT AUTO_INCREMENT PRIMARY KEY, conta VARCHAR(100), descricao TEXT, dt_movimento DATETIME, id_eq_medidor INT,
-  id_os_fatd INT, id_regiao INT, id_seq_fatd INT, id_seq_sub_fatd INT, id_sub_os_fatd INT,
-  id_tipo_padrao_medicao INT, livro INT, os_ds_class_comercial TEXT, os_ds_class_comercial_sub TEXT,
+  sg_eq_medidor VARCHAR(100), ds_eq_medidor TEXT, id_os_fatd INT, id_regiao INT, sg_regiao VARCHAR(100), ds_regiao TEXT,
+  id_seq_fatd INT, id_seq_sub_fatd INT, id_sub_os_fatd INT,
+  id_tipo_padrao_medicao INT, sg_tipo_padrao_medicao VARCHAR(100), ds_tipo_padrao_medicao TEXT, livro INT, os_ds_class_comercial TEXT, os_ds_class_comercial_sub TEXT,
   os_id_class_comercial TEXT, os_id_class_comercial_sub TEXT, verifica TINYINT(1) DEFAULT 0, zona INT,
   os_concluida_aprovada TINYINT(1) DEFAULT 0, id_falcon INT, dt_conexao DATETIME, padrao TINYINT(1) DEFAULT 0,
   ativo TINYINT(1) DEFAULT 1, dt_cadastro DATETIME DEFAULT CURRENT_TIMESTAMP, id_usuario INT,

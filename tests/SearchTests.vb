@@ -201,15 +201,25 @@ Public Class SearchTests
         lfrm_All.Close()
     End Sub
 
-    '//Instalação de ramal e medidor (aberta como a janela de clientes pendentes a abre): a janela lê o ramal escolhido da caixa do id.
+    '//Instalação de ramal e medidor (aberta pela linha de troca de medidor dos clientes pendentes): a janela lê o ramal escolhido da caixa do id.
     <Fact>
     Public Sub Drop_And_Meter_Install_Search_Puts_The_Chosen_Drop_In_Its_Box()
         Dim lstr_Tag As String = "RM" & New Random().Next(100000, 999999)
         Dim lNew As Double = Add("ramal_ligacao", "descricao", "Ramal " & lstr_Tag, "id_situacao_ramal_ligacao", Mod_Business_Rules.Id_Call_Extension_Situation_No_Bong, "ativo", 1)
-        Dim lfrm_Owner As New Form With {.Name = "Frm_Cadastro_Clientes_Pendentes"}
+        Dim lPat As Double = Add("pat", "descricao", "Período " & lstr_Tag, "dt_inicio", Today.AddDays(-10), "dt_termino", Today.AddDays(10), "ativo", 1)
+        Dim lUnit As Double = Add("un_consumidor", "descricao", "UC " & lstr_Tag, "id_regiao", 1, "zona", 4, "livro", 5, "conta", "6", "ativo", 1)
+        Add("clientes_pendentes_troca", "id", lUnit, "descricao", "UC " & lstr_Tag, "dt_movimento", Today, "zona", 4, "livro", 5, "conta", "6", "id_eq_medidor", 0, "os_id_class_comercial_sub", "30.12.07")
+        Dim lfrm_Owner As New Form With {.Name = "Frm_Teste_Pesquisa"}
         lfrm_Owner.Show()
-        Dim lmov As New Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv(New Clas_Forms.Call_Forms With {.Rule_Mov = Clas_Objetos.CO_Rule_Mov_Eq_Install, .Dt_Movimento = Today})
-        lmov.Show(lfrm_Owner)
+        Mod_Forms.Call_Form(lfrm_Owner, New Button With {.Name = "Btn_Cadastro_Clientes_Pendentes"}, New Clas_Forms.Call_Forms)
+        Dim lpend As Form = lfrm_Owner.OwnedForms(0)
+        Type(Ctrl(lpend, "Txt_Id_Pat"), lPat)
+        CType(Ctrl(lpend, "Tsp_Barra_Opcoes"), ToolStrip).Items("Tsp_Barra_Opcoes_Tsb_Localizar").PerformClick()
+        Dim ldwg As DataGridView = Ctrl(lpend, "Dwg_Clientes_Pendentes_Troca")
+        ldwg.ClearSelection()
+        ldwg.Rows.Cast(Of DataGridViewRow).Single(Function(r) CDbl(r.Cells("id").Value) = lUnit).Selected = True
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ldwg, {New DataGridViewCellEventArgs(0, ldwg.SelectedRows(0).Index)})
+        Dim lmov As Form = lpend.OwnedForms.OfType(Of Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv).Single
         For Each ltpg As TabPage In {Ctrl(lmov, "Tcl_Dados_Tpg_Ramal_Ligacao"), Ctrl(lmov, "Tcl_Ramal_Ligacao_Tpg_Dados")}
             CType(ltpg.Parent, TabControl).SelectedTab = ltpg
         Next
