@@ -127,6 +127,27 @@ Public Class ButtonTests
         Next
     End Sub
 
+    '// A linha das abas Ligação e Outros (com a saída do almoxarifado confirmada) abre a janela da unidade com o nome e a Z/L/C da linha.
+    <Fact>
+    Public Sub Pending_Clients_Connection_And_Other_Rows_Open_Their_Unit()
+        Dim lPat As Double = Add("pat", "descricao", "Período pendente", "dt_inicio", Today.AddDays(-10), "dt_termino", Today.AddDays(10), "ativo", 1)
+        Dim lUnit As Double = Add("un_consumidor", "descricao", "UC pendente", "zona", 7, "livro", 8, "conta", "9", "ativo", 1)
+        Dim f As Form = Open("Clientes_Pendentes")
+        Type(Fld(f, "Txt_Id_Pat"), lPat)
+        For Each lTab As String() In {({"Dwg_Clientes_Pendentes_Ligacao", "dt_ligacao"}), ({"Dwg_Clientes_Pendentes_Outros", "dt_movimento"})}
+            Clas_MySQL.Execute_Parameters("DELETE FROM `" & Mod_Head.Normalize_Table_Name(lTab(0)) & "` WHERE `id` = ?", lUnit)    '//a linha pendente leva o id da unidade
+            Add(Mod_Head.Normalize_Table_Name(lTab(0)), "id", lUnit, "descricao", "UC pendente", lTab(1), Today, "dt_conexao", Today, "zona", 7, "livro", 8, "conta", "9")
+            Click(f, "Tsp_Barra_Opcoes_Tsb_Localizar")
+            Dim ldwg As DataGridView = Fld(f, lTab(0))
+            ldwg.ClearSelection()
+            ldwg.Rows.Cast(Of DataGridViewRow).Single(Function(r) CDbl(r.Cells("id").Value) = lUnit).Selected = True
+            Raise(ldwg, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, ldwg.SelectedRows(0).Index))
+            Dim lfrm_Unit As Form = f.OwnedForms.OfType(Of Frm_Cadastro_Un_Consumidor).Single
+            Assert.Equal({"UC pendente", "7", "8", "9"}, {"Txt_Descricao", "Txt_Zona", "Txt_Livro", "Txt_Conta"}.Select(Function(n) Fld(lfrm_Unit, n).Text))
+            lfrm_Unit.Close()
+        Next
+    End Sub
+
     '// O período digitado depois do sugerido pela data traz as suas datas, e o Localizar valida a data por elas.
     <Fact>
     Public Sub Pending_Clients_Typed_Period_Brings_Its_Dates_For_The_Search()

@@ -117,6 +117,7 @@ Public Class SearchTests
         Add("un_consumidor_dlo", "id", lUnit, "id_ramal_ligacao", lOld)
         Add("un_consumidor_dlo", "id", Add("un_consumidor", "descricao", "UC2 " & lstr_Tag, "ativo", 1), "id_ramal_ligacao", lOld)
 
+        Clas_MySQL.Execute_Parameters("DELETE FROM clientes_ramal_pendentes WHERE id = ?", lUnit)      '//a linha pendente leva o id da unidade
         Add("clientes_ramal_pendentes", "id", lUnit, "descricao", "UC " & lstr_Tag, "dt_movimento", Today, "zona", 1, "livro", 2, "conta", "3")
 
         '//A linha da troca de ramal dos clientes pendentes abre a unidade (confirmada a saída do almoxarifado); o desagrupamento abre a movimentação
@@ -208,6 +209,7 @@ Public Class SearchTests
         Dim lNew As Double = Add("ramal_ligacao", "descricao", "Ramal " & lstr_Tag, "id_situacao_ramal_ligacao", Mod_Business_Rules.Id_Call_Extension_Situation_No_Bong, "ativo", 1)
         Dim lPat As Double = Add("pat", "descricao", "Período " & lstr_Tag, "dt_inicio", Today.AddDays(-10), "dt_termino", Today.AddDays(10), "ativo", 1)
         Dim lUnit As Double = Add("un_consumidor", "descricao", "UC " & lstr_Tag, "id_regiao", 1, "zona", 4, "livro", 5, "conta", "6", "ativo", 1)
+        Clas_MySQL.Execute_Parameters("DELETE FROM clientes_pendentes_troca WHERE id = ?", lUnit)
         Add("clientes_pendentes_troca", "id", lUnit, "descricao", "UC " & lstr_Tag, "dt_movimento", Today, "zona", 4, "livro", 5, "conta", "6", "id_eq_medidor", 0, "os_id_class_comercial_sub", "30.12.07")
         Dim lfrm_Owner As New Form With {.Name = "Frm_Teste_Pesquisa"}
         lfrm_Owner.Show()
