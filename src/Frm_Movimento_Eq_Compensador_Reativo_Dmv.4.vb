@@ -11,6 +11,13 @@ Partial Public Class Frm_Movimento_Eq_Compensador_Reativo_Dmv
         ' quoted and unquoted table names match.
         Call Search_Sub_Table_Default(Id, Table_Name, Get_Control_Fields_Sub_Tables(Me, Table_Name.Replace("`", ""), True, "", True, True, False, False, ""), "", CO_Navigate_Broad, "", "", Nothing)
 
+        '// A typed period also brings its dates and its ODI/ODD orders, as Localizar_Patrimonio does.
+        If Table_Name.Replace("`", "") = CO_Table_Pat AndAlso Id > 0 Then
+            Call Set_Pat_Period(Me, Id, True, False)
+            If CDbl(IIf(IsNumeric(Txt_Id_Regiao.Text), Txt_Id_Regiao.Text, 0)) > 0 Then Call Set_Pat_Det_Movement(Me, Id, CLng(Txt_Id_Regiao.Text), Dtp_Dt_Instalacao.Value, "ODI", "Old")
+            If CDbl(IIf(IsNumeric(Txt_Id_Regiao_Old.Text), Txt_Id_Regiao_Old.Text, 0)) > 0 Then Call Set_Pat_Det_Movement(Me, Id, CLng(Txt_Id_Regiao_Old.Text), Dtp_Dt_Retirada.Value, "ODD", "Old")
+        End If
+
         '-Carrega dados da sub tabela Tabela de Eq_Compensador_Reativo---------------------------------------------------------
         If Table_Name.Trim.ToLower.Replace("`", "") = CO_Table_Eq_Compensador_Reativo.Trim.ToLower.Replace("`", "") Then
             Call Localizar_Dados_Eq_Compensador_Reativo()

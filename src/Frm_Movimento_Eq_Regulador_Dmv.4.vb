@@ -358,6 +358,13 @@ Partial Public Class Frm_Movimento_Eq_Regulador_Dmv
         Dim arr_Ctrls() As Control = Get_Control_Fields_Sub_Tables(Me, Table_Name.Replace("`", ""), True, "", True, True, False, False, "")
         Search_Sub_Table_Default(Id, Table_Name, arr_Ctrls, "", CO_Navigate_Broad, "", "", Nothing)
 
+        '// A typed period also brings its dates and its ODI/ODD orders, as the service order path does.
+        If Table_Name.Replace("`", "") = CO_Table_Pat AndAlso Id > 0 Then
+            Set_Pat_Period(Me, Id, True, False)
+            If CDbl(IIf(IsNumeric(Txt_Id_Regiao.Text), Txt_Id_Regiao.Text, 0)) > 0 Then Set_Pat_Det_Movement(Me, Id, CLng(Txt_Id_Regiao.Text), Dtp_Dt_Instalacao.Value, "ODI", "Old")
+            If CDbl(IIf(IsNumeric(Txt_Id_Regiao_Old.Text), Txt_Id_Regiao_Old.Text, 0)) > 0 Then Set_Pat_Det_Movement(Me, Id, CLng(Txt_Id_Regiao_Old.Text), Dtp_Dt_Retirada.Value, "ODD", "Old")
+        End If
+
         ' Table names are compared ignoring backticks, case and surrounding spaces.
         If Table_Name.Trim.ToLower.Replace("`", "") = CO_Table_Eq_Regulador.Trim.ToLower.Replace("`", "") Then
             Localizar_Dados_Eq_Regulador()
