@@ -83,6 +83,22 @@ Partial Public Module Mod_Query
         Return Mv_Update("un_consumidor", pId, lValues) And Mv_Update("un_consumidor_dlo", pId, lValues)
     End Function
 
+    '// Estorno do desligamento: o medidor ou o ramal (pItem) que a unidade tinha volta como a sua retirada nesse dia (a
+    '// linha <item>_dmv incluída) o guardou: situação e data de instalação, sem a de retirada, ligado à unidade; essa
+    '// retirada fica estornada, com o seu controle. Sem retirada (ramal de várias unidades) não há o que restaurar.
+    Public Function Upd_Un_Consumer_Item_Reverse(ByVal pItem As String, ByVal pId As Double, ByVal pId_Unit As Double, ByVal pDate As Date,
+                                                 ByVal pType_Reverse As Object, ByVal pObservation As String, ByVal pId_Pat As Double) As Boolean
+        Dim lDmv As DataTable = Mv_Table("SELECT `id`, `id_situacao_" & pItem & "`, `dt_instalacao` FROM `" & pItem & "_dmv` WHERE `id_" & pItem & "` = ? AND `id_un_consumidor` = ?" &
+                                         " AND `id_tipo_eq_movimento` <> 1 AND `id_tipo_situacao_dmv` = ? AND DATE(`dt_movimento`) = ? ORDER BY `id` DESC LIMIT 1",
+                                         pId, pId_Unit, Id_Type_Movement_Situation_Include, pDate.Date)
+        If pId <= 0 OrElse lDmv.Rows.Count = 0 Then Return True
+        With lDmv.Rows(0)
+            Return Mv_Upd_Item_Unit_Situation(pItem, "un_consumidor", pId, pId_Unit, Mv_Num(.Item(1)), If(Mv_Date(.Item(2)), Nothing), True) AndAlso
+                   Add_Control_Dmv(.Item(0), pItem & "_dmv", Id_Type_Movement_Situation_Reverse, pType_Reverse, pObservation, pId_Pat) AndAlso
+                   Upd_Situation_Tables_Dmv(pItem & "_dmv", .Item(0), Id_Type_Movement_Situation_Reverse)
+        End With
+    End Function
+
 #End Region
 
 End Module

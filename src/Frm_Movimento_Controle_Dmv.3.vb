@@ -512,6 +512,14 @@ Partial Public Class Frm_Movimento_Controle_Dmv
                                 lbln_Executado_Sucesso = Upd_Un_Consumer_Call_Extension(.SelectedRows.Item(0).Cells(CO_Column_Id_Ramal_Ligacao).Value, ibl_Id_Un_Consumer)
                             End If
 
+                            ' The meter and the drop go back as their removal rows of that turn-off kept them, and those rows are reversed.
+                            For Each Item As String In If(lbln_Turn_On, {CO_Table_Eq_Medidor.Replace("`", ""), CO_Table_Ramal_Ligacao.Replace("`", "")}, {})
+                                If lbln_Executado_Sucesso Then
+                                    lbln_Executado_Sucesso = Upd_Un_Consumer_Item_Reverse(Item, Val(.SelectedRows.Item(0).Cells("id_" & Item).Value & ""), ibl_Id_Un_Consumer, dt_Dt_Movimento,
+                                                                                          IIf(IsNumeric(Txt_Id_Tipo_Estorno_Dmv.Text), Txt_Id_Tipo_Estorno_Dmv.Text, 0), Txt_Observacao.Text, ibl_Id_Ctrl)
+                                End If
+                            Next
+
                             Call Reverse_Dmv_Message(lbln_Executado_Sucesso, iStable_Name, lbl_Ctrl_Ids_Dmv, lbl_Ctrl_Ids_Sub_Dmv)
 
                         Case CO_Table_Eq_Transformador.Replace("`", "") & "_dmv"

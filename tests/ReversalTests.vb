@@ -143,8 +143,10 @@ Public Class ReversalTests
     <Fact>
     Public Sub Consumer_Unit_Turn_Off_Reversed_Turns_The_Unit_On_Again()
         Dim lPat As Double = Pat("ODD")
-        Dim lMeter As Double = Add("eq_medidor", "descricao", "medidor", "id_situacao_eq_medidor", 1, "id_regiao", 1)
-        Dim lDrop As Double = Add("ramal_ligacao", "descricao", "ramal", "id_situacao_ramal_ligacao", 1, "id_regiao", 1)
+        Dim lMeter As Double = Add("eq_medidor", "descricao", "medidor", "id_situacao_eq_medidor", 1, "id_regiao", 1, "dt_instalacao", #1/5/2020#)
+        Dim lDrop As Double = Add("ramal_ligacao", "descricao", "ramal", "id_situacao_ramal_ligacao", 1, "id_regiao", 1, "dt_instalacao", #1/5/2020#)
+        '// O ramal só desta unidade (o desligamento só retira o ramal que não serve a outras).
+        Clas_MySQL.Execute_Parameters("UPDATE `un_consumidor_dlo` SET `id_ramal_ligacao` = 0 WHERE `id_ramal_ligacao` = ?", lDrop)
         Dim lUnit As Double = Add("un_consumidor", "descricao", "UC estorno", "zlc", "00303000003", "id_regiao", 1, "id_eq_medidor", lMeter, "id_ramal_ligacao", lDrop,
                                   "id_situacao_un_consumidor", Mod_Business_Rules.Id_Un_Consumer_Situation_Turn_On, "id_posicao_un_consumidor", 1)
         Dim lfrm As Frm_Movimento_Un_Consumidor_Dmv = Open(GetType(Frm_Movimento_Un_Consumidor_Dmv), lPat, Clas_Objetos.CO_Rule_Mov_Un_Consumer_Turn_Off,
@@ -158,6 +160,13 @@ Public Class ReversalTests
         Assert.Equal(Mod_Business_Rules.Id_Un_Consumer_Situation_Turn_On, CDbl(Db("SELECT `id_situacao_un_consumidor` FROM `un_consumidor` WHERE `id` = ?", lUnit)))
         Assert.Equal(1.0, CDbl(Db("SELECT `id_posicao_un_consumidor` FROM `un_consumidor` WHERE `id` = ?", lUnit)))
         Assert.True(IsDBNull(Db("SELECT `dt_desligamento` FROM `un_consumidor` WHERE `id` = ?", lUnit)))
+        '// O medidor e o ramal voltam instalados na unidade, e as suas retiradas ficam estornadas.
+        Assert.Equal(lMeter & "/" & lDrop, Db("SELECT CONCAT(`id_eq_medidor`, '/', `id_ramal_ligacao`) FROM `un_consumidor` WHERE `id` = ?", lUnit))
+        For Each lItem As String In {"eq_medidor", "ramal_ligacao"}
+            Dim lId As Double = If(lItem = "eq_medidor", lMeter, lDrop)
+            Assert.Equal("1 2020-01-05 00:00:00 -", Db("SELECT CONCAT_WS(' ', `id_situacao_" & lItem & "`, `dt_instalacao`, IFNULL(`dt_retirado`, '-')) FROM `" & lItem & "` WHERE `id` = ?", lId))
+            Assert.Equal("1 2", Db("SELECT CONCAT(COUNT(*), ' ', MIN(`id_tipo_situacao_dmv`)) FROM `" & lItem & "_dmv` WHERE `id_" & lItem & "` = ? AND `id_un_consumidor` = ?", lId, lUnit))
+        Next
     End Sub
 
     <Fact>
