@@ -167,4 +167,28 @@ Public Class MovementWindowTests
         Assert.Equal(Mod_Business_Rules.Id_Eq_Meterage_Situation_In_Warehouse, CDbl(Db("SELECT `id_situacao_conjunto_medicao` FROM `conjunto_medicao` WHERE `id` = ?", lSet)))
     End Sub
 
+    '// Troca de regulador aberta pela lista de equipamentos da unidade, com o período do patrimônio digitado.
+    <Fact>
+    Public Sub Regulator_Replacement_From_The_Unit_List_Saves_With_Only_The_Period_Typed()
+        Dim lPat As Double = Pat()
+        Dim lUnit As Double = Add("un_regulador", "descricao", "UR teste", "id_regiao", 1)
+        Dim lOld As Double = Add("eq_regulador", "descricao", "antigo", "id_situacao_eq_regulador", 1, "id_un_regulador", lUnit, "id_regiao", 1)
+        Dim lNew As Double = Add("eq_regulador", "descricao", "novo", "id_situacao_eq_regulador", 2, "id_regiao", 1)
+
+        Mod_Forms.Call_Form(iobj_Owner, New Button With {.Name = "Btn_Cadastro_Un_Regulador"}, New Clas_Forms.Call_Forms)
+        Dim lfrm_Unit As Frm_Cadastro_Un_Regulador = iobj_Owner.OwnedForms.Last
+        Type(lfrm_Unit.Txt_Id, lUnit)
+        lfrm_Unit.Tsp_Barra_Opcoes_Tsb_Eq_Regulador.PerformClick()
+        Dim lfrm_List As Frm_Lista_Eq_Regulador = lfrm_Unit.OwnedForms.OfType(Of Frm_Lista_Eq_Regulador).Last
+        lfrm_List.Dwg_Eq_Regulador.Rows(0).Selected = True
+        lfrm_List.Tsp_Eq_Regulador_Tsddb_Opcao_Tsmi_Trocar.PerformClick()
+        Dim lfrm As Frm_Movimento_Eq_Regulador_Dmv = lfrm_List.OwnedForms.OfType(Of Frm_Movimento_Eq_Regulador_Dmv).Last
+        Type(lfrm.Txt_Id_Pat, lPat)
+        Type(lfrm.Txt_Id_Eq_Regulador, lNew)
+        lfrm.Tsp_Barra_Opcoes_Tsb_Salvar.PerformClick()
+
+        Assert.Equal(lUnit, CDbl(Db("SELECT `id_un_regulador` FROM `eq_regulador` WHERE `id` = ?", lNew)))
+        Assert.Equal("ODI-1", Db("SELECT `pat_det_cod_ordem_bd_vida` FROM `eq_regulador_dmv` WHERE `id_eq_regulador` = ?", lNew))
+    End Sub
+
 End Class
