@@ -94,6 +94,7 @@ Public Class DicMovementTests
         Clas_Main.Usuario.Rule_Remove = Clas_Objetos.CO_Rule_Mov_Eq_Install
         Assert.False(Mod_Business_Rules.IsValid_Acess_Profile_Mov(Clas_Objetos.CO_Rule_Mov_Eq_Remove))
         Assert.True(Mod_Business_Rules.IsValid_Acess_Profile_Mov(Clas_Objetos.CO_Rule_Mov_Eq_Install))
+        Clas_Main.Usuario.Rule_Remove = "*"
     End Sub
 
     '// As regras da unidade consumidora, com os argumentos na ordem em que a janela os passa.
