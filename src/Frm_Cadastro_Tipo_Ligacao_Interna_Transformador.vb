@@ -794,6 +794,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna_Transformador
         ' Backticks are removed from the table name before the subtable controls are looked up by
         ' it.
         Search_Sub_Table_Default(Id, Table_Name, Get_Control_Fields_Sub_Tables(Me, Table_Name.Replace("`", ""), True, "", True, True, False, False, ""), "", CO_Navigate_Broad, "", "", Nothing)
+        Self_Description()
     End Sub
 
 #End Region

@@ -20,14 +20,14 @@ Public Class RegistrationTests
         Return CDbl(Db("SELECT MAX(`id`) FROM `" & pTable & "`"))
     End Function
 
-    '// Responde às caixas modais: a caixa de entrada recebe o próximo texto da fila; as mensagens, Ok.
+    '// Responde às caixas modais: a caixa de entrada (ou o filtro da pesquisa) recebe o próximo texto da fila; as mensagens, Ok.
     Private Shared Function Answer(pTexts As Queue(Of String)) As Timer
         Dim ltmr As New Timer With {.Interval = 100}
         AddHandler ltmr.Tick, Sub()
                                   For Each lfrm As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
                                       Dim ltxt As TextBox = lfrm.Controls.OfType(Of TextBox).FirstOrDefault
                                       If ltxt IsNot Nothing AndAlso pTexts.Count > 0 Then ltxt.Text = pTexts.Dequeue
-                                      lfrm.DialogResult = DialogResult.OK
+                                      If lfrm.Controls.ContainsKey("Btn_Ok") Then CType(lfrm.Controls("Btn_Ok"), Button).PerformClick() Else lfrm.DialogResult = DialogResult.OK
                                   Next
                               End Sub
         ltmr.Start()
@@ -197,7 +197,7 @@ Public Class RegistrationTests
         Dim ldbl_Ids() As Double = {Insert("INSERT INTO tipo_ligacao_interna (sigla, descricao, ativo) VALUES ('D23', 'Delta', 1)", "tipo_ligacao_interna", "D23"),
                                     Insert("INSERT INTO tipo_ligacao_interna (sigla, descricao, ativo) VALUES ('Y23', 'Estrela', 1)", "tipo_ligacao_interna", "Y23"),
                                     Insert("INSERT INTO tipo_ligacao_interna (sigla, descricao, ativo) VALUES ('Z23', 'Zigue', 1)", "tipo_ligacao_interna", "Z23")}
-        Dim ltmr As Timer = Answer(New Queue(Of String))
+        Dim ltmr As Timer = Answer(New Queue(Of String)({"Z23"}))
         Try
             Using lfrm_Main As New Frm_Gerenciador
                 lfrm_Main.Show()
@@ -215,6 +215,10 @@ Public Class RegistrationTests
                 '// O botão de registro anterior do bloco troca o id depois da sigla e da descrição: a descrição acompanha.
                 Click(Fld(f, "Btn_Reg_Ant_Tipo_Ligacao_Interna_Terciario"))
                 Assert.Equal("Delta / Estrela / Estrela", Fld(f, "Txt_Descricao").Text)
+                '// Escolhido na pesquisa do botão do bloco, o bloco qualificado se preenche e a descrição o acompanha.
+                Tool(f, "Novo")
+                Click(Fld(f, "Btn_Localiza_Tipo_Ligacao_Interna_Secundario"))
+                Assert.Equal("Zigue|Z23", Fld(f, "Txt_Descricao").Text & "|" & Fld(f, "Txt_Sg_Tipo_Ligacao_Interna_Secundario").Text)
             End Using
         Finally
             ltmr.Stop()
