@@ -302,7 +302,7 @@ Partial Public Module Clas_Objetos
         Dim lobj_Table As Object = If(Valid_Schema_Warehouse(lstr_Table), Integracao.BD_Almox & "." & lstr_Suffix.ToLower, If(Is_Cep_Table(lstr_Table), Split_Name(lstr_Table)(1),
                                       If(Valid_Table_Life(lstr_Suffix), Integracao.BD_Vida & "." & lstr_Table, lstr_Table)))
         Dim lbln_Column As Boolean = Form_Owner.GetType.GetMethods.Any(Function(m) m.Name = CO_Method_Search_Default_Sub_Tables AndAlso m.GetParameters.Length > 2)
-        Dim larr_Args() As Object = If(lstr_Suffix.ToLower = lstr_Table OrElse Valid_Schema_Warehouse(lstr_Table), {lobj_Table}, If(lbln_Column, {lobj_Table, "Txt_Id_" & lstr_Suffix}, {If(lobj_Table.ToString = lstr_Table, lstr_Suffix, lobj_Table)}))
+        Dim larr_Args() As Object = If(lstr_Suffix.ToLower = lstr_Table OrElse Valid_Schema_Warehouse(lstr_Table), {lobj_Table}, If(lbln_Column, {lobj_Table, "Txt_Id_" & lstr_Suffix}, {If(lobj_Table.ToString = lstr_Table, lstr_Suffix.ToLower, lobj_Table)}))
         '//O id escolhido vai para a caixa do id do bloco antes da chamada de volta (há janelas que o leem de lá)
         Clas_Pesquisa.Show_Search(Form_Owner, CO_Method_Search_Default_Sub_Tables, lstr_Table, lstr_Where, DataBase, larr_Args, pId_Box:=Find_Control(Form_Owner, "Txt_Id_" & lstr_Suffix))
     End Sub
