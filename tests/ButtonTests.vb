@@ -32,29 +32,10 @@ Public Class ButtonTests
         iobj_Owner.Close()
     End Sub
 
-    Private Shared Function Db(pSql As String, ParamArray pValues() As Object) As Object
-        Dim lrs As New ADODB.Recordset
-        Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues)
-        Return lrs.ToDataTable().Rows(0)(0)
-    End Function
-
-    Private Shared Function Add(pTable As String, ParamArray pPairs() As Object) As Double
-        Dim lCols As New List(Of String), lVals As New List(Of Object)
-        For lI As Integer = 0 To pPairs.Length - 1 Step 2
-            lCols.Add("`" & CStr(pPairs(lI)) & "`") : lVals.Add(pPairs(lI + 1))
-        Next
-        Clas_MySQL.Execute_Parameters("INSERT INTO `" & pTable & "` (" & String.Join(",", lCols) & ") VALUES (" & String.Join(",", lCols.Select(Function(c) "?")) & ")", lVals.ToArray())
-        Return CDbl(Db("SELECT LAST_INSERT_ID()"))
-    End Function
-
     Private Function Open(pName As String) As Form
         Mod_Forms.Call_Form(iobj_Owner, New Button With {.Name = "Btn_Cadastro_" & pName}, New Clas_Forms.Call_Forms)
         Application.DoEvents()
         Return iobj_Owner.OwnedForms.Last
-    End Function
-
-    Private Shared Function Fld(pForm As Form, pName As String) As Control
-        Return pForm.Controls.Find(pName, True)(0)
     End Function
 
     '// Clica no botão de uma barra da janela, achado pelo nome.
@@ -73,13 +54,6 @@ Public Class ButtonTests
 
     Private Shared Sub Raise(pControl As Control, pEvent As String, Optional pArgs As EventArgs = Nothing)
         pControl.GetType.GetMethod(pEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pControl, {If(pArgs, EventArgs.Empty)})
-    End Sub
-
-    '// Como o usuário: entra na caixa, digita e sai dela.
-    Private Shared Sub Type(pBox As Control, pText As Object)
-        Raise(pBox, "OnGotFocus")
-        pBox.Text = CStr(pText)
-        Raise(pBox, "OnLostFocus")
     End Sub
 
     Private Shared Function Ids(pTable As DataTable, Optional pColumn As String = "id") As Double()

@@ -38,20 +38,10 @@ Public Class MenuTests
         Return iobj_Main.OwnedForms.Last
     End Function
 
-    Private Shared Function Fld(pForm As Form, pName As String) As Control
-        Return pForm.Controls.Find(pName, True)(0)
-    End Function
-
     Private Shared Sub Leave(pBox As Control, pText As String)
         pBox.Text = pText
         GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pBox, {EventArgs.Empty})
     End Sub
-
-    Private Shared Function Db(pSql As String, ParamArray pValues() As Object) As Object
-        Dim lrs As New ADODB.Recordset
-        Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues)
-        Return lrs.ToDataTable().Rows(0)(0)
-    End Function
 
     <Fact>
     Public Sub Dmv_Lookup_Windows_Open_Directly_And_Comutacao_Leaves_Janelas_When_Closed()

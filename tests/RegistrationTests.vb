@@ -6,12 +6,6 @@ Imports Falcon_Sup
 '// entrada), os totais por grupo de tensão da lista de unidades consumidoras e a auto descrição do tipo de ligação.
 Public Class RegistrationTests
 
-    Private Shared Function Db(pSql As String, ParamArray pValues() As Object) As Object
-        Dim lrs As New ADODB.Recordset
-        Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues)
-        Return lrs.ToDataTable().Rows(0)(0)
-    End Function
-
     '// Linha nova com sigla própria; as de execuções anteriores com a mesma sigla ficam inativas (os ids voltam quando
     '// outro teste esvazia a tabela: as linhas filhas de antes são apagadas pelos testes).
     Private Shared Function Insert(pSql As String, pTable As String, pSigla As String) As Double
@@ -37,10 +31,6 @@ Public Class RegistrationTests
     Private Shared Function Open(pMain As Frm_Gerenciador, pName As String) As Form
         CType(pMain.MainMenuStrip.Items(0), ToolStripMenuItem).DropDownItems("Btn_Cadastro_" & pName).PerformClick()
         Return pMain.OwnedForms.Last
-    End Function
-
-    Private Shared Function Fld(pForm As Form, pName As String) As Control
-        Return pForm.Controls.Find(pName, True)(0)
     End Function
 
     Private Shared Sub Tool(pForm As Form, pItem As String)

@@ -25,31 +25,9 @@ Public Class SearchTests
         ltmr.Start()
     End Sub
 
-    Private Shared Function Db(pSql As String, ParamArray pValues() As Object) As Object
-        Dim lrs As New ADODB.Recordset
-        Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues)
-        Return lrs.ToDataTable().Rows(0)(0)
-    End Function
-
-    Private Shared Function Add(pTable As String, ParamArray pPairs() As Object) As Double
-        Dim lCols As New List(Of String), lVals As New List(Of Object)
-        For lI As Integer = 0 To pPairs.Length - 1 Step 2
-            lCols.Add("`" & CStr(pPairs(lI)) & "`") : lVals.Add(pPairs(lI + 1))
-        Next
-        Clas_MySQL.Execute_Parameters("INSERT INTO " & pTable & " (" & String.Join(",", lCols) & ") VALUES (" & String.Join(",", lCols.Select(Function(c) "?")) & ")", lVals.ToArray())
-        Return CDbl(Db("SELECT LAST_INSERT_ID()"))
-    End Function
-
     Private Shared Function Ctrl(f As Form, pName As String) As Control
         Return f.Controls.Find(pName, True)(0)
     End Function
-
-    '// Como o usuário: entra na caixa, digita e sai dela.
-    Private Shared Sub Type(pBox As Control, pText As Object)
-        GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pBox, {EventArgs.Empty})
-        pBox.Text = CStr(pText)
-        GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pBox, {EventArgs.Empty})
-    End Sub
 
     '// Resposta à janela de pesquisa: filtra pelo texto, guarda os ids listados e escolhe a linha atual.
     Private Sub Choose_In_Search(pFilter As String, pListed As List(Of Double))

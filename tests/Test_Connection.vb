@@ -41,11 +41,16 @@ Friend Module Test_Connection
     End Function
 
     '// Como o usuário: entra na caixa, digita e sai dela.
-    Friend Sub Type(pBox As TextBox, pText As Object)
+    Friend Sub Type(pBox As Control, pText As Object)
         GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pBox, {EventArgs.Empty})
         pBox.Text = CStr(pText)
         GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pBox, {EventArgs.Empty})
     End Sub
+
+    '// O controle da janela, achado pelo nome.
+    Friend Function Fld(pForm As Form, pName As String) As Control
+        Return pForm.Controls.Find(pName, True)(0)
+    End Function
 
     '// Período do patrimônio de 2024 (mais as colunas dadas em pPairs) com a ordem pModel-1 do modelo pModel na região 1.
     Friend Function Pat(pModel As String, ParamArray pPairs() As Object) As Double
