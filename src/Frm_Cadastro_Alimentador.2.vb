@@ -65,11 +65,8 @@ Partial Public Class Frm_Cadastro_Alimentador
             End If
         End If
 
-        'Cria uma thread em segundo plano para carregar as outras coisas no form
-        Dim thr_Thread As New System.Threading.Thread(AddressOf Initialize_Controls)
-        ' A background thread does not keep the process alive after the form closes.
-        thr_Thread.IsBackground = True
-        thr_Thread.Start()
+        'Carrega as outras coisas no form na thread da interface
+        Call Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
