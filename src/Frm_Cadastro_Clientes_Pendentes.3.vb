@@ -197,7 +197,7 @@ Partial Public Class Frm_Cadastro_Clientes_Pendentes
             Else
                 MessageBox.Show(Message_Dmv_Period_Date_Patrimony,
                                 Clas_Main.Default_MessageBox_System,
-                                MessageBoxButtons.YesNo,
+                                MessageBoxButtons.OK,
                                 MessageBoxIcon.Error)
             End If
         Else
