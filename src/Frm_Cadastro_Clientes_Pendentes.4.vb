@@ -145,7 +145,10 @@ Partial Public Class Frm_Cadastro_Clientes_Pendentes
                                         ' current withdrawal id and description.
                                         frm_Saida_Almox = New Falcon_Sys.Frm_Seleciona_Saida_Almox(dbl_Id_os_fatd, int_Id_sub_os_fatd, dbl_Id_seq_fatd, dbl_Id_saida_almox, str_Ds_Saida_Almox)
 
-                                        If frm_Saida_Almox.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                                        Dim dlg_Saida_Almox As Windows.Forms.DialogResult = frm_Saida_Almox.ShowDialog(Me)
+                                        frm_Saida_Almox.Dispose()
+
+                                        If dlg_Saida_Almox = Windows.Forms.DialogResult.OK Then
                                             ' The confirmed withdrawal is read back from this
                                             ' form's Txt_Id_Saida_Almox and Txt_Ds_Saida_Almox,
                                             ' not from frm_Saida_Almox. The value passed on is
@@ -515,7 +518,10 @@ Partial Public Class Frm_Cadastro_Clientes_Pendentes
 
                                         frm_Saida_Almox = New Falcon_Sys.Frm_Seleciona_Saida_Almox(dbl_Id_os_fatd, int_Id_sub_os_fatd, dbl_Id_seq_fatd, dbl_Id_saida_almox, str_Ds_Saida_Almox)
 
-                                        If frm_Saida_Almox.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                                        Dim dlg_Saida_Almox As Windows.Forms.DialogResult = frm_Saida_Almox.ShowDialog(Me)
+                                        frm_Saida_Almox.Dispose()
+
+                                        If dlg_Saida_Almox = Windows.Forms.DialogResult.OK Then
                                             dbl_Id_saida_almox = IIf(IsNumeric(Txt_Id_Saida_Almox.Text) = True, Txt_Id_Saida_Almox.Text, 0)
                                             str_Ds_Saida_Almox = Txt_Ds_Saida_Almox.Text.Trim
                                         Else
@@ -822,7 +828,10 @@ Partial Public Class Frm_Cadastro_Clientes_Pendentes
 
                                     frm_Saida_Almox = New Falcon_Sys.Frm_Seleciona_Saida_Almox(dbl_Id_os_fatd, int_Id_sub_os_fatd, dbl_Id_seq_fatd, dbl_Id_saida_almox, str_Ds_Saida_Almox)
 
-                                    If frm_Saida_Almox.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                                    Dim dlg_Saida_Almox As Windows.Forms.DialogResult = frm_Saida_Almox.ShowDialog(Me)
+                                    frm_Saida_Almox.Dispose()
+
+                                    If dlg_Saida_Almox = Windows.Forms.DialogResult.OK Then
                                         dbl_Id_saida_almox = IIf(IsNumeric(Txt_Id_Saida_Almox.Text) = True, Txt_Id_Saida_Almox.Text, 0)
                                         str_Ds_Saida_Almox = Txt_Ds_Saida_Almox.Text.Trim
                                     Else
@@ -928,7 +937,10 @@ Partial Public Class Frm_Cadastro_Clientes_Pendentes
                                 ' service-drop change.
                                 frm_Saida_Almox = New Falcon_Sys.Frm_Seleciona_Saida_Almox(dbl_Id_os_fatd, int_Id_sub_os_fatd, dbl_Id_seq_fatd, dbl_Id_saida_almox, str_Ds_Saida_Almox)
 
-                                If frm_Saida_Almox.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                                Dim dlg_Saida_Almox As Windows.Forms.DialogResult = frm_Saida_Almox.ShowDialog(Me)
+                                frm_Saida_Almox.Dispose()
+
+                                If dlg_Saida_Almox = Windows.Forms.DialogResult.OK Then
                                     dbl_Id_saida_almox = IIf(IsNumeric(Txt_Id_Saida_Almox.Text) = True, Txt_Id_Saida_Almox.Text, 0)
                                     str_Ds_Saida_Almox = Txt_Ds_Saida_Almox.Text.Trim
                                 Else
