@@ -7,7 +7,6 @@ Imports Falcon_Dic.Mod_Query
 Imports Falcon_Rel.mod_Impressao
 Imports Falcon_Sup.Clas_Main
 Imports Falcon_Sup.Mod_Head
-Imports System.Threading
 
 Partial Public Class Frm_Cadastro_Condutor_Isolacao
 
@@ -27,7 +26,7 @@ Partial Public Class Frm_Cadastro_Condutor_Isolacao
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' Filled by Initialize_Controls on the background thread and passed to Mod_Query.Search by
+    ''' Filled by Initialize_Controls in the constructor and passed to Mod_Query.Search by
     ''' Localizar.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
@@ -59,12 +58,9 @@ Partial Public Class Frm_Cadastro_Condutor_Isolacao
 
         End If
 
-        ' The field list for searches is built on a background thread so the constructor returns
-        ' without waiting. IsBackground keeps that thread from holding the process open once the
-        ' forms close.
-        Dim Start As New Thread(AddressOf Me.Initialize_Controls)
-        Start.IsBackground = True
-        Start.Start()
+        ' The field list for searches is built on the UI thread before the form loads, so
+        ' Localizar always receives the complete list.
+        Initialize_Controls()
 
     End Sub
 
