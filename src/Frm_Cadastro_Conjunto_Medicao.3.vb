@@ -49,8 +49,6 @@ Partial Public Class Frm_Cadastro_Conjunto_Medicao
         ' An empty view name means "no view", and later lookups fall back to the table.
         If Not Falcon_Dic.Mod_Structure_Table.Valid_Table_Exists(istr_View_Name, "") Then istr_View_Name = String.Empty
 
-        Dim Thr_Initialize_Controls As System.Threading.Thread
-
         If Not IsNothing(Parameters_Forms) Then
             ' IIf evaluates both branches, which is harmless here; a missing value becomes an
             ' empty string.
@@ -64,10 +62,8 @@ Partial Public Class Frm_Cadastro_Conjunto_Medicao
             End If
         End If
 
-        ' Field lookup runs on a background thread so the constructor returns without waiting;
-        ' IsBackground keeps it from holding the process open after the form closes.
-        Thr_Initialize_Controls = New System.Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        Thr_Initialize_Controls.Start()
+        ' Field lookup runs on the UI thread because it reads and formats the form's controls.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
