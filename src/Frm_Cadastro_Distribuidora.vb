@@ -27,7 +27,7 @@ Partial Public Class Frm_Cadastro_Distribuidora
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' This array is filled by the background thread started in New.
+    ''' This array is filled in New.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
 
@@ -61,11 +61,8 @@ Partial Public Class Frm_Cadastro_Distribuidora
             End If
         End If
 
-        ' Localizar reads the array this thread fills. IsBackground keeps the thread from holding
-        ' the process open after the form closes.
-        Dim ThreadFields_Control As System.Threading.Thread = New System.Threading.Thread(AddressOf Initialize_Controls)
-        ThreadFields_Control.IsBackground = True
-        ThreadFields_Control.Start()
+        ' Localizar reads the array filled here, on the thread that owns the controls.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
