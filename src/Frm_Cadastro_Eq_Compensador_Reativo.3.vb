@@ -41,11 +41,8 @@ Partial Public Class Frm_Cadastro_Eq_Compensador_Reativo
             End If
         End If
 
-        ' The constructor does not wait for this thread; IsBackground lets the process exit even
-        ' if it is still running.
-        Dim vThread = New Threading.Thread(AddressOf Me.Initialize_Controls)
-        vThread.IsBackground = True
-        vThread.Start()
+        ' The controls are initialized on the UI thread before the constructor continues.
+        Me.Initialize_Controls()
 
         ' The title suffix is shown only for a project, e.g. " ( Projeto ID: 12 Ordem: 3 - <sigla>
         ' ) ".
