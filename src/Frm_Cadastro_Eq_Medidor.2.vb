@@ -503,7 +503,7 @@ Partial Public Class Frm_Cadastro_Eq_Medidor
         Me.Lbl_Constante_Kw_FP.Name = "Lbl_Constante_Kw_FP"
         Me.Lbl_Constante_Kw_FP.Size = New System.Drawing.Size(61, 15)
         Me.Lbl_Constante_Kw_FP.TabIndex = 8
-        Me.Lbl_Constante_Kw_FP.Text = "kWh (FP)::"
+        Me.Lbl_Constante_Kw_FP.Text = "kW (FP)::"
         Me.Lbl_Constante_Kw_FP.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         'Txt_Constante_Kw_FP
