@@ -1,5 +1,4 @@
 Imports System.ComponentModel
-Imports System.Threading
 Imports Falcon_Dic.Clas_Forms
 Imports Falcon_Dic.Clas_Objetos
 Imports Falcon_Dic.Mod_Structure_Table
@@ -63,12 +62,9 @@ Partial Public Class Frm_Cadastro_Eq_Medidor
             End If
         End If
 
-        ' Initialize_Controls runs while the constructor and Load continue, so both control arrays
-        ' can still be Nothing when Load or an early event reads them. IsBackground keeps this
-        ' thread from holding the process open after the forms close.
-        Dim fthd_Load_Controls As New Thread(AddressOf Me.Initialize_Controls)
-        fthd_Load_Controls.IsBackground = True
-        fthd_Load_Controls.Start()
+        ' Initialize_Controls runs on the UI thread before the constructor continues, so both
+        ' control arrays are set before Load or an early event reads them.
+        Me.Initialize_Controls()
 
         ' The title is built once, only when a project Id is above zero. For project 12 and order
         ' 3 it gets " ( Projeto ID: 12 Ordem: 3 - " plus the sigla of the item type and " ) ".
