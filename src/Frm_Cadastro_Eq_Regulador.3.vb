@@ -1,6 +1,5 @@
 Imports System.ComponentModel
 Imports System.Runtime.InteropServices
-Imports System.Threading
 Imports Falcon_Dic.Clas_Forms
 Imports Falcon_Dic.Clas_Objetos
 Imports Falcon_Sup.Clas_Main
@@ -63,11 +62,9 @@ Partial Public Class Frm_Cadastro_Eq_Regulador
             End If
         End If
 
-        ' Initialize_Controls runs on a background thread and the constructor does not wait for
-        ' it, so the search field arrays can still be Nothing while the title is built and Load
-        ' runs. IsBackground means this thread never keeps the process alive on exit.
-        Dim th_initialize_controls As New Thread(AddressOf Me.Initialize_Controls) With {.IsBackground = True}
-        th_initialize_controls.Start()
+        ' Initialize_Controls runs on the UI thread and completes before the constructor goes on,
+        ' so the search field arrays are set before the title is built and Load runs.
+        Me.Initialize_Controls()
 
         If Me.idbl_Id_Project > 0 Then
             ' The title gets the project context only when a project Id is present. For example,
