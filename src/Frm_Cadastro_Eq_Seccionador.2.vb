@@ -44,21 +44,18 @@ Partial Public Class Frm_Cadastro_Eq_Seccionador
         ' icls_Parameters_Forms is still Nothing here when no parameters were passed.
         Me.Text += Clas_Objetos.Get_Title_Project_In_Form(icls_Parameters_Forms)
 
-        'Inicializando todos os campos de pesquisa
-        Dim Func_Fields_Control_Search As New Threading.Thread(AddressOf Initialize_Controls)
-        ' As a background thread it does not keep the process alive if the form closes first.
-        Func_Fields_Control_Search.IsBackground = True
-        Func_Fields_Control_Search.Start()
+        'Inicializando todos os campos de pesquisa, na thread da tela
+        Initialize_Controls()
 
-        ' This flag is set back right after the thread starts, without waiting for it, so the
-        ' search fields may still be unset when the constructor returns.
+        ' This flag is set back after Initialize_Controls has finished, so the search fields are
+        ' set when the constructor returns.
         ibln_control_search = True
 
     End Sub
 
 
     ''' <summary>
-    ''' This runs on a worker thread, so both control arrays stay Nothing until it finishes.
+    ''' This runs on the UI thread from the constructor, so both control arrays are set before Load.
     ''' </summary>
     Private Sub Initialize_Controls()
 
