@@ -139,6 +139,7 @@ Partial Public Class Frm_Cadastro_Eq_Seccionador
                     'Inicializa Valores Padrao
                     Txt_Id_Un_Seccionador.Text = CStr(CO_Id_Without_Connector)
                     Txt_Id_Un_Seccionador.Enabled = True
+                    Txt_Id_Un_Seccionador.ReadOnly = False
                     Txt_Id_Un_Seccionador.TabStop = True
                     Btn_Localiza_Un_Seccionador.Enabled = True
                     Btn_Reg_Pri_Un_Seccionador.Enabled = True
@@ -268,7 +269,7 @@ Partial Public Class Frm_Cadastro_Eq_Seccionador
     ''' </summary>
     Private Sub Frm_Cadastro_Eq_Seccionador_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         'Remove  Formulario Controle Do ToolBar
-        If Not Owner Is Nothing Then
+        If Not Owner Is Nothing AndAlso Not IsNothing(icls_Parameters_Forms) Then
             If Not icls_Parameters_Forms.Method_Exclude_Form_List Is Nothing Then
                 ' Late-bound call. The owner must have a public method with this name that takes
                 ' this form, or it fails at run time. A blank name skips the call.
