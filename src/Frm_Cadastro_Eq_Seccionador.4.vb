@@ -279,7 +279,7 @@ Partial Public Class Frm_Cadastro_Eq_Seccionador
             lcls_button_Cad.Dt_Movimento = icls_Parameters_Forms.Dt_Movimento
         End If
 
-        lcls_button_Cad.Criterion_Owner = Get_Criterion_Eq_Transformador_Search_Sub_Tables(Me, sender)
+        lcls_button_Cad.Criterion_Owner = Get_Criterion_Eq_Disconnector_Search_Sub_Tables(Me, sender)
 
         Call_Form(Me, sender, lcls_button_Cad)
     End Sub
