@@ -3,7 +3,6 @@ Imports Falcon_Dic.Clas_Objetos
 Imports Falcon_Sup.Clas_Atributos
 Imports Falcon_Dic.Mod_Structure_Table
 Imports Falcon_Sup
-Imports System.Threading
 
 Partial Public Class Frm_Cadastro_Eq_Transformador
     Inherits System.Windows.Forms.Form
@@ -42,11 +41,8 @@ Partial Public Class Frm_Cadastro_Eq_Transformador
             End If
         End If
         Me.Text += Get_Title_Project_In_Form(Me.icls_Parameters_Forms)
-        ' Field setup runs on its own thread, so the constructor returns without waiting for it.
-        Dim ctrl_Initialize_Controls As New Thread(AddressOf Initialize_Controls)
-        ' As a background thread it does not keep the application running on exit.
-        ctrl_Initialize_Controls.IsBackground = True
-        ctrl_Initialize_Controls.Start()
+        ' Field setup runs on the UI thread and finishes before the constructor returns.
+        Call Initialize_Controls()
         Me.ibln_control_search = True
     End Sub
 
