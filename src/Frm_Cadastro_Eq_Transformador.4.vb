@@ -107,6 +107,7 @@ Partial Public Class Frm_Cadastro_Eq_Transformador
                         'Equipment
                         Txt_Id_Un_Transformador.Text = "0"
                         Txt_Id_Un_Transformador.Enabled = True
+                        Txt_Id_Un_Transformador.ReadOnly = False
                         Txt_Id_Un_Transformador.TabStop = True
                         Btn_Localiza_Un_Transformador.Enabled = True
                         Btn_Reg_Pri_Un_Transformador.Enabled = True
