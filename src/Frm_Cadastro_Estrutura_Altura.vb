@@ -6,7 +6,6 @@ Imports Falcon_Dic.Mod_Structure_Table
 Imports Falcon_Sup.Clas_Main
 Imports Falcon_Sup.Mod_Head
 Imports Falcon_Rel.mod_Impressao
-Imports System.Threading
 
 ''' <summary>
 ''' Entry form for structure heights. Table and view names come from the form name, and the
@@ -32,7 +31,7 @@ Partial Public Class Frm_Cadastro_Estrutura_Altura
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' Filled by the background thread started in New, not on the UI thread.
+    ''' Filled in New, on the UI thread.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
 
@@ -61,11 +60,9 @@ Partial Public Class Frm_Cadastro_Estrutura_Altura
             End If
         End If
 
-        ' IsBackground lets the process exit even if this thread has not finished.
-        Dim Thr_init_controls As New Thread(AddressOf Initialize_Controls) With {
-            .IsBackground = True
-        }
-        Thr_init_controls.Start()
+        ' Runs on the UI thread, since it reads and formats the form's controls, and it finishes
+        ' before Load can search.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
