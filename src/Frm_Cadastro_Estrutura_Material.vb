@@ -52,15 +52,10 @@ Partial Public Class Frm_Cadastro_Estrutura_Material
         End If
 
 
-        ' The constructor does not wait for this thread, so ICtrl_Fields_Control_Search stays
-        ' Nothing until Initialize_Controls finishes. Localizar passes that field to Search,
-        ' including the first call from Load when an Id was given. Being a background thread, it
-        ' does not keep the process alive.
-        Dim thread As New Threading.Thread(AddressOf Initialize_Controls) With {
-                .IsBackground = True
-            }
-
-        thread.Start()
+        ' Initialize_Controls runs here on the UI thread, so ICtrl_Fields_Control_Search is
+        ' filled before Localizar passes that field to Search, including the first call from Load
+        ' when an Id was given.
+        Initialize_Controls()
 
 
     End Sub
