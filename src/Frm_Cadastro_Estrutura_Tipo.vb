@@ -66,11 +66,9 @@ Partial Public Class Frm_Cadastro_Estrutura_Tipo
 
         End If
 
-        ' The search-field list is filled on a background thread, so ICtrl_Fields_Control_Search
-        ' stays Nothing until Initialize_Controls has finished. Nothing in this class waits for it
-        ' before Localizar uses the field.
-        Dim trd_Threadfield = New System.Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        trd_Threadfield.Start()
+        ' The search-field list is filled here on the UI thread, so ICtrl_Fields_Control_Search
+        ' is set before Load or Localizar uses it.
+        Initialize_Controls()
 
     End Sub
 #End Region
