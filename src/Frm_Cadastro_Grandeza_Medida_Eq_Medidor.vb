@@ -34,7 +34,7 @@ Partial Public Class Frm_Cadastro_Grandeza_Medida_Eq_Medidor
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' Filled by the background thread started in the constructor.
+    ''' Filled by Initialize_Controls, called in the constructor.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
 #End Region
@@ -77,17 +77,14 @@ Partial Public Class Frm_Cadastro_Grandeza_Medida_Eq_Medidor
             End If
         End If
 
-        'Cria a thread para subir as variaveis globais
-        Dim thrRoutine As New Threading.Thread(AddressOf Initialize_Controls)
-        ' The search field list is filled on this thread while the constructor returns.
-        ' IsBackground stops it from keeping the process alive at exit.
-        thrRoutine.IsBackground = True 'add background
-        thrRoutine.Start() 'start up
+        'Sobe as variaveis globais
+        ' The search field list is filled here on the UI thread, before Load calls Localizar.
+        Initialize_Controls()
 
     End Sub
 
     ''' <summary>
-    ''' Inícia os componentes do Form por thread, para melhorar a velocidade de carregamento dos forms
+    ''' Inícia os componentes do Form
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub Initialize_Controls()
