@@ -1,7 +1,6 @@
 Imports Falcon_Dic.Clas_Forms
 Imports Falcon_Sup
 Imports Falcon_Dic
-Imports System.Threading
 
 Partial Public Class Frm_Cadastro_Interrupcao_Assimetrica
 
@@ -48,13 +47,10 @@ Partial Public Class Frm_Cadastro_Interrupcao_Assimetrica
             End If
         End If
 
-        'Iniciando a Thread que preenche os fields do form.
-        Dim dThread_Initialize As New Thread(AddressOf Initialize_Controls)
-        ' Background treatment by invoking the Thread constructor.
-        dThread_Initialize.IsBackground = True
-        ' Builds ICtrl_Fields_Control_Search off the UI thread; Localizar passes that array to
-        ' Mod_Query.Search.
-        dThread_Initialize.Start()
+        'Preenchendo os fields do form.
+        ' Builds ICtrl_Fields_Control_Search on the UI thread before Load; Localizar passes that
+        ' array to Mod_Query.Search.
+        Initialize_Controls()
     End Sub 'New
 
     'Responsável por Criar e Preencher as Controls que serão usadas na pesquisa
