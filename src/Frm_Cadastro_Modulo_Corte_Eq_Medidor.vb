@@ -51,12 +51,9 @@ Partial Public Class Frm_Cadastro_Modulo_Corte_Eq_Medidor
                 Rule_Inicialize_Tools_Bars_Criterion_Onwer(Me.Tsp_Barra_Opcoes, istr_Criterion_Owner)
             End If
         End If
-        ' Builds the searchable field list on a background thread so construction does not wait
-        ' for it. Localizar passes the resulting array to Search.
-        Dim Threads_Initialize_Controls As System.Threading.Thread '- - - Variável para processamento de Thread
-        Threads_Initialize_Controls = New System.Threading.Thread(AddressOf Initialize_Controls)
-        Threads_Initialize_Controls.IsBackground = True
-        Threads_Initialize_Controls.Start()
+        ' Builds the searchable field list on the UI thread during construction, so it is ready
+        ' before Load. Localizar passes the resulting array to Search.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
