@@ -60,12 +60,9 @@ Partial Public Class Frm_Cadastro_Modulo_Display_Eq_Medidor
             End If
         End If
 
-        ' This background thread builds the field list that Localizar passes to Search. It is not
-        ' joined before Load runs.
-        Dim th As New System.Threading.Thread(AddressOf Initialize_Controls) With {
-            .IsBackground = True
-        }
-        th.Start()
+        ' This call builds, on the UI thread, the field list that Localizar passes to Search, so
+        ' it is ready before Load runs.
+        Initialize_Controls()
     End Sub
 
 #End Region
