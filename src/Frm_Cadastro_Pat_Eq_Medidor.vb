@@ -11,6 +11,7 @@ Partial Public Class Frm_Cadastro_Pat_Eq_Medidor
     Private istr_modelo_ordem_bd_vida As String = String.Empty
     Private istr_cod_ordem_bd_vida As String = String.Empty
     Private istr_sub_ordem_bd_vida As String = String.Empty
+    Private ibln_confirmado As Boolean = False
     ''' <summary>
     ''' Method_Owner names a method on the owner form that is called late-bound with this form as
     ''' its only argument. A wrong name fails only at run time.
@@ -68,10 +69,10 @@ Partial Public Class Frm_Cadastro_Pat_Eq_Medidor
     End Sub
     Private Sub Frm_Cadastro_Pat_Eq_Medidor_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Antes de fechar
-        If Me.Owner IsNot Nothing Then
+        If Me.Owner IsNot Nothing AndAlso ibln_confirmado Then
             If istr_method_owner.Trim.Length > 0 Then
-                ' The owner method also runs on every close, including Escape and the window's
-                ' close box, and on save and delete. Only the form itself is passed, so nothing in
+                ' The owner method also runs on close once a save or delete has run, and on save
+                ' and delete. Only the form itself is passed, so nothing in
                 ' the call says which action fired.
                 CallByName(Me.Owner, istr_method_owner, CallType.Method, Me)
             End If
@@ -119,6 +120,7 @@ Partial Public Class Frm_Cadastro_Pat_Eq_Medidor
             ' day carried over from idte_inicio also counts. For example, with 01/03 to 31/03,
             ' 31/03 passes and 01/04 is rejected.
             If Me.Dtp_Dt_Imobilizacao.Value >= idte_inicio AndAlso Not (Me.Dtp_Dt_Imobilizacao.Value > idte_termino) Then
+                ibln_confirmado = True
                 If Me.Owner IsNot Nothing Then
                     If istr_method_owner.Trim.Length > 0 Then
                         CallByName(Me.Owner, istr_method_owner, CallType.Method, Me)
@@ -130,6 +132,7 @@ Partial Public Class Frm_Cadastro_Pat_Eq_Medidor
             End If
         Else
             If Me.Dtp_Dt_Desativacao.Value >= idte_inicio AndAlso Not (Me.Dtp_Dt_Desativacao.Value > idte_termino) Then
+                ibln_confirmado = True
                 If Me.Owner IsNot Nothing Then
                     If istr_method_owner.Trim.Length > 0 Then
                         CallByName(Me.Owner, istr_method_owner, CallType.Method, Me)
@@ -143,6 +146,7 @@ Partial Public Class Frm_Cadastro_Pat_Eq_Medidor
     End Sub
 
     Private Sub Tsp_Barra_Opcoes_Tsb_Excluir_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Excluir.Click
+        ibln_confirmado = True
         If Me.Owner IsNot Nothing Then
             If istr_method_owner.Trim.Length > 0 Then
                 CallByName(Me.Owner, istr_method_owner, CallType.Method, Me)
