@@ -64,13 +64,9 @@ Partial Public Class Frm_Cadastro_Perdas_Trafo
         End If
 
         'Mapeamento dos controles
-        Dim therad_Initialize_Controls As New System.Threading.Thread(AddressOf Initialize_Controls)
-        ' Background thread, so an unfinished mapping never keeps the process alive after the
-        ' forms close.
-        therad_Initialize_Controls.IsBackground = True
-        ' Localizar reads ICtrl_Fields_Control_Search, which this thread fills. It stays Nothing
-        ' until Get_Fields_Control returns.
-        therad_Initialize_Controls.Start()
+        ' Runs on the UI thread before Load. Localizar reads ICtrl_Fields_Control_Search, which
+        ' this call fills.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
