@@ -34,13 +34,9 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Estais
             End If
         End If
 
-        ' Initialize_Controls runs on a background thread, so ICtrl_Fields_Control_Search stays
-        ' Nothing until it finishes. Localizar passes whatever the field holds at the moment it is
-        ' called, including from Load. IsBackground lets the process exit without waiting for this
-        ' thread.
-        Dim Thread_Carrega_Campos_Controle As New System.Threading.Thread(AddressOf Initialize_Controls)
-        Thread_Carrega_Campos_Controle.IsBackground = True
-        Thread_Carrega_Campos_Controle.Start()
+        ' Initialize_Controls runs on the UI thread before the form loads, so
+        ' ICtrl_Fields_Control_Search is filled by the time Localizar is called, including from Load.
+        Initialize_Controls()
 
     End Sub
 
