@@ -39,7 +39,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Protecao
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' Filled by Initialize_Controls on a background thread and passed to Mod_Query.Search by
+    ''' Filled by Initialize_Controls in the constructor and passed to Mod_Query.Search by
     ''' Localizar.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
@@ -54,8 +54,6 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Protecao
     ''' name is cleared when that view does not exist.
     ''' </summary>
     Public Sub New(Optional Parameters_Forms As Falcon_Dic.Clas_Forms.Call_Forms = Nothing)
-
-        Dim IThread_Control_Search As System.Threading.Thread
 
         Me.InitializeComponent()
 
@@ -93,13 +91,8 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Protecao
 
         End If
 
-        '* Carrega o Controle de Pesquisa em Background
-        IThread_Control_Search = New System.Threading.Thread(New System.Threading.ThreadStart(AddressOf Initialize_Controls)) With {
-            .IsBackground = True
-        }
-        ' IsBackground keeps this thread from holding the process open after the application
-        ' exits.
-        IThread_Control_Search.Start()
+        '* Carrega o Controle de Pesquisa na thread da tela, antes do Load
+        Call Initialize_Controls()
 
     End Sub
 
