@@ -37,12 +37,9 @@ Partial Public Class Frm_Cadastro_Pn_Grupo_Estruturas
                 Clas_Objetos.Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner) 'Ativa as barras de ferramentas mas apenas com alguns botões de procura ativados.
             End If
         End If
-        ' Localizar passes ICtrl_Fields_Control_Search to Mod_Query.Search, and this background
-        ' thread is the only place that assigns it, so the field stays Nothing until the thread
-        ' has run.
-        Dim th_Initializate_Controls As New Threading.Thread(AddressOf Initialize_Controls) 'Cria um objeto que direciona para execução a Sub start
-        th_Initializate_Controls.IsBackground = True 'Não Prende a Thread dentro do gerenciador de tarefas
-        th_Initializate_Controls.Start()
+        ' Localizar passes ICtrl_Fields_Control_Search to Mod_Query.Search, and Initialize_Controls
+        ' is the only place that assigns it, so it runs here on the UI thread before Load.
+        Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
         ' The table name is stored wrapped in backticks for SQL use, so they are stripped before
