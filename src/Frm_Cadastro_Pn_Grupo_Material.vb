@@ -87,12 +87,9 @@ Partial Public Class Frm_Cadastro_Pn_Grupo_Material
         '
         ' Inicializa os controles da tela 
         '
-        Dim Thr_Initialize_Controls As New Threading.Thread(AddressOf Initialize_Controls)
-        ' As a background thread it cannot keep the process alive after the forms close.
-        Thr_Initialize_Controls.IsBackground = True
-        ' Localizar passes ICtrl_Fields_Control_Search to Search. That array stays Nothing until
-        ' this thread has finished filling it.
-        Thr_Initialize_Controls.Start()
+        ' Localizar passes ICtrl_Fields_Control_Search to Search. That array is filled here, on
+        ' the UI thread, before Load runs.
+        Initialize_Controls()
     End Sub
 #End Region
 
