@@ -77,10 +77,9 @@ Partial Public Class Frm_Cadastro_Pn_Unidade_Material
         End If
 
         'Inicializa controles - Nao mexer
-        Dim codigo As New Threading.Thread(AddressOf Me.Initialize_Controls) With {.IsBackground = True}
-        ' The constructor does not wait for this thread, so ICtrl_Fields_Control_Search stays
-        ' Nothing until Initialize_Controls finishes.
-        codigo.Start()
+        ' Runs on the UI thread before Load, so ICtrl_Fields_Control_Search is ready for
+        ' Localizar.
+        Me.Initialize_Controls()
 
     End Sub
 
