@@ -624,9 +624,8 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel
         ' Id 0 opens the structure form without a record. The notable point is carried only by the
         ' criterion.
         pobj_parameters.Id = 0
-        ' Txt_Id must hold a number here. A blank box makes CDbl throw InvalidCastException,
-        ' unlike the other handlers, which fall back to 0.
-        pobj_parameters.Criterion_Owner = Falcon_Dic.Mod_Business_Rules.Get_Criterion_Notable_Point_Strucutre(CDbl(Me.Txt_Id.Text))
+        ' A blank or non-numeric id falls back to 0, as in the other handlers.
+        pobj_parameters.Criterion_Owner = Falcon_Dic.Mod_Business_Rules.Get_Criterion_Notable_Point_Strucutre(Convert.ToDouble(IIf(IsNumeric(Me.Txt_Id.Text) = True, Me.Txt_Id.Text, 0)))
         Call Mod_Forms.Call_Form(Me, sender, pobj_parameters)
 
     End Sub
