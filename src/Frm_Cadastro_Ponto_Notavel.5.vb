@@ -272,7 +272,7 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel
                     End If
                 End If
             ElseIf e.KeyCode = Keys.C Then
-                System.Windows.Forms.Clipboard.SetText(sender.Text)
+                If sender.Text.ToString.Length > 0 Then System.Windows.Forms.Clipboard.SetText(sender.Text)
             End If
         End If
     End Sub
@@ -311,7 +311,9 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel
         ' Only for a new record does the immobilization date follow the install date. Localizar
         ' clears ibln_ctrl_new and disables both pickers.
         If ibln_ctrl_new Then
+            RemoveHandler Dtp_Dt_Imobilizacao.ValueChanged, AddressOf DateTimePicker_MudaFoco_Automatico_ValueChanged
             Dtp_Dt_Imobilizacao.Value = Dtp_Dt_Instalacao.Value
+            AddHandler Dtp_Dt_Imobilizacao.ValueChanged, AddressOf DateTimePicker_MudaFoco_Automatico_ValueChanged
         End If
     End Sub
 
@@ -357,10 +359,10 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel
         Dim str_return As String = String.Empty
 
         With Dwg_Ponto_Notavel_Estruturas
-            ' The structure acronym comes from the row at index 1. With fewer than two rows the
-            ' result is an empty string.
-            If .Rows.Count > 1 Then
-                str_return = .Rows(1).Cells("sg_pn_estruturas").Value
+            ' The structure acronym comes from the first row. With no rows the result is an
+            ' empty string.
+            If .Rows.Count > 0 Then
+                str_return = .Rows(0).Cells("sg_pn_estruturas").Value
             End If
         End With
 
