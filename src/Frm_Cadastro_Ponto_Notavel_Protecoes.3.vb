@@ -225,7 +225,7 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel_Protecoes
                     End If
                 End If
             Else
-                If e.KeyCode = Keys.C Then
+                If e.KeyCode = Keys.C AndAlso sender.Text.ToString.Length > 0 Then
                     Clipboard.SetText(sender.Text)
                 End If
             End If
