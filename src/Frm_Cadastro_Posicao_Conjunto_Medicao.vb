@@ -46,11 +46,9 @@ Partial Public Class Frm_Cadastro_Posicao_Conjunto_Medicao
         End If
 
         'prepara vetor com dos controles que serão usados na  localização 
-        Dim Thr_Inicialize_Ctrls As Threading.Thread = New Threading.Thread(AddressOf Initialize_Controls)
-        ' ICtrl_Fields_Control_Search stays Nothing until this thread finishes, and Localizar
-        ' hands that field to Search as it stands at that moment. IsBackground lets the process
-        ' end without waiting for the thread.
-        Thr_Inicialize_Ctrls.IsBackground = True : Thr_Inicialize_Ctrls.Start()
+        ' ICtrl_Fields_Control_Search is filled here on the UI thread, before Load can call
+        ' Localizar, which hands that field to Search.
+        Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
         ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
@@ -75,11 +73,11 @@ Partial Public Class Frm_Cadastro_Posicao_Conjunto_Medicao
         Else
             Txt_Id.Enabled = False
         End If
+        'carrega ícone de sinaleiras (imagens)
+        Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.Resources.ResourceManager, "sinal_")
         If idbl_Ctrl_Ids > 0 Then
             Localizar(idbl_Ctrl_Ids, CO_Navigate_Broad)
         End If
-        'carrega ícone de sinaleiras (imagens)
-        Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.Resources.ResourceManager, "sinal_")
     End Sub
     Private Sub Frm_Cadastro_Posicao_Conjunto_Medicao_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         'Passa o foco ao form pai desde que não seja frm_list
