@@ -1,4 +1,3 @@
-Imports System.Threading
 Imports Falcon_Dic
 Imports Falcon_Dic.Clas_Forms
 Imports Falcon_Dic.Clas_Objetos
@@ -37,13 +36,10 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Compensador_Reativo
             End If
         End If
         'labels de informações
-        Dim thdProcess As Thread
-        ' Localizar hands ICtrl_Fields_Control_Search to Search, so this background fill must
+        ' Localizar hands ICtrl_Fields_Control_Search to Search, so this fill must
         ' finish before the first lookup. Load may call Localizar right away when an Id was passed
         ' in.
-        thdProcess = New Thread(AddressOf Initialize_Controls)
-        thdProcess.IsBackground = True
-        thdProcess.Start()
+        Call Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
@@ -68,11 +64,11 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Compensador_Reativo
         Else
             Txt_Id.Enabled = False
         End If
+        'carrega os simbolos da sinaleira
+        Call Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
         If idbl_Ctrl_Ids > 0 Then
             Call Localizar(idbl_Ctrl_Ids, CO_Navigate_Broad)
         End If
-        'carrega os simbolos da sinaleira
-        Call Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
     End Sub
 
     Private Sub Frm_Cadastro_Posicao_Eq_Compensador_Reativo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
