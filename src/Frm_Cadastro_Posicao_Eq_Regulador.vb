@@ -44,7 +44,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Regulador
     Private istr_Table_Name As String = String.Empty 'Nome da Tabela
     Private istr_View_Name As String = String.Empty  'Nome da Visão
     ''' <summary>
-    ''' Filled by Initialize_Controls on the background thread started in the constructor, and
+    ''' Filled by Initialize_Controls, called from the constructor, and
     ''' passed to Search by Localizar.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing  'Array dos Objetos tipo Campo para efetuar pesquisa 
@@ -94,11 +94,8 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Regulador
         End If
 
         '***** Inicializa Controles 
-        Dim thrItem As New System.Threading.Thread(AddressOf Initialize_Controls)
-        ' A background thread does not keep the process alive if the form closes before the thread
-        ' finishes.
-        thrItem.IsBackground = True
-        thrItem.Start()
+        ' Runs on the UI thread so the field array is ready before Load searches.
+        Call Initialize_Controls()
 
     End Sub
 
@@ -107,8 +104,8 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Regulador
 #Region " Inicialização Thread "
 
     ''' <summary>
-    ''' Runs off the UI thread. It passes the name without backticks and prefers the view over the
-    ''' table.
+    ''' Runs on the UI thread from the constructor. It passes the name without backticks and prefers
+    ''' the view over the table.
     ''' </summary>
     Private Sub Initialize_Controls()
 
@@ -124,7 +121,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Regulador
     ''' <summary>
     ''' Centres the form on list-type owners and then shifts it 30 pixels down. With no criterion
     ''' owner, the toolbar takes its normal state. With one, Txt_Id is locked. When an id was passed
-    ''' in, the record is searched broadly before the symbol images are loaded.
+    ''' in, the record is searched broadly after the symbol images are loaded.
     ''' </summary>
     Private Sub Frm_Cadastro_Posicao_Eq_Regulador_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
 
@@ -161,6 +158,9 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Regulador
 
         End If
 
+        '***** Carrega Imagem de Simbolo da Sinaleira
+        Call Load_Image_In_ComboBox(Me.Cbx_Imagem_Key, Me.Igl_Sinaleira, My.Resources.Resources.ResourceManager, "sinal_")
+
         '***** Inicia Pesquisa Direta
         If Me.idbl_Ctrl_Ids > 0 Then
 
@@ -168,9 +168,6 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Regulador
             Call Localizar(Me.idbl_Ctrl_Ids, CO_Navigate_Broad)
 
         End If
-
-        '***** Carrega Imagem de Simbolo da Sinaleira
-        Call Load_Image_In_ComboBox(Me.Cbx_Imagem_Key, Me.Igl_Sinaleira, My.Resources.Resources.ResourceManager, "sinal_")
 
     End Sub
 
