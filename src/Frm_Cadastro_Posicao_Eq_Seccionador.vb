@@ -45,12 +45,9 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Seccionador
             End If
         End If
 
-        ' The field list that Localizar passes to Search is built on this background thread, so
-        ' the constructor returns without waiting. IsBackground keeps the thread from holding the
-        ' process open on exit.
-        Dim thr_Inicialize_Controls As New Threading.Thread(AddressOf Initialize_Controls)
-        thr_Inicialize_Controls.IsBackground = True
-        thr_Inicialize_Controls.Start()
+        ' The field list that Localizar passes to Search is built here on the UI thread, so it
+        ' is ready before Load searches.
+        Call Initialize_Controls()
 
     End Sub
 
@@ -78,12 +75,12 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Seccionador
             Me.Txt_Id.Enabled = False
         End If
 
-        ' The search runs before the symbol combo is filled just below.
+        Call Falcon_Sup.Mod_Head.Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.Resources.ResourceManager, "sinal_")
+
+        ' The search runs after the symbol combo is filled just above.
         If idbl_Ctrl_Ids > 0 Then
             Call Localizar(idbl_Ctrl_Ids, Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
         End If
-
-        Call Falcon_Sup.Mod_Head.Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.Resources.ResourceManager, "sinal_")
 
     End Sub
 
