@@ -1,4 +1,3 @@
-Imports System.Threading
 Imports Falcon_Dic.Clas_Forms
 Imports Falcon_Sup.Mod_Head
 Imports Falcon_Dic.Clas_Objetos
@@ -35,7 +34,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Transformador
     Dim istr_Table_Name As String = String.Empty
     Dim istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' Stays Nothing until the background thread started in New assigns it. Localizar passes it to
+    ''' Stays Nothing until Initialize_Controls, called in New, assigns it. Localizar passes it to
     ''' Search.
     ''' </summary>
     Dim ICtrl_Fields_Control_Search() As Control = Nothing
@@ -80,10 +79,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Transformador
         End If
         '
         'Chamada dos procedimentos de carregamento dos controles do formulário
-        Dim thr_Controls As New Thread(AddressOf Initialize_Controls)
-        ' A background thread does not keep the process alive after the form closes.
-        thr_Controls.IsBackground = True
-        thr_Controls.Start()
+        Initialize_Controls()
         '
     End Sub
 
@@ -113,10 +109,10 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Transformador
             Txt_Id.Enabled = False
         End If
         '
+        Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
+        '
         'Se foi mandado algum id (código) como parâmetro
         If idbl_Ctrl_Ids > 0 Then Localizar(idbl_Ctrl_Ids, CO_Navigate_Broad)
-        '
-        Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
     End Sub
 
     Private Sub Frm_Cadastro_Posicao_Eq_Transformador_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
