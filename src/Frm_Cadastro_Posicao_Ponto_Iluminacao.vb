@@ -47,12 +47,9 @@ Partial Public Class Frm_Cadastro_Posicao_Ponto_Iluminacao
                 Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner)
             End If
         End If
-        ' The field-control list is built on a background thread so the constructor does not wait
-        ' for it. Localizar reads ICtrl_Fields_Control_Search, which this thread assigns.
-        Dim processar As New Threading.Thread(AddressOf Initialize_Controls)
-        ' A background thread does not keep the process alive after the form closes.
-        processar.IsBackground = True
-        processar.Start()
+        ' The field-control list is built here on the UI thread, before Load. Localizar reads
+        ' ICtrl_Fields_Control_Search, which this call assigns.
+        Initialize_Controls()
 
     End Sub
 
@@ -79,10 +76,10 @@ Partial Public Class Frm_Cadastro_Posicao_Ponto_Iluminacao
         Else
             Txt_Id.Enabled = False
         End If
+        Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
+
         'Localiza o registro caso exista.
         If idbl_Ctrl_Ids > 0 Then Localizar(idbl_Ctrl_Ids, Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
-
-        Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
 
     End Sub
 
