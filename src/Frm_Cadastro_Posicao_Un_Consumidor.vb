@@ -65,12 +65,11 @@ Partial Public Class Frm_Cadastro_Posicao_Un_Consumidor
                 Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner)
             End If
         End If
-        'Carrega em paralelo os campos usados na pesquisa do formulário
-        Dim Thread_Control As New Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        Thread_Control.Start()
+        'Carrega os campos usados na pesquisa do formulário, antes do Load
+        Initialize_Controls()
     End Sub
     ''' <summary>
-    ''' Runs on the background thread started in the constructor and assigns the control list that
+    ''' Runs on the UI thread, called from the constructor, and assigns the control list that
     ''' Localizar passes to Search, based on the view when one exists, otherwise the table.
     ''' </summary>
     Private Sub Initialize_Controls()
@@ -101,11 +100,11 @@ Partial Public Class Frm_Cadastro_Posicao_Un_Consumidor
             Txt_Id.Enabled = False
         End If
 
+        'Inicializa os combo simbolos
+        Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
         If idbl_Ctrl_Ids > 0 Then
             Localizar(idbl_Ctrl_Ids)
         End If
-        'Inicializa os combo simbolos
-        Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
     End Sub
     Private Sub Frm_Cadastro_Posicao_Un_Consumidor_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         'Verifica se o formulário tem um owner para enviar o foco
