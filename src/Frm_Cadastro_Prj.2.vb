@@ -52,15 +52,8 @@ Partial Public Class Frm_Cadastro_Prj
                 Call Clas_Objetos.Rule_Inicialize_Tools_Bars_Criterion_Onwer(Me.Tsp_Barra_Opcoes, Me.istr_Criterion_Owner)
             End If
         End If
-        'Este Objeto Thread inicializa os contoles da form para pesquisa.
-        Dim thr_Initialize_Controls As New Threading.Thread(AddressOf Me.Initialize_Controls)
-        ' The thread starts when the constructor returns and runs alongside Load, so
-        ' ICtrl_Fields_Control_Search may still be Nothing while Load runs. IsBackground means an
-        ' unfinished thread never keeps the process alive.
-        With thr_Initialize_Controls
-            .IsBackground = True
-            .Start()
-        End With
+        'Inicializa os contoles da form para pesquisa, na thread da interface e antes do Load.
+        Call Me.Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
