@@ -146,12 +146,14 @@ Partial Public Class Frm_Cadastro_Prj
         ' each one.
         Me.Tcl_Dados.SuspendLayout()
 
+        Try
         Load_Prj_Ponto_Notavel()
         Load_Prj_Eq_Seccionador()
         Load_Prj_Segmento_Media_Tensao()
         Load_Prj_Eq_Transformador()
         Load_Prj_Segmento_Baixa_Tensao()
 
+        Finally
         Me.Tcl_Dados.ResumeLayout()
 
         If FRM_Aguarde IsNot Nothing Then
@@ -159,6 +161,7 @@ Partial Public Class Frm_Cadastro_Prj
             FRM_Aguarde.Close()
 
         End If
+        End Try
 
         FRM_Aguarde = Nothing
 
