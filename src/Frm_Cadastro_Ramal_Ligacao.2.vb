@@ -114,7 +114,7 @@ Partial Public Class Frm_Cadastro_Ramal_Ligacao
                 ' created from a previous one.
                 If CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)) = 0 Then
                     lng_old_id_ramal_ligacao = Get_Value_Field_Id(Owner, "Txt_Id_Ramal_Ligacao_Old")
-                    If Owner.Owner.Name = GetType(Frm_Cadastro_Un_Consumidor).Name Then
+                    If Not Owner.Owner Is Nothing AndAlso Owner.Owner.Name = GetType(Frm_Cadastro_Un_Consumidor).Name Then
                         ' When the movement form was itself opened from a consumer unit, that
                         ' unit's current drop id replaces the owner's old id. The call parameter
                         ' is used only if the id is still zero.
