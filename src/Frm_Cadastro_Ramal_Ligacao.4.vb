@@ -238,7 +238,7 @@ Partial Public Class Frm_Cadastro_Ramal_Ligacao
                 End If
             ElseIf e.KeyCode = Keys.C Then
                 ' Copies the whole text, not just the selection.
-                Clipboard.SetText(sender.Text)
+                If sender.Text.ToString.Length > 0 Then Clipboard.SetText(sender.Text)
             End If
         End If
     End Sub
@@ -246,7 +246,9 @@ Partial Public Class Frm_Cadastro_Ramal_Ligacao
     Private Sub Dtp_Dt_Instalacao_LostFocus(sender As Object, e As System.EventArgs) Handles Dtp_Dt_Instalacao.LostFocus
         If ibln_ctrl_new And ibln_control_search Then
             ' Only for new records does the immobilization date follow the installation date.
+            RemoveHandler Dtp_Dt_Imobilizacao.ValueChanged, AddressOf DateTimePicker_MudaFoco_Automatico_ValueChanged
             Dtp_Dt_Imobilizacao.Value = Dtp_Dt_Instalacao.Value
+            AddHandler Dtp_Dt_Imobilizacao.ValueChanged, AddressOf DateTimePicker_MudaFoco_Automatico_ValueChanged
         End If
     End Sub
 
@@ -254,8 +256,8 @@ Partial Public Class Frm_Cadastro_Ramal_Ligacao
         Dtp_Dt_Desativacao.ValueChanged, Dtp_Dt_Retirado.ValueChanged, Dtp_Dt_Imobilizacao.ValueChanged
         If ibln_control_search Then
             ' Moves the picker to its next date part after each change. Setting Value in code to a
-            ' different date also raises ValueChanged, so the copy into Dtp_Dt_Imobilizacao sends
-            ' this key as well.
+            ' different date also raises ValueChanged; the copy into Dtp_Dt_Imobilizacao detaches
+            ' this handler while it runs.
             SendKeys.Send("{Right}")
         End If
     End Sub
