@@ -103,11 +103,9 @@ Partial Public Class Frm_Cadastro_Relacao_Potencia
 
         End If
 
-        ' Field lookup runs off the UI thread. IsBackground keeps the thread from holding the
-        ' process open after the form closes.
-        Dim __Thread_Initializer As New Threading.Thread(AddressOf Me.Initialize_Controls) With {.IsBackground = True}
-
-        __Thread_Initializer.Start()
+        ' Field lookup runs on the UI thread, so the field list is ready before Load opens a
+        ' record.
+        Call Me.Initialize_Controls()
 
     End Sub
 
