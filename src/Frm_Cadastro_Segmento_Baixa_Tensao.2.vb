@@ -43,15 +43,12 @@ Partial Public Class Frm_Cadastro_Segmento_Baixa_Tensao
         'Adiciona o projeto no titulo do formulário
         Me.Text += Get_Title_Project_In_Form(Me.icls_Parameters_Forms)
 
-        ' Control lookup and decimal formatting run on a background thread, so New returns before
-        ' they finish and ictrl_Fields_Control_Search may still be Nothing when the form first
-        ' shows. IsBackground lets the application exit without waiting for it.
-        Dim t As New System.Threading.Thread(AddressOf Me.Initialize_Controls)
-        t.IsBackground = True
-        t.Start()
+        ' Control lookup and decimal formatting run on the UI thread, so they finish before New
+        ' returns and the form first shows.
+        Me.Initialize_Controls()
 
-        ' Search stays off while the constructor runs and is turned on here, even if
-        ' Initialize_Controls has not finished yet.
+        ' Search stays off while the constructor runs and is turned on here, after
+        ' Initialize_Controls has finished.
         Me.ibln_control_search = True
     End Sub
 
