@@ -219,14 +219,15 @@ Partial Public Class Frm_Cadastro_Segmento_Baixa_Tensao
 
 #Region "Dividir"
     Private Sub Tsp_Barra_Opcoes_Tsb_Dividir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Dividir.Click
-        Dim fo_dividir = New Falcon_Sys.Frm_Divide_Segment_Notable_Point
+        Using fo_dividir = New Falcon_Sys.Frm_Divide_Segment_Notable_Point
 
-        If fo_dividir.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            ' After a confirmed split, the current segment is reloaded and the toolbar is reset
-            ' for the owner criterion.
-            Localizar(Convert.ToDouble(Txt_Id.Text), CO_Navigate_Broad)
-            Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_criterion_owner)
-        End If
+            If fo_dividir.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                ' After a confirmed split, the current segment is reloaded and the toolbar is reset
+                ' for the owner criterion.
+                Localizar(Convert.ToDouble(Txt_Id.Text), CO_Navigate_Broad)
+                Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_criterion_owner)
+            End If
+        End Using
     End Sub
 
 #End Region
@@ -392,7 +393,7 @@ Partial Public Class Frm_Cadastro_Segmento_Baixa_Tensao
 
 #Region "Got Focus"
 
-    Private Sub Txt_Id_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Id_Conjunto_Eletrico.GotFocus, Txt_Id_Tipo_Fase_Conexao.GotFocus, Txt_Id_Alimentador.GotFocus, Txt_Id_Tipo_Jumper_Segmento.GotFocus, Txt_Id_Distribuidora.GotFocus, Txt_Id_Subestacao.GotFocus, Txt_Id_Segmento_Condutor.GotFocus, Txt_Id_Regiao.GotFocus, Txt_Id_Tipo_Natureza_Segmento.GotFocus, Txt_Id_Proprietario.GotFocus, Txt_Id_Un_Transformador.GotFocus, Txt_Id.GotFocus, Txt_Id_Ponto_Notavel_1.GotFocus, Txt_Id_Ponto_Notavel_2.GotFocus, Txt_Id_Un_Seccionador.GotFocus, Txt_Id_Tipo_Instalacao.GotFocus, Txt_Id_Tipo_Fases_Polos.GotFocus, Txt_Id_Tipo_Trecho_Segmento.GotFocus, Txt_Id_Situacao_Segmento_Baixa_Tensao.GotFocus
+    Private Sub Txt_Id_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Id_Conjunto_Eletrico.GotFocus, Txt_Id_Tipo_Fase_Conexao.GotFocus, Txt_Id_Alimentador.GotFocus, Txt_Id_Tipo_Jumper_Segmento.GotFocus, Txt_Id_Distribuidora.GotFocus, Txt_Id_Subestacao.GotFocus, Txt_Id_Segmento_Condutor.GotFocus, Txt_Id_Regiao.GotFocus, Txt_Id_Tipo_Natureza_Segmento.GotFocus, Txt_Id_Proprietario.GotFocus, Txt_Id_Un_Transformador.GotFocus, Txt_Id.GotFocus, Txt_Id_Ponto_Notavel_1.GotFocus, Txt_Id_Ponto_Notavel_2.GotFocus, Txt_Id_Un_Seccionador.GotFocus, Txt_Id_Tipo_Instalacao.GotFocus, Txt_Id_Tipo_Fases_Polos.GotFocus, Txt_Id_Tipo_Trecho_Segmento.GotFocus, Txt_Id_Situacao_Segmento_Baixa_Tensao.GotFocus, Txt_Posicao_1.GotFocus, Txt_Posicao_2.GotFocus
 
         ' Stores the id the box had on entry, which LostFocus uses to detect a change.
         If ibln_control_search Then
