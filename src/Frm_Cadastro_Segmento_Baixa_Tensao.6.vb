@@ -203,6 +203,7 @@ Partial Public Class Frm_Cadastro_Segmento_Baixa_Tensao
                 End If
 
             ElseIf Captura_Button_Owner.Name = Btn_No_Carga.Name Then
+                If Captura_Id_Notable_Point > 0 Then
                 Txt_Id_Ponto_Notavel_2.Text = Captura_Id_Notable_Point
                 NoX_NoY = Get_NoX_NoY_Notable_Point(Captura_Id_Notable_Point)
                 Txt_S_Nox.Text = NoX_NoY(0)
@@ -213,6 +214,7 @@ Partial Public Class Frm_Cadastro_Segmento_Baixa_Tensao
 
                 Search_Sub_Table_LostFocus(Me, Txt_Id_Ponto_Notavel_2, Get_Control_Fields_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2.Name, True, "", True, True, False, False, ""), Get_Criterion_Segmento_Baixa_Tensao_Search_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2), "")
                 Fill_Fields_In_Notable_Point(Txt_Id_Ponto_Notavel_2.Text, Txt_Posicao_2.Text)
+                End If
 
             End If
 
