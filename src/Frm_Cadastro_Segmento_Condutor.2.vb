@@ -3,7 +3,6 @@ Imports Falcon_Dic.Mod_Structure_Table
 Imports Falcon_Dic.Clas_Objetos
 Imports Falcon_Sup
 Imports System.Data.SqlClient
-Imports System.Threading
 Imports System.ComponentModel.BackgroundWorker
 Imports Falcon_Dic.Clas_Forms
 
@@ -39,8 +38,6 @@ Partial Public Class Frm_Cadastro_Segmento_Condutor
         ' table instead.
         If Not Valid_Table_Exists(istr_View_Name, "") Then istr_View_Name = String.Empty
 
-        Dim Thr_Initialize As Thread
-
         If Not IsNothing(Parameters_Forms) Then
             ' Missing values become empty strings, so later string calls on these fields never see
             ' Nothing.
@@ -54,10 +51,9 @@ Partial Public Class Frm_Cadastro_Segmento_Condutor
             End If
         End If
 
-        ' As a background thread, it cannot keep the process alive if the form closes before it
-        ' finishes.
-        Thr_Initialize = New Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        Thr_Initialize.Start()
+        ' Runs on the UI thread before the form is shown, so the controls and field lists are ready
+        ' when form events read them.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
