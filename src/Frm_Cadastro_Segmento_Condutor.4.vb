@@ -319,7 +319,7 @@ Partial Public Class Frm_Cadastro_Segmento_Condutor
 
         'Monta Fase 3
         If Txt_Sg_Condutor_Material_Fase_3.Text.Trim <> "NI" Then
-            If (vstr_fase_3 <> vstr_fase_1) And (vstr_fase_3 = vstr_fase_2) Then
+            If (vstr_fase_3 <> vstr_fase_1) And (vstr_fase_3 <> vstr_fase_2) Then
                 'Monta Fase 3.
                 vstr_linha = vstr_linha & "[1#" & vstr_fase_3 & "]"
             End If
@@ -395,7 +395,7 @@ Partial Public Class Frm_Cadastro_Segmento_Condutor
 
             'Monta Fase 3
             If Txt_Sg_Condutor_Material_Fase_3.Text.Trim <> "NI" Then
-                If (vstr_fase_3 <> vstr_fase_1) And (vstr_fase_3 = vstr_fase_2) Then
+                If (vstr_fase_3 <> vstr_fase_1) And (vstr_fase_3 <> vstr_fase_2) Then
                     'Monta Fase 3.
                     vstr_linha = vstr_linha & "[1#" & vstr_fase_3 & "]"
                 End If
