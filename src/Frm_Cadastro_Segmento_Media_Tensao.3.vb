@@ -93,14 +93,13 @@ Partial Public Class Frm_Cadastro_Segmento_Media_Tensao
         'Defines the text of the Form
         Text += Get_Title_Project_In_Form(icls_Parameters_Forms)
 
-        'Criating a Thread
-        Dim Tcd_Initialize_Controls As New Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        ' The constructor does not wait for this thread, so New can return and the form can show
-        ' before the search fields and decimal formats are set up.
-        Tcd_Initialize_Controls.Start()
+        'Initializing the controls
+        ' This runs on the UI thread and finishes before New returns, so the search fields and
+        ' decimal formats are set up before the form can show.
+        Call Initialize_Controls()
 
-        ' This is set back to True as soon as the thread starts, not when Initialize_Controls
-        ' finishes, so it does not mean the search fields are ready.
+        ' This is set back to True after Initialize_Controls finishes, so the search fields are
+        ' ready by then.
         ibln_control_search = True
 
     End Sub
