@@ -240,14 +240,16 @@ Partial Public Class Frm_Cadastro_Segmento_Media_Tensao
 
     Private Sub Tsp_Barra_Opcoes_Tsb_Dividir_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Dividir.Click
 
-        If New Falcon_Sys.Frm_Divide_Segment_Notable_Point().ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+        Using lfrm_divide As New Falcon_Sys.Frm_Divide_Segment_Notable_Point()
+            If lfrm_divide.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
-            ' The current record is reloaded after a split so the changed segment is shown, and
-            ' the toolbar is set up again for the owner criterion.
-            Call Me.Localizar(CType(Me.Txt_Id.Text, Double), CO_Navigate_Broad)
-            Call Rule_Inicialize_Tools_Bars_Criterion_Onwer(Me.Tsp_Barra_Opcoes, Me.istr_criterion_owner)
+                ' The current record is reloaded after a split so the changed segment is shown, and
+                ' the toolbar is set up again for the owner criterion.
+                Call Me.Localizar(CType(Me.Txt_Id.Text, Double), CO_Navigate_Broad)
+                Call Rule_Inicialize_Tools_Bars_Criterion_Onwer(Me.Tsp_Barra_Opcoes, Me.istr_criterion_owner)
 
-        End If
+            End If
+        End Using
 
     End Sub
     '<- FINAL 
@@ -530,6 +532,7 @@ Partial Public Class Frm_Cadastro_Segmento_Media_Tensao
                                                                           Txt_Id_Tipo_Natureza_Segmento.GotFocus, Txt_Id_Situacao_Segmento_Media_Tensao.GotFocus,
                                                                           Txt_Id_Un_Seccionador.GotFocus, Txt_Id_Segmento_Condutor.GotFocus,
                                                                           Txt_Id_Ponto_Notavel_2.GotFocus, Txt_Id_Ponto_Notavel_1.GotFocus, Txt_Id_Tipo_Fases_Polos.GotFocus,
+                                                                          Txt_Posicao_1.GotFocus, Txt_Posicao_2.GotFocus,
                                                                           Txt_Id_Distribuidora.GotFocus
 
         If Me.ibln_control_search Then
