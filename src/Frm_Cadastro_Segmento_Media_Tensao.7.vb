@@ -219,8 +219,9 @@ Partial Public Class Frm_Cadastro_Segmento_Media_Tensao
                 ' Captura do No Carga
             ElseIf (Captura_Button_Owner.Name = Btn_No_Carga.Name) Then
 
-                ' The load node is filled whatever Captura_Id_Notable_Point holds, including 0,
+                ' The load node changes only for a positive Captura_Id_Notable_Point,
                 ' and its coordinates come from that lookup.
+                If (Captura_Id_Notable_Point > 0) Then
                 Txt_Id_Ponto_Notavel_2.Text = Captura_Id_Notable_Point
                 NoX_NoY = Get_NoX_NoY_Notable_Point(Captura_Id_Notable_Point)
 
@@ -242,6 +243,7 @@ Partial Public Class Frm_Cadastro_Segmento_Media_Tensao
 
                 ' Iformando o sentido da busca
                 Fill_Fields_In_Notable_Point(Txt_Id_Ponto_Notavel_2.Text, Txt_Posicao_2.Text)
+                End If
             End If
         End If
     End Sub
