@@ -52,13 +52,8 @@ Partial Public Class Frm_Cadastro_Situacao_Conjunto_Medicao
 
         End If
 
-        ' Fills ICtrl_Fields_Control_Search off the UI thread while the form loads.
-        ' IsBackground lets the process exit without waiting for it.
-        Dim thdInitialize_Ctrl As New Threading.Thread(AddressOf Initialize_Controls) With {
-            .IsBackground = True
-        }
-
-        thdInitialize_Ctrl.Start()
+        ' Fills ICtrl_Fields_Control_Search on the UI thread before the form loads.
+        Call Initialize_Controls()
 
     End Sub
 
@@ -149,18 +144,18 @@ Partial Public Class Frm_Cadastro_Situacao_Conjunto_Medicao
 
         'Section of definitions as parameters forms
 
+        ' Fills the symbol list from the resources whose names start with sinal_.
+        Load_Image_In_ComboBox(Me.Cbx_Imagem_Key,
+                               Me.Igl_Sinaleira,
+                               My.Resources.ResourceManager,
+                               "sinal_")
+
         If idbl_Ctrl_Ids > 0 Then
 
             ' A preset id is loaded with the broad navigation type.
             Call Localizar(idbl_Ctrl_Ids, CO_Navigate_Broad)
 
         End If
-
-        ' Fills the symbol list from the resources whose names start with sinal_.
-        Load_Image_In_ComboBox(Me.Cbx_Imagem_Key,
-                               Me.Igl_Sinaleira,
-                               My.Resources.ResourceManager,
-                               "sinal_")
 
     End Sub
 
