@@ -33,13 +33,9 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Medidor
             End If
         End If
 
-        ' The field list for searches is built off the UI thread. IsBackground keeps this thread
-        ' from holding the process open after the last form closes.
-        Dim thrd_Initialisize_Controls As New Threading.Thread(AddressOf Initialize_Controls)
-        With thrd_Initialisize_Controls
-            .IsBackground = True
-            .Start()
-        End With
+        ' The field list for searches is built here on the UI thread, so it is ready before Load
+        ' calls Localizar.
+        Initialize_Controls()
 
     End Sub
 
@@ -102,11 +98,11 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Medidor
             Me.Txt_Id.Enabled = False
         End If
 
-        ' Opens the code passed by the caller.
-        If idbl_Ctrl_Ids > 0 Then Localizar(idbl_Ctrl_Ids, Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
-
         ' Fills the symbol list with the resource images whose names start with "sinal_".
         Falcon_Sup.Mod_Head.Load_Image_In_ComboBox(Me.Cbx_Imagem_Key, Me.Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
+
+        ' Opens the code passed by the caller.
+        If idbl_Ctrl_Ids > 0 Then Localizar(idbl_Ctrl_Ids, Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
 
     End Sub
     Private Sub Frm_Cadastro_Situacao_Eq_Medidor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
