@@ -61,9 +61,7 @@ Partial Public Class Frm_Cadastro_Situacao_Ponto_Notavel
             End If
         End If
         'Método que carrega as variáveis de controles
-        Dim th As New Threading.Thread(AddressOf Initialize_Controls)
-        th.IsBackground = True
-        th.Start()
+        Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
         ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
@@ -85,12 +83,12 @@ Partial Public Class Frm_Cadastro_Situacao_Ponto_Notavel
             ' With a criterion owner the form is tied to one record, so the Id cannot be typed.
             Txt_Id.Enabled = False
         End If
+        'Carregando imagem no combobox.
+        Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
         'Carregando dados quando é chamado algum id.
         If (idbl_Ctrl_Ids > 0) Then
             Localizar(idbl_Ctrl_Ids, CO_Navigate_Broad)
         End If
-        'Carregando imagem no combobox.
-        Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
     End Sub
     Private Sub Frm_Cadastro_Situacao_Ponto_Notavel_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
         If (Not Me.Owner Is Nothing) Then
