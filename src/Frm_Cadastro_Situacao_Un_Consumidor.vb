@@ -54,11 +54,9 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Consumidor
 
         'Buscar todos os campos do formulário para buscas
 
-        Dim Thr_Get_List_FControl As New Threading.Thread(AddressOf Initialize_Controls)
-        ' Background thread, so it never keeps the process alive. Localizar reads
-        ' ICtrl_Fields_Control_Search, which this thread fills.
-        Thr_Get_List_FControl.IsBackground = True
-        Thr_Get_List_FControl.Start()
+        ' Filled here on the form's own thread, before Load, because Localizar reads
+        ' ICtrl_Fields_Control_Search and Get_Fields_Control reads the form's controls.
+        Initialize_Controls()
 
     End Sub
 
@@ -94,11 +92,11 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Consumidor
             Me.Txt_Id.Enabled = False
         End If
 
+        Mod_Head.Load_Image_In_ComboBox(Me.Cbx_Imagem_Key, Me.Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
+
         If idbl_Ctrl_Ids > 0 Then
             Localizar(idbl_Ctrl_Ids, Clas_Objetos.CO_Navigate_Broad)
         End If
-
-        Mod_Head.Load_Image_In_ComboBox(Me.Cbx_Imagem_Key, Me.Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
 
     End Sub
 
