@@ -68,12 +68,9 @@ Partial Public Class Frm_Cadastro_Subestacao
         End If
 
         'Inicializa controles
-        Dim Thread_Carrega_Cb As New System.Threading.Thread(AddressOf Me.Initialize_Controls) With {.IsBackground = True}
-        ' Initialize_Controls runs on a background thread, so it may still be running while the
-        ' form loads, and ICtrl_Fields_Control_Search can still be Nothing at that point.
-        ' IsBackground = True keeps the thread from holding the process open after the forms
-        ' close.
-        Thread_Carrega_Cb.Start()
+        ' Initialize_Controls runs on the UI thread here, so ICtrl_Fields_Control_Search is set
+        ' and the decimal fields are formatted before the form loads.
+        Me.Initialize_Controls()
 
     End Sub
 
