@@ -85,11 +85,9 @@ Partial Public Class Frm_Cadastro_Tipo_Barramento
         End If
 
         ' Inicializa os Controles de Campos do Formulário Para o Pesquisador de Tabelas.
-        Dim Thread_Initialize_Controls As New System.Threading.Thread(AddressOf Initialize_Controls)
-        ' Background, so this thread never keeps the process alive. ICtrl_Fields_Control_Search is
-        ' set when the thread finishes, not when the constructor returns.
-        Thread_Initialize_Controls.IsBackground = True
-        Thread_Initialize_Controls.Start()
+        ' Runs on the UI thread, so ICtrl_Fields_Control_Search is set before the constructor
+        ' returns and before Load calls Localizar.
+        Initialize_Controls()
 
     End Sub
 
