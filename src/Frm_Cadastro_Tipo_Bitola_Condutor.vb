@@ -1,6 +1,5 @@
 #Region "Imports"
 
-Imports System.Threading
 Imports Falcon_Dic.Clas_Forms
 Imports Falcon_Dic.Clas_Objetos
 Imports Falcon_Dic.Clas_Pesquisa
@@ -36,7 +35,7 @@ Partial Public Class Frm_Cadastro_Tipo_Bitola_Condutor
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' Filled by the background thread started in the constructor and passed to Search.
+    ''' Filled in the constructor and passed to Search.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As System.Windows.Forms.Control = Nothing
 
@@ -79,10 +78,8 @@ Partial Public Class Frm_Cadastro_Tipo_Bitola_Condutor
 
         End If
 
-        ' IsBackground keeps this thread from holding the process open if the application exits
-        ' first.
-        Dim task As New Thread(AddressOf Me.Initialize_Controls) With {.IsBackground = True}
-        task.Start()
+        ' Runs on the thread that owns the controls, so the field list is ready before Load.
+        Call Initialize_Controls()
 
     End Sub
 
