@@ -25,7 +25,7 @@ Partial Public Class Frm_Cadastro_Tipo_Braco_Luminaria
     Private istr_View_Name As String = String.Empty
 
     ''' <summary>
-    ''' Assigned by the worker thread started in the constructor.
+    ''' Assigned in the constructor.
     ''' </summary>
     Private ICtrl_Fields_Control_Search As Control() = Nothing
 
@@ -56,12 +56,9 @@ Partial Public Class Frm_Cadastro_Tipo_Braco_Luminaria
             End If
         End If
 
-        ' The field list is built on a worker thread. Localizar passes
-        ' ICtrl_Fields_Control_Search, which stays Nothing until this thread has assigned it.
-        Dim Thread_Initialize_Controls As New System.Threading.Thread(AddressOf Initialize_Controls)
-        ' As a background thread it does not keep the process alive at exit.
-        Thread_Initialize_Controls.IsBackground = True
-        Thread_Initialize_Controls.Start()
+        ' The field list is built on the UI thread before Load, so Localizar always receives
+        ' ICtrl_Fields_Control_Search already assigned.
+        Call Initialize_Controls()
 
     End Sub
 
