@@ -6,7 +6,6 @@ Imports Falcon_Dic.Mod_Structure_Table
 Imports Falcon_Rel.mod_Impressao
 Imports Falcon_Sup.Clas_Main
 Imports Falcon_Sup.Mod_Head
-Imports System.Threading
 
 ''' <summary>
 ''' Maintenance screen for bypass types. It reads from the view when one exists, otherwise from the
@@ -101,15 +100,11 @@ Partial Public Class Frm_Cadastro_Tipo_Bypass
 
         End If
 
-        ' Cria uma nova Thread para que seja possível inicializar o carregamento eventual dos componentes de tela e melhorar o desempenho da execução das informações.
-        ' Se atribui um threading para o método de inicialização da tela.
-        Dim trd_Thread_Form As New Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-
-        ' Initialize_Controls runs on this background thread, so ICtrl_Fields_Control_Search stays
-        ' Nothing until that thread finishes, and Localizar passes that array to Search.
-        ' IsBackground = True means the thread does not keep the process alive after the
-        ' application exits.
-        trd_Thread_Form.Start()
+        ' Inicializa o carregamento dos componentes de tela.
+        ' Executado na própria thread da tela.
+        ' Initialize_Controls runs here on the UI thread, so ICtrl_Fields_Control_Search is filled
+        ' before Load, and Localizar passes that array to Search.
+        Initialize_Controls()
 
     End Sub
 
