@@ -51,7 +51,7 @@ Partial Public Class Frm_Cadastro_Tipo_Capacidade_Interrupcao
     Private istr_View_Name As String = String.Empty
 
     ''' <summary>
-    ''' Stays Nothing until Initialize_Controls has run on its thread.
+    ''' Stays Nothing until Initialize_Controls has run.
     ''' </summary>
     Private ICtrl_Fields_Control_Search As Control() = Nothing
 
@@ -101,11 +101,9 @@ Partial Public Class Frm_Cadastro_Tipo_Capacidade_Interrupcao
 
         End If
 
-        ' The search field list and decimal formats are prepared on a background thread.
-        ' IsBackground keeps this thread from holding the process open after the screen closes.
-        Dim Thr_Lista_Controles_Pesquisa As New Threading.Thread(AddressOf Initialize_Controls)
-        Thr_Lista_Controles_Pesquisa.IsBackground = True
-        Thr_Lista_Controles_Pesquisa.Start()
+        ' The search field list and decimal formats are prepared on the UI thread, before Load
+        ' can call Localizar.
+        Initialize_Controls()
 
     End Sub
 
