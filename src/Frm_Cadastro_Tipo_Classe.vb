@@ -1,7 +1,6 @@
 #Region "Imports"
 Imports Falcon_Dic
 Imports Falcon_Sup
-Imports System.Threading
 
 Imports Falcon_Rel.mod_Impressao
 #End Region
@@ -45,9 +44,8 @@ Partial Public Class Frm_Cadastro_Tipo_Classe
             End If
         End If
         ' Add any initialization after the InitializeComponent() call.
-        Dim trd_Initialize_Controls As New Thread(AddressOf Initialize_Controls)
-        trd_Initialize_Controls.IsBackground = True
-        trd_Initialize_Controls.Start()
+        ' The field list is built here on the UI thread, before Load searches.
+        Initialize_Controls()
 
     End Sub
 
