@@ -60,11 +60,8 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Exatidao
 
         End If
 
-        ' Runs as a background thread, so it does not keep the process alive after the form
-        ' closes.
-        Dim mThread_Initialize_Controls = New System.Threading.Thread(AddressOf Initialize_Controls)
-        mThread_Initialize_Controls.IsBackground = True
-        mThread_Initialize_Controls.Start()
+        ' Runs on the UI thread, so the field list is ready before Load searches.
+        Initialize_Controls()
 
     End Sub
 
