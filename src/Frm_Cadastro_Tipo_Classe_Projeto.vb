@@ -56,11 +56,8 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Projeto
 
         End If
 
-        ' The search field list is filled off the UI thread. IsBackground lets the process exit
-        ' without waiting for this thread.
-        Dim ID_MDI_CHILD As New System.Threading.Thread(AddressOf Initialize_Controls)
-        ID_MDI_CHILD.IsBackground = True
-        ID_MDI_CHILD.Start()
+        ' The search field list is filled on the UI thread, so it is complete before Load runs.
+        Initialize_Controls()
 
     End Sub
 
