@@ -40,12 +40,9 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Tensao
                 Rule_Inicialize_Tools_Bars_Criterion_Onwer(Me.Tsp_Barra_Opcoes, Me.istr_Criterion_Owner)
             End If
         End If
-        ' The field list is built on a background thread. Localizar passes
-        ' ICtrl_Fields_Control_Search as it stands when called. IsBackground stops this thread
-        ' from keeping the process alive after the form closes.
-        Dim task As New System.Threading.Thread(AddressOf Initialize_Controls)
-        task.IsBackground = True
-        task.Start()
+        ' The field list is built on the UI thread before Load runs. Localizar passes
+        ' ICtrl_Fields_Control_Search as it stands when called.
+        Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
         ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
