@@ -36,12 +36,9 @@ Partial Public Class Frm_Cadastro_Tipo_Compensador_Reativo
             End If
         End If
 
-        ' The field-control list is built on a background thread, so the constructor does not wait
-        ' for it. IsBackground keeps the thread from holding the process open when the application
-        ' closes.
-        Dim Handle_Show As New Threading.Thread(AddressOf Initialize_Controls)
-        Handle_Show.IsBackground = True
-        Handle_Show.Start()
+        ' The field-control list is built on the UI thread before the constructor returns, so it is
+        ' ready when Load searches for a record code passed in.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
