@@ -35,11 +35,10 @@ Partial Public Class Frm_Cadastro_Tipo_Composicao_Isoladores
             End If
         End If
 
-        ' Initialize_Controls runs on a background thread and nothing here waits for it, so
-        ' Localizar, including the call from Load, can run before ICtrl_Fields_Control_Search is
-        ' assigned.
-        Dim thr As New System.Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        thr.Start()
+        ' Initialize_Controls runs on the UI thread before the constructor returns, so
+        ' ICtrl_Fields_Control_Search is assigned before Localizar, including the call from Load,
+        ' can run.
+        Me.Initialize_Controls()
     End Sub
 
 
