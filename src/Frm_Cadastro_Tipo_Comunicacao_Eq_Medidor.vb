@@ -26,7 +26,6 @@ Partial Public Class Frm_Cadastro_Tipo_Comunicacao_Eq_Medidor
     Public Sub New(Optional Parameters_Forms As Clas_Forms.Call_Forms = Nothing)
         MyBase.New()
 
-        Dim oThread_Initialize_Controls As Threading.Thread
 
         'Chamada necessária ao Windows Form Designer.
         Me.InitializeComponent()
@@ -55,12 +54,9 @@ Partial Public Class Frm_Cadastro_Tipo_Comunicacao_Eq_Medidor
             End If
         End If
 
-        ' Initialize_Controls runs on a background thread, so ICtrl_Fields_Control_Search stays
-        ' Nothing until that thread finishes. Localizar passes this field to Search.
-        oThread_Initialize_Controls = New Threading.Thread(AddressOf Initialize_Controls)
-        ' As a background thread, it does not keep the process alive after the forms close.
-        oThread_Initialize_Controls.IsBackground = True
-        oThread_Initialize_Controls.Start()
+        ' Initialize_Controls runs on the UI thread here, so ICtrl_Fields_Control_Search is set
+        ' before Load runs. Localizar passes this field to Search.
+        Call Initialize_Controls()
 
     End Sub
 
