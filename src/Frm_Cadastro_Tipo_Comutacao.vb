@@ -51,10 +51,8 @@ Partial Public Class Frm_Cadastro_Tipo_Comutacao
             Me.istr_View_Name = String.Empty
         End If
 
-        '# BACKGROUND INICIALIZAÇÃO DAS PESQUISAS COM CONTROLE DE PESQUISA SELECIONADA
-        Dim oThread As New System.Threading.Thread(AddressOf Initialize_Controls)
-        oThread.IsBackground = True
-        oThread.Start()
+        '# INICIALIZAÇÃO DAS PESQUISAS COM CONTROLE DE PESQUISA SELECIONADA (na thread da tela, antes da pesquisa)
+        Initialize_Controls()
 
         '# Verificação do Id do registro a ser carregado no form
         If Id > 0 Then
