@@ -57,12 +57,9 @@ Partial Public Class Frm_Cadastro_Tipo_Condutor
             End If
         End If
         'Preenche a propriedade com dados da tabela
-        Dim Th_Start As New Threading.Thread(AddressOf Initialize_Controls)
-        ' The field list is built off the UI thread, so the constructor does not wait for it.
-        ' ICtrl_Fields_Control_Search stays Nothing until Initialize_Controls assigns it, and
-        ' Localizar passes whatever it holds at that moment.
-        Th_Start.IsBackground = True
-        Th_Start.Start()
+        ' The field list is built on the UI thread before Load runs, so
+        ' ICtrl_Fields_Control_Search is already assigned when Localizar passes it.
+        Initialize_Controls()
 
     End Sub
     ''' <summary>
