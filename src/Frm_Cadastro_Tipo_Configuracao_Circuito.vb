@@ -48,12 +48,9 @@ Partial Public Class Frm_Cadastro_Tipo_Configuracao_Circuito
             End If
         End If
 
-        ' The searchable control list is built on a background thread, and
-        ' ICtrl_Fields_Control_Search stays Nothing until that thread finishes. IsBackground means
-        ' this thread does not keep the process alive.
-        Dim Thread_Controls As New Threading.Thread(AddressOf Initialize_Controls)
-        Thread_Controls.IsBackground = True
-        Thread_Controls.Start()
+        ' The searchable control list is built here on the UI thread, so
+        ' ICtrl_Fields_Control_Search is ready before Load runs.
+        Initialize_Controls()
     End Sub
 
     ''' <summary>
