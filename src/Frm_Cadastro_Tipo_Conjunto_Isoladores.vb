@@ -43,11 +43,8 @@ Partial Public Class Frm_Cadastro_Tipo_Conjunto_Isoladores
                 Falcon_Dic.Clas_Objetos.Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner)
             End If
         End If
-        ' The field list is built off the UI thread so the constructor does not wait for it.
-        ' IsBackground keeps the thread from holding the process open.
-        Dim oth_Controls As New Threading.Thread(AddressOf Initialize_Controls)
-        oth_Controls.IsBackground = True
-        oth_Controls.Start()
+        ' The field list is built on the UI thread, so it is ready before Load searches with it.
+        Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
         ' Uses the bare view name when the view exists, otherwise the bare table name, with no
