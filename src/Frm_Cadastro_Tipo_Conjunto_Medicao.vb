@@ -1,4 +1,3 @@
-Imports System.Threading
 Imports Falcon_Dic
 Imports Falcon_Rel
 Imports Falcon_Sup
@@ -25,7 +24,7 @@ Partial Public Class Frm_Cadastro_Tipo_Conjunto_Medicao
     Private istr_Table_Name As String = String.Empty                                                                    'Nome da Tabela que não é passado como parâmetro
     Private istr_View_Name As String = String.Empty                                                                     'Nome da View (se tiver) que não é passado como parâmetro
     ''' <summary>
-    ''' Filled by Initialize_Controls on a background thread.
+    ''' Filled by Initialize_Controls in the constructor.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing                                                          'Array para guardar os campos de controle da tabela para realizar as buscas de consulta.
 
@@ -63,11 +62,9 @@ Partial Public Class Frm_Cadastro_Tipo_Conjunto_Medicao
             End If
         End If
 
-        ' The field lookup runs without blocking the constructor. ICtrl_Fields_Control_Search is
-        ' written by this thread and read later by Localizar. IsBackground keeps the thread from
-        ' holding the process open on exit.
-        Dim ithr_loading As New Thread(AddressOf Me.Initialize_Controls) With {.IsBackground = True}                    'Carrega no processo as constantes, para não afetar o carregamento do formulário
-        ithr_loading.Start()                                                                                            'Inicia o processo
+        ' The field lookup runs here, on the UI thread. ICtrl_Fields_Control_Search is written
+        ' before Load, so it is ready when Localizar reads it.
+        Me.Initialize_Controls()                                                                                        'Carrega as constantes antes do carregamento do formulário
 
     End Sub
 
