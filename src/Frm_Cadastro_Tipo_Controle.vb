@@ -53,12 +53,9 @@ Partial Public Class Frm_Cadastro_Tipo_Controle
         End If
 
 
-        ' Field discovery runs on a background thread. Localizar passes
-        ' ICtrl_Fields_Control_Search to Search, so a lookup only sees the field list once this
-        ' thread has assigned it; nothing here waits for it.
-        Dim ThreadControls As New System.Threading.Thread(AddressOf Initialize_Controls)
-        ThreadControls.IsBackground = True
-        ThreadControls.Start()
+        ' Field discovery runs here on the form's own thread. Localizar passes
+        ' ICtrl_Fields_Control_Search to Search, so the field list is assigned before any lookup.
+        Initialize_Controls()
     End Sub
 
 #End Region
