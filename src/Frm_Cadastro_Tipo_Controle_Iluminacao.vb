@@ -32,7 +32,7 @@ Partial Public Class Frm_Cadastro_Tipo_Controle_Iluminacao
     Private istr_View_Name As String = String.Empty
 
     ''' <summary>
-    ''' Filled by Initialize_Controls on the background thread and passed to Search.
+    ''' Filled by Initialize_Controls in the constructor and passed to Search.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
 
@@ -71,9 +71,7 @@ Partial Public Class Frm_Cadastro_Tipo_Controle_Iluminacao
         '-------------------------------------------------------------------------------------
         'Inicializa controles especiais
         '--------------------------------------------------------------------------------------
-        Dim clr_Thread As System.Threading.Thread = New System.Threading.Thread(New System.Threading.ThreadStart(AddressOf Initialize_Controls))
-        clr_Thread.IsBackground = True
-        clr_Thread.Start()
+        Initialize_Controls()
 
     End Sub
 
