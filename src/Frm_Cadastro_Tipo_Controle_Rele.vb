@@ -1,5 +1,3 @@
-Imports System.Threading
-
 Imports Falcon_Dic
 Imports Falcon_Dic.Mod_Query
 Imports Falcon_Dic.Clas_Pesquisa
@@ -59,8 +57,8 @@ Partial Public Class Frm_Cadastro_Tipo_Controle_Rele
         End If
 
         ' Localizar passes ICtrl_Fields_Control_Search to Mod_Query.Search. That array is filled
-        ' by this background thread, not by the constructor.
-        Dim objThread As New Thread(AddressOf Initialize_Controls) : objThread.IsBackground = True : objThread.Start()
+        ' here on the UI thread, before Load runs.
+        Initialize_Controls()
 
     End Sub
 
