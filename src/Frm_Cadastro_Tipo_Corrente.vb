@@ -83,12 +83,9 @@ Partial Public Class Frm_Cadastro_Tipo_Corrente
 
         End If
         
-        ' Initialize_Controls runs on a background thread so the constructor returns without
-        ' waiting for it. ICtrl_Fields_Control_Search stays Nothing until the thread finishes, and
-        ' Localizar passes that array to Search. IsBackground keeps the thread from holding the
-        ' process open at exit.
-        Dim Form_Initialize_Controls As New Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        Form_Initialize_Controls.Start()
+        ' Initialize_Controls runs on the UI thread before the constructor returns, so
+        ' ICtrl_Fields_Control_Search is filled before Localizar passes that array to Search.
+        Initialize_Controls()
         
     End Sub
 
@@ -606,9 +603,9 @@ Partial Public Class Frm_Cadastro_Tipo_Corrente
         Dim str_box As String = Format(CDbl(IIf(IsNumeric(Txt_Valor.Text), Txt_Valor.Text, 0)), "#,##0.00") & " A"
 
         If CDbl(IIf(IsNumeric(Txt_Valor.Text), Txt_Valor.Text, 0)) > 0 Then
-            ' The text is only rewritten when it does not already contain the formatted value, so
+            ' The text is only rewritten when it does not already equal the formatted value, so
             ' repeated calls leave a matching description alone.
-            If Not Txt_Descricao.Text.Contains(str_box) Then Txt_Descricao.Text = str_box
+            If Not Txt_Descricao.Text = str_box Then Txt_Descricao.Text = str_box
         Else
             Txt_Descricao.Text = "Não informado"
         End If
