@@ -50,14 +50,12 @@ Partial Public Class Frm_Cadastro_Tipo_Custos
             End If
         End If
 
-        ' The field list and decimal formats are built on a background thread. Localizar reads
-        ' ICtrl_Fields_Control_Search, which this thread fills, and nothing here waits for it.
-        Dim Thr_thread_initialize_controls As Threading.Thread = New Threading.Thread(AddressOf Initialize_Controls)
-        Thr_thread_initialize_controls.IsBackground = True
+        ' The field list and decimal formats are built here on the form's own thread, before Load
+        ' runs, so Localizar always finds ICtrl_Fields_Control_Search filled.
         '-----------------------------------------------
-        'Starta o codigo no thread
+        'Executa o codigo no thread do formulario
         '-----------------------------------------------
-        Thr_thread_initialize_controls.Start()
+        Initialize_Controls()
     End Sub
 #End Region
 
