@@ -6,7 +6,6 @@ Imports Falcon_Rel.mod_Impressao
 Imports Falcon_Sup.Clas_Main
 Imports Falcon_Sup.Mod_Head
 Imports Falcon_Dic.Clas_Pesquisa
-Imports System.Threading
 
 Partial Public Class Frm_Cadastro_Tipo_Disjuntor
 
@@ -50,12 +49,9 @@ Partial Public Class Frm_Cadastro_Tipo_Disjuntor
 
         End If
 
-        ' The field list is built on a background thread. IsBackground means this thread does not
-        ' keep the process alive after the UI closes.
-        Dim td As New Thread(AddressOf Initialize_Controls)
-
-        td.IsBackground = True
-        td.Start()
+        ' The field list is built here on the UI thread, so it is ready before the Load handler
+        ' searches.
+        Call Initialize_Controls()
 
     End Sub
 
