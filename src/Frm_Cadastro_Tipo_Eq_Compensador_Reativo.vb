@@ -1,5 +1,3 @@
-Imports System.Threading
-
 Imports Falcon_Dic.Clas_Objetos
 Imports Falcon_Dic.Clas_Forms
 Imports Falcon_Dic.Clas_Pesquisa
@@ -61,11 +59,9 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Compensador_Reativo
         End If
 
         'Iniciando Inicialização de controles do formulário
-        Dim Thread_Initialize_Controls As New Thread(AddressOf Initialize_Controls)
-        ' A background thread cannot keep the process running if the form closes before the
-        ' mapping finishes.
-        Thread_Initialize_Controls.IsBackground = True
-        Thread_Initialize_Controls.Start()
+        ' The mapping runs on the UI thread, so the field list is ready before Load or any search
+        ' uses it.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
