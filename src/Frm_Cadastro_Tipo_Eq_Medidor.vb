@@ -26,7 +26,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Medidor
     Private istr_View_Name As String = String.Empty
 
     ''' <summary>
-    ''' Filled by Initialize_Controls on a background thread and then passed to Search in Localizar.
+    ''' Filled by Initialize_Controls on the UI thread and then passed to Search in Localizar.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
 
@@ -61,9 +61,8 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Medidor
 
         End If
 
-        ' IsBackground lets the process exit without waiting for this thread.
-        Dim Thread_Form_Initialize As New Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        Thread_Form_Initialize.Start()
+        ' Filled here, on the UI thread, so the field list is ready before Load runs its first search.
+        Call Initialize_Controls()
 
     End Sub
     Private Sub Initialize_Controls()
