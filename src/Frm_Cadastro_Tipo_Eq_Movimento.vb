@@ -8,7 +8,6 @@ Imports System.Windows.Forms.MessageBoxDefaultButton
 Imports System.Windows.Forms.MessageBoxIcon
 Imports System.Windows.Forms.DialogResult
 Imports Falcon_Dic.Mod_Query
-Imports System.Threading
 Imports Falcon_Dic.Mod_Structure_Table
 Imports Falcon_Dic.Clas_Pesquisa
 Partial Public Class Frm_Cadastro_Tipo_Eq_Movimento
@@ -50,12 +49,9 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Movimento
             End If
         End If
 
-        ' The field controls are loaded on a background thread so the form can appear sooner.
-        ' Localizar reads ICtrl_Fields_Control_Search, which stays Nothing until this thread has
-        ' assigned it.
-        Dim Thread_Initialize_Controls As New Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-
-        Thread_Initialize_Controls.Start()
+        ' The field controls are loaded on the UI thread before Load runs, because Localizar
+        ' reads ICtrl_Fields_Control_Search.
+        Call Initialize_Controls()
     End Sub
 
     '** Global
@@ -84,7 +80,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Movimento
 
     Private Sub Initialize_Controls()
         'The main objective in this procedure is to load the fields of the table or view for later use of control manipulation, 
-        'Is also guaranteed that the use of threads, the faster assemble the form
+        'It runs on the UI thread so the list is ready before the form loads
 
         '3 Variable for control of the fields of the table selected above
         ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
