@@ -37,11 +37,9 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Partida_Iluminacao
                 Clas_Objetos.Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner)
             End If
         End If
-        ' Fills the control list that Localizar passes to Mod_Query.Search; it runs on a
-        ' background thread so the constructor does not wait for it.
-        Dim Init_Control As New System.Threading.Thread(AddressOf Initialize_Controls)
-        Init_Control.IsBackground = True
-        Init_Control.Start()
+        ' Fills the control list that Localizar passes to Mod_Query.Search; it runs on the
+        ' UI thread so the list is ready before Load can search.
+        Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
         ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
