@@ -8,7 +8,6 @@ Imports Falcon_Rel.mod_Impressao
 Imports Falcon_Sup
 Imports Falcon_Sup.Clas_Main
 Imports Falcon_Sup.Mod_Head
-Imports System.Threading
 
 ''' <summary>
 ''' Data-entry form for regulator equipment types. The table name comes from the form's own Name
@@ -103,22 +102,12 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Regulador
 
         End If
 
-        ' The field collection is filled off the UI thread. ICtrl_Fields_Control_Search stays
-        ' Nothing until Initialize_Controls returns, and Localizar passes whatever it holds at
-        ' that moment to Search, including for the lookup Load makes when an id is passed in.
-        Dim mThread_Controls As Thread
+        ' The field collection is filled here on the UI thread, so ICtrl_Fields_Control_Search is
+        ' ready before Load or Localizar can use it.
 
-        '   Cria a Thread para Carga do Controles
+        '   Carga do Controles
         '
-        mThread_Controls = New Thread(AddressOf Initialize_Controls)
-
-        '   Formata como um Processo Background
-        '
-        mThread_Controls.IsBackground = True
-
-        '   Inicia a Thread
-        '
-        mThread_Controls.Start()
+        Initialize_Controls()
 
     End Sub
 
