@@ -42,11 +42,9 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Seccionador
 
         '_________________________________
         '_______________________________________
-        Dim _Thread_Initialize As New Threading.Thread(AddressOf Initialize_Controls)
-        ' ICtrl_Fields_Control_Search stays Nothing until this thread finishes, and Localizar
-        ' passes it to Search. IsBackground keeps the thread from holding the process open.
-        _Thread_Initialize.IsBackground = True
-        _Thread_Initialize.Start()
+        ' ICtrl_Fields_Control_Search is filled here on the UI thread, before Load runs, and
+        ' Localizar passes it to Search.
+        Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
         ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
