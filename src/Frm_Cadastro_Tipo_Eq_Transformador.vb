@@ -1,5 +1,4 @@
 Imports Falcon_Dic.Clas_Forms
-Imports System.Threading
 Imports Falcon_Dic.Clas_Objetos
 Imports Falcon_Dic.Clas_Pesquisa
 Imports Falcon_Rel.mod_Impressao
@@ -60,12 +59,8 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Transformador
             End If
         End If
 
-        ' The search field list is built off the UI thread so the constructor returns at once.
-        Dim Thread_Initialize_Controls As New Thread(AddressOf Initialize_Controls)
-        ' IsBackground is set so this thread cannot keep the process alive after the window
-        ' closes.
-        Thread_Initialize_Controls.IsBackground = True
-        Thread_Initialize_Controls.Start()
+        ' The search field list is built on the UI thread so it is ready before Load runs a search.
+        Initialize_Controls()
     End Sub
 #End Region
 
