@@ -48,12 +48,9 @@ Partial Public Class Frm_Cadastro_Tipo_Estorno_Dmv
             End If
         End If
 
-        ' The field metadata is read on a background thread, so ICtrl_Fields_Control_Search stays
-        ' Nothing until Initialize_Controls finishes; IsBackground keeps this thread from holding
-        ' the process open on exit.
-        Dim Thread_Load_Controls As New Threading.Thread(AddressOf Initialize_Controls)
-        Thread_Load_Controls.IsBackground = True
-        Thread_Load_Controls.Start()
+        ' The field metadata is read on the UI thread, so ICtrl_Fields_Control_Search is ready
+        ' before Load or any search runs.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
