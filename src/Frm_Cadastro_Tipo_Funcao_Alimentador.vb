@@ -40,10 +40,8 @@ Partial Public Class Frm_Cadastro_Tipo_Funcao_Alimentador
             End If
         End If
 
-        ' Inicializa uma thread para carregar somente os controles de pesquisa
-        Dim oThread As New Threading.Thread(AddressOf Initialize_Controls)
-        oThread.IsBackground = True
-        oThread.Start()
+        ' Carrega somente os controles de pesquisa
+        Call Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
