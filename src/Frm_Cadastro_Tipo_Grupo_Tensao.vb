@@ -54,9 +54,7 @@ Partial Public Class Frm_Cadastro_Tipo_Grupo_Tensao
         End If
 
         'Inicializar os controles do formulário para pesquisa
-        Dim MThread As New Threading.Thread(AddressOf Initialize_Controls)
-        MThread.IsBackground = True
-        MThread.Start()
+        Call Initialize_Controls()
 
     End Sub
 
