@@ -62,11 +62,9 @@ Partial Public Class Frm_Cadastro_Tipo_Instalacao
 
         End If
 
-        ' The field-control lookup runs on a background thread so the constructor returns without
-        ' waiting for it. IsBackground keeps the thread from holding the process open at exit.
-        Dim Trd_Initialize_Controls As New Threading.Thread(AddressOf Initialize_Controls)
-        Trd_Initialize_Controls.IsBackground = True
-        Trd_Initialize_Controls.Start()
+        ' The field-control lookup runs on the UI thread here, so the list is ready before Load
+        ' calls Localizar.
+        Initialize_Controls()
 
     End Sub
 
