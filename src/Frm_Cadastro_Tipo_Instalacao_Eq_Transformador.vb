@@ -74,10 +74,9 @@ Partial Public Class Frm_Cadastro_Tipo_Instalacao_Eq_Transformador
 
         End If
 
-        ' The field list for Search is built off the UI thread and kept in
+        ' The field list for Search is built here on the UI thread and kept in
         ' ICtrl_Fields_Control_Search, which Localizar passes to Search.
-        Dim _Thread_Initialize_Controls As New Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        _Thread_Initialize_Controls.Start()
+        Initialize_Controls()
 
     End Sub
 
