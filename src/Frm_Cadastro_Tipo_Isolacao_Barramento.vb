@@ -26,7 +26,7 @@ Partial Public Class Frm_Cadastro_Tipo_Isolacao_Barramento
     Private istr_View_Name As String = String.Empty
 
     ''' <summary>
-    ''' Filled by Initialize_Controls on the background thread.
+    ''' Filled by Initialize_Controls from the constructor.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
 
@@ -64,12 +64,9 @@ Partial Public Class Frm_Cadastro_Tipo_Isolacao_Barramento
 
         End If
 
-        ' The field list is built on a background thread so the constructor returns at once;
-        ' ICtrl_Fields_Control_Search stays Nothing until that thread finishes.
-        Dim Thread_Load As System.Threading.Thread
-        Thread_Load = New System.Threading.Thread(New System.Threading.ThreadStart(AddressOf Initialize_Controls))
-        Thread_Load.IsBackground = True
-        Thread_Load.Start()
+        ' The field list is built here, on the UI thread, so ICtrl_Fields_Control_Search is set
+        ' before Load or any navigation can search.
+        Call Initialize_Controls()
 
     End Sub
 
