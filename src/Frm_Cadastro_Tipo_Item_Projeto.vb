@@ -30,7 +30,7 @@ Partial Public Class Frm_Cadastro_Tipo_Item_Projeto
     Private istr_Table_Name As String = String.Empty 'Variável que indica a tabela a ser usada no formulário.
     Private istr_View_Name As String = String.Empty 'Variável que indica a exibição das informações a ser usada no formulário.
     ''' <summary>
-    ''' Filled by the background thread started in New, from the view when it exists, otherwise from
+    ''' Filled in New, from the view when it exists, otherwise from
     ''' the table.
     ''' </summary>
     Private ICtrl_Fields_Control_Search As Control() = Nothing 'Array de controles contendo todos os campos de digitação do formulário
@@ -75,10 +75,8 @@ Partial Public Class Frm_Cadastro_Tipo_Item_Projeto
 
         End If
 
-        ' IsBackground lets the application exit without waiting for this thread.
-        Dim Thr_Initialize_Controls As New Threading.Thread(AddressOf Initialize_Controls)
-        Thr_Initialize_Controls.IsBackground = True
-        Thr_Initialize_Controls.Start()
+        ' Runs on the UI thread so the field array is complete before Load calls Localizar.
+        Call Initialize_Controls()
 
     End Sub
 
