@@ -27,7 +27,7 @@ Partial Public Class Frm_Cadastro_Tipo_Jumper_Segmento
     Private istr_Table_Name As String = String.Empty 'Propriedade do tipo String
     Private istr_View_Name As String = String.Empty 'Propriedade do tipo String
     ''' <summary>
-    ''' This is filled only by Initialize_Controls on the background thread, with the field controls
+    ''' This is filled only by Initialize_Controls, called in the constructor, with the field controls
     ''' of the view, or of the table when no view exists.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
@@ -75,12 +75,10 @@ Partial Public Class Frm_Cadastro_Tipo_Jumper_Segmento
             End If
         End If
 
-        'Thread que inicializa controles importantes para o formulário durante o carregamento.
-        Dim Thread_Initialize_Controls As New System.Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        ' This start has to come after the view check above, because Initialize_Controls reads
-        ' istr_View_Name. IsBackground keeps the thread from holding the process open after the
-        ' form closes.
-        Call Thread_Initialize_Controls.Start()
+        'Inicializa controles importantes para o formulário, na thread da tela, antes do Load.
+        ' This call has to come after the view check above, because Initialize_Controls reads
+        ' istr_View_Name.
+        Call Initialize_Controls()
     End Sub
 
     ''' <summary>
