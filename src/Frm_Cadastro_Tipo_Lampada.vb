@@ -39,7 +39,7 @@ Partial Public Class Frm_Cadastro_Tipo_Lampada
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty '--Nome das Colunas da View.
     ''' <summary>
-    ''' Filled on a background thread started in the constructor and read by Localizar.
+    ''' Filled in the constructor and read by Localizar.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing '-- PAssando para a rotina.
 
@@ -89,10 +89,7 @@ Partial Public Class Frm_Cadastro_Tipo_Lampada
         End If
 
         '-- Inicializando o objeto de busca.
-        Dim oThread_Init_Fields As New Threading.Thread(AddressOf Initialize_Controls)
-        ' Background so the thread cannot keep the process alive after the form is gone.
-        oThread_Init_Fields.IsBackground = True
-        oThread_Init_Fields.Start()
+        Initialize_Controls()
 
     End Sub
 
@@ -141,7 +138,7 @@ Partial Public Class Frm_Cadastro_Tipo_Lampada
 
         End If 'If istr_Criterion_Owner.Trim.Length > 0 Then
 
-        '-- Não deixo a chamada abaixo no Sub New para ela trabalhar em uma thread distinta e acelerar o desenho do programa.
+        '-- Não deixo a chamada abaixo no Sub New para acelerar o desenho do programa.
         If idbl_Ctrl_Ids > 0 Then
             '-- Localizado o registro para trabalha-lo devidamente.
             Localizar(idbl_Ctrl_Ids, CO_Navigate_Broad)
