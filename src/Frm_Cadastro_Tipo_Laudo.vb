@@ -50,12 +50,9 @@ Partial Public Class Frm_Cadastro_Tipo_Laudo
             End If
         End If
 
-        ' Get_Fields_Control runs on a background thread, so the constructor and Load do not wait
-        ' for it. ICtrl_Fields_Control_Search stays Nothing until the thread finishes, and
-        ' Localizar passes whatever value it holds at that moment.
-        Dim thtd_Thread_Fields As New Threading.Thread(AddressOf Me.Initialize_Controls)
-        thtd_Thread_Fields.IsBackground = True
-        thtd_Thread_Fields.Start()
+        ' Get_Fields_Control runs on the UI thread in the constructor, so
+        ' ICtrl_Fields_Control_Search is filled before Load calls Localizar.
+        Call Me.Initialize_Controls()
 
 
     End Sub
