@@ -45,12 +45,9 @@ Partial Public Class Frm_Cadastro_Tipo_Laudo_Destino
                 Clas_Objetos.Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner)
             End If
         End If
-        ' The field list is built on a background thread. Localizar passes
-        ' ICtrl_Fields_Control_Search to Mod_Query.Search. IsBackground keeps this thread from
-        ' holding the process open.
-        Dim IThread_Initialize_Controls As New Threading.Thread(AddressOf Initialize_Controls)
-        IThread_Initialize_Controls.IsBackground = True
-        IThread_Initialize_Controls.Start()
+        ' The field list is built here on the UI thread, before Load runs. Localizar passes
+        ' ICtrl_Fields_Control_Search to Mod_Query.Search.
+        Call Initialize_Controls()
     End Sub
 
 #Region " Thred "
