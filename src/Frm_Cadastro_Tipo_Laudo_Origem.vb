@@ -1,4 +1,3 @@
-Imports System.Threading
 Imports Falcon_Dic
 Imports Falcon_Sup
 Imports Falcon_Rel
@@ -18,7 +17,7 @@ Partial Public Class Frm_Cadastro_Tipo_Laudo_Origem
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' This is filled by Initialize_Controls on the background thread.
+    ''' This is filled by Initialize_Controls in the constructor.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
 
@@ -52,12 +51,9 @@ Partial Public Class Frm_Cadastro_Tipo_Laudo_Origem
 
         End If
 
-        ' Initialize_Controls runs on a background thread, so ICtrl_Fields_Control_Search stays
-        ' Nothing until it returns, and Localizar passes that field to Mod_Query.Search.
-        ' IsBackground lets the process exit without waiting for this thread.
-        Dim thR As New Thread(AddressOf Initialize_Controls)
-        thR.IsBackground = True
-        thR.Start()
+        ' Initialize_Controls runs on the UI thread before Load, so ICtrl_Fields_Control_Search is
+        ' set when Localizar passes that field to Mod_Query.Search.
+        Call Initialize_Controls()
 
     End Sub
     Private Sub Initialize_Controls()
