@@ -68,14 +68,9 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Compensador_Reativo
         ''' Opção:Deixar a bw_global sempre passar o focus para o owner, isso me garante que não deixo form por traz
         '''</remarks>
 
-        Dim Thr_Initialize_Controls As New System.Threading.Thread(AddressOf Initialize_Controls)
-
-        ' A background thread does not keep the process alive if the application exits before the
-        ' field list is built.
-        Thr_Initialize_Controls.IsBackground = True
-        ' Localizar passes ICtrl_Fields_Control_Search to Search, and it stays Nothing until this
-        ' thread has assigned it.
-        Thr_Initialize_Controls.Start()
+        ' Localizar passes ICtrl_Fields_Control_Search to Search, so it is assigned here, on the
+        ' UI thread, before Load runs.
+        Initialize_Controls()
 
     End Sub
 
