@@ -42,7 +42,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna
     Private istr_View_Name As String = String.Empty
 
     ''' <summary>
-    ''' This is filled by Initialize_Controls on a background thread started in the constructor.
+    ''' This is filled by Initialize_Controls, called in the constructor.
     ''' Localizar passes it to Search as the list of controls to populate.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
@@ -90,10 +90,8 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna
             End If
         End If
 
-        ' IsBackground means this thread does not keep the process alive if the application exits
-        ' while it is still running.
-        Dim lo_Thread As New System.Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        lo_Thread.Start()
+        ' The control list is built on the UI thread before Load, so Localizar always has it ready.
+        Call Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
