@@ -1,4 +1,3 @@
-Imports System.Threading
 Imports Falcon_Rel.mod_Impressao
 Imports Falcon_Sup
 Imports Falcon_Sup.Clas_Img
@@ -42,14 +41,12 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna_Transformador
 
     ''' <summary>
     ''' Derives the table and view names from the form name, takes the caller's parameters, and
-    ''' starts loading the field list in the background.
+    ''' loads the field list.
     ''' </summary>
     Public Sub New(Optional ByVal Parameters_Forms As Call_Forms = Nothing)
         ' Esta chamada é exigida designer.
         InitializeComponent()
         ' Adicione qualquer inicialização depois da chamada InitializeComponent().
-
-        Dim ithr_Initialize_Ctrls As Thread
 
         '"Normaliza" o nome da tabela, caso já tenha as aspas inversas nas extremidades, não irá adicionar
         istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString()) & "`"
@@ -75,12 +72,9 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna_Transformador
             End If
         End If
 
-        ' Inicializa a carga dos controles em segundo plano
-        ithr_Initialize_Ctrls = New Thread(AddressOf Initialize_Controls)
-        ' As a background thread it does not keep the application from exiting while the field
-        ' list is still loading.
-        ithr_Initialize_Ctrls.IsBackground = True
-        ithr_Initialize_Ctrls.Start()
+        ' The searchable field list is built before the constructor returns, so
+        ' ICtrl_Fields_Control_Search is set when Load calls Localizar.
+        Initialize_Controls()
     End Sub
 
 #End Region
@@ -90,7 +84,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna_Transformador
     '@Descrição:Localiza os controles mais externos de apresentação de dados
     Private ICtrl_Fields_Control_Search() As System.Windows.Forms.Control = Nothing
     ''' <summary>
-    ''' This runs on the thread started in New. It uses the view when one exists and the table
+    ''' This runs from New. It uses the view when one exists and the table
     ''' otherwise, both without backticks.
     ''' </summary>
     Private Sub Initialize_Controls()
@@ -130,7 +124,9 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna_Transformador
 
         ' Save receives Pbx_Esquema with the record, so whatever picture is shown here goes with
         ' the new record's fields.
+        Dim limg_Anterior As Image = Pbx_Esquema.Image
         Pbx_Esquema.Image = Nothing
+        If limg_Anterior IsNot Nothing Then limg_Anterior.Dispose()
     End Sub
 
 
@@ -687,7 +683,9 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna_Transformador
     Private Sub Ofd_Imagens_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Ofd_Imagens.FileOk
         ' Image.FromFile keeps the file open while the image is in use, so the chosen file stays
         ' locked while it is shown.
+        Dim limg_Anterior As Image = Pbx_Esquema.Image
         Pbx_Esquema.Image = Image.FromFile(Ofd_Imagens.FileName)
+        If limg_Anterior IsNot Nothing Then limg_Anterior.Dispose()
     End Sub
 
     ''' <summary>
