@@ -39,12 +39,9 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Nucleo
             End If
         End If
 
-        ' The field list for searches is built on a background thread, so
-        ' ICtrl_Fields_Control_Search stays Nothing until Initialize_Controls finishes. The
-        ' constructor returns without waiting for it.
-        Dim tha_Initialize_Controls As New Threading.Thread(AddressOf Initialize_Controls)
-        tha_Initialize_Controls.IsBackground = True
-        tha_Initialize_Controls.Start()
+        ' The field list for searches is built here on the UI thread, so
+        ' ICtrl_Fields_Control_Search is ready before Load runs a search.
+        Initialize_Controls()
 
     End Sub
 
