@@ -22,8 +22,8 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
 
 #Region "Construtor"
     ''' <summary>
-    ''' Resolves the table and view names, stores the caller's parameters, then starts the field
-    ''' discovery in the background.
+    ''' Resolves the table and view names, stores the caller's parameters, then runs the field
+    ''' discovery.
     ''' </summary>
     Public Sub New(Optional ByVal Parameters_Forms As Falcon_Dic.Clas_Forms.Call_Forms = Nothing)
 
@@ -47,7 +47,6 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         '-------------------------------------------------------------------------------------------------
         'Evento: Instanciando os Parametros Externos enviados no Load desse Formulário. 
         '-------------------------------------------------------------------------------------------------
-        Dim tMy_Thread As System.Threading.Thread = Nothing
         If Not (IsNothing(Parameters_Forms)) Then
             ' A missing callback name becomes empty, so the Trim calls in FormClosing never see
             ' Nothing.
@@ -67,16 +66,14 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         '-------------------------------------------------------------------------------------------------
         'Evento: Carregando Controles.
         '-------------------------------------------------------------------------------------------------
-        tMy_Thread = New Threading.Thread(AddressOf Initialize_Controls)
-        ' A background thread does not keep the process alive after the last form closes.
-        tMy_Thread.IsBackground = True
-        tMy_Thread.Start()
+        ' Runs on the UI thread, so the field array is ready before Load calls Localizar.
+        Initialize_Controls()
     End Sub
 #End Region
 
 #Region "Métodos Exclusivos do Formulário"
     Private Sub Initialize_Controls()
-        ' Runs on the background thread started in the constructor. It uses the view when one
+        ' Runs on the UI thread, called from the constructor. It uses the view when one
         ' exists and otherwise the table, both without backticks. Localizar passes whatever this
         ' array holds at the time of its call.
         ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), 0, "", False)
