@@ -55,9 +55,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Transformador
         '-----------------------------------------------------------------------------------------------------------------------------------------
         ' Inicializa pesquisa de Controles
         '-----------------------------------------------------------------------------------------------------------------------------------------
-        Dim Thread_Initialize_Controls As New Threading.Thread(AddressOf Initialize_Controls)
-        Thread_Initialize_Controls.IsBackground = True
-        Thread_Initialize_Controls.Start()
+        Initialize_Controls()
 
     End Sub
     Private Sub Initialize_Controls()
