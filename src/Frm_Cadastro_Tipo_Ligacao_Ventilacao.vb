@@ -52,12 +52,9 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Ventilacao
             End If
         End If
 
-        ' The search field list is built on a background thread. Until it finishes,
-        ' ICtrl_Fields_Control_Search stays Nothing, and that is the array Localizar passes to
-        ' Search.
-        Dim Thr_Fields_Control_Search As New System.Threading.Thread(AddressOf Me.Initialize_Controls)
-        Thr_Fields_Control_Search.IsBackground = True
-        Thr_Fields_Control_Search.Start()
+        ' The search field list is built here on the UI thread, so ICtrl_Fields_Control_Search is
+        ' ready before Load, and that is the array Localizar passes to Search.
+        Call Me.Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
