@@ -50,12 +50,9 @@ Partial Public Class Frm_Cadastro_Tipo_Local_Eq_Seccionador
             End If
         End If
 
-        ' Field-to-control lookup runs on a background thread so the constructor returns without
-        ' waiting for it; Localizar passes its result to Search.
-        Dim Thrd_Initialize_Controls As New Threading.Thread(AddressOf Initialize_Controls) With {
-            .IsBackground = True
-        }
-        Thrd_Initialize_Controls.Start()
+        ' Field-to-control lookup runs on the UI thread before the constructor returns; Localizar
+        ' passes its result to Search.
+        Initialize_Controls()
 
     End Sub
 
