@@ -39,11 +39,9 @@ Partial Public Class Frm_Cadastro_Tipo_Local_Instalacao
                 Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner)
             End If
         End If
-        ' The search field list is built on a background thread. Localizar passes
-        ' ICtrl_Fields_Control_Search to Search, and it stays Nothing until this thread has run.
-        Dim IThread_Method As New System.Threading.Thread(AddressOf Initialize_Controls)
-        IThread_Method.IsBackground = True
-        IThread_Method.Start()
+        ' The search field list is built here on the UI thread. Localizar passes
+        ' ICtrl_Fields_Control_Search to Search, and it is set before Load runs.
+        Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
         ' Backticks are stripped here, and the view is preferred over the table when it exists.
