@@ -68,15 +68,13 @@ Partial Public Class Frm_Cadastro_Tipo_Luminaria
             End If
         End If
 
-        'Inicializa a thread de controle dos objetos
-        Dim _Thread_Collection_Components As New Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        ' The thread is a background one, so it never keeps the process alive.
-        ' ICtrl_Fields_Control_Search stays Nothing until Initialize_Controls has assigned it, and
-        ' Localizar passes that field straight to the search.
-        _Thread_Collection_Components.Start()
+        'Inicializa o mapeamento dos controles na thread da interface
+        ' ICtrl_Fields_Control_Search is assigned here, before Load, and Localizar passes that
+        ' field straight to the search.
+        Initialize_Controls()
     End Sub
 
-    'Procedimento que é chamado assíncronamente do construtor para guardar os dados de cada controle com referenciência a base de dados
+    'Procedimento que é chamado do construtor para guardar os dados de cada controle com referenciência a base de dados
     Private Sub Initialize_Controls()
         ' The name is passed without backticks, unlike in the query calls.
         ICtrl_Fields_Control_Search = _
