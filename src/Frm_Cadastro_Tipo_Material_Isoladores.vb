@@ -46,10 +46,8 @@ Partial Public Class Frm_Cadastro_Tipo_Material_Isoladores
             End If
         End If
         'Alimenta os campos do form para pesquisa
-        Dim thidCtrls As New Threading.Thread(AddressOf Initialize_Controls)
-        ' A background thread does not keep the process alive if the form closes before it ends.
-        thidCtrls.IsBackground = True
-        thidCtrls.Start()
+        ' Runs on the UI thread so the field list is ready before Load calls Localizar.
+        Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
         ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
