@@ -72,14 +72,8 @@ Partial Public Class Frm_Cadastro_Tipo_Meio_Isolante
         End If
 
 
-        ' Create a new thread
-        Dim thrIntialize As New Threading.Thread(AddressOf Initialize_Controls)
-        ' This is a background thread, so it will not keep the process alive. It is never joined,
-        ' so ICtrl_Fields_Control_Search stays Nothing until Initialize_Controls finishes.
-        thrIntialize.IsBackground = True
-
-        ' Start the thread
-        thrIntialize.Start()
+        ' Runs on the UI thread, so ICtrl_Fields_Control_Search is filled before Load searches.
+        Initialize_Controls()
 
     End Sub
 
