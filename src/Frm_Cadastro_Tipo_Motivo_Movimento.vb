@@ -51,10 +51,9 @@ Partial Public Class Frm_Cadastro_Tipo_Motivo_Movimento
          End If
       End If
 
-      ' The search field list is built on a background thread, and the constructor returns without
-      ' waiting for it.
-      Dim thread_initialize As New System.Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-      thread_initialize.Start()
+      ' The search field list is built on the UI thread before the constructor returns, so Load
+      ' can search at once.
+      Initialize_Controls()
    End Sub
 
    Private Sub Initialize_Controls()
