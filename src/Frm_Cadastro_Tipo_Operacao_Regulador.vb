@@ -26,7 +26,7 @@ Partial Public Class Frm_Cadastro_Tipo_Operacao_Regulador
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' Filled by Initialize_Controls on the background thread and passed to every Mod_Query.Search
+    ''' Filled by Initialize_Controls on the UI thread and passed to every Mod_Query.Search
     ''' call.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
@@ -68,14 +68,8 @@ Partial Public Class Frm_Cadastro_Tipo_Operacao_Regulador
             End If
         End If
 
-        'instancia o thread
-        Dim thr_init As New System.Threading.Thread(AddressOf Initialize_Controls)
-        ' A background thread does not keep the process alive if the form closes before
-        ' Initialize_Controls finishes.
-        thr_init.IsBackground = True
-
-        'inicializar o objeto thread
-        thr_init.Start()
+        ' Runs on the UI thread before Load, so Localizar always has the full field list.
+        Initialize_Controls()
     End Sub
 #End Region
 
