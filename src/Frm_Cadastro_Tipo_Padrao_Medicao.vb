@@ -1,4 +1,3 @@
-Imports System.Threading
 Imports Falcon_Dic.Clas_Forms
 Imports Falcon_Sup.Mod_Head
 Imports Falcon_Sup.Clas_Main
@@ -26,7 +25,7 @@ Partial Public Class  Frm_Cadastro_Tipo_Padrao_Medicao
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' Assigned on the background thread started in the constructor.
+    ''' Assigned by Initialize_Controls, called in the constructor.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
 #End Region
@@ -49,7 +48,6 @@ Partial Public Class  Frm_Cadastro_Tipo_Padrao_Medicao
         ' When no such view exists the name is cleared, and both the field list and Search fall
         ' back to the table.
         If Not Valid_Table_Exists(istr_View_Name, "") Then istr_View_Name = String.Empty
-        Dim trd_Initialize_Combo As Thread
         If Not IsNothing(Parameters_Forms) Then
             ' A missing value becomes an empty string.
             istr_Method_Exclude_Form_List = CStr(IIf(IsNothing(Parameters_Forms.Method_Exclude_Form_List), "", Parameters_Forms.Method_Exclude_Form_List))
@@ -60,11 +58,8 @@ Partial Public Class  Frm_Cadastro_Tipo_Padrao_Medicao
                 Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner)
             End If
         End If
-        ' Reading the field list runs on a background thread so the constructor returns without
-        ' waiting. IsBackground keeps the thread from holding the process open on exit.
-        trd_Initialize_Combo = New Thread(AddressOf Initialize_Controls)
-        trd_Initialize_Combo.IsBackground = True
-        trd_Initialize_Combo.Start()
+        ' Reading the field list runs on the UI thread, so it is ready before Load searches.
+        Initialize_Controls()
 
     End Sub
 #End Region
