@@ -31,7 +31,7 @@ Partial Public Class Frm_Cadastro_Tipo_Patrimonio
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' Filled by Initialize_Controls on the thread started in the constructor; Localizar passes it
+    ''' Filled by Initialize_Controls in the constructor, on the UI thread; Localizar passes it
     ''' to Search.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
@@ -82,11 +82,7 @@ Partial Public Class Frm_Cadastro_Tipo_Patrimonio
         End If
 
         ' Monta dinamicamente o controle do form
-        Dim oThread As New Threading.Thread(AddressOf Initialize_Controls) With {
-            .IsBackground = True
-        }
-        ' IsBackground keeps this thread from holding the process open after the forms close.
-        oThread.Start()
+        Initialize_Controls()
 
     End Sub
 
