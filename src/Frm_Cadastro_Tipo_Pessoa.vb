@@ -68,10 +68,8 @@ Partial Public Class Frm_Cadastro_Tipo_Pessoa
         End If
 
         'Configurar todos os controle da Form.
-        Dim Process As New System.Threading.Thread(AddressOf Me.Initialize_Controls) With {.IsBackground = True}
-        ' The field list stays Nothing until this thread assigns it. IsBackground lets the process
-        ' exit without waiting for the thread.
-        Process.Start()
+        ' The field list is assigned here on the UI thread, before Load can call Localizar.
+        Call Me.Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
