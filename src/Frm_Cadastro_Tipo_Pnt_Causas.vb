@@ -64,11 +64,9 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Causas
             End If
         End If
 
-        ' Fills ICtrl_Fields_Control_Search on a background thread. The constructor does not wait
-        ' for it, so the field stays Nothing until the thread finishes.
-        Dim oThread As New Threading.Thread(AddressOf Me.Initialize_Controls)
-        oThread.IsBackground = True
-        oThread.Start()
+        ' Fills ICtrl_Fields_Control_Search on the UI thread before the constructor returns, so it
+        ' is ready when Load calls Localizar.
+        Me.Initialize_Controls()
 
     End Sub
     Private Sub Initialize_Controls()
