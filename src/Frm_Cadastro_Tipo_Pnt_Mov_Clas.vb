@@ -57,12 +57,9 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Mov_Clas
             End If
         End If
 
-        ' The field list used by Localizar is filled on a background thread, and IsBackground
-        ' keeps that thread from holding the process open on exit.
-        Dim Thread_MultControls As New Threading.Thread(AddressOf Initialize_Controls) With {
-            .IsBackground = True
-        }
-        Thread_MultControls.Start()
+        ' The field list used by Localizar is filled here, on the UI thread, before Load can
+        ' run a search.
+        Call Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
