@@ -40,8 +40,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Movimento
     ''' </summary>
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' Filled by Initialize_Controls and passed to every search. It stays Nothing until that thread
-    ''' finishes.
+    ''' Filled by Initialize_Controls, called in the constructor, and passed to every search.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Windows.Forms.Control = Nothing
 
@@ -81,16 +80,13 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Movimento
         End If
 
         'Obtem os campos para pesquisa que podem ser usado no formulário atual.
-        Dim Th_Searc_Field_Obj As New Threading.Thread(AddressOf Initialize_Controls)
-        'Define o tipo de thread como background.
-        Th_Searc_Field_Obj.IsBackground = True
-        'Executa a thread.
-        Th_Searc_Field_Obj.Start()
+        'Executa na thread da tela, antes do Load.
+        Initialize_Controls()
 
     End Sub
 
     ''' <summary>
-    ''' Runs on the background thread started in the constructor. It reads the searchable fields
+    ''' Runs on the UI thread, called from the constructor. It reads the searchable fields
     ''' from the view when one exists, otherwise from the table, with the backticks removed.
     ''' </summary>
     Private Sub Initialize_Controls()
