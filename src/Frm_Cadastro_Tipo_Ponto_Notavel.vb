@@ -28,7 +28,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ponto_Notavel
     Dim istr_View_Name As String = String.Empty
 
     ''' <summary>
-    ''' Filled by the background thread started in New.
+    ''' Filled by Initialize_Controls, called in New.
     ''' </summary>
     Dim ICtrl_Fields_Control_Search() As Control = Nothing 'Controles do formulário
 
@@ -50,9 +50,6 @@ Partial Public Class Frm_Cadastro_Tipo_Ponto_Notavel
             istr_View_Name = String.Empty
         End If
 
-        Dim ithr_Return As Threading.Thread
-
-
         If Not IsNothing(Parameters_Forms) Then
             ' Nothing is turned into "" because later code calls .Trim on this field and on
             ' istr_Criterion_Owner.
@@ -68,15 +65,9 @@ Partial Public Class Frm_Cadastro_Tipo_Ponto_Notavel
             End If
         End If
 
-        ' The field list is built on a separate thread. ICtrl_Fields_Control_Search stays Nothing
-        ' until Initialize_Controls has finished.
-        ithr_Return = New Threading.Thread(AddressOf Initialize_Controls)
-
-        ' As a background thread, it does not keep the process alive after the form and
-        ' application close.
-        ithr_Return.IsBackground = True
-
-        ithr_Return.Start()
+        ' The field list is built here on the UI thread, so ICtrl_Fields_Control_Search is set
+        ' before Load runs.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
