@@ -55,12 +55,9 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Estado_Operacao
 
         End If
 
-        ' Localizar passes ICtrl_Fields_Control_Search to Search, and nothing here waits for this
-        ' thread, so the field holds whatever Initialize_Controls has stored by the time a search
-        ' runs.
-        Dim Thread_Fields_Control_Search As New Threading.Thread(AddressOf Initialize_Controls)
-        Thread_Fields_Control_Search.IsBackground = True
-        Thread_Fields_Control_Search.Start()
+        ' Localizar passes ICtrl_Fields_Control_Search to Search, so the field list is built here,
+        ' on the UI thread, before Load can run a search.
+        Call Initialize_Controls()
 
 
     End Sub
