@@ -50,12 +50,9 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Normal_Operacao
             End If
         End If
 
-        ' Fills ICtrl_Fields_Control_Search on a background thread so the constructor does not
-        ' wait for it. IsBackground lets the process exit without waiting for this thread.
+        ' Fills ICtrl_Fields_Control_Search on the UI thread, so it is complete before Load runs.
         ' Localizar passes this array to Search.
-        Dim thr_Thread_Controls As New System.Threading.Thread(AddressOf Initialize_Controls)
-        thr_Thread_Controls.IsBackground = True
-        thr_Thread_Controls.Start()
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
