@@ -40,11 +40,9 @@ Partial Public Class Frm_Cadastro_Tipo_Posto_Horario
                 Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner)
             End If
         End If
-        ' The field list is built off the UI thread. Localizar passes ICtrl_Fields_Control_Search
-        ' to Search, and that field stays Nothing until this thread finishes.
-        Dim Thread As New System.Threading.Thread(AddressOf Initialize_Controls)
-        Thread.IsBackground = True
-        Thread.Start()
+        ' The field list is built on the UI thread. Localizar passes ICtrl_Fields_Control_Search
+        ' to Search, so that field is set before Load runs.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
