@@ -47,11 +47,9 @@ Partial Public Class Frm_Cadastro_Tipo_Posto_Transformacao
 
         End If
 
-        ' The field list for searches is built on a background thread, so the constructor returns
-        ' before it is ready. Until the thread ends, ICtrl_Fields_Control_Search is still Nothing,
-        ' and a Localizar call from Load can read it in that state.
-        Dim ithread_Initialize_Control As New System.Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        ithread_Initialize_Control.Start()
+        ' The field list for searches is built here on the UI thread, so
+        ' ICtrl_Fields_Control_Search is ready before a Localizar call from Load reads it.
+        Initialize_Controls()
 
     End Sub
 
