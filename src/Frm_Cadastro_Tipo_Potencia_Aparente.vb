@@ -71,17 +71,14 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Aparente
 
         End If
 
-        'Chamada de uma sub em thread - Não paralisa a tela
-        Dim th As New System.Threading.Thread(AddressOf Initialize_Controls)
-        ' A background thread does not keep the process alive once the forms close.
-        th.IsBackground = True
-        th.Start() 'Inicia o processamento da Thread
+        'Chamada da sub no thread da tela, antes do Load
+        Initialize_Controls()
 
     End Sub
 
 
     ''' <summary>
-    ''' Runs on the background thread started in the constructor. ICtrl_Fields_Control_Search stays
+    ''' Runs on the UI thread from the constructor. ICtrl_Fields_Control_Search stays
     ''' Nothing until this finishes, and Localizar passes it to Search.
     ''' </summary>
     Private Sub Initialize_Controls()
