@@ -32,12 +32,8 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Iluminacao
             End If
         End If
 
-        Dim cm1Start As New Threading.ThreadStart(AddressOf Initialize_Controls)
-        Dim cm1thread As New System.Threading.Thread(cm1Start)
-
-        ' As a background thread it does not keep the process alive after the form's thread ends.
-        cm1thread.IsBackground = True
-        cm1thread.Start()
+        ' Runs on the form's own thread before Load, so the field list is ready for the first search.
+        Initialize_Controls()
 
     End Sub
 
