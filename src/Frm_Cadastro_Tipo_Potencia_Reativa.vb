@@ -1,7 +1,6 @@
 Option Explicit On
 
 #Region " Bibliotecas "
-Imports System.Threading
 Imports Falcon_Dic
 Imports Falcon_Sup
 Imports Falcon_Rel.mod_Impressao
@@ -58,11 +57,9 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Reativa
             End If
         End If
 
-        'Inicializar Configurações e Mecanismo de busca em segundo plano
-        Dim minhaThread0 As New Thread(AddressOf Initialize_Controls)
-        ' As a background thread, it does not keep the process running after the forms close.
-        minhaThread0.IsBackground = True
-        minhaThread0.Start()
+        'Inicializar Configurações e Mecanismo de busca
+        ' Runs on the UI thread before Load, so the field list is ready when Localizar is called.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
