@@ -50,11 +50,9 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Rele
             End If
         End If
         ' Irá buscar todos os controles presentes no formulários
-        Dim thd_Load_Control As New System.Threading.Thread(New System.Threading.ThreadStart(AddressOf Initialize_Controls)) With {.IsBackground = True}
-        ' The field list used by Localizar is filled on this background thread, so
-        ' ICtrl_Fields_Control_Search stays Nothing until Initialize_Controls returns;
-        ' IsBackground keeps the thread from holding the process open on exit.
-        thd_Load_Control.Start()
+        ' The field list used by Localizar is filled here on the UI thread, so
+        ' ICtrl_Fields_Control_Search is ready before Load runs.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
