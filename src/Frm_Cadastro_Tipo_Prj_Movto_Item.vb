@@ -1,4 +1,3 @@
-Imports System.Threading
 Imports Falcon_Dic.Clas_Forms
 Imports Falcon_Dic.Clas_Objetos
 Imports Falcon_Dic.Clas_Pesquisa
@@ -51,14 +50,8 @@ Partial Public Class Frm_Cadastro_Tipo_Prj_Movto_Item
             End If
         End If
 
-        'Inicia uma nova Thread
-        Dim otd As Thread
-        otd = New Thread( _
-            New ThreadStart(AddressOf Initialize_Controls))
-        ' A background thread does not keep the process alive if the application exits while it is
-        ' still running.
-        otd.IsBackground = True
-        otd.Start()
+        ' The field layout is read on the UI thread before Load, so a lookup by Id finds it filled.
+        Initialize_Controls()
     End Sub
 
     ''' <summary>
