@@ -46,11 +46,9 @@ Partial Public Class Frm_Cadastro_Tipo_Projeto
             End If
         End If
 
-        ' Initialize_Controls runs off the UI thread, so ICtrl_Fields_Control_Search stays Nothing
-        ' until it finishes. Localizar passes whatever the field holds at call time.
-        Dim threadIcrementFilter As New System.Threading.Thread(AddressOf Initialize_Controls)
-        threadIcrementFilter.IsBackground = True
-        threadIcrementFilter.Start()
+        ' Initialize_Controls runs on the UI thread, so ICtrl_Fields_Control_Search is filled
+        ' before Load. Localizar passes whatever the field holds at call time.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
