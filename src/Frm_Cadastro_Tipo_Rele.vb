@@ -1,6 +1,5 @@
 Imports System.ComponentModel
 Imports Falcon_Sys.System
-Imports System.Threading
 
 Imports Falcon_Sup.Mod_Head
 Imports Falcon_Sup.Clas_Main
@@ -56,10 +55,9 @@ Partial Public Class Frm_Cadastro_Tipo_Rele
             End If
         End If
 
-        ' The constructor does not wait for this thread, so ICtrl_Fields_Control_Search stays
-        ' Nothing until Initialize_Controls has finished.
-        Dim Thread_Initialize_Controls As New Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        Thread_Initialize_Controls.Start()
+        ' Initialize_Controls runs here on the UI thread, so ICtrl_Fields_Control_Search is set
+        ' before Load runs.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
