@@ -67,9 +67,7 @@ Partial Public Class Frm_Cadastro_Tipo_Resistencia_Regulatoria
 
         'Initialize_Controls
         '----------------------
-        Dim Trd_Initialize_Controls As New Threading.Thread(New Threading.ThreadStart(AddressOf Initialize_Controls))
-        Trd_Initialize_Controls.IsBackground = True
-        Trd_Initialize_Controls.Start()
+        Call Initialize_Controls()
         '----------------------
 
     End Sub
