@@ -56,12 +56,9 @@ Partial Public Class Frm_Cadastro_Tipo_Sistema_Atendimento
 
         End If
 
-        ' The search field list is built on a background thread. ICtrl_Fields_Control_Search stays
+        ' The search field list is built here, on the UI thread. ICtrl_Fields_Control_Search stays
         ' Nothing until Initialize_Controls finishes.
-        Dim t As New Threading.Thread(AddressOf Initialize_Controls) With {
-            .IsBackground = True
-        }
-        t.Start()
+        Initialize_Controls()
 
     End Sub
 
