@@ -1,4 +1,3 @@
-Imports System.Threading
 Imports System.Windows.Forms
 Imports Falcon_Dic
 Imports Falcon_Sup
@@ -51,12 +50,8 @@ Partial Public Class Frm_Cadastro_Tipo_Situacao_Dmv
 
         End If
 
-        ' The field list is built on a background thread. IsBackground lets the process exit
-        ' without waiting for it.
-        Dim hThread As Thread
-        hThread = New Thread(New ThreadStart(AddressOf Initialize_Controls))
-        hThread.IsBackground = True
-        hThread.Start()
+        ' The field list is built on the UI thread, so it is ready before Load runs.
+        Initialize_Controls()
     End Sub
     ''' <summary>
     ''' Backticks are stripped here, and the view is used when it exists.
@@ -89,14 +84,14 @@ Partial Public Class Frm_Cadastro_Tipo_Situacao_Dmv
             Txt_Id.Enabled = False
         End If
 
+        'Carrego as imagens de sinalização
+        Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
+
         'Verificar pesquisa para visualizar registro.
         If idbl_Ctrl_Ids > 0 Then
             ' Broad navigation is used when the form is opened for a given Id.
             Localizar(idbl_Ctrl_Ids, CO_Navigate_Broad)
         End If
-
-        'Carrego as imagens de sinalização
-        Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
 
     End Sub
     Private Sub Frm_Cadastro_Tipo_Situacao_Dmv_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -427,7 +422,7 @@ Partial Public Class Frm_Cadastro_Tipo_Situacao_Dmv
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' This is filled by Initialize_Controls on the background thread and passed to every
+    ''' This is filled by Initialize_Controls in the constructor and passed to every
     ''' Mod_Query.Search call.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
