@@ -72,11 +72,8 @@ Partial Public Class Frm_Cadastro_Tipo_Subestacao
             End If
         End If
 
-        'Iniciar Thread
-        Dim ith_Thread As New Threading.Thread(AddressOf Initialize_Controls)
-        ' A background thread does not keep the process alive once the forms close.
-        ith_Thread.IsBackground = True
-        ith_Thread.Start()
+        'Buscar controles no thread da interface, antes do Load usar o vetor
+        Call Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
