@@ -67,13 +67,9 @@ Partial Public Class Frm_Cadastro_Tipo_Tap
             End If
         End If
         '/// Inicializa variáveis com os Controles.
-        Dim Objeto As New Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        ' Initialize_Controls runs on a background thread. Only Debug builds wait for it here, so
-        ' ICtrl_Fields_Control_Search may still be Nothing when Load runs.
-        Objeto.Start()
-#If Debug Then
-        Objeto.Join()
-#End If
+        ' Initialize_Controls runs here on the UI thread, so ICtrl_Fields_Control_Search is set
+        ' before Load runs.
+        Initialize_Controls()
     End Sub
 #End Region
 
@@ -313,6 +309,9 @@ Partial Public Class Frm_Cadastro_Tipo_Tap
         Else
             If Txt_Id.Enabled = True Then Txt_Id.Focus()
         End If
+        ' The levels shown belong to the record left. They are cleared, so saving the new record
+        ' does not move them to it.
+        If idts_Dados.Tables.Count > 0 Then idts_Dados.Tables(0).Rows.Clear()
         '/// Inicializa com um registro em branco o datagrid de Níveis.
         Adiciona_Linha_Nova_nivel(1, CType(Txt_Id.Text, Double))
     End Sub
@@ -614,7 +613,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tap
                             Loop
                         Else
                             '/// Adiciona linha em branco.
-                            Adiciona_Linha_Nova_nivel(1, Me.Txt_Id.Text)
+                            Adiciona_Linha_Nova_nivel(0, Me.Txt_Id.Text)
                         End If
                         .Close()
                     End If
@@ -725,7 +724,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tap
             '/// Verifica se é a última linha
             If sender.CurrentRow.Index = (sender.Rows.Count - 1) Then
                 '/// Caso seja a última linha, adiciona mais uma linha
-                Adiciona_Linha_Nova_nivel(sender.Rows(sender.Rows.Count - 1).Cells("id").Value + 1, Me.Txt_Id.Text)
+                Adiciona_Linha_Nova_nivel(0, Me.Txt_Id.Text)
             End If
         End If
     End Sub
@@ -766,6 +765,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tap
             End With
 
             '/// Verifica se há Ids
+            If istr_Ids.Trim = "" Then istr_Ids = "0"
             If istr_Ids.Trim <> "" Then
                 '/// Monta sql de exclusão
                 istr_Sql = "DELETE FROM " & Clas_Main.Integracao.BD_Falcon & "." & Falcon_Dic.Clas_Pad_Pesq.istrTabela_Tipo_Tap_Nivel &
