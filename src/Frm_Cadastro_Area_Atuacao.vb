@@ -51,10 +51,8 @@ Partial Public Class Frm_Cadastro_Area_Atuacao
             End If
         End If
 
-        ' Field lookup runs on a background thread, so the constructor returns without waiting for
-        ' it.
-        Dim L_thd_Thread As New System.Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        L_thd_Thread.Start()
+        ' Field lookup runs before the constructor returns, so Load finds the field list ready.
+        Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
         ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
