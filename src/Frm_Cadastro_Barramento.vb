@@ -50,11 +50,9 @@ Partial Public Class Frm_Cadastro_Barramento
 
         End If
 
-        ' Initialize_Controls runs on its own thread while construction finishes, so nothing after
-        ' Start can assume its setup is done. As a background thread it does not keep the process
-        ' alive once the foreground threads end.
-        Dim thInit_Controls As New Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        thInit_Controls.Start()
+        ' Initialize_Controls runs before construction finishes, so its setup is done when Load
+        ' calls Localizar.
+        Initialize_Controls()
 
     End Sub
 
