@@ -69,7 +69,7 @@ Partial Public Class Frm_Cadastro_Caracteristica
 
         ' When no matching view exists, the view name is cleared rather than kept.
         ' Initialize_Controls treats an empty view name as a signal to fall back to the table
-        ' name, so this check must stay before the thread is started.
+        ' name, so this check must stay before Initialize_Controls is called.
         If Not Falcon_Dic.Mod_Structure_Table.Valid_Table_Exists(istr_View_Name, "") Then
 
             '> Limpa o nome da view
@@ -102,12 +102,9 @@ Partial Public Class Frm_Cadastro_Caracteristica
 
         End If
 
-        ' Initialize_Controls runs on its own thread and is only started as the last step of the
-        ' constructor. Both search-control arrays can therefore still be Nothing when the form's
-        ' first events fire, and code reading them must allow for that. As a background thread, it
-        ' does not keep the process alive once the form's foreground threads end.
-        Dim ithr_Initialize_controls As New System.Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        ithr_Initialize_controls.Start()
+        ' Initialize_Controls runs as the last step of the constructor, so both search-control
+        ' arrays are filled before the form's first events fire.
+        Initialize_Controls()
 
     End Sub
 
