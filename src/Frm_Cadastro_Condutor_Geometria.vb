@@ -53,14 +53,10 @@ Partial Public Class Frm_Cadastro_Condutor_Geometria
             End If
         End If
         '
-        ' Thread Variable Controls
+        ' Fills ICtrl_Fields_Control_Search before the constructor returns. Localizar reads this
+        ' field list.
         '
-        Dim Tha_Initialize_Controls As Threading.Thread = New Threading.Thread(AddressOf Initialize_Controls) With {
-            .IsBackground = True
-        }
-        ' Fills ICtrl_Fields_Control_Search off the UI thread. IsBackground keeps this thread from
-        ' holding the process open at exit. Localizar reads the field list this thread writes.
-        Tha_Initialize_Controls.Start()
+        Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
         ' Prefers the view's fields over the table's. Backticks are removed here, but Search
