@@ -13,7 +13,7 @@ Partial Public Class Frm_Cadastro_Empresa_Terceirizada
     Private istr_View_Name As String = String.Empty
 
     ''' <summary>
-    ''' Stays Nothing until the background thread started in New finishes. Localizar passes it to
+    ''' Filled by Initialize_Controls in New. Localizar passes it to
     ''' Search as the list of controls to fill.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
@@ -49,11 +49,9 @@ Partial Public Class Frm_Cadastro_Empresa_Terceirizada
             End If
         End If
 
-        ' Started only after istr_View_Name is settled, because Initialize_Controls reads it to
+        ' Called only after istr_View_Name is settled, because Initialize_Controls reads it to
         ' choose between the view and the table.
-        Dim MyThread As New System.Threading.Thread(AddressOf Me.Initialize_Controls)
-        MyThread.IsBackground = True
-        MyThread.Start()
+        Me.Initialize_Controls()
 
     End Sub
     Private Sub Initialize_Controls()
