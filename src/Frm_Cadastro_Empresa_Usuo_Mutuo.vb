@@ -1,6 +1,5 @@
 Imports Falcon_Sys
 Imports Falcon_Dic
-Imports System.Threading
 Imports Falcon_Sup
 Imports Falcon_Rel
 Imports System.ComponentModel
@@ -64,11 +63,9 @@ Partial Public Class Frm_Cadastro_Empresa_Usuo_Mutuo
             End If
         End If
 
-        ' Initialize_Controls runs on a background thread, so ICtrl_Fields_Control_Search
-        ' stays Nothing until that thread finishes. Localizar passes this field to
-        ' Mod_Query.Search. IsBackground lets the process exit without waiting for the thread.
-        Dim Thread_Inicialize_Controls As New Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        Thread_Inicialize_Controls.Start()
+        ' Initialize_Controls fills ICtrl_Fields_Control_Search before the constructor returns.
+        ' Localizar passes this field to Mod_Query.Search.
+        Initialize_Controls()
 
     End Sub
 
