@@ -6,7 +6,6 @@ Imports Falcon_Dic.Mod_Structure_Table
 Imports Falcon_Sup.Clas_Main
 Imports Falcon_Sup.Mod_Head
 Imports Falcon_Rel.mod_Impressao
-Imports System.Threading
 
 ''' <summary>
 ''' Entry form for structure strengths. Table and view names come from the form name, and the
@@ -32,7 +31,7 @@ Partial Public Class Frm_Cadastro_Estrutura_Esforco
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' Filled by the background thread started in New, not on the UI thread.
+    ''' Filled by Initialize_Controls in New, on the UI thread.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
 
@@ -61,11 +60,7 @@ Partial Public Class Frm_Cadastro_Estrutura_Esforco
             End If
         End If
 
-        ' IsBackground lets the process exit even if this thread has not finished.
-        Dim Thr_init_controls As New Thread(AddressOf Initialize_Controls) With {
-            .IsBackground = True
-        }
-        Thr_init_controls.Start()
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
