@@ -25,10 +25,8 @@ Partial Public Class Frm_Cadastro_Fabricante
             End If
         End If
 
-        '// the fields of the table are read in the background
-        Dim lthr_Thread As New System.Threading.Thread(AddressOf Initialize_Controls)
-        lthr_Thread.IsBackground = True
-        lthr_Thread.Start()
+        '// the fields of the table are read before the form loads
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
