@@ -67,10 +67,8 @@ Partial Public Class Frm_Cadastro_Tipo_Unidade_Transformador
 
         End If
 
-        'chamada Thread para controles
-        Dim Loader As New Threading.Thread(AddressOf Initialize_Controls)
-        Loader.IsBackground = True
-        Loader.Start()
+        'chamada para controles
+        Initialize_Controls()
 
     End Sub
 
