@@ -56,12 +56,9 @@ Partial Public Class Frm_Cadastro_Pn_Estruturas
 
         End If
 
-        ' Fills ICtrl_Fields_Control_Search on a background thread. The array stays Nothing until
-        ' Initialize_Controls finishes, and Localizar passes it to Search. IsBackground keeps the
-        ' thread from holding the process open.
-        Dim thr_Init_Ctrl_Fields As New Threading.Thread(AddressOf Initialize_Controls)
-        thr_Init_Ctrl_Fields.IsBackground = True
-        thr_Init_Ctrl_Fields.Start() ' Start the Processing thread.
+        ' Fills ICtrl_Fields_Control_Search before the constructor returns. Localizar passes it to
+        ' Search.
+        Initialize_Controls()
 
     End Sub
     ''' <summary>
