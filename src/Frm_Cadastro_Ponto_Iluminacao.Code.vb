@@ -35,10 +35,8 @@ Partial Public Class Frm_Cadastro_Ponto_Iluminacao
             istr_Method_Exclude_Form_List = String.Empty
         End If
 
-        '// the fields of the table are read in the background, as on the sibling windows
-        Dim lthr_Thread As New System.Threading.Thread(AddressOf Initialize_Controls)
-        lthr_Thread.IsBackground = True
-        lthr_Thread.Start()
+        '// the fields of the table are read before the form loads
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
