@@ -28,7 +28,6 @@ Imports Falcon_Sys.Clas_Restrict_Acess
 Imports Falcon_Sys.Mod_Financial
 Imports Falcon_Sys.Clas_Financial
 Imports System.ComponentModel
-Imports System.Threading
 Imports Falcon_Dic.Mod_Query
 
 Partial Public Class Frm_Cadastro_Ponto_Notavel
@@ -80,15 +79,9 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel
 
         Me.Text = Me.Text & Get_Title_Project_In_Form(icls_Parameters_Forms)
 
-        ' Initialize_Controls runs on a background thread, so this constructor returns without
-        ' waiting for it. ibln_control_search becomes True right after Start, not after that work
-        ' ends. IsBackground keeps the thread from holding the process open on exit.
-        Dim Thr_Trd_Initialize_Controls As Thread =
-                New Thread(AddressOf Initialize_Controls)
-
-        Thr_Trd_Initialize_Controls.IsBackground = True
-
-        Thr_Trd_Initialize_Controls.Start()
+        ' Initialize_Controls runs before this constructor returns, while ibln_control_search is
+        ' still False; it becomes True once that work ends.
+        Initialize_Controls()
 
         ibln_control_search = True
 
