@@ -39,12 +39,9 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel_Usuo_Mutuo
                 Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner)
             End If
         End If
-        ' Control metadata and decimal formats load on a background thread, so the constructor
-        ' returns at once and Load may run before this work finishes; IsBackground lets the
-        ' process exit without waiting for it.
-        Dim tthrThread As New System.Threading.Thread(AddressOf Initialize_Controls)
-        tthrThread.IsBackground = True
-        tthrThread.Start()
+        ' Control metadata and decimal formats load before the constructor returns, so they are
+        ' ready when Load runs.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
@@ -193,7 +190,7 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel_Usuo_Mutuo
         Txt_Id_Ponto_Notavel.Text = idbl_id_ponto_notavel
         Txt_Sg_Ponto_Notavel.Text = istr_sg_ponto_notavel
         Txt_Ds_Ponto_Notavel.Text = istr_ds_ponto_notavel
-        Dtp_Dt_Instalacao.Value = idte_instalacao
+        If idte_instalacao >= Dtp_Dt_Instalacao.MinDate Then Dtp_Dt_Instalacao.Value = idte_instalacao
     End Sub
 
     Private Sub Tsp_Barra_Opcoes_Tsb_Salvar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Salvar.Click
@@ -206,7 +203,7 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel_Usuo_Mutuo
             Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text)
             ' This requires an owner that exposes a public method with this exact name,
             ' because CallByName resolves it by name at run time.
-            CallByName(Me.Owner, "Load_Dwg_Dwg_Ponto_Notavel_Usu_Mutuo", CallType.Method)
+            If Not Me.Owner Is Nothing Then CallByName(Me.Owner, "Load_Dwg_Dwg_Ponto_Notavel_Usu_Mutuo", CallType.Method)
         ElseIf ibln_save = 2 Then
             ' The default button is No, so pressing Enter does not reactivate the record.
             If MessageBox.Show("Este registro está desativado." & vbCrLf & "Deseja reativar este registro?", Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
