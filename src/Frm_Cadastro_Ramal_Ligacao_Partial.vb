@@ -1,4 +1,3 @@
-Imports System.Threading
 Imports Falcon_Sup
 Imports Falcon_Dic
 
@@ -63,17 +62,13 @@ Partial Public Class Frm_Cadastro_Ramal_Ligacao
 
         End If
 
-        'inicializa a thread para montar a tela
-        Dim tharead_Connect As New Thread(AddressOf Initialize_Controls)
-        ' As a background thread it does not keep the process alive if the form closes before
-        ' setup finishes.
-        tharead_Connect.IsBackground = True
-        tharead_Connect.Start()
+        'inicializa os controles para montar a tela
+        Initialize_Controls()
 
     End Sub
 
     ''' <summary>
-    ''' Runs on the worker thread started in the constructor, after the table and view names are
+    ''' Runs in the constructor, after the table and view names are
     ''' set.
     ''' </summary>
     Private Sub Initialize_Controls()
