@@ -6,7 +6,6 @@ Imports Falcon_Dic.Mod_Structure_Table
 Imports Falcon_Rel.mod_Impressao
 Imports Falcon_Sup.Mod_Head
 Imports Falcon_Sup.Clas_Main
-Imports System.Threading
 
 Partial Public Class Frm_Cadastro_Relacao_Transformacao
 
@@ -50,12 +49,9 @@ Partial Public Class Frm_Cadastro_Relacao_Transformacao
             End If
         End If
 
-        ' Initialize_Controls runs on a background thread and is the only place that assigns
-        ' ICtrl_Fields_Control_Search, which Localizar passes to Search; until the thread returns
-        ' that field is still Nothing.
-        Dim OThread_Init As New Thread(AddressOf Initialize_Controls)
-        OThread_Init.IsBackground = True
-        OThread_Init.Start()
+        ' Initialize_Controls is the only place that assigns ICtrl_Fields_Control_Search, which
+        ' Localizar passes to Search; it runs before the constructor returns.
+        Initialize_Controls()
 
     End Sub
 
