@@ -55,11 +55,9 @@ Partial Public Class Frm_Cadastro_Segmento_Condutor_Iso
                 Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner) 'Inicializa regra de Controle
             End If
         End If
-        ' Initialize_Controls runs on a background thread, so ICtrl_Fields_Control_Search stays
-        ' Nothing until that thread has assigned it. Localizar passes this array to Search.
-        Dim thrTreadFill As New Threading.Thread(AddressOf Initialize_Controls)
-        thrTreadFill.IsBackground = True
-        thrTreadFill.Start()
+        ' Initialize_Controls assigns ICtrl_Fields_Control_Search before the constructor returns.
+        ' Localizar passes this array to Search.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
