@@ -63,11 +63,9 @@ Partial Public Class Frm_Cadastro_Situacao_Ponto_Iluminacao
 
         End If
 
-        ' The field-to-control map for Search is built on a background thread, so the constructor
-        ' does not wait for it. IsBackground keeps the thread from holding the process open.
-        Dim thr_Inicialize_Objects As New System.Threading.Thread(AddressOf Initialize_Controls)
-        thr_Inicialize_Objects.IsBackground = True
-        thr_Inicialize_Objects.Start()
+        ' The field-to-control map for Search is built before the constructor returns, so Load
+        ' finds it ready.
+        Initialize_Controls()
 
     End Sub
 
@@ -98,11 +96,11 @@ Partial Public Class Frm_Cadastro_Situacao_Ponto_Iluminacao
             Txt_Id.Enabled = False
         End If
 
+        Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
+
         If idbl_Ctrl_Ids > 0 Then
             Localizar(idbl_Ctrl_Ids, CO_Navigate_Broad)
         End If
-
-        Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
 
     End Sub
 
