@@ -61,11 +61,8 @@ Partial Public Class Frm_Cadastro_Situacao_Subestacao
         '********************************************************************************************
 
 
-        Dim ThrControlInitialize As New System.Threading.Thread(AddressOf Initialize_Controls)
-        ' A background thread does not keep the process alive if the application exits before the
-        ' field list is built.
-        ThrControlInitialize.IsBackground() = True
-        ThrControlInitialize.Start()
+        ' The field list is built before the constructor returns, so Load finds it ready.
+        Initialize_Controls()
 
     End Sub
 
@@ -99,13 +96,13 @@ Partial Public Class Frm_Cadastro_Situacao_Subestacao
             Txt_Id.Enabled = False
         End If
 
-        If idbl_Ctrl_Ids > 0 Then
-            Localizar(idbl_Ctrl_Ids, CO_Navigate_Broad)
-        End If
-
         ' Loads every resource whose name starts with "sinal_" into the image list and the symbol
         ' combo.
         Load_Image_In_ComboBox(Me.Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
+
+        If idbl_Ctrl_Ids > 0 Then
+            Localizar(idbl_Ctrl_Ids, CO_Navigate_Broad)
+        End If
 
     End Sub
 
