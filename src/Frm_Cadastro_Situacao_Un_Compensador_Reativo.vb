@@ -20,7 +20,7 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Compensador_Reativo
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' This is filled on a background thread and then passed to every Search call.
+    ''' This is filled in the constructor and then passed to every Search call.
     ''' </summary>
     Private ICtrl_Fields_Control_Search As Control() = Nothing
 
@@ -62,10 +62,7 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Compensador_Reativo
         End If
 
         'Estruturando mapeamento de controles do form para pesquisa automatica
-        Dim thread As New System.Threading.Thread(AddressOf Initialize_Controls)
-        ' This is a background thread, so it never keeps the process alive after the forms close.
-        thread.IsBackground = True
-        thread.Start()
+        Initialize_Controls()
 
     End Sub
 
@@ -74,9 +71,8 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Compensador_Reativo
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub Initialize_Controls()
-        ' The field map prefers the view over the table, with backticks removed. It runs on the
-        ' thread started in the constructor, so ICtrl_Fields_Control_Search stays Nothing until
-        ' that thread finishes.
+        ' The field map prefers the view over the table, with backticks removed. It runs in the
+        ' constructor, so ICtrl_Fields_Control_Search is set before Load.
         Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
     End Sub
 
@@ -106,11 +102,11 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Compensador_Reativo
             Txt_Id.Enabled = False
         End If
 
-        ' Opens on the record the caller asked for.
-        If idbl_Ctrl_Ids > 0 Then Call Localizar(idbl_Ctrl_Ids, Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
-
         ' Fills the combo and Igl_Sinaleira with the resources whose names start with "sinal_".
         Call Falcon_Sup.Mod_Head.Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
+
+        ' Opens on the record the caller asked for.
+        If idbl_Ctrl_Ids > 0 Then Call Localizar(idbl_Ctrl_Ids, Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
 
     End Sub
 
