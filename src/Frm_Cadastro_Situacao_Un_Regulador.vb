@@ -42,17 +42,11 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Regulador
         End If
 
         'Inicializa objetos do formulário
-        'Declara a Thread que será utilizada para as inicializações
-        Dim Thr_Start_Form As New System.Threading.Thread(AddressOf Initialize_Controls)
-        'Foi inicializada a THREAD, informando que rodará em BACKGROUND
-        Thr_Start_Form.IsBackground = True
-        ' The list of bound controls that Localizar passes to Search is filled on this thread, and
-        ' nothing in the form waits for it to finish. IsBackground lets the process exit even if
-        ' the thread is still running.
-        Thr_Start_Form.Start()
+        ' The list of bound controls that Localizar passes to Search is filled here, before Load.
+        Initialize_Controls()
     End Sub
     ''' <summary>
-    ''' Runs on the worker thread started in New. It reads the form but sets only the field list.
+    ''' Runs in New, before Load. It reads the form but sets only the field list.
     ''' </summary>
     Private Sub Initialize_Controls()
         'Inicializa objetos do formulário
@@ -80,10 +74,10 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Regulador
             Txt_Id.Enabled = False
         End If
 
-        If idbl_Ctrl_Ids > 0 Then Localizar(idbl_Ctrl_Ids, Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
-
         'Carrega o COMBO com imagens de ÍCONES
         Falcon_Sup.Mod_Head.Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.Resources.ResourceManager, "sinal_")
+
+        If idbl_Ctrl_Ids > 0 Then Localizar(idbl_Ctrl_Ids, Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
     End Sub
     ''' <summary>
     ''' The form is disposed as soon as it closes, so it can't be shown again after closing.
