@@ -2,7 +2,6 @@ Imports Falcon_Sys
 Imports Falcon_Dic
 Imports Falcon_Rel
 Imports Falcon_Sup
-Imports System.Threading
 Partial Public Class Frm_Cadastro_Situacao_Un_Seccionador
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
@@ -40,15 +39,12 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Seccionador
             End If
         End If
 
-        'ativar controles (de texto e combo) em threadsd
-        Dim thd_validate As New Thread(AddressOf Initialize_Controls)
-        ' Runs on a background thread so it does not keep the process alive after the forms close.
-        ' Localizar reads the field list it assigns, and until then the field is Nothing.
-        thd_validate.IsBackground = True
-        thd_validate.Start()
+        'ativar controles (de texto e combo) antes do Load
+        ' Localizar reads the field list it assigns.
+        Initialize_Controls()
     End Sub
 
-    'aqui é chamado em background
+    'aqui é chamado no construtor
     Private Sub Initialize_Controls()
         ' Backquotes are stripped here, because the view or table name is passed as a bare name.
         ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")))
@@ -70,9 +66,9 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Seccionador
         Else
             Txt_Id.Enabled = False
         End If
-        If idbl_Ctrl_Ids > 0 Then Localizar(idbl_Ctrl_Ids)
-
         Mod_Head.Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
+
+        If idbl_Ctrl_Ids > 0 Then Localizar(idbl_Ctrl_Ids)
     End Sub
 
     Private Sub Frm_Cadastro_Situacao_Un_Seccionador_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
