@@ -57,13 +57,9 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Transformador
 
         End If
 
-        ' Runs off the UI thread and nothing here waits for it, so ICtrl_Fields_Control_Search
-        ' stays Nothing until Get_Fields_Control returns. IsBackground keeps the thread from
-        ' holding the process open on exit.
-        Dim ThreadControleForm As New Threading.Thread(AddressOf Initialize_Controls) With {
-            .IsBackground = True
-        }
-        ThreadControleForm.Start()
+        ' Runs on the UI thread before the constructor returns, so ICtrl_Fields_Control_Search is
+        ' set before Load calls Localizar.
+        Initialize_Controls()
 
 
     End Sub
@@ -101,11 +97,11 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Transformador
             Txt_Id.Enabled = False
         End If
 
+        Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
+
         If idbl_Ctrl_Ids > 0 Then
             Call Localizar(idbl_Ctrl_Ids, Clas_Objetos.CO_Navigate_Broad)
         End If
-
-        Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, "sinal_")
 
     End Sub
 
