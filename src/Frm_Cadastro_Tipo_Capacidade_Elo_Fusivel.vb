@@ -27,8 +27,7 @@ Partial Public Class Frm_Cadastro_Tipo_Capacidade_Elo_Fusivel
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' This stays Nothing until the background thread started in the constructor finishes
-    ''' Initialize_Controls. Localizar passes it to Search either way.
+    ''' Filled by Initialize_Controls in the constructor. Localizar passes it to Search.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As System.Windows.Forms.Control = Nothing
 #End Region
@@ -69,9 +68,8 @@ Partial Public Class Frm_Cadastro_Tipo_Capacidade_Elo_Fusivel
             End If
         End If
 
-        '< Carregando os Campos de Pesquisa por Thread. >
-        Dim Thread_Load_Ctrl_Field_Controls As New System.Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        Thread_Load_Ctrl_Field_Controls.Start()
+        '< Carregando os Campos de Pesquisa. >
+        Initialize_Controls()
 
     End Sub
 
