@@ -70,12 +70,8 @@ Partial Public Class Frm_Cadastro_Tipo_Fase_Conexao
         End If
 
 
-        ' ICtrl_Fields_Control_Search is filled on this thread and stays Nothing until it
-        ' finishes. Localizar passes whatever the field holds at the moment it is called,
-        ' including the call made from Load.
-        Dim ithr_Initialize_Control As New System.Threading.Thread(AddressOf Initialize_Controls)
-        ithr_Initialize_Control.IsBackground = True 'irão encerrar assim que o programa fechar
-        ithr_Initialize_Control.Start()
+        ' ICtrl_Fields_Control_Search is filled here, before Localizar is first called from Load.
+        Initialize_Controls()
     End Sub
 
     ''' <summary>
