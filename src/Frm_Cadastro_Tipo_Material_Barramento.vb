@@ -1,5 +1,4 @@
 Imports Falcon_Sup.Mod_Head
-Imports System.Threading
 Partial Public Class Frm_Cadastro_Tipo_Material_Barramento
     Private istr_Criterion_Owner As String = String.Empty
     Private idbl_Ctrl_Ids As Double = 0
@@ -39,13 +38,8 @@ Partial Public Class Frm_Cadastro_Tipo_Material_Barramento
             End If
         End If
 
-        'Cria uma thread para carragar os campos que receberão as pesquisas. Melhora a performance do Search
-        Dim thr_Search As New System.Threading.Thread(AddressOf Initialize_Controls)
-        ' Initialize_Controls runs on this thread, so ICtrl_Fields_Control_Search stays Nothing
-        ' until it finishes, and Localizar passes whatever value it holds at that moment.
-        ' IsBackground keeps the thread from holding the process open.
-        thr_Search.IsBackground = True
-        thr_Search.Start()
+        'Carrega os campos que receberão as pesquisas antes do Load, que pode chamar Localizar
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
