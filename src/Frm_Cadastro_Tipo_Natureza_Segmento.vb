@@ -37,12 +37,9 @@ Partial Public Class Frm_Cadastro_Tipo_Natureza_Segmento
                 Call Clas_Objetos.Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner)
             End If
         End If
-        ' The field list is built off the UI thread. Until that thread finishes,
-        ' ICtrl_Fields_Control_Search stays Nothing, and Localizar passes it as it is.
-        ' IsBackground keeps the thread from holding the process open on exit.
-        Dim Thread_Initialize_Controls As New Threading.Thread(AddressOf Initialize_Controls)
-        Thread_Initialize_Controls.IsBackground = True
-        Thread_Initialize_Controls.Start()
+        ' The field list is built on the UI thread before the constructor returns, so
+        ' ICtrl_Fields_Control_Search is set when Localizar passes it on.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
