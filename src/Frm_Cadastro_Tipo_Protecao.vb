@@ -42,12 +42,9 @@ Partial Public Class Frm_Cadastro_Tipo_Protecao
             End If
         End If
 
-        ' The field list is built on a background thread so the constructor returns at once.
-        ' ICtrl_Fields_Control_Search stays Nothing until Initialize_Controls assigns it, and
-        ' Localizar passes it on as it stands.
-        Dim _Thread As Threading.Thread
-        _Thread = New Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        _Thread.Start()
+        ' The field list is built before the constructor returns, so ICtrl_Fields_Control_Search
+        ' is set when Localizar passes it on.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
