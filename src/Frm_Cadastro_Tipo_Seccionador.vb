@@ -51,11 +51,9 @@ Partial Public Class Frm_Cadastro_Tipo_Seccionador
                 Call Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner)
             End If
         End If
-        ' The search field list is built on a background thread. Until the thread finishes,
-        ' ICtrl_Fields_Control_Search holds Nothing, and Localizar passes it on as it stands.
-        Dim iThread_0001 As Threading.Thread
-        iThread_0001 = New Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        iThread_0001.Start()
+        ' The search field list is built before the constructor returns, so Localizar passes a
+        ' filled ICtrl_Fields_Control_Search.
+        Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
         ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
