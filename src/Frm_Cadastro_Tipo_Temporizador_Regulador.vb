@@ -62,14 +62,9 @@ Partial Public Class Frm_Cadastro_Tipo_Temporizador_Regulador
 
         End If
 
-        'Create new Thead for initialize controls
-        Dim El_Hilo As New System.Threading.Thread(AddressOf Initialize_Controls)
-        ' The field list is read on this thread while the form goes on loading.
-        ' ICtrl_Fields_Control_Search stays Nothing until it finishes, and Localizar passes it to
-        ' Search as it stands. A background thread does not keep the process alive after the form
-        ' closes.
-        El_Hilo.IsBackground = True
-        El_Hilo.Start()
+        'Initialize controls before the form loads
+        ' ICtrl_Fields_Control_Search is filled here, before Localizar passes it to Search.
+        Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
         ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
