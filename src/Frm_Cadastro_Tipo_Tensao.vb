@@ -1,5 +1,3 @@
-Imports System.Threading
-
 Imports Falcon_Dic.Clas_Objetos
 Imports Falcon_Dic.Clas_Forms
 Imports Falcon_Dic.Clas_Pesquisa
@@ -53,12 +51,9 @@ Partial Public Class Frm_Cadastro_Tipo_Tensao
 
         End If
 
-        ' Search field list and decimal formats are loaded on a background thread so the
-        ' constructor returns at once; ICtrl_Fields_Control_Search stays Nothing until that thread
-        ' finishes, and Localizar passes whatever it holds at call time.
-        Dim trL_Initialize_Controls As New System.Threading.Thread(AddressOf Initialize_Controls)
-        trL_Initialize_Controls.IsBackground = True
-        trL_Initialize_Controls.Start()
+        ' Search field list and decimal formats are loaded before the constructor returns, so
+        ' ICtrl_Fields_Control_Search is set when Localizar passes it on.
+        Initialize_Controls()
 
     End Sub
 
