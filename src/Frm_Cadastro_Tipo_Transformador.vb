@@ -78,16 +78,9 @@ Partial Public Class Frm_Cadastro_Tipo_Transformador
         End If
 
         'Inicializa os campos a serem pesquisados, no vetor de controles
-        Dim oThr_Ctrl_Serc As Threading.Thread
-        ' The field array is filled on a background thread so the constructor returns without
-        ' waiting. ICtrl_Fields_Control_Search stays Nothing until that thread finishes, and
-        ' nothing here waits for it. IsBackground keeps the thread from holding the process open
-        ' at exit.
-        oThr_Ctrl_Serc = New Threading.Thread(AddressOf Initialize_Controls)
-        'Executa como um segundo plano
-        oThr_Ctrl_Serc.IsBackground = True
-        'Inicializa o fluxo
-        oThr_Ctrl_Serc.Start()
+        ' The field array is filled before the constructor returns, so ICtrl_Fields_Control_Search
+        ' is set when Load calls Localizar.
+        Initialize_Controls()
     End Sub
     '***
     ' *** Inicializar os controles de pesquisa e reserva
