@@ -50,11 +50,8 @@ Partial Public Class Frm_Cadastro_Tipo_Trecho_Segmento
             End If
         End If
 
-        ' Initialize_Controls fills ICtrl_Fields_Control_Search off the UI thread. IsBackground
-        ' keeps this thread from holding the process open at exit.
-        Dim IThread_Controls As New Threading.Thread(AddressOf Initialize_Controls)
-        IThread_Controls.IsBackground = True
-        IThread_Controls.Start()
+        ' Initialize_Controls fills ICtrl_Fields_Control_Search before the constructor returns.
+        Initialize_Controls()
 
     End Sub
 
