@@ -5,7 +5,7 @@ Imports Falcon_Rel
 
 ''' <summary>
 ''' Data-entry form for one table. The table and optional view names come from the form name. The
-''' controls used by searches are collected on a background thread.
+''' controls used by searches are collected in the constructor.
 ''' </summary>
 Partial Public Class Frm_Cadastro_Tipo_Unc_Movimento
     ''' <summary>
@@ -62,11 +62,9 @@ Partial Public Class Frm_Cadastro_Tipo_Unc_Movimento
             End If
         End If
 
-        'Iniciar rotina paralela para instanciar o objeto Controls!
-        Dim thread_Controls = New System.Threading.Thread(AddressOf Initialize_Controls) With {.IsBackground = True}
-        ' Background threads do not keep the process alive after the form closes. Localizar reads
-        ' the array this thread fills.
-        thread_Controls.Start()
+        'Instanciar o objeto Controls antes do Load!
+        ' Localizar reads the array this call fills.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
