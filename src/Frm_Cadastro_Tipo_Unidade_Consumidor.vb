@@ -20,7 +20,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unidade_Consumidor
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' Filled by the background thread started in the constructor and passed to every search.
+    ''' Filled by Initialize_Controls in the constructor and passed to every search.
     ''' </summary>
     Private ICtrl_Fields_Control_Search() As Control = Nothing
 
@@ -38,7 +38,6 @@ Partial Public Class Frm_Cadastro_Tipo_Unidade_Consumidor
         istr_View_Name = "`vw_" + istr_Table_Name.Replace("`", "") + "`"
         If Not Mod_Structure_Table.Valid_Table_Exists(istr_View_Name, "") Then istr_View_Name = String.Empty
 
-        Dim thread As System.Threading.Thread
         If Not IsNothing(Parameters_Forms) Then
             istr_Method_Exclude_Form_List = IIf(IsNothing(Parameters_Forms.Method_Exclude_Form_List), "", Parameters_Forms.Method_Exclude_Form_List)
             istr_Criterion_Owner = IIf(IsNothing(Parameters_Forms.Criterion_Owner), "", Parameters_Forms.Criterion_Owner)
@@ -51,11 +50,8 @@ Partial Public Class Frm_Cadastro_Tipo_Unidade_Consumidor
             End If
         End If
 
-        ' Loading the field list runs on a background thread so the constructor returns at once.
-        ' IsBackground keeps the thread from holding the process open at exit.
-        thread = New System.Threading.Thread(AddressOf Initialize_Controls)
-        thread.IsBackground = True
-        thread.Start()
+        ' The field list is loaded before the constructor returns, so Load finds it ready.
+        Initialize_Controls()
     End Sub
 
     '--------------------------------------------------------------------------------------------------------------------------------------------
