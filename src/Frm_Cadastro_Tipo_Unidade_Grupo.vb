@@ -15,7 +15,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unidade_Grupo
     Private istr_Table_Name As String = String.Empty
     Private istr_View_Name As String = String.Empty
     ''' <summary>
-    ''' Filled by the background thread that the constructor starts.
+    ''' Filled by Initialize_Controls in the constructor.
     ''' </summary>
     Private ICtrl_Fields_Control_Search As Control() = Nothing
 
@@ -47,18 +47,8 @@ Partial Public Class Frm_Cadastro_Tipo_Unidade_Grupo
             End If
         End If
 
-        'Coloquei para iniciar os controles Field_Control_Search.
-        'Tem formulario que tem muitos campos e está demorando para carregar o form.
-        'Optei por fazer esta solução, carregar estes valores em paralelo com o form.
-        Dim oThread As New System.Threading.Thread(AddressOf Initialize_Controls)
-        ' Filling the field controls runs on a background thread so a form with many fields opens
-        ' faster. IsBackground keeps the thread from holding the process open after the form
-        ' closes.
-        oThread.IsBackground = True
-        ' Until Initialize_Controls returns, ICtrl_Fields_Control_Search stays Nothing, and
-        ' Localizar passes it to Mod_Query.Search as it stands, even when Load calls Localizar
-        ' right away.
-        oThread.Start()
+        'Inicia os controles Field_Control_Search antes do Load, que chama Localizar logo em seguida.
+        Initialize_Controls()
     End Sub
 
     Private Sub Initialize_Controls()
