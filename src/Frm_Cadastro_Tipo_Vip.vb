@@ -59,10 +59,9 @@ Partial Public Class Frm_Cadastro_Tipo_Vip
             End If
         End If
 
-        ' ICtrl_Fields_Control_Search stays Nothing until this background thread finishes, and
-        ' Localizar passes it to Search as is.
-        Dim Start_List_Form_RThread As New System.Threading.Thread(AddressOf Initialize_Controls) : Start_List_Form_RThread.IsBackground = True
-        Start_List_Form_RThread.Start()
+        ' ICtrl_Fields_Control_Search is filled before the constructor returns, and Localizar passes
+        ' it to Search as is.
+        Initialize_Controls()
 
     End Sub
 
@@ -89,10 +88,10 @@ Partial Public Class Frm_Cadastro_Tipo_Vip
         Else
             Txt_Id.Enabled = False
         End If
-        'Caso o código de rotina seja positivo realiza a localização
-        If idbl_Ctrl_Ids > 0 Then Localizar(idbl_Ctrl_Ids, CO_Navigate_Broad)
         'Carrega as imagens da ComboBox
         Load_Image_In_ComboBox(Cbx_Imagem_Key, Igl_Sinaleira, My.Resources.ResourceManager, CO_ImageList_Prefix_Flag)
+        'Caso o código de rotina seja positivo realiza a localização
+        If idbl_Ctrl_Ids > 0 Then Localizar(idbl_Ctrl_Ids, CO_Navigate_Broad)
 
     End Sub
 
