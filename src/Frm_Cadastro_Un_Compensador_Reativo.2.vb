@@ -47,14 +47,9 @@ Partial Public Class Frm_Cadastro_Un_Compensador_Reativo
         End If
 
         'Formata Campos
-        Dim _Thread As System.Threading.Thread = Nothing
-        ' Control setup runs on a separate thread and the constructor returns without waiting for
-        ' it. ICtrl_Fields_Control_Search may therefore still be Nothing when Load runs.
-        _Thread = New System.Threading.Thread(AddressOf Initialize_Controls)
-        ' As a background thread, it does not keep the process alive if the application exits
-        ' first.
-        _Thread.IsBackground = True
-        _Thread.Start()
+        ' Control setup runs before the constructor returns, so ICtrl_Fields_Control_Search is set
+        ' when Load runs.
+        Initialize_Controls()
 
     End Sub
 
