@@ -48,12 +48,9 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
             End If
         End If
 
-        ' Field lists and decimal formats are prepared on a background thread, so the constructor
-        ' returns before they are set. IsBackground keeps this thread from holding the process
-        ' open.
-        Dim _Thread As New System.Threading.Thread(AddressOf Initialize_Controls)
-        _Thread.IsBackground = True
-        _Thread.Start()
+        ' Field lists and decimal formats are prepared before the constructor returns, so they are
+        ' set when Load runs.
+        Initialize_Controls()
     End Sub
 
 #Region "Variaveis Privadas"
