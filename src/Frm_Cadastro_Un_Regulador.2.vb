@@ -50,11 +50,9 @@ Partial Public Class Frm_Cadastro_Un_Regulador
 
         End If
 
-        ' Field loading runs on a background thread, so the constructor returns before it ends and
-        ' ICtrl_Fields_Control_Search stays Nothing until then. It does not keep the application
-        ' alive on exit.
-        Dim TInit_Controls As New System.Threading.Thread(AddressOf Me.Initialize_Controls) With {.IsBackground = True}
-        TInit_Controls.Start()
+        ' Field loading runs before the constructor returns, so ICtrl_Fields_Control_Search is set
+        ' when Load runs.
+        Me.Initialize_Controls()
 
 
     End Sub
