@@ -52,14 +52,10 @@ Partial Public Class Frm_Cadastro_Un_Seccionador
         ' icls_Parameters_Forms always holds an object here, either the default instance or the
         ' caller's.
         Me.Text = Me.Text & Clas_Objetos.Get_Title_Project_In_Form(icls_Parameters_Forms)
-        ' Initialize_Controls runs on a background thread, so the constructor returns without
-        ' waiting for it. IsBackground means this thread does not keep the process alive once the
-        ' last foreground thread ends.
-        Dim oThread As New System.Threading.Thread(AddressOf Initialize_Controls)
-        oThread.IsBackground = True
-        oThread.Start()
-        ' This flag goes back to True as soon as the thread is started, not when it finishes, so
-        ' it does not show that the field controls have been loaded.
+        ' Initialize_Controls runs before the constructor returns, while ibln_control_search is
+        ' still False.
+        Initialize_Controls()
+        ' This flag goes back to True once the field controls have been loaded.
         ibln_control_search = True
     End Sub
 
