@@ -63,13 +63,9 @@ Partial Public Class Frm_Cadastro_Un_Transformador
         ' Adiciona texto no titulo do formulario
         Me.Text = Me.Text & Get_Title_Project_In_Form(icls_Parameters_Forms)
 
-        ' Initialize_Controls runs on a background thread, so ictrl_Fields_Control_Search may
-        ' still be Nothing during Load or the first user actions. IsBackground keeps this thread
-        ' from holding the process open after the form closes.
-        Dim trd_Initialize As New Threading.Thread(AddressOf Initialize_Controls)
-
-        trd_Initialize.IsBackground = True
-        trd_Initialize.Start()
+        ' Initialize_Controls runs before the constructor returns, so ictrl_Fields_Control_Search
+        ' is set before Load or the first user actions.
+        Initialize_Controls()
 
         ' The flag is False only while the constructor runs and is restored before the form is
         ' shown.
