@@ -1,5 +1,3 @@
-Imports System.Threading
-
 Imports Falcon_Dic.Clas_Forms.Call_Forms
 Imports Falcon_Dic.Clas_Objetos
 Imports Falcon_Dic.Mod_Query
@@ -54,13 +52,9 @@ Partial Public Class Frm_Cadastro_Tipo_Grupo_Tarifario
             End If
         End If
 
-        ' The searchable field list is built on a background thread. ICtrl_Fields_Control_Search
-        ' stays Nothing until that thread finishes.
-        Dim Thread_Method As New Thread(AddressOf Initialize_Controls)
-        ' As a background thread it does not keep the process alive once the form and application
-        ' close.
-        Thread_Method.IsBackground = True
-        Thread_Method.Start()
+        ' The searchable field list is built before the constructor returns, so
+        ' ICtrl_Fields_Control_Search is set when Load calls Localizar.
+        Initialize_Controls()
 
     End Sub
 
