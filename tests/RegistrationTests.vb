@@ -215,4 +215,106 @@ Public Class RegistrationTests
         End Try
     End Sub
 
+    '// Os níveis do tipo de tap: a linha em branco de um tipo sem níveis e a linha que o Enter abre depois da última
+    '// gravam-se como níveis novos; tirados da grade todos os níveis, a gravação os apaga.
+    <Fact>
+    Public Sub Tap_Type_Inserts_New_Levels_And_Deletes_Removed_Ones()
+        Test_Connection.Connect()
+        Dim ldbl_Type As Double = Insert("INSERT INTO tipo_tap (sigla, descricao, valor, ativo) VALUES ('TP23', 'Tap 23', 1, 1)", "tipo_tap", "TP23")
+        Dim lfn_Levels As Func(Of String) = Function() Db("SELECT COALESCE(GROUP_CONCAT(ROUND(valor) ORDER BY valor), '') FROM tipo_tap_nivel WHERE id_tipo_tap = ?", ldbl_Type).ToString
+        Dim ltmr As Timer = Answer(New Queue(Of String))
+        Try
+            Using lfrm_Main As New Frm_Gerenciador
+                lfrm_Main.Show()
+                Dim f As Frm_Cadastro_Tipo_Tap = Open(lfrm_Main, "Tipo_Tap")
+                Dim lgrd As DataGridView = Fld(f, "Dgw_Niveis")
+                f.Localizar(ldbl_Type)
+                lgrd.Rows(0).Cells("valor").Value = 13800
+                Tool(f, "Salvar")
+                Assert.Equal("13800", lfn_Levels())
+
+                f.Localizar(ldbl_Type)
+                lgrd.CurrentCell = lgrd.Rows(0).Cells("valor")
+                GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lgrd, {New KeyEventArgs(Keys.Enter)})
+                lgrd.Rows(1).Cells("valor").Value = 15000
+                Tool(f, "Salvar")
+                Assert.Equal("13800,15000", lfn_Levels())
+
+                f.Localizar(ldbl_Type)
+                Do While lgrd.Rows.Count > 0
+                    lgrd.CurrentCell = lgrd.Rows(0).Cells("valor")
+                    Raise(lgrd, "DoubleClick")
+                Loop
+                Tool(f, "Salvar")
+                Assert.Equal("", lfn_Levels())
+            End Using
+        Finally
+            ltmr.Stop()
+        End Try
+    End Sub
+
+    '// Novo depois de um tipo de tap com níveis começa a grade vazia: gravar o tipo novo não leva os níveis do anterior.
+    <Fact>
+    Public Sub Tap_Type_New_After_A_Loaded_Type_Leaves_Its_Levels()
+        Test_Connection.Connect()
+        Dim ldbl_Type As Double = Insert("INSERT INTO tipo_tap (sigla, descricao, valor, ativo) VALUES ('TP24', 'Tap 24', 1, 1)", "tipo_tap", "TP24")
+        Clas_MySQL.Execute_Parameters("INSERT INTO tipo_tap_nivel (id_tipo_tap, valor, ativo) VALUES (?, 11000, 1)", ldbl_Type)
+        Dim ltmr As Timer = Answer(New Queue(Of String))
+        Try
+            Using lfrm_Main As New Frm_Gerenciador
+                lfrm_Main.Show()
+                Dim f As Frm_Cadastro_Tipo_Tap = Open(lfrm_Main, "Tipo_Tap")
+                f.Localizar(ldbl_Type)
+                Tool(f, "Novo")
+                Type(Fld(f, "Txt_Primaria_Ini"), 220)
+                Tool(f, "Salvar")
+                Assert.Equal("11000", Db("SELECT COALESCE(GROUP_CONCAT(ROUND(valor)), '') FROM tipo_tap_nivel WHERE id_tipo_tap = ?", ldbl_Type).ToString)
+            End Using
+        Finally
+            ltmr.Stop()
+        End Try
+    End Sub
+
+    '// Com a descrição e a sigla automáticas do segmento condutor, três fases distintas entram todas, e as fases 2 e 3
+    '// iguais entram uma vez, como um grupo de duas.
+    <Fact>
+    Public Sub Conductor_Segment_Code_And_Description_Group_The_Phases()
+        Test_Connection.Connect()
+        Dim ldbl_Gauges() As Double = {Insert("INSERT INTO condutor_bitola (sigla, descricao, ativo) VALUES ('B23A', 'Bitola A', 1)", "condutor_bitola", "B23A"),
+                                       Insert("INSERT INTO condutor_bitola (sigla, descricao, ativo) VALUES ('B23B', 'Bitola B', 1)", "condutor_bitola", "B23B"),
+                                       Insert("INSERT INTO condutor_bitola (sigla, descricao, ativo) VALUES ('B23C', 'Bitola C', 1)", "condutor_bitola", "B23C")}
+        Clas_MySQL.Execute_Parameters("INSERT INTO configuracoes (chave, valor) VALUES ('automatico.descricao.segmento_condutor', 'True'), ('automatico.sigla.segmento_condutor', 'True'), ('modelo.sigla.segmento_condutor', '2')")
+        Dim ltmr As Timer = Answer(New Queue(Of String))
+        Try
+            Using lfrm_Main As New Frm_Gerenciador
+                lfrm_Main.Show()
+                Dim f As Form = Open(lfrm_Main, "Segmento_Condutor")
+                Tool(f, "Novo")
+                For i As Integer = 0 To 2
+                    Type(Fld(f, "Txt_Id_Condutor_Bitola_Fase_" & (i + 1)), ldbl_Gauges(i))
+                Next
+                Assert.Equal("-[1#--B23A][1#--B23B][1#--B23C](--)|, [1#--Bitola A][1#--Bitola B][1#--Bitola C](--)", Fld(f, "Txt_Sigla").Text & "|" & Fld(f, "Txt_Descricao").Text)
+                Type(Fld(f, "Txt_Id_Condutor_Bitola_Fase_3"), ldbl_Gauges(1))
+                Assert.Equal("-[1#--B23A][2#--B23B](--)|, [1#--Bitola A][2#--Bitola B](--)", Fld(f, "Txt_Sigla").Text & "|" & Fld(f, "Txt_Descricao").Text)
+            End Using
+        Finally
+            ltmr.Stop()
+            Clas_MySQL.Execute_Parameters("DELETE FROM configuracoes WHERE chave LIKE '%.segmento_condutor'")
+        End Try
+    End Sub
+
+    '// A descrição do tipo de corrente acompanha o valor também quando o texto novo cabe no antigo (13 -> 3).
+    <Fact>
+    Public Sub Current_Type_Description_Follows_A_Shortened_Value()
+        Test_Connection.Connect()
+        Using lfrm_Main As New Frm_Gerenciador
+            lfrm_Main.Show()
+            Dim f As Form = Open(lfrm_Main, "Tipo_Corrente")
+            Tool(f, "Novo")
+            Type(Fld(f, "Txt_Valor"), "13")
+            Type(Fld(f, "Txt_Valor"), "3")
+            Assert.Equal(Format(3.0, "#,##0.00") & " A", Fld(f, "Txt_Descricao").Text)
+        End Using
+    End Sub
+
 End Class
