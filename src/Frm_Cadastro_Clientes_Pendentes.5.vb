@@ -207,6 +207,7 @@ Partial Public Class Frm_Cadastro_Clientes_Pendentes
             If e.Button = MouseButtons.Left Then
                 Dim frmAction As New Frm_Action_DataGridView(sender, e.ColumnIndex, MousePosition)  'chamo o formulário que controla o grid
                 ifrm_Form = frmAction.ShowDialog(Me)                                'Caso ele tenha sido irado ou ctrl+direito, será apenas mostrado             
+                frmAction.Dispose()
 
                 'Vericações se o processo foi encerrado por lançamento de modal, ou click no menu para ordenação
                 If ifrm_Form = Windows.Forms.DialogResult.Yes Then                  '   usuário fechou o modal antes
@@ -214,6 +215,7 @@ Partial Public Class Frm_Cadastro_Clientes_Pendentes
                 ElseIf ifrm_Form = Windows.Forms.DialogResult.OK Then               'Usuário deu click no menu para organizar
                     Dim frmMoveColunms As New Frm_Reorder_DataGridView(sender)
                     frmMoveColunms.ShowDialog(Me)
+                    frmMoveColunms.Dispose()
                 End If
 
             ElseIf e.Button = Windows.Forms.MouseButtons.Right Then
@@ -221,6 +223,7 @@ Partial Public Class Frm_Cadastro_Clientes_Pendentes
                 If IfrmAction.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then    'Vericações se o processo foi encerrado por lançamento de modal, ou click no menu para ordenação
                     Call Filter_DataGridView(IfrmAction.Filter_Query, IfrmAction.idwg_owner)
                 End If
+                IfrmAction.Dispose()
             End If
         End If
     End Sub
