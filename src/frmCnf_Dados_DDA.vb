@@ -98,6 +98,7 @@ Partial Public Class frmCnf_Dados_DDA
         '-->> Tratamento para a chamada do form de controle de auditoria
         Dim larAuditoria As New Falcon_Sup.Frm_Visualiza_Auditoria(Clas_Main.Integracao.BD_Falcon, Clas_Pad_Pesq.istrTabela_Cf_Dados_Falcon_Dda, 0)
         larAuditoria.ShowDialog(Me)
+        larAuditoria.Dispose()
     End Sub
 
     Private Sub frmCnf_Dados_DDA_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
