@@ -70,7 +70,7 @@ Partial Public Class Frm_Cadastro_Segmento_Baixa_Tensao
             ElseIf e.KeyCode = Keys.C Then
 
                 ' Copies the whole field text, not just the selection.
-                Clipboard.SetText(sender.Text)
+                If sender.Text.ToString.Length > 0 Then Clipboard.SetText(sender.Text)
 
             End If
         End If
@@ -181,7 +181,9 @@ Partial Public Class Frm_Cadastro_Segmento_Baixa_Tensao
         ' For a new record only, the immobilization date defaults to the installation date when
         ' the installation date is left.
         If ibln_ctrl_new = True Then
+            RemoveHandler Dtp_Dt_Imobilizacao.ValueChanged, AddressOf DateTimePicker_MudaFoco_Automatico_ValueChanged
             Dtp_Dt_Imobilizacao.Value = Dtp_Dt_Instalacao.Value
+            AddHandler Dtp_Dt_Imobilizacao.ValueChanged, AddressOf DateTimePicker_MudaFoco_Automatico_ValueChanged
         End If
 
     End Sub
