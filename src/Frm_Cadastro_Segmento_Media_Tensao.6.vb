@@ -77,7 +77,7 @@ Partial Public Class Frm_Cadastro_Segmento_Media_Tensao
                     End If
                 End If
             ElseIf e.KeyCode = Keys.C Then
-                Clipboard.SetText(sender.Text)
+                If sender.Text.ToString.Length > 0 Then Clipboard.SetText(sender.Text)
             End If
         End If
     End Sub
@@ -192,7 +192,9 @@ Partial Public Class Frm_Cadastro_Segmento_Media_Tensao
         If ibln_ctrl_new Then
             ' Only a new record copies the date. Localizar disables both pickers once a record is
             ' loaded.
+            RemoveHandler Dtp_Dt_Imobilizacao.ValueChanged, AddressOf DateTimePicker_MudaFoco_Automatico_ValueChanged
             Dtp_Dt_Imobilizacao.Value = Dtp_Dt_Instalacao.Value
+            AddHandler Dtp_Dt_Imobilizacao.ValueChanged, AddressOf DateTimePicker_MudaFoco_Automatico_ValueChanged
         End If
     End Sub
 
