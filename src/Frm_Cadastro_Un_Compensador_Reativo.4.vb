@@ -223,7 +223,7 @@ Partial Public Class Frm_Cadastro_Un_Compensador_Reativo
                 End If
             ElseIf e.KeyCode = Keys.C Then
                 ' Ctrl+C copies the whole field, not just the selection.
-                Clipboard.SetText(sender.Text)
+                If sender.Text.ToString.Length > 0 Then Clipboard.SetText(sender.Text)
             End If
         End If
 
