@@ -782,7 +782,7 @@ Partial Public Class Frm_Cadastro_Un_Regulador
                 End If
 
             ElseIf e.KeyCode = Keys.C Then
-                Clipboard.SetText(sender.Text)
+                If sender.Text.ToString.Length > 0 Then Clipboard.SetText(sender.Text)
             End If
 
         End If
