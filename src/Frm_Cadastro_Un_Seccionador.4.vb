@@ -555,7 +555,7 @@ Partial Public Class Frm_Cadastro_Un_Seccionador
                     End If
                 End If
             ElseIf e.KeyCode = Keys.C Then 'Copiar
-                Clipboard.SetText(sender.Text)
+                If sender.Text.ToString.Length > 0 Then Clipboard.SetText(sender.Text)
             End If
         End If
     End Sub
