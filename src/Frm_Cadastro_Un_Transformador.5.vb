@@ -163,7 +163,7 @@ Partial Public Class Frm_Cadastro_Un_Transformador
                         End If
                     End If
                 ElseIf e.KeyCode = Keys.C Then
-                    Clipboard.SetText(sender.Text)
+                    If sender.Text.ToString.Length > 0 Then Clipboard.SetText(sender.Text)
                 End If
             End If
         End With
@@ -177,7 +177,7 @@ Partial Public Class Frm_Cadastro_Un_Transformador
                     sender.Text = Clipboard.GetText()
                 End If
             ElseIf e.KeyCode = Keys.C Then
-                Clipboard.SetText(sender.Text)
+                If sender.Text.ToString.Length > 0 Then Clipboard.SetText(sender.Text)
             End If
         End If
     End Sub
