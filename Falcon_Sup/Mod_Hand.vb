@@ -37,7 +37,9 @@ Public Module Mod_Hand
     '// id box such as Txt_Id_<Table>); none when the record has none.
     Public Sub Get_PictureBox(pId As Double, pName As String, pPictureBox As PictureBox, pColumn As String, Optional pDataBase As String = "", Optional pCriterion As String = "")
         Dim lobj_Bytes = TryCast(Clas_MySQL.Get_Scalar("SELECT `" & pColumn.Replace("`", "") & "` FROM " & Clas_MySQL.Table_Path(Mod_Head.Normalize_Table_Name_Special(pName), pDataBase) & " WHERE `id` = ?" & IIf(pCriterion.Trim <> "", " AND " & pCriterion, ""), Nothing, False, pId), Byte())
+        Dim limg_Old As Image = pPictureBox.Image
         pPictureBox.Image = If(lobj_Bytes Is Nothing, Nothing, Image.FromStream(New MemoryStream(lobj_Bytes)))
+        If limg_Old IsNot Nothing Then limg_Old.Dispose()
     End Sub
 #End Region
 
