@@ -52,4 +52,21 @@ Public Class WindowsTests
         ltmr.Stop()
     End Sub
 
+    '// Ctrl+C numa caixa de coordenada vazia não copia nada (Clipboard.SetText recusa texto vazio e derrubava o tratador).
+    <Fact>
+    Public Sub Ctrl_C_In_An_Empty_Coordinate_Box_Does_Not_Throw()
+        Test_Connection.Connect()
+        Using lfrm_Main As New Falcon_Cad.Frm_Gerenciador
+            lfrm_Main.Show()
+            For Each lstr_Window As String In {"Ponto_Notavel:Txt_T_Nox", "Ramal_Ligacao:Txt_F_Nox", "Segmento_Baixa_Tensao:Txt_F_Nox", "Segmento_Media_Tensao:Txt_F_Nox",
+                                               "Un_Compensador_Reativo:Txt_F_Nox", "Un_Regulador:Txt_F_Nox", "Un_Seccionador:Txt_F_Nox", "Un_Transformador:Txt_F_Nox"}
+                CType(lfrm_Main.MainMenuStrip.Items(0), ToolStripMenuItem).DropDownItems("Btn_Cadastro_" & lstr_Window.Split(":"c)(0)).PerformClick()
+                Dim ltxt As Control = Fld(lfrm_Main.OwnedForms.Last, lstr_Window.Split(":"c)(1))
+                ltxt.Text = ""
+                Assert.Equal("", ltxt.Text)
+                GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ltxt, {New KeyEventArgs(Keys.Control Or Keys.C)})
+            Next
+        End Using
+    End Sub
+
 End Class
