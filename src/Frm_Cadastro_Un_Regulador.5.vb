@@ -210,6 +210,7 @@ Partial Public Class Frm_Cadastro_Un_Regulador
                 End If
 
             ElseIf Captura_Button_Owner.Name = Btn_No_Carga.Name Then
+                If Captura_Id_Notable_Point > 0 Then
                 Txt_Id_Ponto_Notavel_2.Text = Captura_Id_Notable_Point
                 darr_nox_noy = Get_NoX_NoY_Notable_Point(Captura_Id_Notable_Point)
                 Txt_C_Nox.Text = darr_nox_noy(0)
@@ -220,6 +221,7 @@ Partial Public Class Frm_Cadastro_Un_Regulador
                 Search_Sub_Table_LostFocus(Me, Txt_Id_Ponto_Notavel_2, _
                                            Get_Control_Fields_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2.Name, True, "", True, True, False, False, ""), _
                                            Get_Criterion_Un_Regulador_Search_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2), "")
+                End If
 
             ElseIf Captura_Button_Owner.Name = Btn_No_Desenho.Name Then
                 Txt_D_Nox.Text = Captura_NoX
