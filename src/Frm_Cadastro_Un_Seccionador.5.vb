@@ -134,6 +134,7 @@ Partial Public Class Frm_Cadastro_Un_Seccionador
                 End If
 
             ElseIf Captura_Button_Owner.Name = Btn_No_Carga.Name Then
+                If Captura_Id_Notable_Point > 0 Then
                 Txt_Id_Ponto_Notavel_2.Text = Captura_Id_Notable_Point
 
                 Get_NOS = Get_NoX_NoY_Notable_Point(Captura_Id_Notable_Point)
@@ -144,6 +145,7 @@ Partial Public Class Frm_Cadastro_Un_Seccionador
 
                 Call Search_Sub_Table_LostFocus(Me, Txt_Id_Ponto_Notavel_2,
                                                 Get_Control_Fields_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2.Name, True, "", True, True, False, False, ""), Get_Criterion_Un_Seccionador_Search_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2), "")
+                End If
 
             ElseIf Captura_Button_Owner.Name = Btn_No_Desenho.Name Then
                 ' Drawing and text positions take the raw captured point, with no network lookup.
