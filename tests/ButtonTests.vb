@@ -213,4 +213,67 @@ Public Class ButtonTests
         Assert.Equal({lPrj}, Ids(ldt(1), "id_prj"))
     End Sub
 
+    '// Aberta no registro que o chamador dá, a janela de situação (ou posição) mostra o símbolo gravado dele.
+    <Fact>
+    Public Sub Situation_Windows_Show_The_Symbol_Of_The_Record_They_Open_On()
+        For Each lstr_Name As String In {"Posicao_Conjunto_Medicao", "Posicao_Eq_Compensador_Reativo", "Posicao_Eq_Regulador", "Posicao_Eq_Seccionador",
+                                         "Posicao_Eq_Transformador", "Posicao_Ponto_Iluminacao", "Posicao_Un_Consumidor", "Situacao_Alimentador",
+                                         "Situacao_Barramento", "Situacao_Conjunto_Medicao", "Situacao_Eq_Compensador_Reativo", "Situacao_Eq_Medidor",
+                                         "Situacao_Eq_Regulador", "Situacao_Eq_Seccionador", "Situacao_Eq_Transformador", "Situacao_Ponto_Iluminacao",
+                                         "Situacao_Ponto_Notavel", "Situacao_Projeto", "Situacao_Ramal_Ligacao", "Situacao_Segmento_Baixa_Tensao",
+                                         "Situacao_Segmento_Media_Tensao", "Situacao_Subestacao", "Situacao_Un_Compensador_Reativo", "Situacao_Un_Consumidor",
+                                         "Situacao_Un_Regulador", "Situacao_Un_Seccionador", "Situacao_Un_Transformador", "Tipo_Situacao_Dmv"}
+            Dim lId As Double = Add(lstr_Name.ToLower, "sigla", "SB", "descricao", "Símbolo", "imagem_key", "sinal_003_16x16", "ativo", 1)
+            Dim f As Form = Activator.CreateInstance(GetType(Frm_Cadastro_Pat).Assembly.GetType("Falcon_Cad.Frm_Cadastro_" & lstr_Name), New Clas_Forms.Call_Forms With {.Id = lId})
+            f.Show(iobj_Owner)
+            Application.DoEvents()
+            Assert.Equal(lstr_Name & ": sinal_003_16x16", lstr_Name & ": " & Fld(f, "Cbx_Imagem_Key").Text)
+            f.Close()
+        Next
+    End Sub
+
+    '// O hospedeiro chama de volta sem ponto escolhido (id 0): o nó de carga fica como estava, como o nó fonte.
+    <Fact>
+    Public Sub Load_Node_Capture_With_No_Point_Chosen_Keeps_The_Node()
+        For Each lstr_Name As String In {"Segmento_Baixa_Tensao", "Segmento_Media_Tensao", "Un_Seccionador", "Un_Regulador"}
+            Dim f As Form = Open(lstr_Name)
+            Fld(f, "Txt_Id_Ponto_Notavel_2").Text = "77"
+            Clas_Objetos.Captura_Button_Owner = Fld(f, "Btn_No_Carga")
+            Clas_Objetos.Captura_Id_Notable_Point = 0
+            CallByName(f, "Capture_NoX_NoY", CallType.Method)
+            Assert.Equal(lstr_Name & ": 77", lstr_Name & ": " & Fld(f, "Txt_Id_Ponto_Notavel_2").Text)
+            f.Close()
+        Next
+    End Sub
+
+    '// A posição digitada igual ao id da caixa deixada antes dela ainda conta como mudança: a distância entre os nós é refeita.
+    <Fact>
+    Public Sub Segment_Position_Equal_To_The_Id_Left_Before_Recomputes_The_Distance()
+        For Each lstr_Name As String In {"Segmento_Baixa_Tensao", "Segmento_Media_Tensao"}
+            Dim f As Form = Open(lstr_Name)
+            Click(f, "Tsp_Barra_Opcoes_Tsb_Novo")
+            For Each lPair As String() In {({"Txt_F_Nox", "100"}), ({"Txt_F_Noy", "100"}), ({"Txt_S_Nox", "130"}), ({"Txt_S_Noy", "140"}), ({"Txt_Distancia", ""}), ({"Txt_Id_Ponto_Notavel_2", "3"})}
+                Fld(f, lPair(0)).Text = lPair(1)
+            Next
+            Raise(Fld(f, "Txt_Id_Ponto_Notavel_2"), "OnGotFocus")
+            Raise(Fld(f, "Txt_Id_Ponto_Notavel_2"), "OnLostFocus")
+            Type(Fld(f, "Txt_Posicao_1"), 3)
+            Assert.Equal(lstr_Name & ": 50", lstr_Name & ": " & Val(Fld(f, "Txt_Distancia").Text))
+            f.Close()
+        Next
+    End Sub
+
+    '// Abertas sem dono, as janelas das linhas do ponto notável começam um registro novo e o gravam.
+    <Fact>
+    Public Sub Notable_Point_Rows_Without_Owner_Start_And_Save_A_New_Row()
+        For Each f As Form In {New Frm_Cadastro_Ponto_Notavel_Protecoes(New Clas_Forms.Call_Forms), New Frm_Cadastro_Ponto_Notavel_Estruturas(New Clas_Forms.Call_Forms),
+                               New Frm_Cadastro_Ponto_Notavel_Usuo_Mutuo(New Clas_Forms.Call_Forms)}
+            f.Show()
+            Click(f, "Tsp_Barra_Opcoes_Tsb_Novo")
+            Click(f, "Tsp_Barra_Opcoes_Tsb_Salvar")
+            Assert.True(Val(Fld(f, "Txt_Id").Text) > 0, f.Name)
+            f.Close()
+        Next
+    End Sub
+
 End Class
