@@ -2,8 +2,8 @@ Imports Falcon_Sup
 Imports Falcon_Sup.Clas_Main
 
 '// Estrutura das tabelas (information_schema) e o acesso ao banco que o dicionário usa: todo SQL passa pela
-'// conexão do Falcon_Sup, com os valores como parâmetros e uma chamada por vez (as janelas carregam os seus
-'// campos numa thread de fundo enquanto a thread da janela pesquisa).
+'// conexão do Falcon_Sup, com os valores como parâmetros e uma chamada por vez (duas janelas carregam os seus
+'// campos numa thread de fundo enquanto a thread da janela pesquisa: a do Pat e a de controle de movimentos).
 Public Module Mod_Structure_Table
 
 #Region "Declarações"
