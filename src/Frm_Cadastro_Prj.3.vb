@@ -147,20 +147,20 @@ Partial Public Class Frm_Cadastro_Prj
         Me.Tcl_Dados.SuspendLayout()
 
         Try
-        Load_Prj_Ponto_Notavel()
-        Load_Prj_Eq_Seccionador()
-        Load_Prj_Segmento_Media_Tensao()
-        Load_Prj_Eq_Transformador()
-        Load_Prj_Segmento_Baixa_Tensao()
+            Load_Prj_Ponto_Notavel()
+            Load_Prj_Eq_Seccionador()
+            Load_Prj_Segmento_Media_Tensao()
+            Load_Prj_Eq_Transformador()
+            Load_Prj_Segmento_Baixa_Tensao()
 
         Finally
-        Me.Tcl_Dados.ResumeLayout()
+            Me.Tcl_Dados.ResumeLayout()
 
-        If FRM_Aguarde IsNot Nothing Then
+            If FRM_Aguarde IsNot Nothing Then
 
-            FRM_Aguarde.Close()
+                FRM_Aguarde.Close()
 
-        End If
+            End If
         End Try
 
         FRM_Aguarde = Nothing

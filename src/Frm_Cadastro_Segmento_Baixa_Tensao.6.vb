@@ -204,16 +204,16 @@ Partial Public Class Frm_Cadastro_Segmento_Baixa_Tensao
 
             ElseIf Captura_Button_Owner.Name = Btn_No_Carga.Name Then
                 If Captura_Id_Notable_Point > 0 Then
-                Txt_Id_Ponto_Notavel_2.Text = Captura_Id_Notable_Point
-                NoX_NoY = Get_NoX_NoY_Notable_Point(Captura_Id_Notable_Point)
-                Txt_S_Nox.Text = NoX_NoY(0)
-                Txt_S_Noy.Text = NoX_NoY(1)
+                    Txt_Id_Ponto_Notavel_2.Text = Captura_Id_Notable_Point
+                    NoX_NoY = Get_NoX_NoY_Notable_Point(Captura_Id_Notable_Point)
+                    Txt_S_Nox.Text = NoX_NoY(0)
+                    Txt_S_Noy.Text = NoX_NoY(1)
 
-                Format_Number_Tag(Txt_S_Nox)
-                Format_Number_Tag(Txt_S_Noy)
+                    Format_Number_Tag(Txt_S_Nox)
+                    Format_Number_Tag(Txt_S_Noy)
 
-                Search_Sub_Table_LostFocus(Me, Txt_Id_Ponto_Notavel_2, Get_Control_Fields_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2.Name, True, "", True, True, False, False, ""), Get_Criterion_Segmento_Baixa_Tensao_Search_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2), "")
-                Fill_Fields_In_Notable_Point(Txt_Id_Ponto_Notavel_2.Text, Txt_Posicao_2.Text)
+                    Search_Sub_Table_LostFocus(Me, Txt_Id_Ponto_Notavel_2, Get_Control_Fields_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2.Name, True, "", True, True, False, False, ""), Get_Criterion_Segmento_Baixa_Tensao_Search_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2), "")
+                    Fill_Fields_In_Notable_Point(Txt_Id_Ponto_Notavel_2.Text, Txt_Posicao_2.Text)
                 End If
 
             End If

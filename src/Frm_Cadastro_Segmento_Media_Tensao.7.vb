@@ -222,27 +222,27 @@ Partial Public Class Frm_Cadastro_Segmento_Media_Tensao
                 ' The load node changes only for a positive Captura_Id_Notable_Point,
                 ' and its coordinates come from that lookup.
                 If (Captura_Id_Notable_Point > 0) Then
-                Txt_Id_Ponto_Notavel_2.Text = Captura_Id_Notable_Point
-                NoX_NoY = Get_NoX_NoY_Notable_Point(Captura_Id_Notable_Point)
+                    Txt_Id_Ponto_Notavel_2.Text = Captura_Id_Notable_Point
+                    NoX_NoY = Get_NoX_NoY_Notable_Point(Captura_Id_Notable_Point)
 
-                Txt_S_Nox.Text = NoX_NoY(0)
-                Txt_S_Noy.Text = NoX_NoY(1)
+                    Txt_S_Nox.Text = NoX_NoY(0)
+                    Txt_S_Noy.Text = NoX_NoY(1)
 
-                Mask_Number = Txt_S_Nox
-                Format_Number_Tag(Mask_Number)
-                Txt_S_Nox = Mask_Number
-                Mask_Number = Txt_S_Noy
-                Format_Number_Tag(Mask_Number)
-                Txt_S_Noy = Mask_Number
+                    Mask_Number = Txt_S_Nox
+                    Format_Number_Tag(Mask_Number)
+                    Txt_S_Nox = Mask_Number
+                    Mask_Number = Txt_S_Noy
+                    Format_Number_Tag(Mask_Number)
+                    Txt_S_Noy = Mask_Number
 
-                ' Alterando o codigo do ponto notável inicial, este da fronteira.
-                Search_Sub_Table_LostFocus(Me, Txt_Id_Ponto_Notavel_2, _
-                                           Get_Control_Fields_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2.Name, _
-                                                                         True, "", True, True, False, False, ""), _
-                                            Get_Criterion_Segmento_Media_Tensao_Search_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2, False), "")
+                    ' Alterando o codigo do ponto notável inicial, este da fronteira.
+                    Search_Sub_Table_LostFocus(Me, Txt_Id_Ponto_Notavel_2, _
+                                               Get_Control_Fields_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2.Name, _
+                                                                             True, "", True, True, False, False, ""), _
+                                                Get_Criterion_Segmento_Media_Tensao_Search_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2, False), "")
 
-                ' Iformando o sentido da busca
-                Fill_Fields_In_Notable_Point(Txt_Id_Ponto_Notavel_2.Text, Txt_Posicao_2.Text)
+                    ' Iformando o sentido da busca
+                    Fill_Fields_In_Notable_Point(Txt_Id_Ponto_Notavel_2.Text, Txt_Posicao_2.Text)
                 End If
             End If
         End If

@@ -211,16 +211,16 @@ Partial Public Class Frm_Cadastro_Un_Regulador
 
             ElseIf Captura_Button_Owner.Name = Btn_No_Carga.Name Then
                 If Captura_Id_Notable_Point > 0 Then
-                Txt_Id_Ponto_Notavel_2.Text = Captura_Id_Notable_Point
-                darr_nox_noy = Get_NoX_NoY_Notable_Point(Captura_Id_Notable_Point)
-                Txt_C_Nox.Text = darr_nox_noy(0)
-                Txt_C_Noy.Text = darr_nox_noy(1)
-                Format_Number_Tag(Txt_C_Nox)
-                Format_Number_Tag(Txt_C_Noy)
+                    Txt_Id_Ponto_Notavel_2.Text = Captura_Id_Notable_Point
+                    darr_nox_noy = Get_NoX_NoY_Notable_Point(Captura_Id_Notable_Point)
+                    Txt_C_Nox.Text = darr_nox_noy(0)
+                    Txt_C_Noy.Text = darr_nox_noy(1)
+                    Format_Number_Tag(Txt_C_Nox)
+                    Format_Number_Tag(Txt_C_Noy)
 
-                Search_Sub_Table_LostFocus(Me, Txt_Id_Ponto_Notavel_2, _
-                                           Get_Control_Fields_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2.Name, True, "", True, True, False, False, ""), _
-                                           Get_Criterion_Un_Regulador_Search_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2), "")
+                    Search_Sub_Table_LostFocus(Me, Txt_Id_Ponto_Notavel_2, _
+                                               Get_Control_Fields_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2.Name, True, "", True, True, False, False, ""), _
+                                               Get_Criterion_Un_Regulador_Search_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2), "")
                 End If
 
             ElseIf Captura_Button_Owner.Name = Btn_No_Desenho.Name Then

@@ -135,16 +135,16 @@ Partial Public Class Frm_Cadastro_Un_Seccionador
 
             ElseIf Captura_Button_Owner.Name = Btn_No_Carga.Name Then
                 If Captura_Id_Notable_Point > 0 Then
-                Txt_Id_Ponto_Notavel_2.Text = Captura_Id_Notable_Point
+                    Txt_Id_Ponto_Notavel_2.Text = Captura_Id_Notable_Point
 
-                Get_NOS = Get_NoX_NoY_Notable_Point(Captura_Id_Notable_Point)
-                Txt_C_Nox.Text = Get_NOS(0)
-                Txt_C_Noy.Text = Get_NOS(1)
-                Format_Number_Tag(Txt_C_Nox)
-                Format_Number_Tag(Txt_C_Noy)
+                    Get_NOS = Get_NoX_NoY_Notable_Point(Captura_Id_Notable_Point)
+                    Txt_C_Nox.Text = Get_NOS(0)
+                    Txt_C_Noy.Text = Get_NOS(1)
+                    Format_Number_Tag(Txt_C_Nox)
+                    Format_Number_Tag(Txt_C_Noy)
 
-                Call Search_Sub_Table_LostFocus(Me, Txt_Id_Ponto_Notavel_2,
-                                                Get_Control_Fields_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2.Name, True, "", True, True, False, False, ""), Get_Criterion_Un_Seccionador_Search_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2), "")
+                    Call Search_Sub_Table_LostFocus(Me, Txt_Id_Ponto_Notavel_2,
+                                                    Get_Control_Fields_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2.Name, True, "", True, True, False, False, ""), Get_Criterion_Un_Seccionador_Search_Sub_Tables(Me, Txt_Id_Ponto_Notavel_2), "")
                 End If
 
             ElseIf Captura_Button_Owner.Name = Btn_No_Desenho.Name Then
