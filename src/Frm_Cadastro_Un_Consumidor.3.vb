@@ -347,7 +347,7 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
 
                 Call Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
                 'Executa a rotina de acordo com a forma que ela foi chamada
-                If ibln_Form_Clients_Pending Then
+                If ibln_Form_Clients_Pending AndAlso lbln_result Then
                     ' A meter change needs no update to the pending table here.
                     If icls_Parameters_Forms.Change_Eq_Meterage Then
 
@@ -380,6 +380,9 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
                 End If
             End If
         End If
+
+        wdgv_data.Dispose()
+        frm_Wait.Dispose()
     End Sub
 
     Private Sub Tsp_Barra_Opcoes_Tsb_Excluir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Excluir.Click
