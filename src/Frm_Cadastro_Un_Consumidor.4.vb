@@ -123,11 +123,10 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
             If TypeOf lctls_controls_sub_Table Is TextBox Then
                 lxtb_Control_Id = CType(lctls_controls_sub_Table, TextBox)
             End If
-            ' Each CDbl throws if its coordinate box is not numeric, so all four boxes must hold
-            ' numbers before this button is used. The result is "F_Nox^F_Noy^D_Nox^D_Noy" in the
-            ' current culture's number format, so 10.5, 20, 11, 21 splits into
-            ' {"10.5","20","11","21"}. The receiving form relies on that order.
-            lstr_Coordenate_xy = CDbl(Txt_F_Nox.Text) & "^" & CDbl(Txt_F_Noy.Text) & "^" & CDbl(Txt_D_Nox.Text) & "^" & CDbl(Txt_D_Noy.Text)
+            ' A coordinate box that is blank or not numeric is sent as 0. The result is
+            ' "F_Nox^F_Noy^D_Nox^D_Noy" in the current culture's number format, so 10.5, 20, 11,
+            ' 21 splits into {"10.5","20","11","21"}. The receiving form relies on that order.
+            lstr_Coordenate_xy = CDbl(IIf(IsNumeric(Txt_F_Nox.Text), Txt_F_Nox.Text, 0)) & "^" & CDbl(IIf(IsNumeric(Txt_F_Noy.Text), Txt_F_Noy.Text, 0)) & "^" & CDbl(IIf(IsNumeric(Txt_D_Nox.Text), Txt_D_Nox.Text, 0)) & "^" & CDbl(IIf(IsNumeric(Txt_D_Noy.Text), Txt_D_Noy.Text, 0))
             lstr_Coordenate = Split(lstr_Coordenate_xy, "^")
         Next
 
@@ -210,7 +209,7 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
             If TypeOf lctls_controls_sub_Table Is TextBox Then
                 lxtb_Control_Id = CType(lctls_controls_sub_Table, TextBox)
             End If
-            lstr_Coordenate_xy = CDbl(Txt_F_Nox.Text) & "^" & CDbl(Txt_F_Noy.Text) & "^" & CDbl(Txt_D_Nox.Text) & "^" & CDbl(Txt_D_Noy.Text)
+            lstr_Coordenate_xy = CDbl(IIf(IsNumeric(Txt_F_Nox.Text), Txt_F_Nox.Text, 0)) & "^" & CDbl(IIf(IsNumeric(Txt_F_Noy.Text), Txt_F_Noy.Text, 0)) & "^" & CDbl(IIf(IsNumeric(Txt_D_Nox.Text), Txt_D_Nox.Text, 0)) & "^" & CDbl(IIf(IsNumeric(Txt_D_Noy.Text), Txt_D_Noy.Text, 0))
             lstr_Coordenate = Split(lstr_Coordenate_xy, "^")
         Next
 
@@ -429,7 +428,7 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
                 With lcls_Parameters_Forms
                     .Id_Old = CDbl(IIf(IsNumeric(Txt_Id_Ramal_Ligacao.Text), Txt_Id_Ramal_Ligacao.Text, 0))
                     .Id = 0
-                    If CDbl(Txt_Id_Tipo_Padrao_Medicao.Text) = 1 Then
+                    If CDbl(IIf(IsNumeric(Txt_Id_Tipo_Padrao_Medicao.Text), Txt_Id_Tipo_Padrao_Medicao.Text, 0)) = 1 Then
                     End If
                     .Rule_Mov = CO_Rule_Mov_Eq_Replace
                     .Dt_Movimento = icls_Parameters_Forms.Dt_Movimento
