@@ -115,7 +115,7 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
                     ' the argument.
                     CallByName(Owner, CO_Method_Call_Plotting, CallType.Method, Me)
 
-                ElseIf Owner.Owner.Name.ToLower = CO_Form_Manager.ToLower() Then
+                ElseIf Owner.Owner IsNot Nothing AndAlso Owner.Owner.Name.ToLower = CO_Form_Manager.ToLower() Then
 
                     CallByName(Owner.Owner, CO_Method_Call_Plotting, CallType.Method, Me)
 
