@@ -212,13 +212,13 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
 
             _value = False
 
-        ElseIf IsValid_Meterage_In_Use(IIf(icls_Parameters_Forms.Id_Eq_Meterage_New > 0, icls_Parameters_Forms.Id_Eq_Meterage_New, Txt_Id_Eq_Medidor.Text), Txt_Id.Text) = True Then
+        ElseIf Rule_Eq_Medidor = True AndAlso IsValid_Meterage_In_Use(IIf(icls_Parameters_Forms.Id_Eq_Meterage_New > 0, icls_Parameters_Forms.Id_Eq_Meterage_New, Txt_Id_Eq_Medidor.Text), Txt_Id.Text) = True Then
 
             MessageBox.Show(Message_Eq_Meterage_In_Use, Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             _value = False
 
-        ElseIf IsValid_Meterage_Quantity_Phase_In_Type_Phase_Poles(IIf(icls_Parameters_Forms.Id_Eq_Meterage_New > 0, icls_Parameters_Forms.Id_Eq_Meterage_New, Txt_Id_Eq_Medidor.Text), _Quantity_Phases) = False Then
+        ElseIf Rule_Eq_Medidor = True AndAlso IsValid_Meterage_Quantity_Phase_In_Type_Phase_Poles(IIf(icls_Parameters_Forms.Id_Eq_Meterage_New > 0, icls_Parameters_Forms.Id_Eq_Meterage_New, Txt_Id_Eq_Medidor.Text), _Quantity_Phases) = False Then
 
             MessageBox.Show(Message_Eq_Meterega_Quantity_Phase_Connecction_In_Type_Phase_Poles, Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
