@@ -271,8 +271,8 @@ Partial Public Class Frm_Cadastro_Un_Seccionador
                             'Atualizar Chave Estrangeira
                             Call Set_Value_Field_Id(Me.Owner, "Txt_Id_Conjunto_Eletrico", CDbl(IIf(IsNumeric(Txt_Id_Conjunto_Eletrico.Text) = True, Txt_Id_Conjunto_Eletrico.Text, 0)))
                             'Atualizar Dados Chave Estrangeira
-                            Call Set_Value_Field_Value_String(Me.Owner, "Txt_Sg_Conjunto_Eletrico", Txt_Sg_Distribuidora.Text)
-                            Call Set_Value_Field_Value_String(Me.Owner, "Txt_Ds_Conjunto_Eletrico", Txt_Ds_Distribuidora.Text)
+                            Call Set_Value_Field_Value_String(Me.Owner, "Txt_Sg_Conjunto_Eletrico", Txt_Sg_Conjunto_Eletrico.Text)
+                            Call Set_Value_Field_Value_String(Me.Owner, "Txt_Ds_Conjunto_Eletrico", Txt_Ds_Conjunto_Eletrico.Text)
                             'Atualizar Chave Estrangeira
                             Call Set_Value_Field_Id(Me.Owner, "Txt_Id_Subestacao", CDbl(IIf(IsNumeric(Txt_Id_Subestacao.Text) = True, Txt_Id_Subestacao.Text, 0)))
                             'Atualizar Dados Chave Estrangeira
@@ -281,8 +281,8 @@ Partial Public Class Frm_Cadastro_Un_Seccionador
                             'Atualizar Chave Estrangeira
                             Call Set_Value_Field_Id(Me.Owner, "Txt_Id_Alimentador", CDbl(IIf(IsNumeric(Txt_Id_Alimentador.Text) = True, Txt_Id_Alimentador.Text, 0)))
                             'Atualizar Dados Chave Estrangeira
-                            Call Set_Value_Field_Value_String(Me.Owner, "Txt_Sg_Alimentador", Txt_Sg_Subestacao.Text)
-                            Call Set_Value_Field_Value_String(Me.Owner, "Txt_Ds_Alimentador", Txt_Ds_Subestacao.Text)
+                            Call Set_Value_Field_Value_String(Me.Owner, "Txt_Sg_Alimentador", Txt_Sg_Alimentador.Text)
+                            Call Set_Value_Field_Value_String(Me.Owner, "Txt_Ds_Alimentador", Txt_Ds_Alimentador.Text)
 
                         End If
 
