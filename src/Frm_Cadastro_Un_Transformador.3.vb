@@ -67,14 +67,14 @@ Partial Public Class Frm_Cadastro_Un_Transformador
                         Set_Value_Field_Value_String(Owner, "Txt_Sg_Distribuidora", Txt_Sg_Distribuidora.Text)
                         Set_Value_Field_Value_String(Owner, "Txt_Ds_Distribuidora", Txt_Ds_Distribuidora.Text)
                         Set_Value_Field_Id(Owner, "Txt_Id_Conjunto_Eletrico", IIf(IsNumeric(Txt_Id_Conjunto_Eletrico.Text), Txt_Id_Conjunto_Eletrico.Text, 0))
-                        Set_Value_Field_Value_String(Owner, "Txt_Sg_Conjunto_Eletrico", Txt_Sg_Distribuidora.Text)
-                        Set_Value_Field_Value_String(Owner, "Txt_Ds_Conjunto_Eletrico", Txt_Ds_Distribuidora.Text)
+                        Set_Value_Field_Value_String(Owner, "Txt_Sg_Conjunto_Eletrico", Txt_Sg_Conjunto_Eletrico.Text)
+                        Set_Value_Field_Value_String(Owner, "Txt_Ds_Conjunto_Eletrico", Txt_Ds_Conjunto_Eletrico.Text)
                         Set_Value_Field_Id(Owner, "Txt_Id_Subestacao", IIf(IsNumeric(Txt_Id_Subestacao.Text), Txt_Id_Subestacao.Text, 0))
                         Set_Value_Field_Value_String(Owner, "Txt_Sg_Subestacao", Txt_Sg_Subestacao.Text)
                         Set_Value_Field_Value_String(Owner, "Txt_Ds_Subestacao", Txt_Ds_Subestacao.Text)
                         Set_Value_Field_Id(Owner, "Txt_Id_Alimentador", IIf(IsNumeric(Txt_Id_Alimentador.Text), Txt_Id_Alimentador.Text, 0))
-                        Set_Value_Field_Value_String(Owner, "Txt_Sg_Alimentador", Txt_Sg_Subestacao.Text)
-                        Set_Value_Field_Value_String(Owner, "Txt_Ds_Alimentador", Txt_Ds_Subestacao.Text)
+                        Set_Value_Field_Value_String(Owner, "Txt_Sg_Alimentador", Txt_Sg_Alimentador.Text)
+                        Set_Value_Field_Value_String(Owner, "Txt_Ds_Alimentador", Txt_Ds_Alimentador.Text)
                     End If
                 End If
 
