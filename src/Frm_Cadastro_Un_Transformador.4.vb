@@ -301,9 +301,10 @@ Partial Public Class Frm_Cadastro_Un_Transformador
                         If (Not Me.ibln_ctrl_new) Then
                             If (dbl_id > 0) Then
                                 If (dbl_id <> CDbl(Me.Txt_Id.Text)) Then
+                                    idbl_ctrl_ids = CDbl(Me.Txt_Id.Text)
                                     Me.Txt_Id.Text = dbl_id
-                                    ' Compared with the id captured at the last focus, not with
-                                    ' the id just replaced.
+                                    ' Compared with the id just replaced, so the new unit is
+                                    ' always loaded.
                                     If (idbl_ctrl_ids <> CDbl(Me.Txt_Id.Text)) Then
                                         Localizar(CDbl(Me.Txt_Id.Text), "")
                                     End If
