@@ -105,24 +105,28 @@ Partial Public Class Frm_Lista_Ponto_Notavel
                 frm_Espera.Show(Me)
             End If
 
-            ' This compares the owner's Name with the class name, so it only matches while that
-            ' form keeps its class name as its Name.
-            If Owner.Name = GetType(Frm_Cadastro_Empresa_Usuo_Mutuo).Name Then
+            Try
 
-                Str_Criterio = CO_Criterion_Notable_Point_Mutual_Use(idbl_id)
+                ' This compares the owner's Name with the class name, so it only matches while that
+                ' form keeps its class name as its Name.
+                If Owner.Name = GetType(Frm_Cadastro_Empresa_Usuo_Mutuo).Name Then
 
-            Else
+                    Str_Criterio = CO_Criterion_Notable_Point_Mutual_Use(idbl_id)
 
-                Str_Criterio = Get_Criterion_Sub_Table_Dependecy(Owner, istr_table_name)
+                Else
 
-            End If
+                    Str_Criterio = Get_Criterion_Sub_Table_Dependecy(Owner, istr_table_name)
 
-            Load_Sub_Tables_DataGridView(istr_table_name, {Dwg_Ponto_Notavel}, Str_Criterio, CO_Method_DataGriwView_Sub_Tables_Totalize, False, Sts_Barra_Progresso)
+                End If
 
-            If Not frm_Espera Is Nothing Then
-                frm_Espera.Close()
-            End If
-            frm_Espera = Nothing
+                Load_Sub_Tables_DataGridView(istr_table_name, {Dwg_Ponto_Notavel}, Str_Criterio, CO_Method_DataGriwView_Sub_Tables_Totalize, False, Sts_Barra_Progresso)
+
+            Finally
+                If Not frm_Espera Is Nothing Then
+                    frm_Espera.Close()
+                End If
+                frm_Espera = Nothing
+            End Try
         End If
     End Sub
 
