@@ -203,7 +203,7 @@ Partial Public Class Frm_Movimento_Controle_Dmv
 
     '* Rotina para acionar o botão EXPORTAR.
     Private Sub Tsp_Barra_Opcoes_Tsb_Exportar_Click(sender As System.Object, e As System.EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Exportar.Click
-        Dim Dwg_List As DataGridView() = {Dwg_Ponto_Notavel_Dmv, Dwg_Segmento_Media_Tensao_Dmv, Dwg_Segmento_Baixa_Tensao_Dmv, Dwg_Ramal_Ligacao_Dmv, Dwg_Un_Consumidor_Dmv, Dwg_Eq_Medidor_Dmv, Dwg_Eq_Transformador_Dmv, Dwg_Eq_Seccionador_Dmv, Dwg_Eq_Regulador_Dmv, Dwg_Eq_Compensador_Reativo_Dmv}
+        Dim Dwg_List As DataGridView() = {Dwg_Ponto_Notavel_Dmv, Dwg_Segmento_Media_Tensao_Dmv, Dwg_Segmento_Baixa_Tensao_Dmv, Dwg_Ramal_Ligacao_Dmv, Dwg_Un_Consumidor_Dmv, Dwg_Eq_Medidor_Dmv, Dwg_Eq_Transformador_Dmv, Dwg_Eq_Seccionador_Dmv, Dwg_Eq_Regulador_Dmv, Dwg_Eq_Compensador_Reativo_Dmv, Dwg_Conjunto_Medicao_Dmv}
 
         Falcon_Dic.Mod_DataGrid.Export_DataGridView(Dwg_List)
     End Sub
@@ -336,10 +336,10 @@ Partial Public Class Frm_Movimento_Controle_Dmv
                     ' The parts are joined with AND in a fixed order: general criterion, then
                     ' material, then consumer unit. For example, patrimony, period, material and
                     ' unit 123 give "<pat> AND <period> AND <material> AND `col` = 123".
-                    Call Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView(lstr_Table_Owner, {DataGridView_Owner(lbyt_Count)}, lstr_Criterio_Geral & IIf(lstr_Criterio.Trim.Length > 0, " AND ", "") & lstr_Criterio & IIf(lstr_Data_Extra_Complemento.Trim.Length > 0, " AND ", "") & lstr_Data_Extra_Complemento, "", False, Nothing, "", False, -1, False)
+                    Call Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView(lstr_Table_Owner, {DataGridView_Owner(lbyt_Count)}, lstr_Criterio_Geral & IIf(lstr_Criterio_Geral.Trim.Length > 0 AndAlso lstr_Criterio.Trim.Length > 0, " AND ", "") & lstr_Criterio & IIf((lstr_Criterio_Geral & lstr_Criterio).Trim.Length > 0 AndAlso lstr_Data_Extra_Complemento.Trim.Length > 0, " AND ", "") & lstr_Data_Extra_Complemento, "", False, Nothing, "", False, -1, False)
                 End If
             Else
-                Call Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView(lstr_Table_Owner, {DataGridView_Owner(lbyt_Count)}, lstr_Criterio_Geral & IIf(lstr_Criterio.Trim.Length > 0, " AND ", "") & lstr_Criterio & IIf(lstr_Data_Extra_Complemento.Trim.Length > 0, " AND ", "") & lstr_Data_Extra_Complemento, "", False, Nothing, "", False, -1, False)
+                Call Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView(lstr_Table_Owner, {DataGridView_Owner(lbyt_Count)}, lstr_Criterio_Geral & IIf(lstr_Criterio_Geral.Trim.Length > 0 AndAlso lstr_Criterio.Trim.Length > 0, " AND ", "") & lstr_Criterio & IIf((lstr_Criterio_Geral & lstr_Criterio).Trim.Length > 0 AndAlso lstr_Data_Extra_Complemento.Trim.Length > 0, " AND ", "") & lstr_Data_Extra_Complemento, "", False, Nothing, "", False, -1, False)
             End If
 
             DataGridView_Owner(lbyt_Count).PerformLayout()
