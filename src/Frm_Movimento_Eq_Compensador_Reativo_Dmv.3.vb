@@ -254,7 +254,7 @@ Partial Public Class Frm_Movimento_Eq_Compensador_Reativo_Dmv
                     End If
                 Next
             Else
-                bln_Ok = True
+                bln_Ok = False
             End If
         End With
         Return bln_Ok
