@@ -409,8 +409,8 @@ Partial Public Class Frm_Movimento_Eq_Medidor_Dmv
 
         With Dwg_Laudo_Det_Almox
 
-            ' This also returns True on an empty grid, so with no report lines loaded the caller
-            ' always asks for the deactivation flag.
+            ' This returns False on an empty grid, so with no report lines loaded the caller
+            ' does not ask for the deactivation flag.
             If .Rows.Count > 0 Then
 
                 For Each gvr As DataGridViewRow In .Rows
@@ -430,7 +430,7 @@ Partial Public Class Frm_Movimento_Eq_Medidor_Dmv
                 Next
 
             Else
-                bln_isvalid = True
+                bln_isvalid = False
 
             End If
 
