@@ -191,9 +191,9 @@ Partial Public Class Frm_Movimento_Eq_Regulador_Dmv
                     End If
                 Next
             Else
-                ' An empty laudo grid counts as a desativation. When there is no laudo detail,
-                ' Valida_Material_Laudo therefore always asks for the desativa box to be checked.
-                IsValid_Desativa_Material_Laudo = True
+                ' An empty laudo grid is no desativation. When there is no laudo detail,
+                ' Valida_Material_Laudo therefore does not ask for the desativa box to be checked.
+                IsValid_Desativa_Material_Laudo = False
             End If
         End With
     End Function
