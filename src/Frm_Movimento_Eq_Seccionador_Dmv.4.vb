@@ -73,7 +73,7 @@ Partial Public Class Frm_Movimento_Eq_Seccionador_Dmv
                 Next
             Else
                 'Não foi definido nenhum registro de laudo.
-                lgc_Disabled = True
+                lgc_Disabled = False
             End If
         End With
 
