@@ -76,8 +76,8 @@ Partial Public Class Frm_Movimento_Eq_Transformador_Dmv
     End Sub
     ''' <summary>
     ''' Returns True only when a row with this source material has destino "desativação" and
-    ''' almox_destino "ms", compared case-insensitively. An empty grid also returns True, so the
-    ''' caller then asks for Chk_Desativa.
+    ''' almox_destino "ms", compared case-insensitively. An empty grid returns False, so the
+    ''' caller then does not ask for Chk_Desativa.
     ''' </summary>
     Private Function IsValid_Disabled_Material_Report(ByVal Id_Material As Double) As Boolean
         Dim ldgw_DataGrid As DataGridView
@@ -97,7 +97,7 @@ Partial Public Class Frm_Movimento_Eq_Transformador_Dmv
                 End If
             Next
         Else
-            lbln_validade = True
+            lbln_validade = False
         End If
 
         IsValid_Disabled_Material_Report = lbln_validade
