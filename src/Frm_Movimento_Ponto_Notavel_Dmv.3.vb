@@ -289,7 +289,7 @@ Partial Public Class Frm_Movimento_Ponto_Notavel_Dmv
             ' These checks run even when the user already answered No above. Any failed check
             ' leaves YesNo False, which skips saving and opens the validation tab. A rule matching
             ' none of the three branches skips the grid checks.
-            If (icls_Parameters_Forms.Rule_Mov = Falcon_Dic.Clas_Objetos.CO_Rule_Mov_Eq_Replace) Then
+            If (icls_Parameters_Forms.Rule_Mov = Falcon_Dic.Clas_Objetos.CO_Rule_Mov_Pnt_Replace) Then
                 '# Trata para ver se existe algum ponto a "Instalar" ##############################################
                 If Not (Dwg_Ponto_Notavel_Instalar.Rows.Count > 1) Then               ' Tem que existir algum ponto para Instalar (Substitui)
                     MessageBox.Show("Para fazer a substituição do ponto notável, é necessário que você adicione o ponto a instalar!",
@@ -307,7 +307,7 @@ Partial Public Class Frm_Movimento_Ponto_Notavel_Dmv
                     YesNo = False                                                     ' Seta que não pode salvar o registro
                 End If
 
-            ElseIf (icls_Parameters_Forms.Rule_Mov = Falcon_Dic.Clas_Objetos.CO_Rule_Mov_Eq_Install) Then
+            ElseIf (icls_Parameters_Forms.Rule_Mov = Falcon_Dic.Clas_Objetos.CO_Rule_Mov_Pnt_Install) Then
                 '# Trata para ver se existe algum ponto a "Instalar" ##############################################
                 If Not (Dwg_Ponto_Notavel_Instalar.Rows.Count > 1) Then               ' Tem que existir algum ponto para Instalar (Substitui)
                     MessageBox.Show("Para fazer a instalação do ponto notável, é necessário que você adicione o ponto a instalar!",
@@ -318,7 +318,7 @@ Partial Public Class Frm_Movimento_Ponto_Notavel_Dmv
                     YesNo = False                                                     ' Seta que não pode salvar o registro
                 End If
 
-            ElseIf (icls_Parameters_Forms.Rule_Mov = Falcon_Dic.Clas_Objetos.CO_Rule_Mov_Eq_Remove) Then
+            ElseIf (icls_Parameters_Forms.Rule_Mov = Falcon_Dic.Clas_Objetos.CO_Rule_Mov_Pnt_Remove) Then
                 If Not (Dwg_Ponto_Notavel_Retirar.Rows.Count > 1) Then
                     MessageBox.Show("Para fazer a retirada do ponto notável, é necessário que você adicione o ponto a retirar!",
                                     Falcon_Sup.Clas_Main.Default_MessageBox_System,
@@ -358,12 +358,12 @@ Partial Public Class Frm_Movimento_Ponto_Notavel_Dmv
                     End If
 
                     ' # Monta o texto para mostrar após a gravação
-                    str_message = IIf((Dwg_Ponto_Notavel_Instalar.Rows.Count > 0), "instalação", "")
+                    str_message = IIf((Dwg_Ponto_Notavel_Instalar.Rows.Count > 1), "instalação", "")
                     ' Built before the success test so that both the success and failure messages
                     ' name the movement. For example, rows in both grids give "instalação e
                     ' retirada". A No at the validity-period prompt also ends in the failure
                     ' message.
-                    str_message &= IIf((Dwg_Ponto_Notavel_Retirar.Rows.Count > 0),
+                    str_message &= IIf((Dwg_Ponto_Notavel_Retirar.Rows.Count > 1),
                                        IIf(str_message.Trim.Length > 0, " e ", "") & "retirada",
                                        "")
 
