@@ -209,10 +209,10 @@ Partial Public Class Frm_Movimento_Ponto_Notavel_Dmv
                 Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             With Dwg_Ponto_Notavel_Retirar
-                If .SelectedRows.Count > 0 Then
-                    ' The selection count only decides whether a removal happens. The row removed
-                    ' is the current row, which can differ from the selected one.
-                    .Rows.Remove(.CurrentRow)
+                If .SelectedRows.Count > 0 AndAlso Not .SelectedRows(0).IsNewRow Then
+                    ' The selected row is removed. The grid's empty new-entry row is never
+                    ' removed.
+                    .Rows.Remove(.SelectedRows(0))
                 Else
                     MessageBox.Show("Você precisa selecionar um ponto notável a retirar para poder remover!",
                                     Default_MessageBox_System,
@@ -232,10 +232,10 @@ Partial Public Class Frm_Movimento_Ponto_Notavel_Dmv
                 Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             With Dwg_Ponto_Notavel_Instalar
-                If .SelectedRows.Count > 0 Then
-                    ' The selection count only decides whether a removal happens. The row removed
-                    ' is the current row.
-                    .Rows.Remove(.CurrentRow)
+                If .SelectedRows.Count > 0 AndAlso Not .SelectedRows(0).IsNewRow Then
+                    ' The selected row is removed. The grid's empty new-entry row is never
+                    ' removed.
+                    .Rows.Remove(.SelectedRows(0))
                 Else
                     MessageBox.Show("Você precisa selecionar um ponto notável a instalar para poder remover!",
                                     Default_MessageBox_System,
