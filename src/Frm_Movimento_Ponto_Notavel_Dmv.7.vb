@@ -74,10 +74,11 @@ Partial Public Class Frm_Movimento_Ponto_Notavel_Dmv
 
         With Dwg_Ponto_Notavel_Laudo_Dmv
 
-            If .SelectedRows.Count > 0 Then
+            If .SelectedRows.Count > 0 AndAlso Not .SelectedRows(0).IsNewRow Then
 
-                ' This removes the current row, not every selected row, and then re-totals.
-                .Rows.Remove(.CurrentRow)
+                ' This removes the selected row, never the grid's empty new-entry row, and then
+                ' re-totals.
+                .Rows.Remove(.SelectedRows(0))
 
                 Totalizes_Report()
 
@@ -149,11 +150,11 @@ Partial Public Class Frm_Movimento_Ponto_Notavel_Dmv
 
         With Dwg_Ponto_Notavel_Saida_Dmv
 
-            If .SelectedRows.Count > 0 Then
+            If .SelectedRows.Count > 0 AndAlso Not .SelectedRows(0).IsNewRow Then
 
-                ' This removes the current row only. The totals are rebuilt from the remaining
-                ' requisitions.
-                .Rows.Remove(.CurrentRow)
+                ' This removes the selected row only, never the grid's empty new-entry row. The
+                ' totals are rebuilt from the remaining requisitions.
+                .Rows.Remove(.SelectedRows(0))
 
                 Totalizes_Out()
 
@@ -287,7 +288,7 @@ Partial Public Class Frm_Movimento_Ponto_Notavel_Dmv
                         With Ln
 
                             .Cells("quantidade_laudo").Value = 0
-                            .Cells("quantidade_diferenca").Value = 0
+                            .Cells("quantidade_diferenca").Value = -(CDbl(IIf(IsNumeric(.Cells("quantidade_retirar").Value), .Cells("quantidade_retirar").Value, 0)))
 
                         End With
 
@@ -525,7 +526,7 @@ Partial Public Class Frm_Movimento_Ponto_Notavel_Dmv
                         With Ln
 
                             .Cells("quantidade_requisicao").Value = 0
-                            .Cells("quantidade_diferenca").Value = 0
+                            .Cells("quantidade_diferenca").Value = -(CDbl(IIf(IsNumeric(.Cells("quantidade_instalar").Value), .Cells("quantidade_instalar").Value, 0)))
 
                         End With
 
