@@ -163,10 +163,9 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Dmv
                                 Old_Dmv_Parameters.Ds_Table = Me.Txt_Ds_Ramal_Ligacao_Old.Text
                                 Old_Dmv_Parameters.Id_Unity = CDbl(IIf(IsNumeric(Me.Txt_Id_Un_Consumidor.Text), Me.Txt_Id_Un_Consumidor.Text, 0))
                                 Old_Dmv_Parameters.Ds_Unity = Me.Txt_Ds_Un_Consumidor.Text
-                                ' The old record also takes its movement date from the
-                                ' installation picker. The removal picker is read only by the
-                                ' period check below.
-                                Old_Dmv_Parameters.Dt_Moviment = Me.Dtp_Dt_Instalacao.Value
+                                ' The old record takes its movement date from the removal
+                                ' picker.
+                                Old_Dmv_Parameters.Dt_Moviment = Me.Dtp_Dt_Retirada.Value
 
                                 ' The old line gets equipment movement type 3 when the motive id
                                 ' is 6 or the deactivate box is checked, and type 2 otherwise. For
@@ -292,13 +291,11 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Dmv
                                                            MessageBoxIcon.Question,
                                                            MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes
 
-                                Else
+                                End If
                                     ' The warning about other consumer units on the old line
-                                    ' appears only for a swap whose dates are both inside the
-                                    ' period. If the date prompt was shown instead, this prompt is
-                                    ' skipped, and answering Yes to the date prompt alone still
-                                    ' lets the other units be moved later.
-                                    If CInt(IIf(IsNumeric(Me.Txt_Qtd_Uc_Old.Text), Me.Txt_Qtd_Uc_Old.Text, 0)) > 1 Then
+                                    ' appears for a swap whose dates are both inside the period,
+                                    ' or after the date prompt was answered Yes.
+                                    If IsOk AndAlso CInt(IIf(IsNumeric(Me.Txt_Qtd_Uc_Old.Text), Me.Txt_Qtd_Uc_Old.Text, 0)) > 1 Then
                                         IsOk = MessageBox.Show("Existe outras unidades consumidoras no ramal(" & Me.Txt_Id_Ramal_Ligacao_Old.Text & ")!" & vbNewLine &
                                                                "Se você continuar, será trocado de todas as U.C. para o ramal(" & Me.Txt_Id_Ramal_Ligacao_New.Text & ")!" & vbNewLine & vbNewLine &
                                                                "Deseja continuar mesmo assim?",
@@ -307,7 +304,6 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Dmv
                                                                MessageBoxIcon.Question,
                                                                MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes
                                     End If
-                                End If
                         End Select
 
                         If IsOk Then
