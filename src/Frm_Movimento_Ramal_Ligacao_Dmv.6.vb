@@ -213,6 +213,10 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Dmv
         If sid_material.Trim.Length > 0 Then
             ' Txt_Id_Laudo_Almox must hold a number, since CDbl raises an exception on blank or
             ' other text.
+            If Not IsNumeric(Txt_Id_Laudo_Almox.Text) Then
+                MessageBox.Show("Para adicionar laudo, você precisa informar o código do laudo!", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Return
+            End If
             Set_Dmv_Laudo_Det_Almoxarifado_Dwg(Dwg_Ramal_Ligacao_Laudo_Dmv, CDbl(Txt_Id_Laudo_Almox.Text), Txt_Ds_Laudo_Almox.Text, sid_material, True, icls_Parameters_Forms.Id_Project, icls_Parameters_Forms.Sg_Project, icls_Parameters_Forms.Ds_Project)
 
             ' Totals are refreshed before the dependency check, so it runs against the new report
@@ -226,7 +230,7 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Dmv
 
     Private Sub Btn_Remove_Ramal_Ligacao_Laudo_Dmv_Click(sender As Object, e As EventArgs) Handles Btn_Remove_Ramal_Ligacao_Laudo_Dmv.Click
         With Dwg_Ramal_Ligacao_Laudo_Dmv
-            If .SelectedRows.Count > 0 Then
+            If .SelectedRows.Count > 0 AndAlso Not .CurrentRow.IsNewRow Then
                 ' Totals are recomputed without the removed report.
                 .Rows.Remove(.CurrentRow)
                 Totalizes_Report()
@@ -249,6 +253,10 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Dmv
         If sid_material.Trim.Length > 0 Then
             ' The same id list rule as for reports, built from the new phase and neutral
             ' materials. Txt_Id_Saida_Almox must hold a number.
+            If Not IsNumeric(Txt_Id_Saida_Almox.Text) Then
+                MessageBox.Show("Para adicionar requisição, você precisa informar o código da requisição!", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Return
+            End If
             Set_Dmv_Saida_Det_Almoxarifado_Dwg(Dwg_Ramal_Ligacao_Saida_Dmv, CDbl(Txt_Id_Saida_Almox.Text), Txt_Ds_Saida_Almox.Text, sid_material, True, icls_Parameters_Forms.Id_Project, icls_Parameters_Forms.Sg_Project, icls_Parameters_Forms.Ds_Project)
 
             Totalizes_Out()
@@ -259,7 +267,7 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Dmv
 
     Private Sub Btn_Remove_Ramal_Ligacao_Saida_Dmv_Click(sender As Object, e As EventArgs) Handles Btn_Remove_Ramal_Ligacao_Saida_Dmv.Click
         With Dwg_Ramal_Ligacao_Saida_Dmv
-            If .SelectedRows.Count > 0 Then
+            If .SelectedRows.Count > 0 AndAlso Not .CurrentRow.IsNewRow Then
                 .Rows.Remove(.CurrentRow)
                 Totalizes_Out()
             Else
@@ -409,6 +417,7 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Dmv
         With Dwg_Valida_Total_Retirar
             'Verifica se já existe material
             If .Rows.Count > 1 Then
+                Dim bln_encontrado As Boolean = False
                 For Each linha As DataGridViewRow In .Rows
                     If Not IsNothing(linha.Cells("id_material").Value) Then
                         ' Both sides compare as numbers because the id_material column is typed
@@ -422,22 +431,23 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Dmv
                                 .Cells("vl_comprimento_retirar").Value = Math.Round(CDbl(IIf(IsNumeric(.Cells("vl_comprimento_retirar").Value), .Cells("vl_comprimento_retirar").Value, 0)), 2) + Math.Round(Value_Length, 2)
                                 .Cells("vl_kg_retirar").Value = CDbl(IIf(IsNumeric(.Cells("vl_kg_retirar").Value), .Cells("vl_kg_retirar").Value, 0)) + Value_Kilo
                             End With
-                        Else
-                            ' Adding a row changes the Rows collection being enumerated, so the
-                            ' loop leaves with Exit For right after. The one-element array only
-                            ' seeds a "0" that the lines below overwrite.
-                            .Rows.Add(New String() {0})
-                            ' Rows.Add inserts above the uncommitted new row, so the added row
-                            ' sits at NewRowIndex - 1. This needs AllowUserToAddRows on; without
-                            ' it NewRowIndex is -1.
-                            .Rows.Item(.NewRowIndex - 1).Cells("id_material").Value = Id
-                            .Rows.Item(.NewRowIndex - 1).Cells("ds_material").Value = Description
-                            .Rows.Item(.NewRowIndex - 1).Cells("vl_comprimento_retirar").Value = Math.Round(Value_Length, 2)
-                            .Rows.Item(.NewRowIndex - 1).Cells("vl_kg_retirar").Value = Value_Kilo
+                            bln_encontrado = True
                             Exit For
                         End If
                     End If
                 Next
+                If Not bln_encontrado Then
+                    ' The row is added after the loop, once no row matched. The one-element
+                    ' array only seeds a "0" that the lines below overwrite.
+                    .Rows.Add(New String() {0})
+                    ' Rows.Add inserts above the uncommitted new row, so the added row
+                    ' sits at NewRowIndex - 1. This needs AllowUserToAddRows on; without
+                    ' it NewRowIndex is -1.
+                    .Rows.Item(.NewRowIndex - 1).Cells("id_material").Value = Id
+                    .Rows.Item(.NewRowIndex - 1).Cells("ds_material").Value = Description
+                    .Rows.Item(.NewRowIndex - 1).Cells("vl_comprimento_retirar").Value = Math.Round(Value_Length, 2)
+                    .Rows.Item(.NewRowIndex - 1).Cells("vl_kg_retirar").Value = Value_Kilo
+                End If
             Else
                 .Rows.Add(New String() {0})
                 .Rows.Item(.NewRowIndex - 1).Cells("id_material").Value = Id
