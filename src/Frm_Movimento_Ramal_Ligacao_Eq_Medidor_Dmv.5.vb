@@ -99,7 +99,7 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
         If icls_Parameters_Forms.Id_Pat > 0 Then
             ' Button2 is the default, so pressing Enter on the duplicate warning answers No and
             ' the linked form is not opened.
-            If Valid_Exists_Movto_Call_Extension_Dmv_Pat(Txt_Id_Ramal_Ligacao.Text, icls_Parameters_Forms.Id_Pat) Then
+            If Valid_Exists_Movto_Call_Extension_Dmv_Pat(Txt_Id_Ramal_Ligacao.Text, CDbl(IIf(IsNumeric(Txt_Id_Pat.Text), Txt_Id_Pat.Text, 0))) Then
                 Msg_Resp = (MessageBox.Show(Message_Exists_Movto_Call_Extension_Dmv_Pat & vbCrLf & "Deseja continuar mesmo assim?", _
                                                    Default_MessageBox_System, _
                                                    MessageBoxButtons.YesNo, _
@@ -353,11 +353,10 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
                                                       False, _
                                                       False)
 
-                    ' These lines only ever check a scrap box, never clear one. A box already
-                    ' checked or disabled is left alone, and a reason whose flag is False leaves
-                    ' an unchecked box unchecked.
-                    If (Not (Chk_Sucata_Eq_Medidor.Checked) AndAlso (Chk_Sucata_Eq_Medidor.Enabled)) Then Chk_Sucata_Eq_Medidor.Checked = Val_Campo
-                    If (Not (Chk_Sucata_Ramal_Ligacao.Checked) AndAlso (Chk_Sucata_Ramal_Ligacao.Enabled)) Then Chk_Sucata_Ramal_Ligacao.Checked = Val_Campo
+                    ' Each enabled scrap box follows the reason's flag, checked or cleared. A
+                    ' disabled box is left alone.
+                    If Chk_Sucata_Eq_Medidor.Enabled Then Chk_Sucata_Eq_Medidor.Checked = Val_Campo
+                    If Chk_Sucata_Ramal_Ligacao.Enabled Then Chk_Sucata_Ramal_Ligacao.Checked = Val_Campo
                 End If
             End With
         End If
