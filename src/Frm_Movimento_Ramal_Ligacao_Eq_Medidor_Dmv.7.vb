@@ -195,7 +195,7 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
                 If Me.Chk_Eq_Medidor.Checked = True Then
                     If Not Set_Dmv_Requisicao_Almoxarifado(Me, IIf(IsNumeric(Me.Txt_Eq_Medidor_Id_Saida_Almox.Text) = True, Me.Txt_Eq_Medidor_Id_Saida_Almox.Text, 0), IIf(IsNumeric(Me.Txt_Sequencia_Sub_Os.Text) = True, Me.Txt_Sequencia_Sub_Os.Text, 0), , , Other_Requisition, "Eq_Medidor") Then
                         If Not Set_Dmv_Requisicao_Almoxarifado(Me, IIf(IsNumeric(Me.Txt_Eq_Medidor_Id_Saida_Almox.Text) = True, Me.Txt_Eq_Medidor_Id_Saida_Almox.Text, 0), IIf(IsNumeric(Me.Txt_Sequencia_Os.Text) = True, Me.Txt_Sequencia_Os.Text, 0), IIf(IsNumeric(Me.Txt_Id_Os_Comercial.Text) = True, Me.Txt_Id_Os_Comercial.Text, 0), IIf(IsNumeric(Me.Txt_Id_Sub_Os_Comercial.Text) = True, Me.Txt_Id_Sub_Os_Comercial.Text, 0), Other_Requisition, "Eq_Medidor") Then
-                            If (IIf(IsNumeric(Me.Txt_Id_Ramal_Ligacao.Text) = True, Me.Txt_Id_Ramal_Ligacao.Text, 0) > 0) Then
+                            If (IIf(IsNumeric(Me.Txt_Id_Eq_Medidor.Text) = True, Me.Txt_Id_Eq_Medidor.Text, 0) > 0) Then
                                 ls_Msg = "Não foi possível encontrar uma requisição de instalação para essa ordem de serviço!"
                             End If
                         End If
