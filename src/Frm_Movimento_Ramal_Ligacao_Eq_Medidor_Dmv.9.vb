@@ -68,6 +68,7 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
             ' material row already exists. With only the placeholder, the material is appended
             ' directly.
             If .Rows.Count > 1 Then
+                Dim lbln_Found As Boolean = False
                 For Each lrow As DataGridViewRow In Me.Dwg_Valida_Total_Retirar.Rows
                     If Not (IsNothing(lrow.Cells("id_material").Value)) Then
                         If lrow.Cells("id_material").Value = Id Then
@@ -78,20 +79,22 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
                                 .Cells("vl_comprimento_retirar").Value = Math.Round(CDbl(IIf(IsNumeric(.Cells("vl_comprimento_retirar").Value), .Cells("vl_comprimento_retirar").Value, 0)), 2) + Math.Round(Value_Length, 2)
                                 .Cells("vl_kg_retirar").Value = CDbl(IIf(IsNumeric(.Cells("vl_kg_retirar").Value), .Cells("vl_kg_retirar").Value, 0)) + Value_Kilo
                             End With
-                        Else
-                            'Adiciona
-                            Me.Dwg_Valida_Total_Retirar.Rows.Add(New String() {CStr(0)})
-                            ' The grid's new-row placeholder is kept last, so the row just added
-                            ' sits at NewRowIndex - 1; this holds only while the grid allows
-                            ' user-added rows.
-                            Me.Dwg_Valida_Total_Retirar.Rows(Me.Dwg_Valida_Total_Retirar.NewRowIndex - 1).Cells("id_material").Value = Id
-                            Me.Dwg_Valida_Total_Retirar.Rows(Me.Dwg_Valida_Total_Retirar.NewRowIndex - 1).Cells("ds_material").Value = Description
-                            Me.Dwg_Valida_Total_Retirar.Rows(Me.Dwg_Valida_Total_Retirar.NewRowIndex - 1).Cells("vl_comprimento_retirar").Value = Math.Round(Value_Length, 2)
-                            Me.Dwg_Valida_Total_Retirar.Rows(Me.Dwg_Valida_Total_Retirar.NewRowIndex - 1).Cells("vl_kg_retirar").Value = Value_Kilo
+                            lbln_Found = True
                             Exit For
                         End If
                     End If
                 Next lrow
+                If Not lbln_Found Then
+                    'Adiciona
+                    Me.Dwg_Valida_Total_Retirar.Rows.Add(New String() {CStr(0)})
+                    ' The grid's new-row placeholder is kept last, so the row just added
+                    ' sits at NewRowIndex - 1; this holds only while the grid allows
+                    ' user-added rows.
+                    Me.Dwg_Valida_Total_Retirar.Rows(Me.Dwg_Valida_Total_Retirar.NewRowIndex - 1).Cells("id_material").Value = Id
+                    Me.Dwg_Valida_Total_Retirar.Rows(Me.Dwg_Valida_Total_Retirar.NewRowIndex - 1).Cells("ds_material").Value = Description
+                    Me.Dwg_Valida_Total_Retirar.Rows(Me.Dwg_Valida_Total_Retirar.NewRowIndex - 1).Cells("vl_comprimento_retirar").Value = Math.Round(Value_Length, 2)
+                    Me.Dwg_Valida_Total_Retirar.Rows(Me.Dwg_Valida_Total_Retirar.NewRowIndex - 1).Cells("vl_kg_retirar").Value = Value_Kilo
+                End If
             Else
                 'Adiciona
                 Me.Dwg_Valida_Total_Retirar.Rows.Add(New String() {CStr(0)})
@@ -252,6 +255,7 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
             ' material row already exists. With only the placeholder, the material is appended
             ' directly.
             If .Rows.Count > 1 Then
+                Dim lbln_Found As Boolean = False
                 For Each lrow As DataGridViewRow In Me.Dwg_Valida_Total_Instalar.Rows
                     If Not IsNothing(lrow.Cells("id_material").Value) Then
                         If lrow.Cells("id_material").Value = Id Then
@@ -260,19 +264,21 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
                                 .Cells("vl_comprimento_instalar").Value = Math.Round(CDbl(IIf(IsNumeric(.Cells("vl_comprimento_instalar").Value), .Cells("vl_comprimento_instalar").Value, 0)), 2) + Math.Round(Value_Length, 2)
                                 .Cells("vl_kg_instalar").Value = CDbl(IIf(IsNumeric(.Cells("vl_kg_instalar").Value), .Cells("vl_kg_instalar").Value, 0)) + Value_Kilo
                             End With
-                        Else
-                            'Adiciona
-                            Me.Dwg_Valida_Total_Instalar.Rows.Add(New String() {CStr(0)})
-                            ' The row just added sits one above the new-row placeholder, at
-                            ' NewRowIndex - 1.
-                            Me.Dwg_Valida_Total_Instalar.Rows(Me.Dwg_Valida_Total_Instalar.NewRowIndex - 1).Cells("id_material").Value = Id
-                            Me.Dwg_Valida_Total_Instalar.Rows(Me.Dwg_Valida_Total_Instalar.NewRowIndex - 1).Cells("ds_material").Value = Description
-                            Me.Dwg_Valida_Total_Instalar.Rows(Me.Dwg_Valida_Total_Instalar.NewRowIndex - 1).Cells("vl_comprimento_instalar").Value = Math.Round(Value_Length, 2)
-                            Me.Dwg_Valida_Total_Instalar.Rows(Me.Dwg_Valida_Total_Instalar.NewRowIndex - 1).Cells("vl_kg_instalar").Value = Value_Kilo
+                            lbln_Found = True
                             Exit For
                         End If
                     End If
                 Next lrow
+                If Not lbln_Found Then
+                    'Adiciona
+                    Me.Dwg_Valida_Total_Instalar.Rows.Add(New String() {CStr(0)})
+                    ' The row just added sits one above the new-row placeholder, at
+                    ' NewRowIndex - 1.
+                    Me.Dwg_Valida_Total_Instalar.Rows(Me.Dwg_Valida_Total_Instalar.NewRowIndex - 1).Cells("id_material").Value = Id
+                    Me.Dwg_Valida_Total_Instalar.Rows(Me.Dwg_Valida_Total_Instalar.NewRowIndex - 1).Cells("ds_material").Value = Description
+                    Me.Dwg_Valida_Total_Instalar.Rows(Me.Dwg_Valida_Total_Instalar.NewRowIndex - 1).Cells("vl_comprimento_instalar").Value = Math.Round(Value_Length, 2)
+                    Me.Dwg_Valida_Total_Instalar.Rows(Me.Dwg_Valida_Total_Instalar.NewRowIndex - 1).Cells("vl_kg_instalar").Value = Value_Kilo
+                End If
             Else
                 'Adiciona
                 Me.Dwg_Valida_Total_Instalar.Rows.Add(New String() {CStr(0)})
