@@ -69,11 +69,11 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
                         lbln_result = Falcon_Dic.Mod_Query.Add_Segment_Lower_Voltage_Dmv(Dwg_Segmento_Baixa_Tensao_Instalar, Dwg_Segmento_Baixa_Tensao_Retirar, Dwg_Segmento_Baixa_Tensao_Laudo_Dmv, Dwg_Segmento_Baixa_Tensao_Saida_Dmv)
                     End If
 
-                    ' This label counts any row, not more than one. Example: rows in both grids
+                    ' This label counts more than one row, as the checks above do. Example: rows in both grids
                     ' give "instalação e retirada", and rows only in the removal grid give
                     ' "retirada".
-                    lstr_patrimony = IIf(Dwg_Segmento_Baixa_Tensao_Instalar.Rows.Count > 0, "instalação", "")
-                    lstr_patrimony = lstr_patrimony & IIf(Dwg_Segmento_Baixa_Tensao_Retirar.Rows.Count > 0, IIf(lstr_patrimony.Trim.Length > 0, " e ", "") & "retirada", "")
+                    lstr_patrimony = IIf(Dwg_Segmento_Baixa_Tensao_Instalar.Rows.Count > 1, "instalação", "")
+                    lstr_patrimony = lstr_patrimony & IIf(Dwg_Segmento_Baixa_Tensao_Retirar.Rows.Count > 1, IIf(lstr_patrimony.Trim.Length > 0, " e ", "") & "retirada", "")
 
                     If lbln_result Then
 
