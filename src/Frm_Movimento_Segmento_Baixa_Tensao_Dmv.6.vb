@@ -191,7 +191,7 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
             With Me.Dwg_Segmento_Baixa_Tensao_Retirar
                 ' A selection is required, but the row removed is CurrentRow. Only one row goes
                 ' per click.
-                If .SelectedRows.Count > 0 Then
+                If .SelectedRows.Count > 0 AndAlso Not .CurrentRow.IsNewRow Then
                     .Rows.Remove(.CurrentRow)
                 Else
                     MessageBox.Show("Você precisa selecionar um segmento de baixa tensão a retirar para poder remover!", Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -211,7 +211,7 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
         Else
             With Me.Dwg_Segmento_Baixa_Tensao_Instalar
                 ' As with withdrawal, a selection must exist, and the row removed is CurrentRow.
-                If .SelectedRows.Count > 0 Then
+                If .SelectedRows.Count > 0 AndAlso Not .CurrentRow.IsNewRow Then
                     .Rows.Remove(.CurrentRow)
                 Else
                     MessageBox.Show("Você precisa selecionar um segmento de baixa tensão a instalar para poder remover!", Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
