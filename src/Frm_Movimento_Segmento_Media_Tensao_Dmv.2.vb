@@ -461,11 +461,11 @@ Partial Public Class Frm_Movimento_Segmento_Media_Tensao_Dmv
                         bln_sucesso = Add_Segment_Medium_Voltage_Dmv(Dwg_Segmento_Media_Tensao_Instalar, Dwg_Segmento_Media_Tensao_Retirar, Dwg_Segmento_Media_Tensao_Laudo_Dmv, Dwg_Segmento_Media_Tensao_Saida_Dmv)
                     End If
 
-                    ' The Count > 0 tests build the label from both grids. For example, rows in
+                    ' The Count > 1 tests build the label from both grids. For example, rows in
                     ' both give "instalação e retirada", and rows only in the removal grid give
                     ' "retirada".
-                    str_acao = IIf(Dwg_Segmento_Media_Tensao_Instalar.Rows.Count > 0, "instalação", "")
-                    str_acao = str_acao & IIf(Dwg_Segmento_Media_Tensao_Retirar.Rows.Count > 0, IIf(str_acao.Trim.Length > 0, " e ", "") & "retirada", "")
+                    str_acao = IIf(Dwg_Segmento_Media_Tensao_Instalar.Rows.Count > 1, "instalação", "")
+                    str_acao = str_acao & IIf(Dwg_Segmento_Media_Tensao_Retirar.Rows.Count > 1, IIf(str_acao.Trim.Length > 0, " e ", "") & "retirada", "")
 
                     If bln_sucesso Then
 
