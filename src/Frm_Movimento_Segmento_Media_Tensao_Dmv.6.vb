@@ -224,6 +224,10 @@ Partial Public Class Frm_Movimento_Segmento_Media_Tensao_Dmv
             ' The report id box must hold a number, since CDbl raises an error on empty or
             ' non-numeric text. A missing project abbreviation or description is passed as an
             ' empty string.
+            If Not IsNumeric(Me.Txt_Id_Laudo_Almox.Text) Then
+                MessageBox.Show("Informe um código de laudo numérico!", Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
             Call Set_Dmv_Laudo_Det_Almoxarifado_Dwg(Me.Dwg_Segmento_Media_Tensao_Laudo_Dmv, CDbl(Me.Txt_Id_Laudo_Almox.Text), Me.Txt_Ds_Laudo_Almox.Text, lstr_in_almoxarifado, True, icls_Parameters_Forms.Id_Project, IIf(IsNothing(icls_Parameters_Forms.Sg_Project), "", icls_Parameters_Forms.Sg_Project), IIf(IsNothing(icls_Parameters_Forms.Ds_Project), "", icls_Parameters_Forms.Ds_Project))
             ' The report grid has changed, so report totals and differences are recomputed.
             Call Totalizes_Report()
@@ -236,7 +240,7 @@ Partial Public Class Frm_Movimento_Segmento_Media_Tensao_Dmv
         With Me.Dwg_Segmento_Media_Tensao_Laudo_Dmv
             ' At least one row must be selected, yet only the current row is removed, even when
             ' several are selected.
-            If .SelectedRows.Count > 0 Then
+            If .SelectedRows.Count > 0 AndAlso Not .CurrentRow.IsNewRow Then
                 .Rows.Remove(.CurrentRow)
                 Call Totalizes_Report()
             Else
@@ -265,6 +269,10 @@ Partial Public Class Frm_Movimento_Segmento_Media_Tensao_Dmv
         If lstr_in_almoxarifado.Trim.Length > 0 Then
             ' The issue id box must hold a number, since CDbl raises an error on empty or
             ' non-numeric text. Project abbreviation and description fall back to an empty string.
+            If Not IsNumeric(Me.Txt_Id_Saida_Almox.Text) Then
+                MessageBox.Show("Informe um código de requisição numérico!", Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
             Call Set_Dmv_Saida_Det_Almoxarifado_Dwg(Me.Dwg_Segmento_Media_Tensao_Saida_Dmv, CDbl(Me.Txt_Id_Saida_Almox.Text), Me.Txt_Ds_Saida_Almox.Text, lstr_in_almoxarifado, True, icls_Parameters_Forms.Id_Project, IIf(IsNothing(icls_Parameters_Forms.Sg_Project), "", icls_Parameters_Forms.Sg_Project), IIf(IsNothing(icls_Parameters_Forms.Ds_Project), "", icls_Parameters_Forms.Ds_Project))
             Call Totalizes_Out()
         Else
@@ -274,7 +282,7 @@ Partial Public Class Frm_Movimento_Segmento_Media_Tensao_Dmv
 
     Private Sub Btn_Remove_Segmento_Media_Tensao_Saida_Dmv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Remove_Segmento_Media_Tensao_Saida_Dmv.Click
         With Me.Dwg_Segmento_Media_Tensao_Saida_Dmv
-            If .SelectedRows.Count > 0 Then
+            If .SelectedRows.Count > 0 AndAlso Not .CurrentRow.IsNewRow Then
                 ' After a removal the install totals are recomputed from the remaining issue rows.
                 .Rows.Remove(.CurrentRow)
                 Call Totalizes_Out()
