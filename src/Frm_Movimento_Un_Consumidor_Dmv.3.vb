@@ -40,8 +40,8 @@ Partial Public Class Frm_Movimento_Un_Consumidor_Dmv
             End If
 
             ' Keeps the LostFocus lookups from firing while fields are filled in code. It is set
-            ' back to True only at the end of this block. Any exception is swallowed, so it then
-            ' stays False.
+            ' back to True only at the end of this block. Any exception is reported and the form is
+            ' closed.
             ibln_control_search = False
 
             Initialize_Controls()
@@ -135,6 +135,8 @@ Partial Public Class Frm_Movimento_Un_Consumidor_Dmv
             ibln_control_search = True
 
         Catch ex As Exception
+            MessageBox.Show("Erro: " & ex.Message, Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Tsp_Barra_Opcoes_Tsb_Fechar.PerformClick()
         End Try
 
     End Sub
