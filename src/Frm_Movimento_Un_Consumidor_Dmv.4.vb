@@ -384,7 +384,7 @@ Partial Public Class Frm_Movimento_Un_Consumidor_Dmv
                     End If
                 Next
             Else
-                lbln_Material_Validado = True
+                lbln_Material_Validado = False
             End If
 
         End With
@@ -433,7 +433,7 @@ Partial Public Class Frm_Movimento_Un_Consumidor_Dmv
                     End If
                 Next
             Else
-                lbln_Material_Validado = True
+                lbln_Material_Validado = False
             End If
 
 
