@@ -268,52 +268,52 @@ Partial Public Class frm_Relacao_Tabelas
             ' branches above, whether it came from a parameter or from the fallback, so each id,
             ' sigla and description group is written.
             strSql &= IIf(idMaterialFase_1 > 0, ", `id_material_fase_1` =  " & idMaterialFase_1, "")
-            strSql &= IIf(idMaterialFase_1 > 0, ", `sg_material_fase_1` = '" & Clas_Main.Set_String_MySql(sgMaterialFase_1, False), "") & "'"
-            strSql &= IIf(idMaterialFase_1 > 0, ", `ds_material_fase_1` = '" & Clas_Main.Set_String_MySql(dsMaterialFase_1, False), "") & "'"
+            strSql &= IIf(idMaterialFase_1 > 0, ", `sg_material_fase_1` = '" & Clas_Main.Set_String_MySql(sgMaterialFase_1, False) & "'", "")
+            strSql &= IIf(idMaterialFase_1 > 0, ", `ds_material_fase_1` = '" & Clas_Main.Set_String_MySql(dsMaterialFase_1, False) & "'", "")
 
             strSql &= IIf(idMaterialFase_2 > 0, ", `id_material_fase_2` =  " & idMaterialFase_2, "")
-            strSql &= IIf(idMaterialFase_2 > 0, ", `sg_material_fase_2` = '" & Clas_Main.Set_String_MySql(sgMaterialFase_2, False), "") & "'"
-            strSql &= IIf(idMaterialFase_2 > 0, ", `ds_material_fase_2` = '" & Clas_Main.Set_String_MySql(dsMaterialFase_2, False), "") & "'"
+            strSql &= IIf(idMaterialFase_2 > 0, ", `sg_material_fase_2` = '" & Clas_Main.Set_String_MySql(sgMaterialFase_2, False) & "'", "")
+            strSql &= IIf(idMaterialFase_2 > 0, ", `ds_material_fase_2` = '" & Clas_Main.Set_String_MySql(dsMaterialFase_2, False) & "'", "")
 
             strSql &= IIf(idMaterialFase_3 > 0, ", `id_material_fase_3` =  " & idMaterialFase_3, "")
-            strSql &= IIf(idMaterialFase_3 > 0, ", `sg_material_fase_3` = '" & Clas_Main.Set_String_MySql(sgMaterialFase_3, False), "") & "'"
-            strSql &= IIf(idMaterialFase_3 > 0, ", `ds_material_fase_3` = '" & Clas_Main.Set_String_MySql(dsMaterialFase_3, False), "") & "'"
+            strSql &= IIf(idMaterialFase_3 > 0, ", `sg_material_fase_3` = '" & Clas_Main.Set_String_MySql(sgMaterialFase_3, False) & "'", "")
+            strSql &= IIf(idMaterialFase_3 > 0, ", `ds_material_fase_3` = '" & Clas_Main.Set_String_MySql(dsMaterialFase_3, False) & "'", "")
 
             strSql &= IIf(idMaterialNeutro > 0, ", `id_material_neutro` =  " & idMaterialNeutro, "")
-            strSql &= IIf(idMaterialNeutro > 0, ", `sg_material_neutro` = '" & Clas_Main.Set_String_MySql(sgMaterialNeutro, False), "") & "'"
-            strSql &= IIf(idMaterialNeutro > 0, ", `ds_material_neutro` = '" & Clas_Main.Set_String_MySql(dsMaterialNeutro, False), "") & "'"
+            strSql &= IIf(idMaterialNeutro > 0, ", `sg_material_neutro` = '" & Clas_Main.Set_String_MySql(sgMaterialNeutro, False) & "'", "")
+            strSql &= IIf(idMaterialNeutro > 0, ", `ds_material_neutro` = '" & Clas_Main.Set_String_MySql(dsMaterialNeutro, False) & "'", "")
 
             strSql &= IIf(idIsolacaoFase_1 > 0, ", `id_isolacao_fase_1` =  " & idIsolacaoFase_1, "")
-            strSql &= IIf(idIsolacaoFase_1 > 0, ", `sg_isolacao_fase_1` = '" & Clas_Main.Set_String_MySql(sgIsolacaoFase_1, False), "") & "'"
-            strSql &= IIf(idIsolacaoFase_1 > 0, ", `ds_isolacao_fase_1` = '" & Clas_Main.Set_String_MySql(dsIsolacaoFase_1, False), "") & "'"
+            strSql &= IIf(idIsolacaoFase_1 > 0, ", `sg_isolacao_fase_1` = '" & Clas_Main.Set_String_MySql(sgIsolacaoFase_1, False) & "'", "")
+            strSql &= IIf(idIsolacaoFase_1 > 0, ", `ds_isolacao_fase_1` = '" & Clas_Main.Set_String_MySql(dsIsolacaoFase_1, False) & "'", "")
 
             strSql &= IIf(idIsolacaoFase_2 > 0, ", `id_isolacao_fase_2` =  " & idIsolacaoFase_2, "")
-            strSql &= IIf(idIsolacaoFase_2 > 0, ", `sg_isolacao_fase_2` = '" & Clas_Main.Set_String_MySql(sgIsolacaoFase_2, False), "") & "'"
-            strSql &= IIf(idIsolacaoFase_2 > 0, ", `ds_isolacao_fase_2` = '" & Clas_Main.Set_String_MySql(dsIsolacaoFase_2, False), "") & "'"
+            strSql &= IIf(idIsolacaoFase_2 > 0, ", `sg_isolacao_fase_2` = '" & Clas_Main.Set_String_MySql(sgIsolacaoFase_2, False) & "'", "")
+            strSql &= IIf(idIsolacaoFase_2 > 0, ", `ds_isolacao_fase_2` = '" & Clas_Main.Set_String_MySql(dsIsolacaoFase_2, False) & "'", "")
 
             strSql &= IIf(idIsolacaoFase_3 > 0, ", `id_isolacao_fase_3` =  " & idIsolacaoFase_3, "")
-            strSql &= IIf(idIsolacaoFase_3 > 0, ", `sg_isolacao_fase_3` = '" & Clas_Main.Set_String_MySql(sgIsolacaoFase_3, False), "") & "'"
-            strSql &= IIf(idIsolacaoFase_3 > 0, ", `ds_isolacao_fase_3` = '" & Clas_Main.Set_String_MySql(dsIsolacaoFase_3, False), "") & "'"
+            strSql &= IIf(idIsolacaoFase_3 > 0, ", `sg_isolacao_fase_3` = '" & Clas_Main.Set_String_MySql(sgIsolacaoFase_3, False) & "'", "")
+            strSql &= IIf(idIsolacaoFase_3 > 0, ", `ds_isolacao_fase_3` = '" & Clas_Main.Set_String_MySql(dsIsolacaoFase_3, False) & "'", "")
 
             strSql &= IIf(idIsolacaoNeutro > 0, ", `id_isolacao_neutro` =  " & idIsolacaoNeutro, "")
-            strSql &= IIf(idIsolacaoNeutro > 0, ", `sg_isolacao_neutro` = '" & Clas_Main.Set_String_MySql(sgIsolacaoNeutro, False), "") & "'"
-            strSql &= IIf(idIsolacaoNeutro > 0, ", `ds_isolacao_neutro` = '" & Clas_Main.Set_String_MySql(dsIsolacaoNeutro, False), "") & "'"
+            strSql &= IIf(idIsolacaoNeutro > 0, ", `sg_isolacao_neutro` = '" & Clas_Main.Set_String_MySql(sgIsolacaoNeutro, False) & "'", "")
+            strSql &= IIf(idIsolacaoNeutro > 0, ", `ds_isolacao_neutro` = '" & Clas_Main.Set_String_MySql(dsIsolacaoNeutro, False) & "'", "")
 
             strSql &= IIf(idBitolaFase_1 > 0, ", `id_bitola_fase_1` =  " & idBitolaFase_1, "")
-            strSql &= IIf(idBitolaFase_1 > 0, ", `sg_bitola_fase_1` = '" & Clas_Main.Set_String_MySql(sgBitolaFase_1, False), "") & "'"
-            strSql &= IIf(idBitolaFase_1 > 0, ", `ds_bitola_fase_1` = '" & Clas_Main.Set_String_MySql(dsBitolaFase_1, False), "") & "'"
+            strSql &= IIf(idBitolaFase_1 > 0, ", `sg_bitola_fase_1` = '" & Clas_Main.Set_String_MySql(sgBitolaFase_1, False) & "'", "")
+            strSql &= IIf(idBitolaFase_1 > 0, ", `ds_bitola_fase_1` = '" & Clas_Main.Set_String_MySql(dsBitolaFase_1, False) & "'", "")
 
             strSql &= IIf(idBitolaFase_2 > 0, ", `id_bitola_fase_2` =  " & idBitolaFase_2, "")
-            strSql &= IIf(idBitolaFase_2 > 0, ", `sg_bitola_fase_2` = '" & Clas_Main.Set_String_MySql(sgBitolaFase_2, False), "") & "'"
-            strSql &= IIf(idBitolaFase_2 > 0, ", `ds_bitola_fase_2` = '" & Clas_Main.Set_String_MySql(dsBitolaFase_2, False), "") & "'"
+            strSql &= IIf(idBitolaFase_2 > 0, ", `sg_bitola_fase_2` = '" & Clas_Main.Set_String_MySql(sgBitolaFase_2, False) & "'", "")
+            strSql &= IIf(idBitolaFase_2 > 0, ", `ds_bitola_fase_2` = '" & Clas_Main.Set_String_MySql(dsBitolaFase_2, False) & "'", "")
 
             strSql &= IIf(idBitolaFase_3 > 0, ", `id_bitola_fase_3` =  " & idBitolaFase_3, "")
-            strSql &= IIf(idBitolaFase_3 > 0, ", `sg_bitola_fase_3` = '" & Clas_Main.Set_String_MySql(sgBitolaFase_3, False), "") & "'"
-            strSql &= IIf(idBitolaFase_3 > 0, ", `ds_bitola_fase_3` = '" & Clas_Main.Set_String_MySql(dsBitolaFase_3, False), "") & "'"
+            strSql &= IIf(idBitolaFase_3 > 0, ", `sg_bitola_fase_3` = '" & Clas_Main.Set_String_MySql(sgBitolaFase_3, False) & "'", "")
+            strSql &= IIf(idBitolaFase_3 > 0, ", `ds_bitola_fase_3` = '" & Clas_Main.Set_String_MySql(dsBitolaFase_3, False) & "'", "")
 
             strSql &= IIf(idBitolaNeutro > 0, ", `id_bitola_neutro` =  " & idBitolaNeutro, "")
-            strSql &= IIf(idBitolaNeutro > 0, ", `sg_bitola_neutro` = '" & Clas_Main.Set_String_MySql(sgBitolaNeutro, False), "") & "'"
-            strSql &= IIf(idBitolaNeutro > 0, ", `ds_bitola_neutro` = '" & Clas_Main.Set_String_MySql(dsBitolaNeutro, False), "") & "'"
+            strSql &= IIf(idBitolaNeutro > 0, ", `sg_bitola_neutro` = '" & Clas_Main.Set_String_MySql(sgBitolaNeutro, False) & "'", "")
+            strSql &= IIf(idBitolaNeutro > 0, ", `ds_bitola_neutro` = '" & Clas_Main.Set_String_MySql(dsBitolaNeutro, False) & "'", "")
 
             ' A new segment is stored as active, and its registration time comes from the database
             ' server's clock, not this machine's.
