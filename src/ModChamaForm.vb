@@ -380,12 +380,12 @@ Public Module ModChamaForm
 						' values, so that has no side effect. Example: an id cell holding "42"
 						' gives the criterion "`id` = 42", and 42 is also passed as pId. A cell
 						' holding "abc" gives "`id` = 0".
-						strCriterio = "`id` = " & Convert.ToDouble(IIf(IsNumeric(.SelectedRows(0).Cells("id").Value.ToString), .SelectedRows(0).Cells("id").Value.ToString, 0))
+						strCriterio = "`id` = " & Convert.ToDouble(IIf(IsNumeric(Convert.ToString(.SelectedRows(0).Cells("id").Value)), Convert.ToString(.SelectedRows(0).Cells("id").Value), 0))
 					End If
 					' The same id conversion is repeated for pId, so pId and the built criterion
 					' always agree. If the caller supplied its own criterion, pId still carries
 					' the row's id and the criterion may filter on something else.
-					Btn_Cadastro_Sub_Tabelas_Click(pForm_Owner, sender, Convert.ToDouble(IIf(IsNumeric(.SelectedRows(0).Cells("id").Value.ToString), .SelectedRows(0).Cells("id").Value.ToString, 0)), strCriterio)
+					Btn_Cadastro_Sub_Tabelas_Click(pForm_Owner, sender, Convert.ToDouble(IIf(IsNumeric(Convert.ToString(.SelectedRows(0).Cells("id").Value)), Convert.ToString(.SelectedRows(0).Cells("id").Value), 0)), strCriterio)
 				End If
 			End If
 		End With
