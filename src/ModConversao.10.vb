@@ -126,10 +126,6 @@ Partial Public Module ModConversao
                             "SQL: " & pSql)
             End If
 
-            ' Rolls back any open transaction on the MySQL connection before the failure is
-            ' returned.
-            Adodb_Connection.Execute("ROLLBACK")
-
             Return False
 
         Finally
