@@ -380,7 +380,7 @@ Partial Public Module ModConversao
             _SQL = "SELECT DISTINCT FASES" &
                    " FROM E2." & Tabela_Useall &
                    " WHERE IDTIPOCONDUTOR = " & IDTIPOCONDUTOR &
-                   " ORDER BY LENGTH(FASES) DESC "
+                   " ORDER BY NVL(LENGTH(FASES), 0) DESC "
             If Clas_Oracle.Query_Consult_Oracle(_SQL, Rst, False) Then
                 With Rst
 
@@ -549,7 +549,6 @@ Partial Public Module ModConversao
                             "SQL: " & _SQL)
             End If
 
-            Adodb_Connection.Execute("ROLLBACK")
             Return False
 
         Finally
