@@ -123,9 +123,6 @@ Partial Public Module ModConversao
 
             End If
 
-            ' Issued on the MySQL connection after any error, so no transaction is left open on
-            ' it. It runs after the warning is written.
-            Adodb_Connection.Execute("ROLLBACK")
             Valida_Caracteristica = False
 
         Finally
@@ -152,10 +149,13 @@ Partial Public Module ModConversao
         Dim sDs_Estrutura_Esforco As String = ""
         Dim vTexto As String = ""
         Dim nCont As Double = 0
+        Dim lConsulta As Boolean = True
 
         Try
 
             Call Seta_Avisos(txt_avisos, "Validando Caracteristicas Duplicadas")
+
+            Clas_MySQL.Adodb_Connection.Execute("DROP TEMPORARY TABLE IF EXISTS " & Integracao.BD_Falcon & ".`tmp_valida_caracteristica`;")
 
             'xxx CRIA TABELA TEMPORARIA
             sSQL = "CREATE TEMPORARY TABLE IF NOT EXISTS " &
@@ -224,6 +224,8 @@ Partial Public Module ModConversao
                     End If
 
                 End With
+            Else
+                lConsulta = False
             End If
 
             'xxx CONSULTA TABELA TEMPORARIA
@@ -299,18 +301,25 @@ Partial Public Module ModConversao
                     End If
 
                 End With
+            Else
+                lConsulta = False
             End If
 
             'xxx APAGA TABELA TEMPORARIA
             sSQL = "DROP TEMPORARY TABLE IF EXISTS " & Integracao.BD_Falcon & ".`tmp_valida_caracteristica`;"
             ' Reached only on the success path; after an exception the table stays until the
-            ' session ends.
+            ' next call or the end of the session.
             Clas_MySQL.Adodb_Connection.Execute(sSQL)
 
             ' Any text means at least one duplicate group was found.
             If vTexto.Trim <> "" Then
 
                 Call Seta_Avisos(txt_avisos, vTexto)
+                Valida_Sigla_Caracteristica_Duplicada = False
+
+            ElseIf Not lConsulta Then
+
+                Call Seta_Avisos(txt_avisos, "Não foi possível consultar.")
                 Valida_Sigla_Caracteristica_Duplicada = False
 
             Else
@@ -348,12 +357,13 @@ Partial Public Module ModConversao
     Public Function Monta_Caracteristica_Sigla(pSg_Estrutura_Tipo As String, pSg_Estrutura_Material As String, pVl_Estrutura_Altura As Double, pVl_Estrutura_Esforco As Double, pDs_Estrutura_Esforco As String) As String
 
         Dim nAltura As Double = 0
+        Dim sAltura As String = pVl_Estrutura_Altura.ToString(System.Globalization.CultureInfo.InvariantCulture)
         Monta_Caracteristica_Sigla = ""
 
-        ' The fractional part of the height. It is appended after a comma only when it is
-        ' positive.
+        ' The fractional part of the height. Its decimal digits are appended after a comma only
+        ' when it is positive.
         nAltura = pVl_Estrutura_Altura - Truncate_Decimal(pVl_Estrutura_Altura, 0)
-        Monta_Caracteristica_Sigla = pSg_Estrutura_Tipo.Trim & Truncate_Decimal(pVl_Estrutura_Altura, 0) & IIf(nAltura > 0, "," & nAltura, "") & pSg_Estrutura_Material
+        Monta_Caracteristica_Sigla = pSg_Estrutura_Tipo.Trim & Truncate_Decimal(pVl_Estrutura_Altura, 0) & IIf(nAltura > 0, "," & Mid(sAltura, InStr(sAltura, ".") + 1), "") & pSg_Estrutura_Material
 
         ' With no effort value, the first letter of the effort description is used after
         ' "(Madeira)" is removed. For example, "(Madeira) Leve" gives "L". An empty description
@@ -506,7 +516,6 @@ Partial Public Module ModConversao
 
             End If
 
-            Adodb_Connection.Execute("ROLLBACK")
             Valida_Segmento_Condutor = False
 
         Finally
