@@ -203,6 +203,7 @@ Partial Public Module ModConversao
                          & "SQL: " & SQL_Text)
             End If
         Finally
+            If Rst_1 IsNot Nothing AndAlso Rst_1.State = 1 Then Rst_1.Close()
             Rst_1 = Nothing
         End Try
 
@@ -299,7 +300,6 @@ Partial Public Module ModConversao
                 Seta_Avisos(txt_avisos, "Erro: " & EX.Message & Environment.NewLine _
                          & "SQL: " & SQL)
             End If
-            Adodb_Connection.Execute("ROLLBACK")
 
             Return False
         Finally
