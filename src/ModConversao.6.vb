@@ -99,8 +99,6 @@ Partial Public Module ModConversao
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & strsql)
             End If
 
-            ' Any open transaction on the MySQL connection is rolled back before returning False.
-            Adodb_Connection.Execute("ROLLBACK")
             Return False
         Finally
 
@@ -135,8 +133,7 @@ Partial Public Module ModConversao
             Sigla = GetValorCampoTabela("sigla", "empresa", "", "", True)
 
             strsql = "SELECT COUNT(*) qtde FROM " & Integracao.BD_Falcon & "." & CO_Table_Distribuidora & " WHERE `padrao` = 1"
-            ' If this query fails, Qtde stays 0 and the user is told that no default distributor
-            ' exists.
+            ' If this query fails, the check stops and reports that the query could not be run.
             If Query_Consult(strsql, rst, True, True) Then
 
                 With rst
@@ -151,6 +148,9 @@ Partial Public Module ModConversao
                     End If
                 End With
 
+            Else
+                Seta_Avisos(txt_avisos, "Não foi possível consultar.")
+                Return False
             End If
 
             If Qtde = 0 Then
@@ -263,7 +263,6 @@ Partial Public Module ModConversao
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & strsql)
             End If
 
-            Adodb_Connection.Execute("ROLLBACK")
             Return False
         Finally
 
@@ -349,7 +348,6 @@ Partial Public Module ModConversao
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & strsql)
             End If
 
-            Adodb_Connection.Execute("ROLLBACK")
             Return False
         Finally
 
@@ -437,7 +435,6 @@ Partial Public Module ModConversao
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & strsql)
             End If
 
-            Adodb_Connection.Execute("ROLLBACK")
             Return False
         Finally
 
