@@ -119,9 +119,6 @@ Partial Public Module ModConversao
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sSql)
             End If
 
-            ' RETROCEDE A TRANSACAO
-            Adodb_Connection.Execute("ROLLBACK")
-
             Return False
         Finally
 
@@ -231,9 +228,6 @@ Partial Public Module ModConversao
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sSql)
             End If
-
-            ' RETROCEDE A TRANSACAO
-            Adodb_Connection.Execute("ROLLBACK")
 
             Return False
         Finally
@@ -352,9 +346,6 @@ Partial Public Module ModConversao
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sSql)
             End If
 
-            ' RETROCEDE A TRANSACAO
-            Adodb_Connection.Execute("ROLLBACK")
-
             Return False
         Finally
 
@@ -422,7 +413,6 @@ Partial Public Module ModConversao
                                         ' `id_antigo_subestacao` = '...'.
                                         If Not VerificaRegistroTabela("`id`", Integracao.BD_Falcon & "." & CO_Table_Alimentador, "`id_antigo` = " & ID_AL_AT & " AND `id_antigo_barramento` = " & ID_BAR_AT & " AND `id_antigo_subestacao` = '" & Set_String_MySql(ID_SUB_AT, False) & "'") Then
                                             Sucesso = False
-                                            .MoveLast()
                                             ' Each entry lists feeder, busbar and substation in
                                             ' that order, for example "12 - 3 - ABC".
                                             NaoCadastrado = NaoCadastrado & IIf(NaoCadastrado.Trim() <> "", ", ", "") & ID_AL_AT & " - " & ID_BAR_AT & " - " & ID_SUB_AT
@@ -469,9 +459,6 @@ Partial Public Module ModConversao
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sSql)
             End If
-
-            ' RETROCEDE A TRANSACAO
-            Adodb_Connection.Execute("ROLLBACK")
 
             Return False
         Finally
@@ -577,9 +564,6 @@ Partial Public Module ModConversao
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sSql)
             End If
-
-            ' RETROCEDE A TRANSACAO
-            Adodb_Connection.Execute("ROLLBACK")
 
             Return False
         Finally
