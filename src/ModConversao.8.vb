@@ -111,11 +111,6 @@ Partial Module ModConversao
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sql)
             End If
 
-            ' ROLLBACK is sent on the MySQL connection after every exception, undoing any
-            ' transaction left open there. If this Execute itself throws, the exception leaves the
-            ' function once Finally has run.
-            Clas_MySQL.Adodb_Connection.Execute("ROLLBACK")
-
             Valida_Un_Seccionador = False
 
         Finally
@@ -177,8 +172,6 @@ Partial Module ModConversao
 
                                             Valida_Eq_Compensador_Reativo = False
 
-                                            .MoveLast()
-
                                             mensagem_erro = mensagem_erro & IIf(mensagem_erro.Trim <> "", ", ", "") & id
 
                                         End If
@@ -219,8 +212,6 @@ Partial Module ModConversao
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sql)
             End If
-
-            Clas_MySQL.Adodb_Connection.Execute("ROLLBACK")
 
             Valida_Eq_Compensador_Reativo = False
 
@@ -320,8 +311,6 @@ Partial Module ModConversao
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sql)
             End If
 
-            Clas_MySQL.Adodb_Connection.Execute("ROLLBACK")
-
             Valida_Un_Compensador_Reativo = False
 
         Finally
@@ -419,8 +408,6 @@ Partial Module ModConversao
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sql)
             End If
 
-            Clas_MySQL.Adodb_Connection.Execute("ROLLBACK")
-
             Valida_Eq_Regulador = False
 
         Finally
@@ -516,8 +503,6 @@ Partial Module ModConversao
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sql)
             End If
-
-            Clas_MySQL.Adodb_Connection.Execute("ROLLBACK")
 
             Valida_Un_Regulador = False
 
