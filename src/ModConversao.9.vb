@@ -89,7 +89,6 @@ Partial Public Module ModConversao
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & _
                                         Environment.NewLine & "SQL: " & Sql)
             End If
-            Adodb_Connection.Execute("ROLLBACK")
             Valida_Faixa_Tensao = False
 
         Finally
@@ -180,7 +179,6 @@ Partial Public Module ModConversao
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & _
                                         Environment.NewLine & "SQL: " & Sql)
             End If
-            Adodb_Connection.Execute("ROLLBACK")
             Valida_Perdas_Trafo = False
 
         Finally
@@ -258,7 +256,6 @@ Partial Public Module ModConversao
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & _
                                         Environment.NewLine & "SQL: " & Sql)
             End If
-            Adodb_Connection.Execute("ROLLBACK")
             Valida_Tipo_Tap = False
 
         Finally
@@ -339,7 +336,6 @@ Partial Public Module ModConversao
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & _
                                         Environment.NewLine & "SQL: " & Sql)
             End If
-            Adodb_Connection.Execute("ROLLBACK")
             Valida_Tipo_Tap_Nivel = False
 
         Finally
@@ -385,6 +381,7 @@ Partial Public Module ModConversao
                                         End If
                                     End If
                                     .MoveNext()
+                                    Call Progress_Bars(Barra_Progresso, Percentural, Informativo, 1, 0)
                                 End While
                             End If
                             .Close()
@@ -415,7 +412,6 @@ Partial Public Module ModConversao
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & _
                                         Environment.NewLine & "SQL: " & Sql)
             End If
-            Adodb_Connection.Execute("ROLLBACK")
             Valida_Eq_Transformador = False
 
         Finally
