@@ -115,6 +115,7 @@ Partial Public Module ModConversao
         ' again.
         LC_Comando = "SELECT * FROM " & Integracao.BD_Cep_Nss & ".`cidade` WHERE `id_antigo` IS NOT NULL ORDER BY `id_antigo` ASC"
 
+        Try
         If Query_Consult(LC_Comando, Rst, True, True) Then
             With Rst
                 If .State = 1 Then
@@ -133,6 +134,9 @@ Partial Public Module ModConversao
                 End If
             End With
         End If
+        Finally
+            If Rst.State = 1 Then Rst.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -152,6 +156,7 @@ Partial Public Module ModConversao
         ' the restart check below sees each city as one run.
         LC_Comando = "SELECT * FROM " & Integracao.BD_Cep_Nss & ".`bairro` WHERE `id_antigo` IS NOT NULL ORDER BY `id_uf` ASC, `id_cidade` ASC, `id_antigo` ASC"
 
+        Try
         If Query_Consult(LC_Comando, Rst, True, True) Then
             With Rst
                 If .State = 1 Then
@@ -180,6 +185,9 @@ Partial Public Module ModConversao
                 End If
             End With
         End If
+        Finally
+            If Rst.State = 1 Then Rst.Close()
+        End Try
     End Sub
 
 #End Region 'OK
