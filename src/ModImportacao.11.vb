@@ -400,9 +400,9 @@ Partial Public Module ModImportacao
                                     str_sql &= IIf(_id_ponto_notavel_1 > 0, _id_ponto_notavel_1, "NULL") & ","
                                     ' Positions are written as they are, with 0 when the source is
                                     ' NULL.
-                                    str_sql &= _POSICAO & ","
+                                    str_sql &= Set_Double_MySql(_POSICAO) & ","
                                     str_sql &= IIf(_id_ponto_notavel_2 > 0, _id_ponto_notavel_2, "NULL") & ","
-                                    str_sql &= _POSICAO_FONTE & ","
+                                    str_sql &= Set_Double_MySql(_POSICAO_FONTE) & ","
                                     ' The distributor id comes from module state and is the same
                                     ' for every row.
                                     str_sql &= IIf(idbl_id_distribuidora > 0, idbl_id_distribuidora, "NULL") & ","
