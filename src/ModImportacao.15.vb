@@ -115,8 +115,8 @@ Partial Public Module ModImportacao
       sql += ", I.ESTADO_OPERACIONAL"
       sql += ", I.TELECOMANDADA"
       sql += ", I.FASES"
-      sql += ", T.X COORDENADAX"
-      sql += ", T.Y COORDENADAY"
+      sql += ", (SELECT T.X FROM TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T WHERE T.ID = 1) COORDENADAX"
+      sql += ", (SELECT T.Y FROM TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T WHERE T.ID = 1) COORDENADAY"
       sql += ", I.IDPONTOSC"
       sql += ", I.POSICAO"
       sql += ", I.IDPONTOSC_FONTE"
@@ -131,10 +131,8 @@ Partial Public Module ModImportacao
       sql += ", I.ARQ_SIMBOLO"
       sql += " FROM E2.ISECCIONADORA I"
       sql += " LEFT JOIN E2.TIPOS_SECCIONADORES TS ON(TS.IDTIPOSECCIONADOR = I.TIPO)"
-      ' The comma join with TABLE(SDO_UTIL.GETVERTICES(...)) returns one row per vertex of
-      ' SIMBOLO, so a switch whose symbol has n vertices yields n rows and n sets of inserts.
-      ' DISTINCT only merges rows that match in every column, including the coordinates.
-      sql += ", TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T"
+      ' The coordinates are taken from the first vertex of SIMBOLO, so each switch gives one
+      ' row. A switch with no symbol geometry gets NULL coordinates.
       ' The id order keeps the insert order the same on each run.
       sql += " ORDER BY I.IDISECCIONADORA ASC"
 
@@ -250,9 +248,9 @@ Partial Public Module ModImportacao
                     sql += "NULL,"
                   End If
 
-                  ' The column is 1 only when the trimmed value starts with an uppercase "S".
+                  ' The column is 1 only when the trimmed value is "1".
                   ' Anything else, including "", gives 0.
-                  sql += IIf(Left(str_telecomandada.Trim, 1) = "S", 1, 0) & ","
+                  sql += IIf(str_telecomandada.Trim = "1", 1, 0) & ","
                   sql += Set_Double_MySql(dbl_coordenados_x) & ","
                   sql += Set_Double_MySql(dbl_coordenados_y) & ","
                   ' The column order here is d_angulo from ANGULO, t_angulo from ANGULO_TEXTO and
