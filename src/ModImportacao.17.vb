@@ -153,9 +153,9 @@ Partial Public Module ModImportacao
             ' The LEFT JOIN keeps regulators that have no matching current item, and those get a
             ' NULL TP_CORRENTE_NOMINAL. Item descriptions in table 32 have the letter A removed
             ' before the numeric match, so "400 A" matches a CORRENTE_NOMINAL of 400. DISTINCT
-            ' drops only rows that are identical in every column. A regulator whose current
-            ' matches two items therefore comes back once per item.
-            Sql_Exec &= " LEFT JOIN E2.BDGD_TABELAS_ITENS10 TC ON(TC.IDTABELA = 32 AND (TC.IDITEM + 0) > 0 AND TO_NUMBER(TRIM(REPLACE(TC.DESCRICAO,'A',''))) = S.CORRENTE_NOMINAL) "
+            ' drops only rows that are identical in every column. When several items match the
+            ' same current, the lowest item id is used, so each regulator comes back once.
+            Sql_Exec &= " LEFT JOIN (SELECT TO_NUMBER(TRIM(REPLACE(DESCRICAO,'A',''))) VALOR, MIN(IDITEM) IDITEM FROM E2.BDGD_TABELAS_ITENS10 WHERE IDTABELA = 32 AND (IDITEM + 0) > 0 GROUP BY TO_NUMBER(TRIM(REPLACE(DESCRICAO,'A','')))) TC ON(TC.VALOR = S.CORRENTE_NOMINAL) "
             ' Rows are read in source id order, so the generated MySQL ids follow that order too.
             Sql_Exec &= "ORDER BY S.IDEQREGULADOR ASC"
             If Connect_Oracle(Oracle_Driver, Oracle_Tnsnames, Oracle_User_Name, Oracle_Password) Then
@@ -226,10 +226,8 @@ Partial Public Module ModImportacao
                                     ' Every imported row gets equipment type 2.
                                     nb_id_tipo_eq_regulador = 2
                                     ' A maps to position 1 and situation 1, R to 3 and 2, and P to
-                                    ' 2 and 1. For any other code, including "", both ids keep
-                                    ' whatever the previous row set. Their declarations are
-                                    ' outside the loop and they are not reset. On the first row
-                                    ' that value is 0, which is written as NULL.
+                                    ' 2 and 1. For any other code, including "", both ids are
+                                    ' set to 0, which is written as NULL.
                                     Select Case it_localEquipto
                                         Case "A"
                                             nb_id_posicao_eq_regulador = 1
@@ -240,6 +238,9 @@ Partial Public Module ModImportacao
                                         Case "P"
                                             nb_id_posicao_eq_regulador = 2
                                             nb_id_situacao_eq_regulador = 1
+                                        Case Else
+                                            nb_id_posicao_eq_regulador = 0
+                                            nb_id_situacao_eq_regulador = 0
                                     End Select
 
 
