@@ -19,7 +19,7 @@ Partial Public Module ModImportacao
 
         '1) TABELA "EQ_REGULADOR"
 
-        Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, 21)
+        Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, 20)
 
         '1.1 UNIDADE DE MEDIDA
 
