@@ -140,7 +140,7 @@ Partial Public Module ModImportacao
                                     '// ****************************************************************** //'
                                     '// Buscar valores das tabelas de auxiliaires
                                     '// ****************************************************************** //'
-                                    ldb_id_uf = Get_Uf_Sigla(lstr_uf_tmp)
+                                    ldb_id_uf = Get_Uf_Sigla(lstr_uf)
                                     ' City and district are both resolved from the same legacy
                                     ' region id, together with the UF id. A region that maps to
                                     ' neither will pass on whatever those lookups return for a
