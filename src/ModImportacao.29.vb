@@ -120,18 +120,15 @@ Partial Public Module ModImportacao
             sql += ", TO_CHAR(I.DATA_HORA,'YYYY-MM-DD HH24:MI:SS') DATA_HORA"
             sql += ", TO_CHAR(I.DATA_INSTALACAO,'YYYY-MM-DD HH24:MI:SS') DATA_INSTALACAO"
             sql += ", I.CORTA_CIRCUITO"
-            sql += ", T.X COORDENADAX"
-            sql += ", T.Y COORDENADAY"
+            sql += ", (SELECT T.X FROM TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T WHERE T.ID = 1) COORDENADAX"
+            sql += ", (SELECT T.Y FROM TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T WHERE T.ID = 1) COORDENADAY"
             sql += ", I.TAP_NIVEL"
             sql += ", I.MRT"
             sql += " FROM E2.ITRANSFOR I "
             sql += " LEFT JOIN E2.ELOFUSIVEIS TE ON(TE.IDELOFUSIVEL = I.ELOFUSIVEL)"
-            ' The comma before TABLE(SDO_UTIL.GETVERTICES(...)) is a cross join with the vertices
-            ' of each symbol geometry. Each vertex becomes its own row carrying that vertex's X
-            ' and Y. DISTINCT only merges rows that are equal in every column, so rows with
-            ' different coordinates stay separate. The loop below writes one set of three records
-            ' per row it reads.
-            sql += ", TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T"
+            ' The coordinates are taken from the first vertex of each symbol geometry, so each
+            ' transformer gives one row. A transformer with no symbol geometry gets NULL
+            ' coordinates. The loop below writes one set of three records per row it reads.
             sql += " ORDER BY I.IDITRANSFOR ASC"
 
             If Connect_Oracle(Oracle_Driver, Oracle_Tnsnames, Oracle_User_Name, Oracle_Password) Then
