@@ -92,15 +92,12 @@ Partial Module ModImportacao
             _Sql += ", I.MODELO_REATOR"                 '18
             _Sql += ", I.LIGADA24"                      '19
             _Sql += ", I.IDUC"                          '20
-            _Sql += ", T.X COORDENADAX"                 '21
-            _Sql += ", T.Y COORDENADAY"                 '22
+            _Sql += ", (SELECT T.X FROM TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T WHERE T.ID = 1) COORDENADAX" '21
+            _Sql += ", (SELECT T.Y FROM TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T WHERE T.ID = 1) COORDENADAY" '22
 
             _Sql += " FROM E2.LAMPADAS I "
-            ' SDO_UTIL.GETVERTICES returns one row per vertex of SIMBOLO. A point symbol gives a
-            ' single row. A geometry with several vertices gives several rows for the same
-            ' IDLAMPADA, and each row is inserted as a separate point. DISTINCT only drops rows
-            ' that match in every column, vertex included.
-            _Sql += ", TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T"
+            ' The coordinates are taken from the first vertex of SIMBOLO, so each lamp gives one
+            ' row. A lamp with no symbol geometry gets NULL coordinates.
             _Sql += " ORDER BY I.IDLAMPADA ASC"
             ' The Oracle connection is opened here and closed in the Finally block.
             If Clas_Oracle.Connect_Oracle(Clas_Oracle.Oracle_Driver, Clas_Oracle.Oracle_Tnsnames, Clas_Oracle.Oracle_User_Name, Clas_Oracle.Oracle_Password) = True Then
@@ -211,7 +208,7 @@ Partial Module ModImportacao
                                     _Sql += IIf(_Id_Tipo_Grupo_Tarifario > 0, _Id_Tipo_Grupo_Tarifario, "NULL") & ","               'id_tipo_grupo_tarifario
                                     _Sql += IIf(_Id_Situacao_Ponto_Iluminacao > 0, _Id_Situacao_Ponto_Iluminacao, "NULL") & ","     'id_situacao_iluminacao
                                     _Sql += IIf(_Id_Posicao_Ponto_Iluminacao > 0, _Id_Posicao_Ponto_Iluminacao, "NULL") & ","     'id_posicao_iluminacao
-                                    _Sql += IIf(_Qtd_Lampada > 0, _Qtd_Lampada, "NULL") & ","                                       'id_tipo_sistema_atendimento
+                                    _Sql += IIf(_Id_Tipo_Sistema_Atendimento > 0, _Id_Tipo_Sistema_Atendimento, "NULL") & ","       'id_tipo_sistema_atendimento
                                     _Sql += "0, "                                                                                   'lampada_medicao
                                     ' QTDE fills both the lamp count and the lit count. A null
                                     ' QTDE gives 0 for both.
