@@ -50,10 +50,9 @@ Partial Public Module ModImportacao
         '
         Try
             Seta_Avisos(txt_avisos, "Importando relés")
-            ' Each relay row is joined with the vertices of its SIMBOLO geometry, so a symbol with
-            ' several vertices yields one row, and one INSERT, per vertex, all sharing the same
-            ' IDRELE. The date comes back as 'YYYY-MM-DD HH24:MI:SS' text and is converted to Date
-            ' on the client side.
+            ' The coordinates are taken from the first vertex of SIMBOLO, so each relay gives one
+            ' row, with NULL coordinates when it has no symbol geometry. The date comes back as
+            ' 'YYYY-MM-DD HH24:MI:SS' text and is converted to Date on the client side.
             Sql = "SELECT " & _
                     "  P.IDRELE" & _
                     ", P.FASE" & _
@@ -64,11 +63,11 @@ Partial Public Module ModImportacao
                     ", P.POTENCIA" & _
                     ", P.ANGULO" & _
                     ", TO_CHAR(P.DATA_IMPLANTACAO,'YYYY-MM-DD HH24:MI:SS') DATA_IMPLANTACAO" & _
-                    ", T.X COORDENADAX" & _
-                    ", T.Y COORDENADAY" & _
+                    ", (SELECT T.X FROM TABLE(SDO_UTIL.GETVERTICES(P.SIMBOLO)) T WHERE T.ID = 1) COORDENADAX" & _
+                    ", (SELECT T.Y FROM TABLE(SDO_UTIL.GETVERTICES(P.SIMBOLO)) T WHERE T.ID = 1) COORDENADAY" & _
                     ", P.TEXTO" & _
                     ", P.ARQ_SIMBOLO " & _
-                    "FROM E2.RELES P, TABLE(SDO_UTIL.GETVERTICES(P.SIMBOLO)) T " & _
+                    "FROM E2.RELES P " & _
                     "ORDER BY P.IDRELE ASC"
             'conecta com o banco
             If Connect_Oracle(Oracle_Driver, Oracle_Tnsnames, Oracle_User_Name, Oracle_Password) Then
@@ -156,19 +155,19 @@ Partial Public Module ModImportacao
                                         "," & IIf(Id_PN_Antigo > 0, Id_PN_Antigo, "NULL") & "," & Set_String_MySql_Id(Id_PN_Antigo, Sigla_PN_Antigo, True) & "," & Set_String_MySql_Id(Id_PN_Antigo, Descricao_PN_Antigo, True) & "," & Posicao & vbNewLine &
                                         "," & Set_Double_MySql(Se_FNoX) & "," & Set_Double_MySql(Se_FnoY) & "," & Set_Double_MySql(Se_DNoX) & "," & Set_Double_MySql(Se_DnoY) & "," & Set_Double_MySql(Angulo) & vbNewLine &
                                         ",'" & Set_String_MySql(Ds_Texto, False) & "'" & ",'" & Set_String_MySql(Arq_Simbolo, False) & "'" & ",0,1"
-                                    If Not IsNothing(Data_Instalacao) Then
+                                    If Data_Instalacao <> Date.MinValue Then
                                         Sql = Sql & ", '" & Set_Date_MySql(Data_Instalacao, True) & "'"
                                     Else
-                                        Sql = Sql & ",CURRENT_TIMESTAMP())"
+                                        Sql = Sql & ",CURRENT_TIMESTAMP()"
                                     End If
                                     ' `dt_retirado` receives the same fixed date for every relay.
                                     Sql = Sql & ",'" & Set_Date_MySql("01/01/1900", False) & "'" & vbNewLine
                                     ' `dt_cadastro` repeats the installation date rather than the
                                     ' time of the import.
-                                    If Not IsNothing(Data_Instalacao) Then
+                                    If Data_Instalacao <> Date.MinValue Then
                                         Sql = Sql & ", '" & Set_Date_MySql(Data_Instalacao, True) & "'"
                                     Else
-                                        Sql = Sql & ",CURRENT_TIMESTAMP())"
+                                        Sql = Sql & ",CURRENT_TIMESTAMP()"
                                     End If
                                     ' Set_User_Table_Name supplies the remaining user columns and
                                     ' the closing parenthesis of the VALUES list.
