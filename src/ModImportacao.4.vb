@@ -282,13 +282,14 @@ Partial Public Module ModImportacao
             With Adodb_Connection
                 If .Errors.Count > 0 Then
                     Seta_Avisos(txt_avisos, "Erro: " & .Errors.Item(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sql)
-                    ' The rollback runs only when the MySQL connection has recorded an error.
-                    .Execute("ROLLBACK")
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sql)
                 End If
+                ' The rollback runs on every error, whatever its source.
+                .Execute("ROLLBACK")
             End With
         Finally
+            If Rst IsNot Nothing AndAlso Rst.State = 1 Then Rst.Close()
             Rst = Nothing
         End Try
     End Sub
