@@ -166,7 +166,8 @@ Partial Public Module ModImportacao
 
                                 Do While .EOF = False
                                     ' Null legacy values become 0 or "". The conversion lookups
-                                    ' and the unit re-selection then use these substitutes.
+                                    ' use these substitutes; the unit re-selection below reads
+                                    ' the columns themselves, so a NULL is matched as NULL.
                                     iditransfor = IIf(IsDBNull(.Fields("IDITRANSFOR").Value), 0, .Fields("IDITRANSFOR").Value)
                                     idregiao = IIf(IsDBNull(.Fields("IDREGIAO").Value), 0, .Fields("IDREGIAO").Value)
                                     idpontosc = IIf(IsDBNull(.Fields("IDPONTOSC").Value), 0, .Fields("IDPONTOSC").Value)
@@ -470,22 +471,26 @@ Partial Public Module ModImportacao
                                     sql_AdoDados_Oracle += " WHERE IDITRANSFOR = " & iditransfor
                                     sql_AdoDados_Oracle += "   AND IDREGIAO = " & idregiao
                                     sql_AdoDados_Oracle += "   AND IDPONTOSC = " & idpontosc
-                                    sql_AdoDados_Oracle += "   AND POSICAO = " & posicao
+                                    sql_AdoDados_Oracle += Condicao_Campo_Oracle("POSICAO", .Fields("POSICAO").Value, False)
                                     ' The date is compared as text against TO_CHAR's YYYY-MM-DD
                                     ' form, so Set_Date_MySql with False must return the same
                                     ' format for rows to match.
-                                    sql_AdoDados_Oracle += "   AND TO_CHAR(DATA_INST_RAMAL,'YYYY-MM-DD') = '" & Set_Date_MySql(data_inst_ramal, False) & "'"
-                                    sql_AdoDados_Oracle += "   AND FASE_RAMAL = '" & fase_ramal.Replace("'", "''") & "'"
-                                    sql_AdoDados_Oracle += "   AND IDDISPOSICAO = '" & iddisposicao.Replace("'", "''") & "'"
-                                    sql_AdoDados_Oracle += "   AND IDFORMACAOCABO = '" & idformacaocabo.Replace("'", "''") & "'"
-                                    sql_AdoDados_Oracle += "   AND IDISOLACAO = " & idisolacao
-                                    sql_AdoDados_Oracle += "   AND IDISOLACAO_NEUTRO = " & idisolacao_neutro
-                                    sql_AdoDados_Oracle += "   AND IDBITOLACABO = '" & idbitolacabo.Replace("'", "''") & "'"
-                                    sql_AdoDados_Oracle += "   AND IDBITOLACABO_NEUTRO = '" & idbitolacabo_neutro.Replace("'", "''") & "'"
-                                    sql_AdoDados_Oracle += "   AND IDMATERIALCABO = '" & idmaterialcabo.Replace("'", "''") & "'"
-                                    sql_AdoDados_Oracle += "   AND IDMATERIALCABO_NEUTRO = '" & idmaterialcabo_neutro.Replace("'", "''") & "'"
-                                    sql_AdoDados_Oracle += "   AND IDPROPRIETARIO = '" & idproprietario.Replace("'", "''") & "'"
-                                    sql_AdoDados_Oracle += "   AND QTDE_UC = " & qtde_uc
+                                    If data_inst_ramal = Date.MinValue Then
+                                        sql_AdoDados_Oracle += "   AND DATA_INST_RAMAL IS NULL"
+                                    Else
+                                        sql_AdoDados_Oracle += "   AND TO_CHAR(DATA_INST_RAMAL,'YYYY-MM-DD') = '" & Set_Date_MySql(data_inst_ramal, False) & "'"
+                                    End If
+                                    sql_AdoDados_Oracle += Condicao_Campo_Oracle("FASE_RAMAL", .Fields("FASE_RAMAL").Value, True)
+                                    sql_AdoDados_Oracle += Condicao_Campo_Oracle("IDDISPOSICAO", .Fields("IDDISPOSICAO").Value, True)
+                                    sql_AdoDados_Oracle += Condicao_Campo_Oracle("IDFORMACAOCABO", .Fields("IDFORMACAOCABO").Value, True)
+                                    sql_AdoDados_Oracle += Condicao_Campo_Oracle("IDISOLACAO", .Fields("IDISOLACAO").Value, False)
+                                    sql_AdoDados_Oracle += Condicao_Campo_Oracle("IDISOLACAO_NEUTRO", .Fields("IDISOLACAO_NEUTRO").Value, False)
+                                    sql_AdoDados_Oracle += Condicao_Campo_Oracle("IDBITOLACABO", .Fields("IDBITOLACABO").Value, True)
+                                    sql_AdoDados_Oracle += Condicao_Campo_Oracle("IDBITOLACABO_NEUTRO", .Fields("IDBITOLACABO_NEUTRO").Value, True)
+                                    sql_AdoDados_Oracle += Condicao_Campo_Oracle("IDMATERIALCABO", .Fields("IDMATERIALCABO").Value, True)
+                                    sql_AdoDados_Oracle += Condicao_Campo_Oracle("IDMATERIALCABO_NEUTRO", .Fields("IDMATERIALCABO_NEUTRO").Value, True)
+                                    sql_AdoDados_Oracle += Condicao_Campo_Oracle("IDPROPRIETARIO", .Fields("IDPROPRIETARIO").Value, True)
+                                    sql_AdoDados_Oracle += Condicao_Campo_Oracle("QTDE_UC", .Fields("QTDE_UC").Value, False)
                                     sql_AdoDados_Oracle += "   AND DIST_RAMAL_LIG = " & Set_Double_MySql(dist_ramal_lig)
                                     sql_AdoDados_Oracle += " ORDER BY SEQUENCIAL ASC"
 
@@ -569,6 +574,12 @@ Partial Public Module ModImportacao
 
         End Try
 
+    End Function
+
+    Private Function Condicao_Campo_Oracle(ByVal campo As String, ByVal valor As Object, ByVal texto As Boolean) As String
+        If IsDBNull(valor) Then Return "   AND " & campo & " IS NULL"
+        If texto Then Return "   AND " & campo & " = '" & CStr(valor).Replace("'", "''") & "'"
+        Return "   AND " & campo & " = " & Set_Double_MySql(CDbl(valor))
     End Function
 
 
