@@ -94,9 +94,8 @@ Partial Public Module ModImportacao
 
                                     ' Structures are matched by their sigla against the legacy
                                     ' IDESTRUTURA text, not by id_antigo. When no row matches, the
-                                    ' default 0 is kept and written as-is into id_pn_estruturas,
-                                    ' since this value is not wrapped in the NULL check the other
-                                    ' ids get.
+                                    ' default 0 is kept and id_pn_estruturas goes in as NULL, like
+                                    ' the other ids.
                                     xid_pn_estruturas = CDbl(GetValorCampoTabela("id", Integracao.BD_Falcon & "." & CO_Table_Pn_Estruturas, "sigla = '" & Set_String_MySql(xidestrutura, True) & "'", 0, False))
                                     ' Materials are matched by id_antigo, so they must already be
                                     ' imported; an unmatched IDMATERIAL leaves 0 here and the
@@ -131,7 +130,7 @@ Partial Public Module ModImportacao
                                          "`id_usuario`, " & _
                                          "`ds_usuario`, " & _
                                          "`data_hora_usuario`) VALUES(" & _
-                                         CStr(xid_pn_estruturas) & ",  " & _
+                                         IIf(xid_pn_estruturas > 0, xid_pn_estruturas, "NULL") & ",  " & _
                                          IIf(xid_pn_estruturas_mat > 0, xid_pn_estruturas_mat, "NULL") & ",  " & _
                                          Set_String_MySql_Id(xid_pn_estruturas_mat, xsg_pn_estruturas_mat, False) & ",  " & _
                                          Set_String_MySql_Id(xid_pn_estruturas_mat, xds_pn_estruturas_mat, False) & ",  " & _
