@@ -196,7 +196,7 @@ Partial Public Module ModImportacao
                                                          Set_String_MySql_Id(new_Id_Grupo_Material, new_Ds_Grupo_Material, False) & ",  " & _
                                                          Set_Double_MySql(C_QTDE) & ",  " & _
                                                          C_NIVEL & ",  " & C_NOFASES & ",  " & _
-                                                         IIf(C_COM_NEUTRO.Trim.Substring(0, 1) = "N", 0, 1) & ", 0, 1, CURRENT_TIMESTAMP()"
+                                                         IIf(C_COM_NEUTRO.Trim = "" OrElse C_COM_NEUTRO.Trim.Substring(0, 1) = "N", 0, 1) & ", 0, 1, CURRENT_TIMESTAMP()"
 
                                     ' The VALUES list above ends at CURRENT_TIMESTAMP() with no
                                     ' trailing comma and no closing parenthesis. The text appended
