@@ -61,15 +61,16 @@ Partial Public Module ModImportacao
 
             Seta_Avisos(txt_avisos, "Importando ponto_notavel_protecoes")
 
-            ' One row per vertex of SIMBOLO comes back through SDO_UTIL.GETVERTICES, so a symbol
-            ' with several vertices produces several rows and several inserts. Dates travel as
+            ' The coordinates are taken from the first vertex of SIMBOLO, so each protection gives
+            ' one row, with NULL coordinates when it has no symbol geometry. Dates travel as
             ' 'YYYY-MM-DD HH24:MI:SS' text, so they do not depend on the Oracle session's date
             ' format. Rows without IDESTRUTURA are excluded here.
             SQL = "SELECT   P.IDPROTECAO, P.IDPONTOSC, P.IDESTRUTURA," & _
                         " P.TIPO, P.ANGULO, TO_CHAR(P.DATA_INSTALACAO,'YYYY-MM-DD HH24:MI:SS') DATA_INSTALACAO," & _
                         " P.RESIST_ATERRAMENTO, P.RESIST_SOLO, P.DESCRICAO_SOLO, TO_CHAR(P.DATA_INSPECAO,'YYYY-MM-DD HH24:MI:SS') DATA_INSPECAO," & _
-                        " T.X COORDENADAX, T.Y COORDENADAY, P.ARQ_SIMBOLO " & _
-                        "FROM E2.PROTECOES_PC P, TABLE(SDO_UTIL.GETVERTICES(P.SIMBOLO)) T " & _
+                        " (SELECT T.X FROM TABLE(SDO_UTIL.GETVERTICES(P.SIMBOLO)) T WHERE T.ID = 1) COORDENADAX," & _
+                        " (SELECT T.Y FROM TABLE(SDO_UTIL.GETVERTICES(P.SIMBOLO)) T WHERE T.ID = 1) COORDENADAY, P.ARQ_SIMBOLO " & _
+                        "FROM E2.PROTECOES_PC P " & _
                         "WHERE P.IDESTRUTURA IS NOT NULL"
 
             If Falcon_Sup.Clas_Oracle.Connect_Oracle(Oracle_Driver, Oracle_Tnsnames, Oracle_User_Name, Oracle_Password) Then
@@ -167,15 +168,15 @@ Partial Public Module ModImportacao
                                                Set_String_MySql(ARQ_SIMBOLO, True) & "'" & _
                                                ", 0, 1, CURRENT_TIMESTAMP()"
 
-                                    If Not IsNothing(DATA_INSTALACAO) Then
+                                    If DATA_INSTALACAO <> Date.MinValue Then
 
                                         SQL = SQL & ", '" & Set_Date_MySql(DATA_INSTALACAO, True) & "'"
 
                                     Else
-                                        SQL = SQL & ",CURRENT_TIMESTAMP())"
+                                        SQL = SQL & ",CURRENT_TIMESTAMP()"
                                     End If
 
-                                    If Not IsNothing(DATA_INSPECAO) Then
+                                    If DATA_INSPECAO <> Date.MinValue Then
 
                                         SQL = SQL & ",'" & Set_Date_MySql(DATA_INSPECAO, True) & "'"
 
