@@ -148,19 +148,20 @@ Partial Public Module ModImportacao
                     ' of this run because they share one transaction.
                     Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & Sql)
 
-                    Adodb_Connection.Execute("ROLLBACK")
-
                 Else
 
                     Seta_Avisos(txt_avisos, "Erro: " & EX.Message & vbCrLf & "SQL: " & Sql)
 
                 End If
 
+                Adodb_Connection.Execute("ROLLBACK")
+
             End With
 
         Finally
 
-            ' On the error path the recordset is released without being closed.
+            ' The recordset is closed if it is still open, then released.
+            If Rst_Pnt IsNot Nothing AndAlso Rst_Pnt.State = ADODB.ObjectStateEnum.adStateOpen Then Rst_Pnt.Close()
             Rst_Pnt = Nothing
 
         End Try
