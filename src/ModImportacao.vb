@@ -82,7 +82,7 @@ Partial Public Module ModImportacao
                                     _uf_sigla = _cidades_uf
                                     If _uf_sigla.Trim = "" Then _uf_sigla = istr_UF
 
-                                    _uf_id = Get_Uf_Sigla(_cidades_uf)
+                                    _uf_id = Get_Uf_Sigla(_uf_sigla)
                                     _cidades_id = Get_Cidade_Id_Possivel(_uf_id, _cidades_nome, _cidades_id_old)
                                     strSql = ""
                                     If _cidades_id > 0 Then
@@ -218,7 +218,7 @@ Partial Public Module ModImportacao
                                     _uf_sigla = _uf_sigla_oracle
                                     If _uf_sigla.Trim = "" Then _uf_sigla = istr_UF
 
-                                    _uf_id = Get_Uf_Sigla(_uf_sigla_oracle)
+                                    _uf_id = Get_Uf_Sigla(_uf_sigla)
                                     ' The city import writes IDREGIAO into the id_antigo of cidade
                                     ' and distrito; these lookups receive that same legacy region
                                     ' id.
