@@ -15,11 +15,16 @@ Public Module Mod_Forms
         ' Every "_Dmv" is removed, matching case exactly, after any Rule_Alias removal in
         ' Get_Form_Name. Call_Form_Mov leaves "_Dmv" in place, and the Movimento window names
         ' listed in Define_Form end with it.
-        Dim _Form_Name As String = Get_Form_Name(sender, Parameters_Forms).ToString.Replace("_Dmv", "")
+        Dim _Full_Form_Name As String = Get_Form_Name(sender, Parameters_Forms).ToString
+        Dim _Form_Name As String = _Full_Form_Name.Replace("_Dmv", "")
 
         ' With a ByVal parameter, _Form would keep the placeholder, and an unknown name would show
         ' an empty window instead of nothing.
         Define_Form(_Form, _Form_Name, Parameters_Forms)
+        ' Windows whose class names end in "_Dmv" are matched by the name before the removal.
+        If _Form Is Nothing AndAlso _Full_Form_Name <> _Form_Name Then
+            Define_Form(_Form, _Full_Form_Name, Parameters_Forms)
+        End If
         If Not _Form Is Nothing Then
             ' Show with an owner is modeless and returns at once. The new window stays in front of
             ' the owner and is minimized and closed along with it. The callback below runs while
