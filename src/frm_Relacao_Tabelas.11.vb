@@ -12,8 +12,7 @@ Partial Public Class frm_Relacao_Tabelas
 
 
     ''' <summary>
-    ''' Returns 0 when neither coordinate pair matches or on any error, so callers cannot tell a
-    ''' missing point from a failure.
+    ''' Returns 0 when neither coordinate pair matches; errors are passed on to the caller.
     ''' </summary>
     Private Function Get_Id_Regiao_Ponto_Notavel(pNoX As Double, pNoY As Double)
 
@@ -56,7 +55,7 @@ Partial Public Class frm_Relacao_Tabelas
             Return vID_REGIAO
 
         Catch ex As Exception
-            Return 0
+            Throw
         Finally
             vRsPn = Nothing
         End Try
@@ -65,7 +64,7 @@ Partial Public Class frm_Relacao_Tabelas
 
     ''' <summary>
     ''' Uses the same two-step lookup as Get_Id_Regiao_Ponto_Notavel, with the same 0 result on no
-    ''' match, NULL or error.
+    ''' match or NULL; errors are passed on to the caller.
     ''' </summary>
     Private Function Get_Id_Proprietario_Ponto_Notavel(pNoX As Double, pNoY As Double)
 
@@ -103,7 +102,7 @@ Partial Public Class frm_Relacao_Tabelas
             Return vID_PROPRIETARIO
 
         Catch ex As Exception
-            Return 0
+            Throw
         Finally
             vRsPn = Nothing
         End Try
