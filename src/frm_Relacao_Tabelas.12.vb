@@ -144,6 +144,21 @@ Partial Public Class frm_Relacao_Tabelas
                             If .RecordCount > 0 Then
 
 
+                                ' MySQL commits implicitly on ALTER TABLE, so this has to stay
+                                ' ahead of START TRANSACTION; moved into the transaction it would
+                                ' end it. The table still holds its rows here, so MySQL keeps the
+                                ' counter above the highest existing id and new ids continue from
+                                ' there in INSTALACAO order. Only id_antigo carries the source
+                                ' NUMID.
+                                Sql = "ALTER TABLE " & Integracao.BD_Falcon & ".`un_seccionador` AUTO_INCREMENT = 1"
+                                Adodb_Connection.Execute(Sql)
+
+                                '###################################################################################################
+                                'BEGINTRANS PARA O OPERADOR
+                                'BEGIN TRANS
+                                '###################################################################################################
+                                Adodb_Connection.Execute("START TRANSACTION")
+
                                 ' The detail tables are keyed by the id of un_seccionador, so they
                                 ' are emptied before it.
                                 Sql = "DELETE FROM " & Integracao.BD_Falcon & ".`un_seccionador_del`"
@@ -155,23 +170,9 @@ Partial Public Class frm_Relacao_Tabelas
                                 Sql = "DELETE FROM " & Integracao.BD_Falcon & ".`un_seccionador`"
                                 Adodb_Connection.Execute(Sql)
 
-                                ' MySQL commits implicitly on ALTER TABLE, so this has to stay
-                                ' ahead of START TRANSACTION; moved into the transaction it would
-                                ' end it. On the now empty table the counter restarts at 1, so new
-                                ' ids run 1, 2, 3 in INSTALACAO order. An id from an earlier run
-                                ' can point to a different switch after a re-import. Only
-                                ' id_antigo carries the source NUMID.
-                                Sql = "ALTER TABLE " & Integracao.BD_Falcon & ".`un_seccionador` AUTO_INCREMENT = 1"
-                                Adodb_Connection.Execute(Sql)
-
                                 ' The bar's total is the source row count, and it advances by one
                                 ' for each row read in the loop.
                                 Progress_Bars(pgb, tsslblPerc, tsslblInfo, 0, .RecordCount)
-                                '###################################################################################################
-                                'BEGINTRANS PARA O OPERADOR
-                                'BEGIN TRANS
-                                '###################################################################################################
-                                Adodb_Connection.Execute("START TRANSACTION")
 
                                 ' The LEFT JOIN gives one row per matching REDEPRIMARIA_LT record.
                                 ' An installation referenced by two of them is inserted twice,
@@ -327,14 +328,14 @@ Partial Public Class frm_Relacao_Tabelas
                                     Sql = "INSERT INTO " & Integracao.BD_Falcon & ".`un_seccionador_dlo` SET"
                                     Sql &= "  `id` = " & Id
                                     Sql &= ", `id_distribuidora` = " & id_distribuidora
-                                    Sql &= ", `sg_distribuidora` = '" & sigla_distribuidora & "'"
-                                    Sql &= ", `ds_distribuidora` = '" & descricao_distribuidora & "'"
+                                    Sql &= ", `sg_distribuidora` = '" & Set_String_MySql(sigla_distribuidora, False) & "'"
+                                    Sql &= ", `ds_distribuidora` = '" & Set_String_MySql(descricao_distribuidora, False) & "'"
                                     Sql &= ", `id_conjunto_eletrico` = " & id_conjunto_eletrico
-                                    Sql &= ", `sg_conjunto_eletrico` = '" & sigla_conjunto_eletrico & "'"
-                                    Sql &= ", `ds_conjunto_eletrico` = '" & descricao_conjunto_eletrico & "'"
+                                    Sql &= ", `sg_conjunto_eletrico` = '" & Set_String_MySql(sigla_conjunto_eletrico, False) & "'"
+                                    Sql &= ", `ds_conjunto_eletrico` = '" & Set_String_MySql(descricao_conjunto_eletrico, False) & "'"
                                     Sql &= ", `id_subestacao` = " & id_subestacao
-                                    Sql &= ", `sg_subestacao` = '" & sigla_subestacao & "'"
-                                    Sql &= ", `ds_subestacao` = '" & descricao_subestacao & "'"
+                                    Sql &= ", `sg_subestacao` = '" & Set_String_MySql(sigla_subestacao, False) & "'"
+                                    Sql &= ", `ds_subestacao` = '" & Set_String_MySql(descricao_subestacao, False) & "'"
                                     Sql &= ", `id_alimentador` = " & id_alimentador
                                     Sql &= ", `id_proprietario` = " & id_proprietario
                                     Sql &= ", `id_regiao` = " & id_regiao
@@ -471,12 +472,11 @@ Partial Public Class frm_Relacao_Tabelas
                         End If 'State Redeprimaria_LT
                     End With
 
+                    ' This message also appears when the recordset is closed or empty, because
+                    ' those branches fall through to here.
+                    MsgBox("OK")
                 End If 'Consulta SQL OK
             End If 'Conecta Oracle Falcon
-
-            ' This message also appears when the Oracle connection or the query returns False, or
-            ' the recordset is empty, because those branches fall through to here.
-            MsgBox("OK")
 
         Catch ex As Exception
             '###################################################################################################
