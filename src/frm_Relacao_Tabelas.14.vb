@@ -98,6 +98,15 @@ Partial Public Class frm_Relacao_Tabelas
                             ' An empty source leaves the existing MySQL tables untouched. Rows are
                             ' cleared only when there is something to replace them with.
                             If .RecordCount > 0 Then
+                                ' Resetting AUTO_INCREMENT lowers the counter as far as the rows
+                                ' in the table allow. ALTER TABLE commits implicitly in MySQL, so
+                                ' this step has to stay before START TRANSACTION.
+                                _SQL = "ALTER TABLE " & Clas_Main.Integracao.BD_Falcon & ".`eq_seccionador` AUTO_INCREMENT = 1"
+                                Clas_MySQL.Adodb_Connection.Execute(_SQL)
+                                ' Everything from here to COMMIT (deletes, inserts and lookup
+                                ' updates) is one transaction, undone as a whole by the ROLLBACK
+                                ' in the Catch.
+                                Clas_MySQL.Adodb_Connection.Execute("START TRANSACTION")
                                 ' The two detail tables reuse the parent's id, so all three tables
                                 ' are emptied together and no detail row is left pointing at a
                                 ' removed parent.
@@ -107,18 +116,9 @@ Partial Public Class frm_Relacao_Tabelas
                                 Clas_MySQL.Adodb_Connection.Execute(_SQL)
                                 _SQL = "DELETE FROM " & Clas_Main.Integracao.BD_Falcon & ".`eq_seccionador`"
                                 Clas_MySQL.Adodb_Connection.Execute(_SQL)
-                                ' Resetting AUTO_INCREMENT makes the new parent ids start again at
-                                ' 1. ALTER TABLE commits implicitly in MySQL, so the deletes above
-                                ' are permanent from here on, and this step has to stay before
-                                ' START TRANSACTION.
-                                _SQL = "ALTER TABLE " & Clas_Main.Integracao.BD_Falcon & ".`eq_seccionador` AUTO_INCREMENT = 1"
-                                Clas_MySQL.Adodb_Connection.Execute(_SQL)
                                 ' The progress bar maximum is the row count, and it advances one
                                 ' step per inserted row.
                                 Mod_Head.Progress_Bars(pgb, tsslblPerc, tsslblInfo, 0, .RecordCount)
-                                ' Everything from here to COMMIT (inserts and lookup updates) is
-                                ' one transaction, undone as a whole by the ROLLBACK in the Catch.
-                                Clas_MySQL.Adodb_Connection.Execute("START TRANSACTION")
                                 While Not .EOF
                                     _Tombamento = IIf(IsDBNull(.Fields("TOMBAMENTO").Value), "", .Fields("TOMBAMENTO").Value)
                                     _Instalacao = IIf(IsDBNull(.Fields("INSTALACAO").Value), "", .Fields("INSTALACAO").Value)
@@ -192,8 +192,8 @@ Partial Public Class frm_Relacao_Tabelas
                                     _Id_Tipo_Fase_Conexao = 1
                                     _Qt_Fases = _QtdFases
                                     _Id_Fabricante = Clas_Main.GetValorCampoTabela("id", Clas_Main.Integracao.BD_Falcon & ".`fabricante`", "sigla = '" & Clas_Main.Set_String_MySql(_Fabricante, False) & "'", 0, True)
-                                    _Id_Alimentador = Clas_Main.GetValorCampoTabela("id_alimentador", Clas_Main.Integracao.BD_Falcon & ".`un_transformador_dlo`", "id = " & _Id_Un_Seccionador, 0, True)
-                                    _Id_Proprietario = Clas_Main.GetValorCampoTabela("id_proprietario", Clas_Main.Integracao.BD_Falcon & ".`un_transformador_dlo`", "id = " & _Id_Un_Seccionador, 0, True)
+                                    _Id_Alimentador = Clas_Main.GetValorCampoTabela("id_alimentador", Clas_Main.Integracao.BD_Falcon & ".`un_seccionador_dlo`", "id = " & _Id_Un_Seccionador, 0, True)
+                                    _Id_Proprietario = Clas_Main.GetValorCampoTabela("id_proprietario", Clas_Main.Integracao.BD_Falcon & ".`un_seccionador_dlo`", "id = " & _Id_Un_Seccionador, 0, True)
                                     _Modelo = _Modelo_Txt
                                     _Numero_Serie = _Serie
                                     _Dt_Fabricacao = _Data_Fabricacao
@@ -375,14 +375,14 @@ Partial Public Class frm_Relacao_Tabelas
                             .Close()
                         End If
                     End With
+                    ' Shown whenever no exception was raised once the source was read, also when
+                    ' no rows were found.
+                    MsgBox("OK")
                 End If
             End If
-            ' Shown whenever no exception was raised. This includes the cases where the Oracle
-            ' connection or the query returned False, or no rows were found.
-            MsgBox("OK")
         Catch ex As Exception
-            ' This undoes only the work done since START TRANSACTION. The deletes and the
-            ' AUTO_INCREMENT reset were already committed by the ALTER TABLE.
+            ' This undoes the work done since START TRANSACTION, deletes included. The
+            ' AUTO_INCREMENT reset was already committed by the ALTER TABLE.
             Clas_MySQL.Adodb_Connection.Execute("ROLLBACK")
             MessageBox.Show("Erro: " & ex.Message, Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
