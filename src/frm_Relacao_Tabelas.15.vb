@@ -132,6 +132,7 @@ Partial Public Class frm_Relacao_Tabelas
 
         Finally
 
+            If myrs IsNot Nothing AndAlso myrs.State = 1 Then myrs.Close()
             myrs = Nothing
 
         End Try
