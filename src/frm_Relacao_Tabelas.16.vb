@@ -93,23 +93,24 @@ Partial Public Class frm_Relacao_Tabelas
                             ' The target tables are cleared only when the source returned rows. An
                             ' empty source leaves the previous import in place.
                             If .RecordCount > 0 Then
-                                ' These deletes and the ALTER TABLE statements run before START
-                                ' TRANSACTION. In MySQL, ALTER TABLE commits implicitly, so the
-                                ' ROLLBACK in the Catch block does not bring back the cleared
-                                ' rows.
-                                sSQL = "DELETE FROM " & Integracao.BD_Falcon & ".`un_consumidor_dft`"
-                                Adodb_Connection.Execute(sSQL)
+                                ' The ALTER TABLE statements run before START TRANSACTION,
+                                ' because in MySQL ALTER TABLE commits implicitly. The deletes
+                                ' run inside the transaction, so the ROLLBACK in the Catch block
+                                ' brings back the cleared rows.
                                 sSQL = "ALTER TABLE " & Integracao.BD_Falcon & ".`un_consumidor_dft` AUTO_INCREMENT = 1"
+                                Adodb_Connection.Execute(sSQL)
+                                ' When the table still has rows, the counter moves to just past
+                                ' the highest id. un_consumidor_dlo takes its ids from this
+                                ' table, so it needs no reset of its own.
+                                sSQL = "ALTER TABLE " & Integracao.BD_Falcon & ".`un_consumidor` AUTO_INCREMENT = 1"
+                                Adodb_Connection.Execute(sSQL)
+                                Adodb_Connection.Execute("START TRANSACTION")
+                                sSQL = "DELETE FROM " & Integracao.BD_Falcon & ".`un_consumidor_dft`"
                                 Adodb_Connection.Execute(sSQL)
                                 sSQL = "DELETE FROM " & Integracao.BD_Falcon & ".`un_consumidor_dlo`"
                                 Adodb_Connection.Execute(sSQL)
 
                                 sSQL = "DELETE FROM " & Integracao.BD_Falcon & ".`un_consumidor`"
-                                Adodb_Connection.Execute(sSQL)
-                                ' The table is empty at this point, so the next id generated is 1.
-                                ' un_consumidor_dlo takes its ids from this table, so it needs no
-                                ' reset of its own.
-                                sSQL = "ALTER TABLE " & Integracao.BD_Falcon & ".`un_consumidor` AUTO_INCREMENT = 1"
                                 Adodb_Connection.Execute(sSQL)
                                 ' The bar is sized to the source row count and advanced by one
                                 ' after each record is written.
@@ -117,7 +118,6 @@ Partial Public Class frm_Relacao_Tabelas
                                 ' Every insert and all the name-filling UPDATEs below belong to
                                 ' this one transaction. They become visible together at the
                                 ' COMMIT.
-                                Adodb_Connection.Execute("START TRANSACTION")
                                 Do Until .EOF
                                     ' A null installation code becomes "0000", and that value is
                                     ' still used to look up a transformer.
@@ -174,6 +174,7 @@ Partial Public Class frm_Relacao_Tabelas
                                     If aa = 0 Then
                                         aa = GetValorCampoTabela("id", "ponto_notavel", "v_nox = " & Set_Double_MySql(vnx) & " AND V_noy = " & Set_Double_MySql(vny), 0, True)
                                     End If
+                                    reg = 0
                                     If aa > 0 Then
                                         reg = GetValorCampoTabela("id_regiao", "ponto_notavel", "id = " & aa, 1, True)
                                     End If
@@ -374,15 +375,15 @@ Partial Public Class frm_Relacao_Tabelas
 
                     End With
                     orRs = Nothing
+                    ' Shown whenever no exception occurs once the source was read, including when
+                    ' it is empty.
+                    MsgBox("OK")
                 End If
             End If
-            ' Shown whenever no exception occurs, including when the connection or query returns
-            ' False or the source is empty.
-            MsgBox("OK")
 
         Catch ex As Exception
-            ' Undoes only the inserts and updates made since START TRANSACTION. The clearing of
-            ' the three tables has already been committed by then.
+            ' Undoes the clearing of the three tables and the inserts and updates made since
+            ' START TRANSACTION.
             Adodb_Connection.Execute("ROLLBACK")
             MessageBox.Show("Erro: " & ex.Message, Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
