@@ -99,6 +99,7 @@ Partial Public Class frm_Relacao_Tabelas
 
         Finally
 
+            If Rst IsNot Nothing AndAlso Rst.State = 1 Then Rst.Close()
             Rst = Nothing
 
         End Try
