@@ -141,9 +141,11 @@ Partial Public Class frm_Relacao_Tabelas
                                         SQL = SQL & " `sg_fase_secundaria` = '" & Fase_Primaria_Segmentos.Replace("\", "\\").Replace("'", "''") & "'"
                                     End If
 
-                                    SQL = SQL & " WHERE `id` = " & id_un_transformador
+                                    If (Not SQL.EndsWith(" SET ")) Then
+                                        SQL = SQL & " WHERE `id` = " & id_un_transformador
 
-                                    Clas_MySQL.Adodb_Connection.Execute(SQL)
+                                        Clas_MySQL.Adodb_Connection.Execute(SQL)
+                                    End If
 
                                 End If
 
@@ -188,6 +190,8 @@ Partial Public Class frm_Relacao_Tabelas
             Clas_MySQL.Adodb_Connection.Execute("ROLLBACK")
             Call MessageBox.Show("Erro: " & ex.Message, Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If (RS2 IsNot Nothing AndAlso RS2.State = 1) Then RS2.Close()
+            If (RS1 IsNot Nothing AndAlso RS1.State = 1) Then RS1.Close()
             RS1 = Nothing
             RS2 = Nothing
         End Try
