@@ -348,6 +348,7 @@ Partial Public Class frm_Relacao_Tabelas
             ' Any exception on any row rolls back every UPDATE done since START TRANSACTION. A
             ' failure leaves all rows as they were before the click instead of partly rewritten,
             ' and the error text is then shown to the user.
+            If Rst_Falcon_Cad.State = 1 Then Rst_Falcon_Cad.Close()
             Clas_MySQL.Adodb_Connection.Execute("ROLLBACK")
 
             MessageBox.Show("Erro: " & ex.Message, Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
