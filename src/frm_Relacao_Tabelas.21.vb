@@ -110,6 +110,7 @@ Partial Public Class frm_Relacao_Tabelas
             Falcon_Sup.Clas_MySQL.Adodb_Connection.Execute("ROLLBACK")
             MessageBox.Show("Erro: " & ex.Message, Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If rs IsNot Nothing AndAlso rs.State = ADODB.ObjectStateEnum.adStateOpen Then rs.Close()
             rs = Nothing
         End Try
     End Sub
