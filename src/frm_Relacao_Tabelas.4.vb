@@ -117,9 +117,24 @@ Partial Public Class frm_Relacao_Tabelas
                             ' local tables are not cleared when Oracle returns no rows.
                             If .RecordCount > 0 Then
 
-                                ' Unchecked means replace all: every row is deleted and the ids
-                                ' start again. Checked keeps the existing rows and only adds
-                                ' source rows whose NUMID is not yet stored.
+                                ' Unchecked means replace all: every row is deleted. Checked keeps
+                                ' the existing rows and only adds source rows whose NUMID is not
+                                ' yet stored.
+                                If Not chk_Novas.Checked Then
+
+                                    ' ALTER TABLE commits implicitly, so the counter is reset
+                                    ' before the transaction starts. It only goes back to 1 when
+                                    ' the table already holds no rows.
+                                    mySQL = "ALTER TABLE " & Integracao.BD_Falcon.ToString & ".`eq_transformador` AUTO_INCREMENT = 1"
+                                    Adodb_Connection.Execute(mySQL)
+
+                                End If
+
+                                ' Everything from here to COMMIT (the deletes, the inserts and the
+                                ' 17 description updates) is kept or undone as one unit. Any
+                                ' exception jumps to the ROLLBACK in the Catch.
+                                Adodb_Connection.Execute("START TRANSACTION")
+
                                 If Not chk_Novas.Checked Then
 
                                     'Apaga as tabelas cadastrais
@@ -134,21 +149,11 @@ Partial Public Class frm_Relacao_Tabelas
                                     mySQL = "DELETE FROM " & Integracao.BD_Falcon.ToString & ".`eq_transformador`"
                                     Adodb_Connection.Execute(mySQL)
 
-                                    ' Resetting the counter makes the rebuilt rows get ids again
-                                    ' from 1 after the full delete.
-                                    mySQL = "ALTER TABLE " & Integracao.BD_Falcon.ToString & ".`eq_transformador` AUTO_INCREMENT = 1"
-                                    Adodb_Connection.Execute(mySQL)
-
                                 End If
 
                                 ' The bar's maximum is the source row count, and it advances once
                                 ' per source row, including rows skipped as already present.
                                 Progress_Bars(pgb, tsslblPerc, tsslblInfo, 0, .RecordCount)
-
-                                ' Everything from here to COMMIT (the inserts and the 17
-                                ' description updates) is kept or undone as one unit. Any
-                                ' exception jumps to the ROLLBACK in the Catch.
-                                Adodb_Connection.Execute("START TRANSACTION")
 
                                 Do While Not .EOF
 
@@ -293,14 +298,14 @@ Partial Public Class frm_Relacao_Tabelas
                                         mySQL = "INSERT INTO " & Integracao.BD_Falcon.ToString & ".`eq_transformador_dlo` SET"
                                         mySQL = mySQL & "  `id` = " & wId
                                         mySQL = mySQL & ", `id_distribuidora` = " & wId_Distribuidora
-                                        mySQL = mySQL & ", `sg_distribuidora` = '" & wSg_Distribuidora & "'"
-                                        mySQL = mySQL & ", `ds_distribuidora` = '" & wDs_Distribuidora & "'"
+                                        mySQL = mySQL & ", `sg_distribuidora` = '" & Set_String_MySql(wSg_Distribuidora, False) & "'"
+                                        mySQL = mySQL & ", `ds_distribuidora` = '" & Set_String_MySql(wDs_Distribuidora, False) & "'"
                                         mySQL = mySQL & ", `id_conjunto_eletrico` = " & wId_Conjunto_Eletrico
-                                        mySQL = mySQL & ", `sg_conjunto_eletrico` = '" & wSg_Conjunto_Eletrico & "'"
-                                        mySQL = mySQL & ", `ds_conjunto_eletrico` = '" & wDs_Conjunto_Eletrico & "'"
+                                        mySQL = mySQL & ", `sg_conjunto_eletrico` = '" & Set_String_MySql(wSg_Conjunto_Eletrico, False) & "'"
+                                        mySQL = mySQL & ", `ds_conjunto_eletrico` = '" & Set_String_MySql(wDs_Conjunto_Eletrico, False) & "'"
                                         mySQL = mySQL & ", `id_subestacao` = " & wId_Subestacao
-                                        mySQL = mySQL & ", `sg_subestacao` = '" & wSg_Subestacao & "'"
-                                        mySQL = mySQL & ", `ds_subestacao` = '" & wDs_Subestacao & "'"
+                                        mySQL = mySQL & ", `sg_subestacao` = '" & Set_String_MySql(wSg_Subestacao, False) & "'"
+                                        mySQL = mySQL & ", `ds_subestacao` = '" & Set_String_MySql(wDs_Subestacao, False) & "'"
                                         mySQL = mySQL & ", `id_alimentador` = " & IIf(wId_Alimentador > 0, wId_Alimentador, "NULL")
                                         mySQL = mySQL & ", `id_proprietario` = " & IIf(wId_Proprietario > 0, wId_Proprietario, "NULL")
                                         mySQL = mySQL & ", `id_fabricante` = " & IIf(wId_Fabricante > 0, wId_Fabricante, "NULL")
@@ -493,11 +498,11 @@ Partial Public Class frm_Relacao_Tabelas
 
                         End If
                     End With
+                    MsgBox("OK")
                 End If
 
             End If
 
-            MsgBox("OK")
 
         Catch ex As Exception
 
