@@ -30,8 +30,8 @@ Partial Public Class frm_Relacao_Tabelas
         Dim Descricao_Conjunto_Eletrico As String = Clas_Main.GetValorCampoTabela("descricao", Clas_Main.Integracao.BD_Falcon & ".`conjunto_eletrico`", "id = " & Id_Conjunto_Eletrico, "", True)
 
         Dim Id_Subestacao As Double = 1
-        Dim Sigla_Subestacao As String = Clas_Main.GetValorCampoTabela("sigla", Clas_Main.Integracao.BD_Falcon & ".`subestacao`", "id = " & Id_Conjunto_Eletrico, "", True)
-        Dim Descricao_Subestacao As String = Clas_Main.GetValorCampoTabela("descricao", Clas_Main.Integracao.BD_Falcon & ".`subestacao`", "id = " & Id_Conjunto_Eletrico, "", True)
+        Dim Sigla_Subestacao As String = Clas_Main.GetValorCampoTabela("sigla", Clas_Main.Integracao.BD_Falcon & ".`subestacao`", "id = " & Id_Subestacao, "", True)
+        Dim Descricao_Subestacao As String = Clas_Main.GetValorCampoTabela("descricao", Clas_Main.Integracao.BD_Falcon & ".`subestacao`", "id = " & Id_Subestacao, "", True)
 
         Dim Id_Alimentador As Double = 0
         Dim Id_Proprietario As Double = 0
@@ -96,17 +96,10 @@ Partial Public Class frm_Relacao_Tabelas
                             If .RecordCount > 0 Then
 
                                 If chk_Novas.Checked = False Then
-                                    ' The delete and the AUTO_INCREMENT reset run before START
-                                    ' TRANSACTION. In MySQL, ALTER TABLE also commits implicitly.
-                                    ' The ROLLBACK in the Catch therefore does not bring these
-                                    ' rows back. Keep these statements outside the transaction, or
-                                    ' the ALTER will commit it partway.
-                                    sSQL = "DELETE FROM " & Clas_Main.Integracao.BD_Falcon & ".`segmento_media_tensao`"
-                                    Clas_MySQL.Adodb_Connection.Execute(sSQL)
-
-                                    ' Resetting the counter makes the ids restart at 1 after a
-                                    ' full reload. This matters because each insert passes `id` =
-                                    ' 0 and lets AUTO_INCREMENT assign the value.
+                                    ' The AUTO_INCREMENT reset runs before START TRANSACTION,
+                                    ' because in MySQL ALTER TABLE commits implicitly. The table
+                                    ' still holds its rows here, so the counter goes back to 1
+                                    ' only when the table is already empty.
                                     sSQL = "ALTER TABLE " & Clas_Main.Integracao.BD_Falcon & ".`segmento_media_tensao` AUTO_INCREMENT = 1"
                                     Clas_MySQL.Adodb_Connection.Execute(sSQL)
                                 End If
@@ -117,6 +110,13 @@ Partial Public Class frm_Relacao_Tabelas
                                 ' every row read, whether or not the row is inserted.
                                 Progress_Bars(pgb, tsslblPerc, tsslblInfo, 0, .RecordCount)
                                 Clas_MySQL.Adodb_Connection.Execute("START TRANSACTION")
+
+                                ' The delete runs inside the transaction, so the ROLLBACK in
+                                ' the Catch brings the rows back.
+                                If chk_Novas.Checked = False Then
+                                    sSQL = "DELETE FROM " & Clas_Main.Integracao.BD_Falcon & ".`segmento_media_tensao`"
+                                    Clas_MySQL.Adodb_Connection.Execute(sSQL)
+                                End If
 
                                 While .EOF = False
                                     ' A null feeder code becomes "000" rather than an empty
@@ -360,15 +360,15 @@ Partial Public Class frm_Relacao_Tabelas
                             .Close()
                         End If
                     End With
+                    ' This message also appears when the source is empty. In that case no rows
+                    ' were changed.
+                    MsgBox("OK")
                 End If
             End If
-            ' This message also appears when the Oracle connection or query returns False, or when
-            ' the source is empty. In those cases no rows were changed.
-            MsgBox("OK")
 
         Catch ex As Exception
             ' This also runs when the exception was raised before START TRANSACTION, for example
-            ' during the delete or the Oracle reading.
+            ' during the Oracle reading.
             Clas_MySQL.Adodb_Connection.Execute("ROLLBACK")
             MessageBox.Show("Erro: " & ex.Message, Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
