@@ -49,8 +49,8 @@ Partial Public Class frm_Relacao_Tabelas
         Dim sg_conjunto_eletrico As String = GetValorCampoTabela("sigla", Integracao.BD_Falcon & ".`conjunto_eletrico`", "id = " & id_conjunto_eletrico, "", True)
         Dim ds_conjunto_eletrico As String = GetValorCampoTabela("descricao", Integracao.BD_Falcon & ".`conjunto_eletrico`", "id = " & id_conjunto_eletrico, "", True)
         Dim id_subestacao As Double = 1
-        Dim sg_subestacao As String = GetValorCampoTabela("sigla", Integracao.BD_Falcon & ".`subestacao`", "id = " & id_conjunto_eletrico, "", True)
-        Dim ds_subestacao As String = GetValorCampoTabela("descricao", Integracao.BD_Falcon & ".`subestacao`", "id = " & id_conjunto_eletrico, "", True)
+        Dim sg_subestacao As String = GetValorCampoTabela("sigla", Integracao.BD_Falcon & ".`subestacao`", "id = " & id_subestacao, "", True)
+        Dim ds_subestacao As String = GetValorCampoTabela("descricao", Integracao.BD_Falcon & ".`subestacao`", "id = " & id_subestacao, "", True)
         Dim id_alimentador As Double = 0
         Dim id_proprietario As Double = 0
         Dim id_regiao As Double = 0
@@ -148,18 +148,11 @@ Partial Public Class frm_Relacao_Tabelas
                         If .State = 1 Then
                             If .RecordCount > 0 Then
 
-                                ' The target tables are emptied only when the source returned at
-                                ' least one row. An empty source leaves the existing data in
-                                ' place.
-                                strSQL = "DELETE FROM " & Integracao.BD_Falcon & ".`ramal_ligacao`"
-                                Clas_MySQL.Adodb_Connection.Execute(strSQL)
-
-                                ' The auto-increment counter is reset so the new ids start again
-                                ' at 1.
+                                ' The auto-increment counters are reset before START
+                                ' TRANSACTION, because ALTER TABLE commits implicitly. The
+                                ' tables still hold their rows here, so a counter goes back to 1
+                                ' only when its table is already empty.
                                 strSQL = "ALTER TABLE " & Integracao.BD_Falcon & ".`ramal_ligacao` AUTO_INCREMENT = 1"
-                                Clas_MySQL.Adodb_Connection.Execute(strSQL)
-
-                                strSQL = "DELETE FROM " & Integracao.BD_Falcon & ".`ramal_ligacao_antigo`"
                                 Clas_MySQL.Adodb_Connection.Execute(strSQL)
 
                                 strSQL = "ALTER TABLE " & Integracao.BD_Falcon & ".`ramal_ligacao_antigo` AUTO_INCREMENT = 1"
@@ -169,10 +162,19 @@ Partial Public Class frm_Relacao_Tabelas
 
                                 Progress_Bars(pgb, tsslblPerc, tsslblInfo, 0, .RecordCount)
 
-                                ' The inserts and the six descriptive updates are committed
-                                ' together. An exception anywhere after this point rolls them back
-                                ' in the Catch block.
+                                ' The deletes, the inserts and the six descriptive updates are
+                                ' committed together. An exception anywhere after this point rolls
+                                ' them back in the Catch block.
                                 Clas_MySQL.Adodb_Connection.Execute("START TRANSACTION")
+
+                                ' The target tables are emptied only when the source returned at
+                                ' least one row. An empty source leaves the existing data in
+                                ' place.
+                                strSQL = "DELETE FROM " & Integracao.BD_Falcon & ".`ramal_ligacao`"
+                                Clas_MySQL.Adodb_Connection.Execute(strSQL)
+
+                                strSQL = "DELETE FROM " & Integracao.BD_Falcon & ".`ramal_ligacao_antigo`"
+                                Clas_MySQL.Adodb_Connection.Execute(strSQL)
 
                                 While Not .EOF
 
@@ -444,12 +446,10 @@ Partial Public Class frm_Relacao_Tabelas
 
                         End If
                     End With
+                    ' This is also reached when the query returns no rows.
+                    MsgBox("OK")
                 End If
             End If
-
-            ' This is also reached when the Oracle connection or the query returns False, or when
-            ' the query returns no rows.
-            MsgBox("OK")
 
         Catch ex As Exception
             Clas_MySQL.Adodb_Connection.Execute("ROLLBACK")
