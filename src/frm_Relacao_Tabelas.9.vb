@@ -95,7 +95,7 @@ Partial Public Class frm_Relacao_Tabelas
 
             ' Phase count is the length after removing N and trimming. Example: "ABCN" gives 3
             ' phases with a neutral, "AB" gives 2 without one.
-            _Qtd_Fases = pFases.Replace("N", "").Trim.Length
+            _Qtd_Fases = pFases.Replace("N", "").Replace("n", "").Trim.Length
             _Neutro = If(InStr(pFases, "N", CompareMethod.Text) > 0, True, False)
 
             _Ssql_Str = "SELECT * FROM " & Falcon_Sup.Clas_Main.Integracao.BD_Falcon & "." & _
