@@ -24,6 +24,7 @@ Partial Public Class frm_Relacao_Tabelas
         Dim lRst As New ADODB.Recordset
 
         Dim lCriar As Boolean = True
+        Dim lImportado As Boolean = False
 
         Dim l_NUMID As String = ""
         Dim l_TIPO As Integer = 0
@@ -71,14 +72,18 @@ Partial Public Class frm_Relacao_Tabelas
                             If .RecordCount > 0 Then
 
 
-                                ' Without "only new", every row is deleted and the counter reset
-                                ' before START TRANSACTION, so a ROLLBACK in the Catch does not
-                                ' restore them.
+                                ' Without "only new", the counter is reset before START TRANSACTION
+                                ' (ALTER TABLE commits implicitly) and every row is deleted inside
+                                ' the transaction, so a ROLLBACK in the Catch restores them.
+                                If Not chk_Novas.Checked Then
+                                    lSql = "ALTER TABLE " & Clas_Main.Integracao.BD_Falcon & ".`ponto_notavel` AUTO_INCREMENT = 1"
+                                    Clas_MySQL.Adodb_Connection.Execute(lSql)
+                                End If
+
+                                Clas_MySQL.Adodb_Connection.Execute("START TRANSACTION")
+
                                 If Not chk_Novas.Checked Then
                                     lSql = "DELETE FROM " & Clas_Main.Integracao.BD_Falcon & ".`ponto_notavel`"
-                                    Clas_MySQL.Adodb_Connection.Execute(lSql)
-
-                                    lSql = "ALTER TABLE " & Clas_Main.Integracao.BD_Falcon & ".`ponto_notavel` AUTO_INCREMENT = 1"
                                     Clas_MySQL.Adodb_Connection.Execute(lSql)
                                 End If
 
@@ -86,9 +91,8 @@ Partial Public Class frm_Relacao_Tabelas
                                 ' after each source row.
                                 Mod_Head.Progress_Bars(pgb, tsslblPerc, tsslblInfo, 0, .RecordCount)
 
-                                ' Inserts and the name UPDATEs share this transaction and are
-                                ' committed together at the end.
-                                Clas_MySQL.Adodb_Connection.Execute("START TRANSACTION")
+                                ' The delete, inserts and the name UPDATEs share this transaction
+                                ' and are committed together at the end.
 
                                 Do While Not .EOF
 
@@ -238,14 +242,19 @@ Partial Public Class frm_Relacao_Tabelas
                             End If
                             ' The recordset is closed only when it was open, State = 1.
                             .Close()
+                            lImportado = True
                         End If
                     End With
                 End If
             End If
 
-            ' Also reached when the connection or query returns False or there are no rows, since
-            ' those branches simply skip the work.
-            MsgBox("OK")
+            ' OK is shown only when the recordset was opened and processed, including when there
+            ' are no rows; otherwise the connection or query did not succeed.
+            If lImportado Then
+                MsgBox("OK")
+            Else
+                MessageBox.Show("Erro: falha na conexão ou consulta Oracle.", Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
 
         Catch ex As Exception
             ' This also runs when the failure happens before START TRANSACTION.
