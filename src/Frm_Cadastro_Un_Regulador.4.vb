@@ -252,27 +252,27 @@ Partial Public Class Frm_Cadastro_Un_Regulador
     ''' id is positive, and the id differs from the value captured at GotFocus. A zero, blank or
     ''' non-numeric entry clears the related fields through Fields_Clear instead.
     ''' </summary>
-    Private Sub Txt_Id_Sub_Tabelas_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Id_Tipo_Operacao_Regulador.Click, _
-                                                                                                          Txt_Id_Situacao_Un_Regulador.Click, _
-                                                                                                          Txt_Id_Tipo_Unidade.Click, _
-                                                                                                          Txt_Id_Tipo_Grupo_Tensao.Click, _
-                                                                                                          Txt_Id_Tipo_Fase_Conexao.Click, _
-                                                                                                          Txt_Id_Tipo_Tensao.Click, _
-                                                                                                          Txt_Id_Tipo_Classe_Tensao.Click, _
-                                                                                                          Txt_Id_Conjunto_Eletrico.Click, _
-                                                                                                          Txt_Id_Regiao.Click, _
-                                                                                                          Txt_Id_Alimentador.Click, _
-                                                                                                          Txt_Id_Proprietario.Click, _
-                                                                                                          Txt_Id_Subestacao.Click, _
-                                                                                                          Txt_Id_Tipo_Potencia_Aparente.Click, _
-                                                                                                          Txt_Id_Tipo_Corrente.Click, _
-                                                                                                          Txt_Id_Tipo_Ligacao_Regulador.Click, _
-                                                                                                          Txt_Id_Relacao_Corrente_Primario.Click, _
-                                                                                                          Txt_Id_Relacao_Corrente_Secundario.Click, _
-                                                                                                          Txt_Id_Relacao_Potencia_Primario.Click, _
-                                                                                                          Txt_Id_Tipo_Temporizador_Regulador.Click, _
-                                                                                                          Txt_Id_Distribuidora.Click, _
-                                                                                                          Txt_Id_Relacao_Potencia_Secundario.Click
+    Private Sub Txt_Id_Sub_Tabelas_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Id_Tipo_Operacao_Regulador.LostFocus, _
+                                                                                                          Txt_Id_Situacao_Un_Regulador.LostFocus, _
+                                                                                                          Txt_Id_Tipo_Unidade.LostFocus, _
+                                                                                                          Txt_Id_Tipo_Grupo_Tensao.LostFocus, _
+                                                                                                          Txt_Id_Tipo_Fase_Conexao.LostFocus, _
+                                                                                                          Txt_Id_Tipo_Tensao.LostFocus, _
+                                                                                                          Txt_Id_Tipo_Classe_Tensao.LostFocus, _
+                                                                                                          Txt_Id_Conjunto_Eletrico.LostFocus, _
+                                                                                                          Txt_Id_Regiao.LostFocus, _
+                                                                                                          Txt_Id_Alimentador.LostFocus, _
+                                                                                                          Txt_Id_Proprietario.LostFocus, _
+                                                                                                          Txt_Id_Subestacao.LostFocus, _
+                                                                                                          Txt_Id_Tipo_Potencia_Aparente.LostFocus, _
+                                                                                                          Txt_Id_Tipo_Corrente.LostFocus, _
+                                                                                                          Txt_Id_Tipo_Ligacao_Regulador.LostFocus, _
+                                                                                                          Txt_Id_Relacao_Corrente_Primario.LostFocus, _
+                                                                                                          Txt_Id_Relacao_Corrente_Secundario.LostFocus, _
+                                                                                                          Txt_Id_Relacao_Potencia_Primario.LostFocus, _
+                                                                                                          Txt_Id_Tipo_Temporizador_Regulador.LostFocus, _
+                                                                                                          Txt_Id_Distribuidora.LostFocus, _
+                                                                                                          Txt_Id_Relacao_Potencia_Secundario.LostFocus
         Dim larr_fields() As Control
         Dim lcls_field As Object
         Dim lstr_Simbology As String = String.Empty
