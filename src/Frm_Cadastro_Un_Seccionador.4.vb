@@ -290,6 +290,7 @@ Partial Public Class Frm_Cadastro_Un_Seccionador
     Txt_Id_Tipo_Grupo_Tensao.KeyDown, _
     Txt_Id_Tipo_Fase_Conexao.KeyDown, _
     Txt_Id_Tipo_Corrente.KeyDown, _
+    Txt_Id_Tipo_Controle.KeyDown, _
     Txt_Id_Tipo_Meio_Isolante.KeyDown, _
     Txt_Id_Tipo_Classe_Tensao.KeyDown, _
     Txt_Id_Tipo_Capacidade_Elo_Fusivel.KeyDown, _
@@ -396,6 +397,7 @@ Partial Public Class Frm_Cadastro_Un_Seccionador
     Txt_Id_Tipo_Grupo_Tensao.GotFocus, _
     Txt_Id_Tipo_Fase_Conexao.GotFocus, _
     Txt_Id_Tipo_Corrente.GotFocus, _
+    Txt_Id_Tipo_Controle.GotFocus, _
     Txt_Id_Tipo_Meio_Isolante.GotFocus, _
     Txt_Id_Tipo_Classe_Tensao.GotFocus, _
     Txt_Id_Tipo_Capacidade_Elo_Fusivel.GotFocus, _
