@@ -174,7 +174,7 @@ Partial Public Class frmCnf_Dados_DDA
         Dim lstr_Cmd_Sql As String = ""
         '
         Try
-            ' Any error is swallowed by the empty Catch at the end, including a failed Execute or
+            ' Any error is reported by the Catch at the end, including a failed Execute or
             ' a non-numeric Código. When that happens, the grid refresh inside the Try is skipped.
             If astr_Tipo = "Salvar" Then
                 '
@@ -275,7 +275,7 @@ Partial Public Class frmCnf_Dados_DDA
             '-->> Atualizar o Datagrid de configuração
             Call Carrega_Configuracoes_Tabelas_Dados(lstr_Table_Falcon, lstr_Table_DDA)
         Catch ex As Exception
-
+            MessageBox.Show("Não foi possível concluir a operação: " & ex.Message, Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>
@@ -336,7 +336,7 @@ Partial Public Class frmCnf_Dados_DDA
             End With
             '
         Catch Exc As Exception
-            '
+            MessageBox.Show("Não foi possível carregar as tabelas configuradas: " & Exc.Message, Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         '------------------------------------------------------------------------------
     End Sub
@@ -382,7 +382,7 @@ Partial Public Class frmCnf_Dados_DDA
                 '
             End With
         Catch Exc As Exception
-            '
+            MessageBox.Show("Não foi possível carregar os relacionamentos: " & Exc.Message, Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         '------------------------------------------------------------------------------
     End Sub
@@ -448,7 +448,7 @@ Partial Public Class frmCnf_Dados_DDA
             End With
             '
         Catch Exc As Exception
-            '
+            MessageBox.Show("Não foi possível carregar os dados da tabela: " & Exc.Message, Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         '------------------------------------------------------------------------------
     End Sub
@@ -483,7 +483,7 @@ Partial Public Class frmCnf_Dados_DDA
                 .Columns(3).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells   'Ativo
             End With
         Catch Exc As Exception
-            '
+            MessageBox.Show("Não foi possível carregar os dados da tabela: " & Exc.Message, Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         '------------------------------------------------------------------------------
     End Sub
