@@ -212,4 +212,18 @@ Public Class SearchTests
         lfrm_Owner.Close()
     End Sub
 
+    '// A unidade reguladora busca o id de uma sub-tabela quando o usuário sai da caixa (e não ao clicar nela).
+    <Fact>
+    Public Sub Regulator_Unit_Fills_A_Typed_Voltage_Id_When_The_Box_Is_Left()
+        Dim lTension As Double = Add("tipo_tensao", "descricao", "Tensão digitada", "valor", 13800, "ativo", 1)
+        Dim lfrm_Owner As New Form With {.Name = "Frm_Teste_Pesquisa"}
+        lfrm_Owner.Show()
+        Mod_Forms.Call_Form(lfrm_Owner, New Button With {.Name = "Btn_Cadastro_Un_Regulador"}, New Clas_Forms.Call_Forms)
+        Dim f As Form = lfrm_Owner.OwnedForms(0)
+        Application.DoEvents()
+        Type(Ctrl(f, "Txt_Id_Tipo_Tensao"), lTension)
+        Assert.Equal("Tensão digitada", Ctrl(f, "Txt_Ds_Tipo_Tensao").Text)
+        lfrm_Owner.Close()
+    End Sub
+
 End Class
