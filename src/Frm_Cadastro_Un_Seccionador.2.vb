@@ -202,7 +202,9 @@ Partial Public Class Frm_Cadastro_Un_Seccionador
                     If IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0) = 0 Then
                         idbl_ctrl_ids = 0
                         Txt_Id.Text = "0"
-                        Dtp_Dt_Instalacao.Value = .Dt_Movimento
+                        If .Dt_Movimento.Year > 1900 Then
+                            Dtp_Dt_Instalacao.Value = .Dt_Movimento
+                        End If
                     End If
                 End With
             End If
