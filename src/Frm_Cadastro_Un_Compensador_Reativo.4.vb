@@ -131,7 +131,7 @@ Partial Public Class Frm_Cadastro_Un_Compensador_Reativo
         Integer_Only(e.KeyChar)
     End Sub
 
-    Private Sub Txt_Id_Sub_Tabelas_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id_Un_Transformador.KeyDown, Txt_Id_Tipo_Controle.KeyDown, Txt_Id_Situacao_Un_Compensador_Reativo.KeyDown, Txt_Id_Tipo_Unidade_Seccionador.KeyDown, Txt_Id_Tipo_Unidade.KeyDown, Txt_Id_Tipo_Grupo_Tensao.KeyDown, Txt_Id_Conjunto_Eletrico.KeyDown, Txt_Id_Regiao.KeyDown, Txt_Id_Alimentador.KeyDown, Txt_Id_Proprietario.KeyDown, Txt_Id_Subestacao.KeyDown, Txt_Id_Distribuidora.KeyDown, Txt_Id_Tipo_Fase_Conexao.KeyDown, Txt_Id_Tipo_Tensao.KeyDown, Txt_Id_Tipo_Potencia_Reativa.KeyDown, Txt_Id_Tipo_Capacidade_Elo_Fusivel.KeyDown, Txt_Id_Tipo_Classe_Tensao.KeyDown, Txt_Id_Tipo_Ligacao_Compensador_Reativo.KeyDown
+    Private Sub Txt_Id_Sub_Tabelas_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id_Un_Transformador.KeyDown, Txt_Id_Tipo_Controle.KeyDown, Txt_Id_Situacao_Un_Compensador_Reativo.KeyDown, Txt_Id_Tipo_Unidade_Seccionador.KeyDown, Txt_Id_Tipo_Unidade.KeyDown, Txt_Id_Tipo_Grupo_Tensao.KeyDown, Txt_Id_Conjunto_Eletrico.KeyDown, Txt_Id_Regiao.KeyDown, Txt_Id_Alimentador.KeyDown, Txt_Id_Proprietario.KeyDown, Txt_Id_Subestacao.KeyDown, Txt_Id_Distribuidora.KeyDown, Txt_Id_Tipo_Compensador_Reativo.KeyDown, Txt_Id_Tipo_Fase_Conexao.KeyDown, Txt_Id_Tipo_Tensao.KeyDown, Txt_Id_Tipo_Potencia_Reativa.KeyDown, Txt_Id_Tipo_Capacidade_Elo_Fusivel.KeyDown, Txt_Id_Tipo_Classe_Tensao.KeyDown, Txt_Id_Tipo_Ligacao_Compensador_Reativo.KeyDown
         Dim Btn_Button_Search As Button
 
         If e.KeyCode = Keys.F3 Then
