@@ -106,4 +106,33 @@ Public Class ImportTests
         Assert.Equal(#6/1/2015 10:00:00 AM#, CDate(ltbl.Rows(0)("dt_fabricacao")))
     End Sub
 
+    '// The mapping checks after a step (ModConversao) list every legacy key with no row in the new tables, not only
+    '// the first one.
+    <Fact>
+    Public Sub Mapping_Checks_List_Every_Unmapped_Feeder_And_Capacitor()
+        Dim ltxt As New TextBox, lbar As New ToolStripProgressBar, lpct As New ToolStripStatusLabel, linf As New ToolStripStatusLabel
+        Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.ALIMENTADORES")
+        Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.EQ_CAPACITOR")
+        Try
+            Clas_MySQL.Execute_Parameters("INSERT INTO E2.ALIMENTADORES (IDALIMENTADOR, IDBARRAMENTO, IDSUBESTACAO, NOME) VALUES (71, 7, 'SE77', ?), (72, 7, 'SE77', 'AL-72')", "AL-71")
+            Clas_MySQL.Adodb_Connection.Execute("INSERT INTO E2.EQ_CAPACITOR (IDEQCAPACITOR, IDICAPACITORA, IDREGIAO) VALUES (9901, 9, 1), (9902, 9, 1)")
+            Assert.False(ModConversao.Valida_Alimentador(ltxt, lbar, lpct, linf))
+            Assert.Contains("71 - 7 - SE77, 72 - 7 - SE77", ltxt.Text)
+            Assert.False(ModConversao.Valida_Eq_Compensador_Reativo(ltxt, lbar, lpct, linf))
+            Assert.Contains("(9901, 9902)", ltxt.Text)
+        Finally
+            Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.ALIMENTADORES")
+            Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.EQ_CAPACITOR")
+        End Try
+    End Sub
+
+    '// The codes the conversion builds: a pole height of 10.5 m reads "10,5" in the characteristic's code, and every
+    '// order of three phases, or of two with neutral, gives the standard one.
+    <Fact>
+    Public Sub Conversion_Codes_Keep_Decimal_Heights_And_Standard_Phase_Order()
+        Assert.Equal("DT10,5C300", ModConversao.Monta_Caracteristica_Sigla("DT", "C", 10.5, 300, ""))
+        Assert.Equal("DT11C300", ModConversao.Monta_Caracteristica_Sigla("DT", "C", 11, 300, ""))
+        Assert.Equal({"ABC", "ABC", "BCN"}, {"BCA", "BAC", "CBN"}.Select(Function(f) ModConversao.Ajusta_Fases_Padrao(f)).ToArray)
+    End Sub
+
 End Class
