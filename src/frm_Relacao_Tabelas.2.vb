@@ -134,6 +134,22 @@ Partial Public Class frm_Relacao_Tabelas
                                 ' Se importação total
                                 If Not chk_Novas.Checked Then
 
+                                    _SQL = "ALTER TABLE " & Integracao.BD_Falcon & ".`un_transformador` AUTO_INCREMENT = 1"
+                                    ' This must stay ahead of START TRANSACTION, because in MySQL
+                                    ' an ALTER TABLE ends any open transaction with an implicit
+                                    ' commit. The table still holds its rows here, so the counter
+                                    ' goes back to 1 only when the table is already empty.
+                                    Adodb_Connection.Execute(_SQL)
+
+                                End If
+
+                                ' The transaction covers the deletes, the inserts and the name
+                                ' updates, so the ROLLBACK in the Catch brings the cleared rows
+                                ' back.
+                                Adodb_Connection.Execute("START TRANSACTION")
+
+                                If Not chk_Novas.Checked Then
+
                                     'Limpa dos registros
                                     _SQL = "DELETE FROM " & Integracao.BD_Falcon & ".`un_transformador_del`"
                                     ' The detail tables un_transformador_del and
@@ -148,23 +164,11 @@ Partial Public Class frm_Relacao_Tabelas
                                     _SQL = "DELETE FROM " & Integracao.BD_Falcon & ".`un_transformador`"
                                     Adodb_Connection.Execute(_SQL)
 
-                                    _SQL = "ALTER TABLE " & Integracao.BD_Falcon & ".`un_transformador` AUTO_INCREMENT = 1"
-                                    ' This must stay ahead of START TRANSACTION, because in MySQL
-                                    ' an ALTER TABLE ends any open transaction with an implicit
-                                    ' commit. On the empty table just cleared, the next insert
-                                    ' gets id 1.
-                                    Adodb_Connection.Execute(_SQL)
-
                                 End If
 
                                 '-----------------------------------
                                 ' Laço de inserção
                                 Progress_Bars(pgb, tsslblPerc, tsslblInfo, 0, .RecordCount)
-
-                                ' The transaction covers only the inserts and the name updates.
-                                ' The deletes and the ALTER TABLE above have already run outside
-                                ' it.
-                                Adodb_Connection.Execute("START TRANSACTION")
 
                                 Do While Not .EOF
 
@@ -540,13 +544,12 @@ Partial Public Class frm_Relacao_Tabelas
 
                     End With
 
+                    ' Shown once the source was read, also when it returned no rows.
+                    MsgBox("OK")
+
                 End If
 
             End If
-
-            ' The message is shown after every path through the If blocks that raises no
-            ' exception.
-            MsgBox("OK")
 
         Catch _Err As Exception
 
