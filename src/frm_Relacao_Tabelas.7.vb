@@ -140,27 +140,25 @@ Partial Public Class frm_Relacao_Tabelas
                             ' skips the whole import.
                             If .RecordCount > 0 Then
 
-                                Comando = "DELETE FROM " & Integracao.BD_Falcon & ".`segmento_baixa_tensao`"
-                                Adodb_Connection.Execute(Comando)
-
-                                ' DELETE and this ALTER TABLE run before START TRANSACTION, and
-                                ' ALTER TABLE commits implicitly in MySQL. The ROLLBACK in the
-                                ' Catch therefore does not bring back the rows deleted here.
-                                ' Restarting AUTO_INCREMENT at 1 makes the new ids begin again
-                                ' from 1.
+                                ' This ALTER TABLE runs before START TRANSACTION, because
+                                ' ALTER TABLE commits implicitly in MySQL. The table still holds
+                                ' its rows here, so AUTO_INCREMENT goes back to 1 only when the
+                                ' table is already empty.
                                 Comando = "ALTER TABLE " & Integracao.BD_Falcon & ".`segmento_baixa_tensao` AUTO_INCREMENT = 1"
                                 Adodb_Connection.Execute(Comando)
 
-                                ' This runs after the table is cleared and before the transaction
-                                ' opens, so whatever it writes is not covered by the ROLLBACK
-                                ' below.
+                                ' This runs before the transaction opens, so whatever it writes
+                                ' is not covered by the ROLLBACK below.
                                 Backup_Restaure_Segmento_Condutor()
 
                                 Progress_Bars(pgb, tsslblPerc, tsslblInfo, 0, .RecordCount)
 
-                                ' Every INSERT and UPDATE from here to COMMIT is undone together
-                                ' if any of them throws.
+                                ' The DELETE and every INSERT and UPDATE from here to COMMIT are
+                                ' undone together if any of them throws.
                                 Adodb_Connection.Execute("START TRANSACTION")
+
+                                Comando = "DELETE FROM " & Integracao.BD_Falcon & ".`segmento_baixa_tensao`"
+                                Adodb_Connection.Execute(Comando)
 
                                 Do While Not .EOF
 
@@ -398,18 +396,17 @@ Partial Public Class frm_Relacao_Tabelas
 
                     End With
 
+                    ' This is reached whenever no exception is thrown once the source was read,
+                    ' including when it returned no rows.
+                    MsgBox("OK")
+
                 End If
 
             End If
 
-            ' This is reached whenever no exception is thrown, including when the Oracle
-            ' connection or query failed or returned no rows.
-            MsgBox("OK")
-
         Catch ex As Exception
 
-            ' This also runs when the error happened before START TRANSACTION. In that case only
-            ' the deletion already done stays in effect.
+            ' This also runs when the error happened before START TRANSACTION.
             Adodb_Connection.Execute("ROLLBACK")
             MessageBox.Show("Erro: " & ex.Message, Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
