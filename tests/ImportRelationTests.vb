@@ -1,0 +1,97 @@
+Imports Falcon_Sup
+Imports Falcon_Cad
+
+'// The imports of frm_Relacao_Tabelas (the window that relates and imports the legacy tables) against the
+'// Oracle stand-in's LEGADO.*_LT tables: the test writes a few source rows, clicks the buttons and reads the
+'// MariaDB rows back.
+Public Class ImportRelationTests
+
+    Public Sub New()
+        If Clas_MySQL.Adodb_Connection.State <> 1 Then Assert.Equal("", Mod_Start.Connect_Database())
+    End Sub
+
+    Private Shared Sub Exec(pSql As String, ParamArray pValues() As Object)
+        Clas_MySQL.Execute_Parameters(pSql, pValues)
+    End Sub
+
+    Private Shared Function Rows(pSql As String, ParamArray pValues() As Object) As DataTable
+        Return ImportTests.Rows(pSql, pValues)
+    End Function
+
+    '// Opens frm_Relacao_Tabelas as the Ferramentas menu does and clicks the button; a timer closes the message
+    '// boxes it shows ("OK" at the end, the error otherwise).
+    Private Shared Sub Click(pButton As String)
+        Using ltmr As New Timer With {.Interval = 100}, lfrm As New frm_Relacao_Tabelas
+            AddHandler ltmr.Tick, Sub()
+                                      For Each lbox As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Name.Contains("MessageBox")).ToList
+                                          lbox.DialogResult = DialogResult.OK
+                                      Next
+                                  End Sub
+            ltmr.Start()
+            lfrm.Show()
+            CType(lfrm.Controls.Find(pButton, True)(0), Button).PerformClick()
+        End Using
+    End Sub
+
+    '// Phases written in small letters ("abn": two phases and the neutral) give the segment two phases, as "ABN"
+    '// does; the third phase keeps the "not informed" material 1.
+    <Fact>
+    Public Sub Medium_Voltage_Segment_In_Small_Letters_Counts_Its_Neutral_Apart()
+        Exec("DELETE FROM LEGADO.REDEPRIMARIA_LT")
+        Exec("INSERT INTO LEGADO.REDEPRIMARIA_LT (NUMID, FASES, QTDFASES, MAT_FAS, MAT_NEU, NOX, NOY, FONTEX, FONTEY, COMPRIMENTO) VALUES ('881', 'abn', '2', 'CAZ', 'CAZ', '10', '20', '30', '40', '15')")
+        Exec("INSERT INTO `conversao_nss`.`condutor_material` (`id_falcon`, `codigo_sgd`) VALUES (2, 'CAZ')")
+        Try
+            Click("btn_Segmento_Media_Tensao")
+            Dim ltbl = Rows("SELECT c.`id_material_fase_2`, c.`id_material_fase_3`, c.`id_material_neutro` FROM `segmento_media_tensao` s JOIN `segmento_condutor` c ON c.`id` = s.`id_segmento` WHERE s.`id_antigo` = 881")
+            Assert.Equal(1, ltbl.Rows.Count)
+            Assert.Equal({2, 1, 2}, {CInt(ltbl.Rows(0)(0)), CInt(ltbl.Rows(0)(1)), CInt(ltbl.Rows(0)(2))})
+        Finally
+            Exec("DELETE FROM `conversao_nss`.`condutor_material` WHERE `codigo_sgd` = 'CAZ'")
+            Exec("DELETE FROM LEGADO.REDEPRIMARIA_LT")
+        End Try
+    End Sub
+
+    '// A consumer whose coordinates meet no notable point has no region, even right after one that met a point.
+    <Fact>
+    Public Sub Consumer_Without_A_Notable_Point_Gets_No_Region_Of_The_Consumer_Before()
+        Exec("DELETE FROM LEGADO.CONSUMIDOR_LT")
+        Exec("INSERT INTO LEGADO.CONSUMIDOR_LT (INSTALACAO, CONTA, NOX, NOY, NOXPE, NOYPE, NOME, NUMERO, NUMID) VALUES ('I-1', '1200001', '501', '601', '0', '0', 'Primeiro', '10', '71'), ('I-2', '1200002', '502', '602', '0', '0', 'Segundo', '12', '72')")
+        Exec("INSERT INTO `ponto_notavel` (`r_nox`, `r_noy`, `id_regiao`) VALUES (501, 601, 7)")
+        Dim lint_Ponto = CInt(Rows("SELECT LAST_INSERT_ID()").Rows(0)(0))
+        Try
+            Click("btn_Un_Consumidor")
+            Dim ltbl = Rows("SELECT d.`id_regiao` FROM `un_consumidor` c JOIN `un_consumidor_dlo` d ON d.`id` = c.`id` ORDER BY c.`id_antigo`")
+            Assert.Equal(2, ltbl.Rows.Count)
+            Assert.Equal(7, CInt(ltbl.Rows(0)(0)))
+            Assert.True(IsDBNull(ltbl.Rows(1)(0)))
+        Finally
+            Exec("DELETE FROM `ponto_notavel` WHERE `id` = ?", lint_Ponto)
+            Exec("DELETE FROM LEGADO.CONSUMIDOR_LT")
+        End Try
+    End Sub
+
+    '// The switch equipment takes its feeder from the switch unit it is installed in.
+    <Fact>
+    Public Sub Switch_Equipment_Takes_The_Feeder_Of_Its_Switch_Unit()
+        Exec("DELETE FROM LEGADO.USECCIONADORA_LT")
+        Exec("DELETE FROM LEGADO.EQSECCIONADOR_LT")
+        Exec("DELETE FROM LEGADO.REDEPRIMARIA_LT")
+        Exec("INSERT INTO LEGADO.USECCIONADORA_LT (INSTALACAO, FASES, QTDFASES, NOX, NOY, NUMID) VALUES ('CH-9', 'ABC', '3', '11', '21', '91')")
+        Exec("INSERT INTO LEGADO.REDEPRIMARIA_LT (NUMID, USECCIONADORA, ALIMENTADOR, FASES) VALUES ('991', 'CH-9', 'AL-Z', 'ABC')")
+        Exec("INSERT INTO LEGADO.EQSECCIONADOR_LT (INSTALACAO, TOMBAMENTO, SERIE, QTDFASES, NUMID) VALUES ('CH-9', 'T-9', 'S-9', '3', '92')")
+        Exec("INSERT INTO `conversao_nss`.`alimentador` (`id_falcon`, `codigo_sgd`) VALUES (5, 'AL-Z')")
+        Try
+            Click("btn_Un_Seccionador")
+            Click("btn_Eq_Seccionador")
+            Dim ltbl = Rows("SELECT d.`id_alimentador` FROM `eq_seccionador` e JOIN `eq_seccionador_dlo` d ON d.`id` = e.`id`")
+            Assert.Equal(1, ltbl.Rows.Count)
+            Assert.Equal(5, CInt(ltbl.Rows(0)(0)))
+        Finally
+            Exec("DELETE FROM `conversao_nss`.`alimentador` WHERE `codigo_sgd` = 'AL-Z'")
+            Exec("DELETE FROM LEGADO.USECCIONADORA_LT")
+            Exec("DELETE FROM LEGADO.EQSECCIONADOR_LT")
+            Exec("DELETE FROM LEGADO.REDEPRIMARIA_LT")
+        End Try
+    End Sub
+
+End Class
