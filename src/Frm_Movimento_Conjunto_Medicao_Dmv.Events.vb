@@ -202,9 +202,9 @@ Partial Public Class Frm_Movimento_Conjunto_Medicao_Dmv
         Set_Text_Laudo()
     End Sub
 
-    '// Material na grade (grade vazia aceita qualquer um); com pDeactivation, a linha também manda o material para desativação ("ms").
+    '// Material na grade (grade vazia aceita qualquer um); com pDeactivation, a linha também manda o material para desativação ("ms"), o que a grade vazia não diz.
     Private Function Exists_Material(ByVal pGrid As DataGridView, ByVal pColumn As String, ByVal pId As Double, ByVal pDeactivation As Boolean) As Boolean
-        If pGrid.Rows.Count = 0 Then Return True
+        If pGrid.Rows.Count = 0 Then Return Not pDeactivation
         For Each lRow As DataGridViewRow In pGrid.Rows
             If Not lRow.IsNewRow AndAlso Val(lRow.Cells(pColumn).Value & "") = pId AndAlso
                (Not pDeactivation OrElse (lRow.Cells("destino").Value & "").ToLower = "desativação" AndAlso (lRow.Cells("almox_destino").Value & "").ToLower = "ms") Then Return True
