@@ -191,4 +191,39 @@ Public Class MovementWindowTests
         Assert.Equal("ODI-1", Db("SELECT `pat_det_cod_ordem_bd_vida` FROM `eq_regulador_dmv` WHERE `id_eq_regulador` = ?", lNew))
     End Sub
 
+    '// Laudo do almoxarifado sem linhas: nenhuma linha manda o material para desativação, então a retirada grava
+    '// sem a caixa desativa (a análise da requisição, que trava a gravação, fica vazia).
+    <Fact>
+    Public Sub Metering_Set_Removal_With_A_Report_Without_Lines_Saves_Without_The_Deactivation_Box()
+        Dim lPat As Double = Pat()
+        Dim lSet As Double = Add("conjunto_medicao", "descricao", "conjunto laudo", "id_situacao_conjunto_medicao", 1, "id_regiao", 1, "id_material_almox", 77)
+        Dim lReport As Double = Add(Clas_Main.Integracao.BD_Almox & ".report_warehouse", "descricao", "laudo sem linhas")
+
+        Dim lfrm As New Frm_Movimento_Conjunto_Medicao_Dmv(New Clas_Forms.Call_Forms With {.Rule_Mov = Clas_Objetos.CO_Rule_Mov_Eq_Remove, .Dt_Movimento = Today})
+        lfrm.Show(iobj_Owner)
+        Type(lfrm.Txt_Id_Conjunto_Medicao_Old, lSet)
+        Type(lfrm.Txt_Id_Pat, lPat)
+        Type(lfrm.Txt_Id_Laudo_Almox, lReport)
+        Assert.False(lfrm.Chk_Desativa.Checked)
+        Assert.Equal("", lfrm.Txt_Analise_Requisicao.Text)
+        lfrm.Tsp_Barra_Opcoes_Tsb_Salvar.PerformClick()
+
+        Assert.Equal(1.0, CDbl(Db("SELECT COUNT(*) FROM `conjunto_medicao_dmv` WHERE `id_conjunto_medicao` = ?", lSet)))
+    End Sub
+
+    <Fact>
+    Public Sub Switch_Removal_With_A_Report_Without_Lines_Does_Not_Ask_For_The_Deactivation_Box()
+        Dim lPat As Double = Pat()
+        Dim lOld As Double = Add("eq_seccionador", "descricao", "chave laudo", "id_situacao_eq_seccionador", 1, "id_regiao", 1, "id_material_almox", 78)
+        Dim lReport As Double = Add(Clas_Main.Integracao.BD_Almox & ".report_warehouse", "descricao", "laudo sem linhas")
+
+        Dim lfrm As New Frm_Movimento_Eq_Seccionador_Dmv(New Clas_Forms.Call_Forms With {.Rule_Mov = Clas_Objetos.CO_Rule_Mov_Eq_Remove, .Id_Old = lOld, .Dt_Movimento = Today})
+        lfrm.Show(iobj_Owner)
+        Type(lfrm.Txt_Id_Pat, lPat)
+        Assert.Equal("78", lfrm.Txt_Id_Material_Almox_Old.Text)
+        Type(lfrm.Txt_Id_Laudo_Almox, lReport)
+        Assert.False(lfrm.Chk_Desativa.Checked)
+        Assert.Equal("", lfrm.Txt_Analise_Requisicao.Text)
+    End Sub
+
 End Class
