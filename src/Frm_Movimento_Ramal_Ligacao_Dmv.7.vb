@@ -206,6 +206,8 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Dmv
             ' already exists.
             If .Rows.Count > 1 Then
 
+                Dim Found As Boolean = False
+
                 For Each Row As DataGridViewRow In .Rows
 
                     If Not IsNothing(Row.Cells("id_material").Value) Then
@@ -218,25 +220,28 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Dmv
                                 .Cells("vl_kg_instalar").Value = CDbl(IIf(IsNumeric(.Cells("vl_kg_instalar").Value), .Cells("vl_kg_instalar").Value, 0)) + Value_Kilo
                             End With
 
-
-                        Else
-
-                            ' The first cell is filled with "0" and then overwritten by the
-                            ' assignments below.
-                            .Rows.Add(New String() {0})
-                            ' Rows.Add inserts just above the placeholder, so NewRowIndex - 1 is
-                            ' the added row. This needs user-added rows enabled, otherwise
-                            ' NewRowIndex is -1.
-                            .Rows(.NewRowIndex - 1).Cells("id_material").Value = Id
-                            .Rows(.NewRowIndex - 1).Cells("ds_material").Value = Description
-                            .Rows(.NewRowIndex - 1).Cells("vl_comprimento_instalar").Value = Math.Round(Value_Length, 2)
-                            .Rows(.NewRowIndex - 1).Cells("vl_kg_instalar").Value = Value_Kilo
+                            Found = True
                             Exit For
 
                         End If
 
                     End If
                 Next
+
+                If Not Found Then
+
+                    ' The row is added once no row matched. The first cell is filled with "0"
+                    ' and then overwritten by the assignments below.
+                    .Rows.Add(New String() {0})
+                    ' Rows.Add inserts just above the placeholder, so NewRowIndex - 1 is
+                    ' the added row. This needs user-added rows enabled, otherwise
+                    ' NewRowIndex is -1.
+                    .Rows(.NewRowIndex - 1).Cells("id_material").Value = Id
+                    .Rows(.NewRowIndex - 1).Cells("ds_material").Value = Description
+                    .Rows(.NewRowIndex - 1).Cells("vl_comprimento_instalar").Value = Math.Round(Value_Length, 2)
+                    .Rows(.NewRowIndex - 1).Cells("vl_kg_instalar").Value = Value_Kilo
+
+                End If
 
 
             Else
