@@ -236,7 +236,7 @@ Partial Public Class Frm_Movimento_Segmento_Media_Tensao_Dmv
 
         With Dwg_Segmento_Media_Tensao_Retirar
             ' Only one row, the current one, is removed, even when several rows are selected.
-            If .SelectedRows.Count > 0 Then
+            If .SelectedRows.Count > 0 AndAlso Not .CurrentRow.IsNewRow Then
                 .Rows.Remove(.CurrentRow)
             Else
                 MessageBox.Show("Você precisa selecionar um segmento de média tensão a retirar para poder remover!", Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -256,7 +256,7 @@ Partial Public Class Frm_Movimento_Segmento_Media_Tensao_Dmv
         End If
 
         With Dwg_Segmento_Media_Tensao_Instalar
-            If .SelectedRows.Count > 0 Then
+            If .SelectedRows.Count > 0 AndAlso Not .CurrentRow.IsNewRow Then
                 .Rows.Remove(.CurrentRow)
             Else
                 MessageBox.Show("Você precisa selecionar um segmento de média tensão a instalar para poder remover!", Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
