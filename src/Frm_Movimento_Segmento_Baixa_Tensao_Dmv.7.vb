@@ -295,6 +295,10 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
             ' Txt_Id_Laudo_Almox must hold a number, because CDbl on empty or non-numeric text
             ' throws here. Project acronym and description are sent as "" when they are Nothing.
             ' icls_Parameters_Forms must already be set.
+            If Not IsNumeric(Txt_Id_Laudo_Almox.Text) Then
+                MessageBox.Show("Para adicionar laudo, você precisa informar o código do laudo!", Falcon_Sup.Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+                Exit Sub
+            End If
             Call Falcon_Dic.Mod_Query.Set_Dmv_Laudo_Det_Almoxarifado_Dwg(Dwg_Segmento_Baixa_Tensao_Laudo_Dmv, CDbl(Txt_Id_Laudo_Almox.Text), Txt_Ds_Laudo_Almox.Text, vl_Material_Fase_Origem_222, True, Me.icls_Parameters_Forms.Id_Project, IIf(IsNothing(Me.icls_Parameters_Forms.Sg_Project), "", Me.icls_Parameters_Forms.Sg_Project), IIf(IsNothing(Me.icls_Parameters_Forms.Ds_Project), "", Me.icls_Parameters_Forms.Ds_Project))
 
             ' Totals are rebuilt after each addition so the validation grid matches the new laudo
@@ -310,7 +314,7 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
     Private Sub Btn_Remove_Segmento_Baixa_Tensao_Laudo_Dmv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Remove_Segmento_Baixa_Tensao_Laudo_Dmv.Click
 
         With Dwg_Segmento_Baixa_Tensao_Laudo_Dmv
-            If .SelectedRows.Count > 0 Then
+            If .SelectedRows.Count > 0 AndAlso Not .CurrentRow.IsNewRow Then
                 ' The totals are recalculated after every removal so the reported amounts drop
                 ' with the removed row.
                 .Rows.Remove(.CurrentRow)
@@ -343,6 +347,10 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
         If vl_Material_Fase_Origem_222.Trim.Length > 0 Then
             ' Same preconditions as the laudo query: Txt_Id_Saida_Almox must be numeric and
             ' icls_Parameters_Forms must be set.
+            If Not IsNumeric(Txt_Id_Saida_Almox.Text) Then
+                MessageBox.Show("Para adicionar requisição, você precisa informar o código da requisição!", Falcon_Sup.Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+                Exit Sub
+            End If
             Call Falcon_Dic.Mod_Query.Set_Dmv_Saida_Det_Almoxarifado_Dwg(Dwg_Segmento_Baixa_Tensao_Saida_Dmv, CDbl(Txt_Id_Saida_Almox.Text), Txt_Ds_Saida_Almox.Text, vl_Material_Fase_Origem_222, True, Me.icls_Parameters_Forms.Id_Project, IIf(IsNothing(Me.icls_Parameters_Forms.Sg_Project), "", Me.icls_Parameters_Forms.Sg_Project), IIf(IsNothing(Me.icls_Parameters_Forms.Ds_Project), "", Me.icls_Parameters_Forms.Ds_Project))
 
             Call Totalizes_Out()
@@ -357,7 +365,7 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
     Private Sub Btn_Remove_Segmento_Baixa_Tensao_Saida_Dmv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Remove_Segmento_Baixa_Tensao_Saida_Dmv.Click
 
         With Dwg_Segmento_Baixa_Tensao_Saida_Dmv
-            If .SelectedRows.Count > 0 Then
+            If .SelectedRows.Count > 0 AndAlso Not .CurrentRow.IsNewRow Then
                 .Rows.Remove(.CurrentRow)
                 Call Totalizes_Out()
             Else
