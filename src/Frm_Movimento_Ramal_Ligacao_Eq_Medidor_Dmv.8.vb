@@ -332,7 +332,11 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
     End If
 
     If ls_Materials.Trim.Length > 0 Then
-      ' The report id box must hold a number, since CDbl on its text is not guarded.
+      ' The report id box must hold a number for CDbl.
+      If Not IsNumeric(Txt_Ramal_Ligacao_Id_Laudo_Almox.Text) Then
+        MessageBox.Show("Para adicionar laudo, você precisa informar o código do laudo!", Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Return
+      End If
       Mod_Query.Set_Dmv_Laudo_Det_Almoxarifado_Dwg(Dwg_Ramal_Ligacao_Laudo_Dmv, CDbl(Txt_Ramal_Ligacao_Id_Laudo_Almox.Text), Txt_Ramal_Ligacao_Ds_Laudo_Almox.Text, ls_Materials, True, icls_Parameters_Forms.Id_Project, icls_Parameters_Forms.Sg_Project, icls_Parameters_Forms.Ds_Project)
       ' Totals are recomputed before the shared-drop check so the analysis matches the grid.
       Totalizes_Report()
@@ -344,7 +348,7 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
 
   Private Sub Btn_Remove_Ramal_Ligacao_Laudo_Dmv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Remove_Ramal_Ligacao_Laudo_Dmv.Click
     With Dwg_Ramal_Ligacao_Laudo_Dmv
-      If .SelectedRows.Count > 0 Then
+      If .SelectedRows.Count > 0 AndAlso Not .CurrentRow.IsNewRow Then
         ' Totals are recomputed after each removal to keep the analysis in step with the grid.
         .Rows.Remove(.CurrentRow)
         Totalizes_Report()
@@ -367,7 +371,11 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
     End If
 
     If ls_Materials.Trim.Length > 0 Then
-      ' The requisition id box must hold a number, since CDbl on its text is not guarded.
+      ' The requisition id box must hold a number for CDbl.
+      If Not IsNumeric(Txt_Ramal_Ligacao_Id_Saida_Almox.Text) Then
+        MessageBox.Show("Para adicionar requisição, você precisa informar o código da requisição!", Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Return
+      End If
       Mod_Query.Set_Dmv_Saida_Det_Almoxarifado_Dwg(Dwg_Ramal_Ligacao_Saida_Dmv, CDbl(Txt_Ramal_Ligacao_Id_Saida_Almox.Text), Txt_Ramal_Ligacao_Ds_Saida_Almox.Text, ls_Materials, True, icls_Parameters_Forms.Id_Project, icls_Parameters_Forms.Sg_Project, icls_Parameters_Forms.Ds_Project)
       Totalizes_Out()
     Else
@@ -377,7 +385,7 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
 
   Private Sub Btn_Remove_Ramal_Ligacao_Saida_Dmv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Remove_Ramal_Ligacao_Saida_Dmv.Click
     With Dwg_Ramal_Ligacao_Saida_Dmv
-      If .SelectedRows.Count > 0 Then
+      If .SelectedRows.Count > 0 AndAlso Not .CurrentRow.IsNewRow Then
         ' Totals are recomputed after each removal to keep the analysis in step with the grid.
         .Rows.Remove(.CurrentRow)
         Totalizes_Out()
