@@ -65,4 +65,47 @@ Public Class EventsMovementTests
         Assert.Equal(4.0, CDbl(Db("SELECT `id_situacao_segmento_media_tensao` FROM `segmento_media_tensao` WHERE `id` = ?", lSpan)))
     End Sub
 
+    <Fact>
+    Public Sub Drop_Swap_Records_The_Removed_Drop_On_The_Removal_Date()
+        Dim lPat As Double = Pat("ODD")
+        Dim lOld As Double = Add("ramal_ligacao", "descricao", "ramal antigo", "id_regiao", 1, "id_situacao_ramal_ligacao", Mod_Business_Rules.Id_Call_Extension_Situation_Installed)
+        Dim lNew As Double = Add("ramal_ligacao", "descricao", "ramal novo", "id_situacao_ramal_ligacao", 2)
+        Dim lUnit As Double = Add("un_consumidor", "descricao", "UC troca", "id_regiao", 1, "id_ramal_ligacao", lOld)
+
+        '// Como a unidade consumidora abre a troca do ramal.
+        Dim lfrm As New Frm_Movimento_Ramal_Ligacao_Dmv(New Clas_Forms.Call_Forms With {.Id_Old = lOld, .Rule_Mov = Clas_Objetos.CO_Rule_Mov_Eq_Replace, .Id_Un_Consumer = lUnit,
+                                                                                    .Identifier_Zone = "3", .Identifier_Book = "3", .Identifier_Account = "3", .Dt_Conection = #3/10/2024#})
+        lfrm.Show(iobj_Owner)
+        Type(lfrm.Txt_Id_Pat, lPat)
+        Type(lfrm.Txt_Id_Ramal_Ligacao_New, lNew)
+        lfrm.Dtp_Dt_Instalacao.Value = #3/10/2024#
+        lfrm.Dtp_Dt_Retirada.Value = #3/5/2024#
+        lfrm.Tsp_Barra_Opcoes_Tsb_Salvar.PerformClick()
+
+        '// O ramal retirado fica com a data da retirada; o novo, com a da instalação.
+        Assert.Equal(#3/5/2024#, CDate(Db("SELECT `dt_movimento` FROM `ramal_ligacao_dmv` WHERE `id_ramal_ligacao` = ?", lOld)).Date)
+        Assert.Equal(#3/5/2024#, CDate(Db("SELECT `dt_retirado` FROM `ramal_ligacao` WHERE `id` = ?", lOld)).Date)
+        Assert.Equal(#3/10/2024#, CDate(Db("SELECT `dt_movimento` FROM `ramal_ligacao_dmv` WHERE `id_ramal_ligacao` = ?", lNew)).Date)
+    End Sub
+
+    <Fact>
+    Public Sub Drop_Swap_Adding_A_Report_Or_Requisition_Without_Its_Id_Warns_Instead_Of_Failing()
+        Dim lfrm As New Frm_Movimento_Ramal_Ligacao_Dmv(New Clas_Forms.Call_Forms With {.Rule_Mov = Clas_Objetos.CO_Rule_Mov_Eq_Replace, .Dt_Conection = #3/10/2024#})
+        lfrm.Show(iobj_Owner)
+        '// Os materiais dos ramais estão preenchidos, mas os códigos do laudo e da requisição ficaram em branco.
+        lfrm.Txt_Id_Material_Almox_Fase_Old.Text = "5"
+        lfrm.Txt_Id_Material_Almox_Fase_New.Text = "5"
+        lfrm.Txt_Id_Laudo_Almox.Text = ""
+        lfrm.Txt_Id_Saida_Almox.Text = ""
+
+        lfrm.Tcl_Dados.SelectedTab = lfrm.Tcl_Dados_Tpg_Almoxarifado
+        Assert.True(lfrm.Btn_Adiciona_Ramal_Ligacao_Laudo_Dmv.CanSelect AndAlso lfrm.Btn_Adiciona_Ramal_Ligacao_Saida_Dmv.CanSelect)
+        lfrm.Btn_Adiciona_Ramal_Ligacao_Laudo_Dmv.PerformClick()
+        lfrm.Btn_Adiciona_Ramal_Ligacao_Saida_Dmv.PerformClick()
+
+        Assert.Equal(0, lfrm.Dwg_Ramal_Ligacao_Laudo_Dmv.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Assert.Equal(0, lfrm.Dwg_Ramal_Ligacao_Saida_Dmv.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        lfrm.Close()
+    End Sub
+
 End Class
