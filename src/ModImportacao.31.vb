@@ -374,9 +374,9 @@ Partial Public Module ModImportacao
                                     ' one topology row per segment.
                                     str_scripts += IIf(dbl_id_objeto_pai > 0, dbl_id_objeto_pai, "NULL") & ","
                                     str_scripts += IIf(dbl_id_ponto_notavel_1 > 0, dbl_id_ponto_notavel_1, "NULL") & ","
-                                    str_scripts += dbl_posicao_ponto_notavel_source & ","
+                                    str_scripts += Clas_Main.Set_Double_MySql(dbl_posicao_ponto_notavel_source) & ","
                                     str_scripts += IIf(dbl_id_ponto_notavel_2 > 0, dbl_id_ponto_notavel_2, "NULL") & ","
-                                    str_scripts += dbl_posicao_ponto_notavel_source_fonte & ","
+                                    str_scripts += Clas_Main.Set_Double_MySql(dbl_posicao_ponto_notavel_source_fonte) & ","
                                     str_scripts += IIf(idbl_id_distribuidora > 0, idbl_id_distribuidora, "NULL") & ","
                                     str_scripts += IIf(dbl_id_conjunto > 0, dbl_id_conjunto, "NULL") & ","
                                     str_scripts += IIf(dbl_id_subestacao > 0, dbl_id_subestacao, "NULL") & ","
