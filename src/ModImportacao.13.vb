@@ -147,8 +147,9 @@ Partial Public Module ModImportacao
             SQL_Compl &= " LEFT JOIN E2.MEIOS_ISOLANTES TM ON(TM.IDMEIOISOLANTE = S.IDMEIOISOLANTE)"
             ' The nominal current is matched by text. The item description loses its "A"
             ' characters and is trimmed before TO_NUMBER, so a description "400 A" becomes 400 and
-            ' matches I_NOMINAL 400. Adding 0 to IDITEM forces a numeric comparison.
-            SQL_Compl &= " LEFT JOIN E2.BDGD_TABELAS_ITENS10 TC ON(TC.IDTABELA = 32 AND (TC.IDITEM + 0) > 0 AND TO_NUMBER(TRIM(REPLACE(TC.DESCRICAO,'A',''))) = S.I_NOMINAL)"
+            ' matches I_NOMINAL 400. Adding 0 to IDITEM forces a numeric comparison. When several
+            ' items match the same current, the lowest item id is used, so each switch comes back once.
+            SQL_Compl &= " LEFT JOIN (SELECT TO_NUMBER(TRIM(REPLACE(DESCRICAO,'A',''))) VALOR, MIN(IDITEM) IDITEM FROM E2.BDGD_TABELAS_ITENS10 WHERE IDTABELA = 32 AND (IDITEM + 0) > 0 GROUP BY TO_NUMBER(TRIM(REPLACE(DESCRICAO,'A','')))) TC ON(TC.VALOR = S.I_NOMINAL)"
             SQL_Compl &= " LEFT JOIN E2.FAIXA_TENSAO FT ON(FT.IDFAIXA = S.IDFAIXA)"
             SQL_Compl &= " ORDER BY S.IDEQSECCIONADOR ASC"
 
