@@ -54,9 +54,8 @@ Partial Public Module ModImportacao
         Try
 
             Seta_Avisos(txt_avisos, "Importando ponto_notavel_estais")
-            ' SDO_UTIL.GETVERTICES expands the SIMBOLO geometry into one row per vertex. A symbol
-            ' with n vertices therefore yields n rows that share the same IDESTAI, each with its
-            ' own COORDENADAX and COORDENADAY.
+            ' COORDENADAX and COORDENADAY are taken from the first vertex of the SIMBOLO geometry,
+            ' so each IDESTAI gives one row, with NULL coordinates when it has no symbol geometry.
             ls_msg_erro = "SELECT  " & _
 " P.IDESTAI, " & _
 "P.IDPONTOSC, " & _
@@ -64,9 +63,9 @@ Partial Public Module ModImportacao
 "P.TIPO, " & _
 "P.ANGULO, " & _
 "TO_CHAR(P.DATA_INSTALACAO,'YYYY-MM-DD HH24:MI:SS') DATA_INSTALACAO, " & _
-"T.X COORDENADAX, T.Y COORDENADAY, P.ARQ_SIMBOLO " & _
-"FROM E2.ESTAIS P, " & _
-"TABLE(SDO_UTIL.GETVERTICES(P.SIMBOLO)) T " & _
+"(SELECT T.X FROM TABLE(SDO_UTIL.GETVERTICES(P.SIMBOLO)) T WHERE T.ID = 1) COORDENADAX, " & _
+"(SELECT T.Y FROM TABLE(SDO_UTIL.GETVERTICES(P.SIMBOLO)) T WHERE T.ID = 1) COORDENADAY, P.ARQ_SIMBOLO " & _
+"FROM E2.ESTAIS P " & _
 "WHERE P.IDESTRUTURA IS NOT NULL"
 
             If Connect_Oracle(Clas_Oracle.Oracle_Driver,
@@ -192,10 +191,10 @@ Partial Public Module ModImportacao
                                         & Set_String_MySql(ls_PONTOS_NOTAVEIS_ESTAIS_ARQ_SIMBOLO, True) & "'" & vbNewLine _
                                         & ", 0, 1, CURRENT_TIMESTAMP()" & vbNewLine
 
-                                    If Not IsNothing(ldt_PONTOS_NOTAVEIS_ESTAIS_DATA_INSTALACAO) Then
+                                    If ldt_PONTOS_NOTAVEIS_ESTAIS_DATA_INSTALACAO <> Date.MinValue Then
                                         ls_msg_erro = ls_msg_erro & ", '" & Set_Date_MySql(ldt_PONTOS_NOTAVEIS_ESTAIS_DATA_INSTALACAO, True) & "'"
                                     Else
-                                        ls_msg_erro = ls_msg_erro & ",CURRENT_TIMESTAMP())"
+                                        ls_msg_erro = ls_msg_erro & ",CURRENT_TIMESTAMP()"
                                     End If
 
                                     ' Values must stay in column order. After dt_cadastro comes
