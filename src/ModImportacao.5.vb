@@ -176,15 +176,15 @@ Partial Public Module ModImportacao
                                     str_sql += CStr(dbl_id_bairro_n) & ","
                                     str_sql += CStr(dbl_id_logradouro_n) & ","
 
-                                    If Not IsNothing(dbl_data_fabricacao) Then
+                                    If dbl_data_fabricacao <> Date.MinValue Then
                                         str_sql += "'" & Set_Date_MySql(dbl_data_fabricacao, True) & "',"
                                     Else : str_sql += "NULL,"
                                     End If
-                                    If Not IsNothing(dbl_data_implantacao) Then
+                                    If dbl_data_implantacao <> Date.MinValue Then
                                         str_sql += "'" & Set_Date_MySql(dbl_data_implantacao, True) & "',"
                                     Else : str_sql += "NULL,"
                                     End If
-                                    If Not IsNothing(dbl_data_hora) Then
+                                    If dbl_data_hora <> Date.MinValue Then
                                         str_sql += "'" & Set_Date_MySql(dbl_data_hora, True) & "',"
                                     Else : str_sql += "NULL,"
                                     End If
@@ -201,7 +201,7 @@ Partial Public Module ModImportacao
                                     str_sql += "'" & Set_String_MySql(str_arquivo, False) & "',"
                                     ' The registration date takes the source DATA_HORA when
                                     ' present and otherwise the server's current timestamp.
-                                    If Not IsNothing(dbl_data_hora) Then
+                                    If dbl_data_hora <> Date.MinValue Then
                                         str_sql += "'" & Set_Date_MySql(dbl_data_hora, True) & "',"
                                     Else : str_sql += "CURRENT_TIMESTAMP(),"
                                     End If
