@@ -113,8 +113,7 @@ Partial Module ModImportacao
 
             Seta_Avisos(txt_avisos, "Importando unidade regulador")
 
-            ' DISTINCT only drops rows that are identical in every selected column. Vertex rows of
-            ' the same unit differ in COORDENADAX or COORDENADAY, so they are all kept.
+            ' DISTINCT only drops rows that are identical in every selected column.
             SQL = "SELECT DISTINCT "
             SQL &= "  I.IDIREGULADORA"
             SQL &= ", I.IDREGIAO"
@@ -160,13 +159,11 @@ Partial Module ModImportacao
             SQL &= ", I.ANGULO_UNIFILAR"
             SQL &= ", I.ARQ_SIMBOLO"
             SQL &= ", I.TIPO_REGRA_SIMB"
-            SQL &= ", T.X COORDENADAX"
-            SQL &= ", T.Y COORDENADAY"
-            SQL &= " FROM E2.IREGULADORA I, "
-            ' GETVERTICES returns one row per vertex of SIMBOLO, so a unit whose symbol has
-            ' several vertices yields several rows. Each row becomes its own regulator, all with
-            ' the same instalacao value but different f_nox and f_noy.
-            SQL &= "TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T "
+            SQL &= ", (SELECT T.X FROM TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T WHERE T.ID = 1) COORDENADAX"
+            SQL &= ", (SELECT T.Y FROM TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T WHERE T.ID = 1) COORDENADAY"
+            ' The coordinates are taken from the first vertex of SIMBOLO, so each unit gives one
+            ' row. A unit with no symbol geometry gets NULL coordinates.
+            SQL &= " FROM E2.IREGULADORA I "
             ' Rows are inserted in ascending IDIREGULADORA order, so generated ids rise with the
             ' source ids within one run.
             SQL &= "ORDER BY I.IDIREGULADORA ASC"
@@ -182,8 +179,7 @@ Partial Module ModImportacao
                         If .State = 1 Then
                             If .RecordCount > 0 Then
 
-                                ' The progress bar is sized from RecordCount, which counts vertex
-                                ' rows rather than distinct units.
+                                ' The progress bar is sized from RecordCount, one row per unit.
                                 Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)
 
                                 'inicia transação
