@@ -115,8 +115,8 @@ Partial Public Module ModImportacao
             SQL += ", I.TENSAO_MAX"
             SQL += ", I.ELOFUSIVEL"
             SQL += ", I.FASES"
-            SQL += ", T.X COORDENADAX"
-            SQL += ", T.Y COORDENADAY"
+            SQL += ", (SELECT T.X FROM TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T WHERE T.ID = 1) COORDENADAX"
+            SQL += ", (SELECT T.Y FROM TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T WHERE T.ID = 1) COORDENADAY"
             SQL += ", I.POTENCIA"
             SQL += ", I.ANGULO"
             SQL += ", I.ANGULO_TEXTO"
@@ -135,10 +135,8 @@ Partial Public Module ModImportacao
             SQL += ", TO_CHAR(I.DATA_IMOBILIZACAO,'YYYY-MM-DD HH24:MI:SS') DATA_IMOBILIZACAO"
             SQL += ", I.TUNI"
             SQL += " FROM E2.ICAPACITORA I"
-            ' GETVERTICES yields one row per vertex of SIMBOLO, and DISTINCT only drops rows equal
-            ' in every column, so a unit gives one row per distinct vertex and each such row is
-            ' inserted.
-            SQL += ", TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T"
+            ' The coordinates are taken from the first vertex of SIMBOLO, so each unit gives one
+            ' row. A unit with no symbol geometry gets NULL coordinates.
             ' Rows are read in source id order, so main-table keys are assigned in that order.
             SQL += " ORDER BY I.IDICAPACITORA ASC"
 
