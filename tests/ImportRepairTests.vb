@@ -186,4 +186,60 @@ Public Class ImportRepairTests
         End Try
     End Sub
 
+    '// Each installation comes back once whatever its symbol: one vertex, none, or several.
+    <Fact>
+    Public Sub Transformer_Installations_Are_Imported_Once_Each_With_Or_Without_A_Symbol()
+        Exec("DELETE FROM E2.ITRANSFOR")
+        Exec("INSERT INTO E2.ITRANSFOR (IDITRANSFOR, IDREGIAO, POSICAO, SIMBOLO) VALUES (3, 1, 1, '[[10,20]]'), (4, 1, 1, NULL), (5, 1, 1, '[[1,2],[3,4]]')")
+        ImportTests.Run_Step("chk_Importa_Transformador_Eq_Un")
+        ImportTests.Run_Step("chk_Importa_Transformador_Eq_Un")
+        Dim ltbl = Rows("SELECT `id_antigo` FROM `un_transformador` ORDER BY `id`")
+        Assert.Equal({"3-1", "4-1", "5-1"}, ltbl.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray)
+    End Sub
+
+    '// The consumer units of a drop are found again by its grouping columns, NULLs and the legacy phase code included.
+    <Fact>
+    Public Sub Service_Drop_Units_Are_Mapped_To_Their_Drop_When_A_Grouping_Column_Is_Null()
+        Exec("DELETE FROM E2.UC_MIG")
+        Exec("INSERT INTO E2.UC_MIG (IDUC, SEQUENCIAL, IDITRANSFOR, IDREGIAO, IDPONTOSC, POSICAO, DATA_INST_RAMAL, FASE_RAMAL, IDDISPOSICAO, IDFORMACAOCABO, IDISOLACAO, IDISOLACAO_NEUTRO, IDBITOLACABO, IDBITOLACABO_NEUTRO, IDMATERIALCABO, IDMATERIALCABO_NEUTRO, QTDE_UC, DIST_RAMAL_LIG) VALUES " &
+             "(601, 1, 3, 1, 11, 1, NULL, 'ABNN', '1', '2', '3', NULL, '10', NULL, '1', NULL, 1, 12.5), (602, 1, 3, 1, 12, 1, '2016-04-02', 'AN', '1', '2', '3', '3', '6', '6', '2', '2', 1, 8)")
+        ImportTests.Run_Step("chk_Importa_Ramal_Ligacao")
+        ImportTests.Run_Step("chk_Importa_Ramal_Ligacao")
+        Dim ltbl = Rows("SELECT c.`id_useall`, r.`vl_comprimento` FROM `conversao_nss`.`cv_ramal_ligacao_u` c JOIN `ramal_ligacao` r ON r.`id` = c.`id_falcon` ORDER BY c.`id_useall`")
+        Assert.Equal({"601", "602"}, ltbl.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("id_useall"))).ToArray)
+        Assert.Equal(12.5, CDbl(ltbl.Rows(0)("vl_comprimento")))
+    End Sub
+
+    '// On a machine whose decimal separator is a comma, a fractional position still goes into the segment's location row.
+    <Fact>
+    Public Sub Medium_Voltage_Segments_With_A_Fractional_Position_Are_Imported_Under_A_Comma_Culture()
+        Dim lobj_Culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        Try
+            Exec("DELETE FROM E2.REDEPRIM")
+            Exec("INSERT INTO E2.REDEPRIM (IDREDEPRIM, COMPRIMENTO, FASES, TIPO_CONDUTOR, IDPONTOSC, IDPONTOSC_FONTE, POSICAO, POSICAO_FONTE) VALUES (71, 40, 'ABC', '', 1, 2, 1.5, 2)")
+            ImportTests.Run_Step("chk_Importa_Segmento_Media_Tensao")
+            ImportTests.Run_Step("chk_Importa_Segmento_Media_Tensao")
+            Dim ltbl = Rows("SELECT `posicao_1` FROM `segmento_media_tensao_dlo`")
+            Assert.Equal(1, ltbl.Rows.Count)
+            Assert.Equal(2, CInt(ltbl.Rows(0)("posicao_1")))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = lobj_Culture
+        End Try
+    End Sub
+
+    '// A relay with no installation date takes the time of the import, not year 1.
+    <Fact>
+    Public Sub Relays_Without_An_Installation_Date_Take_The_Import_Time()
+        Exec("DELETE FROM E2.RELES")
+        Exec("INSERT INTO E2.RELES (IDRELE, IDPONTOSC, POSICAO, SIMBOLO, DATA_IMPLANTACAO) VALUES (1, 905, 1, '[[1,2]]', NULL), (2, 905, 1, '[[1,2]]', '2015-03-04')")
+        ImportTests.Run_Step("chk_Importa_Reles")
+        ImportTests.Run_Step("chk_Importa_Reles")
+        Dim ltbl = Rows("SELECT `dt_instalacao`, `dt_cadastro` FROM `reles` ORDER BY `id`")
+        Assert.Equal(2, ltbl.Rows.Count)
+        Assert.Equal(Date.Today.Year, CDate(ltbl.Rows(0)("dt_instalacao")).Year)
+        Assert.Equal(Date.Today.Year, CDate(ltbl.Rows(0)("dt_cadastro")).Year)
+        Assert.Equal(#3/4/2015#, CDate(ltbl.Rows(1)("dt_instalacao")))
+    End Sub
+
 End Class
