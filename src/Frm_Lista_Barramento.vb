@@ -68,13 +68,16 @@ Partial Public Class Frm_Lista_Barramento
         'Inicializa a tela
         If Me.idbl_id > 0 Then
             Dim frm_Aguarde As Falcon_Sup.Frm_Aguarde = New Falcon_Sup.Frm_Aguarde("Aguarde carregando, " + Falcon_Dic.Mod_Structure_Table.Get_Table_Comment(Me.istr_table_name).ToLower + ",...")
-            frm_Aguarde?.Show(Me)
+            Try
+                frm_Aguarde?.Show(Me)
 
-            'Valida se tem Formulários que são dependentes deles
-            Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView(Me.istr_table_name, {Me.Dwg_Barramento}, Falcon_Dic.Mod_Criterios.Get_Criterion_Sub_Table_Dependecy(Me.Owner, Me.istr_table_name), Falcon_Dic.Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize, False, Me.Sts_Barra_Progresso)
+                'Valida se tem Formulários que são dependentes deles
+                Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView(Me.istr_table_name, {Me.Dwg_Barramento}, Falcon_Dic.Mod_Criterios.Get_Criterion_Sub_Table_Dependecy(Me.Owner, Me.istr_table_name), Falcon_Dic.Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize, False, Me.Sts_Barra_Progresso)
 
-            frm_Aguarde?.Close()
-            frm_Aguarde = Nothing
+            Finally
+                frm_Aguarde?.Close()
+                frm_Aguarde = Nothing
+            End Try
         End If
     End Sub
 
