@@ -129,23 +129,26 @@ Partial Public Class Frm_Lista_Eq_Compensador_Reativo
             'Variável de tela para forçar a execução do loading
             '***********************************************************************
             Dim lfrm_Aguarde = New Frm_Aguarde("Aguarde carregando, " & Mod_Structure_Table.Get_Table_Comment(istr_table_name).ToLower & ",...")
-            lfrm_Aguarde?.Show(Me)
+            Try
+                lfrm_Aguarde?.Show(Me)
 
-            '***********************************************************************
-            'Carrega dados do grid
-            '***********************************************************************
-            Load_Sub_Tables_DataGridView(istr_table_name,
-                                           {Dwg_Eq_Compensador_Reativo},
-                                           Mod_Criterios.Get_Criterion_Sub_Table_Dependecy(Owner, istr_table_name),
-                                           CO_Method_DataGriwView_Sub_Tables_Totalize,
-                                           True,
-                                           Sts_Barra_Progresso)
+                '***********************************************************************
+                'Carrega dados do grid
+                '***********************************************************************
+                Load_Sub_Tables_DataGridView(istr_table_name,
+                                               {Dwg_Eq_Compensador_Reativo},
+                                               Mod_Criterios.Get_Criterion_Sub_Table_Dependecy(Owner, istr_table_name),
+                                               CO_Method_DataGriwView_Sub_Tables_Totalize,
+                                               True,
+                                               Sts_Barra_Progresso)
 
-            '***********************************************************************
-            'Fecha a tela de loading
-            '***********************************************************************
-            lfrm_Aguarde?.Close()
-            lfrm_Aguarde = Nothing
+            Finally
+                '***********************************************************************
+                'Fecha a tela de loading
+                '***********************************************************************
+                lfrm_Aguarde?.Close()
+                lfrm_Aguarde = Nothing
+            End Try
         End If
     End Sub
 
