@@ -102,19 +102,22 @@ Partial Public Class Frm_Lista_Eq_Regulador
 
             Dim objFrmAguarde As New Frm_Aguarde("Aguarde carregando, " & Get_Table_Comment(istr_table_name, "").ToLower & ",...")
 
-            ' Shown with this form as owner so the wait window stays above it during the load.
-            objFrmAguarde.Show(Me)
+            Try
+                ' Shown with this form as owner so the wait window stays above it during the load.
+                objFrmAguarde.Show(Me)
 
-            '-- Preparando o grid com critério 
-            Call Load_Sub_Tables_DataGridView( _
-                istr_table_name, _
-                New DataGridView() {Dwg_Eq_Regulador}, _
-                Get_Criterion_Sub_Table_Dependecy(Me.Owner, istr_table_name, False, True), _
-                Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize, _
-                True, Sts_Barra_Progresso, "", False, -1, False)
+                '-- Preparando o grid com critério 
+                Call Load_Sub_Tables_DataGridView( _
+                    istr_table_name, _
+                    New DataGridView() {Dwg_Eq_Regulador}, _
+                    Get_Criterion_Sub_Table_Dependecy(Me.Owner, istr_table_name, False, True), _
+                    Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize, _
+                    True, Sts_Barra_Progresso, "", False, -1, False)
 
-            objFrmAguarde.Close()
-            objFrmAguarde = Nothing
+            Finally
+                objFrmAguarde.Close()
+                objFrmAguarde = Nothing
+            End Try
 
         End If
 
