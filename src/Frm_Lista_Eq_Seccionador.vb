@@ -71,14 +71,17 @@ Partial Public Class Frm_Lista_Eq_Seccionador
             Dim iobj_Frm_Aguarde As Falcon_Sup.Frm_Aguarde
             iobj_Frm_Aguarde = New Falcon_Sup.Frm_Aguarde("Aguarde carregando, " & Falcon_Dic.Mod_Structure_Table.Get_Table_Comment(istr_table_name, "").ToLower() & ",...")
 
-            If Not iobj_Frm_Aguarde Is Nothing Then iobj_Frm_Aguarde.Show(Me)
+            Try
+                If Not iobj_Frm_Aguarde Is Nothing Then iobj_Frm_Aguarde.Show(Me)
 
-            ' The totalize method constant and the status strip let the shared loader fill the
-            ' count boxes and show progress.
-            Call Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView(istr_table_name, {Dwg_Eq_Seccionador}, Falcon_Dic.Mod_Criterios.Get_Criterion_Sub_Table_Dependecy(Me.Owner, istr_table_name, False, True), Falcon_Dic.Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize, True, Sts_Barra_Progresso, "", False, -1, False)
+                ' The totalize method constant and the status strip let the shared loader fill the
+                ' count boxes and show progress.
+                Call Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView(istr_table_name, {Dwg_Eq_Seccionador}, Falcon_Dic.Mod_Criterios.Get_Criterion_Sub_Table_Dependecy(Me.Owner, istr_table_name, False, True), Falcon_Dic.Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize, True, Sts_Barra_Progresso, "", False, -1, False)
 
-            If Not iobj_Frm_Aguarde Is Nothing Then iobj_Frm_Aguarde.Close()
-            iobj_Frm_Aguarde = Nothing
+            Finally
+                If Not iobj_Frm_Aguarde Is Nothing Then iobj_Frm_Aguarde.Close()
+                iobj_Frm_Aguarde = Nothing
+            End Try
 
         End If
     End Sub
