@@ -127,14 +127,17 @@ Partial Public Class Frm_Lista_Eq_Transformador
         If idbl_id > 0 Then
 
             cls_Form_Aguarde = New Falcon_Sup.Frm_Aguarde("Aguarde carregando, " + Falcon_Dic.Mod_Structure_Table.Get_Table_Comment(istr_table_name, "").ToLower + ",...")
-            cls_Form_Aguarde?.Show(Me)
+            Try
+                cls_Form_Aguarde?.Show(Me)
 
-            ' The rows are limited by the owner's record through the dependency criterion, and the
-            ' toolstrip totals are refreshed through the totalize method constant.
-            Call Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView(istr_table_name, {Me.Dwg_Eq_Transformador}, Falcon_Dic.Mod_Criterios.Get_Criterion_Sub_Table_Dependecy(Me.Owner, istr_table_name, False, True), Falcon_Dic.Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize, True, Me.Sts_Barra_Progresso, "", False, -1, False)
+                ' The rows are limited by the owner's record through the dependency criterion, and the
+                ' toolstrip totals are refreshed through the totalize method constant.
+                Call Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView(istr_table_name, {Me.Dwg_Eq_Transformador}, Falcon_Dic.Mod_Criterios.Get_Criterion_Sub_Table_Dependecy(Me.Owner, istr_table_name, False, True), Falcon_Dic.Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize, True, Me.Sts_Barra_Progresso, "", False, -1, False)
 
-            cls_Form_Aguarde?.Close()
-            cls_Form_Aguarde = Nothing
+            Finally
+                cls_Form_Aguarde?.Close()
+                cls_Form_Aguarde = Nothing
+            End Try
 
             With Me.Dwg_Eq_Transformador
 
