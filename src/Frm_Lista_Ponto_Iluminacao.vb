@@ -156,20 +156,23 @@ Partial Public Class Frm_Lista_Ponto_Iluminacao
             ' Exibir mensagem de processamento
             '------------------------------------------------------------------------------------------------------
             Dim ofrm_Aguarde = New Frm_Aguarde("Aguarde carregando, " & Get_Table_Comment(istr_table_name, "").ToLower & ",...")
-            If Not ofrm_Aguarde Is Nothing Then
-                ofrm_Aguarde.Show(Me)
+            Try
+                If Not ofrm_Aguarde Is Nothing Then
+                    ofrm_Aguarde.Show(Me)
 
-            End If
+                End If
 
-            ' The criterion is taken from the owner each time, so reloading follows the owner's
-            ' current record.
-            Load_Sub_Tables_DataGridView(istr_table_name, {Dwg_Ponto_Iluminacao}, Get_Criterion_Sub_Table_Dependecy(Owner, istr_table_name, False, True), Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize, True, Sts_Barra_Progresso, "", False, -1, False)
+                ' The criterion is taken from the owner each time, so reloading follows the owner's
+                ' current record.
+                Load_Sub_Tables_DataGridView(istr_table_name, {Dwg_Ponto_Iluminacao}, Get_Criterion_Sub_Table_Dependecy(Owner, istr_table_name, False, True), Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize, True, Sts_Barra_Progresso, "", False, -1, False)
 
-            If Not ofrm_Aguarde Is Nothing Then
-                ofrm_Aguarde.Close()
+            Finally
+                If Not ofrm_Aguarde Is Nothing Then
+                    ofrm_Aguarde.Close()
 
-            End If
-            ofrm_Aguarde = Nothing
+                End If
+                ofrm_Aguarde = Nothing
+            End Try
 
         End If
     End Sub
