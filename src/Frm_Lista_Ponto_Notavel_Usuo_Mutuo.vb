@@ -102,17 +102,20 @@ Partial Public Class Frm_Lista_Ponto_Notavel_Usuo_Mutuo
             ' on the UI thread.
             Dim Aguarde As Frm_Aguarde = New Frm_Aguarde("Aguarde carregando, " + Get_Table_Comment(Me.istr_table_name, "").ToLower + ",...")
 
-            Call Aguarde.Show(Me)
-            '--------------------------------------------------------------------------------
-            'Carrega os dados da subtabela
-            Load_Sub_Tables_DataGridView(Me.istr_table_name, {Me.Dwg_Ponto_Notavel_Usuo_Mutuo}, _
-                                   Get_Criterion_Sub_Table_Dependecy(Me.Owner, Me.istr_table_name, False, False), _
-                                   Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize, False, _
-                                   Me.Sts_Barra_Progresso, "", False, -1, False)
+            Try
+                Call Aguarde.Show(Me)
+                '--------------------------------------------------------------------------------
+                'Carrega os dados da subtabela
+                Load_Sub_Tables_DataGridView(Me.istr_table_name, {Me.Dwg_Ponto_Notavel_Usuo_Mutuo}, _
+                                       Get_Criterion_Sub_Table_Dependecy(Me.Owner, Me.istr_table_name, False, False), _
+                                       Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize, False, _
+                                       Me.Sts_Barra_Progresso, "", False, -1, False)
 
-            Call Aguarde.Close()
+            Finally
+                Call Aguarde.Close()
 
-            Aguarde = Nothing
+                Aguarde = Nothing
+            End Try
         End If
     End Sub
 
