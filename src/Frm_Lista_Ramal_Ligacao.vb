@@ -167,20 +167,23 @@ Partial Public Class Frm_Lista_Ramal_Ligacao
       ' Exibe frm aguarde.
       '-------------------------------------------------------------------------------------------------------------------
       Dim Frm_Aguarde As New Frm_Aguarde("Aguarde carregando, " & Get_Table_Comment(Me.istr_table_name, "").ToLower & ",...")
-      ' Shown without blocking, with this form as owner. The load below runs on the same thread,
-      ' so the wait form stays up until loading ends.
-      If Frm_Aguarde IsNot Nothing Then Frm_Aguarde.Show(Me)
+      Try
+        ' Shown without blocking, with this form as owner. The load below runs on the same thread,
+        ' so the wait form stays up until loading ends.
+        If Frm_Aguarde IsNot Nothing Then Frm_Aguarde.Show(Me)
 
-      ' Carrega o datagridview.
-      '-------------------------------------------------------------------------------------------------------------------
-      Load_Sub_Tables_DataGridView(Me.istr_table_name, {Me.Dwg_Ramal_Ligacao}, Get_Criterion_Sub_Table_Dependecy(Me.Owner, Me.istr_table_name, False, False), CO_Method_DataGriwView_Sub_Tables_Totalize, True, Me.Sts_Barra_Progresso, "", False, -1, False)
+        ' Carrega o datagridview.
+        '-------------------------------------------------------------------------------------------------------------------
+        Load_Sub_Tables_DataGridView(Me.istr_table_name, {Me.Dwg_Ramal_Ligacao}, Get_Criterion_Sub_Table_Dependecy(Me.Owner, Me.istr_table_name, False, False), CO_Method_DataGriwView_Sub_Tables_Totalize, True, Me.Sts_Barra_Progresso, "", False, -1, False)
 
-      ' Fecha o aguarde.
-      '-------------------------------------------------------------------------------------------------------------------
-      If Frm_Aguarde IsNot Nothing Then
-        Frm_Aguarde.Close()
-      End If
-      Frm_Aguarde = Nothing
+      Finally
+        ' Fecha o aguarde.
+        '-------------------------------------------------------------------------------------------------------------------
+        If Frm_Aguarde IsNot Nothing Then
+          Frm_Aguarde.Close()
+        End If
+        Frm_Aguarde = Nothing
+      End Try
 
     End If
 
