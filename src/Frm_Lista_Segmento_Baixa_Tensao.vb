@@ -90,19 +90,22 @@ Partial Public Class Frm_Lista_Segmento_Baixa_Tensao
         If idbl_id > 0 Then
             'Chama a Tela de Aguarde
             Dim Frm_Dialog As New Frm_Aguarde("Aguarde carregando, " & Get_Table_Comment(istr_table_name, "").ToLower & ",...")
-            If Not Frm_Dialog Is Nothing Then Frm_Dialog.Show(Me)
+            Try
+                If Not Frm_Dialog Is Nothing Then Frm_Dialog.Show(Me)
 
-            Dim DataGridView() As DataGridView = {Dwg_Segmento_Baixa_Tensao}
-            Dim Criterio_sub_Tabela As String = Get_Criterion_Sub_Table_Dependecy(Me.Owner, istr_table_name, False, True)
+                Dim DataGridView() As DataGridView = {Dwg_Segmento_Baixa_Tensao}
+                Dim Criterio_sub_Tabela As String = Get_Criterion_Sub_Table_Dependecy(Me.Owner, istr_table_name, False, True)
 
-            'Carrega os Dados do DataGridView
-            Load_Sub_Tables_DataGridView(istr_table_name, DataGridView, Criterio_sub_Tabela, CO_Method_DataGriwView_Sub_Tables_Totalize, True, Me.Sts_Barra_Progresso, "", False, -1, False)
+                'Carrega os Dados do DataGridView
+                Load_Sub_Tables_DataGridView(istr_table_name, DataGridView, Criterio_sub_Tabela, CO_Method_DataGriwView_Sub_Tables_Totalize, True, Me.Sts_Barra_Progresso, "", False, -1, False)
 
-            'Fecha o Formulario de Aguarde.
-            If Not Frm_Dialog Is Nothing Then
-                Frm_Dialog.Close()
-            End If
-            Frm_Dialog = Nothing
+            Finally
+                'Fecha o Formulario de Aguarde.
+                If Not Frm_Dialog Is Nothing Then
+                    Frm_Dialog.Close()
+                End If
+                Frm_Dialog = Nothing
+            End Try
         End If
     End Sub
 
