@@ -55,17 +55,20 @@ Partial Public Class Frm_Lista_Segmento_Media_Tensao
         ' loaded and the grid stays empty.
         If idbl_id > 0 Then
             lfrm_aguarde = New Frm_Aguarde("Aguarde carregando, " & Get_Table_Comment(istr_table_name).ToLower & ",...")
-            If Not IsNothing(lfrm_aguarde) Then
-                lfrm_aguarde.Show(Me)
-            End If
-            ' The load runs on the calling thread, so the wait window stays open until it returns
-            ' and is then closed.
-            Load_Sub_Tables_DataGridView(istr_table_name, {Dwg_Segmento_Media_Tensao}, Get_Criterion_Sub_Table_Dependecy(Me.Owner, istr_table_name),
-                                         Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize, True, Sts_Barra_Progresso)
-            If Not IsNothing(lfrm_aguarde) Then
-                lfrm_aguarde.Close()
-            End If
-            lfrm_aguarde = Nothing
+            Try
+                If Not IsNothing(lfrm_aguarde) Then
+                    lfrm_aguarde.Show(Me)
+                End If
+                ' The load runs on the calling thread, so the wait window stays open until it returns
+                ' and is then closed.
+                Load_Sub_Tables_DataGridView(istr_table_name, {Dwg_Segmento_Media_Tensao}, Get_Criterion_Sub_Table_Dependecy(Me.Owner, istr_table_name),
+                                             Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize, True, Sts_Barra_Progresso)
+            Finally
+                If Not IsNothing(lfrm_aguarde) Then
+                    lfrm_aguarde.Close()
+                End If
+                lfrm_aguarde = Nothing
+            End Try
         End If
     End Sub
 
