@@ -97,12 +97,15 @@ Partial Public Class Frm_Lista_Un_Compensador_Reativo
         If idbl_id > 0 Then
             Dim frm As New Frm_Aguarde("Aguarde carregando, " + Get_Table_Comment(istr_table_name, "").ToLower + ",...")
             ' The wait window is owned by this form and closed once the load returns.
-            frm?.Show(Me)
+            Try
+                frm?.Show(Me)
 
-            Call Load_Sub_Tables_DataGridView(istr_table_name, {Dwg_Un_Compensador_Reativo}, Get_Criterion_Sub_Table_Dependecy(Owner, istr_table_name, False, True), CO_Method_DataGriwView_Sub_Tables_Totalize, True, Sts_Barra_Progresso, "", False, -1, False)
+                Call Load_Sub_Tables_DataGridView(istr_table_name, {Dwg_Un_Compensador_Reativo}, Get_Criterion_Sub_Table_Dependecy(Owner, istr_table_name, False, True), CO_Method_DataGriwView_Sub_Tables_Totalize, True, Sts_Barra_Progresso, "", False, -1, False)
 
-            frm?.Close()
-            frm = Nothing
+            Finally
+                frm?.Close()
+                frm = Nothing
+            End Try
         End If
     End Sub
 
