@@ -149,18 +149,21 @@ Partial Public Class Frm_Lista_Un_Consumidor
             ' The wait message uses the table's comment in lower case.
             Dim lfrm_aguarde As New Frm_Aguarde("Aguarde carregando, " & Get_Table_Comment(istr_table_name).ToLower & ",...")
 
-            If Not lfrm_aguarde Is Nothing Then
-                lfrm_aguarde.Show(Me)
-            End If
+            Try
+                If Not lfrm_aguarde Is Nothing Then
+                    lfrm_aguarde.Show(Me)
+                End If
 
-            '*** Carrega o controle de titulo 
-            Load_Sub_Tables_DataGridView(istr_table_name, {Dwg_Un_Consumidor}, Get_Criterion_Sub_Table_Dependecy(Me.Owner, istr_table_name), CO_Method_DataGriwView_Sub_Tables_Totalize, True, Sts_Barra_Progresso)
+                '*** Carrega o controle de titulo 
+                Load_Sub_Tables_DataGridView(istr_table_name, {Dwg_Un_Consumidor}, Get_Criterion_Sub_Table_Dependecy(Me.Owner, istr_table_name), CO_Method_DataGriwView_Sub_Tables_Totalize, True, Sts_Barra_Progresso)
 
-            If Not lfrm_aguarde Is Nothing Then
-                lfrm_aguarde.Close()
-            End If
+            Finally
+                If Not lfrm_aguarde Is Nothing Then
+                    lfrm_aguarde.Close()
+                End If
 
-            lfrm_aguarde = Nothing
+                lfrm_aguarde = Nothing
+            End Try
 
         End If
 
