@@ -106,19 +106,22 @@ Partial Public Class Frm_Lista_Un_Regulador
             ' FORMATA OBJETO(S) CADASTRO(S)
             Dim lfrm_Aguarde As Falcon_Sup.Frm_Aguarde = New Falcon_Sup.Frm_Aguarde("Aguarde carregando, " & Get_Table_Comment(istr_table_name, "").ToLower & ",...")
 
-            If Not lfrm_Aguarde Is Nothing Then
-                lfrm_Aguarde.Show(Me)
-            End If
+            Try
+                If Not lfrm_Aguarde Is Nothing Then
+                    lfrm_Aguarde.Show(Me)
+                End If
 
-            Load_Sub_Tables_DataGridView(istr_table_name, {Dwg_Un_Regulador}, _
-                                         Get_Criterion_Sub_Table_Dependecy(Me.Owner, istr_table_name, True, True), _
-                                         CO_Method_DataGriwView_Sub_Tables_Totalize,
-                                         True, Sts_Barra_Progresso, "", False, -1, False)
+                Load_Sub_Tables_DataGridView(istr_table_name, {Dwg_Un_Regulador}, _
+                                             Get_Criterion_Sub_Table_Dependecy(Me.Owner, istr_table_name, True, True), _
+                                             CO_Method_DataGriwView_Sub_Tables_Totalize,
+                                             True, Sts_Barra_Progresso, "", False, -1, False)
 
-            If Not lfrm_Aguarde Is Nothing Then
-                lfrm_Aguarde.Close()
-            End If
-            lfrm_Aguarde = Nothing
+            Finally
+                If Not lfrm_Aguarde Is Nothing Then
+                    lfrm_Aguarde.Close()
+                End If
+                lfrm_Aguarde = Nothing
+            End Try
 
         End If
     End Sub
