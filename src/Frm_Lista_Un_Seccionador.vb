@@ -144,21 +144,24 @@ Partial Public Class Frm_Lista_Un_Seccionador
             '-> Variáveis
             Dim Form_Aguarde As New Falcon_Sup.Frm_Aguarde("Aguarde carregando, " & Falcon_Dic.Mod_Structure_Table.Get_Table_Comment(istr_table_name, "").ToLower & ",...")
 
-            '-> Apresentar formulário
-            If Not IsNothing(Form_Aguarde) Then Form_Aguarde.Show(Me)
+            Try
+                '-> Apresentar formulário
+                If Not IsNothing(Form_Aguarde) Then Form_Aguarde.Show(Me)
 
-            '-> Carrega os dados
-            Call Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView(istr_table_name, _
-             New DataGridView() {Dwg_Un_Seccionador}, _
-             Falcon_Dic.Mod_Criterios.Get_Criterion_Sub_Table_Dependecy(Owner, istr_table_name, False, True), _
-             Falcon_Dic.Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize, _
-             True, Sts_Barra_Progresso, "", False, -1, False)
+                '-> Carrega os dados
+                Call Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView(istr_table_name, _
+                 New DataGridView() {Dwg_Un_Seccionador}, _
+                 Falcon_Dic.Mod_Criterios.Get_Criterion_Sub_Table_Dependecy(Owner, istr_table_name, False, True), _
+                 Falcon_Dic.Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize, _
+                 True, Sts_Barra_Progresso, "", False, -1, False)
 
-            '-> Fecha o formulário
-            If Not IsNothing(Form_Aguarde) Then Form_Aguarde.Close()
+            Finally
+                '-> Fecha o formulário
+                If Not IsNothing(Form_Aguarde) Then Form_Aguarde.Close()
 
-            '-> Reset variáveis
-            Form_Aguarde = Nothing
+                '-> Reset variáveis
+                Form_Aguarde = Nothing
+            End Try
 
         End If
 
