@@ -109,29 +109,32 @@ Partial Public Class Frm_Lista_Un_Transformador
             Dim fAguarde As Frm_Aguarde
             Dim istr_criterion_dependecy As String = String.Empty
             fAguarde = New Frm_Aguarde("Aguarde carregando, " + Get_Table_Comment(istr_table_name, "").ToLower + ",...")
-            If Not fAguarde Is Nothing Then fAguarde.Show(Me)
-            '
-            If istr_criterion_owner.Trim.Length > 0 Then
-                ' A criterion passed in by the caller takes precedence; otherwise it is derived
-                ' from the owner form.
-                istr_criterion_dependecy = istr_criterion_owner
-            Else
-                istr_criterion_dependecy = Get_Criterion_Sub_Table_Dependecy(Me.Owner, istr_table_name, False, True)
-            End If
-            '
-            Load_Sub_Tables_DataGridView(istr_table_name,
-                                          {Dwg_Un_Transformador},
-                                          istr_criterion_dependecy,
-                                          Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize,
-                                          True,
-                                          Sts_Barra_Progresso,
-                                          "",
-                                          False,
-                                          -1,
-                                          False)
-            '
-            If Not fAguarde Is Nothing Then fAguarde.Close()
-            fAguarde = Nothing
+            Try
+                If Not fAguarde Is Nothing Then fAguarde.Show(Me)
+                '
+                If istr_criterion_owner.Trim.Length > 0 Then
+                    ' A criterion passed in by the caller takes precedence; otherwise it is derived
+                    ' from the owner form.
+                    istr_criterion_dependecy = istr_criterion_owner
+                Else
+                    istr_criterion_dependecy = Get_Criterion_Sub_Table_Dependecy(Me.Owner, istr_table_name, False, True)
+                End If
+                '
+                Load_Sub_Tables_DataGridView(istr_table_name,
+                                              {Dwg_Un_Transformador},
+                                              istr_criterion_dependecy,
+                                              Clas_Objetos.CO_Method_DataGriwView_Sub_Tables_Totalize,
+                                              True,
+                                              Sts_Barra_Progresso,
+                                              "",
+                                              False,
+                                              -1,
+                                              False)
+                '
+            Finally
+                If Not fAguarde Is Nothing Then fAguarde.Close()
+                fAguarde = Nothing
+            End Try
             '
         End If
         '
