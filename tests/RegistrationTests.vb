@@ -317,4 +317,105 @@ Public Class RegistrationTests
         End Using
     End Sub
 
+    '// Com uma caixa de coordenada em branco, os botões de cadastro da unidade consumidora abrem as suas janelas.
+    <Fact>
+    Public Sub Consumer_Unit_Registration_Buttons_Open_With_A_Blank_Coordinate()
+        Test_Connection.Connect()
+        Dim ldbl_Drop As Double = Insert("INSERT INTO ramal_ligacao (sigla, descricao, ativo) VALUES ('RL21', 'Ramal 21', 1)", "ramal_ligacao", "RL21")
+        Dim ltmr As Timer = Answer(New Queue(Of String))
+        Try
+            Using lfrm_Main As New Frm_Gerenciador
+                lfrm_Main.Show()
+                Dim f As Form = Open(lfrm_Main, "Un_Consumidor")
+                Tool(f, "Novo")
+                Fld(f, "Txt_F_Nox").Text = ""
+                Click(Fld(f, "Btn_Cadastro_Tipo_Vip"))
+                Assert.Single(f.OwnedForms.OfType(Of Frm_Cadastro_Tipo_Vip))
+                Fld(f, "Txt_Id_Ramal_Ligacao").Text = ldbl_Drop
+                Click(Fld(f, "Btn_Cadastro_Ramal_Ligacao"))
+                Assert.Single(f.OwnedForms.OfType(Of Frm_Cadastro_Ramal_Ligacao))
+            End Using
+        Finally
+            ltmr.Stop()
+        End Try
+    End Sub
+
+    '// Gravada a unidade aberta pelo equipamento, o equipamento recebe o conjunto elétrico e o alimentador dela (não a
+    '// distribuidora nem a subestação no lugar deles).
+    <Fact>
+    Public Sub Unit_Saved_From_Its_Equipment_Gives_It_The_Electrical_Set_And_Feeder()
+        Test_Connection.Connect()
+        Dim ldbl_Set As Double = Insert("INSERT INTO conjunto_eletrico (sigla, descricao, ativo) VALUES ('CE21', 'Conjunto 21', 1)", "conjunto_eletrico", "CE21")
+        Dim ldbl_Feeder As Double = Insert("INSERT INTO alimentador (sigla, descricao, ativo) VALUES ('AL21', 'Alimentador 21', 1)", "alimentador", "AL21")
+        Dim ltmr As Timer = Answer(New Queue(Of String))
+        Try
+            Using lfrm_Main As New Frm_Gerenciador
+                lfrm_Main.Show()
+                For Each lstr_Unit As String In {"Transformador", "Seccionador"}
+                    Dim ldbl_Unit As Double = Add("un_" & lstr_Unit.ToLower, "descricao", "Unidade 21", "instalacao", "U21" & lstr_Unit, "id_conjunto_eletrico", ldbl_Set, "sg_conjunto_eletrico", "CE21", "ds_conjunto_eletrico", "Conjunto 21",
+                                                  "id_alimentador", ldbl_Feeder, "sg_alimentador", "AL21", "ds_alimentador", "Alimentador 21", "sg_distribuidora", "DI21", "ds_distribuidora", "Distribuidora 21",
+                                                  "sg_subestacao", "SE21", "ds_subestacao", "Subestação 21", "ativo", 1)
+                    Dim lfrm_Eq As Form = Open(lfrm_Main, "Eq_" & lstr_Unit)
+                    Mod_Forms.Call_Form(lfrm_Eq, New Button With {.Name = "Btn_Cadastro_Un_" & lstr_Unit}, New Falcon_Dic.Clas_Forms.Call_Forms)
+                    Dim f As Form = lfrm_Eq.OwnedForms.Last
+                    CallByName(f, "Localizar", CallType.Method, ldbl_Unit, "")
+                    Tool(f, "Salvar")
+                    Assert.Equal("CE21|Conjunto 21|AL21|Alimentador 21", String.Join("|", {"Sg_Conjunto_Eletrico", "Ds_Conjunto_Eletrico", "Sg_Alimentador", "Ds_Alimentador"}.Select(Function(n) Fld(lfrm_Eq, "Txt_" & n).Text)))
+                    lfrm_Eq.Close()
+                Next
+            End Using
+        Finally
+            ltmr.Stop()
+        End Try
+    End Sub
+
+    '// A troca do medidor pela unidade consumidora não passa pelas regras do medidor: o medidor também gravado em outra
+    '// unidade abre a janela do movimento.
+    <Fact>
+    Public Sub Consumer_Unit_Meter_Movement_Skips_The_Meter_Rules()
+        Test_Connection.Connect()
+        Dim ldbl_Meter As Double = Add("eq_medidor", "descricao", "Medidor 21", "ativo", 1)
+        Dim ldbl_Point As Double = Add("ponto_notavel", "sigla", "PN21", "r_nox", 725001, "r_noy", 9725001, "ativo", 1)
+        Dim ldbl_Unit As Double = Add("un_consumidor", "descricao", "UC 21", "id_ponto_notavel", ldbl_Point, "id_un_transformador", Add("un_transformador", "descricao", "UT 21", "ativo", 1), "in_un_seccionador", "S21", "f_nox", 725002, "f_noy", 9725002, "id_eq_medidor", ldbl_Meter, "id_tipo_padrao_medicao", 1, "ativo", 1)
+        Add("un_consumidor", "descricao", "UC 21 outra", "id_eq_medidor", ldbl_Meter, "ativo", 1)
+        Dim ltmr As Timer = Answer(New Queue(Of String))
+        Try
+            Using lfrm_Main As New Frm_Gerenciador
+                lfrm_Main.Show()
+                Dim f As Frm_Cadastro_Un_Consumidor = Open(lfrm_Main, "Un_Consumidor")
+                f.Localizar(ldbl_Unit)
+                Fld(f, "Txt_Id_Tipo_Padrao_Medicao").Text = "1"
+                Click(Fld(f, "Btn_Eq_Medidor_Dmv"))
+                Assert.Single(f.OwnedForms.OfType(Of Frm_Movimento_Eq_Medidor_Dmv))
+            End Using
+        Finally
+            ltmr.Stop()
+        End Try
+    End Sub
+
+    '// Na unidade transformadora carregada, a instalação de outra unidade digitada carrega essa unidade também quando a
+    '// última caixa de id focada tinha o número dela (aqui a região).
+    <Fact>
+    Public Sub Transformer_Unit_Installation_Of_Another_Unit_Loads_It_After_A_Box_With_Its_Number()
+        Test_Connection.Connect()
+        Dim ldbl_Other As Double = Add("un_transformador", "descricao", "UT B21", "ativo", 1)
+        Clas_MySQL.Execute_Parameters("UPDATE un_transformador SET instalacao = CONCAT('IB21-', id) WHERE id = ?", ldbl_Other)
+        Clas_MySQL.Execute_Parameters("INSERT IGNORE INTO regiao (id, sigla, descricao, ativo) VALUES (?, 'RG21', 'Região 21', 1)", ldbl_Other)
+        Dim ldbl_Unit As Double = Add("un_transformador", "descricao", "UT A21", "instalacao", "IA21", "id_regiao", ldbl_Other, "ativo", 1)
+        Dim ltmr As Timer = Answer(New Queue(Of String))
+        Try
+            Using lfrm_Main As New Frm_Gerenciador
+                lfrm_Main.Show()
+                Dim f As Frm_Cadastro_Un_Transformador = Open(lfrm_Main, "Un_Transformador")
+                f.Localizar(ldbl_Unit)
+                Raise(Fld(f, "Txt_Id_Regiao"), "GotFocus")
+                Raise(Fld(f, "Txt_Id_Regiao"), "LostFocus")
+                Type(Fld(f, "Txt_Instalacao"), "IB21-" & ldbl_Other)
+                Assert.Equal(ldbl_Other & "|UT B21", Fld(f, "Txt_Id").Text & "|" & Fld(f, "Txt_Descricao").Text)
+            End Using
+        Finally
+            ltmr.Stop()
+        End Try
+    End Sub
+
 End Class
