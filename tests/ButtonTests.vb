@@ -276,4 +276,14 @@ Public Class ButtonTests
         Next
     End Sub
 
+    '// O botão de cadastro do tipo de estorno da janela de controle abre a janela do tipo, cujo nome termina em _Dmv.
+    <Fact>
+    Public Sub Control_Window_Reversal_Type_Button_Opens_Its_Window()
+        Mod_Forms.Call_Form_Mov(iobj_Owner, New ToolStripMenuItem With {.Name = "Tsp_Barra_Opcoes_Tsb_Controle_Dmv"}, New Clas_Forms.Call_Forms)
+        Dim f As Frm_Movimento_Controle_Dmv = iobj_Owner.OwnedForms.Last
+        Raise(f.Btn_Cadastro_Tipo_Estorno_Dmv, "OnClick")
+        Assert.Single(f.OwnedForms.OfType(Of Frm_Cadastro_Tipo_Estorno_Dmv))
+        f.Close()
+    End Sub
+
 End Class
