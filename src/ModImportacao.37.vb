@@ -123,8 +123,8 @@ Partial Public Module ModImportacao
             SQL &= ", I.IDREGIAO IDREGIAO_IDITRANSFOR"
             SQL &= ", I.COORDENADAX"
             SQL &= ", I.COORDENADAY"
-            SQL &= ", T.X TX"
-            SQL &= ", T.Y TY"
+            SQL &= ", (SELECT T.X FROM TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T WHERE T.ID = 1) TX"
+            SQL &= ", (SELECT T.Y FROM TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T WHERE T.ID = 1) TY"
             SQL &= ", I.ARQ_SIMBOLO ARQUIVO_SIMBOLO"
             SQL &= ", U.TENSAO_NOMINAL"
             SQL &= ", U.FASE"
@@ -148,11 +148,9 @@ Partial Public Module ModImportacao
             SQL &= ", U.SAZONAL"
             SQL &= " FROM E2.UC U"
             SQL &= "    , E2.UC_MIG I"
-            ' Each vertex of the symbol geometry becomes its own row, with its coordinates in
-            ' TX/TY. DISTINCT drops only rows identical in every column. Every row returned here
-            ' is written as a separate pair of inserts, so the record count follows rows, not IDUC
-            ' values.
-            SQL &= ", TABLE(SDO_UTIL.GETVERTICES(I.SIMBOLO)) T"
+            ' TX/TY are taken from the first vertex of the symbol geometry, so the symbol adds no
+            ' rows. A unit with no symbol geometry gets NULL in TX/TY. Every row returned here is
+            ' written as a separate pair of inserts.
             SQL &= " WHERE U.IDUC = I.IDUC "
             SQL &= " ORDER BY I.IDUC ASC"
 
