@@ -197,6 +197,18 @@ Public Class ImportRepairTests
         Assert.Equal({"3-1", "4-1", "5-1"}, ltbl.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray)
     End Sub
 
+    '// So does each relay, placed at the first vertex of its symbol.
+    <Fact>
+    Public Sub Relays_Are_Imported_Once_Each_With_Or_Without_A_Symbol()
+        Exec("DELETE FROM E2.RELES")
+        Exec("INSERT INTO E2.RELES (IDRELE, IDPONTOSC, POSICAO, SIMBOLO) VALUES (1, 905, 1, '[[10,20]]'), (2, 905, 1, NULL), (3, 905, 1, '[[1,2],[3,4]]')")
+        ImportTests.Run_Step("chk_Importa_Reles")
+        ImportTests.Run_Step("chk_Importa_Reles")
+        Dim ltbl = Rows("SELECT `id_antigo`, `d_nox` FROM `reles` ORDER BY `id`")
+        Assert.Equal({"1", "2", "3"}, ltbl.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray)
+        Assert.Equal(1, CDbl(ltbl.Rows(2)("d_nox")))
+    End Sub
+
     '// The consumer units of a drop are found again by its grouping columns, NULLs and the legacy phase code included.
     <Fact>
     Public Sub Service_Drop_Units_Are_Mapped_To_Their_Drop_When_A_Grouping_Column_Is_Null()
