@@ -1,4 +1,0 @@
-Partial Class frm_Relacao_Tabelas
-    Inherits System.Windows.Forms.Form
-
-End Class
