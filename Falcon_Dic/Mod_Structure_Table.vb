@@ -18,7 +18,7 @@ Public Module Mod_Structure_Table
     Friend Function Get_Data(ByVal pSql As String, ParamArray pValues() As Object) As DataTable
         Dim lrs As New ADODB.Recordset
         SyncLock Lock_Db
-            If Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues) AndAlso lrs.State = 1 Then Return lrs.ToDataTable()
+            If Clas_MySQL.Query_Consult_Parameters(pSql, lrs, pValues) AndAlso lrs.State = ADODB.ObjectStateEnum.adStateOpen Then Return lrs.ToDataTable()
         End SyncLock
         Return New DataTable
     End Function

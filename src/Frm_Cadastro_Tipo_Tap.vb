@@ -596,7 +596,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tap
             If Query_Consult(istr_Sql, rec_Dados, True, True) Then
                 With rec_Dados
                     ' In ADODB, a State of 1 means the recordset is open.
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Do Until .EOF
                                 idtr_Registros("id") = IIf(IsDBNull(.Fields("id").Value), 0, .Fields("id").Value)

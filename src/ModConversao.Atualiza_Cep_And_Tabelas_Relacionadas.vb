@@ -118,7 +118,7 @@ Partial Public Module ModConversao
         Try
         If Query_Consult(LC_Comando, Rst, True, True) Then
             With Rst
-                If .State = 1 Then
+                If .State = ADODB.ObjectStateEnum.adStateOpen Then
                     If .RecordCount > 0 Then
                         While Not .EOF
                             ' A null id becomes 0, so the UPDATE then targets id 0.
@@ -135,7 +135,7 @@ Partial Public Module ModConversao
             End With
         End If
         Finally
-            If Rst.State = 1 Then Rst.Close()
+            If Rst.State = ADODB.ObjectStateEnum.adStateOpen Then Rst.Close()
         End Try
     End Sub
 
@@ -159,7 +159,7 @@ Partial Public Module ModConversao
         Try
         If Query_Consult(LC_Comando, Rst, True, True) Then
             With Rst
-                If .State = 1 Then
+                If .State = ADODB.ObjectStateEnum.adStateOpen Then
                     If .RecordCount > 0 Then
                         While Not .EOF
                             LC_ID = IIf(IsDBNull(!id.Value), 0, !id.Value)
@@ -186,7 +186,7 @@ Partial Public Module ModConversao
             End With
         End If
         Finally
-            If Rst.State = 1 Then Rst.Close()
+            If Rst.State = ADODB.ObjectStateEnum.adStateOpen Then Rst.Close()
         End Try
     End Sub
 

@@ -161,7 +161,7 @@ Partial Public Module ModConversao
             If Clas_MySQL.Query_Consult(_SQL, Rst, True) Then
                 With Rst
 
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                         If .RecordCount > 0 Then
                             ' Only the first row is read, and ORDER BY qtde DESC puts the most
@@ -198,7 +198,7 @@ Partial Public Module ModConversao
             If Clas_MySQL.Query_Consult(_SQL, Rst, True) Then
                 With Rst
 
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                         If .RecordCount > 0 Then
                             _Result = IIf(IsDBNull(.Fields(pColumn_Name).Value), 0, .Fields(pColumn_Name).Value)
@@ -238,7 +238,7 @@ Partial Public Module ModConversao
             If Clas_MySQL.Query_Consult(_SQL, Rst, False) Then
                 With Rst
 
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                         If .RecordCount > 0 Then
                             _Result = IIf(IsDBNull(.Fields(pColumn_Name).Value), 0, .Fields(pColumn_Name).Value)
@@ -272,7 +272,7 @@ Partial Public Module ModConversao
             If Clas_MySQL.Query_Consult(_SQL, Rst, False) Then
                 With Rst
 
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                         If .RecordCount > 0 Then
                             _Result = IIf(IsDBNull(.Fields(pColumn_Name).Value), 0, .Fields(pColumn_Name).Value)
@@ -306,7 +306,7 @@ Partial Public Module ModConversao
             If Clas_MySQL.Query_Consult(_SQL, Rst, False) Then
                 With Rst
 
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                         If .RecordCount > 0 Then
                             _Result = IIf(IsDBNull(.Fields(pColumn_Name).Value), 0, .Fields(pColumn_Name).Value)
@@ -344,7 +344,7 @@ Partial Public Module ModConversao
             If Clas_Oracle.Query_Consult_Oracle(_SQL, Rst, False) Then
                 With Rst
 
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                         If .RecordCount > 0 Then
                             _Result = IIf(IsDBNull(.Fields("DESCRICAO").Value), "", .Fields("DESCRICAO").Value)
@@ -384,7 +384,7 @@ Partial Public Module ModConversao
             If Clas_Oracle.Query_Consult_Oracle(_SQL, Rst, False) Then
                 With Rst
 
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                         If .RecordCount > 0 Then
                             ' A null FASES is read as "A", so it counts as one wire.
@@ -420,7 +420,7 @@ Partial Public Module ModConversao
             If Clas_Oracle.Query_Consult_Oracle(_SQL, Rst, False) Then
                 With Rst
 
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                         If .RecordCount > 0 Then
                             _Result = True
@@ -480,7 +480,7 @@ Partial Public Module ModConversao
                 If Clas_Oracle.Query_Consult_Oracle(_SQL, Rst, False) Then
                     With Rst
 
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                             If .RecordCount > 0 Then
 

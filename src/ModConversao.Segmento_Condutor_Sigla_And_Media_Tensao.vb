@@ -71,7 +71,7 @@ Partial Public Module ModConversao
 
             With Rst_1
 
-                If .State = 1 Then
+                If .State = ADODB.ObjectStateEnum.adStateOpen Then
                     If .RecordCount > 0 Then
 
                         While .EOF = False
@@ -203,7 +203,7 @@ Partial Public Module ModConversao
                          & "SQL: " & SQL_Text)
             End If
         Finally
-            If Rst_1 IsNot Nothing AndAlso Rst_1.State = 1 Then Rst_1.Close()
+            If Rst_1 IsNot Nothing AndAlso Rst_1.State = ADODB.ObjectStateEnum.adStateOpen Then Rst_1.Close()
             Rst_1 = Nothing
         End Try
 
@@ -246,7 +246,7 @@ Partial Public Module ModConversao
                 Else
 
                     With Rst
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)

@@ -36,7 +36,7 @@ Partial Module ModConversao
                     With RS
                         ' State 1 means the recordset is open. Any other state skips the loop and
                         ' Close, and the result stays True.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' RecordCount also sizes the progress bar, so the cursor must report a
                             ' real count. A count of zero or below skips the loop and returns
                             ' True.
@@ -151,7 +151,7 @@ Partial Module ModConversao
                 If Clas_Oracle.Query_Consult_Oracle(sql, RS, False, True) = True Then
 
                     With RS
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 Mod_Head.Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)
@@ -251,7 +251,7 @@ Partial Module ModConversao
                 If Clas_Oracle.Query_Consult_Oracle(sql, RS, False, True) = True Then
 
                     With RS
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 Mod_Head.Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)
@@ -349,7 +349,7 @@ Partial Module ModConversao
                 If Clas_Oracle.Query_Consult_Oracle(sql, RS, False, True) = True Then
 
                     With RS
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 Mod_Head.Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)
@@ -445,7 +445,7 @@ Partial Module ModConversao
                 If Clas_Oracle.Query_Consult_Oracle(sql, RS, False, True) = True Then
 
                     With RS
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 Mod_Head.Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)

@@ -44,7 +44,7 @@ Partial Public Module ModConversao
                         ' A value of 1 means the recordset is open. If it is not open, or it has
                         ' no rows, nothing is checked and Sucesso stays True, so an empty legacy
                         ' table passes.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 ' Sets the bar's total to RecordCount. The bar then moves one step
@@ -167,7 +167,7 @@ Partial Public Module ModConversao
                 If Query_Consult_Oracle(sSql, RecOracle, False, True) Then
 
                     With RecOracle
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)
@@ -277,7 +277,7 @@ Partial Public Module ModConversao
                 If Query_Consult_Oracle(sSql, RecOracle, False, True) Then
 
                     With RecOracle
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)
@@ -390,7 +390,7 @@ Partial Public Module ModConversao
                 If Query_Consult_Oracle(sSql, RecOracle, False, True) Then
 
                     With RecOracle
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)
@@ -504,7 +504,7 @@ Partial Public Module ModConversao
                 If Query_Consult_Oracle(sSql, RecOracle, False, True) Then
 
                     With RecOracle
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)

@@ -105,7 +105,7 @@ Partial Public Module ModImportacao
 
                         ' ADODB state 1 is adStateOpen. With a closed recordset nothing is
                         ' imported and the function still returns True.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                             If .RecordCount > 0 Then
 

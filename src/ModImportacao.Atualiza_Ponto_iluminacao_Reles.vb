@@ -27,7 +27,7 @@ Partial Public Module ModImportacao
                         With rCadastro
                             ' 1 is the ADODB open state. A recordset that is not open is
                             ' skipped without a message.
-                            If .State = 1 Then
+                            If .State = ADODB.ObjectStateEnum.adStateOpen Then
                                 If .RecordCount > 0 Then
                                     ' The bar runs from 0 to RecordCount and advances one step
                                     ' per row.

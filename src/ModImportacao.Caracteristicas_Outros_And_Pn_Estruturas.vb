@@ -70,7 +70,7 @@ Partial Public Module ModImportacao
                     With Rst_Dados
                         ' A State of 1 is the ADODB open state; rows are read only from an open
                         ' recordset.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 ' The first call passes the total row count; each later call
@@ -227,7 +227,7 @@ Partial Public Module ModImportacao
                     '/// caso encontre registros
                     With Rst_Dados
 
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' When the query returns no rows, this import reports nothing and
                             ' still returns True; the characteristics import reports and returns
                             ' False in that case.

@@ -63,7 +63,7 @@ Partial Public Module ModImportacao
             If Connect_Oracle(Oracle_Driver, Oracle_Tnsnames, Oracle_User_Name, Oracle_Password) Then
                 If Query_Consult_Oracle(sql, Rst, False, True) Then
                     With Rst
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
                                 ' The bar's maximum is the row count. Each row advances it by one
                                 ' after MoveNext.
@@ -227,7 +227,7 @@ Partial Public Module ModImportacao
 
             If Query_Consult(sql, Rst, True, True) Then
                 With Rst
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)
 
@@ -289,7 +289,7 @@ Partial Public Module ModImportacao
                 .Execute("ROLLBACK")
             End With
         Finally
-            If Rst IsNot Nothing AndAlso Rst.State = 1 Then Rst.Close()
+            If Rst IsNot Nothing AndAlso Rst.State = ADODB.ObjectStateEnum.adStateOpen Then Rst.Close()
             Rst = Nothing
         End Try
     End Sub

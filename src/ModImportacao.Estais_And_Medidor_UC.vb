@@ -78,7 +78,7 @@ Partial Public Module ModImportacao
                     With rs
                         ' State 1 is the ADO open state. When the recordset is not open, the
                         ' function still returns True without a completion message.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)
@@ -303,7 +303,7 @@ Partial Public Module ModImportacao
 
                     With rs
 
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                             If .RecordCount > 0 Then
 

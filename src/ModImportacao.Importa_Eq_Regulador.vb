@@ -161,7 +161,7 @@ Partial Public Module ModImportacao
             If Connect_Oracle(Oracle_Driver, Oracle_Tnsnames, Oracle_User_Name, Oracle_Password) Then
                 If Query_Consult_Oracle(Sql_Exec, rcst_, False, True) Then
                     With rcst_
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' With zero rows, no transaction is opened and no message is written.
                             If .RecordCount > 0 Then
 

@@ -162,7 +162,7 @@ Partial Public Module ModImportacao
 
                         ' State 1 is adStateOpen. A recordset in any other state is skipped
                         ' without a message and the function returns True.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                             ' With no rows, no transaction starts, nothing is written and no
                             ' success message is shown. The function still returns True.

@@ -147,7 +147,7 @@ Partial Public Module ModImportacao
             If Connect_Oracle(Oracle_Driver, Oracle_Tnsnames, Oracle_User_Name, Oracle_Password) Then
                 If Query_Consult_Oracle(str_SQL, Rst_Select, False, True) Then
                     With Rst_Select
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' ADO reports RecordCount as -1 for some cursor types, and that
                             ' value would skip the import here as if the table were empty.
                             If .RecordCount > 0 Then

@@ -74,7 +74,7 @@ Partial Public Module ModImportacao
 
                     With rs
                         '-------------------------------------------------------------------------------------
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' Only a positive count enters the loop; that same count is passed to
                             ' Progress_Bars before any row is read.
                             If .RecordCount > 0 Then

@@ -106,7 +106,7 @@ Partial Module ModImportacao
                     With _RecordSet
                         ' 1 is the ADODB open state. If the recordset is not open, nothing is
                         ' imported and True is returned.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' With zero rows, no transaction is opened and no message is shown,
                             ' and the function still returns True.
                             If .RecordCount > 0 Then

@@ -53,7 +53,7 @@ Partial Public Module ModImportacao
             If (Connect_Oracle(Oracle_Driver, Oracle_Tnsnames, Oracle_User_Name, Oracle_Password)) = True Then
                 If (Query_Consult_Oracle(SQL_COM, Rst_Oracle, False, True)) = True Then
                     Rst = Rst_Oracle
-                    If Rst.State = 1 Then
+                    If Rst.State = ADODB.ObjectStateEnum.adStateOpen Then
                         If Rst.RecordCount > 0 Then
                             ' The bar maximum is the row count, and it steps by one after each
                             ' insert.

@@ -76,7 +76,7 @@ Partial Public Module ModImportacao
                     With Rst_Dados
                         ' State 1 is adStateOpen. If the recordset is not open, nothing is
                         ' imported and the function still returns True.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             'se existir registro
                             If .RecordCount > 0 Then
                                 'seta a progresso barra

@@ -146,7 +146,7 @@ Partial Public Module ModImportacao
 
                     With oR_rst_Oracle
 
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                             ' The progress maximum is the row count. Each row then advances it by
                             ' 1 after MoveNext.

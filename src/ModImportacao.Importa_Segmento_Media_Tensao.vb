@@ -141,7 +141,7 @@ Partial Public Module ModImportacao
                 If Query_Consult_Oracle(str_sql, rst_consult, False, True) Then
 
                     With rst_consult
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)

@@ -32,7 +32,7 @@ Partial Public Module ModImportacao
             If Connect_Oracle(Oracle_Driver, Oracle_Tnsnames, Oracle_User_Name, Oracle_Password) = True Then
                 If Query_Consult_Oracle(Mensagem_Erro, Rs_Oracle, False, True) = True Then
                     With Rs_Oracle
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' An empty result starts no transaction and runs no UPDATE, yet the
                             ' function still returns True.
                             If .RecordCount > 0 Then

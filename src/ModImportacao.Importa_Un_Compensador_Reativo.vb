@@ -144,7 +144,7 @@ Partial Public Module ModImportacao
                 If Query_Consult_Oracle(SQL, Dbc_Falcon_Bco, False, True) Then
                     With Dbc_Falcon_Bco
                         ' State 1 is an open recordset.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' When the query returns no rows, no transaction is opened, no message
                             ' is shown and the function still returns True.
                             If .RecordCount > 0 Then

@@ -160,7 +160,7 @@ Partial Public Module ModImportacao
 
                     With Rst
                         ' State 1 is ADODB's open state.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
                                 Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)
                                 ' A single transaction spans every unit on the MySQL connection,
@@ -249,7 +249,7 @@ Partial Public Module ModImportacao
                                         If Query_Consult_Oracle(SQL, Rst_ag, False, True) Then
 
                                             With Rst_ag
-                                                If .State = 1 Then
+                                                If .State = ADODB.ObjectStateEnum.adStateOpen Then
                                                     If .RecordCount > 0 Then
                                                         Demanda_contratada_np = IIf(IsDBNull(.Fields("QTDE_CONTRATADA_NP").Value), 0, .Fields("QTDE_CONTRATADA_NP").Value)
                                                         Demanda_contratada_fp = IIf(IsDBNull(.Fields("QTDE_CONTRATADA_FP").Value), 0, .Fields("QTDE_CONTRATADA_FP").Value)

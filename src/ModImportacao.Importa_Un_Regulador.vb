@@ -176,7 +176,7 @@ Partial Module ModImportacao
 
                         ' 1 is the ADODB adStateOpen state. Close is only called when the
                         ' recordset reached this state.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 ' The progress bar is sized from RecordCount, one row per unit.

@@ -141,7 +141,7 @@ Partial Public Module ModImportacao
           With oRs
             ' State 1 is the ADO open state, so a closed recordset skips the import and is not
             ' closed.
-            If .State = 1 Then
+            If .State = ADODB.ObjectStateEnum.adStateOpen Then
               ' When there are no rows, no transaction is opened and the function still returns
               ' True.
               If .RecordCount > 0 Then

@@ -135,7 +135,7 @@ Partial Public Module ModImportacao
                 If Query_Consult_Oracle(sql, Reader, False, True) Then
                     With Reader
                         ' 1 is adStateOpen. The recordset is closed below only when it was open.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' ADO reports -1 when it cannot determine the count, and this test
                             ' treats that the same as no rows.
                             If .RecordCount > 0 Then

@@ -43,7 +43,7 @@ Partial Public Module ModImportacao
                     With rst_dados
 
                         ' Verifica se há dados na consulta
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' An empty result skips the transaction and the "[OK]" message, yet
                             ' the function still returns True.
                             If .RecordCount > 0 Then 'Testa se há registro para processar
@@ -180,7 +180,7 @@ Partial Public Module ModImportacao
                     With rst_dados
 
                         ' Verifica se há dados na consulta
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then 'Testa se há registro para processar
 
                                 ' Inicializando barra de progresso.
@@ -311,7 +311,7 @@ Partial Public Module ModImportacao
                     With rst_dados
 
                         ' Verifica se há dados na consulta
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then 'Testa se há registro para processar
 
                                 ' Inicializando barra de progresso.

@@ -65,7 +65,7 @@ Partial Public Module ModImportacao
                                         rec_Recordset, False, True) Then
 
                     With rec_Recordset
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 ' Resets the progress bar to a maximum of RecordCount. Each row
@@ -264,7 +264,7 @@ Partial Public Module ModImportacao
                                         rec_Recordset, False, True) Then
 
                     With rec_Recordset
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 Call Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)

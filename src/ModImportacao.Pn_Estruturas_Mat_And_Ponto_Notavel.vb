@@ -73,7 +73,7 @@ Partial Public Module ModImportacao
 
                         ' A State of 1 means the recordset is open. Any other state skips the
                         ' import without a message, and the function still returns True.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                             '* Testando se a SQL teve dados.
                             If .RecordCount > 0 Then
@@ -285,7 +285,7 @@ Partial Public Module ModImportacao
 
                         ' A State of 1 means the recordset is open. Any other state skips the
                         ' import without a message, and the function still returns True.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                             '* Testando se a SQL teve dados.
                             If .RecordCount > 0 Then

@@ -158,7 +158,7 @@ Partial Public Module ModImportacao
 
                         ' A State of 1 is adStateOpen. A recordset in any other state is skipped,
                         ' and the function still returns True.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
                                 ' The progress total is the number of distinct groups, and each
                                 ' group advances it by one.
@@ -497,7 +497,7 @@ Partial Public Module ModImportacao
                                     If Query_Consult_Oracle(sql_AdoDados_Oracle, Dr_Sub_Consult_Oracle, False, True) Then
                                         With Dr_Sub_Consult_Oracle
 
-                                            If .State = 1 Then
+                                            If .State = ADODB.ObjectStateEnum.adStateOpen Then
                                                 If .RecordCount > 0 Then
                                                     Do While .EOF = False
                                                         ' Each consumer unit id is stored as text in

@@ -244,7 +244,7 @@ Partial Public Module ModImportacao
             If Clas_Oracle.Connect_Oracle(Clas_Oracle.Oracle_Driver, Clas_Oracle.Oracle_Tnsnames, Clas_Oracle.Oracle_User_Name, Clas_Oracle.Oracle_Password) = True Then
                 If Clas_Oracle.Query_Consult_Oracle(SQL, Rst, False, True) = True Then
                     With Rst
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' When the cursor cannot report a count, RecordCount is -1 and nothing
                             ' is imported. With zero rows, no transaction is opened, no lookup
                             ' refresh runs, and the function still returns True.

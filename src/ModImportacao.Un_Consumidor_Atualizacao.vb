@@ -36,7 +36,7 @@ Partial Public Module ModImportacao
                 With rstLeitura
                     ' A State of 1 is ADODB's open state. A closed recordset leaves wconta at
                     ' 1.
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         ' MAX always returns one row. With no matching accounts its value is
                         ' NULL, and it is read as 0 so the result becomes 1.
                         If .RecordCount > 0 Then

@@ -65,7 +65,7 @@ Partial Public Module ModImportacao
                     With rst_consulta
                         ' State 1 is ADODB's open state; if the recordset is not open, nothing is
                         ' imported and the function still returns True.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
                                 Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)
 
@@ -205,7 +205,7 @@ Partial Public Module ModImportacao
             If Connect_Oracle(Oracle_Driver, Oracle_Tnsnames, Oracle_User_Name, Oracle_Password) Then
                 If Query_Consult_Oracle(strSql, rst_consulta, False, True) Then
                     With rst_consulta
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
                                 Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)
 

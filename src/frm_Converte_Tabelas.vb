@@ -70,7 +70,7 @@ Partial Public Class frm_Converte_Tabelas
                     With ORA_Rs_Consulta
                         ' A State of 1 is an open recordset. An empty result leaves the grid
                         ' blank, shows no message and keeps the button enabled.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 ' The rows are copied into the DataSet here, so the recordset can

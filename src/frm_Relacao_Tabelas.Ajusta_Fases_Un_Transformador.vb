@@ -39,7 +39,7 @@ Partial Public Class frm_Relacao_Tabelas
 
             If (Clas_MySQL.Query_Consult(SQL, RS1, True, True)) Then
                 With RS1
-                    If (.State = 1) Then
+                    If (.State = ADODB.ObjectStateEnum.adStateOpen) Then
                         If (.RecordCount > 0) Then
 
                             ' The transaction opens only when there are transformers. COMMIT comes
@@ -80,7 +80,7 @@ Partial Public Class frm_Relacao_Tabelas
 
                                     With RS2
 
-                                        If (.State = 1) Then
+                                        If (.State = ADODB.ObjectStateEnum.adStateOpen) Then
                                             If (.RecordCount > 0) Then
                                                 While Not .EOF = True
 
@@ -190,8 +190,8 @@ Partial Public Class frm_Relacao_Tabelas
             Clas_MySQL.Adodb_Connection.Execute("ROLLBACK")
             Call MessageBox.Show("Erro: " & ex.Message, Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If (RS2 IsNot Nothing AndAlso RS2.State = 1) Then RS2.Close()
-            If (RS1 IsNot Nothing AndAlso RS1.State = 1) Then RS1.Close()
+            If (RS2 IsNot Nothing AndAlso RS2.State = ADODB.ObjectStateEnum.adStateOpen) Then RS2.Close()
+            If (RS1 IsNot Nothing AndAlso RS1.State = ADODB.ObjectStateEnum.adStateOpen) Then RS1.Close()
             RS1 = Nothing
             RS2 = Nothing
         End Try

@@ -160,7 +160,7 @@ Partial Public Class frm_Relacao_Tabelas
                 With _Rst_Rec
 
                     ' 1 is the ADODB open state. The recordset is closed only when it was opened.
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                         If .RecordCount > 0 Then
 

@@ -94,7 +94,7 @@ Partial Public Class frm_Relacao_Tabelas
                     With _Recordset_Servico
                         ' State 1 is the ADODB open state. If the recordset is not open, nothing
                         ' is deleted or inserted.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' An empty source leaves the existing MySQL tables untouched. Rows are
                             ' cleared only when there is something to replace them with.
                             If .RecordCount > 0 Then

@@ -112,7 +112,7 @@ Partial Public Class frm_Relacao_Tabelas
                     With myRecordSet
                         ' A State of 1 is adStateOpen. Any other state skips the whole import and
                         ' the recordset is not closed here.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' An empty source does nothing, so in replace-all mode the existing
                             ' local tables are not cleared when Oracle returns no rows.
                             If .RecordCount > 0 Then

@@ -145,7 +145,7 @@ Partial Public Class frm_Relacao_Tabelas
             If Clas_Oracle.Connect_Oracle(Clas_Oracle.Oracle_Driver, Clas_Oracle.Oracle_Tnsnames, Clas_Oracle.Oracle_User_Name, Clas_Oracle.Oracle_Password) Then
                 If Clas_Oracle.Query_Consult_Oracle(strSQL, rs, False, True) Then
                     With rs
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then
 
                                 ' The auto-increment counters are reset before START

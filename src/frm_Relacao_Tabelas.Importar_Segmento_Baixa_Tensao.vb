@@ -132,7 +132,7 @@ Partial Public Class frm_Relacao_Tabelas
 
                         ' 1 is the ADO open state. A closed recordset skips everything up to the
                         ' success message.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                             ' The target table is cleared only when Oracle returns rows, so an
                             ' empty source leaves the existing segments untouched. ADO reports

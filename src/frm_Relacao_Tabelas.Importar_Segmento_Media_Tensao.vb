@@ -90,7 +90,7 @@ Partial Public Class frm_Relacao_Tabelas
                     With rsOracle
                         ' 1 is adStateOpen. A recordset that did not open skips the import, and
                         ' the table is left untouched.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' With an empty source, nothing is deleted or inserted, and no
                             ' transaction is started.
                             If .RecordCount > 0 Then

@@ -89,7 +89,7 @@ Partial Public Class frm_Relacao_Tabelas
                     With orRs
                         ' 1 is the ADODB open state. A closed recordset skips the whole import,
                         ' including the clearing.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' The target tables are cleared only when the source returned rows. An
                             ' empty source leaves the previous import in place.
                             If .RecordCount > 0 Then

@@ -137,7 +137,7 @@ Partial Public Class frm_Relacao_Tabelas
                     With rs
                         ' 1 is the open state of an ADODB recordset. A closed recordset skips both
                         ' the import and .Close.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' An empty result skips everything inside, so the existing tables are
                             ' neither emptied nor rebuilt. A cursor that reports a count of -1
                             ' also skips the import.

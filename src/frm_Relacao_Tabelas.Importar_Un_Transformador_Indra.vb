@@ -125,7 +125,7 @@ Partial Public Class frm_Relacao_Tabelas
 
                         ' In ADO, State 1 is adStateOpen. A recordset that did not open is neither
                         ' read nor closed.
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                             ' When the source returns no rows, nothing is deleted, so a full
                             ' import over an empty source keeps the local units as they are.

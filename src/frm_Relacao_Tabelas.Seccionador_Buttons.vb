@@ -47,7 +47,7 @@ Partial Public Class frm_Relacao_Tabelas
 
                 With myrs
 
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                         If .RecordCount > 0 Then             'Verifica se o recordset está vazio
 
@@ -132,7 +132,7 @@ Partial Public Class frm_Relacao_Tabelas
 
         Finally
 
-            If myrs IsNot Nothing AndAlso myrs.State = 1 Then myrs.Close()
+            If myrs IsNot Nothing AndAlso myrs.State = ADODB.ObjectStateEnum.adStateOpen Then myrs.Close()
             myrs = Nothing
 
         End Try

@@ -28,7 +28,7 @@ Partial Public Class frm_Relacao_Tabelas
                    " LIMIT 0, 1"
             If Query_Consult(vSql, vRsPn) Then
                 With vRsPn
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then vID_REGIAO = IIf(IsDBNull(.Fields("id_regiao").Value), 0, .Fields("id_regiao").Value)
                         .Close()
                     End If
@@ -44,7 +44,7 @@ Partial Public Class frm_Relacao_Tabelas
                        "   AND `v_noy` = " & Set_Double_MySql(pNoY)
                 If Query_Consult(vSql, vRsPn) Then
                     With vRsPn
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then vID_REGIAO = IIf(IsDBNull(.Fields("id_regiao").Value), 0, .Fields("id_regiao").Value)
                             .Close()
                         End If
@@ -78,7 +78,7 @@ Partial Public Class frm_Relacao_Tabelas
                    " LIMIT 0, 1"
             If Query_Consult(vSql, vRsPn) Then
                 With vRsPn
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then vID_PROPRIETARIO = IIf(IsDBNull(.Fields("id_proprietario").Value), 0, .Fields("id_proprietario").Value)
                         .Close()
                     End If
@@ -91,7 +91,7 @@ Partial Public Class frm_Relacao_Tabelas
                        "   AND `v_noy` = " & Set_Double_MySql(pNoY)
                 If Query_Consult(vSql, vRsPn) Then
                     With vRsPn
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             If .RecordCount > 0 Then vID_PROPRIETARIO = IIf(IsDBNull(.Fields("id_proprietario").Value), 0, .Fields("id_proprietario").Value)
                             .Close()
                         End If

@@ -36,7 +36,7 @@ Partial Public Class frm_Relacao_Tabelas
 
                 With Rst
 
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                         If .RecordCount > 0 Then
 
@@ -99,7 +99,7 @@ Partial Public Class frm_Relacao_Tabelas
 
         Finally
 
-            If Rst IsNot Nothing AndAlso Rst.State = 1 Then Rst.Close()
+            If Rst IsNot Nothing AndAlso Rst.State = ADODB.ObjectStateEnum.adStateOpen Then Rst.Close()
             Rst = Nothing
 
         End Try

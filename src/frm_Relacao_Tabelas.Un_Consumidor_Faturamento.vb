@@ -83,7 +83,7 @@ Partial Public Class frm_Relacao_Tabelas
                     Sql = "SELECT * FROM " & Integracao.BD_FatWin & ".`nf` WHERE `mesano_ref` = " & int_Ano & Format(int_Mes, "00") & " ORDER BY `mesano_ref` ASC, `grupo` ASC, `unid_id` ASC"
                     If Query_Consult(Sql, rst_Fatwin, True, True) = True Then
                         With rst_Fatwin
-                            If .State = 1 Then
+                            If .State = ADODB.ObjectStateEnum.adStateOpen Then
                                 If .RecordCount > 0 Then
                                     ' There is one transaction per month, and it is opened only
                                     ' when the month has rows. The COMMIT after the month loop

@@ -57,7 +57,7 @@ Partial Public Class frm_Relacao_Tabelas
 
             If Clas_MySQL.Query_Consult(strSQL, Rst_Falcon_Cad, True, True) Then
                 With Rst_Falcon_Cad
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         ' With no rows, no transaction is opened and nothing is written, and the
                         ' recordset is still closed below.
                         If .RecordCount > 0 Then
@@ -348,7 +348,7 @@ Partial Public Class frm_Relacao_Tabelas
             ' Any exception on any row rolls back every UPDATE done since START TRANSACTION. A
             ' failure leaves all rows as they were before the click instead of partly rewritten,
             ' and the error text is then shown to the user.
-            If Rst_Falcon_Cad.State = 1 Then Rst_Falcon_Cad.Close()
+            If Rst_Falcon_Cad.State = ADODB.ObjectStateEnum.adStateOpen Then Rst_Falcon_Cad.Close()
             Clas_MySQL.Adodb_Connection.Execute("ROLLBACK")
 
             MessageBox.Show("Erro: " & ex.Message, Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -65,7 +65,7 @@ Partial Public Class frm_Relacao_Tabelas
                 If Clas_Oracle.Query_Consult_Oracle(lSql, lRst, False, True) Then
 
                     With lRst
-                        If .State = 1 Then
+                        If .State = ADODB.ObjectStateEnum.adStateOpen Then
 
                             ' With zero source rows nothing is deleted and the target table is
                             ' left as it was.

@@ -8,7 +8,7 @@ Public Class EventsRegistrationATests
 
     <Fact>
     Public Sub Caracteristica_Lookup_Fills_The_Block_Opens_Its_Window_And_The_Toolbar_Saves_And_Finds()
-        If Clas_MySQL.Adodb_Connection Is Nothing OrElse Clas_MySQL.Adodb_Connection.State <> 1 Then Falcon_Cad.Mod_Start.Connect_Database()
+        If Clas_MySQL.Adodb_Connection Is Nothing OrElse Clas_MySQL.Adodb_Connection.State <> ADODB.ObjectStateEnum.adStateOpen Then Falcon_Cad.Mod_Start.Connect_Database()
         Clas_MySQL.Execute_Parameters("INSERT INTO `estrutura_tipo` (`sigla`, `descricao`, `ativo`) VALUES (?, ?, 1)", "DT9", "Poste duplo T teste")
         Dim ldbl_Tipo As Double = CDbl(Db("SELECT MAX(`id`) FROM `estrutura_tipo`"))
 

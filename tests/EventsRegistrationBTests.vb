@@ -7,7 +7,7 @@ Public Class EventsRegistrationBTests
 
     <Fact>
     Public Sub Subestacao_Lookup_Fills_The_Block_And_The_Toolbar_Saves_And_Finds()
-        If Clas_MySQL.Adodb_Connection Is Nothing OrElse Clas_MySQL.Adodb_Connection.State <> 1 Then Falcon_Cad.Mod_Start.Connect_Database()
+        If Clas_MySQL.Adodb_Connection Is Nothing OrElse Clas_MySQL.Adodb_Connection.State <> ADODB.ObjectStateEnum.adStateOpen Then Falcon_Cad.Mod_Start.Connect_Database()
         Clas_MySQL.Execute_Parameters("INSERT INTO `tipo_subestacao` (`sigla`, `descricao`, `ativo`) VALUES (?, ?, 1)", "SEA9", "Subestação abrigada teste")
         Dim ldbl_Tipo As Double = CDbl(Db("SELECT MAX(`id`) FROM `tipo_subestacao`"))
 

@@ -6,7 +6,7 @@ Imports Falcon_Cad
 Public Class ImportRepairTests
 
     Public Sub New()
-        If Clas_MySQL.Adodb_Connection.State <> 1 Then Assert.Equal("", Mod_Start.Connect_Database())
+        If Clas_MySQL.Adodb_Connection.State <> ADODB.ObjectStateEnum.adStateOpen Then Assert.Equal("", Mod_Start.Connect_Database())
     End Sub
 
     Private Shared Sub Exec(pSql As String, ParamArray pValues() As Object)

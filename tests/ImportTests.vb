@@ -8,7 +8,7 @@ Public Class ImportTests
     Implements IDisposable
 
     Public Sub New()
-        If Clas_MySQL.Adodb_Connection.State <> 1 Then Assert.Equal("", Mod_Start.Connect_Database())
+        If Clas_MySQL.Adodb_Connection.State <> ADODB.ObjectStateEnum.adStateOpen Then Assert.Equal("", Mod_Start.Connect_Database())
     End Sub
 
     '// The code maps the tests make go again: the loader's conversao_nss has none (SchemaTests).

@@ -10,7 +10,7 @@ Public Class SearchTests
     Private ReadOnly iobj_Answers As New Queue(Of Func(Of Form, Boolean))
 
     Public Sub New()
-        If Clas_MySQL.Adodb_Connection Is Nothing OrElse Clas_MySQL.Adodb_Connection.State <> 1 Then Mod_Start.Connect_Database()
+        If Clas_MySQL.Adodb_Connection Is Nothing OrElse Clas_MySQL.Adodb_Connection.State <> ADODB.ObjectStateEnum.adStateOpen Then Mod_Start.Connect_Database()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         Dim ltmr As New Timer With {.Interval = 100}
         AddHandler ltmr.Tick, Sub()

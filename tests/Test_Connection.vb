@@ -3,14 +3,14 @@ Imports Falcon_Sup
 '// The tests connect as the program does at its start (Mod_Start.Connect_Database), on the main database.
 Friend Module Test_Connection
     Friend Sub Connect()
-        If Clas_MySQL.Adodb_Connection Is Nothing OrElse Clas_MySQL.Adodb_Connection.State <> 1 Then Assert.Equal("", Falcon_Cad.Mod_Start.Connect_Database())
+        If Clas_MySQL.Adodb_Connection Is Nothing OrElse Clas_MySQL.Adodb_Connection.State <> ADODB.ObjectStateEnum.adStateOpen Then Assert.Equal("", Falcon_Cad.Mod_Start.Connect_Database())
         Clas_MySQL.Adodb_Connection.Execute("USE `" & Clas_Main.Integracao.BD_Falcon & "`")
     End Sub
 
     '// Para as janelas de movimento: conecta, lê e escreve datas no formato do programa (dd/MM/yyyy), entra como o
     '// usuário de teste 9001 (com seu colaborador) e responde "Sim" às caixas de mensagem (o Mono as lista em Application.OpenForms).
     Friend Sub Start_User()
-        If Clas_MySQL.Adodb_Connection Is Nothing OrElse Clas_MySQL.Adodb_Connection.State <> 1 Then Falcon_Cad.Mod_Start.Connect_Database()
+        If Clas_MySQL.Adodb_Connection Is Nothing OrElse Clas_MySQL.Adodb_Connection.State <> ADODB.ObjectStateEnum.adStateOpen Then Falcon_Cad.Mod_Start.Connect_Database()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
         Clas_Main.Usuario.Id = 9001 : Clas_Main.Usuario.Rule_Remove = "*"
         If CDbl(Db("SELECT COUNT(*) FROM `colaborador` WHERE `id_user` = ?", 9001)) = 0 Then Add("colaborador", "id_user", 9001, "descricao", "Teste")
