@@ -29,13 +29,13 @@ Partial Public Class Frm_Cadastro_Segmento_Media_Tensao
 
         ' The region and feeder rules receive the Id textbox itself, not its text. The rules run
         ' in order, and the first one that fails shows its message and stops the save.
-        If Not Mod_Business_Rules.IsValid_Region_Notable_Point(CType(Me.Txt_Id_Regiao, Object), Me.Txt_Id_Ponto_Notavel_1) Then
+        If Not Mod_Business_Rules.IsValid_Region_Notable_Point(Me.Txt_Id_Regiao, Me.Txt_Id_Ponto_Notavel_1) Then
             'MessageBox da validação da regra 
             MessageBox.Show(Mod_Business_Rules.Message_Region_Notable_Point, Falcon_Sup.Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
 
-        If Not Mod_Business_Rules.IsValid_Feeder_Substation(CType(Me.Txt_Id_Alimentador, Object), Me.Txt_Id_Subestacao) Then
+        If Not Mod_Business_Rules.IsValid_Feeder_Substation(Me.Txt_Id_Alimentador, Me.Txt_Id_Subestacao) Then
             'MessageBox da validação da regra
             MessageBox.Show(Mod_Business_Rules.Message_Feeder_Substation, Falcon_Sup.Clas_Main.Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub

@@ -438,14 +438,14 @@ Partial Public Class Frm_Cadastro_Situacao_Subestacao
 
     Private Sub Txt_Id_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Id.LostFocus
         If ibln_control_search Then
-            If IIf(IsNumeric(DirectCast(sender, Object).Text), DirectCast(sender, Object).Text, 0) > 0 Then
+            If IIf(IsNumeric(sender.Text), sender.Text, 0) > 0 Then
                 ' A positive code starts a search only when it differs from the value recorded on
                 ' GotFocus. Typing "12" when 12 is already loaded does nothing. A non-numeric,
                 ' non-blank entry is left as typed.
-                If idbl_Ctrl_Ids <> CDbl(DirectCast(sender, Object).text) Then Localizar(DirectCast(sender, Object).Text, "")
+                If idbl_Ctrl_Ids <> CDbl(sender.text) Then Localizar(sender.Text, "")
             Else
                 ' A blank code is normalized to "0". A code of 0 does not search.
-                If DirectCast(sender, Object).Text.ToString.Trim.Length = 0 Then DirectCast(sender, Object).Text = "0"
+                If sender.Text.ToString.Trim.Length = 0 Then sender.Text = "0"
             End If
         End If
     End Sub
@@ -453,10 +453,10 @@ Partial Public Class Frm_Cadastro_Situacao_Subestacao
     Private Sub Txt_Id_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Id.GotFocus
 
         If ibln_control_search Then
-            DirectCast(sender, Object).SelectAll()
+            sender.SelectAll()
             ' Records the code at focus time so LostFocus can tell whether the user changed it.
             ' Non-numeric text counts as 0.
-            idbl_Ctrl_Ids = IIf(IsNumeric(DirectCast(sender, Object).Text), DirectCast(sender, Object).Text, 0)
+            idbl_Ctrl_Ids = IIf(IsNumeric(sender.Text), sender.Text, 0)
         End If
 
     End Sub
@@ -480,7 +480,7 @@ Partial Public Class Frm_Cadastro_Situacao_Subestacao
     Private Sub Other_Fields_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Sigla.GotFocus, Txt_Descricao.GotFocus
 
         If ibln_control_search Then
-            DirectCast(sender, Object).SelectAll()
+            sender.SelectAll()
         End If
 
     End Sub
@@ -488,7 +488,7 @@ Partial Public Class Frm_Cadastro_Situacao_Subestacao
     Private Sub Other_Fields_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Descricao.LostFocus
         ' Reformats the description only on a user focus change, not while a search fills it.
         If ibln_control_search Then
-            DirectCast(sender, Object).Text = Get_First_ToUpper(DirectCast(sender, Object).Text.ToString, False)
+            sender.Text = Get_First_ToUpper(sender.Text.ToString, False)
         End If
     End Sub
     '******************************************************************************************************************************************************************

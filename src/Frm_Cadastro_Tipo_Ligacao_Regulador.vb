@@ -355,7 +355,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         Falcon_Dic.Clas_Objetos.Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Novo.Text, True)
         ' The caption is read after the rule call above, so it reflects the state that call left.
         ' The ampersand is stripped and the text lowercased before the comparison.
-        If (CType(sender, Object).Text.ToString().ToLower.Replace("&", "") <> Falcon_Dic.Clas_Objetos.CO_Rule_New) Then
+        If (sender.Text.ToString().ToLower.Replace("&", "") <> Falcon_Dic.Clas_Objetos.CO_Rule_New) Then
             If Txt_Sigla.Enabled Then
                 Txt_Sigla.Focus()
             End If
@@ -410,7 +410,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         'Gerenciador de Navegação dos ToolBar Localizar, Anterior, Proximo e Ultimo. Optei por um único static para reduzir a Qtidade de Linhas de Códigos. 
         'Só implemendo em pontos estátigo e alteração do Código. 
         '-------------------------------------------------------------------------------------------------
-        Dim istr_Btn_Name As String = CType(sender, Object).Name.ToString().ToLower()
+        Dim istr_Btn_Name As String = sender.Name.ToString().ToLower()
         ' The button is chosen by a substring of its lowercased Name, in this order. Renaming a
         ' button breaks the routing unless the name still contains its constant.
         If istr_Btn_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
@@ -478,16 +478,16 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         '-------------------------------------------------------------------------------------------------
         If ibln_control_search Then
             ' Non-numeric text is treated as 0, so it never triggers a lookup.
-            If IIf(IsNumeric(CType(sender, Object).Text), CType(sender, Object).Text, 0) > 0 Then
+            If IIf(IsNumeric(sender.Text), sender.Text, 0) > 0 Then
                 ' Searches only when the code differs from the one recorded on GotFocus or after
                 ' the last lookup. Tabbing through an unchanged code does not reload the record.
-                If idbl_Ctrl_Ids <> System.Convert.ToDouble(CType(sender, Object).text) Then
-                    Localizar(CType(sender, Object).Text, "")
+                If idbl_Ctrl_Ids <> System.Convert.ToDouble(sender.text) Then
+                    Localizar(sender.Text, "")
                 End If
             Else
-                If (CType(sender, Object).Text.ToString.Trim.Length = 0) Then
+                If (sender.Text.ToString.Trim.Length = 0) Then
                     ' An empty code is reset to "0". Other non-positive text is left as typed.
-                    CType(sender, Object).Text = "0"
+                    sender.Text = "0"
                 End If
             End If
         End If
@@ -498,10 +498,10 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         'SendKeys - Physical Movement in Txt_Id Control
         '-------------------------------------------------------------------------------------------------
         If ibln_control_search Then
-            CType(sender, Object).SelectAll()
+            sender.SelectAll()
             ' Records the code present on entry. Non-numeric text counts as 0, so any positive
             ' code typed afterwards is looked up on exit.
-            idbl_Ctrl_Ids = IIf(IsNumeric(CType(sender, Object).Text), CType(sender, Object).Text, 0)
+            idbl_Ctrl_Ids = IIf(IsNumeric(sender.Text), sender.Text, 0)
         End If
     End Sub
 
@@ -532,7 +532,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         '-------------------------------------------------------------------------------------------------
         If ibln_control_search Then
             ' Skipped while a lookup fills the fields, so text loaded by code is not selected.
-            CType(sender, Object).SelectAll()
+            sender.SelectAll()
         End If
     End Sub
 
@@ -542,7 +542,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         '-------------------------------------------------------------------------------------------------
         If ibln_control_search Then
             ' Skipped during lookups, so loaded descriptions are shown exactly as stored.
-            CType(sender, Object).Text = Falcon_Sup.Mod_Head.Get_First_ToUpper(CType(sender, Object).Text.ToString(), False)
+            sender.Text = Falcon_Sup.Mod_Head.Get_First_ToUpper(sender.Text.ToString(), False)
         End If
     End Sub
 

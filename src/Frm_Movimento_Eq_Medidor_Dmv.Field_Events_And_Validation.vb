@@ -30,7 +30,7 @@ Partial Public Class Frm_Movimento_Eq_Medidor_Dmv
         Dim _text_box As TextBox = Nothing
 
         '-- Pego a própria instancia do botão e localizo a textbox do id para passar parâmetro de preload.
-        For Each _text_box_item As TextBox In Me.Controls.Find(DirectCast(sender, Object).Name.ToString.Replace(CO_Button_Registration, CO_TextBox_Id), True)
+        For Each _text_box_item As TextBox In Me.Controls.Find(sender.Name.ToString.Replace(CO_Button_Registration, CO_TextBox_Id), True)
             If TypeOf _text_box_item Is TextBox Then
                 _text_box = _text_box_item
             End If

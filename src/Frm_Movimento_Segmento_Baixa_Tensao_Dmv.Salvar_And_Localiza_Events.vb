@@ -361,7 +361,7 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
             If e.KeyCode = Keys.F3 Then 'Quando apertar o F3
 
                 e.SuppressKeyPress = True
-                Dim lctl_This_Control() As Control = Me.Controls.Find(CType(sender, Object).Name.ToString.Replace(Falcon_Dic.Clas_Objetos.CO_TextBox_Id, Falcon_Dic.Clas_Objetos.CO_Button_Search), True)
+                Dim lctl_This_Control() As Control = Me.Controls.Find(sender.Name.ToString.Replace(Falcon_Dic.Clas_Objetos.CO_TextBox_Id, Falcon_Dic.Clas_Objetos.CO_Button_Search), True)
 
                 For Each lbot As Button In lctl_This_Control
 
@@ -380,7 +380,7 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
             ElseIf e.KeyCode = Keys.F2 Then
 
                 e.SuppressKeyPress = True
-                Dim lctl_This_Control() As Control = Me.Controls.Find(CType(sender, Object).Name.ToString.Replace(Falcon_Dic.Clas_Objetos.CO_TextBox_Id, Falcon_Dic.Clas_Objetos.CO_Button_Registration), True)
+                Dim lctl_This_Control() As Control = Me.Controls.Find(sender.Name.ToString.Replace(Falcon_Dic.Clas_Objetos.CO_TextBox_Id, Falcon_Dic.Clas_Objetos.CO_Button_Registration), True)
 
                 For Each lbot As Button In lctl_This_Control
 
@@ -414,7 +414,7 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
             If e.KeyCode = Keys.F3 Then 'Quando apertar o F3
 
                 e.SuppressKeyPress = True
-                Dim lctl_This_Control() As Control = Me.Controls.Find(CType(sender, Object).Name.ToString.Replace(Falcon_Dic.Clas_Objetos.CO_TextBox_Id, Falcon_Dic.Clas_Objetos.CO_Button_Search), True)
+                Dim lctl_This_Control() As Control = Me.Controls.Find(sender.Name.ToString.Replace(Falcon_Dic.Clas_Objetos.CO_TextBox_Id, Falcon_Dic.Clas_Objetos.CO_Button_Search), True)
 
                 For Each lbot As Button In lctl_This_Control
 
@@ -432,7 +432,7 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
             ElseIf e.KeyCode = Keys.F2 Then
 
                 e.SuppressKeyPress = True
-                Dim lctl_This_Control() As Control = Me.Controls.Find(CType(sender, Object).Name.ToString.Replace(Falcon_Dic.Clas_Objetos.CO_TextBox_Id, Falcon_Dic.Clas_Objetos.CO_Button_Registration), True)
+                Dim lctl_This_Control() As Control = Me.Controls.Find(sender.Name.ToString.Replace(Falcon_Dic.Clas_Objetos.CO_TextBox_Id, Falcon_Dic.Clas_Objetos.CO_Button_Registration), True)
 
                 For Each lbot As Button In lctl_This_Control
 
