@@ -38,7 +38,7 @@ Partial Public Class Frm_Cadastro_Alimentador
 
         ' Coloque qualquer inicialização após a chamada InitializeComponent().
         'Captura o nome da tabela
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
 
         'Verifica se exite view do form, caso exista assume cmo default no lugar da tabela do form
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -13,7 +13,7 @@ Partial Public Class Frm_Cadastro_Barramento
         Call InitializeComponent()
 
         '    adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' Backticks are stripped before "vw_" is prefixed. For example, a table name of
         ' "`barramento`" gives "`vw_barramento`".
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"

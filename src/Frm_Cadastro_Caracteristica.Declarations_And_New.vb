@@ -62,7 +62,7 @@ Partial Public Class Frm_Cadastro_Caracteristica
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`" 'Alteração 11/12/2017
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`" 'Alteração 11/12/2017
 
         '> Recebe a view referende a tabela principal 
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

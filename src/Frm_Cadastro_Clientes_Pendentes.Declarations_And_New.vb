@@ -122,7 +122,7 @@ Partial Public Class Frm_Cadastro_Clientes_Pendentes
 
         InitializeComponent()
 
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The backticks are stripped before adding the prefix and then put back, so "`abc`"
         ' becomes "`vw_abc`" rather than "`vw_`abc``".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

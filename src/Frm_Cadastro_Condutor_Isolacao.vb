@@ -38,7 +38,7 @@ Partial Public Class Frm_Cadastro_Condutor_Isolacao
 
         ' The table name is taken from the form's Name and wrapped in backquotes. The view name
         ' strips those quotes and adds vw_, so a table `x` gives `vw_x`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name means the table exists without a view. Searches and the field list
         ' then fall back to the table itself.

@@ -42,7 +42,7 @@ Partial Public Class Frm_Cadastro_Conjunto_Medicao
 
         ' Table name is derived from the form's own name and wrapped in backticks for MySQL, so
         ' renaming the form changes the table it addresses.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' Backticks are stripped before adding the prefix so the result is quoted once, e.g. `abc`
         ' becomes `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -40,7 +40,7 @@ Partial Public Class Frm_Cadastro_Distribuidora
 
         ' The table name comes from the form name and is wrapped in backticks. If the normalized
         ' name is t, the table is `t` and the view is `vw_t`.
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' An empty view name means the view does not exist. The field lookup and Localizar then

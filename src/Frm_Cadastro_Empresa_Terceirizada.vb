@@ -26,7 +26,7 @@ Partial Public Class Frm_Cadastro_Empresa_Terceirizada
         'Inicializando o Formulário
         InitializeComponent()
         'Nome da Tabela pode ser o nome do Formulário mais a rotina de normalização do nome 
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         'Define o nome da view padrão
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         'Teste se a View Padrão existe, caso não exista esta view padrão, não a usaremos

@@ -41,7 +41,7 @@ Partial Public Class Frm_Cadastro_Empresa_Usuo_Mutuo
         InitializeComponent()
 
         ' Atribuicoes iniciais das variaveis globais
-        istr_Table_Name = CStr("`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`")
+        istr_Table_Name = CStr("`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`")
         ' The view name is derived from the table name. For example, "`abc`" becomes
         ' "`vw_abc`". If no such view exists, the name is left empty, and searches then fall
         ' back to the table name.

@@ -12,7 +12,7 @@ Partial Public Class Frm_Cadastro_Eq_Compensador_Reativo
 
         ' The name is derived from the form's own Name and wrapped in backticks so it can be
         ' placed straight into SQL text.
-        istr_Table_Name = "`" + Mod_Head.Normalize_Table_Name(Me.Name.ToString) + "`"
+        istr_Table_Name = "`" + Mod_Head.Normalize_Table_Name(Me.Name) + "`"
         ' The backticks are stripped before adding the "vw_" prefix so the result has exactly one
         ' pair of quotes.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

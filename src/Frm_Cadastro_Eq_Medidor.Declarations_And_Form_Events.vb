@@ -32,7 +32,7 @@ Partial Public Class Frm_Cadastro_Eq_Medidor
         ' The table name comes from the form's own name, so renaming the form changes which table
         ' is used. If Normalize_Table_Name returned eq_medidor, this would give `eq_medidor` and
         ' the next line `vw_eq_medidor`.
-        Me.istr_Table_Name = "`" + Normalize_Table_Name(Me.Name.ToString()) + "`"
+        Me.istr_Table_Name = "`" + Normalize_Table_Name(Me.Name) + "`"
         Me.istr_View_Name = "`vw_" + Me.istr_Table_Name.Replace("`", "") + "`"
         ' If the view does not exist, the name is cleared, and Initialize_Controls then falls back
         ' to the table name.

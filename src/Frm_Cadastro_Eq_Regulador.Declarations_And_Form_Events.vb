@@ -35,7 +35,7 @@ Partial Public Class Frm_Cadastro_Eq_Regulador
         Me.InitializeComponent()
 
         ' Initialize Variables
-        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is derived from the table name by stripping the backticks and adding a
         ' prefix. For example, a table name of `abc` gives `vw_abc`.
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"

@@ -18,7 +18,7 @@ Partial Public Class Frm_Cadastro_Eq_Seccionador
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
         ibln_control_search = False
 
-        istr_table_name = "`" + Mod_Head.Normalize_Table_Name(Me.Name.ToString()) + "`"
+        istr_table_name = "`" + Mod_Head.Normalize_Table_Name(Me.Name) + "`"
         ' The backticks are removed before the prefix is added, so a table `abc` gives the view
         ' `vw_abc`.
         istr_view_name = "`vw_" + istr_table_name.Replace("`", "") + "`"

@@ -42,7 +42,7 @@ Partial Public Class Frm_Cadastro_Estrutura_Altura
         InitializeComponent()
         ' Backquoted identifier built from the form name. The view name adds the prefix, so a
         ' table `t` gives the view `vw_t`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name makes Search and Get_Fields_Control fall back to the table.
         If Valid_Table_Exists(istr_View_Name, "") = False Then

@@ -23,7 +23,7 @@ Partial Public Class Frm_Cadastro_Estrutura_Material
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
 
         ' The view name is built from the table name with its backticks removed, e.g. `t` becomes
         ' `vw_t`.

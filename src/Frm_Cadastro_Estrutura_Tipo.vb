@@ -39,7 +39,7 @@ Partial Public Class Frm_Cadastro_Estrutura_Tipo
 
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
         'Adicionado nome da tabela dinamicamente
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name without backticks, prefixed with vw_ and re-quoted. For
         ' example, `abc` gives `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -12,7 +12,7 @@ Partial Public Class Frm_Cadastro_Fabricante
         ibln_control_search = True
         istr_Criterion_Owner = String.Empty
         istr_Method_Exclude_Form_List = String.Empty
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         If Not Mod_Structure_Table.Valid_Table_Exists(istr_View_Name, "") Then istr_View_Name = String.Empty
 

@@ -50,7 +50,7 @@ Partial Public Class Frm_Cadastro_Grandeza_Medida_Eq_Medidor
         InitializeComponent()
 
         ' Recupera o nome da tabela por este sistema de coleta
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         'Aplica o nome da View, se ela existir
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

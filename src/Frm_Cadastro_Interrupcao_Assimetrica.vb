@@ -28,7 +28,7 @@ Partial Public Class Frm_Cadastro_Interrupcao_Assimetrica
 
 
         'Add any initialization after the InitializeComponent() call.
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' Derived from the table name, e.g. "`abc`" gives "`vw_abc`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         'Verificando se a view existe.

@@ -36,7 +36,7 @@ Partial Public Class Frm_Cadastro_Modulo_Corte_Eq_Medidor
         ' The table name comes from the form's Name set in the designer, not from the class name,
         ' so changing that Name changes the table this screen reads and writes. It is wrapped in
         ' backquotes for use in queries.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with a "vw_" prefix, e.g. table `x` gives view `vw_x`.
         ' When no such view exists it is left empty, and searches then read the table directly.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -32,7 +32,7 @@ Partial Public Class Frm_Cadastro_Modulo_Display_Eq_Medidor
         Me.InitializeComponent()
 
         'nome da tabela
-        istr_Table_Name = CStr("`" & Normalize_Table_Name(Me.Name.ToString) & "`")
+        istr_Table_Name = CStr("`" & Normalize_Table_Name(Me.Name) & "`")
         'verificar se views existe.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name means there is no view, so Initialize_Controls and Localizar read

@@ -30,7 +30,7 @@ Partial Public Class Frm_Cadastro_Pat
         InitializeComponent()
 
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with the backticks stripped and "vw_" prepended; "`x`"
         ' gives "`vw_x`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -759,11 +759,11 @@ Partial Public Class Frm_Cadastro_Pat
         Dim strCriterio As String = String.Empty
 
         'Montando o criterio de busca
-        strCriterio = Mod_Criterios.Get_Criterion_Sub_Table_Dependecy(Me, Mod_Head.Normalize_Table_Name(Dwg_Pat_Det.Name.ToString), False, True)
+        strCriterio = Mod_Criterios.Get_Criterion_Sub_Table_Dependecy(Me, Mod_Head.Normalize_Table_Name(Dwg_Pat_Det.Name), False, True)
 
         ' The grid's name, normalized, is used as the detail table name. The criterion is built
         ' from the form's current field values.
-        Mod_DataGrid.Load_Sub_Tables_DataGridView(Mod_Head.Normalize_Table_Name(Dwg_Pat_Det.Name.ToString), {Dwg_Pat_Det}, strCriterio, "", False, Nothing, "", False, -1, False)
+        Mod_DataGrid.Load_Sub_Tables_DataGridView(Mod_Head.Normalize_Table_Name(Dwg_Pat_Det.Name), {Dwg_Pat_Det}, strCriterio, "", False, Nothing, "", False, -1, False)
 
     End Sub
 #End Region

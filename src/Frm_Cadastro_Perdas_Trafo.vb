@@ -36,7 +36,7 @@ Partial Public Class Frm_Cadastro_Perdas_Trafo
         ' Add any initialization after the InitializeComponent() call.
 
         'Inicializa as variáveis de tabela
-        istr_Table_Name = "`" + Normalize_Table_Name(Me.Name.ToString) + "`"
+        istr_Table_Name = "`" + Normalize_Table_Name(Me.Name) + "`"
         ' For a table name `t` this gives `vw_t`. The backticks are stripped before adding the
         ' prefix so they are not doubled.
         istr_View_Name = "`vw_" + istr_Table_Name.Replace("`", "") + "`"

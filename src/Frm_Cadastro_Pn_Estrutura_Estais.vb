@@ -17,7 +17,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Estais
         ' The table name is wrapped in backticks and the view name is derived from it. For
         ' example, a normalized name abc gives `abc` and `vw_abc`. The view name is cleared when
         ' no such view exists.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         If Falcon_Dic.Mod_Structure_Table.Valid_Table_Exists(istr_View_Name, "") = False Then
             istr_View_Name = String.Empty

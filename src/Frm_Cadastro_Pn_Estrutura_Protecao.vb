@@ -58,7 +58,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Protecao
         Me.InitializeComponent()
 
         '* Retorna o nome da table
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         '* Retorna o nome da view
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 

@@ -17,7 +17,7 @@ Partial Public Class Frm_Cadastro_Pn_Grupo_Estruturas
         InitializeComponent()
 
         'Define qual o nome da tabela do banco baseado no nome do formulário. O nome da tabela sempre será especificado ``
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
 
         'Define qual o nome da view do banco baseado no nome da tabela. O nome da view sempre será especificado ``
         istr_View_Name = String.Concat("`vw_", istr_Table_Name.Replace("`", ""), "`")

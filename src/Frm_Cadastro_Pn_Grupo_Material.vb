@@ -48,7 +48,7 @@ Partial Public Class Frm_Cadastro_Pn_Grupo_Material
         '
         ' Define o nome da tabela
         '
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         '
         ' Define o nome da view

@@ -54,7 +54,7 @@ Partial Public Class Frm_Cadastro_Pn_Unidade_Material
         Me.InitializeComponent()
 
         'Parametros iniciais do formulário. - Nao mexer
-        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with "vw_" in front, quoted again. For example, `t`
         ' gives `vw_t`.
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"

@@ -47,7 +47,7 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel
 
         ' The table name is taken from the form's own name and wrapped in backticks. Code further
         ' down strips them again wherever a bare name is needed.
-        istr_table_name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_table_name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         ' The view name is built from the bare table name, e.g. `x` gives `vw_x`.
         istr_view_name = "`vw_" & istr_table_name.Replace("`", "") & "`"

@@ -59,14 +59,14 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel
         ' Given an Id, the structures grid is loaded first, then its material/characteristic grid
         ' for the same point.
         If Id > 0 Then
-            str_criterion = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Ponto_Notavel_Estruturas.Name.ToString))
+            str_criterion = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Ponto_Notavel_Estruturas.Name))
 
-            Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Ponto_Notavel_Estruturas.Name.ToString), New DataGridView() {Dwg_Ponto_Notavel_Estruturas}, str_criterion)
+            Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Ponto_Notavel_Estruturas.Name), New DataGridView() {Dwg_Ponto_Notavel_Estruturas}, str_criterion)
 
             Load_Dwg_Dwg_Pn_Estruturas_Mat_Car(Id)
         Else
             If idbl_ctrl_ids > 0 Then
-                Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Ponto_Notavel_Estruturas.Name.ToString), New DataGridView() {Dwg_Ponto_Notavel_Estruturas}, Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Ponto_Notavel_Estruturas.Name.ToString)))
+                Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Ponto_Notavel_Estruturas.Name), New DataGridView() {Dwg_Ponto_Notavel_Estruturas}, Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Ponto_Notavel_Estruturas.Name)))
 
                 Load_Dwg_Dwg_Pn_Estruturas_Mat_Car()
             End If
@@ -76,12 +76,12 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel
         Dim str_criterion As String = String.Empty
 
         If Id > 0 Then
-            str_criterion = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Ponto_Notavel_Usuo_Mutuo.Name.ToString))
+            str_criterion = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Ponto_Notavel_Usuo_Mutuo.Name))
 
-            Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Ponto_Notavel_Usuo_Mutuo.Name.ToString), New DataGridView() {Dwg_Ponto_Notavel_Usuo_Mutuo}, str_criterion)
+            Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Ponto_Notavel_Usuo_Mutuo.Name), New DataGridView() {Dwg_Ponto_Notavel_Usuo_Mutuo}, str_criterion)
         Else
             If idbl_ctrl_ids > 0 Then
-                Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Ponto_Notavel_Usuo_Mutuo.Name.ToString), New DataGridView() {Dwg_Ponto_Notavel_Usuo_Mutuo}, Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Ponto_Notavel_Usuo_Mutuo.Name.ToString)))
+                Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Ponto_Notavel_Usuo_Mutuo.Name), New DataGridView() {Dwg_Ponto_Notavel_Usuo_Mutuo}, Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Ponto_Notavel_Usuo_Mutuo.Name)))
             End If
         End If
     End Sub
@@ -89,12 +89,12 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel
         Dim str_criterion As String = String.Empty
 
         If Id > 0 Then
-            str_criterion = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Ponto_Notavel_Protecoes.Name.ToString))
+            str_criterion = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Ponto_Notavel_Protecoes.Name))
 
-            Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Ponto_Notavel_Protecoes.Name.ToString), New DataGridView() {Dwg_Ponto_Notavel_Protecoes}, str_criterion)
+            Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Ponto_Notavel_Protecoes.Name), New DataGridView() {Dwg_Ponto_Notavel_Protecoes}, str_criterion)
         Else
             If idbl_ctrl_ids > 0 Then
-                Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Ponto_Notavel_Protecoes.Name.ToString), New DataGridView() {Dwg_Ponto_Notavel_Protecoes}, Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Ponto_Notavel_Protecoes.Name.ToString)))
+                Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Ponto_Notavel_Protecoes.Name), New DataGridView() {Dwg_Ponto_Notavel_Protecoes}, Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Ponto_Notavel_Protecoes.Name)))
             End If
         End If
     End Sub
@@ -104,11 +104,11 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel
     ''' </summary>
     Private Sub Load_Dwg_Dwg_Pn_Estruturas_Mat_Car(Optional ByVal Id As Double = 0)
         If Id > 0 Then
-            Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Pn_Estruturas_Mat_Car.Name.ToString), New DataGridView() {Dwg_Pn_Estruturas_Mat_Car},
+            Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Pn_Estruturas_Mat_Car.Name), New DataGridView() {Dwg_Pn_Estruturas_Mat_Car},
                                          Clas_Objetos.CO_Criterion_Notable_Point_Structure_Material_Character(CLng(IIf(IsNumeric(Txt_Id_Caracteristica.Text), Txt_Id_Caracteristica.Text, 0)), CLng(Id)))
         Else
             If idbl_ctrl_ids > 0 Then
-                Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Pn_Estruturas_Mat_Car.Name.ToString), New DataGridView() {Dwg_Pn_Estruturas_Mat_Car},
+                Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Pn_Estruturas_Mat_Car.Name), New DataGridView() {Dwg_Pn_Estruturas_Mat_Car},
                                              Clas_Objetos.CO_Criterion_Notable_Point_Structure_Material_Character(CLng(IIf(IsNumeric(Txt_Id_Caracteristica.Text), Txt_Id_Caracteristica.Text, 0)),
                                                                                                          CLng(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))))
             End If
@@ -118,12 +118,12 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel
         Dim str_criterion As String = String.Empty
 
         If Id > 0 Then
-            str_criterion = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Ponto_Notavel_Rel.Name.ToString))
+            str_criterion = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Ponto_Notavel_Rel.Name))
 
-            Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Ponto_Notavel_Rel.Name.ToString), New DataGridView() {Dwg_Ponto_Notavel_Rel}, str_criterion, "", False)
+            Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Ponto_Notavel_Rel.Name), New DataGridView() {Dwg_Ponto_Notavel_Rel}, str_criterion, "", False)
         Else
             If idbl_ctrl_ids > 0 Then
-                Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Ponto_Notavel_Rel.Name.ToString), New DataGridView() {Dwg_Ponto_Notavel_Rel}, Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Ponto_Notavel_Rel.Name.ToString)), "", False)
+                Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Ponto_Notavel_Rel.Name), New DataGridView() {Dwg_Ponto_Notavel_Rel}, Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Ponto_Notavel_Rel.Name)), "", False)
             End If
         End If
     End Sub

@@ -23,7 +23,7 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel_Protecoes
         InitializeComponent()
         ' Names are wrapped in backticks, and the view is the table name prefixed with vw_.
         ' For example, if the normalized name is x, the table is `x` and the view is `vw_x`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name makes Initialize_Controls fall back to the table.
         If Not Valid_Table_Exists(istr_View_Name) Then istr_View_Name = String.Empty

@@ -24,7 +24,7 @@ Partial Public Class Frm_Cadastro_Posicao_Conjunto_Medicao
         InitializeComponent()
 
         'obtém nome da tabela a partir do nome do formulário permitindo assim camuflar o nome da tabela
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         'sensição de View, onde o nome da mesma é determinaod por ´vw_´ seguido do nome da tabela sem os `  exemplo ´vw_Nome_tabela`
         istr_View_Name = "`" & "vw_" & istr_Table_Name.Replace("`", "") & "`"

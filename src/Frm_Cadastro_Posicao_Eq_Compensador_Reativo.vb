@@ -20,7 +20,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Compensador_Reativo
         InitializeComponent()
         ' The table name comes from the form's Name and is quoted in backticks. Its view is the
         ' same name prefixed with vw_; for example, `X` gives `vw_X`.
-        istr_Table_Name = "`" & Normalize_Table_Name(MyBase.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(MyBase.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' When no such view exists, the name is blanked and both searches and the field list fall
         ' back to the table.

@@ -64,7 +64,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Regulador
         '**Não apagar ou mover esta chamada de método**
 
         '***** Definição de Nomes 
-        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the table name with its backticks stripped. For example,
         ' "`abc`" becomes "`vw_abc`".
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"

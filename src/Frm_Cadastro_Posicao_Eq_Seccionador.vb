@@ -20,7 +20,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Seccionador
         ' The table name comes from the form name and is wrapped in backticks. The view name
         ' strips them and adds "vw_". For example, if Normalize_Table_Name returns "abc", the
         ' table is "`abc`" and the view is "`vw_abc`".
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
 

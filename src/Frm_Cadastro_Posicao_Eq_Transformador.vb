@@ -45,7 +45,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Transformador
         InitializeComponent()
         '
         'Guarda o nome da tabela a ser trabalhada no cadastro
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         '
         'Nome da View para a pesquisa de campo
         '

@@ -30,7 +30,7 @@ Partial Public Class Frm_Cadastro_Posicao_Ponto_Iluminacao
         ' Esta chamada é exigida pelo Windows Form Designer.
         InitializeComponent()
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' Derived from the table name without backticks, e.g. table `t` gives view `vw_t`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name makes Initialize_Controls and Localizar fall back to the table.

@@ -44,7 +44,7 @@ Partial Public Class Frm_Cadastro_Posicao_Un_Consumidor
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        istr_Table_Name = "`" & Global.Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Global.Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' Strips the backticks and re-wraps with the prefix, so "`abc`" becomes "`vw_abc`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         'Verifica se existe esta view, caso não tenha deixa vazio

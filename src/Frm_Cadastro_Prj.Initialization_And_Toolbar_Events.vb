@@ -31,7 +31,7 @@ Partial Public Class Frm_Cadastro_Prj
         'já os relacioanmento de muitos com muitos são tradadas nas forms que as completam.
         Me.InitializeComponent()
         'Identifica a tabela relacionada a esta forma cadastrada na base de dados.
-        Me.istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         'Define uma view (vw_nome_tabela) ara recuperar os campos e suas informações relacionadas.
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"
         'Caso não exista, invalida a declaração que ela existe.

@@ -174,7 +174,7 @@ Partial Public Class Frm_Cadastro_Prj
 
         ' The grid name is normalized into the table name, so the control's name must match its
         ' table.
-        Cls_Sql = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Prj_Ponto_Notavel.Name.ToString), True, True)
+        Cls_Sql = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Prj_Ponto_Notavel.Name), True, True)
 
         ' With an empty dependency criterion, the filter is only "`ativo` = 1". Otherwise the
         ' condition is joined with AND.
@@ -186,7 +186,7 @@ Partial Public Class Frm_Cadastro_Prj
         ' the form.
         If idbl_Ctrl_Ids > 0 Or Id_Project > 0 Then
 
-            Call Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Prj_Ponto_Notavel.Name.ToString), _
+            Call Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Prj_Ponto_Notavel.Name), _
                                               New DataGridView() {Dwg_Prj_Ponto_Notavel}, _
                                               Cls_Sql, "", False, Nothing, Integracao.BD_Falcon, False, Mod_Search_Setting.SS_Visible_Grid, False)
 
@@ -202,7 +202,7 @@ Partial Public Class Frm_Cadastro_Prj
 
         Dim Cls_Sql As String = String.Empty
 
-        Cls_Sql = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Prj_Eq_Seccionador.Name.ToString), True, True)
+        Cls_Sql = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Prj_Eq_Seccionador.Name), True, True)
 
         Cls_Sql &= IIf(Cls_Sql.Trim.Length > 0, " AND ", "") & _
                      "`ativo` = 1"
@@ -210,7 +210,7 @@ Partial Public Class Frm_Cadastro_Prj
 
         If idbl_Ctrl_Ids > 0 Or Id_Project > 0 Then
 
-            Call Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Prj_Eq_Seccionador.Name.ToString), _
+            Call Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Prj_Eq_Seccionador.Name), _
                                               New DataGridView() {Dwg_Prj_Eq_Seccionador}, _
                                               Cls_Sql, "", False, Nothing, Integracao.BD_Falcon, False, Mod_Search_Setting.SS_Visible_Grid, False)
 
@@ -225,7 +225,7 @@ Partial Public Class Frm_Cadastro_Prj
 
         Dim Cls_Sql As String = String.Empty
 
-        Cls_Sql = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Prj_Segmento_Media_Tensao.Name.ToString), True, True)
+        Cls_Sql = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Prj_Segmento_Media_Tensao.Name), True, True)
 
         Cls_Sql &= IIf(Cls_Sql.Trim.Length > 0, " AND ", "") & _
                      "`ativo` = 1"
@@ -233,7 +233,7 @@ Partial Public Class Frm_Cadastro_Prj
 
         If idbl_Ctrl_Ids > 0 Or Id_Project > 0 Then
 
-            Call Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Prj_Segmento_Media_Tensao.Name.ToString), _
+            Call Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Prj_Segmento_Media_Tensao.Name), _
                                               New DataGridView() {Dwg_Prj_Segmento_Media_Tensao}, _
                                               Cls_Sql, "", False, Nothing, Integracao.BD_Falcon, False, Mod_Search_Setting.SS_Visible_Grid, False)
 
@@ -248,7 +248,7 @@ Partial Public Class Frm_Cadastro_Prj
 
         Dim Cls_Sql As String = String.Empty
 
-        Cls_Sql = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Prj_Eq_Transformador.Name.ToString), True, True)
+        Cls_Sql = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Prj_Eq_Transformador.Name), True, True)
 
         Cls_Sql &= IIf(Cls_Sql.Trim.Length > 0, " AND ", "") & _
                      "`ativo` = 1"
@@ -256,7 +256,7 @@ Partial Public Class Frm_Cadastro_Prj
 
         If idbl_Ctrl_Ids > 0 Or Id_Project > 0 Then
 
-            Call Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Prj_Eq_Transformador.Name.ToString), _
+            Call Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Prj_Eq_Transformador.Name), _
                                               New DataGridView() {Dwg_Prj_Eq_Transformador}, _
                                               Cls_Sql, "", False, Nothing, Integracao.BD_Falcon, False, Mod_Search_Setting.SS_Visible_Grid, False)
 
@@ -271,7 +271,7 @@ Partial Public Class Frm_Cadastro_Prj
 
         Dim Cls_Sql As String = String.Empty
 
-        Cls_Sql = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Prj_Segmento_Baixa_Tensao.Name.ToString), True, True)
+        Cls_Sql = Get_Criterion_Sub_Table_Dependecy(Me, Normalize_Table_Name(Dwg_Prj_Segmento_Baixa_Tensao.Name), True, True)
 
         Cls_Sql &= IIf(Cls_Sql.Trim.Length > 0, " AND ", "") & _
                      "`ativo` = 1"
@@ -279,7 +279,7 @@ Partial Public Class Frm_Cadastro_Prj
 
         If idbl_Ctrl_Ids > 0 Or Id_Project > 0 Then
 
-            Call Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Prj_Segmento_Baixa_Tensao.Name.ToString), _
+            Call Load_Sub_Tables_DataGridView(Normalize_Table_Name(Dwg_Prj_Segmento_Baixa_Tensao.Name), _
                                               New DataGridView() {Dwg_Prj_Segmento_Baixa_Tensao}, _
                                               Cls_Sql, "", False, Nothing, Integracao.BD_Falcon, False, Mod_Search_Setting.SS_Visible_Grid, False)
 

@@ -37,7 +37,7 @@ Partial Public Class Frm_Cadastro_Projeto_Est
         InitializeComponent()
 
         ' Table name is taken from the form name and wrapped in backticks.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' Backticks are stripped before adding the prefix, so quotes do not nest. For example,
         ' `abc` becomes `vw_abc`.
         istr_View_Name = "`" & "vw_" & istr_Table_Name.Replace("`", "") & "`"

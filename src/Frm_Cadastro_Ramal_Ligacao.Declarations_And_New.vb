@@ -26,7 +26,7 @@ Partial Public Class Frm_Cadastro_Ramal_Ligacao
         InitializeComponent()
 
         'Obtem o nome da tabela e view que serão usadas no form
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
 
         ' The view name is the table name with its backticks stripped, prefixed with "vw_" and
         ' quoted again, so a table name of `ramal_ligacao` gives `vw_ramal_ligacao`.

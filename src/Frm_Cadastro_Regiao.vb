@@ -31,7 +31,7 @@ Partial Public Class Frm_Cadastro_Regiao
 
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
 
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name without backticks, prefixed "vw_". If no such view
         ' exists it is cleared, and searches fall back to the table.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -74,7 +74,7 @@ Partial Public Class Frm_Cadastro_Relacao_Potencia
 
         ' Wrapped in backticks for use in SQL text. The view name derives from it, e.g. `abc`
         ' gives `vw_abc`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 

@@ -30,7 +30,7 @@ Partial Public Class Frm_Cadastro_Relacao_Transformacao
         InitializeComponent()
 
         'verificações e inicializações de variáveis e objetos
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with a vw_ prefix, e.g. `x` becomes `vw_x`. It is
         ' blanked when the view does not exist, and reads then go to the table.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -19,7 +19,7 @@ Partial Public Class Frm_Cadastro_Segmento_Baixa_Tensao
         Me.ibln_control_search = False
         ' Table name is the normalized form name in backticks; the view name adds a "vw_" prefix,
         ' so a table `x` gives the view `vw_x`.
-        Me.istr_table_name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_table_name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         Me.istr_view_name = "`vw_" & Me.istr_table_name.Replace("`", "") & "`"
         ' An empty view name means the table is used instead; Initialize_Controls relies on this.
         If Not Falcon_Dic.Mod_Structure_Table.Valid_Table_Exists(Me.istr_view_name, "") Then

@@ -30,7 +30,7 @@ Partial Public Class Frm_Cadastro_Segmento_Condutor
 
         ' The table name comes from the form's own name, wrapped in backticks; renaming the form
         ' changes which table is used.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' Backticks are stripped before adding the "vw_" prefix, so "`x`" becomes "`vw_x`" and not
         ' "`vw_`x``".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -34,7 +34,7 @@ Partial Public Class Frm_Cadastro_Segmento_Condutor_Iso
         InitializeComponent()
         '  Adicione qualquer inicialização após a chamada de InitializeComponent().
         'Normaliza nome da Tabela
-        istr_Table_Name = "`" + Normalize_Table_Name(Me.Name.ToString) + "`"
+        istr_Table_Name = "`" + Normalize_Table_Name(Me.Name) + "`"
         istr_View_Name = "`vw_" + istr_Table_Name.Replace("`", "") + "`"
         'Verifica Se view Existe
         If Not Valid_Table_Exists(istr_View_Name) Then

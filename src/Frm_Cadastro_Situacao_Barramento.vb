@@ -26,7 +26,7 @@ Partial Public Class Frm_Cadastro_Situacao_Barramento
         InitializeComponent()
 
         '*****************************************************************************************
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         '*****************************************************************************************
 
         '*****************************************************************************************

@@ -22,7 +22,7 @@ Partial Public Class Frm_Cadastro_Situacao_Conjunto_Medicao
         ' Must run first, because Me.Name used below is assigned inside InitializeComponent.
         Call InitializeComponent()
 
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name without backticks and with a vw_ prefix, e.g. table
         ' `abc` gives view `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

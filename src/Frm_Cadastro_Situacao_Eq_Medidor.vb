@@ -11,7 +11,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Medidor
         InitializeComponent()
 
         'Inicicalizando a estrutura da tabela
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' Strips and re-adds the backticks around the view name, for example a table `abc` gives
         ' `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

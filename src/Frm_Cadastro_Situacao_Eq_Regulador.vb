@@ -17,7 +17,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Regulador
         Me.InitializeComponent()
 
         'Inicializa o nome da tabela correta, vinculada ao formulário
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         'Inicializa o nome da view, se existir campos a mais, vindos de outras tabelas
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         'Valida se a tabela existe, se não, não existe nada a procurar

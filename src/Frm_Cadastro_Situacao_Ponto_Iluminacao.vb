@@ -39,7 +39,7 @@ Partial Public Class Frm_Cadastro_Situacao_Ponto_Iluminacao
 
         ' Add any initialization after the InitializeComponent() call.
 
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the table name with its backticks removed and then wrapped
         ' again. For example, a table name of `x` gives `vw_x`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

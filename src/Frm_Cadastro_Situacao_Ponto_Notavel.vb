@@ -40,7 +40,7 @@ Partial Public Class Frm_Cadastro_Situacao_Ponto_Notavel
         'Esta chamada é exigida pelo designer.
         InitializeComponent()
         'Adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = String.Concat("`", Mod_Head.Normalize_Table_Name(Me.Name.ToString), "`")
+        istr_Table_Name = String.Concat("`", Mod_Head.Normalize_Table_Name(Me.Name), "`")
         istr_View_Name = String.Concat("`vw_", istr_Table_Name.Replace("`", ""), "`")
         ' With no such view, the name is left empty, and searches and field mapping fall back to
         ' the table.

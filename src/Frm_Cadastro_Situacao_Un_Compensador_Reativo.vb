@@ -38,7 +38,7 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Compensador_Reativo
         ' The table name is built from the form's Name, so renaming the form changes which table
         ' every save, search, delete and print uses. It is wrapped in backticks because the later
         ' calls receive it as written here.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with its backticks stripped, prefixed with "vw_" and
         ' quoted again. For example, "`abc`" becomes "`vw_abc`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

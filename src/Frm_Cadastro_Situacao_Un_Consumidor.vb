@@ -29,7 +29,7 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Consumidor
 
         ' Backtick-quoted table name. The view name below is the same name with "vw_" in front,
         ' e.g. `abc` gives `vw_abc`.
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' An empty view name means "use the table". Initialize_Controls and Localizar both fall

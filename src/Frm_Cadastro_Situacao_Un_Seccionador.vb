@@ -20,7 +20,7 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Seccionador
         InitializeComponent()
 
         ' Adicione qualquer inicialização depois da chamada a InitializeComponent().
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name makes reads fall back to the table (see Initialize_Controls and
         ' Localizar).

@@ -28,7 +28,7 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Transformador
 
         ' The backtick-quoted name is used for saves and deletes. The view name strips the
         ' backticks and adds "vw_", so a table `abc` gives the view `vw_abc`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         'Se existir a visão utilizaremos esta visão para pesquisa

@@ -38,7 +38,7 @@ Partial Public Class Frm_Cadastro_Subestacao
         '------------------------------------------------------------------------
 
         'Nomes padrões de tabela e de view
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the table name: the backticks are stripped and re-added
         ' around a "vw_" prefix. For example, `abc` gives `vw_abc`. If no such view exists, the
         ' name is cleared and the table name is used instead.

@@ -56,7 +56,7 @@ Partial Public Class Frm_Cadastro_Tipo_Barramento
         InitializeComponent()
 
         ' Define o Nome da Tabela.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
 
         ' Define o Nome da View Básica do Sistema.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -53,7 +53,7 @@ Partial Public Class Frm_Cadastro_Tipo_Bitola_Condutor
         InitializeComponent()
 
         ' Inicialize quaisquer inicializações após o InitializeComponent().
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' Example: if the table name is `abc`, the view name becomes `vw_abc`. The backticks are
         ' stripped first so they appear only around the whole view name.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`" ' remove todas as crase para colocar apenas no nome da view

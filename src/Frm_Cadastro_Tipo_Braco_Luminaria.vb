@@ -36,7 +36,7 @@ Partial Public Class Frm_Cadastro_Tipo_Braco_Luminaria
         InitializeComponent()
 
         'Adicione quaisquer inicializações após a chamada a InitializeComponent().
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' Derived from the table name. For example, `abc` gives `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 

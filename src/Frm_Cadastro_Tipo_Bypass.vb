@@ -71,7 +71,7 @@ Partial Public Class Frm_Cadastro_Tipo_Bypass
         InitializeComponent()
 
         'Indicação do nome desta tabela
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         'Indicação do nome da view desta tabela
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -49,7 +49,7 @@ Partial Public Class Frm_Cadastro_Tipo_Capacidade_Elo_Fusivel
         InitializeComponent()
 
         '< Obtendo o Nome da Tabela referendo ao Formulário. >
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         '< Obtendo o Nome da View por meio do Nome da Tabela referendo ao Formulário. >
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -69,7 +69,7 @@ Partial Public Class Frm_Cadastro_Tipo_Capacidade_Interrupcao
         InitializeComponent()
 
         ' Define o nome da Tabela Principal e no View se houver
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the bare table name and wrapped in backticks again. A table
         ' `abc` gives `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -30,7 +30,7 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Exatidao
         'Adiciona os parâmetros de chamada do formluário
         'Atribui os valores do controle, caso venha de uma pesquisa
 
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         'view
         istr_View_Name = "`" & "vw_" & istr_Table_Name.Replace("`", "") & "`"
 

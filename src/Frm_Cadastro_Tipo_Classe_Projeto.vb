@@ -31,7 +31,7 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Projeto
         ' The table name is kept wrapped in backticks for use in queries, and the view name is
         ' built from it without them. If the normalized name were tipo_classe_projeto, the table
         ' would be `tipo_classe_projeto` and the view `vw_tipo_classe_projeto`.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' With no such view, the name is cleared, so Initialize_Controls and Localizar fall back

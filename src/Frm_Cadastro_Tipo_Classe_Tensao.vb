@@ -27,7 +27,7 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Tensao
         InitializeComponent()
         ' The table name comes from the form name in backticks. The view name strips them and
         ' re-wraps with a "vw_" prefix.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name makes Initialize_Controls and Localizar fall back to the table.
         If Not Valid_Table_Exists(istr_View_Name, "") Then istr_View_Name = String.Empty

@@ -17,7 +17,7 @@ Partial Public Class Frm_Cadastro_Tipo_Compensador_Reativo
 
         ' The table name comes from the form name and is wrapped in backquotes. If
         ' Normalize_Table_Name returned abc, the table would be `abc` and the view `vw_abc`.
-        istr_Table_Name = ("`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`")
+        istr_Table_Name = ("`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`")
         istr_View_Name = ("`vw_" & istr_Table_Name.Replace("`", "") & "`")
         ' When the view does not exist the name is cleared, so searches and field mapping fall
         ' back to the table.

@@ -15,7 +15,7 @@ Partial Public Class Frm_Cadastro_Tipo_Composicao_Isoladores
         InitializeComponent()
         ' The table name comes from the form's Name, so renaming the form changes which table
         ' every save, lookup, exclude and print uses.
-        Me.istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view is named "vw_" plus the bare table name, so if the table is `x` the view is
         ' `vw_x`. It is cleared when it does not exist, and lookups then read the table itself.
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"

@@ -33,7 +33,7 @@ Partial Public Class Frm_Cadastro_Tipo_Comunicacao_Eq_Medidor
         ' The table name comes from the form's Name and is wrapped in backticks. The view name is
         ' "vw_" plus the bare table name, also in backticks. For example, a table of `abc` gives a
         ' view of `vw_abc`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' If the view does not exist, istr_View_Name is left empty, and every later lookup falls
         ' back to the table.

@@ -41,7 +41,7 @@ Partial Public Class Frm_Cadastro_Tipo_Comutacao
 
         Me.istr_Method_Exclude_Form_List = Method_Exclude_Form_List
         Me.istr_Criterion_Owner = Criterion_Owner
-        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' Built from the table name with its backticks removed; for example "`abc`" gives
         ' "`vw_abc`".
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"

@@ -33,7 +33,7 @@ Partial Public Class Frm_Cadastro_Tipo_Condutor
         'Chama o metodo do designer para inicializar os componentes
         InitializeComponent()
         'Pré-Define o nome da tabela deste formulario
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         'Pré-Define o nome da VIEW da tabela deste formulario
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         'Valida se a VIEW existe

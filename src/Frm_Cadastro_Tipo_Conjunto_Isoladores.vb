@@ -25,7 +25,7 @@ Partial Public Class Frm_Cadastro_Tipo_Conjunto_Isoladores
         ' Esta chamada é requerida pelo designer.
         InitializeComponent()
         ' Adicione qualquer inicialização depois da chamada a InitializeComponent().
-        istr_Table_Name = "`" + Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString()) + "`"
+        istr_Table_Name = "`" + Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) + "`"
         ' Example: a table name of `abc` gives a view name of `vw_abc`. The backticks are removed
         ' before the prefix is added and put back around the result.
         istr_View_Name = "`vw_" + (istr_Table_Name.Replace("`", "")) + "`"

@@ -44,7 +44,7 @@ Partial Public Class Frm_Cadastro_Tipo_Conjunto_Medicao
 
         ' The table name comes from the form's Name, so renaming the form changes the table used.
         ' The backticks are part of the stored value.
-        Me.istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"                                'Passa para a variável o nome da tabela recebida pelo nome do formulário
+        Me.istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"                                'Passa para a variável o nome da tabela recebida pelo nome do formulário
         ' Strips the backticks before adding the prefix. A table value of `abc` gives `vw_abc`.
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"                                          'Caso a View tenha um padrão de acrescentar um "vw_" antes do nome, ele já estará aqui em cima
         ' An empty view name is the signal used later to fall back to the table name.

@@ -45,7 +45,7 @@ Partial Public Class Frm_Cadastro_Tipo_Controle_Iluminacao
         '-------------------------------------------------------------------------------------
         'Inicializa variaveis padrões
         '--------------------------------------------------------------------------------------
-        istr_Table_Name = "`" + Normalize_Table_Name(Me.Name.ToString) + "`"
+        istr_Table_Name = "`" + Normalize_Table_Name(Me.Name) + "`"
         ' View name is derived from the table name. If Normalize_Table_Name returns abc, the table
         ' is `abc` and the view is `vw_abc`.
         istr_View_Name = "`vw_" + istr_Table_Name.Replace("`", "") + "`"

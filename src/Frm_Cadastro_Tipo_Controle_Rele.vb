@@ -28,7 +28,7 @@ Partial Public Class Frm_Cadastro_Tipo_Controle_Rele
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with its backticks removed, prefixed with "vw_" and
         ' quoted again. For example, a table `t` gives `vw_t`.
         istr_View_Name = "`" & "vw_" & Replace(istr_Table_Name, "`", "") & "`"

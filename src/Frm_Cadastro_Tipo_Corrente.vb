@@ -61,7 +61,7 @@ Partial Public Class Frm_Cadastro_Tipo_Corrente
 
         ' The table name is wrapped in backticks. The view name is the same name with a "vw_"
         ' prefix.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' When the view does not exist, the name is cleared, and every lookup falls back to the
         ' table.

@@ -31,7 +31,7 @@ Partial Public Class Frm_Cadastro_Tipo_Custos
         InitializeComponent()
 
         ' Inclua qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' An empty view name makes the searches use the table instead.

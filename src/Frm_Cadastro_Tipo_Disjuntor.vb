@@ -23,7 +23,7 @@ Partial Public Class Frm_Cadastro_Tipo_Disjuntor
 
         ' The table name comes from the form's Name and is wrapped in backquotes. The view name is
         ' "vw_" plus the bare table name, so table `x` gives view `vw_x`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`" & "vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' With no such view, istr_View_Name is empty, and every later lookup falls back to the

@@ -34,7 +34,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Compensador_Reativo
         InitializeComponent()
 
         'Obtendo Nome da tabela com o método do Nome do formulário
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name comes from the table name with the backticks stripped and "vw_" prefixed.
         ' For example, `abc` gives `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

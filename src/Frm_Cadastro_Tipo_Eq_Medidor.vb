@@ -36,7 +36,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Medidor
         InitializeComponent()
 
         'Coloca a tabela associada à este form, com as crases
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
 
         'Obtêm o nome da view se ela existir
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -25,7 +25,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Movimento
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
 
         '1 Variable used as the basis for filling of controls
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         'Variable used to obtain data control
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -22,7 +22,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Partida_Iluminacao
         InitializeComponent()
         ' The table name is wrapped in backquotes; the view name is built from it, e.g. "`x`"
         ' gives "`vw_x`".
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name makes Initialize_Controls and Localizar fall back to the table.
         If Not Valid_Table_Exists(istr_View_Name, "") Then

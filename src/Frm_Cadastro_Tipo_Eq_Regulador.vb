@@ -58,7 +58,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Regulador
 
         '   Carrega a Variavel com o Nome da Tabela Principal deste Formulario
         '
-        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         '
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"

@@ -19,7 +19,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Seccionador
         InitializeComponent()
 
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is derived from the table name with the backticks stripped, so a table
         ' `abc` gives the view `vw_abc`. Reads go to the view when it exists.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

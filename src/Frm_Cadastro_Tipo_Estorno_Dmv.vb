@@ -26,7 +26,7 @@ Partial Public Class Frm_Cadastro_Tipo_Estorno_Dmv
 
         ' The name is wrapped in backticks for use in queries. If Normalize_Table_Name returns
         ' "abc", the table is "`abc`" and the view is "`vw_abc`".
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' An empty view name makes the lookups below fall back to the table.

@@ -45,7 +45,7 @@ Partial Public Class Frm_Cadastro_Tipo_Fase_Conexao
         InitializeComponent()
 
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = "`" + Falcon_Sup.Mod_Head.Normalize_Table_Name(MyBase.Name.ToString) + "`"
+        istr_Table_Name = "`" + Falcon_Sup.Mod_Head.Normalize_Table_Name(MyBase.Name) + "`"
         'Se existir a view com o mesmo nome da tabela
         istr_View_Name = "`vw_" + istr_Table_Name.Replace("`", "") + "`"
         ' The view is used for reading only. Save, delete, print, default and audit always use the

@@ -20,7 +20,7 @@ Partial Public Class Frm_Cadastro_Tipo_Funcao_Alimentador
         Call InitializeComponent()
 
         ' Define o nome da tabele ou view de criação do formulário.
-        istr_Table_Name = "`" + Mod_Head.Normalize_Table_Name(Me.Name.ToString()) + "`"
+        istr_Table_Name = "`" + Mod_Head.Normalize_Table_Name(Me.Name) + "`"
         ' The view name is derived from the table name. If the table is `X`, the view is `vw_X`.
         ' It is cleared when no such view exists, and lookups then use the table.
         istr_View_Name = "`vw_" + istr_Table_Name.Replace("`", "") + "`"

@@ -36,7 +36,7 @@ Partial Public Class Frm_Cadastro_Tipo_Grupo_Tarifario
         ' Table name comes from the form name, wrapped in backticks. If Normalize_Table_Name
         ' returns "tipo_grupo_tarifario", the table is "`tipo_grupo_tarifario`" and the view is
         ' "`vw_tipo_grupo_tarifario`".
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name means reads go to the table. Localizar and Initialize_Controls both
         ' test for this.

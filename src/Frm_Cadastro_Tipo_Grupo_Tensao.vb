@@ -26,7 +26,7 @@ Partial Public Class Frm_Cadastro_Tipo_Grupo_Tensao
         InitializeComponent()
 
         'Define o nome da tabela no banco de dados
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         'Procura pela view com o mesmo nome da tabela.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -33,7 +33,7 @@ Partial Public Class Frm_Cadastro_Tipo_Instalacao
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is "vw_" plus the table name with its backticks stripped, then quoted
         ' again: a table name `abc` gives `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

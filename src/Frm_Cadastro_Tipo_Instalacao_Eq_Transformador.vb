@@ -50,7 +50,7 @@ Partial Public Class Frm_Cadastro_Tipo_Instalacao_Eq_Transformador
         ' The table name comes from the form name, wrapped in backticks, and the view name adds a
         ' vw_ prefix. For example, a normalized name abc gives `abc` and `vw_abc`. An empty view
         ' name below means "use the table".
-        istr_Table_Name = "`" + Normalize_Table_Name(Me.Name.ToString()) + "`"
+        istr_Table_Name = "`" + Normalize_Table_Name(Me.Name) + "`"
         istr_View_Name = "`vw_" + istr_Table_Name.Replace("`", "") + "`"
 
         'Verifica se a VIEW existe na estrutura

@@ -35,7 +35,7 @@ Partial Public Class Frm_Cadastro_Tipo_Isolacao_Barramento
         InitializeComponent()
         ' The table name comes from the form name and is quoted in backticks. The view name is the
         ' same name prefixed with vw_, so `abc` gives `vw_abc`.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
 

@@ -50,7 +50,7 @@ Partial Public Class Frm_Cadastro_Tipo_Item_Projeto
         InitializeComponent()
         ' Table name is wrapped in backticks, and the view name is derived from it. For a
         ' normalized name x this gives "`x`" and "`vw_x`".
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' An empty view name makes the search and the field mapping fall back to the table.

@@ -45,7 +45,7 @@ Partial Public Class Frm_Cadastro_Tipo_Jumper_Segmento
 
         'Obtêm o nome do formulário pela propriedade Name, e o coloca em istr_Table_Name
         'Utilizado para não precisar escrever todo o controle varrer pela tabela
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
 
         'Preenchendo o nome da view que está associada a tabela, faço assim pois o nome do formulário é o mesmo nome
         'da tabela no banco de dadosm, então fica a critério do programador os nomes associados.

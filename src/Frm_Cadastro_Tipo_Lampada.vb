@@ -57,7 +57,7 @@ Partial Public Class Frm_Cadastro_Tipo_Lampada
         Me.InitializeComponent()
 
         '-- Inicializado o nome da tabela e da view.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with "vw_" in front, inside backticks, e.g. `abc` gives
         ' `vw_abc`. It is emptied below when no such view exists.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -31,7 +31,7 @@ Partial Public Class Frm_Cadastro_Tipo_Laudo
 
         ' The table name is derived from the form's Name and quoted in backticks. The view name
         ' strips the backticks and adds the vw_ prefix, so a table `t` gives `vw_t`.
-        Me.istr_Table_Name = "`" + Normalize_Table_Name(Me.Name.ToString) + "`"
+        Me.istr_Table_Name = "`" + Normalize_Table_Name(Me.Name) + "`"
         Me.istr_View_Name = "`vw_" + Me.istr_Table_Name.Replace("`", "") + "`"
 
         ' An empty view name makes Initialize_Controls and Localizar fall back to the table.

@@ -29,7 +29,7 @@ Partial Public Class Frm_Cadastro_Tipo_Laudo_Destino
         InitializeComponent()
         ' The table name is derived from the form name and quoted in backticks. The view name
         ' strips those quotes, prefixes "vw_" and re-quotes: `t` becomes `vw_t`.
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name means "use the table". Every reader picks the table when it is blank.
         If Not Mod_Structure_Table.Valid_Table_Exists(istr_View_Name, "") Then

@@ -31,7 +31,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Compensador_Reativo
 
         ' Both names are quoted with backticks. A normalized name abc gives `abc` for the table
         ' and `vw_abc` for the view.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`" & "vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         '''Verifica se existe a view, se não existir deixa em branco a falcon_view

@@ -59,7 +59,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna
         InitializeComponent()
 
         ' Seguindo a padronização sempre os nomes das tabelas estarão com o nome do formulário, logo, colocamos com crase nela
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' This strips the backticks from the table name and adds the prefix. For example, a table
         ' `abc` gives the view name `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -49,7 +49,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna_Transformador
         ' Adicione qualquer inicialização depois da chamada InitializeComponent().
 
         '"Normaliza" o nome da tabela, caso já tenha as aspas inversas nas extremidades, não irá adicionar
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         'construindo o nome da View
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' When the view does not exist, its name is emptied, and both the field loading and

@@ -21,7 +21,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Nucleo
         InitializeComponent()
 
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' Backticks are stripped before prefixing and then re-added, so `t` becomes `vw_t`, not
         ' vw_`t`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

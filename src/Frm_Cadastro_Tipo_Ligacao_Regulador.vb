@@ -35,7 +35,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         '-------------------------------------------------------------------------------------------------
         'Instanciando o Nome da Tabela
         '-------------------------------------------------------------------------------------------------
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is derived from the table name with its backticks removed. For example,
         ' `tipo` gives `vw_tipo`. When that view does not exist, the name is emptied and lookups
         ' fall back to the table.

@@ -31,7 +31,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Transformador
         '-----------------------------------------------------------------------------------------------------------------------------------------
         ' Alimenta variaveis para uso normal
         '-----------------------------------------------------------------------------------------------------------------------------------------
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is derived from the table name: "`abc`" gives "`vw_abc`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name makes field mapping and Search fall back to the table.

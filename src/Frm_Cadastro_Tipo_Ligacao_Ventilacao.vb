@@ -32,7 +32,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Ventilacao
         Me.InitializeComponent()
         ' The table name comes from the form's own Name, so renaming the form changes which table
         ' is read and written. Backticks quote it for the SQL that uses it.
-        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view is named "vw_" plus the bare table name. It is cleared when the view does not
         ' exist, so reads fall back to the table.
         Me.istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -32,7 +32,7 @@ Partial Public Class Frm_Cadastro_Tipo_Local_Eq_Seccionador
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view is named "vw_" plus the bare table name, for example `vw_abc` for table `abc`.
         ' If it does not exist the name is cleared, and every later choice falls back to the
         ' table.

@@ -19,7 +19,7 @@ Partial Public Class Frm_Cadastro_Tipo_Local_Instalacao
         ' The form name, normalised, gives the table name wrapped in backticks. The view name is
         ' that same name with the backticks stripped, a "vw_" prefix added, and the backticks put
         ' back: `abc` gives `vw_abc`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' When no such view exists, the view name is emptied. Every lookup then falls back to the
         ' table.

@@ -39,7 +39,7 @@ Partial Public Class Frm_Cadastro_Tipo_Luminaria
         InitializeComponent()
 
         'Inicialização dos atributos da classe
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name without backticks, prefixed with vw_. For example, `abc`
         ' gives `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

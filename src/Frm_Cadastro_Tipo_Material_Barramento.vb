@@ -14,7 +14,7 @@ Partial Public Class Frm_Cadastro_Tipo_Material_Barramento
 
         'Adicione qualquer inicialização após a chamada InitializeComponent().
         'Inicializa identificação da tabela padrão
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with a "vw_" prefix, still in backticks. For example,
         ' `abc` becomes `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -26,7 +26,7 @@ Partial Public Class Frm_Cadastro_Tipo_Material_Isoladores
     Public Sub New(Optional ByVal Parameters_Forms As Falcon_Dic.Clas_Forms.Call_Forms = Nothing)
         InitializeComponent()
         'Nome da tabela para o formulário
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the table name, e.g. `abc` gives `vw_abc`; searches use the
         ' view when it exists.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`" 'poderá ser criado uma view para ser apresentada no form de localização (find) baseada na tabela principal do form

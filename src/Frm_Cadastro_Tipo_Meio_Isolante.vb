@@ -48,7 +48,7 @@ Partial Public Class Frm_Cadastro_Tipo_Meio_Isolante
         ' Esta chamada é exigida pelo designer.
         InitializeComponent()
 
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' An empty view name means "no view". Initialize_Controls and Localizar both check

@@ -32,7 +32,7 @@ Partial Public Class Frm_Cadastro_Tipo_Motivo_Movimento
 
       ' The table name comes from the form's own name and is wrapped in backticks. For example, if
       ' Normalize_Table_Name returns "abc", the table is "`abc`" and the view is "`vw_abc`".
-      istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+      istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
       istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
       ' An empty view name makes Initialize_Controls and Localizar fall back to the table.

@@ -17,7 +17,7 @@ Partial Public Class Frm_Cadastro_Tipo_Natureza_Segmento
         InitializeComponent()
         ' The table name is quoted with backticks. If the normalized name were abc, the table
         ' would be `abc` and the view name `vw_abc`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' When the view does not exist, the name is cleared. Every reader then falls back to the
         ' table, both here and in Localizar.

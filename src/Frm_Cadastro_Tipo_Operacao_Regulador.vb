@@ -42,7 +42,7 @@ Partial Public Class Frm_Cadastro_Tipo_Operacao_Regulador
         InitializeComponent()
 
         'nome da Tabela
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
 
         'Identifica se possui tabela sql de suporte, visão
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -42,7 +42,7 @@ Partial Public Class  Frm_Cadastro_Tipo_Padrao_Medicao
         '-----------------------------------------------------------------------------
         '-- Atribui o nome da tabela do Form.
         '-----------------------------------------------------------------------------
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the table name, e.g. "`abc`" becomes "`vw_abc`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`" 
         ' When no such view exists the name is cleared, and both the field list and Search fall

@@ -46,7 +46,7 @@ Partial Public Class Frm_Cadastro_Tipo_Patrimonio
         InitializeComponent()
 
         ' Define a tabela e view
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' Wraps the bare table name in backticks with a "vw_" prefix, e.g. `abc` gives `vw_abc`.
         ' It is cleared below when no such view exists.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -39,7 +39,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pessoa
         ' Add any initialization after the InitializeComponent() call.
 
         'Inicializar as variáveis.
-        Me.istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the table name, so a table "`abc`" gives the view
         ' "`vw_abc`".
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"

@@ -42,7 +42,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Causas
         ' The table name comes from the form's Name and is wrapped in backticks. The view name is
         ' "vw_" plus the same name. For example, if Normalize_Table_Name returns "abc", the table
         ' is `abc` and the view is `vw_abc`.
-        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"
 
         ' With no view, Initialize_Controls and Localizar read from the table instead.

@@ -40,7 +40,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Mov_Clas
         Call InitializeComponent()
         ' The table name is wrapped in backticks here, so anything that needs the bare name must
         ' strip them, as the view name and field lookup do.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the bare table name, so "`abc`" gives "`vw_abc`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name means no view exists, and searches and the field list then use the

@@ -54,7 +54,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Movimento
 
         'Inicialziação netidade.
         'Tabela de origem(nome do objeto).
-        istr_Table_Name = "`" + Mod_Head.Normalize_Table_Name(Me.Name.ToString) + "`"
+        istr_Table_Name = "`" + Mod_Head.Normalize_Table_Name(Me.Name) + "`"
         'Criação do nome da view.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         'Valdia a existência da view associada o diária já é garantida a camada de abstração.

@@ -39,7 +39,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ponto_Notavel
         InitializeComponent()
 
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' Example: a table name of `abc` gives a view name of `vw_abc`. The backticks are stripped
         ' first so they are not doubled inside the new name.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -29,7 +29,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Estado_Operacao
 
         InitializeComponent()
 
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
 
         ' The view name is built from the table name, so a table `abc` gives `vw_abc`; it is
         ' cleared when no such view exists, and lookups then fall back to the table.
@@ -397,7 +397,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Estado_Operacao
 
     Private Sub Tsp_Barra_Opcoes_Tsb_Imprimir_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Imprimir.Click
 
-        Call Print_Cadastro_Falcon_Tipo_Modelo(Me, Mod_Head.Normalize_Table_Name(Me.Name.ToString), 1)
+        Call Print_Cadastro_Falcon_Tipo_Modelo(Me, Mod_Head.Normalize_Table_Name(Me.Name), 1)
 
     End Sub
 
@@ -414,7 +414,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Estado_Operacao
 
     Private Sub Sts_Barra_Situacao_DoubleClick(sender As Object, e As EventArgs) Handles Sts_Barra_Situacao.DoubleClick
 
-        Call Mod_Head.Visualize_Audit(Me, Mod_Head.Normalize_Table_Name(Me.Name.ToString), IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
+        Call Mod_Head.Visualize_Audit(Me, Mod_Head.Normalize_Table_Name(Me.Name), IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
 
     End Sub
 

@@ -33,7 +33,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Normal_Operacao
 
         ' The table name comes from the form's Name and is wrapped in backticks. For a normalized
         ' name X, the table is `X` and the view is `vw_X`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' With no view, istr_View_Name stays empty, and every later lookup falls back to the table
         ' name.

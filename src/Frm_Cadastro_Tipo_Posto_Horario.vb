@@ -19,7 +19,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posto_Horario
         InitializeComponent()
         ' The table name comes from the form's own Name, so renaming the form changes which table
         ' it reads and writes. It is kept wrapped in backticks for use in SQL.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the bare table name with a "vw_" prefix. For example, a table of
         ' `tipo_posto_horario` gives `vw_tipo_posto_horario`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -24,7 +24,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posto_Transformacao
         InitializeComponent()
 
         ' Adicione qualquer inicialização depois da chamada InitializeComponent().
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`" '--> Tabela
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`" '--> Tabela
         ' The view name comes from the table name, for example "`t`" becomes "`vw_t`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`" '--> View
         ' An empty view name makes searches and the field list use the table instead.

@@ -44,7 +44,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Aparente
         InitializeComponent()
 
         'Prepara o nome da tabela pertinente ao formulário
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         'Prepara o nome da view
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

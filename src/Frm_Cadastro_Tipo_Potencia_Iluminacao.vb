@@ -14,7 +14,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Iluminacao
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is "vw_" plus the table name without backticks, wrapped again. Example:
         ' table `abc` gives view `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -35,7 +35,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Reativa
         InitializeComponent()
 
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name without backticks, prefixed with "vw_" and quoted again,
         ' so a table `x` gives `vw_x`. It is cleared when no such view exists, and every later
         ' choice between view and table tests for that empty name.

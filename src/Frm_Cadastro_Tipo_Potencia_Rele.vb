@@ -30,7 +30,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Rele
         InitializeComponent()
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
         ' Defini o Nome da Tabela com o mesmo do formulário
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' Defini o Nome da View com o mesmo do formulário
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' Verifica se esta View foi criada

@@ -20,7 +20,7 @@ Partial Public Class Frm_Cadastro_Tipo_Protecao
         InitializeComponent()
 
         'Add qualquer inicialização após a chamada InitializeComponent(). 
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' For example, "`abc`" gives "`vw_abc`". The backticks are stripped before the prefix is
         ' added and then put back around the whole name.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -33,7 +33,7 @@ Partial Public Class Frm_Cadastro_Tipo_Rele
 
         ' The table name comes from the form name and is wrapped in backticks. The view is the
         ' same name with a vw_ prefix, e.g. `abc` gives `vw_abc`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & (istr_Table_Name.Replace("`", "")) & "`"
 
         ' An empty view name means "use the table" in Initialize_Controls and Localizar.

@@ -40,7 +40,7 @@ Partial Public Class Frm_Cadastro_Tipo_Resistencia_Regulatoria
         InitializeComponent()
 
         'Parte QUE NÃO pode ser alterada
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the table name without backticks; for example, "`tb_x`"
         ' gives "`vw_tb_x`". It is cleared when no such view exists, and an empty value makes
         ' reads fall back to the table.

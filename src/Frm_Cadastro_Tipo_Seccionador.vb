@@ -34,7 +34,7 @@ Partial Public Class Frm_Cadastro_Tipo_Seccionador
         InitializeComponent()
         ' The backticks are kept on the stored name. Code that needs the bare name strips them
         ' with Replace.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is "vw_" plus the bare table name, so a table `abc` gives `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name means "no view". Searches then read the table instead.

@@ -31,7 +31,7 @@ Partial Public Class Frm_Cadastro_Tipo_Sistema_Atendimento
         InitializeComponent()
         ' The table name is built from the form name and wrapped in backticks. A normalized name
         ' abc gives `abc` here and `vw_abc` on the next line.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' When the view does not exist its name is blanked, and searches fall back to the table

@@ -21,7 +21,7 @@ Partial Public Class Frm_Cadastro_Tipo_Situacao_Dmv
         InitializeComponent()
 
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         'Definir qual a View Correspondente a essa tabela
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

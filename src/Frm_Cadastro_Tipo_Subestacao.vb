@@ -45,7 +45,7 @@ Partial Public Class Frm_Cadastro_Tipo_Subestacao
         Call InitializeComponent()
 
         'Estabelecendo nomes de Tabela e View Referente ao Form
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with its backticks removed, prefixed with "vw_" and
         ' wrapped again, so "`abc`" becomes "`vw_abc`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

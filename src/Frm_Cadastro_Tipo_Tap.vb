@@ -46,7 +46,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tap
         '/// Inicializa os componentes.
         InitializeComponent()
         '/// Obtém o modelo da tabela principal.
-        Me.istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with its backticks removed, prefixed with vw_, and
         ' quoted again. A table `x` gives `vw_x`. It becomes an empty string when that view does
         ' not exist.

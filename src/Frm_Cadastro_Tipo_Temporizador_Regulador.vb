@@ -37,7 +37,7 @@ Partial Public Class Frm_Cadastro_Tipo_Temporizador_Regulador
         'Add any initialization after the InitializeComponent() call.
 
         'Get table name
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' Built from the table name without its backticks. For a table `abc` the view is `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 

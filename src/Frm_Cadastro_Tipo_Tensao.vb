@@ -25,7 +25,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tensao
         Me.InitializeComponent()
 
         '//Construi o nome da tabela
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' When no view named vw_<table> exists the name is cleared, and searches then fall back to

@@ -43,7 +43,7 @@ Partial Public Class Frm_Cadastro_Tipo_Transformador
         'Inicializa os componentes
         InitializeComponent()
         'Recupera o nome na tabela no banco de dados
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         'Nome da view da tabela
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         'Verifica a existência da view na base

@@ -30,7 +30,7 @@ Partial Public Class Frm_Cadastro_Tipo_Trecho_Segmento
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is "vw_" plus the table name, for example `abc` gives `vw_abc`. It is
         ' cleared when the view does not exist, so lookups fall back to the table.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -33,7 +33,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unc_Movimento
         InitializeComponent()
 
         'Normalizar o Nome da tabela e View apartir do Nome do Formulario.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name without backticks, prefixed with "vw_" and wrapped
         ' again. A table "`t`" gives the view "`vw_t`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

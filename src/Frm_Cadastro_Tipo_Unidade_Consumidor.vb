@@ -32,7 +32,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unidade_Consumidor
         InitializeComponent()
 
         'Inicialização da Tabela e View Relacionada
-        istr_Table_Name = "`" + Mod_Head.Normalize_Table_Name(Me.Name.ToString) + "`"
+        istr_Table_Name = "`" + Mod_Head.Normalize_Table_Name(Me.Name) + "`"
         ' The view name comes from the table name, so table `abc` gives `vw_abc`. It is blanked
         ' when no such view exists, and searches then use the table.
         istr_View_Name = "`vw_" + istr_Table_Name.Replace("`", "") + "`"

@@ -33,7 +33,7 @@ Partial Public Class Frm_Cadastro_Tipo_Vip
         'Caso a view exista ela será usada para carrega a tela pricipal. visando não enviar filtro excluidos na view.
         'Conveção o Nome da view:'vw_'+ Nome da tabela.
 
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is "vw_" plus the table name, quoted again. For example, "`abc`" gives
         ' "`vw_abc`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -23,7 +23,7 @@ Partial Public Class Frm_Cadastro_Un_Compensador_Reativo
         InitializeComponent()
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
         'Nome da Tabela e View Relacionada
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the quoted table name: strip the backticks, prefix "vw_",
         ' then quote again. For a table name `abc` this gives `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

@@ -15,7 +15,7 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
         ' This call is required by the designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is derived from the table name, so a form named like the table
         ' "un_consumidor" looks for "`vw_un_consumidor`"; when no such view exists the name is
         ' blanked and the table is used instead.

@@ -23,7 +23,7 @@ Partial Public Class Frm_Cadastro_Un_Regulador
 
         ' The table name is the normalized form name wrapped in backticks; the view name below is
         ' derived from it, so this must run first.
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is "vw_" plus the table name without backticks, so `abc` becomes `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name means no view exists, and Initialize_Controls then reads its fields

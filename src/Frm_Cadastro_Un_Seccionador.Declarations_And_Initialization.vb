@@ -24,7 +24,7 @@ Partial Public Class Frm_Cadastro_Un_Seccionador
         ibln_control_search = False
         ' The table name comes from the form's own name and is wrapped in backticks as a quoted
         ' identifier. If Normalize_Table_Name returns X, the table is `X` and the view is `vw_X`.
-        istr_table_name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_table_name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_view_name = "`vw_" & istr_table_name.Replace("`", "") & "`"
 
         ' If the view does not exist, the view name is cleared. Every place that chooses a source

@@ -34,7 +34,7 @@ Partial Public Class Frm_Cadastro_Un_Transformador
 
         ' Adicione qualquer inicialização depois da chamada InitializeComponent().
         ibln_control_search = False
-        istr_table_name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_table_name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the table name without backticks. For example, "`abc`" gives
         ' "`vw_abc`".
         istr_view_name = "`vw_" & istr_table_name.Replace("`", "") & "`"

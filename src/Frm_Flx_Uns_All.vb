@@ -155,17 +155,17 @@ Partial Public Class Frm_Flx_Uns_All
     ''' the grid's table with the grid's criterion, and only active rows, as the grid shows them.
     ''' </summary>
     Private Sub Tsp_Un_Consumidor_Tsb_Imprime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tsp_Un_Consumidor_Tsb_Imprime.Click
-        Falcon_Rel.mod_Impressao.Imprimir_Listagem_Cadastros(Me, Falcon_Sup.Clas_Main.Integracao.BD_Falcon, Falcon_Sup.Mod_Head.Normalize_Table_Name(Dwg_Un_Consumidor.Name.ToString), Falcon_Dic.Mod_Business_Rules.Get_Criterion_Plot_Un_Consumer_Situation_Position_Turn_On() & " AND " &
+        Falcon_Rel.mod_Impressao.Imprimir_Listagem_Cadastros(Me, Falcon_Sup.Clas_Main.Integracao.BD_Falcon, Falcon_Sup.Mod_Head.Normalize_Table_Name(Dwg_Un_Consumidor.Name), Falcon_Dic.Mod_Business_Rules.Get_Criterion_Plot_Un_Consumer_Situation_Position_Turn_On() & " AND " &
                                                                                                                  Falcon_Dic.Mod_Business_Rules.Get_Criterion_Flx_Uns_All(CDbl(Txt_Id_Un_Seccionador.Text), True) & " AND `ativo` = 1")
     End Sub
 
     Private Sub Tsp_Un_Transformador_Tsb_Imprime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tsp_Un_Transformador_Tsb_Imprime.Click
-        Falcon_Rel.mod_Impressao.Imprimir_Listagem_Cadastros(Me, Falcon_Sup.Clas_Main.Integracao.BD_Falcon, Falcon_Sup.Mod_Head.Normalize_Table_Name(Dwg_Un_Transformador.Name.ToString), Falcon_Dic.Mod_Business_Rules.Get_Criterion_Plot_Unity_Transformer_Turn_On() & " AND " &
+        Falcon_Rel.mod_Impressao.Imprimir_Listagem_Cadastros(Me, Falcon_Sup.Clas_Main.Integracao.BD_Falcon, Falcon_Sup.Mod_Head.Normalize_Table_Name(Dwg_Un_Transformador.Name), Falcon_Dic.Mod_Business_Rules.Get_Criterion_Plot_Unity_Transformer_Turn_On() & " AND " &
                                                                                                                  Falcon_Dic.Mod_Business_Rules.Get_Criterion_Flx_Uns_All(CDbl(Txt_Id_Un_Seccionador.Text), True) & " AND `ativo` = 1")
     End Sub
 
     Private Sub Tsp_Un_Seccionador_Tsb_Imprime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tsp_Un_Seccionador_Tsb_Imprime.Click
-        Falcon_Rel.mod_Impressao.Imprimir_Listagem_Cadastros(Me, Falcon_Sup.Clas_Main.Integracao.BD_Falcon, Falcon_Sup.Mod_Head.Normalize_Table_Name(Dwg_Un_Seccionador.Name.ToString), Falcon_Dic.Mod_Business_Rules.Get_Criterion_Plot_Unity_Diconnector_Turn_On() & " AND " &
+        Falcon_Rel.mod_Impressao.Imprimir_Listagem_Cadastros(Me, Falcon_Sup.Clas_Main.Integracao.BD_Falcon, Falcon_Sup.Mod_Head.Normalize_Table_Name(Dwg_Un_Seccionador.Name), Falcon_Dic.Mod_Business_Rules.Get_Criterion_Plot_Unity_Diconnector_Turn_On() & " AND " &
                                                                                                                  Falcon_Dic.Mod_Business_Rules.Get_Criterion_Flx_Uns_All(CDbl(Txt_Id_Un_Seccionador.Text), False) & " AND " &
                                                                                                                  Falcon_Dic.Mod_Business_Rules.Get_Criterion_Flx_Uns_All_Not_Father(CDbl(Txt_Id_Un_Seccionador.Text), False) & " AND `ativo` = 1")
     End Sub
@@ -185,7 +185,7 @@ Partial Public Class Frm_Flx_Uns_All
         ' designer changes the table that is read. The id is parsed back from the read-only box.
         ' It holds "0" unless Load received parameters, and CDbl raises an error on text that is
         ' not numeric.
-        Dim lstr_Table_Name As String = Falcon_Sup.Mod_Head.Normalize_Table_Name(Dwg_Un_Consumidor.Name.ToString)
+        Dim lstr_Table_Name As String = Falcon_Sup.Mod_Head.Normalize_Table_Name(Dwg_Un_Consumidor.Name)
 
         ' Abre conexão com banco de dados
         Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView(lstr_Table_Name, New DataGridView() {Dwg_Un_Consumidor}, Falcon_Dic.Mod_Business_Rules.Get_Criterion_Plot_Un_Consumer_Situation_Position_Turn_On() & " AND " &
@@ -201,7 +201,7 @@ Partial Public Class Frm_Flx_Uns_All
     Private Sub Search_Unity_Transformer()
         ' This follows the consumer search with the transformer criterion. Each criterion function
         ' must return a complete condition, because the only thing placed between them is " AND ".
-        Dim lstr_Table_Name As String = Falcon_Sup.Mod_Head.Normalize_Table_Name(Dwg_Un_Transformador.Name.ToString)
+        Dim lstr_Table_Name As String = Falcon_Sup.Mod_Head.Normalize_Table_Name(Dwg_Un_Transformador.Name)
 
         ' Abre conexão com banco de dados
         Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView(lstr_Table_Name, New DataGridView() {Dwg_Un_Transformador}, Falcon_Dic.Mod_Business_Rules.Get_Criterion_Plot_Unity_Transformer_Turn_On() & " AND " &
@@ -218,7 +218,7 @@ Partial Public Class Frm_Flx_Uns_All
         ' Unlike the other two tabs, this one passes False to Get_Criterion_Flx_Uns_All and adds
         ' the Get_Criterion_Flx_Uns_All_Not_Father condition. All three fragments are joined with
         ' AND, so a row must satisfy every one of them.
-        Dim lstr_Table_Name As String = Falcon_Sup.Mod_Head.Normalize_Table_Name(Dwg_Un_Seccionador.Name.ToString)
+        Dim lstr_Table_Name As String = Falcon_Sup.Mod_Head.Normalize_Table_Name(Dwg_Un_Seccionador.Name)
 
         ' Abre conexão com banco de dados
         Falcon_Dic.Mod_DataGrid.Load_Sub_Tables_DataGridView(lstr_Table_Name, New DataGridView() {Dwg_Un_Seccionador}, Falcon_Dic.Mod_Business_Rules.Get_Criterion_Plot_Unity_Diconnector_Turn_On() & " AND " &

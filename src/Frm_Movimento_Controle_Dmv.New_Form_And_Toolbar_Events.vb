@@ -23,7 +23,7 @@ Partial Public Class Frm_Movimento_Controle_Dmv
         InitializeComponent()
 
         'In the sequence add any code
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is derived from the table name. For example, table `abc` gives `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' If the view does not exist, the name is cleared so Initialize_Controls falls back to the

@@ -37,7 +37,7 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Dmv
                         If Not IsNothing(Me.icls_Parameters_Forms) Then
 
                             ' The table name is taken from this form's name.
-                            .Table_Name = Normalize_Table_Name(Me.Name.ToString())
+                            .Table_Name = Normalize_Table_Name(Me.Name)
 
                             ' New Patrimony
                             If CDbl(IIf(IsNumeric(Me.Txt_Id_Ramal_Ligacao_New.Text), Me.Txt_Id_Ramal_Ligacao_New.Text, 0)) > 0 Then
