@@ -41,11 +41,11 @@ Partial Public Class Frm_Cadastro_Empresa_Usuo_Mutuo
         InitializeComponent()
 
         ' Atribuicoes iniciais das variaveis globais
-        istr_Table_Name = CStr("`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`")
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is derived from the table name. For example, "`abc`" becomes
         ' "`vw_abc`". If no such view exists, the name is left empty, and searches then fall
         ' back to the table name.
-        istr_View_Name = CStr("`vw_" & Me.istr_Table_Name.Replace("`", "") & "`")
+        istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"
         If Not Mod_Structure_Table.Valid_Table_Exists(Me.istr_View_Name, "") Then
             Me.istr_View_Name = String.Empty
         End If

@@ -70,14 +70,14 @@ Partial Public Class Frm_Cadastro_Eq_Seccionador
         Txt_Id_Tipo_Instalacao.Enabled = False
 
         'Inicializa chaves
-        Txt_Id_Un_Seccionador.Text = CStr(CO_Id_Without_Connector)
-        Txt_Id_Un_Transformador.Text = CStr(CO_Id_Without_Connector)
-        Txt_Id_Un_Regulador.Text = CStr(CO_Id_Without_Connector)
-        Txt_Id_Un_Compensador_Reativo.Text = CStr(CO_Id_Without_Connector)
-        Txt_Id_Subestacao.Text = CStr(CO_Id_Without_Connector)
-        Txt_Id_Alimentador.Text = CStr(CO_Id_Without_Connector)
-        Txt_Id_Regiao.Text = CStr(CO_Id_Without_Connector)
-        Txt_Id_Tipo_Instalacao.Text = CStr(CO_Id_Without_Connector)
+        Txt_Id_Un_Seccionador.Text = CO_Id_Without_Connector
+        Txt_Id_Un_Transformador.Text = CO_Id_Without_Connector
+        Txt_Id_Un_Regulador.Text = CO_Id_Without_Connector
+        Txt_Id_Un_Compensador_Reativo.Text = CO_Id_Without_Connector
+        Txt_Id_Subestacao.Text = CO_Id_Without_Connector
+        Txt_Id_Alimentador.Text = CO_Id_Without_Connector
+        Txt_Id_Regiao.Text = CO_Id_Without_Connector
+        Txt_Id_Tipo_Instalacao.Text = CO_Id_Without_Connector
 
         'Inicializa Campos Do Form Conforme o Tipo
         If Not Owner Is Nothing Then
@@ -102,7 +102,7 @@ Partial Public Class Frm_Cadastro_Eq_Seccionador
                     idbl_ctrl_ids = 0
 
                     'Retira Detalhamento
-                    Txt_Id.Text = CStr(CO_Id_Without_Connector)
+                    Txt_Id.Text = CO_Id_Without_Connector
 
                     'Retira Detalhamento
                     If Get_Value_Field_Id(Owner, "Txt_Id_Tipo_Pnt_Movimento") = Id_Type_Pnt_Moviment_Project Then
@@ -137,7 +137,7 @@ Partial Public Class Frm_Cadastro_Eq_Seccionador
                     Dtp_Dt_Imobilizacao.Value = Dtp_Dt_Instalacao.Value
 
                     'Inicializa Valores Padrao
-                    Txt_Id_Un_Seccionador.Text = CStr(CO_Id_Without_Connector)
+                    Txt_Id_Un_Seccionador.Text = CO_Id_Without_Connector
                     Txt_Id_Un_Seccionador.Enabled = True
                     Txt_Id_Un_Seccionador.ReadOnly = False
                     Txt_Id_Un_Seccionador.TabStop = True

@@ -32,7 +32,7 @@ Partial Public Class Frm_Cadastro_Modulo_Display_Eq_Medidor
         Me.InitializeComponent()
 
         'nome da tabela
-        istr_Table_Name = CStr("`" & Normalize_Table_Name(Me.Name) & "`")
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         'verificar se views existe.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name means there is no view, so Initialize_Controls and Localizar read
@@ -257,7 +257,7 @@ Partial Public Class Frm_Cadastro_Modulo_Display_Eq_Medidor
 
         '=> relacao dos campos custom que de para com a tela de cadastro
         '=> verificar quais fields text são unicos do Banco para passar para essa função
-        lint_save = Falcon_Dic.Mod_Query.Save(Me, istr_Table_Name, CDbl(ldbl_Id))
+        lint_save = Falcon_Dic.Mod_Query.Save(Me, istr_Table_Name, ldbl_Id)
         '0 - já existe registro
         '1 - salvo com sucesso
         '2 - registro está deletado, gostariar de reativar o mesmo?
@@ -271,7 +271,7 @@ Partial Public Class Frm_Cadastro_Modulo_Display_Eq_Medidor
                 ' toolbar as it was.
                 Select Case MessageBox.Show("Este registro está desativado." + ControlChars.NewLine + "Deseja reativar este registro?", Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                     Case Windows.Forms.DialogResult.Yes 'Sim
-                        If Falcon_Dic.Mod_Query.Save_Reactivate(New String() {Me.istr_Table_Name}, CDbl(ldbl_Id)) = True Then Call Rule_Button_Registration_Default(Me, Me.Tsp_Barra_Opcoes, Me.Tsp_Barra_Opcoes_Tsb_Salvar.Text)
+                        If Falcon_Dic.Mod_Query.Save_Reactivate(New String() {Me.istr_Table_Name}, ldbl_Id) = True Then Call Rule_Button_Registration_Default(Me, Me.Tsp_Barra_Opcoes, Me.Tsp_Barra_Opcoes_Tsb_Salvar.Text)
                 End Select
         End Select
 

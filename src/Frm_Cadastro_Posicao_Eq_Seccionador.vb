@@ -41,7 +41,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Seccionador
             ' the toolbar is limited by the owner criterion.
             If Parameters_Forms.Id > 0 Then
                 idbl_Ctrl_Ids = Parameters_Forms.Id
-                Falcon_Dic.Clas_Objetos.Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, CStr(istr_Criterion_Owner))
+                Falcon_Dic.Clas_Objetos.Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner)
             End If
         End If
 
@@ -404,7 +404,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Seccionador
         ' ignored.
         If IsNumeric(Txt_Id.Text) = True Then
             If CDbl(Txt_Id.Text) > 0 Then
-                Call Falcon_Dic.Mod_Query.Set_Default_Registry(CStr(istr_Table_Name), CDbl(Txt_Id.Text), "", "")
+                Call Falcon_Dic.Mod_Query.Set_Default_Registry(istr_Table_Name, CDbl(Txt_Id.Text), "", "")
             End If
         End If
     End Sub

@@ -512,7 +512,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna
                 '== Somente localiza se o usuário digitou um código diferente do já carregado
                 If idbl_Ctrl_Ids <> Convert.ToDouble(sender.text) Then Localizar(Convert.ToDouble(sender.Text))
             Else
-                If sender.Text.ToString.Trim.Length = 0 Then sender.Text = CType(0, String)
+                If sender.Text.ToString.Trim.Length = 0 Then sender.Text = "0"
             End If
         End If
         '==

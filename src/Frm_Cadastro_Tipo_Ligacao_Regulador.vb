@@ -577,7 +577,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
                 If Txt_Id.Enabled Then
                     ' No record found: the code is reset to 0 and Txt_Id receives focus, but only
                     ' when it is editable.
-                    Txt_Id.Text = CType(0, String)
+                    Txt_Id.Text = "0"
                     Txt_Id.Focus()
                 End If
             End If

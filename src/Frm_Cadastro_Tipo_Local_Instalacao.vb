@@ -407,7 +407,7 @@ Partial Public Class Frm_Cadastro_Tipo_Local_Instalacao
                 ' When nothing is found, the code is reset to 0 and refocused, but only if the
                 ' field is editable.
                 If Txt_Id.Enabled Then
-                    Txt_Id.Text = CType(0, String)
+                    Txt_Id.Text = "0"
                     Txt_Id.Focus()
                 End If
             End If

@@ -453,7 +453,7 @@ Partial Public Class Frm_Cadastro_Tipo_Luminaria
 
             'Localizar o registro de código com chave primária
             Localizar(CDbl(DirectCast(sender, TextBox).Text))
-        ElseIf DirectCast(sender, TextBox).Text.ToString.Trim.Length = 0 Then
+        ElseIf DirectCast(sender, TextBox).Text.Trim.Length = 0 Then
             'Setando o valor Zero no controle id do formulário
             DirectCast(sender, TextBox).Text = "0"
         End If
@@ -511,7 +511,7 @@ Partial Public Class Frm_Cadastro_Tipo_Luminaria
         If Not ibln_control_search Then Return
 
         'Padronização da Primeira Letra com Maiúscula
-        sender.Text = Get_First_ToUpper(DirectCast(sender, Control).Text.ToString, False)
+        sender.Text = Get_First_ToUpper(DirectCast(sender, Control).Text, False)
     End Sub
 
 #End Region

@@ -421,7 +421,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tap
                 If Not Me.idbl_Ctrl_Ids = CType(sender, System.Windows.Forms.Control).Text Then
                     Me.Localizar(CType(sender, System.Windows.Forms.Control).Text)
                 End If
-            ElseIf CType(sender, System.Windows.Forms.Control).Text.ToString.Trim.Length = 0 Then
+            ElseIf CType(sender, System.Windows.Forms.Control).Text.Trim.Length = 0 Then
                 ' An empty code box is reset to "0" so later numeric conversions of Txt_Id
                 ' succeed.
                 CType(sender, System.Windows.Forms.Control).Text = "0"

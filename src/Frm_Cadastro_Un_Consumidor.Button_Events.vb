@@ -134,7 +134,7 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
             .Id = CDbl(IIf(IsNumeric(lxtb_Control_Id.Text), lxtb_Control_Id.Text, 0))
             .Criterion_Owner = Get_Criterion_Un_Consumidor_Search_Sub_Tables(Me, sender)
             .Coodernada_xy = lstr_Coordenate
-            .Dt_Conection = CDate(Dtp_Dt_Ligacao.Value)
+            .Dt_Conection = Dtp_Dt_Ligacao.Value
             .Id_Saida_Almox = icls_Parameters_Forms.Id_Saida_Almox
             ' Backticks are stripped from the table constant and the match ignores case. The
             ' distance check below only applies to the service drop button when no drop id is
@@ -217,7 +217,7 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
             .Id = CDbl(IIf(IsNumeric(lxtb_Control_Id.Text), lxtb_Control_Id.Text, 0))
             .Criterion_Owner = Get_Criterion_Un_Consumidor_Search_Sub_Tables(Me, sender)
             .Coodernada_xy = lstr_Coordenate
-            .Dt_Conection = CDate(Dtp_Dt_Ligacao.Value)
+            .Dt_Conection = Dtp_Dt_Ligacao.Value
         End With
 
         If lstr_confirm Then

@@ -194,7 +194,7 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
 
             Txt_Parecer.Text = "O seg.baixa tensão com registro " & Numeric_Only(Txt_Id_Segmento_Baixa_Tensao_New.Text) & " / " & Txt_Sg_Segmento_Baixa_Tensao_New.Text.Trim & " - " &
             Txt_Ds_Segmento_Baixa_Tensao_New.Text.Trim & ", sendo a última movimentação de instalação em " & Format(Dte_dt_instalacao_segmento, "dd/MM/yyyy") & " no perímetro " & Txt_Ds_Regiao_Old.Text.ToLower() & ", vinculado ao código do almoxarifado da fase " &
-            Txt_Id_Material_Almox_Fase_Old.Text.ToString & " - " & Txt_Ds_Material_Almox_Fase_Old.Text.Trim() &
+            Txt_Id_Material_Almox_Fase_Old.Text & " - " & Txt_Ds_Material_Almox_Fase_Old.Text.Trim() &
                          IIf(IIf(IsNumeric(Txt_Id_Material_Almox_Neutro_Old.Text), Txt_Id_Material_Almox_Neutro_Old.Text, 0) > 0, " e o neutro " & Txt_Id_Material_Almox_Neutro_Old.Text & " - " & Txt_Ds_Material_Almox_Neutro_Old.Text, "") &
                          ", foi " & str_descricao_tp_movimento.ToLower() & " em " & Format(Dtp_Dt_Retirada.Value, "dd/MM/yyyy") & " pelo motivo ( " & Txt_Ds_Tipo_Motivo_Movimento.Text.ToLower() & " ). " &
                          "Realizado pela ordem de serviço de número " & Txt_Sequencia_Os.Text & ", com protocolo ( " & Txt_Id_Os_Comercial.Text & " - " & Txt_Id_Sub_Os_Comercial.Text & "), serviço solicitado " & Txt_Class_Comercial.Text & ". " &

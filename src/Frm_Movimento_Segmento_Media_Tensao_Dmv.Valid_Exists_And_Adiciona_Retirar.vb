@@ -257,12 +257,12 @@ Partial Public Class Frm_Movimento_Segmento_Media_Tensao_Dmv
                             ' stores 15/03, and every later add resets the picker to 15/03.
                             If idte_moviment.Year < CInt(1951) Then
                                 If idte_os_conclusion.Year < CInt(1951) Then
-                                    idte_os_conclusion = CDate(Dtp_Dt_Retirada.Value)
+                                    idte_os_conclusion = Dtp_Dt_Retirada.Value
                                 Else
-                                    Dtp_Dt_Retirada.Value = CDate(idte_os_conclusion)
+                                    Dtp_Dt_Retirada.Value = idte_os_conclusion
                                 End If
                             Else
-                                Dtp_Dt_Retirada.Value = CDate(idte_moviment)
+                                Dtp_Dt_Retirada.Value = idte_moviment
                             End If
 
 

@@ -508,7 +508,7 @@ Partial Public Class Frm_Movimento_Un_Consumidor_Dmv
         Dim Id_Tipo_Mov As Double = 2
         Dim Ds_Tipo_Mov As String = String.Empty
         ' With no matching row, the default date gives "01/01/1900" in the report text.
-        Dim dt_Instalacao As Date = CDate(Get_Value_Field_Table("`dt_instalacao`", CStr(CO_View_Eq_Medidor), "`id` = " & CStr(Val(Txt_Id_Eq_Medidor.Text)), "1900-01-01", Integracao.BD_Falcon, False, False))
+        Dim dt_Instalacao As Date = CDate(Get_Value_Field_Table("`dt_instalacao`", CO_View_Eq_Medidor, "`id` = " & CStr(Val(Txt_Id_Eq_Medidor.Text)), "1900-01-01", Integracao.BD_Falcon, False, False))
 
         ' Without a movement type the report text is left unchanged, not cleared.
         If CDbl(IIf(IsNumeric(Txt_Id_Tipo_Unc_Movimento.Text), Txt_Id_Tipo_Unc_Movimento.Text, 0)) > 0 Then
