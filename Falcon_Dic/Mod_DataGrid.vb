@@ -107,7 +107,7 @@ Public Module Mod_DataGrid
                 If lstr_Key.Length = 0 Then Continue For
                 Dim ldbl_Total As Double = 0
                 For i As Integer = 0 To lcol_Rows.Count - 1
-                    If lcol_Keys(i).Contains(lstr_Key) OrElse lstr_Key = "total" Then ldbl_Total += If(lbln_Km, CDbl(Val(Cell_Text(lcol_Rows(i), "vl_comprimento").Replace(",", "."))) / 1000, 1)
+                    If lcol_Keys(i).Contains(lstr_Key) OrElse lstr_Key = "total" Then ldbl_Total += If(lbln_Km, Val(Cell_Text(lcol_Rows(i), "vl_comprimento").Replace(",", ".")) / 1000, 1)
                 Next
                 litem.Text = If(lbln_Km, ldbl_Total.ToString("#,##0.000"), ldbl_Total.ToString("#,##0"))
             Next
