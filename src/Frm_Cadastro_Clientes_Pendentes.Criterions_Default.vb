@@ -86,7 +86,7 @@ Partial Public Class Frm_Cadastro_Clientes_Pendentes
         End If
 
         If Chk_Filter_Uc_Situation.Checked = True Then
-            istr_criterion_pendings &= IIf(istr_criterion_pendings.Trim.Length > 0, " AND ", "") & CO_Criterion_Clients_Pending_Situation_Un_Consumidor(CLng(Get_Value_Clas_ComboBox_DDS(Cmb_Situacao_Un_Consumidor, 0)))
+            istr_criterion_pendings &= IIf(istr_criterion_pendings.Trim.Length > 0, " AND ", "") & CO_Criterion_Clients_Pending_Situation_Un_Consumidor(Get_Value_Clas_ComboBox_DDS(Cmb_Situacao_Un_Consumidor, 0))
         End If
 
         If Chk_Filter_Zlcs.Checked = True Then

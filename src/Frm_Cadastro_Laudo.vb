@@ -516,7 +516,7 @@ Partial Public Class Frm_Cadastro_Laudo
         If ibln_control_search Then
             ' Double-clicking the description rewrites it through Get_First_ToUpper, but only
             ' while searching is enabled.
-            sender.text = CStr(Get_First_ToUpper(sender.Text.ToString, False))
+            sender.text = Get_First_ToUpper(sender.Text.ToString, False)
         End If
     End Sub
 #End Region

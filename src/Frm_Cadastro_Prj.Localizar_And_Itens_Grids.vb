@@ -133,7 +133,7 @@ Partial Public Class Frm_Cadastro_Prj
 
         ' The caption uses the main table's comment, lower-cased.
         Dim FRM_Aguarde As New Falcon_Sup.Frm_Aguarde("Aguarde carregando, " & _
-                                                  CStr(Get_Table_Comment(istr_Table_Name, "")).ToLower & _
+                                                  Get_Table_Comment(istr_Table_Name, "").ToLower & _
                                                   ",...")
 
         If FRM_Aguarde IsNot Nothing Then

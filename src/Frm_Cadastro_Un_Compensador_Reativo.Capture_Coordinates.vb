@@ -158,7 +158,7 @@ Partial Public Class Frm_Cadastro_Un_Compensador_Reativo
 
         If CDbl(IIf(IsNumeric(Txt_Id_Regiao.Text) = True, Txt_Id_Regiao.Text, 0)) = 0 Then
 
-            Txt_Id_Regiao.Text = CStr(Get_Id_Region_Notable_Point(CLng(IIf(IsNumeric(Txt_Id_Ponto_Notavel.Text) = True, Txt_Id_Ponto_Notavel.Text, 0))))
+            Txt_Id_Regiao.Text = Get_Id_Region_Notable_Point(CLng(IIf(IsNumeric(Txt_Id_Ponto_Notavel.Text) = True, Txt_Id_Ponto_Notavel.Text, 0)))
             If CDbl(IIf(IsNumeric(Txt_Id_Regiao.Text) = True, Txt_Id_Regiao.Text, 0)) > 0 Then
 
                 Search_Sub_Table_LostFocus(Me,
@@ -170,7 +170,7 @@ Partial Public Class Frm_Cadastro_Un_Compensador_Reativo
 
         If CDbl(IIf(IsNumeric(Txt_Id_Subestacao.Text) = True, Txt_Id_Subestacao.Text, 0)) = 0 Then
 
-            Txt_Id_Subestacao.Text = CStr(Get_Id_Substation_In_Notable_Point(CLng(IIf(IsNumeric(Txt_Id_Ponto_Notavel.Text) = True, Txt_Id_Ponto_Notavel.Text, 0)), L_Position))
+            Txt_Id_Subestacao.Text = Get_Id_Substation_In_Notable_Point(CLng(IIf(IsNumeric(Txt_Id_Ponto_Notavel.Text) = True, Txt_Id_Ponto_Notavel.Text, 0)), L_Position)
             If CDbl(IIf(IsNumeric(Txt_Id_Subestacao.Text) = True, Txt_Id_Subestacao.Text, 0)) > 0 Then
 
                 Search_Sub_Table_LostFocus(Me,
@@ -185,9 +185,9 @@ Partial Public Class Frm_Cadastro_Un_Compensador_Reativo
         If CDbl(IIf(IsNumeric(Txt_Id_Alimentador.Text) = True, Txt_Id_Alimentador.Text, 0)) = 0 And
            CDbl(IIf(IsNumeric(Txt_Id_Subestacao.Text) = True, Txt_Id_Subestacao.Text, 0)) > 0 Then
 
-            Txt_Id_Alimentador.Text = CStr(Get_Id_Feeder_In_Notable_Point(CLng(IIf(IsNumeric(Txt_Id_Ponto_Notavel.Text) = True, Txt_Id_Ponto_Notavel.Text, 0)),
+            Txt_Id_Alimentador.Text = Get_Id_Feeder_In_Notable_Point(CLng(IIf(IsNumeric(Txt_Id_Ponto_Notavel.Text) = True, Txt_Id_Ponto_Notavel.Text, 0)),
                                                                           L_Position,
-                                                                          CLng(IIf(IsNumeric(Txt_Id_Subestacao.Text) = True, Txt_Id_Subestacao.Text, 0))))
+                                                                          CLng(IIf(IsNumeric(Txt_Id_Subestacao.Text) = True, Txt_Id_Subestacao.Text, 0)))
 
             If CDbl(IIf(IsNumeric(Txt_Id_Alimentador.Text) = True, Txt_Id_Alimentador.Text, 0)) > 0 Then
 

@@ -147,7 +147,7 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
             If CDbl(IIf(IsNumeric(Txt_Id_Ponto_Notavel.Text), Txt_Id_Ponto_Notavel.Text, 0)) > 0 Then
                 Txt_Posicao.Text = CStr(Get_Position_Low_Voltage_Segment(CDbl(Txt_Id_Ponto_Notavel.Text)))
 
-                If CInt(IIf(IsNumeric(Txt_Posicao.Text), Txt_Posicao.Text, 0)) = 0 Then Txt_Posicao.Text = CStr(Get_Position_Medium_Voltage_Segment(CDbl(Txt_Id_Ponto_Notavel.Text)))
+                If CInt(IIf(IsNumeric(Txt_Posicao.Text), Txt_Posicao.Text, 0)) = 0 Then Txt_Posicao.Text = Get_Position_Medium_Voltage_Segment(CDbl(Txt_Id_Ponto_Notavel.Text))
 
                 If CInt(IIf(IsNumeric(Txt_Posicao.Text), Txt_Posicao.Text, 0)) = 0 Then Txt_Posicao.Text = CStr(Get_Position_Transformer_Unit(CDbl(Txt_Id_Ponto_Notavel.Text)))
 
@@ -158,7 +158,7 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
                 ' Distance is recomputed only when all four coordinates are positive. A zero,
                 ' blank or non-numeric coordinate leaves the previous distance as it is.
                 If CDbl(IIf(IsNumeric(Txt_F_Nox.Text), Txt_F_Nox.Text, 0)) > 0 AndAlso CDbl(IIf(IsNumeric(Txt_F_Noy.Text), Txt_F_Noy.Text, 0)) > 0 AndAlso CDbl(IIf(IsNumeric(Txt_D_Nox.Text), Txt_D_Nox.Text, 0)) > 0 AndAlso CDbl(IIf(IsNumeric(Txt_D_Noy.Text), Txt_D_Noy.Text, 0)) > 0 Then
-                    Txt_Distancia.Text = CStr(Calc_Meters_XY(CDbl(Txt_F_Nox.Text), CDbl(Txt_F_Noy.Text), CDbl(Txt_D_Nox.Text), CDbl(Txt_D_Noy.Text)))
+                    Txt_Distancia.Text = Calc_Meters_XY(CDbl(Txt_F_Nox.Text), CDbl(Txt_F_Noy.Text), CDbl(Txt_D_Nox.Text), CDbl(Txt_D_Noy.Text))
                 End If
             End If
         End If
@@ -173,10 +173,10 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
 
                 If CInt(IIf(IsNumeric(Txt_Posicao.Text), Txt_Posicao.Text, 0)) = 0 Then Txt_Posicao.Text = CStr(Get_Position_Transformer_Unit(CDbl(Txt_Id_Ponto_Notavel.Text)))
 
-                If CInt(IIf(IsNumeric(Txt_Posicao.Text), Txt_Posicao.Text, 0)) = 0 Then Txt_Posicao.Text = CStr(Get_Position_Medium_Voltage_Segment(CDbl(Txt_Id_Ponto_Notavel.Text)))
+                If CInt(IIf(IsNumeric(Txt_Posicao.Text), Txt_Posicao.Text, 0)) = 0 Then Txt_Posicao.Text = Get_Position_Medium_Voltage_Segment(CDbl(Txt_Id_Ponto_Notavel.Text))
 
                 If CDbl(IIf(IsNumeric(Txt_F_Nox.Text), Txt_F_Nox.Text, 0)) > 0 AndAlso CDbl(IIf(IsNumeric(Txt_F_Noy.Text), Txt_F_Noy.Text, 0)) > 0 AndAlso CDbl(IIf(IsNumeric(Txt_D_Nox.Text), Txt_D_Nox.Text, 0)) > 0 AndAlso CDbl(IIf(IsNumeric(Txt_D_Noy.Text), Txt_D_Noy.Text, 0)) > 0 Then
-                    Txt_Distancia.Text = CStr(Calc_Meters_XY(CDbl(Txt_F_Nox.Text), CDbl(Txt_F_Noy.Text), CDbl(Txt_D_Nox.Text), CDbl(Txt_D_Noy.Text)))
+                    Txt_Distancia.Text = Calc_Meters_XY(CDbl(Txt_F_Nox.Text), CDbl(Txt_F_Noy.Text), CDbl(Txt_D_Nox.Text), CDbl(Txt_D_Noy.Text))
                 End If
             End If
         End If

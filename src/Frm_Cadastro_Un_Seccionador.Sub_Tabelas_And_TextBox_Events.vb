@@ -525,7 +525,7 @@ Partial Public Class Frm_Cadastro_Un_Seccionador
     ''' </summary>
     Private Sub Txt_Rule_TextChanged(sender As Object, e As EventArgs) Handles Txt_Id_Subestacao.TextChanged, Txt_Id_Alimentador.TextChanged
 
-        Select Case CStr(Mod_Head.Normalize_Table_Name(sender.Name.ToString))
+        Select Case Mod_Head.Normalize_Table_Name(sender.Name.ToString)
             Case Clas_Objetos.CO_Table_Subestacao
                 ' Changing the substation always resets the feeder id to 0. A change to the feeder
                 ' itself falls through to Case Else and does nothing.

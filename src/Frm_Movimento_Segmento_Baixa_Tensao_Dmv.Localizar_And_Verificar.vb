@@ -59,7 +59,7 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
                     End If
 
                     If Not Mod_Query.Set_Dmv_Segment_Lower_Voltage(Me, Id, "New", Mod_Business_Rules.Get_Id_Situation_Segment_Lower_Voltage_Dmv(Txt_Id_Tipo_Pnt_Movimento.Text)) Then
-                        lstr_msn = Mod_Business_Rules.get_Message_Rule_Segment_Lower_Voltage_Situation(CDbl(Mod_Business_Rules.Get_Id_Situation_Segment_Lower_Voltage_Dmv(Txt_Id_Tipo_Pnt_Movimento.Text)))
+                        lstr_msn = Mod_Business_Rules.get_Message_Rule_Segment_Lower_Voltage_Situation(Mod_Business_Rules.Get_Id_Situation_Segment_Lower_Voltage_Dmv(Txt_Id_Tipo_Pnt_Movimento.Text))
 
                         MessageBox.Show("O segmento de baixa tensão não existe ou não atende as regras!" & vbNewLine &
                                         IIf(lstr_msn.Trim.Length > 0, String.Concat(lstr_msn, vbNewLine), "") &
