@@ -67,7 +67,7 @@ Partial Public Class Frm_Cadastro_Pn_Estruturas
     ''' <remarks></remarks>
     Private Sub Initialize_Controls()
         'Preenche Controle de Array
-        ICtrl_Fields_Control_Search = Get_Fields_Control(CType(Me, Control), IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")))
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")))
     End Sub
     ''' <summary>
     ''' Inicializa os campos de formulário com os valores default
@@ -75,8 +75,8 @@ Partial Public Class Frm_Cadastro_Pn_Estruturas
     ''' <remarks></remarks>
     Private Sub Initialize_Value_Default()
         'Atribuido de Valores Default nos campos
-        Fill_Fields_Value_Default(Txt_Id_Pn_Grupo_Estruturas, Get_Control_Fields_Sub_Tables(CType(Me, Control), Txt_Id_Pn_Grupo_Estruturas.Name))
-        Fill_Fields_Value_Default(Txt_Id_Pn_Subgrupo_Estruturas, Get_Control_Fields_Sub_Tables(CType(Me, Control), Txt_Id_Pn_Subgrupo_Estruturas.Name))
+        Fill_Fields_Value_Default(Txt_Id_Pn_Grupo_Estruturas, Get_Control_Fields_Sub_Tables(Me, Txt_Id_Pn_Grupo_Estruturas.Name))
+        Fill_Fields_Value_Default(Txt_Id_Pn_Subgrupo_Estruturas, Get_Control_Fields_Sub_Tables(Me, Txt_Id_Pn_Subgrupo_Estruturas.Name))
     End Sub
     Private Sub Frm_Cadastro_Pn_Estruturas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -368,7 +368,7 @@ Partial Public Class Frm_Cadastro_Pn_Estruturas
                                                                                                     Btn_Reg_Ant_Pn_Grupo_Estruturas.Click, Btn_Reg_Ant_Pn_Subgrupo_Estruturas.Click
         ' Moves the group or subgroup to its first, previous, next or last record, using the fields
         ' linked to the clicked button.
-        Navigate_Sub_Tables(sender, Get_Control_Fields_Sub_Tables(CType(Me, Control), sender.name))
+        Navigate_Sub_Tables(sender, Get_Control_Fields_Sub_Tables(Me, sender.name))
     End Sub
     Private Sub Txt_Id_Sub_Tabelas_LostFocus(sender As Object, e As EventArgs) Handles Txt_Id_Pn_Grupo_Estruturas.LostFocus, Txt_Id_Pn_Subgrupo_Estruturas.LostFocus
 
@@ -378,7 +378,7 @@ Partial Public Class Frm_Cadastro_Pn_Estruturas
                 ' tabbing through an unchanged field does not reload. Txt_Id and the parent group
                 ' code share idbl_Ctrl_Ids.
                 If Not idbl_Ctrl_Ids = CDbl(sender.Text) Then
-                    Search_Sub_Table_LostFocus(Me, sender, Get_Control_Fields_Sub_Tables(CType(Me, Control), sender.name))
+                    Search_Sub_Table_LostFocus(Me, sender, Get_Control_Fields_Sub_Tables(Me, sender.name))
                 End If
             End If
         End If
@@ -482,6 +482,6 @@ Partial Public Class Frm_Cadastro_Pn_Estruturas
     Sub Localizar_Sub_Tabelas(Id As Double, Table_Name As String)
         ' Backticks are stripped because the control lookup uses the bare table name, so `abc`
         ' becomes abc.
-        Search_Sub_Table_Default(Id, Table_Name, Get_Control_Fields_Sub_Tables(CType(Me, Control), Table_Name.Replace("`", "")), "", CO_Navigate_Broad)
+        Search_Sub_Table_Default(Id, Table_Name, Get_Control_Fields_Sub_Tables(Me, Table_Name.Replace("`", "")), "", CO_Navigate_Broad)
     End Sub
 End Class

@@ -89,7 +89,7 @@ Partial Public Class Frm_Cadastro_Segmento_Condutor
 
     Private Sub Frm_Cadastro_Segmento_Condutor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Not (Owner Is Nothing) Then
-            Icon = (DirectCast(Owner, Form)).Icon
+            Icon = Owner.Icon
             If Owner.Name.Contains(CO_Form_List_Prefix) Then
                 Clas_Main.Center_Form_By_Owner(Me, Owner)
                 ' Forms opened from a list form are centred on it and then moved 30 pixels down.
@@ -116,7 +116,7 @@ Partial Public Class Frm_Cadastro_Segmento_Condutor
 
     Private Sub Frm_Cadastro_Segmento_Condutor_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         If Not (Owner Is Nothing) Then
-            DirectCast(Owner, Form).BringToFront()
+            Owner.BringToFront()
         End If
         MyBase.Dispose()
     End Sub
@@ -125,7 +125,7 @@ Partial Public Class Frm_Cadastro_Segmento_Condutor
         ' The owner method is called late-bound by name with this form as its argument. A name the
         ' owner lacks fails only at run time.
         If Not (Me.Owner Is Nothing) AndAlso istr_Method_Exclude_Form_List.Trim.Length > 0 Then _
-            CallByName(DirectCast(Owner, Form), istr_Method_Exclude_Form_List, CallType.Method, Me)
+            CallByName(Owner, istr_Method_Exclude_Form_List, CallType.Method, Me)
     End Sub
 
     Private Sub Frm_Cadastro_Segmento_Condutor_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp

@@ -75,7 +75,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pessoa
     Private Sub Initialize_Controls()
         ' Backticks are stripped here because this call takes a bare name. The view is used when
         ' it exists, otherwise the table.
-        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(CType(Me, System.Windows.Forms.Control), IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), 0, "", False)
     End Sub
 
     'Ao carregar a classe.
@@ -300,7 +300,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pessoa
 
     Private Sub Tsp_Barra_Opcoes_Tsb_Novo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Novo.Click
         'Limpar todos os controles da tela.
-        Call Falcon_Dic.Clas_Objetos.Rule_Button_Registration_Default(CType(Me, System.Windows.Forms.Control), Me.Tsp_Barra_Opcoes, Me.Tsp_Barra_Opcoes_Tsb_Novo.Text, True)
+        Call Falcon_Dic.Clas_Objetos.Rule_Button_Registration_Default(Me, Me.Tsp_Barra_Opcoes, Me.Tsp_Barra_Opcoes_Tsb_Novo.Text, True)
 
         ' The caption is compared in lower case without the "&" mnemonic. A match puts focus on
         ' the code box, otherwise on the abbreviation.
@@ -323,19 +323,19 @@ Partial Public Class Frm_Cadastro_Tipo_Pessoa
         LInt_Id = IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0)
 
         'Salva as informações.
-        Resultado = Falcon_Dic.Mod_Query.Save(CType(Me, System.Windows.Forms.Form), Me.istr_Table_Name, LInt_Id, False, Nothing, Nothing, Nothing, Nothing, "", "", True)
+        Resultado = Falcon_Dic.Mod_Query.Save(Me, Me.istr_Table_Name, LInt_Id, False, Nothing, Nothing, Nothing, Nothing, "", "", True)
 
         'Executa a rotina de Salvar com resultados.
         If Resultado = 1 Then
             'Salvo com sucesso
-            Call Falcon_Dic.Clas_Objetos.Rule_Button_Registration_Default(CType(Me, System.Windows.Forms.Control), Me.Tsp_Barra_Opcoes, Me.Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
+            Call Falcon_Dic.Clas_Objetos.Rule_Button_Registration_Default(Me, Me.Tsp_Barra_Opcoes, Me.Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
         ElseIf Resultado = 2 Then
             'Essa é a rorina de reativação de um registro.
             If MessageBox.Show("Este registro está desativado." & vbNewLine & "Deseja reativar este registro?", Falcon_Sup.Clas_Main.Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 ' The toolbar is reset only when reactivation succeeds. Answering No, or any
                 ' result other than 1 or 2, leaves the screen as it is.
                 If Falcon_Dic.Mod_Query.Save_Reactivate(New String() {Me.istr_Table_Name}, LInt_Id, "", "") = True Then
-                    Call Falcon_Dic.Clas_Objetos.Rule_Button_Registration_Default(CType(Me, System.Windows.Forms.Control), Me.Tsp_Barra_Opcoes, Me.Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
+                    Call Falcon_Dic.Clas_Objetos.Rule_Button_Registration_Default(Me, Me.Tsp_Barra_Opcoes, Me.Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
                 End If
             End If
         End If
@@ -343,8 +343,8 @@ Partial Public Class Frm_Cadastro_Tipo_Pessoa
 
     Private Sub Tsp_Barra_Opcoes_Tsb_Excluir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Excluir.Click
         ' Non-numeric code text is passed as 0.
-        If Falcon_Dic.Mod_Query.Exclude(CType(Me, System.Windows.Forms.Form), Me.istr_Table_Name, IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0), "", "", True) = True Then
-            Call Falcon_Dic.Clas_Objetos.Rule_Button_Registration_Default(CType(Me, System.Windows.Forms.Control), Me.Tsp_Barra_Opcoes, Me.Tsp_Barra_Opcoes_Tsb_Excluir.Text, True)
+        If Falcon_Dic.Mod_Query.Exclude(Me, Me.istr_Table_Name, IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0), "", "", True) = True Then
+            Call Falcon_Dic.Clas_Objetos.Rule_Button_Registration_Default(Me, Me.Tsp_Barra_Opcoes, Me.Tsp_Barra_Opcoes_Tsb_Excluir.Text, True)
         End If
     End Sub
 
@@ -354,7 +354,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pessoa
         Dim Type_Search As String = sender.Name.ToString.ToLower
 
         If Type_Search.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(CType(Me, System.Windows.Forms.Form), Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
         ElseIf Type_Search.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' With non-numeric text, Next starts from 0 and Previous starts from 1.
             Call Localizar(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
@@ -371,7 +371,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pessoa
     End Sub
 
     Private Sub Tsp_Barra_Opcoes_Tsb_Imprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Imprimir.Click
-        Call Falcon_Rel.mod_Impressao.Print_Cadastro_Falcon_Tipo_Modelo(CType(Me, System.Windows.Forms.Form), Me.istr_Table_Name, 1)
+        Call Falcon_Rel.mod_Impressao.Print_Cadastro_Falcon_Tipo_Modelo(Me, Me.istr_Table_Name, 1)
     End Sub
 
     Private Sub Tsp_Barra_Opcoes_Tsb_Padrao_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Padrao.Click
@@ -384,7 +384,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pessoa
     End Sub
 
     Private Sub Sts_Barra_Situacao_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sts_Barra_Situacao.DoubleClick
-        Call Falcon_Sup.Mod_Head.Visualize_Audit(CType(Me, System.Windows.Forms.Form), Me.istr_Table_Name, IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0), "")
+        Call Falcon_Sup.Mod_Head.Visualize_Audit(Me, Me.istr_Table_Name, IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0), "")
     End Sub
 
     Private Sub Txt_Id_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Id.LostFocus
@@ -447,7 +447,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pessoa
         Me.ibln_control_search = False
 
         'Localizar o registro na tabela principal.
-        Resultado = Falcon_Dic.Mod_Query.Search(CType(Me, System.Windows.Forms.Form), Me.ICtrl_Fields_Control_Search, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name, Me.istr_View_Name), Id, Me.istr_Criterion_Owner, Navigate_Type, "", False)
+        Resultado = Falcon_Dic.Mod_Query.Search(Me, Me.ICtrl_Fields_Control_Search, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name, Me.istr_View_Name), Id, Me.istr_Criterion_Owner, Navigate_Type, "", False)
 
         ' -1 leaves the toolbar untouched. 1 and 0 both reset it to the search state.
         If Resultado > -1 Then
@@ -463,7 +463,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pessoa
                 End If
             End If
 
-            Call Falcon_Dic.Clas_Objetos.Rule_Button_Registration_Default(CType(Me, System.Windows.Forms.Control), Me.Tsp_Barra_Opcoes, Me.Tsp_Barra_Opcoes_Tsb_Localizar.Text, True)
+            Call Falcon_Dic.Clas_Objetos.Rule_Button_Registration_Default(Me, Me.Tsp_Barra_Opcoes, Me.Tsp_Barra_Opcoes_Tsb_Localizar.Text, True)
         End If
 
         ' Reapplied after every search, so the code box stays disabled while an owner criterion is

@@ -102,7 +102,7 @@ Partial Public Class Frm_Cadastro_Tipo_Temporizador_Regulador
         'bring parent to front when child form closes
         If Not Me.Owner Is Nothing Then
             ' The owner is brought back to the front before this form is disposed.
-            CType(Me.Owner, System.Windows.Forms.Form).BringToFront()
+            Me.Owner.BringToFront()
         End If
         ' Free up Me from memory
         Me.Dispose()

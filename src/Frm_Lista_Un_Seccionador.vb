@@ -85,7 +85,7 @@ Partial Public Class Frm_Lista_Un_Seccionador
         If Not IsNothing(Owner) Then
 
             '-> Apresente o folmuário
-            CType(Owner, Form).BringToFront()
+            Owner.BringToFront()
 
         End If
 

@@ -10,7 +10,7 @@ Partial Public Class Frm_Movimento_Eq_Transformador_Dmv
     Private Sub Search_Requisition_Warehouse(Optional Other_Requisition As Boolean = False)
 
         'Pesquisa a Saida de almoxarifado
-        Set_Dmv_Requisicao_Almoxarifado(CType(Me, Form),
+        Set_Dmv_Requisicao_Almoxarifado(Me,
                                         IIf(IsNumeric(Txt_Id_Saida_Almox.Text) = True, Txt_Id_Saida_Almox.Text, 0),
                                         IIf(IsNumeric(Txt_Sequencia_Os.Text) = True, Txt_Sequencia_Os.Text, 0),
                                         IIf(IsNumeric(Txt_Id_Os_Comercial.Text) = True, Txt_Id_Os_Comercial.Text, 0),
