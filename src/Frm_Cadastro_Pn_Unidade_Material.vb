@@ -70,7 +70,7 @@ Partial Public Class Frm_Cadastro_Pn_Unidade_Material
             ' Only a positive Id is kept. Load then opens that record, and the toolbar is
             ' restricted to the owner criterion.
             If Parameters_Forms.Id > 0 Then
-                Me.idbl_Ctrl_Ids = CType(Parameters_Forms.Id, Double)
+                Me.idbl_Ctrl_Ids = Parameters_Forms.Id
                 Rule_Inicialize_Tools_Bars_Criterion_Onwer(Me.Tsp_Barra_Opcoes, Me.istr_Criterion_Owner)
             End If
 

@@ -424,9 +424,9 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
             Me.Localizar(CType(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 1), Double), Falcon_Dic.Clas_Objetos.CO_Navigate_Previous)
         ElseIf istr_Btn_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_First) Then
             ' Id 0 is passed here and in Last. The navigate type selects the record.
-            Me.Localizar(CType(0, Double), Falcon_Dic.Clas_Objetos.CO_Navigate_First)
+            Me.Localizar(0, Falcon_Dic.Clas_Objetos.CO_Navigate_First)
         ElseIf istr_Btn_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Last) Then
-            Me.Localizar(CType(0, Double), Falcon_Dic.Clas_Objetos.CO_Navigate_Last)
+            Me.Localizar(0, Falcon_Dic.Clas_Objetos.CO_Navigate_Last)
         End If
         istr_Btn_Name = Nothing
     End Sub
