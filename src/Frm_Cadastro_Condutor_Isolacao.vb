@@ -342,7 +342,7 @@ Partial Public Class Frm_Cadastro_Condutor_Isolacao
     End Sub
 
     Private Sub Txt_Id_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Call Integer_Only(e.KeyChar, Chr(0))
+        Call Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Txt_Id.KeyDown

@@ -402,7 +402,7 @@ Partial Public Class Frm_Cadastro_Distribuidora
     ''' Txt_Id, Txt_Sig_r and Txt_Sari share the same integer-only key filter.
     ''' </summary>
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress, Txt_Sig_r.KeyPress, Txt_Sari.KeyPress
-        Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
 

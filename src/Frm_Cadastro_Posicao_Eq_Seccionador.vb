@@ -453,7 +453,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Seccionador
 
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
         With e
-            Call Falcon_Sup.Mod_Head.Integer_Only(.KeyChar, ChrW(0))
+            Call Falcon_Sup.Mod_Head.Integer_Only(.KeyChar, ControlChars.NullChar)
         End With
     End Sub
 

@@ -114,7 +114,7 @@ Partial Public Class Frm_Cadastro_Segmento_Condutor
     'Ok
     Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress, Txt_Id_Condutor_Geometria.KeyPress, Txt_Id_Condutor_Formacao.KeyPress, Txt_Id_Condutor_Isolacao_Fase_1.KeyPress, Txt_Id_Condutor_Isolacao_Fase_2.KeyPress, Txt_Id_Condutor_Isolacao_Fase_3.KeyPress, Txt_Id_Condutor_Isolacao_Neutro.KeyPress, Txt_Id_Condutor_Material_Fase_1.KeyPress, Txt_Id_Condutor_Material_Fase_2.KeyPress, Txt_Id_Condutor_Material_Fase_3.KeyPress, Txt_Id_Condutor_Material_Neutro.KeyPress, Txt_Id_Condutor_Bitola_Fase_1.KeyPress, Txt_Id_Condutor_Bitola_Fase_2.KeyPress, Txt_Id_Condutor_Bitola_Fase_3.KeyPress, Txt_Id_Condutor_Bitola_Neutro.KeyPress, Txt_Qt_Fases.KeyPress, Txt_Id_Material_Almox_Fase.KeyPress, Txt_Id_Material_Almox_Neutro.KeyPress, Txt_Id_Tipo_Classe_Tensao.KeyPress, Txt_Qt_Fios.KeyPress, Txt_Id_Tipo_Resistencia_Regulatoria.KeyPress, Txt_Id_Tipo_Fases_Polos.KeyPress
         ' Also attached to Txt_Qt_Fases and Txt_Qt_Fios, which hold counts rather than Ids.
-        Integer_Only(e.KeyChar, Chr(0))
+        Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     'Ok

@@ -462,7 +462,7 @@ Partial Public Class Frm_Cadastro_Situacao_Alimentador
     End Sub
 
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Integer_Only(e.KeyChar, ChrW(0))
+        Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Txt_Id.KeyDown

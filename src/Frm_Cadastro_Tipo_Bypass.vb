@@ -748,7 +748,7 @@ Partial Public Class Frm_Cadastro_Tipo_Bypass
 
     Private Sub Txt_Id_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
 
-        Integer_Only(e.KeyChar, ChrW(0))
+        Integer_Only(e.KeyChar, ControlChars.NullChar)
 
     End Sub
 

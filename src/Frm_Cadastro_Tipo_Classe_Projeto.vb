@@ -424,7 +424,7 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Projeto
 
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Txt_Id.KeyPress
         ' Filters typed characters through Integer_Only before they reach the code field.
-        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Txt_Id.KeyDown

@@ -399,7 +399,7 @@ Partial Public Class Frm_Cadastro_Tipo_Composicao_Isoladores
     End Sub
 
     Private Sub Txt_Id_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Txt_Id.KeyDown

@@ -466,7 +466,7 @@ Partial Public Class Frm_Cadastro_Tipo_Comunicacao_Eq_Medidor
 
     Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress
         ' Typed characters are filtered through Integer_Only.
-        Call Integer_Only(e.KeyChar, ChrW(0))
+        Call Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id.KeyDown

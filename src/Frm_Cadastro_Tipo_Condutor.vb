@@ -393,7 +393,7 @@ Partial Public Class Frm_Cadastro_Tipo_Condutor
     ''' </summary>
     Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress
         'Deixar apenas numeros
-        Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
     Private Sub Txt_Id_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Txt_Id.KeyDown
         'Verifica o procedimento de localizar

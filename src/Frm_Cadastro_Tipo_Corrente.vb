@@ -522,7 +522,7 @@ Partial Public Class Frm_Cadastro_Tipo_Corrente
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
 
         ' Filters the typed character so only digits reach the Id box.
-        Call Integer_Only(e.KeyChar, ChrW(0))
+        Call Integer_Only(e.KeyChar, ControlChars.NullChar)
 
     End Sub
 

@@ -472,7 +472,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Transformador
 
     'Não permite nenhum caracter ou espaço, somente números.
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Integer_Only(e.KeyChar, ChrW(0))
+        Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     'Função para ao pressionar a tecla, abrir o formulário de pesquisa.

@@ -394,7 +394,7 @@ Partial Public Class Frm_Cadastro_Tipo_Fase_Conexao
 
     'Configura Somete Inteiro
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress, Txt_Qt_Fases.KeyPress, Txt_Qt_Fios.KeyPress
-        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     'Controla Evento de localizar

@@ -517,7 +517,7 @@ Partial Public Class Frm_Cadastro_Tipo_Isolacao_Barramento
 
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
 
-        Call Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, Chr(0))
+        Call Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
 
     End Sub
 

@@ -395,7 +395,7 @@ Partial Public Class Frm_Cadastro_Tipo_Motivo_Movimento
 
    Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress
       ' Restricts typing to digits, which keeps the IsNumeric checks on Txt_Id meaningful.
-      Integer_Only(e.KeyChar, ChrW(0))
+      Integer_Only(e.KeyChar, ControlChars.NullChar)
    End Sub
 
    Private Sub Txt_Id_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id.KeyDown

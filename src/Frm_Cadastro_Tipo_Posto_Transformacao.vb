@@ -517,7 +517,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posto_Transformacao
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
 
         ' Passes each typed character to Integer_Only.
-        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
 
     End Sub
 

@@ -406,7 +406,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Reativa
     End Sub
 
     Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id.KeyDown

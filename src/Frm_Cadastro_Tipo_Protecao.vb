@@ -386,7 +386,7 @@ Partial Public Class Frm_Cadastro_Tipo_Protecao
     End Sub
     Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress
         ' Only integer keystrokes reach the field.
-        Call Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Call Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
     Private Sub Txt_Id_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id.KeyDown
         If e.KeyCode = Keys.F3 Then

@@ -564,7 +564,7 @@ Partial Public Class Frm_Cadastro_Un_Regulador
                                                                                                                            Txt_D_Fixar.KeyPress, _
                                                                                                                            Txt_T_Angulo.KeyPress, _
                                                                                                                            Txt_D_Angulo.KeyPress
-        Call Integer_Only(e.KeyChar, ChrW(0))
+        Call Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     ''' <summary>
