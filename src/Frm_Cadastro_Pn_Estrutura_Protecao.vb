@@ -481,7 +481,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Protecao
 
             '* Desativado
             '* Reativar Registro? 
-            If MessageBox.Show("Este registro está desativado." & Chr(13) & Chr(10) & _
+            If MessageBox.Show("Este registro está desativado." & vbCrLf & _
                                "Deseja reativar este registro?", _
                                Falcon_Sup.Clas_Main.Default_MessageBox_System, _
                                   MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) =

@@ -409,7 +409,7 @@ Partial Public Class Frm_Cadastro_Pn_Grupo_Material
             '
             ' Verifica se o registro esta inativo, caso esteja , pergunta ao usuário se deseja reativa-lo
             '
-            Dim str_Mensagem As String = "Este registro está desativado." & Chr(13) & Chr(10) & _
+            Dim str_Mensagem As String = "Este registro está desativado." & vbCrLf & _
                                          "Deseja reativar este registro?"
 
             ' Button2 is the default, so pressing Enter answers No and leaves the record inactive.

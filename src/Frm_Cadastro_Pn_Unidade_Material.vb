@@ -381,7 +381,7 @@ Partial Public Class Frm_Cadastro_Pn_Unidade_Material
         ElseIf intexecuted = 2 Then
             ' Reactivation defaults to No (Button2), so pressing Enter does not reactivate the
             ' record.
-            If MessageBox.Show("Este registro está desativado." & Chr(13) & Chr(10) &
+            If MessageBox.Show("Este registro está desativado." & vbCrLf &
                               "Deseja reativar este registro?", Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
 
                 'Voce deve reativar os campos obrigatórios: Merge

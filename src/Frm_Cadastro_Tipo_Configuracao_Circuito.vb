@@ -242,7 +242,7 @@ Partial Public Class Frm_Cadastro_Tipo_Configuracao_Circuito
             Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text)
         ElseIf Id = 2 Then   'Quer dizer que a tabela possui o campo flg_ativo e que esta cadastro está inativo
             ' The default button is No, so pressing Enter does not reactivate by accident.
-            If MessageBox.Show("Este registro está desativado." & Chr(13) & Chr(10) & _
+            If MessageBox.Show("Este registro está desativado." & vbCrLf & _
                                "Deseja reativar este registro?", Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then 'Pergunta se deseja reativar
                 If Save_Reactivate(New String() {istr_Table_Name}, Ctrl_Ids) Then
                     Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text)

@@ -261,7 +261,7 @@ Partial Public Class Frm_Cadastro_Tipo_Laudo_Origem
             Call Clas_Objetos.Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
         ElseIf lng_id_Return = 2 Then
             ' The default button is No, so pressing Enter does not reactivate.
-            If MessageBox.Show("Este registro está desativado." & ChrW(13) & ChrW(10) & "Deseja reativar este registro?", Clas_Main.Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+            If MessageBox.Show("Este registro está desativado." & vbCrLf & "Deseja reativar este registro?", Clas_Main.Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 If Mod_Query.Save_Reactivate({istr_Table_Name}, Id, "", "") = True Then
                     Call Clas_Objetos.Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
                 End If

@@ -418,7 +418,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna
         If ln_Result = 1 Then
             Call Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
         ElseIf ln_Result = 2 Then
-            If MessageBox.Show("Este registro está desativado." + Chr(13) + Chr(10) + _
+            If MessageBox.Show("Este registro está desativado." + vbCrLf + _
                                "Deseja reativar este registro?", _
                                Default_MessageBox_System,
                                MessageBoxButtons.YesNo, _

@@ -278,7 +278,7 @@ Partial Public Class Frm_Cadastro_Tipo_Material_Isoladores
             Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
         ElseIf ithError = 2 Then 'Verificando se o registro já existe e está desativo. Estando, questiona-se sua reativação
             ' The default button is No, so pressing Enter does not reactivate the record.
-            If MessageBox.Show("Este registro está desativado." & Chr(13) & Chr(10) & "Deseja reativar este registro?", Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+            If MessageBox.Show("Este registro está desativado." & vbCrLf & "Deseja reativar este registro?", Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 If Save_Reactivate({istr_Table_Name}, idblId, "", "") Then
                     Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
                 End If

@@ -310,7 +310,7 @@ Partial Public Class Frm_Cadastro_Tipo_Rele
             Rule_Button_Registration_Default(Me, Me.Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
         ElseIf Int_Result = 2 Then 'Se registro estiver desativado
             'Parte que verifica se o registro está desativado para listar o botao de localizar
-            If MessageBox.Show("Este registro está desativado." & Chr(13) & Chr(10) & "Deseja reativar este registro?",
+            If MessageBox.Show("Este registro está desativado." & vbCrLf & "Deseja reativar este registro?",
                                Falcon_Sup.Clas_Main.Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 ' Reactivation takes an array of table names, here holding only this form's table.
                 If Falcon_Dic.Mod_Query.Save_Reactivate({istr_Table_Name}, Id, "", "") = True Then

@@ -343,7 +343,7 @@ Partial Public Class Frm_Movimento_Controle_Dmv
                             If lbln_Executado_Sucesso Then
                                 MessageBox.Show("Estorno realizado com sucesso.", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Else
-                                MessageBox.Show("Ocorreu problemaa no processo de estorno!" & Chr(13) & Chr(10) & _
+                                MessageBox.Show("Ocorreu problemaa no processo de estorno!" & vbCrLf & _
                                                 "Entre em contato com a WELDAVIK.", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
                                 ' On failure both movement rows are set back to the include
                                 ' situation. Both assets are then set back using the movement
@@ -396,7 +396,7 @@ Partial Public Class Frm_Movimento_Controle_Dmv
 
                                 MessageBox.Show("Estorno realizado com sucesso.", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Else
-                                MessageBox.Show("Ocorreu problemaa no processo de estorno!" & Chr(13) & Chr(10) & _
+                                MessageBox.Show("Ocorreu problemaa no processo de estorno!" & vbCrLf & _
                                                 "Entre em contato com a WELDAVIK.", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
                                 Upd_Situation_Tables_Dmv(iStable_Name, lbl_Ctrl_Ids_Dmv, Id_Type_Movement_Situation_Include)
                                 Upd_Situation_Tables_Dmv(iStable_Name, lbl_Ctrl_Ids_Sub_Dmv, Id_Type_Movement_Situation_Include)
@@ -484,7 +484,7 @@ Partial Public Class Frm_Movimento_Controle_Dmv
                             If lbln_Executado_Sucesso Then
                                 MessageBox.Show("Estorno realizado com sucesso.", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Else
-                                MessageBox.Show("Ocorreu problemaa no processo de estorno!" & Chr(13) & Chr(10) & _
+                                MessageBox.Show("Ocorreu problemaa no processo de estorno!" & vbCrLf & _
                                                 "Entre em contato com a WELDAVIK.", Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Information)
                                 Upd_Situation_Tables_Dmv(iStable_Name, lbl_Ctrl_Ids_Dmv, Id_Type_Movement_Situation_Include)
                                 Upd_Situation_Tables_Dmv(iStable_Name, lbl_Ctrl_Ids_Sub_Dmv, Id_Type_Movement_Situation_Include)

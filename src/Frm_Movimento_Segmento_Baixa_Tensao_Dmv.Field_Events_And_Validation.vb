@@ -98,7 +98,7 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
                 ' Removes CR+LF pairs so the opinion stays on one line. Setting Text raises this
                 ' event again, but the second pass finds nothing to replace. A lone CR or LF is
                 ' kept.
-                .Text = .Text.ToString.Replace(Chr(13) & Chr(10), "")
+                .Text = .Text.ToString.Replace(vbCrLf, "")
             End With
         End If
     End Sub
@@ -161,7 +161,7 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
 
     Private Sub Set_Valid_Out(ByVal Message As String)
         With Txt_Analise_Requisicao
-            .Text &= IIf(.Text.Trim.Length > 0, Chr(13) & Chr(10), "") & " - " & Message
+            .Text &= IIf(.Text.Trim.Length > 0, vbCrLf, "") & " - " & Message
             .Refresh()
         End With
     End Sub

@@ -239,7 +239,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             ' Sql_Upd holds the last statement assigned before the failure, so the log shows the
             ' statement being run.
-            Seta_Avisos(txt_avisos, "Erro: " & ex.Message & Chr(13) + Chr(10) & "SQL: " & Sql_Upd)
+            Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & Sql_Upd)
         End Try
     End Sub
     Public Sub Atualiza_Tabelas_Tipo_Tensao_Eq_Compensador_Reativo_Del(ByRef txt_avisos As TextBox)
@@ -352,9 +352,9 @@ Partial Public Module ModConversao
                 ' When present, the provider's last error description is logged instead of the
                 ' exception message.
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & Chr(13) + Chr(10) & "SQL: " & Sql)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & Sql)
                 Else
-                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message & Chr(13) + Chr(10) & "SQL: " & Sql)
+                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & Sql)
                 End If
             End With
             Adodb_Connection.Execute("ROLLBACK")

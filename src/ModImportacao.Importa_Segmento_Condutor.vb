@@ -510,16 +510,16 @@ Partial Public Module ModImportacao
             ' which may be the Oracle query or a MySQL statement.
             If Falcon_Sup.Clas_Oracle.Adodb_Connection_Oracle.Errors.Count > 0 Then
 
-                Seta_Avisos(txt_avisos, "Erro: " & Falcon_Sup.Clas_Oracle.Adodb_Connection_Oracle.Errors(Falcon_Sup.Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & Chr(13) & Chr(10) & "SQL: " & v_txt_sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Falcon_Sup.Clas_Oracle.Adodb_Connection_Oracle.Errors(Falcon_Sup.Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & v_txt_sql)
 
             ElseIf Falcon_Sup.Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Falcon_Sup.Clas_MySQL.Adodb_Connection.Errors(Falcon_Sup.Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & Chr(13) & Chr(10) & "SQL: " & v_txt_sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Falcon_Sup.Clas_MySQL.Adodb_Connection.Errors(Falcon_Sup.Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & v_txt_sql)
 
             Else
                 ' Reached when neither connection holds an error, for example on a conversion
                 ' failure. The ROLLBACK below runs on every failure, even one before START
                 ' TRANSACTION.
-                Seta_Avisos(txt_avisos, "Erro: " & ex.Message & Chr(13) & Chr(10) & "SQL: " & v_txt_sql)
+                Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & v_txt_sql)
             End If
 
             '...end transaction
