@@ -340,7 +340,7 @@ Partial Public Class Frm_Cadastro_Area_Atuacao
     Private Sub Tsp_Barra_Opcoes_Tsb_Localizar_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Primeiro.Click, Tsp_Barra_Opcoes_Tsb_Ultimo.Click, Tsp_Barra_Opcoes_Tsb_Proximo.Click, Tsp_Barra_Opcoes_Tsb_Anterior.Click, Tsp_Barra_Opcoes_Tsb_Localizar.Click
         Dim L_str_Name_Button As String = sender.Name.ToString.ToLower
         If L_str_Name_Button.Contains(CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         Else
             If L_str_Name_Button.Contains(CO_Btn_Manager_Next) Then
                 ' With non-numeric text, Next starts from 0 but Previous starts from 1. For

@@ -475,7 +475,7 @@ Partial Public Class Frm_Cadastro_Conjunto_Medicao
 
             '-----------------------------------------------------------------------------------------------
             '   Visualizar a pesquisa
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf istr_Button_Name.Contains(CO_Btn_Manager_Next) Then
 

@@ -317,7 +317,7 @@ Partial Public Class Frm_Cadastro_Distribuidora
         ' The name is lowercased before Contains, which is case-sensitive, so these constants only
         ' match if they are lowercase. The first matching branch wins.
         If istr_Name_Control.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_Name_Control.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' When the code is not numeric, Next starts from 0 and Previous from 1. First and Last
             ' pass 0 because the navigate type decides the record.

@@ -362,7 +362,7 @@ Partial Public Class Frm_Cadastro_Empresa_Terceirizada
         Dim tmp_str_name_control As String = sender.Name.ToString.ToLower
 
         If tmp_str_name_control.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf tmp_str_name_control.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)
         ElseIf tmp_str_name_control.Contains(Clas_Objetos.CO_Btn_Manager_Previous) Then

@@ -345,7 +345,7 @@ Partial Public Class Frm_Cadastro_Empresa_Usuo_Mutuo
         ' the action, so the order of these checks matters.
         With sender.Name.ToString.ToLower
             If .Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-                Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+                Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
             ElseIf .Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
                 ' A non-numeric Id navigates next from 0.
                 Me.Localizar(CDbl(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)

@@ -141,7 +141,7 @@ Partial Public Class Frm_Cadastro_Eq_Seccionador
         ' this order, and the first match wins. A button whose name contains more than one
         ' constant is taken by the earlier branch.
         If lstr_name_button.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_table_name, istr_criterion_owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_table_name, istr_criterion_owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_name_button.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Localizar(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)
         ElseIf lstr_name_button.Contains(Clas_Objetos.CO_Btn_Manager_Previous) Then

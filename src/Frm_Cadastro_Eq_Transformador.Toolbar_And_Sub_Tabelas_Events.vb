@@ -116,7 +116,7 @@ Partial Public Class Frm_Cadastro_Eq_Transformador
         'Caso o usuário clique no botão de pesquisa, abre o formulário para consulta
         If lstr_Btn.Contains(CO_Btn_Manager_Search) Then
             ' The chosen record comes back through the method named in CO_Method_Search_Default.
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_table_name, istr_criterion_owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_table_name, istr_criterion_owner, "", Nothing, "", SS_All, False, False, False, "")
             'Caso o usuário clique no botão próximo, instancía o próximo regstro da tabela.
         ElseIf lstr_Btn.Contains(CO_Btn_Manager_Next) Then
             ' Next starts from 0 when Txt_Id is blank or non-numeric, while Previous starts from

@@ -341,7 +341,7 @@ Partial Public Class Frm_Cadastro_Estrutura_Esforco
         Dim Str_action As String = sender.Name.ToString.ToLower
         If Str_action.Contains(CO_Btn_Manager_Search) Then
             'Pesquisa avançada
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Str_action.Contains(CO_Btn_Manager_Next) Then
             Me.Localizar(IIf(IsNumeric(Txt_Id.Text) = True, Txt_Id.Text, 0), CO_Navigate_Next)
         ElseIf Str_action.Contains(CO_Btn_Manager_Previous) Then

@@ -447,7 +447,7 @@ Partial Public Class Frm_Cadastro_Estrutura_Material
         Dim lstr_Name_Button As String = sender.Name.ToString.ToLower
 
         If lstr_Name_Button.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then                                                               'Pesquisa
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_Name_Button.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then                                                             'Próximo
             ' If the code is not numeric, Next starts from 0 and Previous starts from 1.
             Localizar(IIf(IsNumeric(Txt_Id.Text) = True, Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

@@ -448,7 +448,7 @@ Partial Public Class Frm_Cadastro_Grandeza_Medida_Eq_Medidor
         Dim ListName As String = sender.Name.ToString.ToLower
         'Rotina que faz o processamento da opçao escolhida do de localização
         If ListName.Contains(CO_Btn_Manager_Search) Then
-            Call Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf ListName.Contains(CO_Btn_Manager_Next) Then
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text) = True, Txt_Id.Text, 0)), CO_Navigate_Next)

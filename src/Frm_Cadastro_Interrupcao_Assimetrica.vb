@@ -314,7 +314,7 @@ Partial Public Class Frm_Cadastro_Interrupcao_Assimetrica
         ' constants must match the lowercased control names.
         Dim istr_Button_Name As String = sender.Name.ToString().ToLower
         If istr_Button_Name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_Button_Name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             ' Next starts from 0 when the Id is not numeric.
             Localizar(System.Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)

@@ -278,7 +278,7 @@ Partial Public Class Frm_Cadastro_Modulo_Corte_Eq_Medidor
         ' Dispatch matches substrings of the lower-cased button name, so renaming a navigation
         ' button changes which branch runs.
         If istr_Btn_Manager.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_Btn_Manager.Contains(CO_Btn_Manager_Next) Then
             ' With a non-numeric code, Next starts from 0 and Previous from 1.
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)

@@ -445,7 +445,7 @@ Partial Public Class Frm_Cadastro_Pat
 
         If istr_Btn_Name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
             'Chama o formulário de pesquisa, passando parâmetros como nome da tabela ou view, título do formulário e criterio padrão de busca
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf istr_Btn_Name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             '[Próximo Registro]

@@ -298,7 +298,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Estais
 
         If Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
 
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             Me.Localizar(IIf(Microsoft.VisualBasic.IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

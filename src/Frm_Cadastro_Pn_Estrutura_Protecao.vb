@@ -526,7 +526,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Protecao
         ' Verifica se a localização foi pelo botao de search
         If IButton_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
 
-            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
             ' Verifica se a localização foi pelo botao de próximo
         ElseIf IButton_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then

@@ -420,7 +420,7 @@ Partial Public Class Frm_Cadastro_Pn_Unidade_Material
 
         If str_Button_Name.Contains(CO_Btn_Manager_Search) Then
 
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Button_Name.Contains(CO_Btn_Manager_Next) Then
 
             ' A non-numeric code starts Next from 0, while Previous below starts from 1.

@@ -540,7 +540,7 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel
                                            "",
                                            Nothing,
                                            "",
-                                           0,
+                                           SS_All,
                                            False,
                                            False,
                                            False,

@@ -225,7 +225,7 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel_Usuo_Mutuo
         ' search and all four navigation buttons.
         Dim lstr_name As String = sender.Name.ToString.ToLower
         If lstr_name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, True, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, True, False, "")
         ElseIf lstr_name.Contains(CO_Btn_Manager_Next) Then
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)
         ElseIf lstr_name.Contains(CO_Btn_Manager_Previous) Then

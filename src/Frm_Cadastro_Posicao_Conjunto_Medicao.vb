@@ -227,7 +227,7 @@ Partial Public Class Frm_Cadastro_Posicao_Conjunto_Medicao
         ' constant in turn, and the first match wins.
         Dim Str_Nome_Botao As String = sender.Name.ToString.ToLower
         If Str_Nome_Botao.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Str_Nome_Botao.Contains(CO_Btn_Manager_Next) Then
             ' Next starts from 0 when the code is not numeric, while Previous starts from 1.
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)

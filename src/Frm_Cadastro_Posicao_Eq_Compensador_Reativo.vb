@@ -269,7 +269,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Compensador_Reativo
                                                CO_Method_Search_Default, _
                                                istr_Table_Name, _
                                                istr_Criterion_Owner, _
-                                               "", Nothing, "", 0, False, False, False, "")
+                                               "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Str_Button_Capture.Contains(CO_Btn_Manager_Next) Then
             Call Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)
         ElseIf Str_Button_Capture.Contains(CO_Btn_Manager_Previous) Then

@@ -291,7 +291,7 @@ Partial Public Class Frm_Cadastro_Posicao_Ponto_Iluminacao
         ' order matters if names overlap.
         Dim str_Button_Manager As String = sender.Name.ToString.ToLower
         If str_Button_Manager.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Button_Manager.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric code counts as 0 for Next and as 1 for Previous.
             Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

@@ -346,7 +346,7 @@ Partial Public Class Frm_Cadastro_Posicao_Un_Consumidor
         If str_name.Contains(CO_Btn_Manager_Search) Then
             ' The lines below differ only in the fallback code: Next uses 0 and Previous uses 1
             ' when the code is not numeric.
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_name.Contains(CO_Btn_Manager_Next) Then
             'Localiza o próximo registro
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)

@@ -307,7 +307,7 @@ Partial Public Class Frm_Cadastro_Prj
         ' branch.
         Dim istr_Button_Name As String = sender.Name.ToString.ToLower
         If istr_Button_Name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_Button_Name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Call Me.Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)
         ElseIf istr_Button_Name.Contains(Clas_Objetos.CO_Btn_Manager_Previous) Then

@@ -266,7 +266,7 @@ Partial Public Class Frm_Cadastro_Relacao_Corrente
         ' constants, so renaming a toolbar button changes which branch runs.
         Dim _tool_name As String = sender.Name.ToString.ToLower
         If _tool_name.Contains(CO_Btn_Manager_Search) Then
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf _tool_name.Contains(CO_Btn_Manager_Next) Then
             Call Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)
         ElseIf _tool_name.Contains(CO_Btn_Manager_Previous) Then

@@ -150,7 +150,7 @@ Partial Public Class Frm_Cadastro_Segmento_Baixa_Tensao
         Dim istr_sender_name As String = sender.Name.ToString.ToLower
 
         If istr_sender_name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_table_name, istr_criterion_owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_table_name, istr_criterion_owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_sender_name.Contains(CO_Btn_Manager_Next) Then
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)
         ElseIf istr_sender_name.Contains(CO_Btn_Manager_Previous) Then

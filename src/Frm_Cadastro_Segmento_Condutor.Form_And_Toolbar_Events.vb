@@ -480,7 +480,7 @@ Partial Public Class Frm_Cadastro_Segmento_Condutor
 
         If str_Name.Contains(CO_Btn_Manager_Search) Then
 
-            Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf str_Name.Contains(CO_Btn_Manager_Next) Then
 

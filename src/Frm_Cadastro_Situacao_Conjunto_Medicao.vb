@@ -632,7 +632,7 @@ Partial Public Class Frm_Cadastro_Situacao_Conjunto_Medicao
                                       CO_Method_Search_Default,
                                       istr_Table_Name,
                                       istr_Criterion_Owner,
-                                      "", Nothing, "", 0, False, False, False, "")
+                                      "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf str_Button_Name.Contains(CO_Btn_Manager_Next) Then
 

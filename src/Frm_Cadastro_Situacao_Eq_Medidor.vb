@@ -304,7 +304,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Medidor
         Dim str_Sender As String = sender.Name.ToString.ToLower
         If str_Sender.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
             'Novo processo de pesquisa
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Sender.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric code falls back to 0 for next and to 1 for previous.
             Localizar(Convert.ToDouble(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0)), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

@@ -458,7 +458,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Transformador
         Dim lstr_Button_Name As String = sender.Name.ToString.ToLower
 
         If lstr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) = True Then
-            Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) = True Then
             Call Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
         ElseIf lstr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Previous) = True Then

@@ -378,7 +378,7 @@ Partial Public Class Frm_Cadastro_Situacao_Ponto_Iluminacao
 
         If str_Name_Button.Contains(CO_Btn_Manager_Search) Then
             Search_Table_Dinamic(Me, CO_Method_Search_Default,
-                                 istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+                                 istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Name_Button.Contains(CO_Btn_Manager_Next) Then
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
         ElseIf str_Name_Button.Contains(CO_Btn_Manager_Previous) Then

@@ -218,7 +218,7 @@ Partial Public Class Frm_Cadastro_Situacao_Ponto_Notavel
         ' first. The CO_Btn_Manager_* values must therefore match lowercase names.
         Dim str_Button_Name As String = sender.Name.ToString.ToLower
         If str_Button_Name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Button_Name.Contains(CO_Btn_Manager_Next) Then
             Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)
         ElseIf str_Button_Name.Contains(CO_Btn_Manager_Previous) Then

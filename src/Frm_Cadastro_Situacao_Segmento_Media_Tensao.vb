@@ -397,7 +397,7 @@ Partial Public Class Frm_Cadastro_Situacao_Segmento_Media_Tensao
         Dim istr_Button_Name As String = sender.Name.ToString.ToLower
         '******************************************************************************************************************************************
         If istr_Button_Name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_Button_Name.Contains(CO_Btn_Manager_Next) Then
             ' With a non-numeric code, Next searches from 0 and Previous from 1.
             Localizar(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0), CO_Navigate_Next)

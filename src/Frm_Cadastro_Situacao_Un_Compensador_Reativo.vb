@@ -365,7 +365,7 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Compensador_Reativo
         ' takes, and Localizar is tested first.
         Dim Mode_Search As String = sender.Name.ToString.ToLower
         If Mode_Search.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Mode_Search.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric Id navigates forward from 0.
             Call Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

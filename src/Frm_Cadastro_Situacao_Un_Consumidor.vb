@@ -200,7 +200,7 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Consumidor
         If str_Controler_Button.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
 
             'Localizar
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf str_Controler_Button.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
 

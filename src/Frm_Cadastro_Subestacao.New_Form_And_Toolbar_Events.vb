@@ -503,7 +503,7 @@ Partial Public Class Frm_Cadastro_Subestacao
 
         If Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
             'Consulta pesquisa padrão
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' When Txt_Id is not numeric, Next starts from 0 but Previous starts from 1. With an

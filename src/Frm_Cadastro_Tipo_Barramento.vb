@@ -488,7 +488,7 @@ Partial Public Class Frm_Cadastro_Tipo_Barramento
 
         If lstr_name_sender.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
             ' Realiza a Busca Simplificada.
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_name_sender.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' Próximo.
             Localizar(IIf(IsNumeric(Txt_Id.Text) = True, Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

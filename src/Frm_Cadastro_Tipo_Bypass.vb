@@ -625,7 +625,7 @@ Partial Public Class Frm_Cadastro_Tipo_Bypass
 
         If strl_nome.Contains(CO_Btn_Manager_Search) = True Then
 
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf strl_nome.Contains(CO_Btn_Manager_Next) = True Then
 

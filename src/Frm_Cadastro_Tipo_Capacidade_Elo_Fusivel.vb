@@ -325,7 +325,7 @@ Partial Public Class Frm_Cadastro_Tipo_Capacidade_Elo_Fusivel
         ' Renaming a button changes which branch runs.
         Dim str_Name As String = sender.Name.ToString.ToLower
         If str_Name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Name.Contains(CO_Btn_Manager_Next) Then
             Localizar(CDbl(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0)), CO_Navigate_Next)
         ElseIf str_Name.Contains(CO_Btn_Manager_Previous) Then

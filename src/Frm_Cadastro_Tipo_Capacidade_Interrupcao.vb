@@ -575,7 +575,7 @@ Partial Public Class Frm_Cadastro_Tipo_Capacidade_Interrupcao
         If str_Tool_Navigation.Contains(CO_Btn_Manager_Search) Then
 
             '#Chama o form de pesquisa padrão.
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
             '#Próximo Registro
         ElseIf str_Tool_Navigation.Contains(CO_Btn_Manager_Next) Then

@@ -357,7 +357,7 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Projeto
         Dim Name_Button As String = sender.Name.ToString.ToLower
 
         If Name_Button.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Name_Button.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
         ElseIf Name_Button.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Previous) Then

@@ -280,7 +280,7 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Tensao
         Dim tsb_Nome As String = sender.Name.ToString.ToLower
         ' The branch is chosen by the button name, and the first matching constant wins.
         If tsb_Nome.Contains(CO_Btn_Manager_Search) Then
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf tsb_Nome.Contains(CO_Btn_Manager_Next) Then
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)
         ElseIf tsb_Nome.Contains(CO_Btn_Manager_Previous) Then

@@ -298,7 +298,7 @@ Partial Public Class Frm_Cadastro_Tipo_Compensador_Reativo
                                                           , "" _
                                                           , Nothing _
                                                           , "" _
-                                                          , 0 _
+                                                          , SS_All _
                                                           , False _
                                                           , False _
                                                           , False _

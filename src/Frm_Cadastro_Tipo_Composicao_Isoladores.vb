@@ -329,7 +329,7 @@ Partial Public Class Frm_Cadastro_Tipo_Composicao_Isoladores
         ' Dispatch goes by lowercased button name, checked in this order, with Contains. Renaming
         ' a button or changing a constant can send a click to another branch.
         If lstr_Button_Locate.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_Button_Locate.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' With a non-numeric code, Next starts from 0 and Previous starts from 1.
             Me.Localizar(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

@@ -401,7 +401,7 @@ Partial Public Class Frm_Cadastro_Tipo_Comunicacao_Eq_Medidor
         Dim lstr_sender_name As String = sender.Name.ToString.ToLower
 
         If lstr_sender_name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_sender_name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             ' With a non-numeric code, Next starts from 0 and Previous starts from 1.
             Localizar(IIf(IsNumeric(Me.Txt_Id.Text) = True, Me.Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)

@@ -336,7 +336,7 @@ Partial Public Class Frm_Cadastro_Tipo_Comutacao
         ' which branch runs.
         Dim istr_button_name As String = sender.Name.ToString.ToLower
         If istr_button_name.Contains(CO_Btn_Manager_Search) Then '# Localizar
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_button_name.Contains(CO_Btn_Manager_Next) Then 'Próximo
             ' A non-numeric code counts as 0 when moving forward.
             Me.Localizar(Convert.ToDouble(IIf(IsNumeric(Me.Txt_Id.Text) = True, Me.Txt_Id.Text, 0)), CO_Navigate_Next)

@@ -318,7 +318,7 @@ Partial Public Class Frm_Cadastro_Tipo_Condutor
         Dim str_name As String = sender.Name.ToString.ToLower
         If str_name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
             'Chama o formulario de pesquisa para localizar
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             'Localiza o registro do formulario
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)

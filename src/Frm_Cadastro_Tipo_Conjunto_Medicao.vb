@@ -356,7 +356,7 @@ Partial Public Class Frm_Cadastro_Tipo_Conjunto_Medicao
         ' several constants takes the earliest branch.
         Dim strNome As String = sender.Name.ToString.ToLower
         If strNome.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf strNome.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Me.Localizar(CDbl(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)
         ElseIf strNome.Contains(Clas_Objetos.CO_Btn_Manager_Previous) Then

@@ -298,7 +298,7 @@ Partial Public Class Frm_Cadastro_Tipo_Controle
         ' changes which branch runs. The search branch is tested first.
         Dim lstr_Button_Name As String = sender.Name.ToString.ToLower
         If lstr_Button_Name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_Button_Name.Contains(CO_Btn_Manager_Next) Then
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)
         ElseIf lstr_Button_Name.Contains(CO_Btn_Manager_Previous) Then

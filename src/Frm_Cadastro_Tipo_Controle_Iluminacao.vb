@@ -369,7 +369,7 @@ Partial Public Class Frm_Cadastro_Tipo_Controle_Iluminacao
         Dim str_Name_Control As String = sender.Name.ToString.ToLower
 
         If str_Name_Control.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf str_Name_Control.Contains(CO_Btn_Manager_Next) Then
             ' Non-numeric code falls back to 0 for Next.

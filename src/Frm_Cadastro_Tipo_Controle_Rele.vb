@@ -263,7 +263,7 @@ Partial Public Class Frm_Cadastro_Tipo_Controle_Rele
         ' constant found in the name decides the action.
         If mstr_button_name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
 
-            Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf mstr_button_name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)

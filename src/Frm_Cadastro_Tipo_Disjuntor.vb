@@ -410,7 +410,7 @@ Partial Public Class Frm_Cadastro_Tipo_Disjuntor
 
         If strBtn_Click.Contains(CO_Btn_Manager_Search) Then
 
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf strBtn_Click.Contains(CO_Btn_Manager_Next) Then
 

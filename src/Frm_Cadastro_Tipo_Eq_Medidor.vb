@@ -311,7 +311,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Medidor
         Dim lMotivo_Click_Butao As String = sender.Name.ToString.ToLower
 
         If lMotivo_Click_Butao.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lMotivo_Click_Butao.Contains(CO_Btn_Manager_Next) Then
             ' A non-numeric code starts "next" from 0 and "previous" from 1.
             Call Localizar(CDbl(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0)), CO_Navigate_Next)

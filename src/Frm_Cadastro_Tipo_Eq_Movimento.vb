@@ -580,7 +580,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Movimento
 
         If Name_Btn.Contains(CO_Btn_Manager_Search) Then
 
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf Name_Btn.Contains(CO_Btn_Manager_Next) Then
 

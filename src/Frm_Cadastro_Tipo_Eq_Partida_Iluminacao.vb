@@ -244,7 +244,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Partida_Iluminacao
         ' button breaks its action.
         Dim Button_Name As String = sender.Name.ToString.ToLower
         If Button_Name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Button_Name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             ' Next falls back to 0 and Previous to 1 when the code is not numeric.
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)

@@ -631,7 +631,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Regulador
 
             '   Chama a Rotina de Pesquisa Padrão
             '
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
             '   Se for Próximo
             '

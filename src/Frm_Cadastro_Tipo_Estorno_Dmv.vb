@@ -299,7 +299,7 @@ Partial Public Class Frm_Cadastro_Tipo_Estorno_Dmv
         Dim Istr_Button_Name As String = sender.Name.ToString.ToLower
 
         If Istr_Button_Name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "") 'método chamado ao pressionar F3
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "") 'método chamado ao pressionar F3
 
         ElseIf Istr_Button_Name.Contains(CO_Btn_Manager_Next) Then    'btn proximo
             ' With a non-numeric code, Next starts from 0 and Previous from 1.

@@ -325,7 +325,7 @@ Partial Public Class Frm_Cadastro_Tipo_Fases_Polos
         Dim str_Manager_Type As String = sender.Name.ToString.ToLower
         'Clique no botão SEARCH
         If str_Manager_Type.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
             'Clique no botão NEXT
         ElseIf str_Manager_Type.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

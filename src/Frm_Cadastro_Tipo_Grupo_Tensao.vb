@@ -406,7 +406,7 @@ Partial Public Class Frm_Cadastro_Tipo_Grupo_Tensao
 
         If (istr_navigate.Contains(CO_Btn_Manager_Search)) Then
 
-            Call Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf (istr_navigate.Contains(CO_Btn_Manager_Next)) Then
 

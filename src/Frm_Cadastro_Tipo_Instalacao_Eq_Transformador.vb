@@ -596,7 +596,7 @@ Partial Public Class Frm_Cadastro_Tipo_Instalacao_Eq_Transformador
 
         If lstr_Button_Select.Contains(CO_Btn_Manager_Search) Then
 
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf lstr_Button_Select.Contains(CO_Btn_Manager_Next) Then
 

@@ -444,7 +444,7 @@ Partial Public Class Frm_Cadastro_Tipo_Isolacao_Barramento
                                                                "",
                                                                Nothing,
                                                                "",
-                                                               0,
+                                                               SS_All,
                                                                False,
                                                                False,
                                                                False,

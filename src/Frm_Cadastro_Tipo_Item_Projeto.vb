@@ -462,7 +462,7 @@ Partial Public Class Frm_Cadastro_Tipo_Item_Projeto
         '=========================================> Localizar
         If ObjectName.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
 
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
             '=========================================> Próximo
         ElseIf ObjectName.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then

@@ -471,7 +471,7 @@ Partial Public Class Frm_Cadastro_Tipo_Lampada
         If lstr_Name_Button.Contains(CO_Btn_Manager_Search) Then
             '-- Chamando o objeto de busca prarametrizada no formulário de lista de pesquisa
 
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf lstr_Name_Button.Contains(CO_Btn_Manager_Next) Then
             '-- Próximo

@@ -341,7 +341,7 @@ Partial Public Class Frm_Cadastro_Tipo_Laudo_Destino
         ' a button changes which branch it takes.
         Dim IStr_Name_Button As String = sender.Name.ToString.ToLower
         If IStr_Name_Button.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf IStr_Name_Button.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric Id starts Next from 0 and Previous from 1.
             Call Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)

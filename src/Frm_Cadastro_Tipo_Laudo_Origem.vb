@@ -286,7 +286,7 @@ Partial Public Class Frm_Cadastro_Tipo_Laudo_Origem
         ' Dispatch matches the lowercased button name against the constants, so renaming a
         ' navigation button silently stops its action.
         If str_Name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             ' With a non-numeric code, Next starts from 0 and Previous from 1.
             Call Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)

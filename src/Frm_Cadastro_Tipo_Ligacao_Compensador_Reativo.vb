@@ -390,7 +390,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Compensador_Reativo
         Dim Pesquisar As String = sender.Name.ToString.ToLower
 
         If Pesquisar.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Pesquisar.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' If the Id is not numeric, Next starts from 0 and Previous starts from 1.
             Call Localizar(IIf(IsNumeric(Txt_Id.Text) = True, Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

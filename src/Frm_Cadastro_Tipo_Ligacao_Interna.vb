@@ -453,7 +453,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna
         If lstr_Text_Btn.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
             Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, _
                                      istr_Table_Name, _
-                                     istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+                                     istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_Text_Btn.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), _
                       Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

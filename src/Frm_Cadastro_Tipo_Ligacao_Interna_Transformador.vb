@@ -437,7 +437,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna_Transformador
         '*
         If lstr_OriginNavigator.Contains(CO_Btn_Manager_Search) Then
             '** Chama o form de localização
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf lstr_OriginNavigator.Contains(CO_Btn_Manager_Next) Then
             '** Localiza o próximo registro a partir do Id passado */

@@ -415,7 +415,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         ' button breaks the routing unless the name still contains its constant.
         If istr_Btn_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
             Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, _
-                                              Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+                                              Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_Btn_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric code starts Next from 0.
             Me.Localizar(CType(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Double), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

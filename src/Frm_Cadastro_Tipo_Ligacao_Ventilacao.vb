@@ -315,7 +315,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Ventilacao
         ' name, so renaming these buttons changes which branch runs.
         Dim str_Button_Name As String = sender.Name.ToString.ToLower
         If str_Button_Name.Contains(CO_Btn_Manager_Search) Then
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Button_Name.Contains(CO_Btn_Manager_Next) Then
             Call Localizar(CType(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0), Double), CO_Navigate_Next)
         ElseIf str_Button_Name.Contains(CO_Btn_Manager_Previous) Then

@@ -306,7 +306,7 @@ Partial Public Class Frm_Cadastro_Tipo_Local_Instalacao
         ' contains. The first matching branch wins, so the order of the tests matters.
         Dim Btn_Search_Name As String = sender.Name().ToString().ToLower
         If Btn_Search_Name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Btn_Search_Name.Contains(CO_Btn_Manager_Next) Then
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text) = True, Txt_Id.Text, 0)),
                       CO_Navigate_Next)

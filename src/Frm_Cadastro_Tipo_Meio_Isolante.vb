@@ -441,7 +441,7 @@ Partial Public Class Frm_Cadastro_Tipo_Meio_Isolante
         Dim strName_Button As String = sender.Name.ToString.ToLower
 
         If strName_Button.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf strName_Button.Contains(CO_Btn_Manager_Next) Then
             ' If the code is not numeric, Next starts from 0 and Previous starts from 1.
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)

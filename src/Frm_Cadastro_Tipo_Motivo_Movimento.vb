@@ -335,7 +335,7 @@ Partial Public Class Frm_Cadastro_Tipo_Motivo_Movimento
       ' any of these five buttons silently stops its action.
       Dim str_Name_Clicked As String = sender.Name.ToString.ToLower
       If str_Name_Clicked.Contains(CO_Btn_Manager_Search) Then
-         Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+         Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
       ElseIf str_Name_Clicked.Contains(CO_Btn_Manager_Next) Then
          Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)
       ElseIf str_Name_Clicked.Contains(CO_Btn_Manager_Previous) Then

@@ -283,7 +283,7 @@ Partial Public Class Frm_Cadastro_Tipo_Natureza_Segmento
             ' The first matching test wins, so the order matters if one constant also occurs in
             ' another button's name.
             If .Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-                Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+                Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
             ElseIf .Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
                 Call Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)
             ElseIf .Contains(Clas_Objetos.CO_Btn_Manager_Previous) Then

@@ -367,7 +367,7 @@ Partial Public Class Frm_Cadastro_Tipo_Operacao_Regulador
 
         If cls_sender.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
             ' The search window is limited to the same owner criterion as this form.
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf cls_sender.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)
         ElseIf cls_sender.Contains(Clas_Objetos.CO_Btn_Manager_Previous) Then

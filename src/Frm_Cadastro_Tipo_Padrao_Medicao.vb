@@ -310,7 +310,7 @@ Partial Public Class  Frm_Cadastro_Tipo_Padrao_Medicao
         Dim strBtn_Name As String = sender.Name.ToString.ToLower
 
         If strBtn_Name.Contains(CO_Btn_Manager_Search) Then
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf strBtn_Name.Contains(CO_Btn_Manager_Next) Then
             Call Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)

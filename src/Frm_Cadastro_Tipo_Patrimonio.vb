@@ -483,7 +483,7 @@ Partial Public Class Frm_Cadastro_Tipo_Patrimonio
         If lstr_Obj_Name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
 
             ' Inicia a pesquisa
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
             ' Caso tenha clicado no botão próximo registro
         ElseIf lstr_Obj_Name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then

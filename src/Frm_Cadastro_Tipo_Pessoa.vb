@@ -354,7 +354,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pessoa
         Dim Type_Search As String = sender.Name.ToString.ToLower
 
         If Type_Search.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Type_Search.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' With non-numeric text, Next starts from 0 and Previous starts from 1.
             Call Localizar(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

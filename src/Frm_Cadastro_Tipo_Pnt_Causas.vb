@@ -343,7 +343,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Causas
         Dim istr_name As String = sender.Name.ToString.ToLower
 
         If istr_name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_name.Contains(CO_Btn_Manager_Next) Then
             ' For Next a non-numeric Id counts as 0, and for Previous it counts as 1.
             Me.Localizar(Convert.ToDouble(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0)), CO_Navigate_Next)

@@ -301,7 +301,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Mov_Clas
         Dim ibtnName As String = sender.Name.ToString.ToLower
 
         If ibtnName.Contains(CO_Btn_Manager_Search) Then
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf ibtnName.Contains(CO_Btn_Manager_Next) Then
             Call Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)
         ElseIf ibtnName.Contains(CO_Btn_Manager_Previous) Then

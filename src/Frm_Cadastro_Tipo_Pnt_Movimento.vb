@@ -545,7 +545,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Movimento
         Dim str_Btn_Action_Reference As String = sender.Name.ToString.ToLower
         If str_Btn_Action_Reference.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
             'Busca.
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Btn_Action_Reference.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             'Próximo.
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)

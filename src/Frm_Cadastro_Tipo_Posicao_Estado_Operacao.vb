@@ -374,7 +374,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Estado_Operacao
         Dim Button_Name As String = sender.Name.ToString.ToLower
 
         If Button_Name.Contains(CO_Btn_Manager_Search) Then
-            Call Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf Button_Name.Contains(CO_Btn_Manager_Next) Then
             Call Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)

@@ -313,7 +313,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Normal_Operacao
         ' Dispatch depends on the lower-cased button Name containing each constant. Renaming a
         ' navigation button changes which branch runs.
         If str_sender_name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_sender_name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric Id counts as 0 for Next, so navigation starts from the beginning.
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)

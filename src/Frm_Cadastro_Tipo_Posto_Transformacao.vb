@@ -423,7 +423,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posto_Transformacao
         Dim str_Bnt_Name As String = sender.Name.ToString.ToLower
         If str_Bnt_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
 
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf str_Bnt_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' Next starts from 0 when the code is not numeric.

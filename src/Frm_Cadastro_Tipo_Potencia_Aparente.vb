@@ -337,7 +337,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Aparente
         If str_Name.Contains(CO_Btn_Manager_Search) Then
 
             'Chama o formulário de pesquisa
-            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf str_Name.Contains(CO_Btn_Manager_Next) Then
             Call Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)

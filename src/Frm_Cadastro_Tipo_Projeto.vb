@@ -289,7 +289,7 @@ Partial Public Class Frm_Cadastro_Tipo_Projeto
 
         If strCtrlName.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
 
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf strCtrlName.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric code falls back to 0 for Next and to 1 for Previous. First and Last

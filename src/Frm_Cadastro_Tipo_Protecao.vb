@@ -326,7 +326,7 @@ Partial Public Class Frm_Cadastro_Tipo_Protecao
         ' The action is chosen by matching the lowercase button name against constants, so
         ' renaming a button changes which action it runs.
         If str_name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Call Localizar(IIf(IsNumeric(Txt_Id.Text) = True, Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)
         ElseIf str_name.Contains(Clas_Objetos.CO_Btn_Manager_Previous) Then

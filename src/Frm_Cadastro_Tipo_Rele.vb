@@ -333,7 +333,7 @@ Partial Public Class Frm_Cadastro_Tipo_Rele
         Dim Obj_Button As String = sender.Name.ToString.ToLower
 
         If Obj_Button.Contains(CO_Btn_Manager_Search) = True Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Obj_Button.Contains(CO_Btn_Manager_Next) = True Then
             ' A non-numeric code makes Next start from 0, while Previous below starts from 1.
             Localizar(IIf(IsNumeric(Me.Txt_Id.Text) = True, Me.Txt_Id.Text, 0), CO_Navigate_Next)

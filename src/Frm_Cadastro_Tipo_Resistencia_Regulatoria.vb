@@ -378,7 +378,7 @@ Partial Public Class Frm_Cadastro_Tipo_Resistencia_Regulatoria
 
         If istr_Caption.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then 'Pesquisa
 
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf istr_Caption.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric Id starts Next from 0 and Previous from 1.

@@ -360,7 +360,7 @@ Partial Public Class Frm_Cadastro_Tipo_Situacao_Dmv
     Private Sub Tsp_Barra_Opcoes_Tsb_Localizar_Click(sender As System.Object, e As System.EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Localizar.Click, Tsp_Barra_Opcoes_Tsb_Primeiro.Click, Tsp_Barra_Opcoes_Tsb_Anterior.Click, Tsp_Barra_Opcoes_Tsb_Proximo.Click, Tsp_Barra_Opcoes_Tsb_Ultimo.Click
         With sender.Name.ToString.ToLower
             If .Contains(CO_Btn_Manager_Search) Then
-                Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+                Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
             ElseIf .Contains(CO_Btn_Manager_Next) Then
                 ' Next falls back to 0 and Previous falls back to 1 when the Id is not numeric.
                 ' First and Last ignore the Id.

@@ -392,7 +392,7 @@ Partial Public Class Frm_Cadastro_Tipo_Subestacao
         ' The button is chosen by a substring of its lowercased name, and the first match wins, so
         ' the order of these tests matters.
         If lstr_Object_Name.Contains(CO_Btn_Manager_Search) Then
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_Object_Name.Contains(CO_Btn_Manager_Next) Then
             Call Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)
         ElseIf lstr_Object_Name.Contains(CO_Btn_Manager_Previous) Then

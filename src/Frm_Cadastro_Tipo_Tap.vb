@@ -370,7 +370,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tap
         '/// Personalizado...
         If istr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
             '/// Pesquisa
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             '/// Próximo.
             Me.Localizar(CType(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Double), Clas_Objetos.CO_Navigate_Next)

@@ -292,7 +292,7 @@ Partial Public Class Frm_Cadastro_Tipo_Temporizador_Regulador
         Dim lstr_Button_Name = sender.Name.ToString.ToLower
         'localizar padrão(default)
         If lstr_Button_Name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
             'localizar próximo
         ElseIf lstr_Button_Name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Call Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)

@@ -512,7 +512,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tensao
         '//Chamando pela função localizar
         If str_Calling_This_Subroutine.Contains(CO_Btn_Manager_Search) Then
 
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
             '//Chamando pela função localizar próximo registro
         ElseIf str_Calling_This_Subroutine.Contains(CO_Btn_Manager_Next) Then

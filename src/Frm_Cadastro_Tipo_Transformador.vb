@@ -381,7 +381,7 @@ Partial Public Class Frm_Cadastro_Tipo_Transformador
                                                           Falcon_Dic.Clas_Objetos.CO_Method_Search_Default,
                                                           istr_Table_Name,
                                                           istr_Criterion_Owner,
-                                                          "", Nothing, "", 0, False, False, False, "")
+                                                          "", Nothing, "", SS_All, False, False, False, "")
         ElseIf (lstr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next)) Then
             'Localização por meio do status LOCALIZAR(próximo)
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

@@ -276,7 +276,7 @@ Partial Public Class Frm_Cadastro_Tipo_Trecho_Segmento
         ' Buttons are told apart by a lower-case match of their name against the CO_Btn_Manager
         ' constants. Renaming a button changes which branch runs.
         If Istr_Button_Name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Istr_Button_Name.Contains(CO_Btn_Manager_Next) Then
             ' A non-numeric code makes Next start from 0 and Previous from 1.
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)

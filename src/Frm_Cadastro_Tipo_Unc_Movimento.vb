@@ -375,7 +375,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unc_Movimento
         ' One handler serves five buttons and dispatches on substrings of the lowercased control
         ' name. A name containing more than one key takes the first branch that matches.
         If sender.Name.ToString.ToLower.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then                       '##> Botão Pesquisar
-            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf sender.Name.ToString.ToLower.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then                     '##> Botão Proximo
             Call Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
         ElseIf sender.Name.ToString.ToLower.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Previous) Then                 '##> Botão Anterior

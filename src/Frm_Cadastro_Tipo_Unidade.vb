@@ -282,7 +282,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unidade
         ' One handler serves five buttons. It checks the sender's lowercased name against each
         ' constant in this order, and the first match wins.
         If lstr_Name_Sender.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_Name_Sender.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then 'Próximo Registro
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)
         ElseIf lstr_Name_Sender.Contains(Clas_Objetos.CO_Btn_Manager_Previous) Then 'Registro Anterior

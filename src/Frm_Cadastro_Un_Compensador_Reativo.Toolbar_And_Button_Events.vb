@@ -272,7 +272,7 @@ Partial Public Class Frm_Cadastro_Un_Compensador_Reativo
         ' The first match wins, so a name containing two of these constants goes to the earlier
         ' branch.
         If lstr_Operation.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_Operation.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             ' Next falls back to 0 when the Id is not numeric, so it starts from the lowest key.
             Call Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)

@@ -352,7 +352,7 @@ Partial Public Class Frm_Cadastro_Un_Seccionador
         'Procurar Um Registro Baseado Na Chave Primária E (Opcionalmente) Sua Chave Estrangeira
         If lstr_name_obj.Contains(CO_Btn_Manager_Search) Then
             'Botão Manager Search
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_table_name, Me.istr_criterion_owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_table_name, Me.istr_criterion_owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf lstr_name_obj.Contains(CO_Btn_Manager_Next) Then
 

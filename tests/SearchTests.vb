@@ -163,7 +163,7 @@ Public Class SearchTests
                              End Function)
         Dim lfrm As New Frm_Dona_Pesquisa
         lfrm.Show()
-        Clas_Pesquisa.Search_Table_Dinamic(lfrm, Clas_Objetos.CO_Method_Search_Default, "`tipo_tensao`", "", "", {"valor", "descricao"}, "`valor` DESC", 0, True, False, True, "Tensões")
+        Clas_Pesquisa.Search_Table_Dinamic(lfrm, Clas_Objetos.CO_Method_Search_Default, "`tipo_tensao`", "", "", {"valor", "descricao"}, "`valor` DESC", SS_All, True, False, True, "Tensões")
         Assert.Equal("Pesquisa - Tensões", lstr_Title)
         Assert.Equal({"id", "valor", "descricao"}, lcol_Columns)
         Assert.Equal({lHigh, lLow}, lcol_Listed)
@@ -175,7 +175,7 @@ Public Class SearchTests
         Choose_In_Search(lstr_Tag, lcol_All)
         Dim lfrm_All As New Frm_Dona_Pesquisa
         lfrm_All.Show()
-        Clas_Pesquisa.Search_Table_Dinamic(lfrm_All, Clas_Objetos.CO_Method_Search_Default, "`tipo_tensao`", "", "", Nothing, "", 0, False, True, False, "")
+        Clas_Pesquisa.Search_Table_Dinamic(lfrm_All, Clas_Objetos.CO_Method_Search_Default, "`tipo_tensao`", "", "", Nothing, "", SS_All, False, True, False, "")
         Assert.Equal({lLow, lHigh, lOff}, lcol_All)
         lfrm_All.Close()
     End Sub
