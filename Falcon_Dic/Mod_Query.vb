@@ -139,7 +139,7 @@ Partial Public Module Mod_Query
         '//Colunas vindas dos controles
         Dim lcol_Names As New List(Of String)
         Dim lcol_Values As New List(Of Object)
-        For Each lctrl As Control In Clas_Objetos.Get_Fields_Control(Form_Owner, Split_Name(Table_Name, DataBase)(1), 0, DataBase, False)
+        For Each lctrl As Control In Clas_Objetos.Get_Fields_Control(Form_Owner, Split_Name(Table_Name, DataBase)(1), SS_All, DataBase, False)
             Dim lstr_Column As String = Get_Column_Name(lctrl)
             If lstr_Column = "id" OrElse iarr_Common_Columns.Contains(lstr_Column) OrElse lcol_Names.Contains(lstr_Column) Then Continue For
             Dim lrow_Column As DataRow = Get_Column(Table_Name, lstr_Column, DataBase)

@@ -73,7 +73,7 @@ Partial Public Class Frm_Cadastro_Alimentador
 
         ' The view name wins when one exists; otherwise the table name is used. Backticks are
         ' stripped either way, so `vw_x` is passed as vw_x.
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
 
         ' Decimal formats always come from the table, even when a view was found.

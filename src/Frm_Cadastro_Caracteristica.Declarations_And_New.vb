@@ -137,7 +137,7 @@ Partial Public Class Frm_Cadastro_Caracteristica
         ' The view is used when one exists, otherwise the table, with backticks removed in both
         ' cases. For example, if the normalized name is abc, the table is "`abc`", the view is
         ' "`vw_abc`", and this call receives "vw_abc" or "abc".
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
         '> Define formato campo decimal
         Falcon_Dic.Clas_Objetos.Set_Format_Field_Decimal(Me, istr_Table_Name)

@@ -67,7 +67,7 @@ Partial Public Class Frm_Cadastro_Condutor_Isolacao
     Private Sub Initialize_Controls()
         ' The field list uses the view when it exists, otherwise the table, always without
         ' backquotes.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Condutor_Isolacao_Load(sender As Object, e As System.EventArgs) Handles Me.Load

@@ -69,7 +69,7 @@ Partial Public Class Frm_Cadastro_Conjunto_Medicao
     Private Sub Initialize_Controls()
         ' The view is preferred when it exists, otherwise the table; backticks are removed because
         ' the lookup takes a bare name.
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), SS_All, "", False)
         Falcon_Dic.Clas_Objetos.Set_Format_Field_Decimal(Me, CStr(IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))))
         ICtrl_Warehouse_Fields_Control_Search = New Windows.Forms.Control() {Txt_Id_Material_Almox, Txt_Ds_Material_Almox}
     End Sub

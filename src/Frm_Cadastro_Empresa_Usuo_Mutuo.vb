@@ -72,7 +72,7 @@ Partial Public Class Frm_Cadastro_Empresa_Usuo_Mutuo
     Private Sub Initialize_Controls()
 
         'Preenchimento dos controles
-        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, CStr(IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", ""))), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, CStr(IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", ""))), SS_All, "", False)
 
     End Sub
 

@@ -53,7 +53,7 @@ Partial Public Class Frm_Cadastro_Eq_Compensador_Reativo
 
     Private Sub Initialize_Controls()
         ' The view is used when it exists, otherwise the bare table name.
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
         Clas_Objetos.Set_Format_Field_Decimal(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")))
 
         ICtrl_Warehouse_Fields_Control_Search = {

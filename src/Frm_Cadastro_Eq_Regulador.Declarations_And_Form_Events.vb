@@ -80,7 +80,7 @@ Partial Public Class Frm_Cadastro_Eq_Regulador
     Private Sub Initialize_Controls()
         ' The view is used whenever one was found, and the table otherwise. Backticks are removed
         ' before the name is passed on.
-        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CType(IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), String), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CType(IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), String), SS_All, "", False)
         Set_Format_Field_Decimal(Me, CType(IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), String))
 
         ' The warehouse material Id and description are kept together as the lookup pair for that

@@ -52,7 +52,7 @@ Partial Public Class Frm_Cadastro_Eq_Transformador
     ''' </summary>
     Private Sub Initialize_Controls()
         ' Both names are passed here without their backticks.
-        Me.ictrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(Me.istr_view_name.Trim.Length = 0, Me.istr_table_name.Replace("`", ""), Me.istr_view_name.Replace("`", "")), 0, "", False)
+        Me.ictrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(Me.istr_view_name.Trim.Length = 0, Me.istr_table_name.Replace("`", ""), Me.istr_view_name.Replace("`", "")), SS_All, "", False)
 
         Call Set_Format_Field_Decimal(Me, IIf(Me.istr_view_name.Trim.Length = 0, Me.istr_table_name.Replace("`", ""), Me.istr_view_name.Replace("`", "")))
         Me.ictrl_Warehouse_Fields_Control_Search = {Me.Txt_Id_Material_Almox, Me.Txt_Ds_Material_Almox}

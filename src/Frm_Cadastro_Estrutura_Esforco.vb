@@ -64,7 +64,7 @@ Partial Public Class Frm_Cadastro_Estrutura_Esforco
     End Sub
 
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
         Set_Format_Field_Decimal(Me, istr_Table_Name)
     End Sub
 

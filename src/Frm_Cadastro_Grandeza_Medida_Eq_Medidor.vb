@@ -90,7 +90,7 @@ Partial Public Class Frm_Cadastro_Grandeza_Medida_Eq_Medidor
     Private Sub Initialize_Controls()
         ' Fields are read from the view when it exists, otherwise from the table, with the
         ' backticks stripped.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
 #End Region

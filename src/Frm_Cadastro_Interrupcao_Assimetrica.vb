@@ -56,7 +56,7 @@ Partial Public Class Frm_Cadastro_Interrupcao_Assimetrica
     'Responsável por Criar e Preencher as Controls que serão usadas na pesquisa
     Private Sub Initialize_Controls()
         ' Prefers the view over the table and passes the name without backticks.
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     Private Sub Frm_Cadastro_Interrupcao_Assimetrica_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Me.Owner IsNot Nothing Then

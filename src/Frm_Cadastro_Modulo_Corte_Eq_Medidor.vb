@@ -58,7 +58,7 @@ Partial Public Class Frm_Cadastro_Modulo_Corte_Eq_Medidor
 
     Private Sub Initialize_Controls()
         ' Strips the backquotes, since the field lookup takes the bare view or table name.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 #End Region
 

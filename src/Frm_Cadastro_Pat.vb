@@ -67,10 +67,10 @@ Partial Public Class Frm_Cadastro_Pat
     Private Sub Initialize_Controls()
 
         ' Uses the view when one exists, otherwise the table, without backticks in both cases.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
         ' This second control list covers only the order fields inside Gbx_Pat_Det, bound to the
         ' order table of the BD_Vida database.
-        ICtrl_Life_Fields_Control_Search = Get_Fields_Control(Gbx_Pat_Det, Clas_Objetos.Integration_Config_Other_Database.DB_Vida_Table_Ordem, 0, Clas_Main.Integracao.BD_Vida, True)
+        ICtrl_Life_Fields_Control_Search = Get_Fields_Control(Gbx_Pat_Det, Clas_Objetos.Integration_Config_Other_Database.DB_Vida_Table_Ordem, SS_All, Clas_Main.Integracao.BD_Vida, True)
 
         Set_Format_Field_Decimal(Me, istr_Table_Name)
     End Sub

@@ -41,7 +41,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Estais
     End Sub
 
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, istr_Table_Name.Replace("`", ""), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, istr_Table_Name.Replace("`", ""), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Pn_Estrutura_Estais_Load(ByVal sender As System.Object, _

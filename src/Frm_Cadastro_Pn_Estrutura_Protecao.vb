@@ -103,7 +103,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Protecao
     Private Sub Initialize_Controls()
 
         '* Carrega os campos de texto da form para realizar a navegaçao
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, istr_Table_Name.Replace("`", ""), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, istr_Table_Name.Replace("`", ""), SS_All, "", False)
 
     End Sub
 

@@ -88,7 +88,7 @@ Partial Public Class Frm_Cadastro_Pn_Unidade_Material
 
     Private Sub Initialize_Controls()
 
-        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, Me.istr_Table_Name.Replace("`", ""), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, Me.istr_Table_Name.Replace("`", ""), SS_All, "", False)
 
     End Sub
 

@@ -97,7 +97,7 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel
         ictrl_Fields_Control_Search =
             Get_Fields_Control(Me,
                                IIf(istr_view_name.Trim().Length = 0, istr_table_name.Replace("`", ""),
-                                   istr_view_name.Replace("`", "")), 0, "", False)
+                                   istr_view_name.Replace("`", "")), SS_All, "", False)
 
         Set_Format_Field_Decimal(Me,
                                  IIf(istr_view_name.Trim().Length = 0, istr_table_name.Replace("`", ""),

@@ -45,7 +45,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Compensador_Reativo
     Private Sub Initialize_Controls()
         ' The backticks are stripped here because Get_Field_Control takes the bare name of the
         ' view or the table.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Posicao_Eq_Compensador_Reativo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -52,7 +52,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Seccionador
     End Sub
 
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Posicao_Eq_Seccionador_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load

@@ -75,7 +75,7 @@ Partial Public Class Frm_Cadastro_Posicao_Un_Consumidor
     Private Sub Initialize_Controls()
         ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf((istr_View_Name.Trim.Length = 0), _
                                                                                         istr_Table_Name.Replace("`", ""), _
-                                                                                        istr_View_Name.Replace("`", "")), 0, "", False)
+                                                                                        istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 #End Region
 

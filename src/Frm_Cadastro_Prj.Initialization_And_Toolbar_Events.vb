@@ -57,7 +57,7 @@ Partial Public Class Frm_Cadastro_Prj
     End Sub
 
     Private Sub Initialize_Controls()
-        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), SS_All, "", False)
         'Seta o controle Datagridview Name Grid_Pesquisa com o padrão de casas decimais conforme definido na tabela de campos.
         Call Clas_Objetos.Set_Format_Field_Decimal(Me, Me.istr_Table_Name)
     End Sub

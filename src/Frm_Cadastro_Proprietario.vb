@@ -57,7 +57,7 @@ Partial Public Class Frm_Cadastro_Proprietario
     Private Sub Initialize_Controls()
         ' The name is passed without backticks. The view is used when it exists, otherwise the
         ' table.
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     Private Sub Frm_Cadastro_Proprietario_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Not Me.Owner Is Nothing Then

@@ -75,7 +75,7 @@ Partial Public Class Frm_Cadastro_Ramal_Ligacao
 
         'Inicializa Propriedades e Atribuições dos controles do form no formato Ucase
 
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
         ' Uses the same view-or-table choice as the call above; both must use the same source
         ' name.

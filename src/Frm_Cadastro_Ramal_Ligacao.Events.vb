@@ -74,7 +74,7 @@ Partial Public Class Frm_Cadastro_Ramal_Ligacao
     '// Dados do segmento condutor (bitolas, isolação, material) na aba Condutor.
     Private Sub Localizar_Dados_Segmento_Condutor()
         If IsNumeric(Txt_Id_Segmento_Condutor.Text) Then
-            Search_Sub_Table(Me, Get_Fields_Control(Tcl_Dados_Tpg_Condutor, CO_Table_Segmento_Condutor, 0, "", False), CO_Table_Segmento_Condutor, "`id` = " & CDbl(Txt_Id_Segmento_Condutor.Text))
+            Search_Sub_Table(Me, Get_Fields_Control(Tcl_Dados_Tpg_Condutor, CO_Table_Segmento_Condutor, SS_All, "", False), CO_Table_Segmento_Condutor, "`id` = " & CDbl(Txt_Id_Segmento_Condutor.Text))
         End If
     End Sub
     '// Os blocos da rede já informados (id positivo) ficam travados, com os seus botões.

@@ -59,7 +59,7 @@ Partial Public Class Frm_Cadastro_Relacao_Corrente
 
         'Método com procedimentos/comportamentos de campos de formulários
         ICtrl_Fields_Control_Search = Get_Fields_Control(Me, _
-                                                         IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+                                                         IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
         'Rotina para formatar campos de valores monetários
         Set_Format_Field_Decimal(Me, istr_Table_Name)
 

@@ -115,7 +115,7 @@ Partial Public Class Frm_Cadastro_Relacao_Potencia
 
         ' Field names are read from the view when one exists, else from the table, without
         ' backticks.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), SS_All, "", False)
 
         Call Set_Format_Field_Decimal(Me, istr_Table_Name)
 

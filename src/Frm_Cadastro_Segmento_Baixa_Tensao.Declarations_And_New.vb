@@ -55,7 +55,7 @@ Partial Public Class Frm_Cadastro_Segmento_Baixa_Tensao
     Private Sub Initialize_Controls()
         ' Backticks are stripped before use, and the view is preferred over the table when it
         ' exists.
-        Me.ictrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(Me.istr_view_name.Trim.Length = 0, Me.istr_table_name.Replace("`", ""), Me.istr_view_name.Replace("`", "")), 0, "", False)
+        Me.ictrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(Me.istr_view_name.Trim.Length = 0, Me.istr_table_name.Replace("`", ""), Me.istr_view_name.Replace("`", "")), SS_All, "", False)
         Set_Format_Field_Decimal(Me, IIf(Me.istr_view_name.Trim.Length = 0, Me.istr_table_name.Replace("`", ""), Me.istr_view_name.Replace("`", "")))
     End Sub
 

@@ -281,7 +281,7 @@ Partial Public Class Frm_Cadastro_Segmento_Baixa_Tensao
 
         ' An empty or non-numeric conductor id skips the lookup. A zero id is still searched.
         If IsNumeric(Txt_Id_Segmento_Condutor.Text) = True Then
-            Search_Sub_Table(Me, Get_Fields_Control(Tcl_Dados_Tpg_Condutor, CO_Table_Segmento_Condutor, 0, "", False), CO_Table_Segmento_Condutor, "`id` = " & Convert.ToDouble(Txt_Id_Segmento_Condutor.Text), "")
+            Search_Sub_Table(Me, Get_Fields_Control(Tcl_Dados_Tpg_Condutor, CO_Table_Segmento_Condutor, SS_All, "", False), CO_Table_Segmento_Condutor, "`id` = " & Convert.ToDouble(Txt_Id_Segmento_Condutor.Text), "")
         End If
 
     End Sub

@@ -58,7 +58,7 @@ Partial Public Class Frm_Cadastro_Segmento_Condutor
 
     Private Sub Initialize_Controls()
         ' Backticks are removed here because the field lookup takes the bare table or view name.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
         ' Each lookup pairs the id box with its description box, phase and neutral kept separate.
         ICtrl_Warehouse_Phase_Fields_Control_Search = {Txt_Id_Material_Almox_Fase, Txt_Ds_Material_Almox_Fase}

@@ -111,7 +111,7 @@ Partial Public Class Frm_Cadastro_Segmento_Media_Tensao
 
         ' The view is used when it exists, otherwise the table, with backticks removed in both
         ' cases. For example "`abc`" becomes "abc", or "vw_abc" when that view exists.
-        ictrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_view_name.Trim.Length = 0, istr_table_name.Replace("`", ""), istr_view_name.Replace("`", "")), 0, "", False)
+        ictrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_view_name.Trim.Length = 0, istr_table_name.Replace("`", ""), istr_view_name.Replace("`", "")), SS_All, "", False)
 
         'Defines the appearance structure of the decimal fields.
         Set_Format_Field_Decimal(Me, IIf(istr_view_name.Trim.Length = 0, istr_table_name.Replace("`", ""), istr_view_name.Replace("`", "")))

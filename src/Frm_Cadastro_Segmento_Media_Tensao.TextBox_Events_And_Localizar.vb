@@ -297,7 +297,7 @@ Partial Public Class Frm_Cadastro_Segmento_Media_Tensao
         ' An empty or non-numeric conductor id skips the load. For example, "12" gives the filter
         ' "`id` = 12".
         If IsNumeric(Txt_Id_Segmento_Condutor.Text) Then
-            Search_Sub_Table(Me, Get_Fields_Control(Tcl_Dados_Tpg_Condutores, CO_Table_Segmento_Condutor, 0, "", False), CO_Table_Segmento_Condutor, "`id` = " + CStr(Convert.ToDouble(Txt_Id_Segmento_Condutor.Text)), "")
+            Search_Sub_Table(Me, Get_Fields_Control(Tcl_Dados_Tpg_Condutores, CO_Table_Segmento_Condutor, SS_All, "", False), CO_Table_Segmento_Condutor, "`id` = " + CStr(Convert.ToDouble(Txt_Id_Segmento_Condutor.Text)), "")
         End If
     End Sub
 

@@ -100,7 +100,7 @@ Partial Public Class Frm_Cadastro_Situacao_Conjunto_Medicao
                                                          IIf(istr_View_Name.Trim.Length = 0,
                                                              istr_Table_Name.Replace("`", ""),
                                                              istr_View_Name.Replace("`", "")),
-                                                         0, "", False)
+                                                         SS_All, "", False)
 
     End Sub
 

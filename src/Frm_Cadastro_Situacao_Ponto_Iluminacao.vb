@@ -71,7 +71,7 @@ Partial Public Class Frm_Cadastro_Situacao_Ponto_Iluminacao
 
     Private Sub Initialize_Controls()
         ' Uses the view when one exists, otherwise the table, in both cases without backticks.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Situacao_Ponto_Iluminacao_Load(ByVal sender As Object,

@@ -70,7 +70,7 @@ Partial Public Class Frm_Cadastro_Situacao_Ramal_Ligacao
 
         ' Backticks are stripped here because this call takes a bare name. The view is used when
         ' present, otherwise the table.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
     '************************************************************************************************************

@@ -73,7 +73,7 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Compensador_Reativo
     Private Sub Initialize_Controls()
         ' The field map prefers the view over the table, with backticks removed. It runs in the
         ' constructor, so ICtrl_Fields_Control_Search is set before Load.
-        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     ''' <summary>

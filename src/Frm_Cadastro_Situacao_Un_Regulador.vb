@@ -50,7 +50,7 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Regulador
     ''' </summary>
     Private Sub Initialize_Controls()
         'Inicializa objetos do formulário
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     Private Sub Frm_Cadastro_Situacao_Un_Regulador_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         'Buscando e validando o formulário que chamou, se for a rotina do menu, não abre form extenso

@@ -97,7 +97,7 @@ Partial Public Class Frm_Cadastro_Tipo_Barramento
     ''' <remarks></remarks>
     Private Sub Initialize_Controls()
         ' Backticks are stripped for this call, whereas Localizar passes the quoted names.
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Barramento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -119,7 +119,7 @@ Partial Public Class Frm_Cadastro_Tipo_Capacidade_Interrupcao
 
         ' Get_Fields_Control receives the name without backticks, while Set_Format_Field_Decimal
         ' receives the table name with them.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
         Set_Format_Field_Decimal(Me, istr_Table_Name)
 

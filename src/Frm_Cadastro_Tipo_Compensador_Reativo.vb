@@ -47,7 +47,7 @@ Partial Public Class Frm_Cadastro_Tipo_Compensador_Reativo
         ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0 _
                                                                                          , istr_Table_Name.Replace("`", "") _
                                                                                          , istr_View_Name.Replace("`", "")) _
-                                                                                 , 0, "", False)
+                                                                                 , SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Compensador_Reativo_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -47,7 +47,7 @@ Partial Public Class Frm_Cadastro_Tipo_Composicao_Isoladores
         Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, _
                                                                           IIf(Me.istr_View_Name.Trim.Length = 0, _
                                                                               Me.istr_Table_Name.Replace("`", ""), _
-                                                                              Me.istr_View_Name.Replace("`", "")), 0, "", False)
+                                                                              Me.istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Composicao_Isoladores_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load

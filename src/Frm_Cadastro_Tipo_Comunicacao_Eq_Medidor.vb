@@ -63,7 +63,7 @@ Partial Public Class Frm_Cadastro_Tipo_Comunicacao_Eq_Medidor
     Private Sub Initialize_Controls()
         ' The view is used when one exists, otherwise the table. Backticks are stripped because a
         ' bare name is passed here.
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Comunicacao_Eq_Medidor_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -68,7 +68,7 @@ Partial Public Class Frm_Cadastro_Tipo_Comutacao
 
 #Region "METODOS"
     Private Sub Initialize_Controls()
-        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     Private Sub Frm_Cadastro_Tipo_Comutacao_Load(sender As Object, e As EventArgs) Handles Me.Load
         If Me.Owner IsNot Nothing Then

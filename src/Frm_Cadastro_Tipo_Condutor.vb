@@ -68,7 +68,7 @@ Partial Public Class Frm_Cadastro_Tipo_Condutor
     ''' </summary>
     Private Sub Initialize_Controls()
         'Preenche a propriedade com dados da tabela
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     ''' <summary>
     ''' When there is an owner, the form takes the owner's icon. If the owner is a list form, this

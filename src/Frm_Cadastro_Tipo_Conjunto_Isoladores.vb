@@ -49,7 +49,7 @@ Partial Public Class Frm_Cadastro_Tipo_Conjunto_Isoladores
     Private Sub Initialize_Controls()
         ' Uses the bare view name when the view exists, otherwise the bare table name, with no
         ' backticks in either case.
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     Private Sub Frm_Cadastro_Tipo_Conjunto_Isoladores_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Me.Owner IsNot Nothing Then

@@ -64,7 +64,7 @@ Partial Public Class Frm_Cadastro_Tipo_Controle_Rele
 
     Private Sub Initialize_Controls()
 
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, Replace(istr_Table_Name, "`", ""), Replace(istr_View_Name, "`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, Replace(istr_Table_Name, "`", ""), Replace(istr_View_Name, "`", "")), SS_All, "", False)
 
     End Sub
 

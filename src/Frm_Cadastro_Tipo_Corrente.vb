@@ -41,7 +41,7 @@ Partial Public Class Frm_Cadastro_Tipo_Corrente
 
         ' The backticks are stripped before the name is passed on. The view is preferred whenever
         ' one was found.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
         'set format field NUMBER DECIMA
         Set_Format_Field_Decimal(Me, istr_Table_Name)

@@ -58,7 +58,7 @@ Partial Public Class Frm_Cadastro_Tipo_Disjuntor
     Private Sub Initialize_Controls()
 
         ' The view is used when it exists, otherwise the table, with backquotes removed.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 

@@ -67,7 +67,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Compensador_Reativo
     Private Sub Initialize_Controls()
         ' Field controls are mapped against the view when there is one, otherwise against the
         ' table, using names without backticks.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Eq_Compensador_Reativo_Load(sender As Object, e As EventArgs) Handles MyBase.Load

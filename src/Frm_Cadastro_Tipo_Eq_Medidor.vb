@@ -69,7 +69,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Medidor
 
         ' The view is preferred when it exists. The backticks are stripped because this call takes
         ' the bare name.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
     'Carrega o form

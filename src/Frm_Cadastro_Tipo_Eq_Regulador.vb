@@ -121,7 +121,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Regulador
 
         '   Carrega os Controles que do Formulario e Obtem a Coleção com os Campos
         '
-        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 

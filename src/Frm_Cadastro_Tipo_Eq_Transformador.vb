@@ -68,7 +68,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Transformador
     Private Sub Initialize_Controls()
         ' The field list is keyed on the view when one exists, otherwise on the table. The name is
         ' passed without backticks.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 #End Region
 

@@ -56,7 +56,7 @@ Partial Public Class Frm_Cadastro_Tipo_Estorno_Dmv
     Private Sub Initialize_Controls()
         ' Backticks are stripped here because Get_Fields_Control receives a bare name, while
         ' Search and Save get the quoted one.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
 #Region "Form Generics"

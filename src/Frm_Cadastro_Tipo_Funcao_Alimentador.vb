@@ -47,7 +47,7 @@ Partial Public Class Frm_Cadastro_Tipo_Funcao_Alimentador
     Private Sub Initialize_Controls()
         ' Backticks are stripped here because Get_Fields_Control receives the bare view or table
         ' name.
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 #End Region
 

@@ -62,7 +62,7 @@ Partial Public Class Frm_Cadastro_Tipo_Grupo_Tensao
 
         ' Reads fields from the view when one exists, otherwise from the table. The backticks are
         ' stripped in both cases.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 

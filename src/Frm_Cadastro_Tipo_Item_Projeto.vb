@@ -82,7 +82,7 @@ Partial Public Class Frm_Cadastro_Tipo_Item_Projeto
 
     Private Sub Initialize_Controls()
 
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False) 'Pega todos os controles e suas propriedades
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False) 'Pega todos os controles e suas propriedades
 
     End Sub
 

@@ -100,7 +100,7 @@ Partial Public Class Frm_Cadastro_Tipo_Lampada
     Private Sub Initialize_Controls()
 
         '-- Inicializando os Objetos da Busca.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), SS_All, "", False)
 
     End Sub
 

@@ -57,7 +57,7 @@ Partial Public Class Frm_Cadastro_Tipo_Laudo_Origem
 
     End Sub
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     Private Sub Frm_Cadastro_Tipo_Laudo_Origem_Load(sender As Object, e As EventArgs) Handles Me.Load
         'ao iniciar o formulário

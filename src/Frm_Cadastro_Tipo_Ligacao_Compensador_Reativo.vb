@@ -77,7 +77,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Compensador_Reativo
     Private Sub Initialize_Controls()
         ' The view is preferred over the table, and backticks are stripped because this call takes
         ' the bare name.
-        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     #Region "Rotina de Load e Close do Form"

@@ -99,7 +99,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna
         ' stripped here, while Localizar passes the quoted name.
         ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, _
                                                                          istr_Table_Name.Replace("`", ""), _
-                                                                         istr_View_Name.Replace("`", "")), 0, "", False)
+                                                                         istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     '========================================================================================================================================================================

@@ -89,7 +89,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna_Transformador
     ''' </summary>
     Private Sub Initialize_Controls()
         ' Carrega em memória os campos da tabela em forma de controles 
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
 #End Region

@@ -76,7 +76,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         ' Runs on the UI thread, called from the constructor. It uses the view when one
         ' exists and otherwise the table, both without backticks. Localizar passes whatever this
         ' array holds at the time of its call.
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 #End Region
 

@@ -61,7 +61,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Transformador
     Private Sub Initialize_Controls()
 
         ' Backticks are removed here, and the view is used in place of the table when it exists.
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
     Private Sub Frm_Cadastro_Tipo_Ligacao_Transformador_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -58,7 +58,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Ventilacao
     End Sub
 
     Private Sub Initialize_Controls()
-        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CType(IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), String), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CType(IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), String), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Ligacao_Ventilacao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -44,7 +44,7 @@ Partial Public Class Frm_Cadastro_Tipo_Material_Barramento
 
     Private Sub Initialize_Controls()
         ICtrl_Fields_Control_Search = _
-            Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+            Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
 #Region "New Load"

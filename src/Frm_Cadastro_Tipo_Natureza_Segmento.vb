@@ -43,7 +43,7 @@ Partial Public Class Frm_Cadastro_Tipo_Natureza_Segmento
     End Sub
 
     Private Sub Initialize_Controls()
-        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length() = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length() = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Natureza_Segmento_Load(sender As Object, e As EventArgs) Handles MyBase.Load

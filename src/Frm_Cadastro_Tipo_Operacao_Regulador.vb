@@ -77,7 +77,7 @@ Partial Public Class Frm_Cadastro_Tipo_Operacao_Regulador
     ' Inicializa os Controles
     Private Sub Initialize_Controls()
         'retorna os objetos que são utilizados para leitura
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     'carrega formulário

@@ -71,7 +71,7 @@ Partial Public Class  Frm_Cadastro_Tipo_Padrao_Medicao
     Private Sub Initialize_Controls()
         ' The view is used when one exists, otherwise the table. Backticks are removed because
         ' this call takes the bare name.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Padrao_Medicao_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -75,7 +75,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pessoa
     Private Sub Initialize_Controls()
         ' Backticks are stripped here because this call takes a bare name. The view is used when
         ' it exists, otherwise the table.
-        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     'Ao carregar a classe.

@@ -65,7 +65,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Mov_Clas
     Private Sub Initialize_Controls()
         ' The field list comes from the view when there is one, otherwise from the table, with
         ' backticks removed.
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Pnt_Mov_Clas_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -72,7 +72,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ponto_Notavel
 
     Private Sub Initialize_Controls()
         ' Backticks are stripped here, while Localizar passes the quoted name to Search.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Ponto_Notavel_Load(sender As Object, e As EventArgs) Handles Me.Load

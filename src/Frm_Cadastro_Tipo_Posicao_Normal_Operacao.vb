@@ -58,7 +58,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Normal_Operacao
     Private Sub Initialize_Controls()
         ' Backticks are stripped because Get_Fields_Control takes the bare name. The view is used
         ' when it exists.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Posicao_Normal_Operacao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -84,7 +84,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Aparente
     Private Sub Initialize_Controls()
 
         'Levanta os controles que devem ser controlados via procedimento
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
         'Seta parmteros da tabela que são de formatação
         Set_Format_Field_Decimal(Me, istr_Table_Name)

@@ -64,7 +64,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Reativa
 
     Private Sub Initialize_Controls()
         ' Carregar o mecanismo de busca
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), SS_All, "", False)
 
         ' Formatar para monetário os controles desta tela
         Clas_Objetos.Set_Format_Field_Decimal(Me, istr_Table_Name)

@@ -78,7 +78,7 @@ Partial Public Class Frm_Cadastro_Tipo_Resistencia_Regulatoria
     ''' </summary>
     Private Sub Initialize_Controls()
         'Populando array de controles field para buscas
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
         'Formatar controle de valores decimal
         Call Clas_Objetos.Set_Format_Field_Decimal(Me, istr_Table_Name)

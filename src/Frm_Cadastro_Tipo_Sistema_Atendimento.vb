@@ -64,7 +64,7 @@ Partial Public Class Frm_Cadastro_Tipo_Sistema_Atendimento
 
     Private Sub Initialize_Controls()
         ' Uses the view when it exists, otherwise the table, with backticks stripped.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Sistema_Atendimento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load

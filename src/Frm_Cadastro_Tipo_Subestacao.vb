@@ -78,7 +78,7 @@ Partial Public Class Frm_Cadastro_Tipo_Subestacao
 
     Private Sub Initialize_Controls()
         'Buscar Controles Editáveis do Form, para controle futuro
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Subestacao_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -77,7 +77,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tap
     Private Sub Initialize_Controls()
         '/// Inicializacao de Objetos Controls 
         '/// Objeto que contém os campos da tabela principal
-        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, Me.istr_Table_Name.Replace("`", ""), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, Me.istr_Table_Name.Replace("`", ""), SS_All, "", False)
         '/// Formatação das caixas de Valor em Decimal(18, 2)
         Falcon_Dic.Clas_Objetos.Set_Format_Field_Decimal(Me, Me.istr_Table_Name)
     End Sub

@@ -20,7 +20,7 @@ Partial Public Class Frm_Cadastro_Tipo_Trecho_Segmento
     Private Sub Initialize_Controls()
         ' Uses the view when one was found in the constructor, otherwise the table, with backticks
         ' removed.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Public Sub New(Optional ByVal Parameters_Forms As Call_Forms = Nothing)

@@ -53,7 +53,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unidade
 
     Private Sub Initialize_Controls()
         'Pega a View ou a Tabela para inicializar os controles do form
-        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Unidade_Load(sender As Object, e As EventArgs) Handles Me.Load

@@ -61,7 +61,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unidade_Consumidor
 
         ' The field list is read from the view when one exists and from the table otherwise, with
         ' the backquotes removed.
-        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     '--------------------------------------------------------------------------------------------------------------------------------------------

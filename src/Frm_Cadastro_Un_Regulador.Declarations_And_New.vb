@@ -61,7 +61,7 @@ Partial Public Class Frm_Cadastro_Un_Regulador
 
         ' The view is preferred when it exists; backticks are removed here, but decimal formatting
         ' below takes the quoted table name.
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
         Clas_Objetos.Set_Format_Field_Decimal(Me, istr_Table_Name)
 
     End Sub

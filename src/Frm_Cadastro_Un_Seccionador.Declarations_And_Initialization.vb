@@ -66,7 +66,7 @@ Partial Public Class Frm_Cadastro_Un_Seccionador
         Clas_Objetos.Get_Fields_Control(Me,
                                         IIf(istr_view_name.Trim.Length = 0,
                                             istr_table_name.Replace("`", ""),
-                                            istr_view_name.Replace("`", "")), 0, "", False)
+                                            istr_view_name.Replace("`", "")), SS_All, "", False)
 
         Call Clas_Objetos.Set_Format_Field_Decimal(Me,
          IIf(istr_view_name.Trim.Length = 0,

@@ -78,7 +78,7 @@ Partial Public Class Frm_Cadastro_Un_Transformador
 #Region " Initialize Components "
 
     Private Sub Initialize_Controls()
-        ictrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_view_name.Trim.Length = 0, istr_table_name.Replace("`", ""), istr_view_name.Replace("`", "")), 0, "", False)
+        ictrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_view_name.Trim.Length = 0, istr_table_name.Replace("`", ""), istr_view_name.Replace("`", "")), SS_All, "", False)
         Set_Format_Field_Decimal(Me, IIf(istr_view_name.Trim.Length = 0, istr_table_name.Replace("`", ""), istr_view_name.Replace("`", "")))
     End Sub
 

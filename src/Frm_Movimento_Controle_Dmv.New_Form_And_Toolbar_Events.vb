@@ -56,7 +56,7 @@ Partial Public Class Frm_Movimento_Controle_Dmv
 
     Private Sub Initialize_Controls()
         'Carrega Controles do formulário
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
         ICtrl_Warehouse_Fields_Control_Search = {Txt_Id_Material_Almox, Txt_Ds_Material_Almox}
     End Sub
 
