@@ -378,7 +378,7 @@ Partial Public Class Frm_Cadastro_Condutor_Isolacao
                 idbl_Ctrl_Ids = CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
             ElseIf lint_Result = 0 Then
                 If Txt_Id.Enabled Then
-                    Txt_Id.Text = CStr(0)
+                    Txt_Id.Text = "0"
                     Txt_Id.Focus()
                 End If
             End If

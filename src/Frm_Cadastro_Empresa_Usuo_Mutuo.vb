@@ -100,7 +100,7 @@ Partial Public Class Frm_Cadastro_Empresa_Usuo_Mutuo
             If Me.Owner.Name.Contains(Clas_Objetos.CO_Form_List_Prefix) Then
                 Clas_Main.Center_Form_By_Owner(Me, Me.Owner)
                 ' The form is moved 30 pixels down after centering on a list form.
-                Me.Top = (Me.Top + CInt(30))
+                Me.Top = (Me.Top + 30)
             End If
         End If
 
@@ -595,7 +595,7 @@ Partial Public Class Frm_Cadastro_Empresa_Usuo_Mutuo
                 Me.idbl_Ctrl_Ids = CDbl(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0))
             ElseIf int_Search_Condition = 0 Then
                 If Me.Txt_Id.Enabled = True Then
-                    Me.Txt_Id.Text = CStr(0)
+                    Me.Txt_Id.Text = "0"
                     Me.Txt_Id.Focus()
                 End If
             End If

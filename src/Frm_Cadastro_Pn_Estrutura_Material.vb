@@ -536,7 +536,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Material
                 idbl_Ctrl_Ids = CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
             ElseIf int_location_Completed = 0 Then
                 If Txt_Id.Enabled Then
-                    Txt_Id.Text = CStr(0)
+                    Txt_Id.Text = "0"
                     Txt_Id.Focus()
                 End If
             End If

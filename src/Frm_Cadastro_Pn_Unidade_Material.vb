@@ -575,7 +575,7 @@ Partial Public Class Frm_Cadastro_Pn_Unidade_Material
                 ' the box is enabled. A result of -1 skips this whole block, so the toolbar is
                 ' left as it was.
                 If Me.Txt_Id.Enabled Then
-                    Me.Txt_Id.Text = CStr(0)
+                    Me.Txt_Id.Text = "0"
                     Me.Txt_Id.Focus()
                 End If
             End If

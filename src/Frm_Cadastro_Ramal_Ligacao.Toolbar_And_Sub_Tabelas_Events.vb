@@ -284,7 +284,7 @@ Partial Public Class Frm_Cadastro_Ramal_Ligacao
                     ' The Id is reset to 0 only when the field is not editable. An Id the user
                     ' typed is left in place.
                     If Txt_Id.Enabled = False Then
-                        Txt_Id.Text = CStr(0)
+                        Txt_Id.Text = "0"
                     End If
 
                 End If

@@ -848,7 +848,7 @@ Partial Public Class Frm_Cadastro_Relacao_Potencia
 
                 If Me.Txt_Id.Enabled Then
 
-                    Me.Txt_Id.Text = CStr(0)
+                    Me.Txt_Id.Text = "0"
 
                     Me.Txt_Id.Focus()
 

@@ -207,7 +207,7 @@ Partial Public Class Frm_Cadastro_Segmento_Condutor
     Private Sub Txt_Rule_TextChanged(sender As Object, e As EventArgs) Handles Txt_Id_Condutor_Geometria.TextChanged
         Select Case Normalize_Table_Name(sender.Name.ToString)
             Case CO_Table_Condutor_Geometria
-                Txt_Id_Condutor_Formacao.Text = CStr(0)
+                Txt_Id_Condutor_Formacao.Text = "0"
         End Select
     End Sub
 
@@ -440,7 +440,7 @@ Partial Public Class Frm_Cadastro_Segmento_Condutor
                 idbl_Ctrl_Ids = Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
             ElseIf le_Ctl_Return = 0 Then
                 If Txt_Id.Enabled = True Then
-                    Txt_Id.Text = CStr(0)
+                    Txt_Id.Text = "0"
                     Txt_Id.Focus()
                 End If
             End If

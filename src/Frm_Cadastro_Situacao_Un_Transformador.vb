@@ -571,7 +571,7 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Transformador
                 idbl_Ctrl_Ids = Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
             ElseIf lint_result = 0 Then
                 If Txt_Id.Enabled = True Then
-                    Txt_Id.Text = CStr(0)
+                    Txt_Id.Text = "0"
                     Txt_Id.Focus()
                 End If
 

@@ -427,7 +427,7 @@ Partial Public Class Frm_Cadastro_Tipo_Comutacao
             ElseIf iint_result = 0 Then
                 'Registro não encontrado / sem resultado "EOF"
                 If Me.Txt_Id.Enabled = True Then
-                    Me.Txt_Id.Text = CStr(0)
+                    Me.Txt_Id.Text = "0"
                     Me.Txt_Id.Focus()
                 End If
             End If

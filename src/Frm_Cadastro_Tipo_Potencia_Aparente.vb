@@ -484,7 +484,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Aparente
                 idbl_Ctrl_Ids = Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
             ElseIf int_Execute = 0 Then
                 If Txt_Id.Enabled Then
-                    Txt_Id.Text = CStr(0)
+                    Txt_Id.Text = "0"
                     Txt_Id.Focus()
                 End If
             End If

@@ -529,7 +529,7 @@ Partial Public Class Frm_Cadastro_Un_Seccionador
             Case Clas_Objetos.CO_Table_Subestacao
                 ' Changing the substation always resets the feeder id to 0. A change to the feeder
                 ' itself falls through to Case Else and does nothing.
-                Txt_Id_Alimentador.Text = CStr(0)
+                Txt_Id_Alimentador.Text = "0"
             Case Else
 
         End Select
@@ -631,7 +631,7 @@ Partial Public Class Frm_Cadastro_Un_Seccionador
 
             ElseIf Show_Bar_Button = 0 Then
                 If Txt_Id.Enabled = True Then
-                    Txt_Id.Text = CStr(0)
+                    Txt_Id.Text = "0"
                     ' Focus is moved only when the box is enabled, because a disabled box cannot
                     ' take focus.
                     Txt_Id.Focus()

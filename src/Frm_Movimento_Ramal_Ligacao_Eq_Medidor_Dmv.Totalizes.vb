@@ -86,7 +86,7 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
                 Next lrow
                 If Not lbln_Found Then
                     'Adiciona
-                    Me.Dwg_Valida_Total_Retirar.Rows.Add(New String() {CStr(0)})
+                    Me.Dwg_Valida_Total_Retirar.Rows.Add(New String() {"0"})
                     ' The grid's new-row placeholder is kept last, so the row just added
                     ' sits at NewRowIndex - 1; this holds only while the grid allows
                     ' user-added rows.
@@ -97,7 +97,7 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
                 End If
             Else
                 'Adiciona
-                Me.Dwg_Valida_Total_Retirar.Rows.Add(New String() {CStr(0)})
+                Me.Dwg_Valida_Total_Retirar.Rows.Add(New String() {"0"})
                 Me.Dwg_Valida_Total_Retirar.Rows(Me.Dwg_Valida_Total_Retirar.NewRowIndex - 1).Cells("id_material").Value = Id
                 Me.Dwg_Valida_Total_Retirar.Rows(Me.Dwg_Valida_Total_Retirar.NewRowIndex - 1).Cells("ds_material").Value = Description
                 Me.Dwg_Valida_Total_Retirar.Rows(Me.Dwg_Valida_Total_Retirar.NewRowIndex - 1).Cells("vl_comprimento_retirar").Value = Math.Round(Value_Length, 2)
@@ -271,7 +271,7 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
                 Next lrow
                 If Not lbln_Found Then
                     'Adiciona
-                    Me.Dwg_Valida_Total_Instalar.Rows.Add(New String() {CStr(0)})
+                    Me.Dwg_Valida_Total_Instalar.Rows.Add(New String() {"0"})
                     ' The row just added sits one above the new-row placeholder, at
                     ' NewRowIndex - 1.
                     Me.Dwg_Valida_Total_Instalar.Rows(Me.Dwg_Valida_Total_Instalar.NewRowIndex - 1).Cells("id_material").Value = Id
@@ -281,7 +281,7 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
                 End If
             Else
                 'Adiciona
-                Me.Dwg_Valida_Total_Instalar.Rows.Add(New String() {CStr(0)})
+                Me.Dwg_Valida_Total_Instalar.Rows.Add(New String() {"0"})
                 Me.Dwg_Valida_Total_Instalar.Rows(Me.Dwg_Valida_Total_Instalar.NewRowIndex - 1).Cells("id_material").Value = Id
                 Me.Dwg_Valida_Total_Instalar.Rows(Me.Dwg_Valida_Total_Instalar.NewRowIndex - 1).Cells("ds_material").Value = Description
                 Me.Dwg_Valida_Total_Instalar.Rows(Me.Dwg_Valida_Total_Instalar.NewRowIndex - 1).Cells("vl_comprimento_instalar").Value = Math.Round(Value_Length, 2)

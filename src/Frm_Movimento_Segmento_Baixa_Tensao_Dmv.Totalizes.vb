@@ -54,14 +54,14 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
                     End If
                 Next
                 If Found = False Then
-                    .Rows.Add(New String() {CStr(0)})
+                    .Rows.Add(New String() {"0"})
                     .Rows(.NewRowIndex - 1).Cells("id_material").Value = Id
                     .Rows(.NewRowIndex - 1).Cells("ds_material").Value = Description
                     .Rows(.NewRowIndex - 1).Cells("vl_comprimento_retirar").Value = Math.Round(Value_Length, 2)
                     .Rows(.NewRowIndex - 1).Cells("vl_kg_retirar").Value = Value_Kilo
                 End If
             Else
-                .Rows.Add(New String() {CStr(0)})
+                .Rows.Add(New String() {"0"})
                 .Rows(.NewRowIndex - 1).Cells("id_material").Value = Id
                 .Rows(.NewRowIndex - 1).Cells("ds_material").Value = Description
                 .Rows(.NewRowIndex - 1).Cells("vl_comprimento_retirar").Value = Math.Round(Value_Length, 2)
@@ -282,14 +282,14 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
                 If Found = False Then
                     ' Rows.Add fills only the first column; the new row lands just above the
                     ' placeholder, which stays last, so NewRowIndex - 1 addresses it.
-                    .Rows.Add(New String() {CStr(0)})
+                    .Rows.Add(New String() {"0"})
                     .Rows(.NewRowIndex - 1).Cells("id_material").Value = Id
                     .Rows(.NewRowIndex - 1).Cells("ds_material").Value = Description
                     .Rows(.NewRowIndex - 1).Cells("vl_comprimento_instalar").Value = Math.Round(Value_Length, 2)
                     .Rows(.NewRowIndex - 1).Cells("vl_kg_instalar").Value = Value_Kilo
                 End If
             Else
-                .Rows.Add(New String() {CStr(0)})
+                .Rows.Add(New String() {"0"})
                 .Rows(.NewRowIndex - 1).Cells("id_material").Value = Id
                 .Rows(.NewRowIndex - 1).Cells("ds_material").Value = Description
                 .Rows(.NewRowIndex - 1).Cells("vl_comprimento_instalar").Value = Math.Round(Value_Length, 2)

@@ -136,7 +136,7 @@ Partial Public Class Frm_Movimento_Segmento_Media_Tensao_Dmv
                                 ' NewRowIndex - 1 is the row just added. This depends on the grid
                                 ' showing the placeholder row. Without it NewRowIndex is -1, and
                                 ' the index becomes -2.
-                                .Rows.Add(New String() {CStr(0)})
+                                .Rows.Add(New String() {"0"})
                                 .Rows(.NewRowIndex - 1).Cells("id").Value = 0
                                 .Rows(.NewRowIndex - 1).Cells("id_segmento_media_tensao").Value = Txt_Id_Segmento_Media_Tensao_Old.Text
                                 .Rows(.NewRowIndex - 1).Cells("dt_movimento").Value = Dtp_Dt_Retirada.Value
@@ -255,8 +255,8 @@ Partial Public Class Frm_Movimento_Segmento_Media_Tensao_Dmv
                             ' wins. If neither date is set, the first removal date used becomes
                             ' the conclusion date. For example, adding the first row on 15/03
                             ' stores 15/03, and every later add resets the picker to 15/03.
-                            If idte_moviment.Year < CInt(1951) Then
-                                If idte_os_conclusion.Year < CInt(1951) Then
+                            If idte_moviment.Year < 1951 Then
+                                If idte_os_conclusion.Year < 1951 Then
                                     idte_os_conclusion = Dtp_Dt_Retirada.Value
                                 Else
                                     Dtp_Dt_Retirada.Value = idte_os_conclusion
