@@ -414,7 +414,7 @@ Partial Public Class Frm_Movimento_Eq_Compensador_Reativo_Dmv
                 ' The last ADODB connection error is preferred, because it carries the database's
                 ' message. The exception text is used only when the connection has no errors.
                 If .Errors.Count > 0 Then
-                    MessageBox.Show("Erro: " & .Errors(.Errors.Count - 1).Description.ToString, _
+                    MessageBox.Show("Erro: " & .Errors(.Errors.Count - 1).Description, _
                                     Clas_Main.Default_MessageBox_System, _
                                     MessageBoxButtons.OK, _
                                     MessageBoxIcon.Error)

@@ -467,7 +467,7 @@ Partial Public Class Frm_Movimento_Eq_Medidor_Dmv
       ' there are none, the exception text is shown instead.
       With Adodb_Connection
         If .Errors.Count > 0 Then
-          MessageBox.Show("Erro: " + .Errors(.Errors.Count - 1).Description.ToString, Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
+          MessageBox.Show("Erro: " + .Errors(.Errors.Count - 1).Description, Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
           MessageBox.Show("Erro: " + ex.Message, Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If

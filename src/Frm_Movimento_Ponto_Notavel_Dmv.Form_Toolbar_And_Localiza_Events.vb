@@ -426,7 +426,7 @@ Partial Public Class Frm_Movimento_Ponto_Notavel_Dmv
             ' the exception message.
             With Falcon_Sup.Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    MessageBox.Show("Erro: " & .Errors.Item(.Errors.Count - 1).Description.ToString,
+                    MessageBox.Show("Erro: " & .Errors.Item(.Errors.Count - 1).Description,
                                     Falcon_Sup.Clas_Main.Default_MessageBox_System,
                                     MessageBoxButtons.OK,
                                     MessageBoxIcon.Error)

@@ -382,7 +382,7 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Dmv
             ' exception message.
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    MessageBox.Show("Erro: " & .Errors(.Errors.Count - 1).Description.ToString(),
+                    MessageBox.Show("Erro: " & .Errors(.Errors.Count - 1).Description,
                                             Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Else
                     MessageBox.Show("Erro: " & ex.Message,

@@ -514,7 +514,7 @@ Partial Public Class Frm_Movimento_Segmento_Media_Tensao_Dmv
                 ' the .NET exception message.
                 If .Errors.Count > 0 Then
 
-                    MessageBox.Show("Erro: " & .Errors(.Errors.Count - 1).Description.ToString, Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show("Erro: " & .Errors(.Errors.Count - 1).Description, Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                 Else
 

@@ -536,12 +536,12 @@ Partial Public Module ModConversao
             ' is always appended.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
 
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & Environment.NewLine & _
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & Environment.NewLine & _
                             "SQL: " & _SQL)
 
             ElseIf Adodb_Connection.Errors.Count > 0 Then
 
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description.ToString & Environment.NewLine & _
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description & Environment.NewLine & _
                             "SQL: " & _SQL)
             Else
 

@@ -63,7 +63,7 @@ Partial Public Module ModConversao
             ' .NET exception message is shown.
             With Falcon_Sup.Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & _Sql)
+                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & _Sql)
                 Else
                     Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & _Sql)
                 End If
@@ -119,7 +119,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Falcon_Sup.Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & _Sql)
+                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & _Sql)
                 Else
                     Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & _Sql)
                 End If
@@ -176,7 +176,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Falcon_Sup.Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & _Sql)
+                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & _Sql)
                 Else
                     Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & _Sql)
                 End If
@@ -232,7 +232,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Falcon_Sup.Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & _Sql)
+                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & _Sql)
                 Else
                     Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & _Sql)
                 End If
@@ -292,7 +292,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Falcon_Sup.Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & _Sql)
+                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & _Sql)
                 Else
                     Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & _Sql)
                 End If
@@ -338,7 +338,7 @@ Partial Public Module ModConversao
             ' otherwise the exception message, always followed by the failing statement.
             With Falcon_Sup.Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & _Sql)
+                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & _Sql)
                 Else
                     Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & _Sql)
                 End If

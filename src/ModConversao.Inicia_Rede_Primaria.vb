@@ -102,7 +102,7 @@ Partial Public Module ModConversao
             ' ex.Message is used only when the provider reported nothing.
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & xSQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & xSQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message.ToString & vbNewLine & "SQL: " & xSQL)
                 End If
@@ -126,7 +126,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & xSQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & xSQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message.ToString & vbNewLine & "SQL: " & xSQL)
                 End If
@@ -150,7 +150,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & xSQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & xSQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message.ToString & vbNewLine & "SQL: " & xSQL)
                 End If
@@ -174,7 +174,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & xSQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & xSQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message.ToString & vbNewLine & "SQL: " & xSQL)
                 End If
@@ -229,7 +229,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & xSQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & xSQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message.ToString & vbNewLine & "SQL: " & xSQL)
                 End If
@@ -253,7 +253,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & xSQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & xSQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message.ToString & vbNewLine & "SQL: " & xSQL)
                 End If
@@ -277,7 +277,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & xSQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & xSQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message.ToString & vbNewLine & "SQL: " & xSQL)
                 End If
@@ -317,7 +317,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & xSQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & xSQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message.ToString & vbNewLine & "SQL: " & xSQL)
                 End If

@@ -52,7 +52,7 @@ Partial Public Module ModConversao
                 ' last entry is shown because it was added most recently. When the collection
                 ' is empty, the .NET exception message is used instead.
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & SQL)
                 End If
@@ -79,7 +79,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & SQL)
                 End If
@@ -101,7 +101,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & SQL)
                 End If
@@ -123,7 +123,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & SQL)
                 End If
@@ -145,7 +145,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & SQL)
                 End If
@@ -175,7 +175,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & SQL)
                 End If
@@ -205,7 +205,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & SQL)
                 End If
@@ -232,7 +232,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & SQL)
                 End If
@@ -285,7 +285,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & SQL)
                 End If
@@ -309,7 +309,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & SQL)
                 End If
@@ -338,7 +338,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & SQL)
                 End If

@@ -36,7 +36,7 @@ Partial Public Module ModConversao
             ' before each Execute.
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & SQL)
+                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & SQL)
                 Else
                     Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & SQL)
                 End If
@@ -73,7 +73,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & SQL)
+                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & SQL)
                 Else
                     Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & SQL)
                 End If
@@ -106,7 +106,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & SQL)
+                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & SQL)
                 Else
                     Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & SQL)
                 End If
@@ -135,7 +135,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & SQL)
+                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & SQL)
                 Else
                     Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & SQL)
                 End If
@@ -174,7 +174,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & SQL)
+                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & SQL)
                 Else
                     Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & SQL)
                 End If
@@ -207,7 +207,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & SQL)
+                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & SQL)
                 Else
                     Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & SQL)
                 End If
@@ -240,7 +240,7 @@ Partial Public Module ModConversao
         Catch ex As Exception
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & SQL)
+                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & SQL)
                 Else
                     Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & SQL)
                 End If

@@ -196,7 +196,7 @@ Partial Public Module ModConversao
             ' The last ADODB error is preferred over the exception message. SQL_Text holds the
             ' UPDATE of the row that failed, or the SELECT if the failure came before the loop.
             If Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description.ToString() & Environment.NewLine _
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description & Environment.NewLine _
                          & "SQL: " & SQL_Text)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & EX.Message & Environment.NewLine _
@@ -291,10 +291,10 @@ Partial Public Module ModConversao
             ' Errors are looked up on the Oracle connection first, then on the main connection,
             ' and only then in the exception message.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString() & Environment.NewLine _
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & Environment.NewLine _
                          & "SQL: " & SQL)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description.ToString() & Environment.NewLine _
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description & Environment.NewLine _
                          & "SQL: " & SQL)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & EX.Message & Environment.NewLine _

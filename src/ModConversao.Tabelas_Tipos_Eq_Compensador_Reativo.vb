@@ -352,7 +352,7 @@ Partial Public Module ModConversao
                 ' When present, the provider's last error description is logged instead of the
                 ' exception message.
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & Sql)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbCrLf & "SQL: " & Sql)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & Sql)
                 End If

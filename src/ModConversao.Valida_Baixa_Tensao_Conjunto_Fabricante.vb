@@ -92,9 +92,9 @@ Partial Public Module ModConversao
             ' Oracle errors are reported first, MySQL connection errors only when Oracle has none,
             ' and ex.Message only when neither has any.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString() & vbNewLine & "SQL: " & strsql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & strsql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString() & vbNewLine & "SQL: " & strsql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & strsql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & strsql)
             End If
@@ -181,7 +181,7 @@ Partial Public Module ModConversao
             ' Only the MySQL connection is used in this check. It never opens Oracle and issues no
             ' ROLLBACK.
             With Adodb_Connection
-                If .Errors.Count > 0 Then Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString() & vbNewLine & "SQL: " & strsql) Else Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & strsql)
+                If .Errors.Count > 0 Then Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & strsql) Else Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & strsql)
             End With
 
             Return False
@@ -256,9 +256,9 @@ Partial Public Module ModConversao
         Catch ex As Exception
 
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString() & vbNewLine & "SQL: " & strsql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & strsql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString() & vbNewLine & "SQL: " & strsql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & strsql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & strsql)
             End If
@@ -341,9 +341,9 @@ Partial Public Module ModConversao
         Catch ex As Exception
 
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString() & vbNewLine & "SQL: " & strsql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & strsql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString() & vbNewLine & "SQL: " & strsql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & strsql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & strsql)
             End If
@@ -428,9 +428,9 @@ Partial Public Module ModConversao
         Catch ex As Exception
 
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString() & vbNewLine & "SQL: " & strsql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & strsql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString() & vbNewLine & "SQL: " & strsql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & strsql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & strsql)
             End If

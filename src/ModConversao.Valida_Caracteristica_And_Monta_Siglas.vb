@@ -111,11 +111,11 @@ Partial Public Module ModConversao
 
                 ' The Oracle connection's errors are read first, then the MySQL ones. The last
                 ' entry is shown, together with the SQL that was running.
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & System.Environment.NewLine() & "SQL: " & sSQL)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & System.Environment.NewLine() & "SQL: " & sSQL)
 
             ElseIf Adodb_Connection.Errors.Count > 0 Then
 
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString & System.Environment.NewLine() & "SQL: " & sSQL)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & System.Environment.NewLine() & "SQL: " & sSQL)
 
             Else
 
@@ -334,7 +334,7 @@ Partial Public Module ModConversao
             With Adodb_Connection
                 If .Errors.Count > 0 Then
 
-                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & System.Environment.NewLine() & "SQL: " & sSQL)
+                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & System.Environment.NewLine() & "SQL: " & sSQL)
 
                 Else
 
@@ -504,11 +504,11 @@ Partial Public Module ModConversao
             'xxx/xxx/xxx TRATAMENTO DE ERRO
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
 
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & System.Environment.NewLine() & "SQL: " & sSQL)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & System.Environment.NewLine() & "SQL: " & sSQL)
 
             ElseIf Adodb_Connection.Errors.Count > 0 Then
 
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString & System.Environment.NewLine() & "SQL: " & sSQL)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & System.Environment.NewLine() & "SQL: " & sSQL)
 
             Else
 

@@ -80,10 +80,10 @@ Partial Public Module ModConversao
             ' error on the other connection, then the .NET exception message. The SQL text is
             ' always appended.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & _
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & _
                                         Environment.NewLine & "SQL: " & Sql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description.ToString & _
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description & _
                                         Environment.NewLine & "SQL: " & Sql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & _
@@ -170,10 +170,10 @@ Partial Public Module ModConversao
 
         Catch ex As Exception
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & _
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & _
                                         Environment.NewLine & "SQL: " & Sql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description.ToString & _
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description & _
                                         Environment.NewLine & "SQL: " & Sql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & _
@@ -247,10 +247,10 @@ Partial Public Module ModConversao
 
         Catch ex As Exception
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & _
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & _
                                         Environment.NewLine & "SQL: " & Sql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description.ToString & _
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description & _
                                         Environment.NewLine & "SQL: " & Sql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & _
@@ -327,10 +327,10 @@ Partial Public Module ModConversao
 
         Catch ex As Exception
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & _
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & _
                                         Environment.NewLine & "SQL: " & Sql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description.ToString & _
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description & _
                                         Environment.NewLine & "SQL: " & Sql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & _
@@ -403,10 +403,10 @@ Partial Public Module ModConversao
 
         Catch ex As Exception
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & _
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & _
                                         Environment.NewLine & "SQL: " & Sql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description.ToString & _
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description & _
                                         Environment.NewLine & "SQL: " & Sql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & _

@@ -104,9 +104,9 @@ Partial Module ModConversao
             ' The Oracle error collection is read before MySQL's. The last entry of the first
             ' non-empty one is shown, together with the Oracle query text.
             If Clas_Oracle.Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql)
             ElseIf Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sql)
             End If
@@ -206,9 +206,9 @@ Partial Module ModConversao
 
         Catch ex As Exception
             If Clas_Oracle.Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql)
             ElseIf Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sql)
             End If
@@ -304,9 +304,9 @@ Partial Module ModConversao
 
         Catch ex As Exception
             If Clas_Oracle.Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql)
             ElseIf Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sql)
             End If
@@ -401,9 +401,9 @@ Partial Module ModConversao
 
         Catch ex As Exception
             If Clas_Oracle.Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql)
             ElseIf Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sql)
             End If
@@ -497,9 +497,9 @@ Partial Module ModConversao
 
         Catch ex As Exception
             If Clas_Oracle.Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql)
             ElseIf Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sql)
             End If

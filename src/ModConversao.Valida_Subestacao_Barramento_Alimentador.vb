@@ -112,9 +112,9 @@ Partial Public Module ModConversao
                 ' The newest provider error is preferred, first from Oracle and then from the
                 ' other connection, falling back to the .NET message. The SQL shown is always the
                 ' Oracle query, even when the lookup on the other connection failed.
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sSql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & sSql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sSql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & sSql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sSql)
             End If
@@ -222,9 +222,9 @@ Partial Public Module ModConversao
 
             ' MENSAGEM DE ERRO
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sSql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & sSql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sSql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & sSql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sSql)
             End If
@@ -339,9 +339,9 @@ Partial Public Module ModConversao
 
             ' MENSAGEM DE ERRO
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sSql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & sSql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sSql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & sSql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sSql)
             End If
@@ -453,9 +453,9 @@ Partial Public Module ModConversao
 
             ' MENSAGEM DE ERRO
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sSql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & sSql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sSql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & sSql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sSql)
             End If
@@ -558,9 +558,9 @@ Partial Public Module ModConversao
 
             ' MENSAGEM DE ERRO
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sSql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & sSql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sSql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & sSql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sSql)
             End If

@@ -116,10 +116,10 @@ Partial Public Module ModConversao
             ' then the MySQL one. Falls back to the exception text, and the SQL is appended in
             ' every case.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " + Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString + System.Environment.NewLine + _
+                Seta_Avisos(txt_avisos, "Erro: " + Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description + System.Environment.NewLine + _
                             "SQL: " & pSql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " + Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString + System.Environment.NewLine + _
+                Seta_Avisos(txt_avisos, "Erro: " + Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description + System.Environment.NewLine + _
                             "SQL: " & pSql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " + ex.Message + System.Environment.NewLine + _
@@ -241,10 +241,10 @@ Partial Public Module ModConversao
             ' The most recent provider error wins, Oracle first, then MySQL, then the exception
             ' text; the SQL is appended in every case.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " + Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString + System.Environment.NewLine + _
+                Seta_Avisos(txt_avisos, "Erro: " + Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description + System.Environment.NewLine + _
                             "SQL: " & pSql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " + Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString + System.Environment.NewLine + _
+                Seta_Avisos(txt_avisos, "Erro: " + Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description + System.Environment.NewLine + _
                             "SQL: " & pSql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " + ex.Message + System.Environment.NewLine + _

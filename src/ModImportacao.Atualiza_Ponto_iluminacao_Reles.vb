@@ -85,9 +85,9 @@ Partial Public Module ModImportacao
             ' collection is shown, together with whichever statement lSQL last held, either
             ' the SELECT or an UPDATE.
             If Clas_Oracle.Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & lSQL)
+                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & lSQL)
             ElseIf Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & lSQL)
+                Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & lSQL)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & lSQL)
             End If

@@ -198,10 +198,10 @@ Partial Public Module ModImportacao
             ' even when the failing statement was a MySQL insert.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
                 ' Mostra 
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & str_SQL)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & str_SQL)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
                 ' Mostra 
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & str_SQL)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & str_SQL)
             Else
                 ' Mostra 
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & str_SQL)
@@ -364,10 +364,10 @@ Partial Public Module ModImportacao
 
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
                 ' Mostra 
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & str_SQL)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & str_SQL)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
                 ' Mostra 
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & str_SQL)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & str_SQL)
             Else
                 ' Mostra 
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & str_SQL)

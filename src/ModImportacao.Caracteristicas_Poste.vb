@@ -150,9 +150,9 @@ Partial Public Module ModImportacao
             ' Oracle errors are checked before MySQL errors. Only the last error in the collection
             ' is shown, together with the SQL last built.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sql)
             End If
@@ -281,7 +281,7 @@ Partial Public Module ModImportacao
         Catch ex As Exception
             With Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors.Item(.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sql)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors.Item(.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sql)
                 End If

@@ -239,12 +239,12 @@ Partial Public Module ModImportacao
             ' exception message. In each case the last error of the collection is the one shown.
             If Clas_Oracle.Adodb_Connection_Oracle.Errors.Count > 0 Then
                 Seta_Avisos(txt_avisos, "Erro: " & _
-                Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & ls_msg_erro)
+                Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & ls_msg_erro)
 
             ElseIf Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
 
                 Seta_Avisos(txt_avisos, "Erro: " & _
-                    Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & ls_msg_erro)
+                    Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & ls_msg_erro)
 
             Else
 
@@ -384,12 +384,12 @@ Partial Public Module ModImportacao
 
             If Clas_Oracle.Adodb_Connection_Oracle.Errors.Count > 0 Then
                 Seta_Avisos(txt_avisos, "Erro: " & _
-                Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & ls_msg_erro)
+                Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & ls_msg_erro)
 
             ElseIf Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
 
                 Seta_Avisos(txt_avisos, "Erro: " & _
-                    Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & ls_msg_erro)
+                    Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & ls_msg_erro)
 
             Else
 

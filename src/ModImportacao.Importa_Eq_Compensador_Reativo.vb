@@ -383,9 +383,9 @@ Partial Public Module ModImportacao
             ' Oracle errors are reported first. The SQL shown is the last statement built, either
             ' the SELECT or the insert that failed. After logging, the transaction is rolled back.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & ls_mens)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & ls_mens)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & ls_mens)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & ls_mens)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & ls_mens)
             End If

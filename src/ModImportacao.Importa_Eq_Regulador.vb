@@ -434,12 +434,12 @@ Partial Public Module ModImportacao
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
                 Seta_Avisos(txt_avisos, "Erro: " &
                             Adodb_Connection_Oracle.Errors(
-                                Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine &
+                                Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine &
                             "SQL: " & Sql_Exec)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
                 Seta_Avisos(txt_avisos, "Erro: " &
                             Adodb_Connection.Errors(
-                                Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine &
+                                Adodb_Connection.Errors.Count - 1).Description & vbNewLine &
                             "SQL: " & Sql_Exec)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & Sql_Exec)

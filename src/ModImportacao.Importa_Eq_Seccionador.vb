@@ -536,9 +536,9 @@ Partial Public Module ModImportacao
 
             'preenche o erro
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL_Compl)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL_Compl)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL_Compl)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL_Compl)
             Else
                 Seta_Avisos(txt_avisos, "Erro: " & ex.Message() & vbCrLf & "SQL: " & SQL_Compl)
             End If

@@ -248,9 +248,9 @@ Partial Public Module ModImportacao
                 ' Oracle provider errors are checked first, then MySQL ones. The last entry of the
                 ' ADO Errors collection is shown, along with the last SQL built, which is either
                 ' the SELECT or the INSERT that failed.
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & mysql)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & mysql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & mysql)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & mysql)
             Else
                 Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & mysql)
             End If

@@ -255,9 +255,9 @@ Partial Public Module ModImportacao
             ' Oracle errors are checked first, then MySQL errors, then the exception. str_sql
             ' holds the last statement built, which is usually the one that failed.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & str_sql)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & str_sql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & str_sql)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & str_sql)
             Else : Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & str_sql)
             End If
             ' Discards every insert made since START TRANSACTION.

@@ -481,10 +481,10 @@ Partial Public Module ModImportacao
             ' fallback. The SQL shown is the last statement that was built, which is the one being
             ' prepared or run when the failure happened.
             If Clas_Oracle.Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors.Item(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & str_scripts)
+                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors.Item(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & str_scripts)
             Else
                 If Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors.Item(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & str_scripts)
+                    Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors.Item(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & str_scripts)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & str_scripts)
                 End If

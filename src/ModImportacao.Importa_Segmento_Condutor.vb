@@ -510,10 +510,10 @@ Partial Public Module ModImportacao
             ' which may be the Oracle query or a MySQL statement.
             If Falcon_Sup.Clas_Oracle.Adodb_Connection_Oracle.Errors.Count > 0 Then
 
-                Seta_Avisos(txt_avisos, "Erro: " & Falcon_Sup.Clas_Oracle.Adodb_Connection_Oracle.Errors(Falcon_Sup.Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & v_txt_sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Falcon_Sup.Clas_Oracle.Adodb_Connection_Oracle.Errors(Falcon_Sup.Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & v_txt_sql)
 
             ElseIf Falcon_Sup.Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Falcon_Sup.Clas_MySQL.Adodb_Connection.Errors(Falcon_Sup.Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & v_txt_sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Falcon_Sup.Clas_MySQL.Adodb_Connection.Errors(Falcon_Sup.Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & v_txt_sql)
 
             Else
                 ' Reached when neither connection holds an error, for example on a conversion

@@ -103,11 +103,11 @@ Partial Public Module ModImportacao
             ' Oracle errors are reported ahead of MySQL errors when both collections hold entries.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
                 Call Seta_Avisos(txt_avisos, _
-                                 "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & _
+                                 "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & _
                                  "SQL: " & Mensagem_Erro)
             ElseIf Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
                 Call Seta_Avisos(txt_avisos, _
-                                 "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & _
+                                 "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & vbCrLf & _
                                  "SQL: " & Mensagem_Erro)
             Else
                 ' SO VB

@@ -397,9 +397,9 @@ Partial Public Module ModImportacao
             ' Errors on the Oracle connection are reported first. Only the last error in each
             ' collection is shown, together with the last SQL text built.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & SQL)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & SQL)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & SQL)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & SQL)
             Else
                 Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & SQL)
             End If

@@ -521,9 +521,9 @@ Partial Module ModImportacao
             ' even when the MySQL connection also holds errors. SQL holds the last statement
             ' built, which is the Oracle query if the failure came before the loop.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
             Else
                 Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & SQL)
             End If

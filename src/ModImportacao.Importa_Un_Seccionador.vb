@@ -360,9 +360,9 @@ Partial Public Module ModImportacao
       ' Oracle errors are checked first, and only the last error in the collection is shown. sql
       ' holds the last statement built, so it shows the failing insert or the Oracle query.
       If Adodb_Connection_Oracle.Errors.Count > 0 Then
-        Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString() & vbNewLine & "SQL: " & sql)
+        Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql)
       ElseIf Adodb_Connection.Errors.Count > 0 Then
-        Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString() & vbNewLine & "SQL: " & sql)
+        Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql)
       Else
         Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & sql)
       End If

@@ -256,9 +256,9 @@ Partial Public Module ModImportacao
                 ' The last Oracle provider error is preferred, then the last MySQL error, then the
                 ' exception message. The SQL built most recently is appended so the operator sees
                 ' the statement that was being prepared or run.
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & lstr_sql)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & lstr_sql)
             ElseIf (Adodb_Connection.Errors.Count > 0) Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & lstr_sql)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & lstr_sql)
             Else
                 Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & lstr_sql)
             End If
@@ -491,9 +491,9 @@ Partial Public Module ModImportacao
             If (Adodb_Connection_Oracle.Errors.Count > 0) Then
                 ' The same error precedence as the street import applies: Oracle error first, then
                 ' MySQL error, then the exception message, each followed by the last SQL built.
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & lstr_sql)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & lstr_sql)
             ElseIf (Adodb_Connection.Errors.Count > 0) Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & lstr_sql)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & lstr_sql)
             Else
                 Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & lstr_sql)
             End If

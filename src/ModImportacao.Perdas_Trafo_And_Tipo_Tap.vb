@@ -193,9 +193,9 @@ Partial Public Module ModImportacao
             ' Oracle errors are checked first, so if both connections hold errors, only the last
             ' Oracle error is reported. The failing SQL text is appended in every case.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & str_SQL)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & str_SQL)
             ElseIf Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors.Item(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & str_SQL)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors.Item(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & str_SQL)
             Else
                 Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & str_SQL)
             End If
@@ -343,9 +343,9 @@ Partial Public Module ModImportacao
         Catch ex As System.Exception
 
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & str_SQL)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & str_SQL)
             ElseIf Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors.Item(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & str_SQL)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors.Item(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & str_SQL)
             Else
                 Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & str_SQL)
             End If

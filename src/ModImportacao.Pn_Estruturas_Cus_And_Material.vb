@@ -136,11 +136,11 @@ Partial Public Module ModImportacao
             ' the last error in the collection is shown together with the SQL being run.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
                 Call Seta_Avisos(txt_avisos, "Erro: " &
-                                             Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf &
+                                             Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf &
                                              "SQL: " & sql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
                 Call Seta_Avisos(txt_avisos, "Erro: " &
-                                             Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf &
+                                             Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description & vbCrLf &
                                              "SQL: " & sql)
             Else
                 Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf &
@@ -325,11 +325,11 @@ Partial Public Module ModImportacao
             ' each with the SQL being run.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
                 Call Seta_Avisos(txt_avisos, "Erro: " &
-                                             Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf &
+                                             Adodb_Connection_Oracle.Errors.Item(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf &
                                              "SQL: " & SQL)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
                 Call Seta_Avisos(txt_avisos, "Erro: " &
-                                             Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf &
+                                             Adodb_Connection.Errors.Item(Adodb_Connection.Errors.Count - 1).Description & vbCrLf &
                                              "SQL: " & SQL)
             Else
                 Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf &

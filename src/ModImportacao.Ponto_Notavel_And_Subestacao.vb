@@ -146,7 +146,7 @@ Partial Public Module ModImportacao
 
                     ' The last provider error is the one shown. The rollback undoes every update
                     ' of this run because they share one transaction.
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & Sql)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbCrLf & "SQL: " & Sql)
 
                 Else
 
@@ -335,11 +335,11 @@ Partial Public Module ModImportacao
             ' Errors collection is shown.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
 
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & Sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & Sql)
 
             ElseIf Adodb_Connection.Errors.Count > 0 Then
 
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & Sql)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & Sql)
 
             Else
 

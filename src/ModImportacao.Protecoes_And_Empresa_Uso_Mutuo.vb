@@ -245,10 +245,10 @@ Partial Public Module ModImportacao
             ' Oracle provider errors take precedence. The MySQL error text is shown only when the
             ' Oracle error collection is empty. The SQL appended is the last statement built.
             If Clas_Oracle.Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
             Else
                 If Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & EX.Message & vbCrLf & "SQL: " & SQL)
                 End If
@@ -397,10 +397,10 @@ Partial Public Module ModImportacao
 
         Catch EX As Exception
             If Clas_Oracle.Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
             Else
                 If Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
-                    Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & SQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & SQL)
                 Else
                     Seta_Avisos(txt_avisos, "Erro: " & EX.Message & vbCrLf & "SQL: " & SQL)
                 End If

@@ -555,9 +555,9 @@ Partial Public Module ModImportacao
             ' Oracle errors are reported first, then MySQL errors, then the exception text. The
             ' SQL shown is the last statement built, whichever database it was meant for.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sql_AdoDados_Oracle)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql_AdoDados_Oracle)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & sql_AdoDados_Oracle)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & sql_AdoDados_Oracle)
             Else
                 Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message() & vbNewLine & "SQL: " & sql_AdoDados_Oracle)
             End If

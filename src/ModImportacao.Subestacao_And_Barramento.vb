@@ -320,11 +320,11 @@ Partial Public Module ModImportacao
             ' the SELECT if the failure came before the first insert.
             If Falcon_Sup.Clas_Oracle.Adodb_Connection_Oracle.Errors.Count > 0 Then
 
-                Seta_Avisos(txt_avisos, "Erro: " & Falcon_Sup.Clas_Oracle.Adodb_Connection_Oracle.Errors.Item(Falcon_Sup.Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & str_SQL)
+                Seta_Avisos(txt_avisos, "Erro: " & Falcon_Sup.Clas_Oracle.Adodb_Connection_Oracle.Errors.Item(Falcon_Sup.Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description & vbNewLine & "SQL: " & str_SQL)
 
             ElseIf Falcon_Sup.Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
 
-                Seta_Avisos(txt_avisos, "Erro: " & Falcon_Sup.Clas_MySQL.Adodb_Connection.Errors.Item(Falcon_Sup.Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & vbNewLine & "SQL: " & str_SQL)
+                Seta_Avisos(txt_avisos, "Erro: " & Falcon_Sup.Clas_MySQL.Adodb_Connection.Errors.Item(Falcon_Sup.Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & vbNewLine & "SQL: " & str_SQL)
 
             Else
 

@@ -48,7 +48,7 @@ Partial Public Module ModImportacao
                 If .Errors.Count > 0 Then
                     ' SQL is still empty when START TRANSACTION itself fails, so the message then
                     ' shows no statement.
-                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & ControlChars.CrLf & "SQL: " & SQL)
+                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & ControlChars.CrLf & "SQL: " & SQL)
                 Else
                     Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & ControlChars.CrLf & "SQL: " & SQL)
                 End If
@@ -99,7 +99,7 @@ Partial Public Module ModImportacao
         Catch ex As Exception
             With Clas_MySQL.Adodb_Connection
                 If .Errors.Count > 0 Then
-                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & ControlChars.CrLf & "SQL: " & SQL)
+                    Call Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & ControlChars.CrLf & "SQL: " & SQL)
                 Else
                     Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & ControlChars.CrLf & "SQL: " & SQL)
                 End If
@@ -321,9 +321,9 @@ Partial Public Module ModImportacao
             ' Oracle provider errors are reported first, then MySQL provider errors, then the .NET
             ' message. The last entry of the collection is the one shown.
             If Clas_Oracle.Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description.ToString & ControlChars.CrLf & "SQL: " & SQL)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Clas_Oracle.Adodb_Connection_Oracle.Errors(Clas_Oracle.Adodb_Connection_Oracle.Errors.Count - 1).Description & ControlChars.CrLf & "SQL: " & SQL)
             ElseIf Clas_MySQL.Adodb_Connection.Errors.Count > 0 Then
-                Call Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description.ToString & ControlChars.CrLf & "SQL: " & SQL)
+                Call Seta_Avisos(txt_avisos, "Erro: " & Clas_MySQL.Adodb_Connection.Errors(Clas_MySQL.Adodb_Connection.Errors.Count - 1).Description & ControlChars.CrLf & "SQL: " & SQL)
             Else
                 Call Seta_Avisos(txt_avisos, "Erro: " & ex.Message & ControlChars.CrLf & "SQL: " & SQL)
             End If

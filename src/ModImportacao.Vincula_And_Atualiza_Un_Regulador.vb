@@ -42,7 +42,7 @@ Partial Public Module ModImportacao
                 ' fails.
                 If .Errors.Count > 0 Then
 
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & S_Sql)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbCrLf & "SQL: " & S_Sql)
 
                 Else
 
@@ -96,7 +96,7 @@ Partial Public Module ModImportacao
 
                 If .Errors.Count > 0 Then
 
-                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description.ToString & vbCrLf & "SQL: " & S_Sql)
+                    Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbCrLf & "SQL: " & S_Sql)
 
                 Else
 
