@@ -104,7 +104,7 @@ Partial Public Module ModConversao
                 If .Errors.Count > 0 Then
                     Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & xSQL)
                 Else
-                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message.ToString & vbNewLine & "SQL: " & xSQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & xSQL)
                 End If
             End With
             Inicia_Conjunto_Eletrico = False
@@ -128,7 +128,7 @@ Partial Public Module ModConversao
                 If .Errors.Count > 0 Then
                     Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & xSQL)
                 Else
-                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message.ToString & vbNewLine & "SQL: " & xSQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & xSQL)
                 End If
             End With
             Inicia_Subestacao = False
@@ -152,7 +152,7 @@ Partial Public Module ModConversao
                 If .Errors.Count > 0 Then
                     Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & xSQL)
                 Else
-                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message.ToString & vbNewLine & "SQL: " & xSQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & xSQL)
                 End If
             End With
             Inicia_Barramento = False
@@ -176,7 +176,7 @@ Partial Public Module ModConversao
                 If .Errors.Count > 0 Then
                     Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & xSQL)
                 Else
-                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message.ToString & vbNewLine & "SQL: " & xSQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & xSQL)
                 End If
             End With
             Inicia_Alimentador = False
@@ -231,7 +231,7 @@ Partial Public Module ModConversao
                 If .Errors.Count > 0 Then
                     Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & xSQL)
                 Else
-                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message.ToString & vbNewLine & "SQL: " & xSQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & xSQL)
                 End If
             End With
             Inicia_Ponto_Notavel = False
@@ -255,7 +255,7 @@ Partial Public Module ModConversao
                 If .Errors.Count > 0 Then
                     Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & xSQL)
                 Else
-                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message.ToString & vbNewLine & "SQL: " & xSQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & xSQL)
                 End If
             End With
             Inicia_Os_Ponto_Referencia = False
@@ -279,7 +279,7 @@ Partial Public Module ModConversao
                 If .Errors.Count > 0 Then
                     Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & xSQL)
                 Else
-                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message.ToString & vbNewLine & "SQL: " & xSQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & xSQL)
                 End If
             End With
             Inicia_Segmento_Media_Tensao = False
@@ -319,7 +319,7 @@ Partial Public Module ModConversao
                 If .Errors.Count > 0 Then
                     Seta_Avisos(txt_avisos, "Erro: " & .Errors(.Errors.Count - 1).Description & vbNewLine & "SQL: " & xSQL)
                 Else
-                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message.ToString & vbNewLine & "SQL: " & xSQL)
+                    Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbNewLine & "SQL: " & xSQL)
                 End If
             End With
             Inicia_Un_Regulador = False
