@@ -359,9 +359,7 @@ Public Module Mod_Forms
         ' REMOVE _Frm_ DO NOME DO OBJETO E CONTROI O NOME DO FORMULARIO
         Dim _New_Form_Name As String = Normalize_Table_Name(sender.Name.ToString).ToLower
 
-        Dim _Form_Name As String = "Frm_Lista_" & Get_First_ToUpper(_New_Form_Name)
-
-        Return _Form_Name
+        Return "Frm_Lista_" & Get_First_ToUpper(_New_Form_Name)
 
     End Function
     ''' <summary>
@@ -373,9 +371,7 @@ Public Module Mod_Forms
         ' REMOVE _Frm_ DO NOME DO OBJETO E CONTROI O NOME DO FORMULARIO
         Dim _New_Form_Name As String = Normalize_Table_Name(sender.Name.ToString).ToLower
 
-        Dim _Form_Name As String = "Frm_Movimento_" & Get_First_ToUpper(_New_Form_Name)
-
-        Return _Form_Name
+        Return "Frm_Movimento_" & Get_First_ToUpper(_New_Form_Name)
 
     End Function
     ''' <summary>
