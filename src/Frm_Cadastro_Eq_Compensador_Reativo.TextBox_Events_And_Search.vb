@@ -390,7 +390,7 @@ Partial Public Class Frm_Cadastro_Eq_Compensador_Reativo
         ' For tables outside the warehouse schema, backticks are removed from the table name to
         ' build the id control name. For example, "`Fabricante`" gives "Txt_Id_Fabricante".
         If Not (Valid_Schema_Warehouse(Table_Name)) Then
-            Search_Sub_Table_Default(Id, Table_Name, Get_Control_Fields_Sub_Tables(Me, Table_Name.Replace("`", ""), False, "", True, True, True, False, "Txt_Id_" & Table_Name.Replace("`", "")), "", CO_Navigate_Broad, "", "", CType(Me, Form))
+            Search_Sub_Table_Default(Id, Table_Name, Get_Control_Fields_Sub_Tables(Me, Table_Name.Replace("`", ""), False, "", True, True, True, False, "Txt_Id_" & Table_Name.Replace("`", "")), "", CO_Navigate_Broad, "", "", Me)
         Else
             ' For warehouse tables, the schema prefix is removed and the fixed warehouse control
             ' array is used instead of a name lookup.

@@ -121,7 +121,7 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
         For Each lctls_controls_sub_Table As TextBox In Controls.Find(sender.Name.ToString.Replace(CO_Button_Registration, CO_TextBox_Id), True)
             'Verifica se o controle atual é o text box id de cada sub tabela
             If TypeOf lctls_controls_sub_Table Is TextBox Then
-                lxtb_Control_Id = CType(lctls_controls_sub_Table, TextBox)
+                lxtb_Control_Id = lctls_controls_sub_Table
             End If
             ' A coordinate box that is blank or not numeric is sent as 0. The result is
             ' "F_Nox^F_Noy^D_Nox^D_Noy" in the current culture's number format, so 10.5, 20, 11,
@@ -207,7 +207,7 @@ Partial Public Class Frm_Cadastro_Un_Consumidor
         For Each lctls_controls_sub_Table As TextBox In Controls.Find(sender.Name.ToString.Replace(CO_Button_Registration, CO_TextBox_Id), True)
             'Verifica se o controle atual é o text box id de cada sub tabela
             If TypeOf lctls_controls_sub_Table Is TextBox Then
-                lxtb_Control_Id = CType(lctls_controls_sub_Table, TextBox)
+                lxtb_Control_Id = lctls_controls_sub_Table
             End If
             lstr_Coordenate_xy = CDbl(IIf(IsNumeric(Txt_F_Nox.Text), Txt_F_Nox.Text, 0)) & "^" & CDbl(IIf(IsNumeric(Txt_F_Noy.Text), Txt_F_Noy.Text, 0)) & "^" & CDbl(IIf(IsNumeric(Txt_D_Nox.Text), Txt_D_Nox.Text, 0)) & "^" & CDbl(IIf(IsNumeric(Txt_D_Noy.Text), Txt_D_Noy.Text, 0))
             lstr_Coordenate = Split(lstr_Coordenate_xy, "^")
