@@ -1,6 +1,6 @@
 '// Reader of the legacy source database (schema E2), read-only.
 '// Stand-in for the Oracle server: here the source is a local MariaDB holding databases E2 and the user's
-'// schema, reached through MySqlConnector with the session in sql_mode=ORACLE (shared/gaps/outside.md §4).
+'// schema, reached through MySqlConnector with the session in sql_mode=ORACLE.
 Imports System.Text.RegularExpressions
 
 Public Module Clas_Oracle

@@ -1,7 +1,7 @@
 Imports Falcon_Sup
 Imports Falcon_Dic
 
-'// Janela de cadastro cujos eventos a issue 10 juntou, aberta como o programa a abre (Mod_Forms.Call_Form pelo nome do botão):
+'// Janela de cadastro cujos eventos foram juntados, aberta como o programa a abre (Mod_Forms.Call_Form pelo nome do botão):
 '// o id digitado no bloco da sub-tabela traz sigla e descrição e a barra grava e acha o registro.
 Public Class EventsRegistrationBTests
 

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Falcon_Sup
 
-'// Issue 9: the windows whose designer part was missing open with every declared control created and placed.
+'// The windows whose designer part was missing open with every declared control created and placed.
 Public Class LayoutTests
 
     <Fact>

@@ -1,7 +1,7 @@
 Imports Falcon_Cad
 Imports Falcon_Sup
 
-'// Janelas de cadastro abertas pelo menu da janela principal (issue 23): a lista de barramentos da subestação, caixas
+'// Janelas de cadastro abertas pelo menu da janela principal: a lista de barramentos da subestação, caixas
 '// numéricas que não ficam vazias, a captura de pontos pelo substituto do hospedeiro CAD (X e Y digitados nas caixas de
 '// entrada), os totais por grupo de tensão da lista de unidades consumidoras e a auto descrição do tipo de ligação.
 Public Class RegistrationTests

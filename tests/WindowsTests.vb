@@ -1,6 +1,6 @@
 Imports Falcon_Sup
 
-'// Janelas de cadastro que os roteadores nomeiam e o primeiro commit não tinha (issue 8), abertas como o programa
+'// Janelas de cadastro que os roteadores nomeiam e o primeiro commit não tinha, abertas como o programa
 '// as abre (Mod_Forms.Call_Form pelo nome do botão); as caixas de mensagem são respondidas com Sim/Ok por um timer.
 Public Class WindowsTests
 
