@@ -76,7 +76,7 @@ Partial Public Module ModConversao
     End Sub
     Public Sub Atualiza_Tabelas_Tipo_Transformador_Tipo_Fase_Conexao_Secundaria_Un_Transformador_Eq_Transformador_Segmento_Baixa_Tensao(ByRef txt_avisos As TextBox)
         Dim Id_Un_Transformador As Double = 0
-        Dim Id_Tipo_Fase_Conexao As Double = 0
+        Dim Id_Ponto_Notavel As Double = 0
         Dim Id_Tipo_Fase_Conexao_Mono As Double = 0
         Dim Id_Tipo_Fase_Conexao_Bi As Double = 0
         Dim Id_Tipo_Fase_Conexao_Tri As Double = 0
@@ -102,10 +102,9 @@ Partial Public Module ModConversao
                             While Not .EOF
                                 'verifica o se é monofasico, bifasico, trifasico...
                                 Id_Un_Transformador = IIf(IsDBNull(.Fields("id").Value), 0, .Fields("id").Value)
-                                ' Despite the variable name, this holds the notable point id.
-                                ' Segments touching it at either end are matched, and a null id
-                                ' becomes 0.
-                                Id_Tipo_Fase_Conexao = IIf(IsDBNull(.Fields("id_ponto_notavel").Value), 0, .Fields("id_ponto_notavel").Value)
+                                ' Segments touching the notable point at either end are matched, and a
+                                ' null id becomes 0.
+                                Id_Ponto_Notavel = IIf(IsDBNull(.Fields("id_ponto_notavel").Value), 0, .Fields("id_ponto_notavel").Value)
                                 'pega o menor tipo de fase conexão (id), para ser a conexão secundaria
                                 Id_Tipo_Fase_Conexao_Tri = IIf(IsDBNull(.Fields("id_tipo_transformador").Value), 0, .Fields("id_tipo_transformador").Value)
                                 ' 99 is the starting value for the minimum search. If no segment
@@ -115,8 +114,8 @@ Partial Public Module ModConversao
 
                                 Sql_Upd = "SELECT *" &
                                         "   FROM `" & Integracao.BD_Falcon.Replace("`", "") & "`.`" & CO_Table_Segmento_Baixa_Tensao.Replace("`", "") & "`" &
-                                        "  WHERE `id_ponto_notavel_1` = " & Id_Tipo_Fase_Conexao &
-                                        " OR `id_ponto_notavel_2` = " & Id_Tipo_Fase_Conexao
+                                        "  WHERE `id_ponto_notavel_1` = " & Id_Ponto_Notavel &
+                                        " OR `id_ponto_notavel_2` = " & Id_Ponto_Notavel
                                 If Query_Consult(Sql_Upd, Rst_Fase_Conexao, True, True) Then
                                     With Rst_Fase_Conexao
                                         If .State = ADODB.ObjectStateEnum.adStateOpen Then

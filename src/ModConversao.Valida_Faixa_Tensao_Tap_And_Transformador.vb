@@ -197,8 +197,8 @@ Partial Public Module ModConversao
                                     ByRef Barra_Progresso As ToolStripProgressBar, _
                                     ByRef Percentural As ToolStripStatusLabel, _
                                     ByRef Informativo As ToolStripStatusLabel) As Boolean
-        Dim Cod_Faixa_Tensao As Double = 0
-        Dim Lista_IdFaixa_Faltando As String = ""
+        Dim Cod_Tap As Double = 0
+        Dim Lista_IdTap_Faltando As String = ""
         Dim Resultado As Boolean = True
         Dim Sql As String = "SELECT DISTINCT IDTAP FROM E2.TAPS ORDER BY IDTAP ASC"
         Dim Tabela_Log_Connection As New ADODB.Recordset
@@ -214,15 +214,15 @@ Partial Public Module ModConversao
                                 While .EOF = False
                                     ' A NULL IDTAP becomes 0, and that row is skipped by the
                                     ' positive-id test.
-                                    Cod_Faixa_Tensao = IIf(IsDBNull(.Fields("IDTAP").Value), 0, .Fields("IDTAP").Value)
-                                    If Cod_Faixa_Tensao > 0 Then
+                                    Cod_Tap = IIf(IsDBNull(.Fields("IDTAP").Value), 0, .Fields("IDTAP").Value)
+                                    If Cod_Tap > 0 Then
                                         If VerificaRegistroTabela("`id`", _
                                                                   Integracao.BD_Falcon & "." & CO_Table_Tipo_Tap, _
-                                                                  "`id` = " & Cod_Faixa_Tensao) = False Then
+                                                                  "`id` = " & Cod_Tap) = False Then
                                             Resultado = False
                                             ' Entries are tap ids in ascending order, separated by
                                             ' ", ".
-                                            Lista_IdFaixa_Faltando &= IIf(Lista_IdFaixa_Faltando.Trim <> "", ", ", "") & Cod_Faixa_Tensao
+                                            Lista_IdTap_Faltando &= IIf(Lista_IdTap_Faltando.Trim <> "", ", ", "") & Cod_Tap
                                         End If
                                     End If
                                     .MoveNext()
@@ -241,7 +241,7 @@ Partial Public Module ModConversao
                 Resultado = False
             End If
 
-            If Resultado = False Then Seta_Avisos(txt_avisos, "Tipo Taps não mapeadas:" & vbNewLine & "(" & Lista_IdFaixa_Faltando & ")")
+            If Resultado = False Then Seta_Avisos(txt_avisos, "Tipo Taps não mapeadas:" & vbNewLine & "(" & Lista_IdTap_Faltando & ")")
             Valida_Tipo_Tap = Resultado
             Exit Function
 
@@ -274,9 +274,9 @@ Partial Public Module ModConversao
                                           ByRef Barra_Progresso As ToolStripProgressBar, _
                                           ByRef Percentural As ToolStripStatusLabel, _
                                           ByRef Informativo As ToolStripStatusLabel) As Boolean
-        Dim Cod_Faixa_Tensao As Double = 0
+        Dim Cod_Tap As Double = 0
         Dim Nivel As Double = 0
-        Dim Lista_IdFaixa_Faltando As String = ""
+        Dim Lista_IdTap_Faltando As String = ""
         Dim Resultado As Boolean = True
         Dim Sql As String = "SELECT DISTINCT IDTAP, IDNIVEL FROM E2.TAPS_NIVEL ORDER BY IDTAP ASC, IDNIVEL ASC"
         Dim Tabela_Log_Connection As New ADODB.Recordset
@@ -290,19 +290,19 @@ Partial Public Module ModConversao
                             If .RecordCount > 0 Then
                                 Call Progress_Bars(Barra_Progresso, Percentural, Informativo, 0, .RecordCount)
                                 While .EOF = False
-                                    Cod_Faixa_Tensao = IIf(IsDBNull(.Fields("IDTAP").Value), 0, .Fields("IDTAP").Value)
+                                    Cod_Tap = IIf(IsDBNull(.Fields("IDTAP").Value), 0, .Fields("IDTAP").Value)
                                     Nivel = IIf(IsDBNull(.Fields("IDNIVEL").Value), 0, .Fields("IDNIVEL").Value)
                                     ' Both ids must be positive. A pair with either one NULL or 0
                                     ' is not checked and not reported.
-                                    If Cod_Faixa_Tensao > 0 And Nivel > 0 Then
+                                    If Cod_Tap > 0 And Nivel > 0 Then
                                         If VerificaRegistroTabela("`id`", _
                                                                   Integracao.BD_Falcon & "." & CO_Table_Tipo_Tap_Nivel, _
-                                                                  "`id` = " & Nivel & " AND `id_tipo_tap` = " & Cod_Faixa_Tensao) = False Then
+                                                                  "`id` = " & Nivel & " AND `id_tipo_tap` = " & Cod_Tap) = False Then
                                             Resultado = False
                                             ' The level comes first here, although the query
                                             ' selects the tap first. For example, IDTAP 5 with
                                             ' IDNIVEL 2 is reported as "2 - 5".
-                                            Lista_IdFaixa_Faltando &= IIf(Lista_IdFaixa_Faltando.Trim <> "", ", ", "") & Nivel & " - " & Cod_Faixa_Tensao
+                                            Lista_IdTap_Faltando &= IIf(Lista_IdTap_Faltando.Trim <> "", ", ", "") & Nivel & " - " & Cod_Tap
                                         End If
                                     End If
                                     .MoveNext()
@@ -321,7 +321,7 @@ Partial Public Module ModConversao
                 Resultado = False
             End If
 
-            If Resultado = False Then Seta_Avisos(txt_avisos, "Tipo Tap Nível não mapeadas:" & vbNewLine & "(" & Lista_IdFaixa_Faltando & ")")
+            If Resultado = False Then Seta_Avisos(txt_avisos, "Tipo Tap Nível não mapeadas:" & vbNewLine & "(" & Lista_IdTap_Faltando & ")")
             Valida_Tipo_Tap_Nivel = Resultado
             Exit Function
 
@@ -354,8 +354,8 @@ Partial Public Module ModConversao
                                             ByRef Barra_Progresso As ToolStripProgressBar, _
                                             ByRef Percentural As ToolStripStatusLabel, _
                                             ByRef Informativo As ToolStripStatusLabel) As Boolean
-        Dim Cod_Faixa_Tensao As Double = 0
-        Dim Lista_IdFaixa_Faltando As String = ""
+        Dim Cod_Eq_Transformador As Double = 0
+        Dim Lista_IdEqTransformador_Faltando As String = ""
         Dim Resultado As Boolean = True
         Dim Sql As String = "SELECT DISTINCT IDEQTRANSFORMADOR FROM E2.EQ_TRANSFORMADOR ORDER BY IDEQTRANSFORMADOR ASC"
         Dim Tabela_Log_Connection As New ADODB.Recordset
@@ -371,13 +371,13 @@ Partial Public Module ModConversao
                                 While .EOF = False
                                     ' A NULL id becomes 0, and that row is skipped by the test
                                     ' below.
-                                    Cod_Faixa_Tensao = IIf(IsDBNull(.Fields("IDEQTRANSFORMADOR").Value), 0, .Fields("IDEQTRANSFORMADOR").Value)
-                                    If Cod_Faixa_Tensao > 0 Then
+                                    Cod_Eq_Transformador = IIf(IsDBNull(.Fields("IDEQTRANSFORMADOR").Value), 0, .Fields("IDEQTRANSFORMADOR").Value)
+                                    If Cod_Eq_Transformador > 0 Then
                                         If VerificaRegistroTabela("`id`", _
                                                                   Integracao.BD_Falcon & "." & CO_Table_Eq_Transformador, _
-                                                                  "`id_antigo` = " & Cod_Faixa_Tensao) = False Then
+                                                                  "`id_antigo` = " & Cod_Eq_Transformador) = False Then
                                             Resultado = False
-                                            Lista_IdFaixa_Faltando &= IIf(Lista_IdFaixa_Faltando.Trim <> "", ", ", "") & Cod_Faixa_Tensao
+                                            Lista_IdEqTransformador_Faltando &= IIf(Lista_IdEqTransformador_Faltando.Trim <> "", ", ", "") & Cod_Eq_Transformador
                                         End If
                                     End If
                                     .MoveNext()
@@ -397,7 +397,7 @@ Partial Public Module ModConversao
             End If
 
             ' Entries are Oracle transformer ids, not Falcon ids, in ascending order.
-            If Resultado = False Then Seta_Avisos(txt_avisos, "Equipamento Transformador não mapeadas:" & vbNewLine & "(" & Lista_IdFaixa_Faltando & ")")
+            If Resultado = False Then Seta_Avisos(txt_avisos, "Equipamento Transformador não mapeadas:" & vbNewLine & "(" & Lista_IdEqTransformador_Faltando & ")")
             Valida_Eq_Transformador = Resultado
             Exit Function
 

@@ -254,10 +254,10 @@ Partial Public Module ModConversao
 
         ' Holds the IDBARRAMENTO value, as read at the first assignment in the loop below. It goes
         ' into `id_antigo` without quotes.
-        Dim ID_SUB_AT As Double = 0
+        Dim ID_BAR_AT As Double = 0
         ' Holds the IDSUBESTACAO value, as read at the second assignment in the loop below. It
         ' goes into `id_antigo_subestacao` as a quoted string.
-        Dim ID_BAR_AT As String = String.Empty
+        Dim ID_SUB_AT As String = String.Empty
         Dim NaoCadastrado As String = ""
         Dim Sucesso = True
 
@@ -285,23 +285,23 @@ Partial Public Module ModConversao
                                 Do While Not .EOF
 
                                     ' VARIAVEIS ORIGEM
-                                    ID_SUB_AT = IIf(IsDBNull(.Fields("IDBARRAMENTO").Value), 0, .Fields("IDBARRAMENTO").Value)
-                                    ID_BAR_AT = IIf(IsDBNull(.Fields("IDSUBESTACAO").Value), "", .Fields("IDSUBESTACAO").Value)
+                                    ID_BAR_AT = IIf(IsDBNull(.Fields("IDBARRAMENTO").Value), 0, .Fields("IDBARRAMENTO").Value)
+                                    ID_SUB_AT = IIf(IsDBNull(.Fields("IDSUBESTACAO").Value), "", .Fields("IDSUBESTACAO").Value)
 
 
                                     ' A row needs both a positive number and a non-blank text id
                                     ' to be checked. A row missing either is skipped without being
                                     ' reported.
-                                    If ID_SUB_AT > 0 And ID_BAR_AT.Trim() <> "" Then
+                                    If ID_BAR_AT > 0 And ID_SUB_AT.Trim() <> "" Then
                                         ' Both conditions must match the same row, so a busbar id
                                         ' that exists only under another substation still counts
                                         ' as unmapped.
-                                        If Not VerificaRegistroTabela("`id`", Integracao.BD_Falcon & "." & CO_Table_Barramento, "`id_antigo` = " & ID_SUB_AT & " AND `id_antigo_subestacao` = '" & Set_String_MySql(ID_BAR_AT, False) & "'") Then
+                                        If Not VerificaRegistroTabela("`id`", Integracao.BD_Falcon & "." & CO_Table_Barramento, "`id_antigo` = " & ID_BAR_AT & " AND `id_antigo_subestacao` = '" & Set_String_MySql(ID_SUB_AT, False) & "'") Then
                                             Sucesso = False
                                             ' Each entry pairs the two ids, for example "7 - ABC",
                                             ' so the same number can appear several times under
                                             ' different substations.
-                                            NaoCadastrado = NaoCadastrado & IIf(NaoCadastrado.Trim() <> "", ", ", "") & ID_SUB_AT & " - " & ID_BAR_AT
+                                            NaoCadastrado = NaoCadastrado & IIf(NaoCadastrado.Trim() <> "", ", ", "") & ID_BAR_AT & " - " & ID_SUB_AT
                                         End If
                                     End If
 

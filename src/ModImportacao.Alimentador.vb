@@ -17,9 +17,9 @@ Partial Public Module ModImportacao
                                  ByRef Percentural As ToolStripStatusLabel,
                                  ByRef Informativo As ToolStripStatusLabel) As Boolean
 
-        ' Despite its name, bool_erro holds the success flag that is returned. It starts True and
+        ' bool_sucesso holds the success flag that is returned. It starts True and
         ' is set False only on connection or query failure.
-        Dim bool_erro As Boolean = True
+        Dim bool_sucesso As Boolean = True
 
         Dim dbl_id_alimentador As Double = 0
         Dim dbl_id_barramento As Double = 0
@@ -224,20 +224,20 @@ Partial Public Module ModImportacao
                             End If
 
                             .Close()
-                            bool_erro = True
+                            bool_sucesso = True
                         End If
 
                     End With
                 Else
                     Seta_Avisos(txt_avisos, "Não foi possível consultar.")
-                    bool_erro = False
+                    bool_sucesso = False
                 End If
             Else
                 Seta_Avisos(txt_avisos, "Não foi possível conectar.")
-                bool_erro = False
+                bool_sucesso = False
             End If
 
-            Return bool_erro
+            Return bool_sucesso
 
         Catch ex As Exception
 

@@ -68,7 +68,7 @@ Partial Public Module ModImportacao
         Dim bl_descricao As String = ""
         Dim bl_id_antigo_un_regulador As String = ""
 
-        Dim nb_id_eq_regulador As Double = 0
+        Dim nb_id_fabricante As Double = 0
         Dim nb_id_tipo_fases_polos As Double = 0
         Dim nb_id_situacao_eq_regulador As Double = 0
         Dim nb_id_posicao_eq_regulador As Double = 0
@@ -252,9 +252,8 @@ Partial Public Module ModImportacao
 
                                     nb_relacao_potencia = Get_Sub_Tabelas_Conversao(CO_Table_Relacao_Potencia & "_eq_regulador", idbl_tenssecund, 1)
 
-                                    ' Despite its name, this variable holds the manufacturer id.
                                     ' It is written to id_fabricante in the _dlo insert.
-                                    nb_id_eq_regulador = Get_Fabricante(bl_id_fabricante)
+                                    nb_id_fabricante = Get_Fabricante(bl_id_fabricante)
 
                                     nb_id_un_proprietario = 1
 
@@ -365,7 +364,7 @@ Partial Public Module ModImportacao
                                     ' nb_id_regiao is never assigned here, so id_regiao is always
                                     ' NULL.
                                     Sql_Exec &= IIf(nb_id_regiao > 0, nb_id_regiao, "NULL") & ","
-                                    Sql_Exec &= IIf(nb_id_eq_regulador > 0, nb_id_eq_regulador, "NULL") & ","
+                                    Sql_Exec &= IIf(nb_id_fabricante > 0, nb_id_fabricante, "NULL") & ","
                                     Sql_Exec &= "'" & Set_String_MySql(bl_modelo, False) & "',"
                                     Sql_Exec &= "'" & Set_String_MySql(bl_serial, False) & "',"
                                     If dt_dat_fabri <> Nothing Then

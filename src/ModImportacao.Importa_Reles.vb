@@ -19,7 +19,7 @@ Partial Public Module ModImportacao
         Dim Sql As String = String.Empty
         Dim Rst_Dados As New ADODB.Recordset
         'declara váriaveis
-        Dim Id_SubEstacao As Double
+        Dim Id_Rele As Double
         Dim FaseCon As String = String.Empty
         Dim Controle As String = String.Empty
         Dim IdPn As Double
@@ -91,7 +91,7 @@ Partial Public Module ModImportacao
                                     ' IDRELE goes into `id_antigo`, and 0 is written as NULL. For
                                     ' every column, a null value falls back to 0 or an empty
                                     ' string, and IIf evaluates both branches.
-                                    Id_SubEstacao = IIf(IsDBNull(.Fields("IDRELE").Value), 0, .Fields("IDRELE").Value)
+                                    Id_Rele = IIf(IsDBNull(.Fields("IDRELE").Value), 0, .Fields("IDRELE").Value)
                                     FaseCon = IIf(IsDBNull(.Fields("FASE").Value), "", .Fields("FASE").Value)
                                     Controle = IIf(IsDBNull(.Fields("CONTROLE").Value), "", .Fields("CONTROLE").Value)
                                     IdPn = IIf(IsDBNull(.Fields("IDPONTOSC").Value), 0, .Fields("IDPONTOSC").Value)
@@ -147,7 +147,7 @@ Partial Public Module ModImportacao
                                         ",`f_nox`,`f_noy`,`d_nox`,`d_noy`,`d_angulo`" & vbNewLine &
                                         ",`texto`,`arquivo_simbologia`,`padrao`,`ativo`,`dt_instalacao`,`dt_retirado`" & vbNewLine &
                                         ",`dt_cadastro`,`id_usuario`,`ds_usuario`,`data_hora_usuario`) VALUES(" & vbNewLine &
-                                        IIf(Id_SubEstacao > 0, Id_SubEstacao, "NULL") & ",'" & Set_String_MySql(Tx_Se, False) & "'" & ",'" & Set_String_MySql(Tx_Un, False) & "'" & vbNewLine &
+                                        IIf(Id_Rele > 0, Id_Rele, "NULL") & ",'" & Set_String_MySql(Tx_Se, False) & "'" & ",'" & Set_String_MySql(Tx_Un, False) & "'" & vbNewLine &
                                         "," & IIf(Id_Tipo_Rele > 0, Id_Tipo_Rele, "NULL") & "," & Set_String_MySql_Id(Id_Tipo_Rele, Sigla_Tipo_Rele, True) & "," & Set_String_MySql_Id(Id_Tipo_Rele, Descricao_Tipo_Rele, True) & vbNewLine &
                                         "," & IIf(Id_Tipo_Controle_Rele > 0, Id_Tipo_Controle_Rele, "NULL") & "," & Set_String_MySql_Id(Id_Tipo_Controle_Rele, Sigla_Tipo_Controle_Rele, True) & "," & Set_String_MySql_Id(Id_Tipo_Controle_Rele, Descricao_Tipo_Controle_Rele, True) & vbNewLine &
                                         "," & IIf(Id_Tipo_Fase_Conexao > 0, Id_Tipo_Fase_Conexao, "NULL") & "," & Set_String_MySql_Id(Id_Tipo_Fase_Conexao, Sigla_Tipo_Fase_Conexao, True) & "," & Set_String_MySql_Id(Id_Tipo_Fase_Conexao, Descricao_Tipo_Fase_Conexao, True) & vbNewLine &

@@ -19,7 +19,7 @@ Partial Public Module ModImportacao
         Dim Retorno As Boolean = True
 
         'Variaveis de Origem
-        Dim _BD_Id_Distribuidora As Double = 0.0
+        Dim _BD_Id_Capacitora As Double = 0.0
         Dim _BD_Id_Regiao As Double = 0.0
         Dim _BD_Id_PontoSC As Double = 0.0
         Dim _BD_Posicao As Double = 0.0
@@ -162,7 +162,7 @@ Partial Public Module ModImportacao
                                     ' Each null source field is replaced by a neutral value: 0 for
                                     ' numbers, "" for text, "N" for flags and Nothing for dates.
                                     _BD_Id_Regiao = IIf(IsDBNull(.Fields("IDREGIAO").Value), 0, .Fields("IDREGIAO").Value)
-                                    _BD_Id_Distribuidora = IIf(IsDBNull(.Fields("IDICAPACITORA").Value), 0, .Fields("IDICAPACITORA").Value)
+                                    _BD_Id_Capacitora = IIf(IsDBNull(.Fields("IDICAPACITORA").Value), 0, .Fields("IDICAPACITORA").Value)
                                     _BD_Id_PontoSC = IIf(IsDBNull(.Fields("IDPONTOSC").Value), 0, .Fields("IDPONTOSC").Value)
                                     _BD_Posicao = IIf(IsDBNull(.Fields("POSICAO").Value), 0, .Fields("POSICAO").Value)
 
@@ -269,7 +269,7 @@ Partial Public Module ModImportacao
                                     ' instalacao and id_antigo both hold the source id and region
                                     ' joined by a dash. For example, id 1520 in region 3 gives
                                     ' "1520-3".
-                                    SQL += "'" & Set_String_MySql(_BD_Id_Distribuidora & "-" & _BD_Id_Regiao, False) & "',"
+                                    SQL += "'" & Set_String_MySql(_BD_Id_Capacitora & "-" & _BD_Id_Regiao, False) & "',"
                                     SQL += "'', "
                                     ' Every id that is zero or less, including a lookup that found
                                     ' nothing, is written as SQL NULL instead of a number.
@@ -293,7 +293,7 @@ Partial Public Module ModImportacao
                                     SQL += Set_Double_MySql(_BD_AnguloTexto) & ","
                                     SQL += Set_Double_MySql(_BD_AnguloUnifilar) & ","
                                     SQL += "'" & Set_String_MySql(_BD_Texto, False) & "',"
-                                    SQL += "'" & Set_String_MySql(_BD_Id_Distribuidora & "-" & _BD_Id_Regiao, False) & "',"
+                                    SQL += "'" & Set_String_MySql(_BD_Id_Capacitora & "-" & _BD_Id_Regiao, False) & "',"
                                     SQL += "'" & Set_String_MySql(_BD_ArqSimbolo, False) & "',"
                                     If _BD_DataHora_Oracle <> Nothing Then
                                         SQL += "'" & Set_Date_MySql(_BD_DataHora_Oracle, True) & "',"

@@ -23,11 +23,11 @@ Partial Module ModImportacao
         ' with no notice and no transaction.
         Dim Status As Boolean = True
 
-        Dim Iddisjuntor As Double = 0
+        Dim Idireguladora As Double = 0
         Dim Idregiao As Double = 0
         Dim Posicao As Integer = 0
-        Dim X As Double = 0
-        Dim Y As Double = 0
+        Dim Idpontosc As Double = 0
+        Dim Idpontosc_fonte As Double = 0
         Dim Posicao_fonte As Integer = 0
         Dim Fases_un_regulador As String = ""
         Dim Tipo_regulador As Integer = 0
@@ -100,8 +100,8 @@ Partial Module ModImportacao
         Dim Id_estagio_validacao As Integer = 0
         Dim Ds_estagio_validacao As String = ""
         Dim Qt_fases As Integer = 0
-        Dim X_pr As Double = 0
-        Dim Y_pr As Double = 0
+        Dim Id_ponto_notavel As Double = 0
+        Dim Id_ponto_notavel_fonte As Double = 0
         Dim Id_proprietario As Double = 0
         Dim Id_regiao_missao As Double = 0
 
@@ -195,14 +195,14 @@ Partial Module ModImportacao
                                     ' here because Value returns DBNull rather than throwing. A
                                     ' value that cannot be converted to the target type throws and
                                     ' rolls back the whole run.
-                                    Iddisjuntor = IIf(IsDBNull(.Fields("IDIREGULADORA").Value), 0, .Fields("IDIREGULADORA").Value)
+                                    Idireguladora = IIf(IsDBNull(.Fields("IDIREGULADORA").Value), 0, .Fields("IDIREGULADORA").Value)
                                     Idregiao = IIf(IsDBNull(.Fields("IDREGIAO").Value), 0, .Fields("IDREGIAO").Value)
                                     Posicao = IIf(IsDBNull(.Fields("POSICAO").Value), 0, .Fields("POSICAO").Value)
-                                    ' X and Y hold the point ids IDPONTOSC and IDPONTOSC_FONTE,
-                                    ' not coordinates. The symbol position comes from COORDENADAX
-                                    ' and COORDENADAY in X_simb and Y_simb.
-                                    X = IIf(IsDBNull(.Fields("IDPONTOSC").Value), 0, .Fields("IDPONTOSC").Value)
-                                    Y = IIf(IsDBNull(.Fields("IDPONTOSC_FONTE").Value), 0, .Fields("IDPONTOSC_FONTE").Value)
+                                    ' Idpontosc and Idpontosc_fonte hold the point ids IDPONTOSC and
+                                    ' IDPONTOSC_FONTE, not coordinates. The symbol position comes from
+                                    ' COORDENADAX and COORDENADAY in X_simb and Y_simb.
+                                    Idpontosc = IIf(IsDBNull(.Fields("IDPONTOSC").Value), 0, .Fields("IDPONTOSC").Value)
+                                    Idpontosc_fonte = IIf(IsDBNull(.Fields("IDPONTOSC_FONTE").Value), 0, .Fields("IDPONTOSC_FONTE").Value)
                                     Posicao_fonte = IIf(IsDBNull(.Fields("POSICAOFONTE").Value), 0, .Fields("POSICAOFONTE").Value)
                                     Fases_un_regulador = IIf(IsDBNull(.Fields("FASES").Value), "", .Fields("FASES").Value)
                                     Tipo_regulador = IIf(IsDBNull(.Fields("TIPO").Value), 0, .Fields("TIPO").Value)
@@ -292,11 +292,11 @@ Partial Module ModImportacao
                                     ' Both point ids are translated through Get_Ponto_Notavel. The
                                     ' region is taken from the first point only, so this line must
                                     ' run before the region lookup.
-                                    X_pr = Get_Ponto_Notavel(X)
-                                    Y_pr = Get_Ponto_Notavel(Y)
-                                    ' Id_regiao_missao depends on X_pr, not on the source
+                                    Id_ponto_notavel = Get_Ponto_Notavel(Idpontosc)
+                                    Id_ponto_notavel_fonte = Get_Ponto_Notavel(Idpontosc_fonte)
+                                    ' Id_regiao_missao depends on Id_ponto_notavel, not on the source
                                     ' IDREGIAO.
-                                    Id_regiao_missao = Get_Ponto_Notavel_Regiao(X_pr)
+                                    Id_regiao_missao = Get_Ponto_Notavel_Regiao(Id_ponto_notavel)
                                     Id_proprietario = 1
                                     SQL = "INSERT INTO " & Clas_Main.Integracao.BD_Falcon & "." & CO_Table_Un_Regulador & "(" & _
                                                 "`instalacao`, " & _
@@ -325,7 +325,7 @@ Partial Module ModImportacao
                                     ' Both instalacao and id_antigo hold the source key as id and
                                     ' region joined by a hyphen. For example, IDIREGULADORA 1234
                                     ' and IDREGIAO 5 give '1234-5'.
-                                    SQL &= "'" & Set_String_MySql(CStr(Iddisjuntor) & "-" & CStr(Idregiao), False) & "',"
+                                    SQL &= "'" & Set_String_MySql(CStr(Idireguladora) & "-" & CStr(Idregiao), False) & "',"
                                     SQL &= "'" & Set_String_MySql(Endereco, False) & "',"
                                     ' Ids that are not greater than zero are written as NULL. A
                                     ' conversion lookup that yields 0 therefore leaves the column
@@ -350,7 +350,7 @@ Partial Module ModImportacao
                                     SQL &= CStr(Angulo_texto_un_regulador) & ","
                                     SQL &= CStr(Angulo_unifilar_regulador) & ","
                                     SQL &= "'" & Set_String_MySql(Ds_texto_un_regulador, False) & "',"
-                                    SQL &= "'" & Set_String_MySql(CStr(Iddisjuntor) & "-" & CStr(Idregiao), False) & "',"
+                                    SQL &= "'" & Set_String_MySql(CStr(Idireguladora) & "-" & CStr(Idregiao), False) & "',"
                                     SQL &= "'" & Set_String_MySql(Arq_simbology_regulador, False) & "',"
                                     ' When DATA_HORA is missing, dt_cadastro takes the MySQL
                                     ' server time at insert.
@@ -464,9 +464,9 @@ Partial Module ModImportacao
                                     ' 1 is the translated IDPONTOSC_FONTE with POSICAOFONTE. A
                                     ' translation of zero or less stores NULL while the position
                                     ' is still written.
-                                    SQL &= IIf(X_pr > 0, X_pr, "NULL") & ","
+                                    SQL &= IIf(Id_ponto_notavel > 0, Id_ponto_notavel, "NULL") & ","
                                     SQL &= CStr(Posicao) & ","
-                                    SQL &= IIf(Y_pr > 0, Y_pr, "NULL") & ","
+                                    SQL &= IIf(Id_ponto_notavel_fonte > 0, Id_ponto_notavel_fonte, "NULL") & ","
                                     SQL &= CStr(Posicao_fonte) & ","
                                     ' Nr_placa is never read from the source, so nr_placa is
                                     ' always stored as an empty string.

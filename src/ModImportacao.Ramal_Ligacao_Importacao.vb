@@ -50,7 +50,7 @@ Partial Public Module ModImportacao
         Dim id_ponto_notavel_inicio_lt As Double = 0
         Dim posicao_1 As Double = 0
 
-        Dim Posicao_BT_Conversor As Double = 0
+        Dim Id_Uc As Double = 0
 
         Dim idformacaocabo_paralelo As String = ""
         Dim tuc_neutro As String = ""
@@ -503,12 +503,12 @@ Partial Public Module ModImportacao
                                                         ' Each consumer unit id is stored as text in
                                                         ' id_useall. A null IDUC is stored as "0". Several
                                                         ' units can share one id_falcon.
-                                                        Posicao_BT_Conversor = IIf(IsDBNull(.Fields("IDUC").Value), 0, .Fields("IDUC").Value)
+                                                        Id_Uc = IIf(IsDBNull(.Fields("IDUC").Value), 0, .Fields("IDUC").Value)
 
                                                         sql_AdoDados_Oracle = "INSERT INTO `conversao_nss`.`cv_ramal_ligacao_u` " & _
                                                         "(`id_falcon`, `id_useall`) VALUES(" & _
                                                         id_ramal_ligacao & ",'" & _
-                                                        Posicao_BT_Conversor & "')"
+                                                        Id_Uc & "')"
 
                                                         Adodb_Connection.Execute(sql_AdoDados_Oracle, Type.Missing)
 

@@ -86,7 +86,7 @@ Partial Public Class frm_Relacao_Tabelas
         Dim _Idr_R_At_Secundaria As Double = 0
         Dim _Idr_X_At_Primaria As Double = 0
         Dim _Idr_X_At_Secundaria As Double = 0
-        Dim _Idr_Regulador As String = ""
+        Dim _Idr_Banco_Trafo As String = ""
         Dim _Idr_Nox As Double = 0
         Dim _Idr_Noy As Double = 0
         Dim _Idr_NumID As String = ""
@@ -188,7 +188,7 @@ Partial Public Class frm_Relacao_Tabelas
                                     _Idr_R_At_Secundaria = IIf(IsDBNull(.Fields("R_ATERR_SEC").Value) = True, "0", .Fields("R_ATERR_SEC").Value)
                                     _Idr_X_At_Primaria = IIf(IsDBNull(.Fields("X_ATERR_PRIM").Value) = True, "0", .Fields("X_ATERR_PRIM").Value)
                                     _Idr_X_At_Secundaria = IIf(IsDBNull(.Fields("X_ATERR_SEC").Value) = True, "0", .Fields("X_ATERR_SEC").Value)
-                                    _Idr_Regulador = IIf(IsDBNull(.Fields("BANCO_TRAFO").Value) = True, "", .Fields("BANCO_TRAFO").Value)
+                                    _Idr_Banco_Trafo = IIf(IsDBNull(.Fields("BANCO_TRAFO").Value) = True, "", .Fields("BANCO_TRAFO").Value)
                                     _Idr_Nox = IIf(IsDBNull(.Fields("NOX").Value) = True, "0", .Fields("NOX").Value)
                                     _Idr_Noy = IIf(IsDBNull(.Fields("NOY").Value) = True, "0", .Fields("NOY").Value)
                                     ' NUMID defaults to the text "0". The id_antigo value is the
@@ -231,7 +231,7 @@ Partial Public Class frm_Relacao_Tabelas
                                     _Vl_X_At_Secundaria = _Idr_X_At_Secundaria
                                     ' Only the exact value "S" marks a transformer bank. Null,
                                     ' empty and any other value give False.
-                                    _Banco_Transformador = IIf(_Idr_Regulador = "S", 1, 0)
+                                    _Banco_Transformador = IIf(_Idr_Banco_Trafo = "S", 1, 0)
                                     ' The mrt flag is always written as 0.
                                     _Mrt = 0
                                     _Nox = _Idr_Nox
