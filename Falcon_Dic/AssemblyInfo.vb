@@ -1,3 +1,2 @@
-'// Falcon_Dic: placeholder until its members arrive.
 Friend Module Mod_Falcon_Dic_Assembly
 End Module
