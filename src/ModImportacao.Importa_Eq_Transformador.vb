@@ -58,7 +58,7 @@ Partial Public Module ModImportacao
         Dim str_ativo As String = ""
         Dim str_enrolamento_bt As String = ""
         Dim str_enrolamento_at As String = ""
-        Dim dt_inspecao As Date = Nothing
+        Dim dt_imobilizacao As Date = Nothing
         Dim dbl_pw_ferro As Double = 0
         Dim dbl_pw_cobre As Double = 0
         Dim dbl_id_eq_transformador As Double = 0
@@ -199,7 +199,7 @@ Partial Public Module ModImportacao
                                     str_ativo = IIf(IsDBNull(.Fields("ATIVO").Value), "", .Fields("ATIVO").Value)
                                     str_enrolamento_bt = IIf(IsDBNull(.Fields("ENROLAMENTO_BT").Value), "", .Fields("ENROLAMENTO_BT").Value)
                                     str_enrolamento_at = IIf(IsDBNull(.Fields("ENROLAMENTO_AT").Value), "", .Fields("ENROLAMENTO_AT").Value)
-                                    dt_inspecao = IIf(IsDBNull(.Fields("DATA_IMOBILIZACAO").Value), Nothing, .Fields("DATA_IMOBILIZACAO").Value)
+                                    dt_imobilizacao = IIf(IsDBNull(.Fields("DATA_IMOBILIZACAO").Value), Nothing, .Fields("DATA_IMOBILIZACAO").Value)
                                     dbl_pw_ferro = IIf(IsDBNull(.Fields("PERDAS_FE_W").Value), 0, .Fields("PERDAS_FE_W").Value)
                                     dbl_pw_cobre = IIf(IsDBNull(.Fields("PERDAS_CU_W").Value), 0, .Fields("PERDAS_CU_W").Value)
 

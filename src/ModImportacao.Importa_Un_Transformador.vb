@@ -37,7 +37,7 @@ Partial Public Module ModImportacao
         Dim tr_fase1 As String = String.Empty
         Dim tr_fase2 As String = String.Empty
         Dim tr_fase3 As String = String.Empty
-        Dim tipo_cia = ""
+        Dim endereco_tr = ""
         Dim tipo_tr = ""
         Dim nro_potenciatr As Double = 0
         Dim nro_capacidade As Double = 0
@@ -166,7 +166,7 @@ Partial Public Module ModImportacao
                                     ' fase_tr_completa keeps the neutral and feeds the primary
                                     ' phase lookup and the phase count.
                                     fase_tr_completa = Ajusta_Fases_Padrao(fase_tr_completa)
-                                    tipo_cia = IIf(IsDBNull(.Fields("ENDERECO").Value), "", .Fields("ENDERECO").Value)
+                                    endereco_tr = IIf(IsDBNull(.Fields("ENDERECO").Value), "", .Fields("ENDERECO").Value)
                                     tipo_tr = IIf(IsDBNull(.Fields("TIPO").Value), "", .Fields("TIPO").Value)
                                     nro_potenciatr = IIf(IsDBNull(.Fields("POTENCIA").Value), 0, .Fields("POTENCIA").Value)
                                     nro_capacidade = IIf(IsDBNull(.Fields("INDICE_TERMICO").Value), 0, .Fields("INDICE_TERMICO").Value)
