@@ -58,7 +58,7 @@ Partial Public Class Frm_Movimento_Eq_Medidor_Dmv
     End Sub
 
     Sub Localizar_Sub_Tabelas(ByVal Id As Double, ByVal Table_Name As String)
-        Dim lstr_0005 As String = String.Empty
+        Dim lstr_Identifier_Un_Consumer As String = String.Empty
 
         Search_Sub_Table_Default(Id, Table_Name, _
                                  Get_Control_Fields_Sub_Tables(Me, Table_Name.Replace("`", ""), True), , CO_Navigate_Broad, , , Nothing)
@@ -77,11 +77,11 @@ Partial Public Class Frm_Movimento_Eq_Medidor_Dmv
                 ' A meter already installed at another unit is rejected. Its id is reset to "0"
                 ' rather than cleared, so later numeric checks read it as no meter.
                 If IsValid_Meterage_In_Use(Id, IIf(IsNumeric(Txt_Id_Un_Consumidor.Text), Txt_Id_Un_Consumidor.Text, 0)) Then
-                    lstr_0005 = Get_Value_Field_Table("`zlc`", CO_View_Un_Consumidor, "`id_eq_medidor` = " & Id, System.String.Empty, , True)
-                    lstr_0005 = Format_Identifier_Unity_Consumer(lstr_0005)
+                    lstr_Identifier_Un_Consumer = Get_Value_Field_Table("`zlc`", CO_View_Un_Consumidor, "`id_eq_medidor` = " & Id, System.String.Empty, , True)
+                    lstr_Identifier_Un_Consumer = Format_Identifier_Unity_Consumer(lstr_Identifier_Un_Consumer)
                     ' The holding unit's identifier is added to the message only when the lookup
                     ' returned text.
-                    MessageBox.Show(Message_Eq_Meterage_In_Use & IIf(lstr_0005.Trim.Length > 0, vbNewLine & "Z.L.C: " & lstr_0005, ""), _
+                    MessageBox.Show(Message_Eq_Meterage_In_Use & IIf(lstr_Identifier_Un_Consumer.Trim.Length > 0, vbNewLine & "Z.L.C: " & lstr_Identifier_Un_Consumer, ""), _
                                     Default_MessageBox_System, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Txt_Id_Eq_Medidor.Text = "0"
                     Txt_Sg_Eq_Medidor.Clear()

@@ -25,11 +25,11 @@ Partial Public Class frm_Relacao_Tabelas
         Dim clID As Double = 0
         Dim clsID As Double = 0
         Dim gtID As Double = 0
-        Dim cepID As Double = 0
+        Dim cidadeID As Double = 0
         Dim ufID As Double = 0
         Dim tnID As Double = 0
-        Dim rID As Double = 0
-        Dim pnID As Double = 0
+        Dim distritoID As Double = 0
+        Dim bairroID As Double = 0
         Dim stID As Double = 0
         ' The distributor, electric set and substation are fixed for the whole import. Their sigla
         ' and descricao are read once here and copied into every un_consumidor_dlo row.
@@ -48,7 +48,7 @@ Partial Public Class frm_Relacao_Tabelas
         Dim subSG As String = GetValorCampoTabela("sigla", Integracao.BD_Falcon & ".`subestacao`", "id = " & subID, "", True)
         Dim subDS As String = GetValorCampoTabela("descricao", Integracao.BD_Falcon & ".`subestacao`", "id = " & subID, "", True)
 
-        Dim aa As Double = 0
+        Dim pontoID As Double = 0
         Dim vnx As Double = 0
         Dim vny As Double = 0
         Dim logID As Double = 0
@@ -170,13 +170,13 @@ Partial Public Class frm_Relacao_Tabelas
                                     ' A map point is matched by exact equality of the consumer's
                                     ' NOX/NOY, first on the r_ columns and then on the v_ columns.
                                     ' A null source coordinate becomes 0 and is looked up as 0,0.
-                                    aa = GetValorCampoTabela("id", "ponto_notavel", "r_nox = " & Set_Double_MySql(vnx) & " AND r_noy = " & Set_Double_MySql(vny), 0, True)
-                                    If aa = 0 Then
-                                        aa = GetValorCampoTabela("id", "ponto_notavel", "v_nox = " & Set_Double_MySql(vnx) & " AND V_noy = " & Set_Double_MySql(vny), 0, True)
+                                    pontoID = GetValorCampoTabela("id", "ponto_notavel", "r_nox = " & Set_Double_MySql(vnx) & " AND r_noy = " & Set_Double_MySql(vny), 0, True)
+                                    If pontoID = 0 Then
+                                        pontoID = GetValorCampoTabela("id", "ponto_notavel", "v_nox = " & Set_Double_MySql(vnx) & " AND V_noy = " & Set_Double_MySql(vny), 0, True)
                                     End If
                                     reg = 0
-                                    If aa > 0 Then
-                                        reg = GetValorCampoTabela("id_regiao", "ponto_notavel", "id = " & aa, 1, True)
+                                    If pontoID > 0 Then
+                                        reg = GetValorCampoTabela("id_regiao", "ponto_notavel", "id = " & pontoID, 1, True)
                                     End If
 
                                     ' The street is mapped first. State, city, district and
@@ -186,17 +186,17 @@ Partial Public Class frm_Relacao_Tabelas
 
                                     If logID > 0 Then
                                         ufID = GetValorCampoTabela("id_uf", Integracao.BD_Cep_Nss & ".`logradouro`", "`id` = " & logID, 0, True)
-                                        cepID = GetValorCampoTabela("id_cidade", Integracao.BD_Cep_Nss & ".`logradouro`", "`id` = " & logID, 0, True)
-                                        rID = GetValorCampoTabela("id_distrito", Integracao.BD_Cep_Nss & ".`logradouro`", "`id` = " & logID, 0, True)
-                                        pnID = GetValorCampoTabela("id_bairro", Integracao.BD_Cep_Nss & ".`logradouro`", "`id` = " & logID, 0, True)
+                                        cidadeID = GetValorCampoTabela("id_cidade", Integracao.BD_Cep_Nss & ".`logradouro`", "`id` = " & logID, 0, True)
+                                        distritoID = GetValorCampoTabela("id_distrito", Integracao.BD_Cep_Nss & ".`logradouro`", "`id` = " & logID, 0, True)
+                                        bairroID = GetValorCampoTabela("id_bairro", Integracao.BD_Cep_Nss & ".`logradouro`", "`id` = " & logID, 0, True)
                                     Else
                                         ' Cleared explicitly so that address ids from the previous
                                         ' record are not written for a record whose street is not
                                         ' mapped.
                                         ufID = 0
-                                        cepID = 0
-                                        rID = 0
-                                        pnID = 0
+                                        cidadeID = 0
+                                        distritoID = 0
+                                        bairroID = 0
                                     End If
 
                                     ' A non-numeric NUMID is stored as 0 in id_antigo.
@@ -268,11 +268,11 @@ Partial Public Class frm_Relacao_Tabelas
                                     sSQL &= ", `id_alimentador` = " & IIf(aID > 0, aID, "NULL")
                                     sSQL &= ", `id_un_transformador` = " & IIf(tID > 0, tID, "NULL")
                                     sSQL &= ", `id_regiao` = " & IIf(reg > 0, reg, "NULL")
-                                    sSQL &= ", `id_ponto_notavel` = " & IIf(aa > 0, aa, "NULL")
+                                    sSQL &= ", `id_ponto_notavel` = " & IIf(pontoID > 0, pontoID, "NULL")
                                     sSQL &= ", `id_uf` = " & IIf(ufID > 0, ufID, "NULL")
-                                    sSQL &= ", `id_cidade` = " & IIf(cepID > 0, cepID, "NULL")
-                                    sSQL &= ", `id_distrito` = " & IIf(rID > 0, rID, "NULL")
-                                    sSQL &= ", `id_bairro` = " & IIf(pnID > 0, pnID, "NULL")
+                                    sSQL &= ", `id_cidade` = " & IIf(cidadeID > 0, cidadeID, "NULL")
+                                    sSQL &= ", `id_distrito` = " & IIf(distritoID > 0, distritoID, "NULL")
+                                    sSQL &= ", `id_bairro` = " & IIf(bairroID > 0, bairroID, "NULL")
                                     sSQL &= ", `id_logradouro` = " & IIf(logID > 0, logID, "NULL")
                                     sSQL &= ", `numero_logradouro` = '" & Set_String_MySql(numero, False) & "'"
                                     sSQL &= ", `complemento_logradouro` = '" & Set_String_MySql(compl, False) & "'"
