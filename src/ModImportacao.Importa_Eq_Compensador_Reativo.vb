@@ -71,8 +71,8 @@ Partial Public Module ModImportacao
         Dim ldb_id_tipo_classe_tensao As Double = 3
         Dim ldb_id_tipo_tensao As Double = 1
 
-        Dim ls_mens As String = ""
-        Dim adp_Progresso As New ADODB.Recordset
+        Dim ls_sql As String = ""
+        Dim Rst_Oracle As New ADODB.Recordset
 
         Try
 
@@ -91,26 +91,26 @@ Partial Public Module ModImportacao
             ''        [ATIVO] --> EQ_capacitor
             '' FROM [EQ_capacitor] --> EQ_capacitor
             '' ORDER BY [IDEQCAPACITOR] ASC; --> EQ_capacitor
-            ls_mens = "SELECT DISTINCT"
-            ls_mens &= "  S.IDEQCAPACITOR"
-            ls_mens &= ", S.IDICAPACITORA"
-            ls_mens &= ", S.IDREGIAO"
-            ls_mens &= ", S.IDFABRICANTE"
-            ls_mens &= ", S.LOCALEQUIPTO"
-            ls_mens &= ", S.SERIAL"
-            ls_mens &= ", S.MODELO"
+            ls_sql = "SELECT DISTINCT"
+            ls_sql &= "  S.IDEQCAPACITOR"
+            ls_sql &= ", S.IDICAPACITORA"
+            ls_sql &= ", S.IDREGIAO"
+            ls_sql &= ", S.IDFABRICANTE"
+            ls_sql &= ", S.LOCALEQUIPTO"
+            ls_sql &= ", S.SERIAL"
+            ls_sql &= ", S.MODELO"
             ' Dates arrive as text in this fixed format and are converted to Date when read into
             ' the loop variables.
-            ls_mens &= ", TO_CHAR(S.DATA_FABRICACAO,'YYYY-MM-DD HH24:MI:SS') DATA_FABRICACAO"
-            ls_mens &= ", TO_CHAR(S.DATA_INSTALACAO,'YYYY-MM-DD HH24:MI:SS') DATA_INSTALACAO"
-            ls_mens &= ", S.POTENCIA"
-            ls_mens &= ", S.IDMATERIAL"
-            ls_mens &= ", S.ATIVO"
-            ls_mens &= " FROM E2.EQ_CAPACITOR S"
-            ls_mens &= " ORDER BY S.IDEQCAPACITOR ASC"
+            ls_sql &= ", TO_CHAR(S.DATA_FABRICACAO,'YYYY-MM-DD HH24:MI:SS') DATA_FABRICACAO"
+            ls_sql &= ", TO_CHAR(S.DATA_INSTALACAO,'YYYY-MM-DD HH24:MI:SS') DATA_INSTALACAO"
+            ls_sql &= ", S.POTENCIA"
+            ls_sql &= ", S.IDMATERIAL"
+            ls_sql &= ", S.ATIVO"
+            ls_sql &= " FROM E2.EQ_CAPACITOR S"
+            ls_sql &= " ORDER BY S.IDEQCAPACITOR ASC"
             If Connect_Oracle(Oracle_Driver, Oracle_Tnsnames, Oracle_User_Name, Oracle_Password) Then
-                If Query_Consult_Oracle(ls_mens, adp_Progresso, False, True) Then
-                    With adp_Progresso
+                If Query_Consult_Oracle(ls_sql, Rst_Oracle, False, True) Then
+                    With Rst_Oracle
                         If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' With no records, no transaction is opened, nothing is written, and
                             ' the function still returns True.
@@ -183,42 +183,42 @@ Partial Public Module ModImportacao
                                     '' `ds_usuario`,
                                     '' `data_hora_usuario`
                                     '' )
-                                    ls_mens = "INSERT INTO " & Clas_Main.Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & " (`descricao`, `id_un_compensador_reativo`, `id_tipo_compensador_reativo`, `id_tipo_eq_compensador_reativo`, `id_situacao_eq_compensador_reativo`, `id_posicao_eq_compensador_reativo`, `id_tipo_controle`, `id_tipo_instalacao`, `abertura_carga`, `tempo_religamento`, `id_antigo`, `id_antigo_un_compensador_reativo`, `padrao`,`ativo`,`dt_cadastro`, `id_usuario`, `ds_usuario`, `data_hora_usuario`) VALUES("
+                                    ls_sql = "INSERT INTO " & Clas_Main.Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & " (`descricao`, `id_un_compensador_reativo`, `id_tipo_compensador_reativo`, `id_tipo_eq_compensador_reativo`, `id_situacao_eq_compensador_reativo`, `id_posicao_eq_compensador_reativo`, `id_tipo_controle`, `id_tipo_instalacao`, `abertura_carga`, `tempo_religamento`, `id_antigo`, `id_antigo_un_compensador_reativo`, `padrao`,`ativo`,`dt_cadastro`, `id_usuario`, `ds_usuario`, `data_hora_usuario`) VALUES("
                                     ' ls_descricao is only set at declaration, so descricao is
                                     ' always written as an empty string.
-                                    ls_mens &= "'" & Clas_Main.Set_String_MySql(ls_descricao, False) & "',"
+                                    ls_sql &= "'" & Clas_Main.Set_String_MySql(ls_descricao, False) & "',"
                                     ' Here and in the other IIf columns, an id of zero or less is
                                     ' written as NULL instead of 0.
-                                    ls_mens &= IIf(ldb_id_un_compensador_reativo > 0, ldb_id_un_compensador_reativo, "NULL") & ","
-                                    ls_mens &= IIf(ldb_id_tipo_compensador_reativo > 0, ldb_id_tipo_compensador_reativo, "NULL") & ","
-                                    ls_mens &= IIf(ldb_id_tipo_eq_compensador_reativo > 0, ldb_id_tipo_eq_compensador_reativo, "NULL") & ","
-                                    ls_mens &= IIf(ldb_id_situacao_eq_compensador_reativo > 0, ldb_id_situacao_eq_compensador_reativo, "NULL") & ","
-                                    ls_mens &= IIf(ldb_id_posicao_eq_compensador_reativo > 0, ldb_id_posicao_eq_compensador_reativo, "NULL") & ","
-                                    ls_mens &= IIf(ldb_id_tipo_controle > 0, ldb_id_tipo_controle, "NULL") & ","
-                                    ls_mens &= IIf(ldb_id_tipo_instalacao > 0, ldb_id_tipo_instalacao, "NULL") & ","
-                                    ls_mens &= li_abertura_carga & ","
-                                    ls_mens &= ldb_tempo_religamento & ","
+                                    ls_sql &= IIf(ldb_id_un_compensador_reativo > 0, ldb_id_un_compensador_reativo, "NULL") & ","
+                                    ls_sql &= IIf(ldb_id_tipo_compensador_reativo > 0, ldb_id_tipo_compensador_reativo, "NULL") & ","
+                                    ls_sql &= IIf(ldb_id_tipo_eq_compensador_reativo > 0, ldb_id_tipo_eq_compensador_reativo, "NULL") & ","
+                                    ls_sql &= IIf(ldb_id_situacao_eq_compensador_reativo > 0, ldb_id_situacao_eq_compensador_reativo, "NULL") & ","
+                                    ls_sql &= IIf(ldb_id_posicao_eq_compensador_reativo > 0, ldb_id_posicao_eq_compensador_reativo, "NULL") & ","
+                                    ls_sql &= IIf(ldb_id_tipo_controle > 0, ldb_id_tipo_controle, "NULL") & ","
+                                    ls_sql &= IIf(ldb_id_tipo_instalacao > 0, ldb_id_tipo_instalacao, "NULL") & ","
+                                    ls_sql &= li_abertura_carga & ","
+                                    ls_sql &= ldb_tempo_religamento & ","
                                     ' id_antigo keeps the Oracle IDEQCAPACITOR, linking the new
                                     ' row back to its source.
-                                    ls_mens &= ldb_id_eq_capacitor & ","
+                                    ls_sql &= ldb_id_eq_capacitor & ","
                                     If ldb_id_capacitor > 0 Then
                                         ' id_antigo_un_compensador_reativo stores IDICAPACITORA
                                         ' and IDREGIAO joined by a dash, e.g. 15 and 3 give
                                         ' '15-3'. It is written only when IDICAPACITORA is above
                                         ' zero; otherwise it is NULL.
-                                        ls_mens &= "'" & Clas_Main.Set_String_MySql(ldb_id_capacitor & "-" & ldb_id_regiao_capacitor, False) & "',"
+                                        ls_sql &= "'" & Clas_Main.Set_String_MySql(ldb_id_capacitor & "-" & ldb_id_regiao_capacitor, False) & "',"
                                     Else
-                                        ls_mens &= "NULL,"
+                                        ls_sql &= "NULL,"
                                     End If
                                     ' padrao is always 0. ativo is 1 only when ATIVO is exactly
                                     ' "S", so any other value gives 0. dt_cadastro comes from the
                                     ' MySQL server clock.
-                                    ls_mens &= "0," & IIf(ls_ativo = "S", 1, 0) & ",CURRENT_TIMESTAMP()"
+                                    ls_sql &= "0," & IIf(ls_ativo = "S", 1, 0) & ",CURRENT_TIMESTAMP()"
                                     ' Fifteen values come before this, and the column list has
                                     ' eighteen, so the returned text must start with its own comma
                                     ' and supply the three user columns.
-                                    ls_mens &= Set_User_Table_Name(User_Table_Insert, "") & ");"
-                                    Adodb_Connection.Execute(ls_mens)
+                                    ls_sql &= Set_User_Table_Name(User_Table_Insert, "") & ");"
+                                    Adodb_Connection.Execute(ls_sql)
                                     '' Capturar o ID do registro incluido
                                     ldb_id_eq_compensador_reativo = Get_Last_Insert_ID(CO_Table_Eq_Compensador_Reativo, "")
 
@@ -235,17 +235,17 @@ Partial Public Module ModImportacao
                                     '' `id_tipo_fase_conexao`,
                                     '' `qt_fases`
                                     '' )
-                                    ls_mens = "INSERT INTO " & Clas_Main.Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & "_del(`id`, `id_tipo_classe_tensao`, `id_tipo_capacidade_elo_fusivel`, `id_tipo_potencia_reativa`, `id_tipo_tensao`, `id_tipo_fase_conexao`, `qt_fases`) VALUES("
-                                    ls_mens &= ldb_id_eq_compensador_reativo & ","
-                                    ls_mens &= IIf(ldb_id_tipo_classe_tensao > 0, ldb_id_tipo_classe_tensao, "NULL") & ","
-                                    ls_mens &= IIf(ldb_id_tipo_capacidade_elo_fusivel > 0, ldb_id_tipo_capacidade_elo_fusivel, "NULL") & ","
-                                    ls_mens &= IIf(ldb_tipo_potencia_reativa > 0, ldb_tipo_potencia_reativa, "NULL") & ","
-                                    ls_mens &= IIf(ldb_id_tipo_tensao > 0, ldb_id_tipo_tensao, "NULL") & ","
-                                    ls_mens &= IIf(ldb_id_tipo_fase_conexao > 0, ldb_id_tipo_fase_conexao, "NULL") & ","
+                                    ls_sql = "INSERT INTO " & Clas_Main.Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & "_del(`id`, `id_tipo_classe_tensao`, `id_tipo_capacidade_elo_fusivel`, `id_tipo_potencia_reativa`, `id_tipo_tensao`, `id_tipo_fase_conexao`, `qt_fases`) VALUES("
+                                    ls_sql &= ldb_id_eq_compensador_reativo & ","
+                                    ls_sql &= IIf(ldb_id_tipo_classe_tensao > 0, ldb_id_tipo_classe_tensao, "NULL") & ","
+                                    ls_sql &= IIf(ldb_id_tipo_capacidade_elo_fusivel > 0, ldb_id_tipo_capacidade_elo_fusivel, "NULL") & ","
+                                    ls_sql &= IIf(ldb_tipo_potencia_reativa > 0, ldb_tipo_potencia_reativa, "NULL") & ","
+                                    ls_sql &= IIf(ldb_id_tipo_tensao > 0, ldb_id_tipo_tensao, "NULL") & ","
+                                    ls_sql &= IIf(ldb_id_tipo_fase_conexao > 0, ldb_id_tipo_fase_conexao, "NULL") & ","
                                     ' qt_fases is written as a number even when zero, unlike the
                                     ' id columns.
-                                    ls_mens &= li_qt_fases & ");"
-                                    Adodb_Connection.Execute(ls_mens)
+                                    ls_sql &= li_qt_fases & ");"
+                                    Adodb_Connection.Execute(ls_sql)
 
                                     '' ----------------------------------------------------------
                                     '' Tabela a ser incluida no MYSQL
@@ -271,44 +271,44 @@ Partial Public Module ModImportacao
                                     '' `codbnc`,
                                     '' `id_material_almox`
                                     '' )
-                                    ls_mens = "INSERT INTO " & Clas_Main.Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & "_dlo(`id`,`id_distribuidora`,`id_conjunto_eletrico`,`id_subestacao`,`id_alimentador`,`id_proprietario`,`id_regiao`, `id_fabricante`,`modelo`,`nr_serie`,`dt_fabricacao`,`dt_compra`,`dt_instalacao`,`dt_movimentacao`,`dt_inspencao`,`dt_manutencao`,`codbnc`, `id_material_almox`) VALUES("
-                                    ls_mens &= ldb_id_eq_compensador_reativo & ","
+                                    ls_sql = "INSERT INTO " & Clas_Main.Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & "_dlo(`id`,`id_distribuidora`,`id_conjunto_eletrico`,`id_subestacao`,`id_alimentador`,`id_proprietario`,`id_regiao`, `id_fabricante`,`modelo`,`nr_serie`,`dt_fabricacao`,`dt_compra`,`dt_instalacao`,`dt_movimentacao`,`dt_inspencao`,`dt_manutencao`,`codbnc`, `id_material_almox`) VALUES("
+                                    ls_sql &= ldb_id_eq_compensador_reativo & ","
                                     ' The distributor, owner and electrical set come from module
                                     ' fields, so they are the same for every record. Each is NULL
                                     ' when zero or less.
-                                    ls_mens &= IIf(idbl_id_distribuidora > 0, idbl_id_distribuidora, "NULL") & ","
-                                    ls_mens &= IIf(ldb_id_conjunto_eletrico > 0, ldb_id_conjunto_eletrico, "NULL") & ","
+                                    ls_sql &= IIf(idbl_id_distribuidora > 0, idbl_id_distribuidora, "NULL") & ","
+                                    ls_sql &= IIf(ldb_id_conjunto_eletrico > 0, ldb_id_conjunto_eletrico, "NULL") & ","
                                     ' id_subestacao and id_alimentador are always NULL.
-                                    ls_mens &= "NULL" & ","
-                                    ls_mens &= "NULL" & ","
-                                    ls_mens &= IIf(idbl_id_proprietario > 0, idbl_id_proprietario, "NULL") & ","
+                                    ls_sql &= "NULL" & ","
+                                    ls_sql &= "NULL" & ","
+                                    ls_sql &= IIf(idbl_id_proprietario > 0, idbl_id_proprietario, "NULL") & ","
                                     ' ldb_id_regiao is never set from the source, so id_regiao is
                                     ' written as NULL. The Oracle IDREGIAO only goes into
                                     ' id_antigo_un_compensador_reativo.
-                                    ls_mens &= IIf(ldb_id_regiao > 0, ldb_id_regiao, "NULL") & ","
-                                    ls_mens &= IIf(idbl_id_fabricante > 0, idbl_id_fabricante, "NULL") & ","
-                                    ls_mens &= "'" & Clas_Main.Set_String_MySql(ls_modelo_capacitor, False) & "',"
-                                    ls_mens &= "'" & Clas_Main.Set_String_MySql(ls_serial_capacitor, False) & "',"
+                                    ls_sql &= IIf(ldb_id_regiao > 0, ldb_id_regiao, "NULL") & ","
+                                    ls_sql &= IIf(idbl_id_fabricante > 0, idbl_id_fabricante, "NULL") & ","
+                                    ls_sql &= "'" & Clas_Main.Set_String_MySql(ls_modelo_capacitor, False) & "',"
+                                    ls_sql &= "'" & Clas_Main.Set_String_MySql(ls_serial_capacitor, False) & "',"
                                     If ldt_data_fabricacao_capacitor <> Nothing Then
-                                        ls_mens &= "'" & Clas_Main.Set_Date_MySql(ldt_data_fabricacao_capacitor, True) & "',"
+                                        ls_sql &= "'" & Clas_Main.Set_Date_MySql(ldt_data_fabricacao_capacitor, True) & "',"
                                     Else
-                                        ls_mens &= "NULL,"
+                                        ls_sql &= "NULL,"
                                     End If
                                     ' dt_compra is always NULL.
-                                    ls_mens &= "NULL,"
+                                    ls_sql &= "NULL,"
                                     If ldt_data_insertacao_capacitor <> Nothing Then
-                                        ls_mens &= "'" & Clas_Main.Set_Date_MySql(ldt_data_insertacao_capacitor, True) & "',"
+                                        ls_sql &= "'" & Clas_Main.Set_Date_MySql(ldt_data_insertacao_capacitor, True) & "',"
                                     Else
-                                        ls_mens &= "NULL,"
+                                        ls_sql &= "NULL,"
                                     End If
                                     ' dt_movimentacao, dt_inspencao, dt_manutencao and codbnc are
                                     ' always NULL.
-                                    ls_mens &= "NULL,"
-                                    ls_mens &= "NULL,"
-                                    ls_mens &= "NULL,"
-                                    ls_mens &= "NULL,"
-                                    ls_mens &= IIf(nodbl_id_material_capacitor > 0, nodbl_id_material_capacitor, "NULL") & ");"
-                                    Adodb_Connection.Execute(ls_mens)
+                                    ls_sql &= "NULL,"
+                                    ls_sql &= "NULL,"
+                                    ls_sql &= "NULL,"
+                                    ls_sql &= "NULL,"
+                                    ls_sql &= IIf(nodbl_id_material_capacitor > 0, nodbl_id_material_capacitor, "NULL") & ");"
+                                    Adodb_Connection.Execute(ls_sql)
 
                                     '' ----------------------------------------------------------
                                     '' Tabela a ser incluida no MYSQL
@@ -342,11 +342,11 @@ Partial Public Module ModImportacao
                                     '' `dt_imobilizacao`,
                                     '' `dt_desativacao`
                                     '' )
-                                    ls_mens = "INSERT INTO " & Clas_Main.Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & "_pat ( `id`, `odi`, `ti`, `ds_ti`, `cm`, `ds_cm`, `tuc`, `ds_tuc`, `a1`, `ds_a1`, `a2`, `ds_a2`, `a3`, `ds_a3`, `a4`, `ds_a4`, `a5`, `ds_a5`, `a6`, `ds_a6`, `uar`, `ds_uar`, `sc`, `ds_sc`, `dt_imobilizacao`, `dt_desativacao`) VALUES ("
+                                    ls_sql = "INSERT INTO " & Clas_Main.Integracao.BD_Falcon & "." & CO_Table_Eq_Compensador_Reativo & "_pat ( `id`, `odi`, `ti`, `ds_ti`, `cm`, `ds_cm`, `tuc`, `ds_tuc`, `a1`, `ds_a1`, `a2`, `ds_a2`, `a3`, `ds_a3`, `a4`, `ds_a4`, `a5`, `ds_a5`, `a6`, `ds_a6`, `uar`, `ds_uar`, `sc`, `ds_sc`, `dt_imobilizacao`, `dt_desativacao`) VALUES ("
                                     ' Every record gets the same fixed asset codes and
                                     ' '1900-01-01' for both dates. Only the id changes.
-                                    ls_mens &= ldb_id_eq_compensador_reativo & ",'7001','00',NULL,'999',NULL,'000',NULL,'00',NULL,'00',NULL,'00',NULL,'00',NULL,'00',NULL,'00',NULL,'',NULL,'',NULL,'1900-01-01','1900-01-01');"
-                                    Adodb_Connection.Execute(ls_mens)
+                                    ls_sql &= ldb_id_eq_compensador_reativo & ",'7001','00',NULL,'999',NULL,'000',NULL,'00',NULL,'00',NULL,'00',NULL,'00',NULL,'00',NULL,'00',NULL,'',NULL,'',NULL,'1900-01-01','1900-01-01');"
+                                    Adodb_Connection.Execute(ls_sql)
 
                                     ' Advance before the progress step, so the loop ends when the
                                     ' last record has been written.
@@ -383,11 +383,11 @@ Partial Public Module ModImportacao
             ' Oracle errors are reported first. The SQL shown is the last statement built, either
             ' the SELECT or the insert that failed. After logging, the transaction is rolled back.
             If Adodb_Connection_Oracle.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & ls_mens)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection_Oracle.Errors(Adodb_Connection_Oracle.Errors.Count - 1).Description & vbCrLf & "SQL: " & ls_sql)
             ElseIf Adodb_Connection.Errors.Count > 0 Then
-                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & ls_mens)
+                Seta_Avisos(txt_avisos, "Erro: " & Adodb_Connection.Errors(Adodb_Connection.Errors.Count - 1).Description & vbCrLf & "SQL: " & ls_sql)
             Else
-                Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & ls_mens)
+                Seta_Avisos(txt_avisos, "Erro: " & ex.Message & vbCrLf & "SQL: " & ls_sql)
             End If
 
             '' Desfazendo a transação
@@ -397,7 +397,7 @@ Partial Public Module ModImportacao
         Finally
             ' Only the Oracle connection is closed here, on success or failure. Adodb_Connection
             ' stays open.
-            adp_Progresso = Nothing
+            Rst_Oracle = Nothing
             Disconnect_Oracle()
         End Try
 

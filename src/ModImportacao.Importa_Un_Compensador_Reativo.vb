@@ -93,7 +93,7 @@ Partial Public Module ModImportacao
         Dim bl_id_ponto_notavel_regiao As Double = 0.0
 
         Dim SQL As String = ""
-        Dim Dbc_Falcon_Bco As New ADODB.Recordset
+        Dim Rst_Oracle As New ADODB.Recordset
 
         Try
             Call Seta_Avisos(txt_avisos, "Importando unidade compensador reativo")
@@ -141,8 +141,8 @@ Partial Public Module ModImportacao
             SQL += " ORDER BY I.IDICAPACITORA ASC"
 
             If Connect_Oracle(Oracle_Driver, Oracle_Tnsnames, Oracle_User_Name, Oracle_Password) Then
-                If Query_Consult_Oracle(SQL, Dbc_Falcon_Bco, False, True) Then
-                    With Dbc_Falcon_Bco
+                If Query_Consult_Oracle(SQL, Rst_Oracle, False, True) Then
+                    With Rst_Oracle
                         ' State 1 is an open recordset.
                         If .State = ADODB.ObjectStateEnum.adStateOpen Then
                             ' When the query returns no rows, no transaction is opened, no message
@@ -410,7 +410,7 @@ Partial Public Module ModImportacao
 
             Return False
         Finally
-            Dbc_Falcon_Bco = Nothing
+            Rst_Oracle = Nothing
 
             ' The Oracle connection is closed on every path, including the Return inside Try.
             Call Disconnect_Oracle()

@@ -107,7 +107,7 @@ Partial Module ModImportacao
 
         Dim SQL As String = ""
 
-        Dim Dbtips As ADODB.Recordset : Dbtips = New ADODB.Recordset
+        Dim Rst_Oracle As ADODB.Recordset : Rst_Oracle = New ADODB.Recordset
 
         Try
 
@@ -170,9 +170,9 @@ Partial Module ModImportacao
 
             If Connect_Oracle(Oracle_Driver, Oracle_Tnsnames, Oracle_User_Name, Oracle_Password) Then
 
-                If Query_Consult_Oracle(SQL, Dbtips, False, True) Then
+                If Query_Consult_Oracle(SQL, Rst_Oracle, False, True) Then
 
-                    With Dbtips
+                    With Rst_Oracle
 
                         ' 1 is the ADODB adStateOpen state. Close is only called when the
                         ' recordset reached this state.
@@ -538,7 +538,7 @@ Partial Module ModImportacao
         Finally
 
             'limpa objetos
-            Dbtips = Nothing
+            Rst_Oracle = Nothing
 
             'desconecta oracle
             Disconnect_Oracle()
