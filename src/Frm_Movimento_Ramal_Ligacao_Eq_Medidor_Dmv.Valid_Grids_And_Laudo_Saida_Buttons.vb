@@ -124,8 +124,8 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
   Private Function Valid_Exists_Id_Report_Warehouse_DataGridView(ByVal Id As Double) As Boolean
     Dim lui_Result As Boolean = False
 
-    For Each lsle_Truck As DataGridViewRow In Dwg_Ramal_Ligacao_Laudo_Dmv.Rows
-      With lsle_Truck
+    For Each ldgr_Row As DataGridViewRow In Dwg_Ramal_Ligacao_Laudo_Dmv.Rows
+      With ldgr_Row
         If .Cells("id_laudo_almox").Value = Id Then
           lui_Result = True
           Exit For
@@ -142,8 +142,8 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
   Private Function Valid_Exists_Id_Requisition_Warehouse_DataGridView(ByVal Id As Double) As Boolean
     Dim lui_Result As Boolean = False
 
-    For Each lsle_Truck As DataGridViewRow In Dwg_Ramal_Ligacao_Saida_Dmv.Rows
-      With lsle_Truck
+    For Each ldgr_Row As DataGridViewRow In Dwg_Ramal_Ligacao_Saida_Dmv.Rows
+      With ldgr_Row
         If .Cells("id_saida_almox").Value = Id Then
           lui_Result = True
           Exit For
