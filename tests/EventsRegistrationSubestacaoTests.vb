@@ -3,7 +3,7 @@ Imports Falcon_Dic
 
 '// Janela de cadastro cujos eventos foram juntados, aberta como o programa a abre (Mod_Forms.Call_Form pelo nome do botão):
 '// o id digitado no bloco da sub-tabela traz sigla e descrição e a barra grava e acha o registro.
-Public Class EventsRegistrationBTests
+Public Class EventsRegistrationSubestacaoTests
 
     <Fact>
     Public Sub Subestacao_Lookup_Fills_The_Block_And_The_Toolbar_Saves_And_Finds()

@@ -4,7 +4,7 @@ Imports Falcon_Dic
 '// Janela de cadastro cujos eventos foram juntados, aberta como o programa a abre (Mod_Forms.Call_Form pelo nome do botão):
 '// o id digitado no bloco da sub-tabela traz sigla e descrição, o botão de cadastro abre a janela da sub-tabela nesse id
 '// e a barra grava e acha o registro.
-Public Class EventsRegistrationATests
+Public Class EventsRegistrationCaracteristicaTests
 
     <Fact>
     Public Sub Caracteristica_Lookup_Fills_The_Block_Opens_Its_Window_And_The_Toolbar_Saves_And_Finds()
