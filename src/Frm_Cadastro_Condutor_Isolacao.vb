@@ -38,7 +38,7 @@ Partial Public Class Frm_Cadastro_Condutor_Isolacao
 
         ' The table name is taken from the form's Name and wrapped in backquotes. The view name
         ' strips those quotes and adds vw_, so a table `x` gives `vw_x`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name means the table exists without a view. Searches and the field list
         ' then fall back to the table itself.
@@ -67,7 +67,7 @@ Partial Public Class Frm_Cadastro_Condutor_Isolacao
     Private Sub Initialize_Controls()
         ' The field list uses the view when it exists, otherwise the table, always without
         ' backquotes.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Condutor_Isolacao_Load(sender As Object, e As System.EventArgs) Handles Me.Load
@@ -283,7 +283,7 @@ Partial Public Class Frm_Cadastro_Condutor_Isolacao
 
         Dim lstr_Localizar_Name As String = sender.Name.ToString.ToLower
         If lstr_Localizar_Name.Contains(CO_Btn_Manager_Search) Then
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_Localizar_Name.Contains(CO_Btn_Manager_Next) Then 'Próximo item
             Call Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)
         ElseIf lstr_Localizar_Name.Contains(CO_Btn_Manager_Previous) Then 'Item anterior
@@ -342,7 +342,7 @@ Partial Public Class Frm_Cadastro_Condutor_Isolacao
     End Sub
 
     Private Sub Txt_Id_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Call Integer_Only(e.KeyChar, Chr(0))
+        Call Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Txt_Id.KeyDown
@@ -378,7 +378,7 @@ Partial Public Class Frm_Cadastro_Condutor_Isolacao
                 idbl_Ctrl_Ids = CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
             ElseIf lint_Result = 0 Then
                 If Txt_Id.Enabled Then
-                    Txt_Id.Text = CStr(0)
+                    Txt_Id.Text = "0"
                     Txt_Id.Focus()
                 End If
             End If

@@ -40,7 +40,7 @@ Partial Public Class Frm_Cadastro_Distribuidora
 
         ' The table name comes from the form name and is wrapped in backticks. If the normalized
         ' name is t, the table is `t` and the view is `vw_t`.
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' An empty view name means the view does not exist. The field lookup and Localizar then
@@ -66,7 +66,7 @@ Partial Public Class Frm_Cadastro_Distribuidora
     End Sub
 
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Distribuidora_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -317,7 +317,7 @@ Partial Public Class Frm_Cadastro_Distribuidora
         ' The name is lowercased before Contains, which is case-sensitive, so these constants only
         ' match if they are lowercase. The first matching branch wins.
         If istr_Name_Control.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_Name_Control.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' When the code is not numeric, Next starts from 0 and Previous from 1. First and Last
             ' pass 0 because the navigate type decides the record.
@@ -402,7 +402,7 @@ Partial Public Class Frm_Cadastro_Distribuidora
     ''' Txt_Id, Txt_Sig_r and Txt_Sari share the same integer-only key filter.
     ''' </summary>
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress, Txt_Sig_r.KeyPress, Txt_Sari.KeyPress
-        Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
 

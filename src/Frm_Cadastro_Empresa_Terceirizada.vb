@@ -26,7 +26,7 @@ Partial Public Class Frm_Cadastro_Empresa_Terceirizada
         'Inicializando o Formulário
         InitializeComponent()
         'Nome da Tabela pode ser o nome do Formulário mais a rotina de normalização do nome 
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         'Define o nome da view padrão
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         'Teste se a View Padrão existe, caso não exista esta view padrão, não a usaremos
@@ -57,7 +57,7 @@ Partial Public Class Frm_Cadastro_Empresa_Terceirizada
     Private Sub Initialize_Controls()
         ' The name is passed without backticks. The view is used when it exists, otherwise the
         ' table.
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     Private Sub Frm_Cadastro_Empresa_Terceirizada_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Not Me.Owner Is Nothing Then
@@ -362,7 +362,7 @@ Partial Public Class Frm_Cadastro_Empresa_Terceirizada
         Dim tmp_str_name_control As String = sender.Name.ToString.ToLower
 
         If tmp_str_name_control.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf tmp_str_name_control.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)
         ElseIf tmp_str_name_control.Contains(Clas_Objetos.CO_Btn_Manager_Previous) Then

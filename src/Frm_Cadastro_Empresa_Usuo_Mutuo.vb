@@ -41,11 +41,11 @@ Partial Public Class Frm_Cadastro_Empresa_Usuo_Mutuo
         InitializeComponent()
 
         ' Atribuicoes iniciais das variaveis globais
-        istr_Table_Name = CStr("`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`")
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is derived from the table name. For example, "`abc`" becomes
         ' "`vw_abc`". If no such view exists, the name is left empty, and searches then fall
         ' back to the table name.
-        istr_View_Name = CStr("`vw_" & Me.istr_Table_Name.Replace("`", "") & "`")
+        istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"
         If Not Mod_Structure_Table.Valid_Table_Exists(Me.istr_View_Name, "") Then
             Me.istr_View_Name = String.Empty
         End If
@@ -72,7 +72,7 @@ Partial Public Class Frm_Cadastro_Empresa_Usuo_Mutuo
     Private Sub Initialize_Controls()
 
         'Preenchimento dos controles
-        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, CStr(IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", ""))), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, CStr(IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", ""))), SS_All, "", False)
 
     End Sub
 
@@ -100,7 +100,7 @@ Partial Public Class Frm_Cadastro_Empresa_Usuo_Mutuo
             If Me.Owner.Name.Contains(Clas_Objetos.CO_Form_List_Prefix) Then
                 Clas_Main.Center_Form_By_Owner(Me, Me.Owner)
                 ' The form is moved 30 pixels down after centering on a list form.
-                Me.Top = (Me.Top + CInt(30))
+                Me.Top = (Me.Top + 30)
             End If
         End If
 
@@ -345,7 +345,7 @@ Partial Public Class Frm_Cadastro_Empresa_Usuo_Mutuo
         ' the action, so the order of these checks matters.
         With sender.Name.ToString.ToLower
             If .Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-                Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+                Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
             ElseIf .Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
                 ' A non-numeric Id navigates next from 0.
                 Me.Localizar(CDbl(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)
@@ -595,7 +595,7 @@ Partial Public Class Frm_Cadastro_Empresa_Usuo_Mutuo
                 Me.idbl_Ctrl_Ids = CDbl(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0))
             ElseIf int_Search_Condition = 0 Then
                 If Me.Txt_Id.Enabled = True Then
-                    Me.Txt_Id.Text = CStr(0)
+                    Me.Txt_Id.Text = "0"
                     Me.Txt_Id.Focus()
                 End If
             End If

@@ -42,7 +42,7 @@ Partial Public Class Frm_Cadastro_Estrutura_Altura
         InitializeComponent()
         ' Backquoted identifier built from the form name. The view name adds the prefix, so a
         ' table `t` gives the view `vw_t`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name makes Search and Get_Fields_Control fall back to the table.
         If Valid_Table_Exists(istr_View_Name, "") = False Then
@@ -66,7 +66,7 @@ Partial Public Class Frm_Cadastro_Estrutura_Altura
     End Sub
 
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
         Set_Format_Field_Decimal(Me, istr_Table_Name)
     End Sub
 
@@ -343,7 +343,7 @@ Partial Public Class Frm_Cadastro_Estrutura_Altura
         Dim Str_action As String = sender.Name.ToString.ToLower
         If Str_action.Contains(CO_Btn_Manager_Search) Then
             'Pesquisa avançada
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Str_action.Contains(CO_Btn_Manager_Next) Then
             Me.Localizar(IIf(IsNumeric(Txt_Id.Text) = True, Txt_Id.Text, 0), CO_Navigate_Next)
         ElseIf Str_action.Contains(CO_Btn_Manager_Previous) Then
@@ -407,7 +407,7 @@ Partial Public Class Frm_Cadastro_Estrutura_Altura
 
 
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Integer_Only(e.KeyChar, ChrW(0))
+        Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Txt_Id.KeyDown

@@ -23,7 +23,7 @@ Partial Public Class Frm_Cadastro_Estrutura_Material
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
 
         ' The view name is built from the table name with its backticks removed, e.g. `t` becomes
         ' `vw_t`.
@@ -64,7 +64,7 @@ Partial Public Class Frm_Cadastro_Estrutura_Material
 
 
         ' Unlike Localizar, this call passes the name without backticks.
-        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 
@@ -447,7 +447,7 @@ Partial Public Class Frm_Cadastro_Estrutura_Material
         Dim lstr_Name_Button As String = sender.Name.ToString.ToLower
 
         If lstr_Name_Button.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then                                                               'Pesquisa
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_Name_Button.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then                                                             'Próximo
             ' If the code is not numeric, Next starts from 0 and Previous starts from 1.
             Localizar(IIf(IsNumeric(Txt_Id.Text) = True, Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

@@ -12,7 +12,7 @@ Partial Public Class Frm_Cadastro_Fabricante
         ibln_control_search = True
         istr_Criterion_Owner = String.Empty
         istr_Method_Exclude_Form_List = String.Empty
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         If Not Mod_Structure_Table.Valid_Table_Exists(istr_View_Name, "") Then istr_View_Name = String.Empty
 
@@ -30,7 +30,7 @@ Partial Public Class Frm_Cadastro_Fabricante
     End Sub
 
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
 End Class

@@ -50,7 +50,7 @@ Partial Public Class Frm_Cadastro_Grandeza_Medida_Eq_Medidor
         InitializeComponent()
 
         ' Recupera o nome da tabela por este sistema de coleta
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         'Aplica o nome da View, se ela existir
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -90,7 +90,7 @@ Partial Public Class Frm_Cadastro_Grandeza_Medida_Eq_Medidor
     Private Sub Initialize_Controls()
         ' Fields are read from the view when it exists, otherwise from the table, with the
         ' backticks stripped.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
 #End Region
@@ -448,7 +448,7 @@ Partial Public Class Frm_Cadastro_Grandeza_Medida_Eq_Medidor
         Dim ListName As String = sender.Name.ToString.ToLower
         'Rotina que faz o processamento da opçao escolhida do de localização
         If ListName.Contains(CO_Btn_Manager_Search) Then
-            Call Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf ListName.Contains(CO_Btn_Manager_Next) Then
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text) = True, Txt_Id.Text, 0)), CO_Navigate_Next)

@@ -28,7 +28,7 @@ Partial Public Class Frm_Cadastro_Interrupcao_Assimetrica
 
 
         'Add any initialization after the InitializeComponent() call.
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' Derived from the table name, e.g. "`abc`" gives "`vw_abc`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         'Verificando se a view existe.
@@ -56,7 +56,7 @@ Partial Public Class Frm_Cadastro_Interrupcao_Assimetrica
     'Responsável por Criar e Preencher as Controls que serão usadas na pesquisa
     Private Sub Initialize_Controls()
         ' Prefers the view over the table and passes the name without backticks.
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     Private Sub Frm_Cadastro_Interrupcao_Assimetrica_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Me.Owner IsNot Nothing Then
@@ -314,7 +314,7 @@ Partial Public Class Frm_Cadastro_Interrupcao_Assimetrica
         ' constants must match the lowercased control names.
         Dim istr_Button_Name As String = sender.Name.ToString().ToLower
         If istr_Button_Name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_Button_Name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             ' Next starts from 0 when the Id is not numeric.
             Localizar(System.Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)

@@ -36,7 +36,7 @@ Partial Public Class Frm_Cadastro_Modulo_Corte_Eq_Medidor
         ' The table name comes from the form's Name set in the designer, not from the class name,
         ' so changing that Name changes the table this screen reads and writes. It is wrapped in
         ' backquotes for use in queries.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with a "vw_" prefix, e.g. table `x` gives view `vw_x`.
         ' When no such view exists it is left empty, and searches then read the table directly.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -58,7 +58,7 @@ Partial Public Class Frm_Cadastro_Modulo_Corte_Eq_Medidor
 
     Private Sub Initialize_Controls()
         ' Strips the backquotes, since the field lookup takes the bare view or table name.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 #End Region
 
@@ -278,7 +278,7 @@ Partial Public Class Frm_Cadastro_Modulo_Corte_Eq_Medidor
         ' Dispatch matches substrings of the lower-cased button name, so renaming a navigation
         ' button changes which branch runs.
         If istr_Btn_Manager.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_Btn_Manager.Contains(CO_Btn_Manager_Next) Then
             ' With a non-numeric code, Next starts from 0 and Previous from 1.
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)

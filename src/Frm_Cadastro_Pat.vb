@@ -30,7 +30,7 @@ Partial Public Class Frm_Cadastro_Pat
         InitializeComponent()
 
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with the backticks stripped and "vw_" prepended; "`x`"
         ' gives "`vw_x`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -67,10 +67,10 @@ Partial Public Class Frm_Cadastro_Pat
     Private Sub Initialize_Controls()
 
         ' Uses the view when one exists, otherwise the table, without backticks in both cases.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
         ' This second control list covers only the order fields inside Gbx_Pat_Det, bound to the
         ' order table of the BD_Vida database.
-        ICtrl_Life_Fields_Control_Search = Get_Fields_Control(Gbx_Pat_Det, Clas_Objetos.Integration_Config_Other_Database.DB_Vida_Table_Ordem, 0, Clas_Main.Integracao.BD_Vida, True)
+        ICtrl_Life_Fields_Control_Search = Get_Fields_Control(Gbx_Pat_Det, Clas_Objetos.Integration_Config_Other_Database.DB_Vida_Table_Ordem, SS_All, Clas_Main.Integracao.BD_Vida, True)
 
         Set_Format_Field_Decimal(Me, istr_Table_Name)
     End Sub
@@ -445,7 +445,7 @@ Partial Public Class Frm_Cadastro_Pat
 
         If istr_Btn_Name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
             'Chama o formulário de pesquisa, passando parâmetros como nome da tabela ou view, título do formulário e criterio padrão de busca
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf istr_Btn_Name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             '[Próximo Registro]
@@ -759,11 +759,11 @@ Partial Public Class Frm_Cadastro_Pat
         Dim strCriterio As String = String.Empty
 
         'Montando o criterio de busca
-        strCriterio = Mod_Criterios.Get_Criterion_Sub_Table_Dependecy(Me, Mod_Head.Normalize_Table_Name(Dwg_Pat_Det.Name.ToString), False, True)
+        strCriterio = Mod_Criterios.Get_Criterion_Sub_Table_Dependecy(Me, Mod_Head.Normalize_Table_Name(Dwg_Pat_Det.Name), False, True)
 
         ' The grid's name, normalized, is used as the detail table name. The criterion is built
         ' from the form's current field values.
-        Mod_DataGrid.Load_Sub_Tables_DataGridView(Mod_Head.Normalize_Table_Name(Dwg_Pat_Det.Name.ToString), {Dwg_Pat_Det}, strCriterio, "", False, Nothing, "", False, -1, False)
+        Mod_DataGrid.Load_Sub_Tables_DataGridView(Mod_Head.Normalize_Table_Name(Dwg_Pat_Det.Name), {Dwg_Pat_Det}, strCriterio, "", False, Nothing, "", False, -1, False)
 
     End Sub
 #End Region

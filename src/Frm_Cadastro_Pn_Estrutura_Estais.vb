@@ -17,7 +17,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Estais
         ' The table name is wrapped in backticks and the view name is derived from it. For
         ' example, a normalized name abc gives `abc` and `vw_abc`. The view name is cleared when
         ' no such view exists.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         If Falcon_Dic.Mod_Structure_Table.Valid_Table_Exists(istr_View_Name, "") = False Then
             istr_View_Name = String.Empty
@@ -41,7 +41,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Estais
     End Sub
 
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, istr_Table_Name.Replace("`", ""), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, istr_Table_Name.Replace("`", ""), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Pn_Estrutura_Estais_Load(ByVal sender As System.Object, _
@@ -298,7 +298,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Estais
 
         If Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
 
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             Me.Localizar(IIf(Microsoft.VisualBasic.IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

@@ -34,7 +34,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Material
         InitializeComponent()
         '  Adicione qualquer inicialização após a chamada de InitializeComponent().
         'Normaliza nome da Tabela
-        istr_Table_Name = "`" + Normalize_Table_Name(Me.Name.ToString) + "`"
+        istr_Table_Name = "`" + Normalize_Table_Name(Me.Name) + "`"
         istr_View_Name = "`vw_" + istr_Table_Name.Replace("`", "") + "`"
         'Verifica Se view Existe
         If Not Valid_Table_Exists(istr_View_Name) Then
@@ -516,7 +516,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Material
         If ibln_control_search Then
             ' Double-clicking the description rewrites it through Get_First_ToUpper, but only
             ' while searching is enabled.
-            sender.text = CStr(Get_First_ToUpper(sender.Text.ToString, False))
+            sender.text = Get_First_ToUpper(sender.Text.ToString, False)
         End If
     End Sub
 #End Region
@@ -536,7 +536,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Material
                 idbl_Ctrl_Ids = CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
             ElseIf int_location_Completed = 0 Then
                 If Txt_Id.Enabled Then
-                    Txt_Id.Text = CStr(0)
+                    Txt_Id.Text = "0"
                     Txt_Id.Focus()
                 End If
             End If

@@ -58,7 +58,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Protecao
         Me.InitializeComponent()
 
         '* Retorna o nome da table
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         '* Retorna o nome da view
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
@@ -103,7 +103,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Protecao
     Private Sub Initialize_Controls()
 
         '* Carrega os campos de texto da form para realizar a navegaçao
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, istr_Table_Name.Replace("`", ""), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, istr_Table_Name.Replace("`", ""), SS_All, "", False)
 
     End Sub
 
@@ -481,7 +481,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Protecao
 
             '* Desativado
             '* Reativar Registro? 
-            If MessageBox.Show("Este registro está desativado." & Chr(13) & Chr(10) & _
+            If MessageBox.Show("Este registro está desativado." & vbCrLf & _
                                "Deseja reativar este registro?", _
                                Falcon_Sup.Clas_Main.Default_MessageBox_System, _
                                   MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) =
@@ -526,7 +526,7 @@ Partial Public Class Frm_Cadastro_Pn_Estrutura_Protecao
         ' Verifica se a localização foi pelo botao de search
         If IButton_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
 
-            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
             ' Verifica se a localização foi pelo botao de próximo
         ElseIf IButton_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then

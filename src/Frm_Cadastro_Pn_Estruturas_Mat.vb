@@ -34,7 +34,7 @@ Partial Public Class Frm_Cadastro_Pn_Estruturas_Mat
         InitializeComponent()
         '  Adicione qualquer inicialização após a chamada de InitializeComponent().
         'Normaliza nome da Tabela
-        istr_Table_Name = "`" + Normalize_Table_Name(Me.Name.ToString) + "`"
+        istr_Table_Name = "`" + Normalize_Table_Name(Me.Name) + "`"
         istr_View_Name = "`vw_" + istr_Table_Name.Replace("`", "") + "`"
         'Verifica Se view Existe
         If Not Valid_Table_Exists(istr_View_Name) Then
@@ -528,7 +528,7 @@ Partial Public Class Frm_Cadastro_Pn_Estruturas_Mat
                 idbl_Ctrl_Ids = CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
             ElseIf int_location_Completed = 0 Then
                 If Txt_Id.Enabled Then
-                    Txt_Id.Text = CStr(0)
+                    Txt_Id.Text = "0"
                     Txt_Id.Focus()
                 End If
             End If

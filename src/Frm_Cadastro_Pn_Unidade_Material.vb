@@ -54,7 +54,7 @@ Partial Public Class Frm_Cadastro_Pn_Unidade_Material
         Me.InitializeComponent()
 
         'Parametros iniciais do formulário. - Nao mexer
-        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with "vw_" in front, quoted again. For example, `t`
         ' gives `vw_t`.
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"
@@ -70,7 +70,7 @@ Partial Public Class Frm_Cadastro_Pn_Unidade_Material
             ' Only a positive Id is kept. Load then opens that record, and the toolbar is
             ' restricted to the owner criterion.
             If Parameters_Forms.Id > 0 Then
-                Me.idbl_Ctrl_Ids = CType(Parameters_Forms.Id, Double)
+                Me.idbl_Ctrl_Ids = Parameters_Forms.Id
                 Rule_Inicialize_Tools_Bars_Criterion_Onwer(Me.Tsp_Barra_Opcoes, Me.istr_Criterion_Owner)
             End If
 
@@ -88,7 +88,7 @@ Partial Public Class Frm_Cadastro_Pn_Unidade_Material
 
     Private Sub Initialize_Controls()
 
-        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, Me.istr_Table_Name.Replace("`", ""), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, Me.istr_Table_Name.Replace("`", ""), SS_All, "", False)
 
     End Sub
 
@@ -381,7 +381,7 @@ Partial Public Class Frm_Cadastro_Pn_Unidade_Material
         ElseIf intexecuted = 2 Then
             ' Reactivation defaults to No (Button2), so pressing Enter does not reactivate the
             ' record.
-            If MessageBox.Show("Este registro está desativado." & Chr(13) & Chr(10) &
+            If MessageBox.Show("Este registro está desativado." & vbCrLf &
                               "Deseja reativar este registro?", Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
 
                 'Voce deve reativar os campos obrigatórios: Merge
@@ -420,7 +420,7 @@ Partial Public Class Frm_Cadastro_Pn_Unidade_Material
 
         If str_Button_Name.Contains(CO_Btn_Manager_Search) Then
 
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Button_Name.Contains(CO_Btn_Manager_Next) Then
 
             ' A non-numeric code starts Next from 0, while Previous below starts from 1.
@@ -575,7 +575,7 @@ Partial Public Class Frm_Cadastro_Pn_Unidade_Material
                 ' the box is enabled. A result of -1 skips this whole block, so the toolbar is
                 ' left as it was.
                 If Me.Txt_Id.Enabled Then
-                    Me.Txt_Id.Text = CStr(0)
+                    Me.Txt_Id.Text = "0"
                     Me.Txt_Id.Focus()
                 End If
             End If

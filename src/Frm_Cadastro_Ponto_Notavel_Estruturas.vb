@@ -23,7 +23,7 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel_Estruturas
         InitializeComponent()
         ' Names are wrapped in backticks, and the view is the table name prefixed with vw_.
         ' For example, if the normalized name is x, the table is `x` and the view is `vw_x`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name makes Initialize_Controls fall back to the table.
         If Not Valid_Table_Exists(istr_View_Name) Then istr_View_Name = String.Empty
@@ -225,7 +225,7 @@ Partial Public Class Frm_Cadastro_Ponto_Notavel_Estruturas
         ' search and all four navigation buttons.
         Dim lstr_name As String = sender.Name.ToString.ToLower
         If lstr_name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, True, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, True, False, "")
         ElseIf lstr_name.Contains(CO_Btn_Manager_Next) Then
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)
         ElseIf lstr_name.Contains(CO_Btn_Manager_Previous) Then

@@ -24,7 +24,7 @@ Partial Public Class Frm_Cadastro_Posicao_Conjunto_Medicao
         InitializeComponent()
 
         'obtém nome da tabela a partir do nome do formulário permitindo assim camuflar o nome da tabela
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         'sensição de View, onde o nome da mesma é determinaod por ´vw_´ seguido do nome da tabela sem os `  exemplo ´vw_Nome_tabela`
         istr_View_Name = "`" & "vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -51,7 +51,7 @@ Partial Public Class Frm_Cadastro_Posicao_Conjunto_Medicao
         Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     Private Sub Frm_Cadastro_Posicao_Conjunto_Medicao_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'SETA ICONE DO FORMULÁRIO
@@ -227,7 +227,7 @@ Partial Public Class Frm_Cadastro_Posicao_Conjunto_Medicao
         ' constant in turn, and the first match wins.
         Dim Str_Nome_Botao As String = sender.Name.ToString.ToLower
         If Str_Nome_Botao.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Str_Nome_Botao.Contains(CO_Btn_Manager_Next) Then
             ' Next starts from 0 when the code is not numeric, while Previous starts from 1.
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)

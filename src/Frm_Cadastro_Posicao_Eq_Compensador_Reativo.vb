@@ -20,7 +20,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Compensador_Reativo
         InitializeComponent()
         ' The table name comes from the form's Name and is quoted in backticks. Its view is the
         ' same name prefixed with vw_; for example, `X` gives `vw_X`.
-        istr_Table_Name = "`" & Normalize_Table_Name(MyBase.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(MyBase.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' When no such view exists, the name is blanked and both searches and the field list fall
         ' back to the table.
@@ -45,7 +45,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Compensador_Reativo
     Private Sub Initialize_Controls()
         ' The backticks are stripped here because Get_Field_Control takes the bare name of the
         ' view or the table.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Posicao_Eq_Compensador_Reativo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -269,7 +269,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Compensador_Reativo
                                                CO_Method_Search_Default, _
                                                istr_Table_Name, _
                                                istr_Criterion_Owner, _
-                                               "", Nothing, "", 0, False, False, False, "")
+                                               "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Str_Button_Capture.Contains(CO_Btn_Manager_Next) Then
             Call Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)
         ElseIf Str_Button_Capture.Contains(CO_Btn_Manager_Previous) Then

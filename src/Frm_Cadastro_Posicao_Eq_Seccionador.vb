@@ -20,7 +20,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Seccionador
         ' The table name comes from the form name and is wrapped in backticks. The view name
         ' strips them and adds "vw_". For example, if Normalize_Table_Name returns "abc", the
         ' table is "`abc`" and the view is "`vw_abc`".
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
 
@@ -41,7 +41,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Seccionador
             ' the toolbar is limited by the owner criterion.
             If Parameters_Forms.Id > 0 Then
                 idbl_Ctrl_Ids = Parameters_Forms.Id
-                Falcon_Dic.Clas_Objetos.Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, CStr(istr_Criterion_Owner))
+                Falcon_Dic.Clas_Objetos.Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner)
             End If
         End If
 
@@ -52,7 +52,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Seccionador
     End Sub
 
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Posicao_Eq_Seccionador_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -369,7 +369,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Seccionador
         ' in lower case.
         If str_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
 
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf str_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
 
@@ -404,7 +404,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Seccionador
         ' ignored.
         If IsNumeric(Txt_Id.Text) = True Then
             If CDbl(Txt_Id.Text) > 0 Then
-                Call Falcon_Dic.Mod_Query.Set_Default_Registry(CStr(istr_Table_Name), CDbl(Txt_Id.Text), "", "")
+                Call Falcon_Dic.Mod_Query.Set_Default_Registry(istr_Table_Name, CDbl(Txt_Id.Text), "", "")
             End If
         End If
     End Sub
@@ -453,7 +453,7 @@ Partial Public Class Frm_Cadastro_Posicao_Eq_Seccionador
 
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
         With e
-            Call Falcon_Sup.Mod_Head.Integer_Only(.KeyChar, ChrW(0))
+            Call Falcon_Sup.Mod_Head.Integer_Only(.KeyChar, ControlChars.NullChar)
         End With
     End Sub
 

@@ -30,7 +30,7 @@ Partial Public Class Frm_Cadastro_Posicao_Ponto_Iluminacao
         ' Esta chamada é exigida pelo Windows Form Designer.
         InitializeComponent()
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' Derived from the table name without backticks, e.g. table `t` gives view `vw_t`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name makes Initialize_Controls and Localizar fall back to the table.
@@ -54,7 +54,7 @@ Partial Public Class Frm_Cadastro_Posicao_Ponto_Iluminacao
     End Sub
 
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 #End Region
 
@@ -291,7 +291,7 @@ Partial Public Class Frm_Cadastro_Posicao_Ponto_Iluminacao
         ' order matters if names overlap.
         Dim str_Button_Manager As String = sender.Name.ToString.ToLower
         If str_Button_Manager.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Button_Manager.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric code counts as 0 for Next and as 1 for Previous.
             Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

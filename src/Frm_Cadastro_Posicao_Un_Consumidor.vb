@@ -44,7 +44,7 @@ Partial Public Class Frm_Cadastro_Posicao_Un_Consumidor
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        istr_Table_Name = "`" & Global.Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Global.Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' Strips the backticks and re-wraps with the prefix, so "`abc`" becomes "`vw_abc`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         'Verifica se existe esta view, caso não tenha deixa vazio
@@ -75,7 +75,7 @@ Partial Public Class Frm_Cadastro_Posicao_Un_Consumidor
     Private Sub Initialize_Controls()
         ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf((istr_View_Name.Trim.Length = 0), _
                                                                                         istr_Table_Name.Replace("`", ""), _
-                                                                                        istr_View_Name.Replace("`", "")), 0, "", False)
+                                                                                        istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 #End Region
 
@@ -319,7 +319,7 @@ Partial Public Class Frm_Cadastro_Posicao_Un_Consumidor
             Case 1
                 Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
             Case 2
-                If (MessageBox.Show("Este registro está desativado." & Chr(13) & Chr(10) & "Deseja reativar este registro?", Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes) Then
+                If (MessageBox.Show("Este registro está desativado." & vbCrLf & "Deseja reativar este registro?", Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes) Then
                     If Save_Reactivate(New String() {istr_Table_Name}, dblId, "", "") Then
                         Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
                     End If
@@ -346,7 +346,7 @@ Partial Public Class Frm_Cadastro_Posicao_Un_Consumidor
         If str_name.Contains(CO_Btn_Manager_Search) Then
             ' The lines below differ only in the fallback code: Next uses 0 and Previous uses 1
             ' when the code is not numeric.
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_name.Contains(CO_Btn_Manager_Next) Then
             'Localiza o próximo registro
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)

@@ -30,7 +30,7 @@ Partial Public Class Frm_Cadastro_Relacao_Corrente
         InitializeComponent()
 
         'verificações e inicializações de variáveis e objetos
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with a vw_ prefix, e.g. `x` becomes `vw_x`. It is
         ' blanked when the view does not exist, and reads then go to the table.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -59,7 +59,7 @@ Partial Public Class Frm_Cadastro_Relacao_Corrente
 
         'Método com procedimentos/comportamentos de campos de formulários
         ICtrl_Fields_Control_Search = Get_Fields_Control(Me, _
-                                                         IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+                                                         IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
         'Rotina para formatar campos de valores monetários
         Set_Format_Field_Decimal(Me, istr_Table_Name)
 
@@ -266,7 +266,7 @@ Partial Public Class Frm_Cadastro_Relacao_Corrente
         ' constants, so renaming a toolbar button changes which branch runs.
         Dim _tool_name As String = sender.Name.ToString.ToLower
         If _tool_name.Contains(CO_Btn_Manager_Search) Then
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf _tool_name.Contains(CO_Btn_Manager_Next) Then
             Call Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)
         ElseIf _tool_name.Contains(CO_Btn_Manager_Previous) Then

@@ -74,7 +74,7 @@ Partial Public Class Frm_Cadastro_Relacao_Potencia
 
         ' Wrapped in backticks for use in SQL text. The view name derives from it, e.g. `abc`
         ' gives `vw_abc`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
@@ -115,9 +115,9 @@ Partial Public Class Frm_Cadastro_Relacao_Potencia
 
         ' Field names are read from the view when one exists, else from the table, without
         ' backticks.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(CType(Me, Windows.Forms.Control), CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), SS_All, "", False)
 
-        Call Set_Format_Field_Decimal(CType(Me, Windows.Forms.Control), istr_Table_Name)
+        Call Set_Format_Field_Decimal(Me, istr_Table_Name)
 
     End Sub
 
@@ -586,7 +586,7 @@ Partial Public Class Frm_Cadastro_Relacao_Potencia
 
         If __obj_Object_Owner.Contains(CO_Btn_Manager_Search) Then
 
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf __obj_Object_Owner.Contains(CO_Btn_Manager_Next) Then
 
@@ -848,7 +848,7 @@ Partial Public Class Frm_Cadastro_Relacao_Potencia
 
                 If Me.Txt_Id.Enabled Then
 
-                    Me.Txt_Id.Text = CStr(0)
+                    Me.Txt_Id.Text = "0"
 
                     Me.Txt_Id.Focus()
 

@@ -22,7 +22,7 @@ Partial Public Class Frm_Cadastro_Situacao_Conjunto_Medicao
         ' Must run first, because Me.Name used below is assigned inside InitializeComponent.
         Call InitializeComponent()
 
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name without backticks and with a vw_ prefix, e.g. table
         ' `abc` gives view `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -100,7 +100,7 @@ Partial Public Class Frm_Cadastro_Situacao_Conjunto_Medicao
                                                          IIf(istr_View_Name.Trim.Length = 0,
                                                              istr_Table_Name.Replace("`", ""),
                                                              istr_View_Name.Replace("`", "")),
-                                                         0, "", False)
+                                                         SS_All, "", False)
 
     End Sub
 
@@ -632,7 +632,7 @@ Partial Public Class Frm_Cadastro_Situacao_Conjunto_Medicao
                                       CO_Method_Search_Default,
                                       istr_Table_Name,
                                       istr_Criterion_Owner,
-                                      "", Nothing, "", 0, False, False, False, "")
+                                      "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf str_Button_Name.Contains(CO_Btn_Manager_Next) Then
 

@@ -38,7 +38,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Compensador_Reativo
         ' The table name is built from the form's Name, so renaming the form changes which table
         ' every save, search, delete and print uses. It is wrapped in backticks because the later
         ' calls receive it as written here.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with its backticks stripped, prefixed with "vw_" and
         ' quoted again. For example, "`abc`" becomes "`vw_abc`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -74,7 +74,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Compensador_Reativo
     Private Sub Initialize_Controls()
         ' The field map prefers the view over the table, with backticks removed. It runs in the
         ' constructor, so ICtrl_Fields_Control_Search is set before Load.
-        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     ''' <summary>
@@ -366,7 +366,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Compensador_Reativo
         ' takes, and Localizar is tested first.
         Dim Mode_Search As String = sender.Name.ToString.ToLower
         If Mode_Search.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Mode_Search.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric Id navigates forward from 0.
             Call Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

@@ -11,7 +11,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Medidor
         InitializeComponent()
 
         'Inicicalizando a estrutura da tabela
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' Strips and re-adds the backticks around the view name, for example a table `abc` gives
         ' `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -65,7 +65,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Medidor
 #Region "Initialize"
 
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, If(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, If(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
 #End Region
@@ -304,7 +304,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Medidor
         Dim str_Sender As String = sender.Name.ToString.ToLower
         If str_Sender.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
             'Novo processo de pesquisa
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Sender.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric code falls back to 0 for next and to 1 for previous.
             Localizar(Convert.ToDouble(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0)), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

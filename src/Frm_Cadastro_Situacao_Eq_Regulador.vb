@@ -17,7 +17,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Regulador
         Me.InitializeComponent()
 
         'Inicializa o nome da tabela correta, vinculada ao formulário
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         'Inicializa o nome da view, se existir campos a mais, vindos de outras tabelas
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         'Valida se a tabela existe, se não, não existe nada a procurar
@@ -51,7 +51,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Regulador
     ''' </summary>
     Private Sub Initialize_Controls()
         'Inicializa objetos do formulário
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     Private Sub Frm_Cadastro_Situacao_Eq_Regulador_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         'Buscando e validando o formulário que chamou, se for a rotina do menu, não abre form extenso
@@ -300,7 +300,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Regulador
         Dim istr_Button_Name As String = sender.Name.ToString.ToLower
         'Abre a pesquisa de tabelas dinâmica, pois existe mais do que uma tabela de referência cadastrada.
         If istr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then 'Se Existir mais de um item de origem a ser pesquisado
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then 'Localiza o próximo registro
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
         ElseIf istr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Previous) Then 'Localiza o registro anterior

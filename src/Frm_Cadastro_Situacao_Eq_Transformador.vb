@@ -28,7 +28,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Transformador
 
         ' The backtick-quoted name is used for saves and deletes. The view name strips the
         ' backticks and adds "vw_", so a table `abc` gives the view `vw_abc`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         'Se existir a visão utilizaremos esta visão para pesquisa
@@ -67,7 +67,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Transformador
     Private Sub Initialize_Controls()
 
         ' Field names come from the view when it exists, without backticks.
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), SS_All, "", False)
 
     End Sub
 
@@ -458,7 +458,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Transformador
         Dim lstr_Button_Name As String = sender.Name.ToString.ToLower
 
         If lstr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) = True Then
-            Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) = True Then
             Call Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
         ElseIf lstr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Previous) = True Then
@@ -571,7 +571,7 @@ Partial Public Class Frm_Cadastro_Situacao_Eq_Transformador
                 idbl_Ctrl_Ids = Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
             ElseIf lint_result = 0 Then
                 If Txt_Id.Enabled = True Then
-                    Txt_Id.Text = CStr(0)
+                    Txt_Id.Text = "0"
                     Txt_Id.Focus()
                 End If
 

@@ -39,7 +39,7 @@ Partial Public Class Frm_Cadastro_Situacao_Ponto_Iluminacao
 
         ' Add any initialization after the InitializeComponent() call.
 
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the table name with its backticks removed and then wrapped
         ' again. For example, a table name of `x` gives `vw_x`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -71,7 +71,7 @@ Partial Public Class Frm_Cadastro_Situacao_Ponto_Iluminacao
 
     Private Sub Initialize_Controls()
         ' Uses the view when one exists, otherwise the table, in both cases without backticks.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Situacao_Ponto_Iluminacao_Load(ByVal sender As Object,
@@ -378,7 +378,7 @@ Partial Public Class Frm_Cadastro_Situacao_Ponto_Iluminacao
 
         If str_Name_Button.Contains(CO_Btn_Manager_Search) Then
             Search_Table_Dinamic(Me, CO_Method_Search_Default,
-                                 istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+                                 istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Name_Button.Contains(CO_Btn_Manager_Next) Then
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
         ElseIf str_Name_Button.Contains(CO_Btn_Manager_Previous) Then

@@ -40,7 +40,7 @@ Partial Public Class Frm_Cadastro_Situacao_Ponto_Notavel
         'Esta chamada é exigida pelo designer.
         InitializeComponent()
         'Adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = String.Concat("`", Mod_Head.Normalize_Table_Name(Me.Name.ToString), "`")
+        istr_Table_Name = String.Concat("`", Mod_Head.Normalize_Table_Name(Me.Name), "`")
         istr_View_Name = String.Concat("`vw_", istr_Table_Name.Replace("`", ""), "`")
         ' With no such view, the name is left empty, and searches and field mapping fall back to
         ' the table.
@@ -64,7 +64,7 @@ Partial Public Class Frm_Cadastro_Situacao_Ponto_Notavel
         Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 #End Region
 #Region "Form"
@@ -218,7 +218,7 @@ Partial Public Class Frm_Cadastro_Situacao_Ponto_Notavel
         ' first. The CO_Btn_Manager_* values must therefore match lowercase names.
         Dim str_Button_Name As String = sender.Name.ToString.ToLower
         If str_Button_Name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Button_Name.Contains(CO_Btn_Manager_Next) Then
             Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)
         ElseIf str_Button_Name.Contains(CO_Btn_Manager_Previous) Then

@@ -29,7 +29,7 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Consumidor
 
         ' Backtick-quoted table name. The view name below is the same name with "vw_" in front,
         ' e.g. `abc` gives `vw_abc`.
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' An empty view name means "use the table". Initialize_Controls and Localizar both fall
@@ -63,7 +63,7 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Consumidor
     Private Sub Initialize_Controls()
 
         ' Backticks are removed before the name is passed on.
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 
@@ -200,7 +200,7 @@ Partial Public Class Frm_Cadastro_Situacao_Un_Consumidor
         If str_Controler_Button.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
 
             'Localizar
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf str_Controler_Button.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
 

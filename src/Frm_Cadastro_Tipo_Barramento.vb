@@ -56,7 +56,7 @@ Partial Public Class Frm_Cadastro_Tipo_Barramento
         InitializeComponent()
 
         ' Define o Nome da Tabela.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
 
         ' Define o Nome da View Básica do Sistema.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -97,7 +97,7 @@ Partial Public Class Frm_Cadastro_Tipo_Barramento
     ''' <remarks></remarks>
     Private Sub Initialize_Controls()
         ' Backticks are stripped for this call, whereas Localizar passes the quoted names.
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Barramento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -488,7 +488,7 @@ Partial Public Class Frm_Cadastro_Tipo_Barramento
 
         If lstr_name_sender.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
             ' Realiza a Busca Simplificada.
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_name_sender.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' Próximo.
             Localizar(IIf(IsNumeric(Txt_Id.Text) = True, Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

@@ -71,7 +71,7 @@ Partial Public Class Frm_Cadastro_Tipo_Bypass
         InitializeComponent()
 
         'Indicação do nome desta tabela
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         'Indicação do nome da view desta tabela
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -118,7 +118,7 @@ Partial Public Class Frm_Cadastro_Tipo_Bypass
 
         ' The backticks are stripped here because the field lookup takes the bare table or view
         ' name.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 
@@ -625,7 +625,7 @@ Partial Public Class Frm_Cadastro_Tipo_Bypass
 
         If strl_nome.Contains(CO_Btn_Manager_Search) = True Then
 
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf strl_nome.Contains(CO_Btn_Manager_Next) = True Then
 
@@ -748,7 +748,7 @@ Partial Public Class Frm_Cadastro_Tipo_Bypass
 
     Private Sub Txt_Id_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
 
-        Integer_Only(e.KeyChar, ChrW(0))
+        Integer_Only(e.KeyChar, ControlChars.NullChar)
 
     End Sub
 

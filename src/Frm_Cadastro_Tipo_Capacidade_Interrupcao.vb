@@ -69,7 +69,7 @@ Partial Public Class Frm_Cadastro_Tipo_Capacidade_Interrupcao
         InitializeComponent()
 
         ' Define o nome da Tabela Principal e no View se houver
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the bare table name and wrapped in backticks again. A table
         ' `abc` gives `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -119,7 +119,7 @@ Partial Public Class Frm_Cadastro_Tipo_Capacidade_Interrupcao
 
         ' Get_Fields_Control receives the name without backticks, while Set_Format_Field_Decimal
         ' receives the table name with them.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
         Set_Format_Field_Decimal(Me, istr_Table_Name)
 
@@ -575,7 +575,7 @@ Partial Public Class Frm_Cadastro_Tipo_Capacidade_Interrupcao
         If str_Tool_Navigation.Contains(CO_Btn_Manager_Search) Then
 
             '#Chama o form de pesquisa padrão.
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
             '#Próximo Registro
         ElseIf str_Tool_Navigation.Contains(CO_Btn_Manager_Next) Then

@@ -30,7 +30,7 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Exatidao
         'Adiciona os parâmetros de chamada do formluário
         'Atribui os valores do controle, caso venha de uma pesquisa
 
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         'view
         istr_View_Name = "`" & "vw_" & istr_Table_Name.Replace("`", "") & "`"
 
@@ -71,7 +71,7 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Exatidao
 
         ' Builds the searchable field list from the view when it exists, otherwise from the table,
         ' with backticks removed.
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 
@@ -481,7 +481,7 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Exatidao
 
         'Caso seja pesquisa, chama a rotina de pesquisa, senão realiza apenas a navegação
         If mstr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
             'Localiza pelo botão próximo
         ElseIf mstr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then

@@ -31,7 +31,7 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Projeto
         ' The table name is kept wrapped in backticks for use in queries, and the view name is
         ' built from it without them. If the normalized name were tipo_classe_projeto, the table
         ' would be `tipo_classe_projeto` and the view `vw_tipo_classe_projeto`.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' With no such view, the name is cleared, so Initialize_Controls and Localizar fall back
@@ -66,7 +66,7 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Projeto
 #Region "[Class_Methods]"
 
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
 #End Region
@@ -357,7 +357,7 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Projeto
         Dim Name_Button As String = sender.Name.ToString.ToLower
 
         If Name_Button.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Name_Button.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
         ElseIf Name_Button.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Previous) Then
@@ -424,7 +424,7 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Projeto
 
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Txt_Id.KeyPress
         ' Filters typed characters through Integer_Only before they reach the code field.
-        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Txt_Id.KeyDown

@@ -27,7 +27,7 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Tensao
         InitializeComponent()
         ' The table name comes from the form name in backticks. The view name strips them and
         ' re-wraps with a "vw_" prefix.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name makes Initialize_Controls and Localizar fall back to the table.
         If Not Valid_Table_Exists(istr_View_Name, "") Then istr_View_Name = String.Empty
@@ -45,7 +45,7 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Tensao
         Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
         Set_Format_Field_Decimal(Me, istr_Table_Name)
     End Sub
 #End Region
@@ -280,7 +280,7 @@ Partial Public Class Frm_Cadastro_Tipo_Classe_Tensao
         Dim tsb_Nome As String = sender.Name.ToString.ToLower
         ' The branch is chosen by the button name, and the first matching constant wins.
         If tsb_Nome.Contains(CO_Btn_Manager_Search) Then
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf tsb_Nome.Contains(CO_Btn_Manager_Next) Then
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)
         ElseIf tsb_Nome.Contains(CO_Btn_Manager_Previous) Then

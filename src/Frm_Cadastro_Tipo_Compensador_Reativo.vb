@@ -17,7 +17,7 @@ Partial Public Class Frm_Cadastro_Tipo_Compensador_Reativo
 
         ' The table name comes from the form name and is wrapped in backquotes. If
         ' Normalize_Table_Name returned abc, the table would be `abc` and the view `vw_abc`.
-        istr_Table_Name = ("`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`")
+        istr_Table_Name = ("`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`")
         istr_View_Name = ("`vw_" & istr_Table_Name.Replace("`", "") & "`")
         ' When the view does not exist the name is cleared, so searches and field mapping fall
         ' back to the table.
@@ -47,7 +47,7 @@ Partial Public Class Frm_Cadastro_Tipo_Compensador_Reativo
         ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0 _
                                                                                          , istr_Table_Name.Replace("`", "") _
                                                                                          , istr_View_Name.Replace("`", "")) _
-                                                                                 , 0, "", False)
+                                                                                 , SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Compensador_Reativo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -298,7 +298,7 @@ Partial Public Class Frm_Cadastro_Tipo_Compensador_Reativo
                                                           , "" _
                                                           , Nothing _
                                                           , "" _
-                                                          , 0 _
+                                                          , SS_All _
                                                           , False _
                                                           , False _
                                                           , False _
@@ -408,7 +408,7 @@ Partial Public Class Frm_Cadastro_Tipo_Compensador_Reativo
                 idbl_Ctrl_Ids = CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
             ElseIf lint_Retorno = 0 Then
                 If Txt_Id.Enabled Then
-                    Txt_Id.Text = CStr(0)
+                    Txt_Id.Text = "0"
                     Txt_Id.Focus()
                 End If
             End If

@@ -15,7 +15,7 @@ Partial Public Class Frm_Cadastro_Tipo_Composicao_Isoladores
         InitializeComponent()
         ' The table name comes from the form's Name, so renaming the form changes which table
         ' every save, lookup, exclude and print uses.
-        Me.istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view is named "vw_" plus the bare table name, so if the table is `x` the view is
         ' `vw_x`. It is cleared when it does not exist, and lookups then read the table itself.
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"
@@ -47,7 +47,7 @@ Partial Public Class Frm_Cadastro_Tipo_Composicao_Isoladores
         Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, _
                                                                           IIf(Me.istr_View_Name.Trim.Length = 0, _
                                                                               Me.istr_Table_Name.Replace("`", ""), _
-                                                                              Me.istr_View_Name.Replace("`", "")), 0, "", False)
+                                                                              Me.istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Composicao_Isoladores_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -329,7 +329,7 @@ Partial Public Class Frm_Cadastro_Tipo_Composicao_Isoladores
         ' Dispatch goes by lowercased button name, checked in this order, with Contains. Renaming
         ' a button or changing a constant can send a click to another branch.
         If lstr_Button_Locate.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_Button_Locate.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' With a non-numeric code, Next starts from 0 and Previous starts from 1.
             Me.Localizar(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
@@ -399,7 +399,7 @@ Partial Public Class Frm_Cadastro_Tipo_Composicao_Isoladores
     End Sub
 
     Private Sub Txt_Id_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Txt_Id.KeyDown

@@ -33,7 +33,7 @@ Partial Public Class Frm_Cadastro_Tipo_Comunicacao_Eq_Medidor
         ' The table name comes from the form's Name and is wrapped in backticks. The view name is
         ' "vw_" plus the bare table name, also in backticks. For example, a table of `abc` gives a
         ' view of `vw_abc`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' If the view does not exist, istr_View_Name is left empty, and every later lookup falls
         ' back to the table.
@@ -63,7 +63,7 @@ Partial Public Class Frm_Cadastro_Tipo_Comunicacao_Eq_Medidor
     Private Sub Initialize_Controls()
         ' The view is used when one exists, otherwise the table. Backticks are stripped because a
         ' bare name is passed here.
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Comunicacao_Eq_Medidor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -401,7 +401,7 @@ Partial Public Class Frm_Cadastro_Tipo_Comunicacao_Eq_Medidor
         Dim lstr_sender_name As String = sender.Name.ToString.ToLower
 
         If lstr_sender_name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_sender_name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             ' With a non-numeric code, Next starts from 0 and Previous starts from 1.
             Localizar(IIf(IsNumeric(Me.Txt_Id.Text) = True, Me.Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)
@@ -466,7 +466,7 @@ Partial Public Class Frm_Cadastro_Tipo_Comunicacao_Eq_Medidor
 
     Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress
         ' Typed characters are filtered through Integer_Only.
-        Call Integer_Only(e.KeyChar, ChrW(0))
+        Call Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id.KeyDown

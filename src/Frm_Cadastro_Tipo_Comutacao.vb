@@ -41,7 +41,7 @@ Partial Public Class Frm_Cadastro_Tipo_Comutacao
 
         Me.istr_Method_Exclude_Form_List = Method_Exclude_Form_List
         Me.istr_Criterion_Owner = Criterion_Owner
-        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' Built from the table name with its backticks removed; for example "`abc`" gives
         ' "`vw_abc`".
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"
@@ -68,7 +68,7 @@ Partial Public Class Frm_Cadastro_Tipo_Comutacao
 
 #Region "METODOS"
     Private Sub Initialize_Controls()
-        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     Private Sub Frm_Cadastro_Tipo_Comutacao_Load(sender As Object, e As EventArgs) Handles Me.Load
         If Me.Owner IsNot Nothing Then
@@ -336,7 +336,7 @@ Partial Public Class Frm_Cadastro_Tipo_Comutacao
         ' which branch runs.
         Dim istr_button_name As String = sender.Name.ToString.ToLower
         If istr_button_name.Contains(CO_Btn_Manager_Search) Then '# Localizar
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_button_name.Contains(CO_Btn_Manager_Next) Then 'Próximo
             ' A non-numeric code counts as 0 when moving forward.
             Me.Localizar(Convert.ToDouble(IIf(IsNumeric(Me.Txt_Id.Text) = True, Me.Txt_Id.Text, 0)), CO_Navigate_Next)
@@ -427,7 +427,7 @@ Partial Public Class Frm_Cadastro_Tipo_Comutacao
             ElseIf iint_result = 0 Then
                 'Registro não encontrado / sem resultado "EOF"
                 If Me.Txt_Id.Enabled = True Then
-                    Me.Txt_Id.Text = CStr(0)
+                    Me.Txt_Id.Text = "0"
                     Me.Txt_Id.Focus()
                 End If
             End If

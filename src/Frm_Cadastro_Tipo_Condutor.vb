@@ -33,7 +33,7 @@ Partial Public Class Frm_Cadastro_Tipo_Condutor
         'Chama o metodo do designer para inicializar os componentes
         InitializeComponent()
         'Pré-Define o nome da tabela deste formulario
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         'Pré-Define o nome da VIEW da tabela deste formulario
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         'Valida se a VIEW existe
@@ -68,7 +68,7 @@ Partial Public Class Frm_Cadastro_Tipo_Condutor
     ''' </summary>
     Private Sub Initialize_Controls()
         'Preenche a propriedade com dados da tabela
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     ''' <summary>
     ''' When there is an owner, the form takes the owner's icon. If the owner is a list form, this
@@ -318,7 +318,7 @@ Partial Public Class Frm_Cadastro_Tipo_Condutor
         Dim str_name As String = sender.Name.ToString.ToLower
         If str_name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
             'Chama o formulario de pesquisa para localizar
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             'Localiza o registro do formulario
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)
@@ -393,7 +393,7 @@ Partial Public Class Frm_Cadastro_Tipo_Condutor
     ''' </summary>
     Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress
         'Deixar apenas numeros
-        Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
     Private Sub Txt_Id_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Txt_Id.KeyDown
         'Verifica o procedimento de localizar

@@ -25,7 +25,7 @@ Partial Public Class Frm_Cadastro_Tipo_Conjunto_Isoladores
         ' Esta chamada é requerida pelo designer.
         InitializeComponent()
         ' Adicione qualquer inicialização depois da chamada a InitializeComponent().
-        istr_Table_Name = "`" + Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString()) + "`"
+        istr_Table_Name = "`" + Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) + "`"
         ' Example: a table name of `abc` gives a view name of `vw_abc`. The backticks are removed
         ' before the prefix is added and put back around the result.
         istr_View_Name = "`vw_" + (istr_Table_Name.Replace("`", "")) + "`"
@@ -49,7 +49,7 @@ Partial Public Class Frm_Cadastro_Tipo_Conjunto_Isoladores
     Private Sub Initialize_Controls()
         ' Uses the bare view name when the view exists, otherwise the bare table name, with no
         ' backticks in either case.
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     Private Sub Frm_Cadastro_Tipo_Conjunto_Isoladores_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Me.Owner IsNot Nothing Then
@@ -286,7 +286,7 @@ Partial Public Class Frm_Cadastro_Tipo_Conjunto_Isoladores
     Private Sub Tsp_Barra_Opcoes_Tsb_Localizar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Localizar.Click, Tsp_Barra_Opcoes_Tsb_Anterior.Click, Tsp_Barra_Opcoes_Tsb_Primeiro.Click, Tsp_Barra_Opcoes_Tsb_Proximo.Click, Tsp_Barra_Opcoes_Tsb_Ultimo.Click
         Dim strbtn As String = sender.Name.ToString.ToLower
         If strbtn.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf strbtn.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             Localizar(IIf(IsNumeric(Txt_Id.Text) = True, Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
         ElseIf strbtn.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Previous) Then

@@ -44,7 +44,7 @@ Partial Public Class Frm_Cadastro_Tipo_Conjunto_Medicao
 
         ' The table name comes from the form's Name, so renaming the form changes the table used.
         ' The backticks are part of the stored value.
-        Me.istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"                                'Passa para a variável o nome da tabela recebida pelo nome do formulário
+        Me.istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"                                'Passa para a variável o nome da tabela recebida pelo nome do formulário
         ' Strips the backticks before adding the prefix. A table value of `abc` gives `vw_abc`.
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"                                          'Caso a View tenha um padrão de acrescentar um "vw_" antes do nome, ele já estará aqui em cima
         ' An empty view name is the signal used later to fall back to the table name.
@@ -75,7 +75,7 @@ Partial Public Class Frm_Cadastro_Tipo_Conjunto_Medicao
     ''' ----------------------------------------------------------------------------------------------------
     Private Sub Initialize_Controls()
         ' Same view-or-table choice as Localizar, but the backticks are stripped for this call.
-        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, CStr(IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", ""))), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, CStr(IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", ""))), SS_All, "", False)
     End Sub
 
 #End Region
@@ -356,7 +356,7 @@ Partial Public Class Frm_Cadastro_Tipo_Conjunto_Medicao
         ' several constants takes the earliest branch.
         Dim strNome As String = sender.Name.ToString.ToLower
         If strNome.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf strNome.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Me.Localizar(CDbl(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)
         ElseIf strNome.Contains(Clas_Objetos.CO_Btn_Manager_Previous) Then

@@ -45,7 +45,7 @@ Partial Public Class Frm_Cadastro_Tipo_Controle_Iluminacao
         '-------------------------------------------------------------------------------------
         'Inicializa variaveis padrões
         '--------------------------------------------------------------------------------------
-        istr_Table_Name = "`" + Normalize_Table_Name(Me.Name.ToString) + "`"
+        istr_Table_Name = "`" + Normalize_Table_Name(Me.Name) + "`"
         ' View name is derived from the table name. If Normalize_Table_Name returns abc, the table
         ' is `abc` and the view is `vw_abc`.
         istr_View_Name = "`vw_" + istr_Table_Name.Replace("`", "") + "`"
@@ -76,7 +76,7 @@ Partial Public Class Frm_Cadastro_Tipo_Controle_Iluminacao
     End Sub
 
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Controle_Iluminacao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -369,7 +369,7 @@ Partial Public Class Frm_Cadastro_Tipo_Controle_Iluminacao
         Dim str_Name_Control As String = sender.Name.ToString.ToLower
 
         If str_Name_Control.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf str_Name_Control.Contains(CO_Btn_Manager_Next) Then
             ' Non-numeric code falls back to 0 for Next.

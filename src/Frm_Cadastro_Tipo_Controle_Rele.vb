@@ -28,7 +28,7 @@ Partial Public Class Frm_Cadastro_Tipo_Controle_Rele
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with its backticks removed, prefixed with "vw_" and
         ' quoted again. For example, a table `t` gives `vw_t`.
         istr_View_Name = "`" & "vw_" & Replace(istr_Table_Name, "`", "") & "`"
@@ -64,7 +64,7 @@ Partial Public Class Frm_Cadastro_Tipo_Controle_Rele
 
     Private Sub Initialize_Controls()
 
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, Replace(istr_Table_Name, "`", ""), Replace(istr_View_Name, "`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, Replace(istr_Table_Name, "`", ""), Replace(istr_View_Name, "`", "")), SS_All, "", False)
 
     End Sub
 
@@ -263,7 +263,7 @@ Partial Public Class Frm_Cadastro_Tipo_Controle_Rele
         ' constant found in the name decides the action.
         If mstr_button_name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
 
-            Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf mstr_button_name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)

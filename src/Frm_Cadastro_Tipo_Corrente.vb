@@ -41,7 +41,7 @@ Partial Public Class Frm_Cadastro_Tipo_Corrente
 
         ' The backticks are stripped before the name is passed on. The view is preferred whenever
         ' one was found.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
         'set format field NUMBER DECIMA
         Set_Format_Field_Decimal(Me, istr_Table_Name)
@@ -61,7 +61,7 @@ Partial Public Class Frm_Cadastro_Tipo_Corrente
 
         ' The table name is wrapped in backticks. The view name is the same name with a "vw_"
         ' prefix.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' When the view does not exist, the name is cleared, and every lookup falls back to the
         ' table.
@@ -429,7 +429,7 @@ Partial Public Class Frm_Cadastro_Tipo_Corrente
 
         If Btn.Contains(CO_Btn_Manager_Search) Then
 
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf Btn.Contains(CO_Btn_Manager_Next) Then
 
@@ -522,7 +522,7 @@ Partial Public Class Frm_Cadastro_Tipo_Corrente
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
 
         ' Filters the typed character so only digits reach the Id box.
-        Call Integer_Only(e.KeyChar, ChrW(0))
+        Call Integer_Only(e.KeyChar, ControlChars.NullChar)
 
     End Sub
 

@@ -23,7 +23,7 @@ Partial Public Class Frm_Cadastro_Tipo_Disjuntor
 
         ' The table name comes from the form's Name and is wrapped in backquotes. The view name is
         ' "vw_" plus the bare table name, so table `x` gives view `vw_x`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`" & "vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' With no such view, istr_View_Name is empty, and every later lookup falls back to the
@@ -58,7 +58,7 @@ Partial Public Class Frm_Cadastro_Tipo_Disjuntor
     Private Sub Initialize_Controls()
 
         ' The view is used when it exists, otherwise the table, with backquotes removed.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 
@@ -410,7 +410,7 @@ Partial Public Class Frm_Cadastro_Tipo_Disjuntor
 
         If strBtn_Click.Contains(CO_Btn_Manager_Search) Then
 
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf strBtn_Click.Contains(CO_Btn_Manager_Next) Then
 

@@ -34,7 +34,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Compensador_Reativo
         InitializeComponent()
 
         'Obtendo Nome da tabela com o método do Nome do formulário
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name comes from the table name with the backticks stripped and "vw_" prefixed.
         ' For example, `abc` gives `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -67,7 +67,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Compensador_Reativo
     Private Sub Initialize_Controls()
         ' Field controls are mapped against the view when there is one, otherwise against the
         ' table, using names without backticks.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Eq_Compensador_Reativo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -333,7 +333,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Compensador_Reativo
         Dim lstr_Name As String = sender.Name.ToString.ToLower
 
         If lstr_Name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_Name.Contains(CO_Btn_Manager_Next) Then
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)
         ElseIf lstr_Name.Contains(CO_Btn_Manager_Previous) Then
@@ -393,7 +393,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Compensador_Reativo
     End Sub
 
     Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Integer_Only(e.KeyChar, ChrW(0))
+        Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id.KeyDown

@@ -36,7 +36,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Medidor
         InitializeComponent()
 
         'Coloca a tabela associada à este form, com as crases
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
 
         'Obtêm o nome da view se ela existir
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -69,7 +69,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Medidor
 
         ' The view is preferred when it exists. The backticks are stripped because this call takes
         ' the bare name.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
     'Carrega o form
@@ -311,7 +311,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Medidor
         Dim lMotivo_Click_Butao As String = sender.Name.ToString.ToLower
 
         If lMotivo_Click_Butao.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lMotivo_Click_Butao.Contains(CO_Btn_Manager_Next) Then
             ' A non-numeric code starts "next" from 0 and "previous" from 1.
             Call Localizar(CDbl(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0)), CO_Navigate_Next)

@@ -25,7 +25,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Movimento
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
 
         '1 Variable used as the basis for filling of controls
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         'Variable used to obtain data control
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -83,7 +83,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Movimento
         'It runs on the UI thread so the list is ready before the form loads
 
         '3 Variable for control of the fields of the table selected above
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 
@@ -580,7 +580,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Movimento
 
         If Name_Btn.Contains(CO_Btn_Manager_Search) Then
 
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf Name_Btn.Contains(CO_Btn_Manager_Next) Then
 

@@ -22,7 +22,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Partida_Iluminacao
         InitializeComponent()
         ' The table name is wrapped in backquotes; the view name is built from it, e.g. "`x`"
         ' gives "`vw_x`".
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name makes Initialize_Controls and Localizar fall back to the table.
         If Not Valid_Table_Exists(istr_View_Name, "") Then
@@ -42,7 +42,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Partida_Iluminacao
         Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Eq_Partida_Iluminacao_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -244,7 +244,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Partida_Iluminacao
         ' button breaks its action.
         Dim Button_Name As String = sender.Name.ToString.ToLower
         If Button_Name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Button_Name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             ' Next falls back to 0 and Previous to 1 when the code is not numeric.
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)

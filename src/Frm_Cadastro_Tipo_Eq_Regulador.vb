@@ -58,7 +58,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Regulador
 
         '   Carrega a Variavel com o Nome da Tabela Principal deste Formulario
         '
-        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         '
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"
@@ -121,7 +121,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Regulador
 
         '   Carrega os Controles que do Formulario e Obtem a Coleção com os Campos
         '
-        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 
@@ -631,7 +631,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Regulador
 
             '   Chama a Rotina de Pesquisa Padrão
             '
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
             '   Se for Próximo
             '

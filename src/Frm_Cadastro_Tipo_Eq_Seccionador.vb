@@ -19,7 +19,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Seccionador
         InitializeComponent()
 
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is derived from the table name with the backticks stripped, so a table
         ' `abc` gives the view `vw_abc`. Reads go to the view when it exists.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -47,7 +47,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Seccionador
         Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     '______________________________________________________________________________________________
     Private Sub Frm_Cadastro_Tipo_Eq_Seccionador_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -256,7 +256,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Seccionador
     Private Sub Tsp_Barra_Opcoes_Tsb_Localizar_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Localizar.Click, Tsp_Barra_Opcoes_Tsb_Anterior.Click, Tsp_Barra_Opcoes_Tsb_Primeiro.Click, Tsp_Barra_Opcoes_Tsb_Proximo.Click, Tsp_Barra_Opcoes_Tsb_Ultimo.Click
         Dim obj_event_name As String = sender.Name.ToString.ToLower
         If obj_event_name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         Else
             If obj_event_name.Contains(CO_Btn_Manager_Next) Then
                 ' Next starts from Id 0 when the field is not numeric, while Previous starts from

@@ -68,7 +68,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Transformador
     Private Sub Initialize_Controls()
         ' The field list is keyed on the view when one exists, otherwise on the table. The name is
         ' passed without backticks.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 #End Region
 
@@ -399,7 +399,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Transformador
         Dim lstr_Name As String = sender.Name.ToString().ToLower()
 
         If (lstr_Name.Contains(CO_Btn_Manager_Search)) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf (lstr_Name.Contains(CO_Btn_Manager_Next)) Then
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text) = True, Txt_Id.Text, 0)), CO_Navigate_Next)
         ElseIf (lstr_Name.Contains(CO_Btn_Manager_Previous)) Then
@@ -472,7 +472,7 @@ Partial Public Class Frm_Cadastro_Tipo_Eq_Transformador
 
     'Não permite nenhum caracter ou espaço, somente números.
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Integer_Only(e.KeyChar, ChrW(0))
+        Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     'Função para ao pressionar a tecla, abrir o formulário de pesquisa.

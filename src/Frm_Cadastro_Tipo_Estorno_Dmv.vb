@@ -26,7 +26,7 @@ Partial Public Class Frm_Cadastro_Tipo_Estorno_Dmv
 
         ' The name is wrapped in backticks for use in queries. If Normalize_Table_Name returns
         ' "abc", the table is "`abc`" and the view is "`vw_abc`".
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' An empty view name makes the lookups below fall back to the table.
@@ -56,7 +56,7 @@ Partial Public Class Frm_Cadastro_Tipo_Estorno_Dmv
     Private Sub Initialize_Controls()
         ' Backticks are stripped here because Get_Fields_Control receives a bare name, while
         ' Search and Save get the quoted one.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
 #Region "Form Generics"
@@ -299,7 +299,7 @@ Partial Public Class Frm_Cadastro_Tipo_Estorno_Dmv
         Dim Istr_Button_Name As String = sender.Name.ToString.ToLower
 
         If Istr_Button_Name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "") 'método chamado ao pressionar F3
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "") 'método chamado ao pressionar F3
 
         ElseIf Istr_Button_Name.Contains(CO_Btn_Manager_Next) Then    'btn proximo
             ' With a non-numeric code, Next starts from 0 and Previous from 1.

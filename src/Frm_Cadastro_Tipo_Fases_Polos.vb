@@ -45,7 +45,7 @@ Partial Public Class Frm_Cadastro_Tipo_Fases_Polos
         InitializeComponent()
 
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = "`" + Falcon_Sup.Mod_Head.Normalize_Table_Name(MyBase.Name.ToString) + "`"
+        istr_Table_Name = "`" + Falcon_Sup.Mod_Head.Normalize_Table_Name(MyBase.Name) + "`"
         'Se existir a view com o mesmo nome da tabela
         istr_View_Name = "`vw_" + istr_Table_Name.Replace("`", "") + "`"
         ' The view is used for reading only. Save, delete, print, default and audit always use the
@@ -81,7 +81,7 @@ Partial Public Class Frm_Cadastro_Tipo_Fases_Polos
     ''' removed.
     ''' </summary>
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 #End Region
 
@@ -325,7 +325,7 @@ Partial Public Class Frm_Cadastro_Tipo_Fases_Polos
         Dim str_Manager_Type As String = sender.Name.ToString.ToLower
         'Clique no botão SEARCH
         If str_Manager_Type.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
             'Clique no botão NEXT
         ElseIf str_Manager_Type.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
@@ -396,7 +396,7 @@ Partial Public Class Frm_Cadastro_Tipo_Fases_Polos
 
     'Configura Somete Inteiro
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     'Controla Evento de localizar

@@ -20,7 +20,7 @@ Partial Public Class Frm_Cadastro_Tipo_Funcao_Alimentador
         Call InitializeComponent()
 
         ' Define o nome da tabele ou view de criação do formulário.
-        istr_Table_Name = "`" + Mod_Head.Normalize_Table_Name(Me.Name.ToString()) + "`"
+        istr_Table_Name = "`" + Mod_Head.Normalize_Table_Name(Me.Name) + "`"
         ' The view name is derived from the table name. If the table is `X`, the view is `vw_X`.
         ' It is cleared when no such view exists, and lookups then use the table.
         istr_View_Name = "`vw_" + istr_Table_Name.Replace("`", "") + "`"
@@ -47,7 +47,7 @@ Partial Public Class Frm_Cadastro_Tipo_Funcao_Alimentador
     Private Sub Initialize_Controls()
         ' Backticks are stripped here because Get_Fields_Control receives the bare view or table
         ' name.
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 #End Region
 
@@ -276,7 +276,7 @@ Partial Public Class Frm_Cadastro_Tipo_Funcao_Alimentador
             Call Clas_Objetos.Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
 
         ElseIf ibln_Result = 2 Then
-            If MessageBox.Show("Este registro está desativado." + Chr(13) + Chr(10) + "Deseja reativar este registro?", Clas_Main.Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+            If MessageBox.Show("Este registro está desativado." + vbCrLf + "Deseja reativar este registro?", Clas_Main.Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 If Mod_Query.Save_Reactivate(New String() {istr_Table_Name}, idbl_Id, "", "") Then
                     Call Clas_Objetos.Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
                 End If
@@ -297,7 +297,7 @@ Partial Public Class Frm_Cadastro_Tipo_Funcao_Alimentador
     Private Sub Tsp_Barra_Opcoes_Tsb_Localizar_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Anterior.Click, Tsp_Barra_Opcoes_Tsb_Localizar.Click, Tsp_Barra_Opcoes_Tsb_Primeiro.Click, Tsp_Barra_Opcoes_Tsb_Proximo.Click, Tsp_Barra_Opcoes_Tsb_Ultimo.Click
         Dim istr_Nome As String = sender.Name.ToString.ToLower()
         If istr_Nome.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_Nome.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Call Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)
         ElseIf istr_Nome.Contains(Clas_Objetos.CO_Btn_Manager_Previous) Then

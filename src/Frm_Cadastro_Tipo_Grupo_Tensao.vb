@@ -26,7 +26,7 @@ Partial Public Class Frm_Cadastro_Tipo_Grupo_Tensao
         InitializeComponent()
 
         'Define o nome da tabela no banco de dados
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         'Procura pela view com o mesmo nome da tabela.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -62,7 +62,7 @@ Partial Public Class Frm_Cadastro_Tipo_Grupo_Tensao
 
         ' Reads fields from the view when one exists, otherwise from the table. The backticks are
         ' stripped in both cases.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 
@@ -406,7 +406,7 @@ Partial Public Class Frm_Cadastro_Tipo_Grupo_Tensao
 
         If (istr_navigate.Contains(CO_Btn_Manager_Search)) Then
 
-            Call Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf (istr_navigate.Contains(CO_Btn_Manager_Next)) Then
 

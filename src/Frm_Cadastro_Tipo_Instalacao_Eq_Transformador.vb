@@ -50,7 +50,7 @@ Partial Public Class Frm_Cadastro_Tipo_Instalacao_Eq_Transformador
         ' The table name comes from the form name, wrapped in backticks, and the view name adds a
         ' vw_ prefix. For example, a normalized name abc gives `abc` and `vw_abc`. An empty view
         ' name below means "use the table".
-        istr_Table_Name = "`" + Normalize_Table_Name(Me.Name.ToString()) + "`"
+        istr_Table_Name = "`" + Normalize_Table_Name(Me.Name) + "`"
         istr_View_Name = "`vw_" + istr_Table_Name.Replace("`", "") + "`"
 
         'Verifica se a VIEW existe na estrutura
@@ -84,7 +84,7 @@ Partial Public Class Frm_Cadastro_Tipo_Instalacao_Eq_Transformador
 
         ' The view is used when it exists and the table otherwise, with backticks removed for this
         ' call.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 
@@ -596,7 +596,7 @@ Partial Public Class Frm_Cadastro_Tipo_Instalacao_Eq_Transformador
 
         If lstr_Button_Select.Contains(CO_Btn_Manager_Search) Then
 
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf lstr_Button_Select.Contains(CO_Btn_Manager_Next) Then
 

@@ -35,7 +35,7 @@ Partial Public Class Frm_Cadastro_Tipo_Isolacao_Barramento
         InitializeComponent()
         ' The table name comes from the form name and is quoted in backticks. The view name is the
         ' same name prefixed with vw_, so `abc` gives `vw_abc`.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
 
@@ -73,7 +73,7 @@ Partial Public Class Frm_Cadastro_Tipo_Isolacao_Barramento
     Private Sub Initialize_Controls()
 
         ' Backticks are stripped here, unlike the names passed to Search, Save and Exclude.
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 
@@ -444,7 +444,7 @@ Partial Public Class Frm_Cadastro_Tipo_Isolacao_Barramento
                                                                "",
                                                                Nothing,
                                                                "",
-                                                               0,
+                                                               SS_All,
                                                                False,
                                                                False,
                                                                False,
@@ -517,7 +517,7 @@ Partial Public Class Frm_Cadastro_Tipo_Isolacao_Barramento
 
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
 
-        Call Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, Chr(0))
+        Call Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
 
     End Sub
 

@@ -50,7 +50,7 @@ Partial Public Class Frm_Cadastro_Tipo_Item_Projeto
         InitializeComponent()
         ' Table name is wrapped in backticks, and the view name is derived from it. For a
         ' normalized name x this gives "`x`" and "`vw_x`".
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' An empty view name makes the search and the field mapping fall back to the table.
@@ -82,7 +82,7 @@ Partial Public Class Frm_Cadastro_Tipo_Item_Projeto
 
     Private Sub Initialize_Controls()
 
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False) 'Pega todos os controles e suas propriedades
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False) 'Pega todos os controles e suas propriedades
 
     End Sub
 
@@ -462,7 +462,7 @@ Partial Public Class Frm_Cadastro_Tipo_Item_Projeto
         '=========================================> Localizar
         If ObjectName.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
 
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
             '=========================================> Próximo
         ElseIf ObjectName.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then

@@ -57,7 +57,7 @@ Partial Public Class Frm_Cadastro_Tipo_Lampada
         Me.InitializeComponent()
 
         '-- Inicializado o nome da tabela e da view.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with "vw_" in front, inside backticks, e.g. `abc` gives
         ' `vw_abc`. It is emptied below when no such view exists.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -100,7 +100,7 @@ Partial Public Class Frm_Cadastro_Tipo_Lampada
     Private Sub Initialize_Controls()
 
         '-- Inicializando os Objetos da Busca.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), SS_All, "", False)
 
     End Sub
 
@@ -471,7 +471,7 @@ Partial Public Class Frm_Cadastro_Tipo_Lampada
         If lstr_Name_Button.Contains(CO_Btn_Manager_Search) Then
             '-- Chamando o objeto de busca prarametrizada no formulário de lista de pesquisa
 
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf lstr_Name_Button.Contains(CO_Btn_Manager_Next) Then
             '-- Próximo

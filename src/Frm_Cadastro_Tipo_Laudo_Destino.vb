@@ -29,7 +29,7 @@ Partial Public Class Frm_Cadastro_Tipo_Laudo_Destino
         InitializeComponent()
         ' The table name is derived from the form name and quoted in backticks. The view name
         ' strips those quotes, prefixes "vw_" and re-quotes: `t` becomes `vw_t`.
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name means "use the table". Every reader picks the table when it is blank.
         If Not Mod_Structure_Table.Valid_Table_Exists(istr_View_Name, "") Then
@@ -55,7 +55,7 @@ Partial Public Class Frm_Cadastro_Tipo_Laudo_Destino
     Private Sub Initialize_Controls()
         ' The field list is built from the view when one exists, else from the table, with
         ' backticks removed.
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
 #End Region
@@ -341,7 +341,7 @@ Partial Public Class Frm_Cadastro_Tipo_Laudo_Destino
         ' a button changes which branch it takes.
         Dim IStr_Name_Button As String = sender.Name.ToString.ToLower
         If IStr_Name_Button.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf IStr_Name_Button.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric Id starts Next from 0 and Previous from 1.
             Call Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)

@@ -31,7 +31,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Compensador_Reativo
 
         ' Both names are quoted with backticks. A normalized name abc gives `abc` for the table
         ' and `vw_abc` for the view.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`" & "vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         '''Verifica se existe a view, se não existir deixa em branco a falcon_view
@@ -77,7 +77,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Compensador_Reativo
     Private Sub Initialize_Controls()
         ' The view is preferred over the table, and backticks are stripped because this call takes
         ' the bare name.
-        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(CType(Me, System.Windows.Forms.Control), IIf(istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     #Region "Rotina de Load e Close do Form"
@@ -390,7 +390,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Compensador_Reativo
         Dim Pesquisar As String = sender.Name.ToString.ToLower
 
         If Pesquisar.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Pesquisar.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' If the Id is not numeric, Next starts from 0 and Previous starts from 1.
             Call Localizar(IIf(IsNumeric(Txt_Id.Text) = True, Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

@@ -59,7 +59,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna
         InitializeComponent()
 
         ' Seguindo a padronização sempre os nomes das tabelas estarão com o nome do formulário, logo, colocamos com crase nela
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' This strips the backticks from the table name and adds the prefix. For example, a table
         ' `abc` gives the view name `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -99,7 +99,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna
         ' stripped here, while Localizar passes the quoted name.
         ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, _
                                                                          istr_Table_Name.Replace("`", ""), _
-                                                                         istr_View_Name.Replace("`", "")), 0, "", False)
+                                                                         istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     '========================================================================================================================================================================
@@ -418,7 +418,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna
         If ln_Result = 1 Then
             Call Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
         ElseIf ln_Result = 2 Then
-            If MessageBox.Show("Este registro está desativado." + Chr(13) + Chr(10) + _
+            If MessageBox.Show("Este registro está desativado." + vbCrLf + _
                                "Deseja reativar este registro?", _
                                Default_MessageBox_System,
                                MessageBoxButtons.YesNo, _
@@ -453,7 +453,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna
         If lstr_Text_Btn.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
             Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, _
                                      istr_Table_Name, _
-                                     istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+                                     istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_Text_Btn.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), _
                       Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
@@ -512,7 +512,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna
                 '== Somente localiza se o usuário digitou um código diferente do já carregado
                 If idbl_Ctrl_Ids <> Convert.ToDouble(sender.text) Then Localizar(Convert.ToDouble(sender.Text))
             Else
-                If sender.Text.ToString.Trim.Length = 0 Then sender.Text = CType(0, String)
+                If sender.Text.ToString.Trim.Length = 0 Then sender.Text = "0"
             End If
         End If
         '==

@@ -49,7 +49,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna_Transformador
         ' Adicione qualquer inicialização depois da chamada InitializeComponent().
 
         '"Normaliza" o nome da tabela, caso já tenha as aspas inversas nas extremidades, não irá adicionar
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         'construindo o nome da View
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' When the view does not exist, its name is emptied, and both the field loading and
@@ -89,7 +89,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna_Transformador
     ''' </summary>
     Private Sub Initialize_Controls()
         ' Carrega em memória os campos da tabela em forma de controles 
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
 #End Region
@@ -437,7 +437,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Interna_Transformador
         '*
         If lstr_OriginNavigator.Contains(CO_Btn_Manager_Search) Then
             '** Chama o form de localização
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf lstr_OriginNavigator.Contains(CO_Btn_Manager_Next) Then
             '** Localiza o próximo registro a partir do Id passado */

@@ -35,7 +35,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         '-------------------------------------------------------------------------------------------------
         'Instanciando o Nome da Tabela
         '-------------------------------------------------------------------------------------------------
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is derived from the table name with its backticks removed. For example,
         ' `tipo` gives `vw_tipo`. When that view does not exist, the name is emptied and lookups
         ' fall back to the table.
@@ -76,7 +76,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         ' Runs on the UI thread, called from the constructor. It uses the view when one
         ' exists and otherwise the table, both without backticks. Localizar passes whatever this
         ' array holds at the time of its call.
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 #End Region
 
@@ -355,7 +355,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         Falcon_Dic.Clas_Objetos.Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Novo.Text, True)
         ' The caption is read after the rule call above, so it reflects the state that call left.
         ' The ampersand is stripped and the text lowercased before the comparison.
-        If (CType(sender, Object).Text.ToString().ToLower.Replace("&", "") <> Falcon_Dic.Clas_Objetos.CO_Rule_New) Then
+        If (sender.Text.ToString().ToLower.Replace("&", "") <> Falcon_Dic.Clas_Objetos.CO_Rule_New) Then
             If Txt_Sigla.Enabled Then
                 Txt_Sigla.Focus()
             End If
@@ -410,12 +410,12 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         'Gerenciador de Navegação dos ToolBar Localizar, Anterior, Proximo e Ultimo. Optei por um único static para reduzir a Qtidade de Linhas de Códigos. 
         'Só implemendo em pontos estátigo e alteração do Código. 
         '-------------------------------------------------------------------------------------------------
-        Dim istr_Btn_Name As String = CType(sender, Object).Name.ToString().ToLower()
+        Dim istr_Btn_Name As String = sender.Name.ToString().ToLower()
         ' The button is chosen by a substring of its lowercased Name, in this order. Renaming a
         ' button breaks the routing unless the name still contains its constant.
         If istr_Btn_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
             Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, _
-                                              Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+                                              Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_Btn_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric code starts Next from 0.
             Me.Localizar(CType(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Double), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
@@ -424,9 +424,9 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
             Me.Localizar(CType(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 1), Double), Falcon_Dic.Clas_Objetos.CO_Navigate_Previous)
         ElseIf istr_Btn_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_First) Then
             ' Id 0 is passed here and in Last. The navigate type selects the record.
-            Me.Localizar(CType(0, Double), Falcon_Dic.Clas_Objetos.CO_Navigate_First)
+            Me.Localizar(0, Falcon_Dic.Clas_Objetos.CO_Navigate_First)
         ElseIf istr_Btn_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Last) Then
-            Me.Localizar(CType(0, Double), Falcon_Dic.Clas_Objetos.CO_Navigate_Last)
+            Me.Localizar(0, Falcon_Dic.Clas_Objetos.CO_Navigate_Last)
         End If
         istr_Btn_Name = Nothing
     End Sub
@@ -478,16 +478,16 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         '-------------------------------------------------------------------------------------------------
         If ibln_control_search Then
             ' Non-numeric text is treated as 0, so it never triggers a lookup.
-            If IIf(IsNumeric(CType(sender, Object).Text), CType(sender, Object).Text, 0) > 0 Then
+            If IIf(IsNumeric(sender.Text), sender.Text, 0) > 0 Then
                 ' Searches only when the code differs from the one recorded on GotFocus or after
                 ' the last lookup. Tabbing through an unchanged code does not reload the record.
-                If idbl_Ctrl_Ids <> System.Convert.ToDouble(CType(sender, Object).text) Then
-                    Localizar(CType(sender, Object).Text, "")
+                If idbl_Ctrl_Ids <> System.Convert.ToDouble(sender.text) Then
+                    Localizar(sender.Text, "")
                 End If
             Else
-                If (CType(sender, Object).Text.ToString.Trim.Length = 0) Then
+                If (sender.Text.ToString.Trim.Length = 0) Then
                     ' An empty code is reset to "0". Other non-positive text is left as typed.
-                    CType(sender, Object).Text = "0"
+                    sender.Text = "0"
                 End If
             End If
         End If
@@ -498,10 +498,10 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         'SendKeys - Physical Movement in Txt_Id Control
         '-------------------------------------------------------------------------------------------------
         If ibln_control_search Then
-            CType(sender, Object).SelectAll()
+            sender.SelectAll()
             ' Records the code present on entry. Non-numeric text counts as 0, so any positive
             ' code typed afterwards is looked up on exit.
-            idbl_Ctrl_Ids = IIf(IsNumeric(CType(sender, Object).Text), CType(sender, Object).Text, 0)
+            idbl_Ctrl_Ids = IIf(IsNumeric(sender.Text), sender.Text, 0)
         End If
     End Sub
 
@@ -532,7 +532,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         '-------------------------------------------------------------------------------------------------
         If ibln_control_search Then
             ' Skipped while a lookup fills the fields, so text loaded by code is not selected.
-            CType(sender, Object).SelectAll()
+            sender.SelectAll()
         End If
     End Sub
 
@@ -542,7 +542,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
         '-------------------------------------------------------------------------------------------------
         If ibln_control_search Then
             ' Skipped during lookups, so loaded descriptions are shown exactly as stored.
-            CType(sender, Object).Text = Falcon_Sup.Mod_Head.Get_First_ToUpper(CType(sender, Object).Text.ToString(), False)
+            sender.Text = Falcon_Sup.Mod_Head.Get_First_ToUpper(sender.Text.ToString(), False)
         End If
     End Sub
 
@@ -577,7 +577,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Regulador
                 If Txt_Id.Enabled Then
                     ' No record found: the code is reset to 0 and Txt_Id receives focus, but only
                     ' when it is editable.
-                    Txt_Id.Text = CType(0, String)
+                    Txt_Id.Text = "0"
                     Txt_Id.Focus()
                 End If
             End If

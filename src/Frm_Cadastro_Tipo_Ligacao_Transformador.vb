@@ -31,7 +31,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Transformador
         '-----------------------------------------------------------------------------------------------------------------------------------------
         ' Alimenta variaveis para uso normal
         '-----------------------------------------------------------------------------------------------------------------------------------------
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is derived from the table name: "`abc`" gives "`vw_abc`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name makes field mapping and Search fall back to the table.
@@ -61,7 +61,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Transformador
     Private Sub Initialize_Controls()
 
         ' Backticks are removed here, and the view is used in place of the table when it exists.
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
     Private Sub Frm_Cadastro_Tipo_Ligacao_Transformador_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -384,7 +384,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Transformador
         ' button changes which branch runs.
         Dim Str_Name_Button As String = sender.Name.ToString.ToLower
         If Str_Name_Button.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Str_Name_Button.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)
         ElseIf Str_Name_Button.Contains(Clas_Objetos.CO_Btn_Manager_Previous) Then

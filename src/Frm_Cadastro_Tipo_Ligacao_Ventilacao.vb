@@ -32,7 +32,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Ventilacao
         Me.InitializeComponent()
         ' The table name comes from the form's own Name, so renaming the form changes which table
         ' is read and written. Backticks quote it for the SQL that uses it.
-        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view is named "vw_" plus the bare table name. It is cleared when the view does not
         ' exist, so reads fall back to the table.
         Me.istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -58,7 +58,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Ventilacao
     End Sub
 
     Private Sub Initialize_Controls()
-        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CType(IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), String), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, CType(IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), String), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Ligacao_Ventilacao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -315,7 +315,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ligacao_Ventilacao
         ' name, so renaming these buttons changes which branch runs.
         Dim str_Button_Name As String = sender.Name.ToString.ToLower
         If str_Button_Name.Contains(CO_Btn_Manager_Search) Then
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Button_Name.Contains(CO_Btn_Manager_Next) Then
             Call Localizar(CType(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0), Double), CO_Navigate_Next)
         ElseIf str_Button_Name.Contains(CO_Btn_Manager_Previous) Then

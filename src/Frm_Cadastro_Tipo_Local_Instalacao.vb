@@ -19,7 +19,7 @@ Partial Public Class Frm_Cadastro_Tipo_Local_Instalacao
         ' The form name, normalised, gives the table name wrapped in backticks. The view name is
         ' that same name with the backticks stripped, a "vw_" prefix added, and the backticks put
         ' back: `abc` gives `vw_abc`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' When no such view exists, the view name is emptied. Every lookup then falls back to the
         ' table.
@@ -45,7 +45,7 @@ Partial Public Class Frm_Cadastro_Tipo_Local_Instalacao
     End Sub
     Private Sub Initialize_Controls()
         ' Backticks are stripped here, and the view is preferred over the table when it exists.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     Private Sub Frm_Cadastro_Tipo_Local_Instalacao_Load(sender As Object, e As EventArgs) Handles Me.Load
         If IsNothing(Me.Owner) = False Then
@@ -306,7 +306,7 @@ Partial Public Class Frm_Cadastro_Tipo_Local_Instalacao
         ' contains. The first matching branch wins, so the order of the tests matters.
         Dim Btn_Search_Name As String = sender.Name().ToString().ToLower
         If Btn_Search_Name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Btn_Search_Name.Contains(CO_Btn_Manager_Next) Then
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text) = True, Txt_Id.Text, 0)),
                       CO_Navigate_Next)
@@ -407,7 +407,7 @@ Partial Public Class Frm_Cadastro_Tipo_Local_Instalacao
                 ' When nothing is found, the code is reset to 0 and refocused, but only if the
                 ' field is editable.
                 If Txt_Id.Enabled Then
-                    Txt_Id.Text = CType(0, String)
+                    Txt_Id.Text = "0"
                     Txt_Id.Focus()
                 End If
             End If

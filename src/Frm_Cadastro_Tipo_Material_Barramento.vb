@@ -14,7 +14,7 @@ Partial Public Class Frm_Cadastro_Tipo_Material_Barramento
 
         'Adicione qualquer inicialização após a chamada InitializeComponent().
         'Inicializa identificação da tabela padrão
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with a "vw_" prefix, still in backticks. For example,
         ' `abc` becomes `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -44,7 +44,7 @@ Partial Public Class Frm_Cadastro_Tipo_Material_Barramento
 
     Private Sub Initialize_Controls()
         ICtrl_Fields_Control_Search = _
-            Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+            Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
 #Region "New Load"
@@ -352,7 +352,7 @@ Partial Public Class Frm_Cadastro_Tipo_Material_Barramento
         ' The tests run in order and the first match wins, so a constant that is contained in
         ' another button's lowercased name would send that button here.
         If strNameSender.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf strNameSender.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric Id becomes 0 for Next but 1 for Previous.
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

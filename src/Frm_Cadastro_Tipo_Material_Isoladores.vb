@@ -26,7 +26,7 @@ Partial Public Class Frm_Cadastro_Tipo_Material_Isoladores
     Public Sub New(Optional ByVal Parameters_Forms As Falcon_Dic.Clas_Forms.Call_Forms = Nothing)
         InitializeComponent()
         'Nome da tabela para o formulário
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the table name, e.g. `abc` gives `vw_abc`; searches use the
         ' view when it exists.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`" 'poderá ser criado uma view para ser apresentada no form de localização (find) baseada na tabela principal do form
@@ -50,7 +50,7 @@ Partial Public Class Frm_Cadastro_Tipo_Material_Isoladores
         Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     Private Sub Frm_Cadastro_Tipo_Material_Isoladores_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Not IsNothing(Me.Owner) Then
@@ -278,7 +278,7 @@ Partial Public Class Frm_Cadastro_Tipo_Material_Isoladores
             Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
         ElseIf ithError = 2 Then 'Verificando se o registro já existe e está desativo. Estando, questiona-se sua reativação
             ' The default button is No, so pressing Enter does not reactivate the record.
-            If MessageBox.Show("Este registro está desativado." & Chr(13) & Chr(10) & "Deseja reativar este registro?", Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+            If MessageBox.Show("Este registro está desativado." & vbCrLf & "Deseja reativar este registro?", Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 If Save_Reactivate({istr_Table_Name}, idblId, "", "") Then
                     Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
                 End If
@@ -298,7 +298,7 @@ Partial Public Class Frm_Cadastro_Tipo_Material_Isoladores
     Private Sub Tsp_Barra_Opcoes_Tsb_Localizar_Click(sender As System.Object, e As System.EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Localizar.Click, Tsp_Barra_Opcoes_Tsb_Primeiro.Click, Tsp_Barra_Opcoes_Tsb_Anterior.Click, Tsp_Barra_Opcoes_Tsb_Proximo.Click, Tsp_Barra_Opcoes_Tsb_Ultimo.Click
         Dim str_btn As String = sender.Name.ToString.ToLower
         If str_btn.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_btn.Contains(CO_Btn_Manager_Next) Then
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)
         ElseIf str_btn.Contains(CO_Btn_Manager_Previous) Then

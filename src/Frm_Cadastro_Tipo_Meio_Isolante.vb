@@ -48,7 +48,7 @@ Partial Public Class Frm_Cadastro_Tipo_Meio_Isolante
         ' Esta chamada é exigida pelo designer.
         InitializeComponent()
 
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' An empty view name means "no view". Initialize_Controls and Localizar both check
@@ -79,7 +79,7 @@ Partial Public Class Frm_Cadastro_Tipo_Meio_Isolante
 
     Private Sub Initialize_Controls()
 
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 
@@ -441,7 +441,7 @@ Partial Public Class Frm_Cadastro_Tipo_Meio_Isolante
         Dim strName_Button As String = sender.Name.ToString.ToLower
 
         If strName_Button.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf strName_Button.Contains(CO_Btn_Manager_Next) Then
             ' If the code is not numeric, Next starts from 0 and Previous starts from 1.
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)

@@ -32,7 +32,7 @@ Partial Public Class Frm_Cadastro_Tipo_Motivo_Movimento
 
       ' The table name comes from the form's own name and is wrapped in backticks. For example, if
       ' Normalize_Table_Name returns "abc", the table is "`abc`" and the view is "`vw_abc`".
-      istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+      istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
       istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
       ' An empty view name makes Initialize_Controls and Localizar fall back to the table.
@@ -57,7 +57,7 @@ Partial Public Class Frm_Cadastro_Tipo_Motivo_Movimento
    End Sub
 
    Private Sub Initialize_Controls()
-      ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+      ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
    End Sub
 
    Private Sub Frm_Cadastro_Tipo_Motivo_Movimento_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -335,7 +335,7 @@ Partial Public Class Frm_Cadastro_Tipo_Motivo_Movimento
       ' any of these five buttons silently stops its action.
       Dim str_Name_Clicked As String = sender.Name.ToString.ToLower
       If str_Name_Clicked.Contains(CO_Btn_Manager_Search) Then
-         Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+         Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
       ElseIf str_Name_Clicked.Contains(CO_Btn_Manager_Next) Then
          Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)
       ElseIf str_Name_Clicked.Contains(CO_Btn_Manager_Previous) Then
@@ -395,7 +395,7 @@ Partial Public Class Frm_Cadastro_Tipo_Motivo_Movimento
 
    Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress
       ' Restricts typing to digits, which keeps the IsNumeric checks on Txt_Id meaningful.
-      Integer_Only(e.KeyChar, ChrW(0))
+      Integer_Only(e.KeyChar, ControlChars.NullChar)
    End Sub
 
    Private Sub Txt_Id_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id.KeyDown

@@ -17,7 +17,7 @@ Partial Public Class Frm_Cadastro_Tipo_Natureza_Segmento
         InitializeComponent()
         ' The table name is quoted with backticks. If the normalized name were abc, the table
         ' would be `abc` and the view name `vw_abc`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' When the view does not exist, the name is cleared. Every reader then falls back to the
         ' table, both here and in Localizar.
@@ -43,7 +43,7 @@ Partial Public Class Frm_Cadastro_Tipo_Natureza_Segmento
     End Sub
 
     Private Sub Initialize_Controls()
-        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length() = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length() = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Natureza_Segmento_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -283,7 +283,7 @@ Partial Public Class Frm_Cadastro_Tipo_Natureza_Segmento
             ' The first matching test wins, so the order matters if one constant also occurs in
             ' another button's name.
             If .Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-                Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+                Call Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
             ElseIf .Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
                 Call Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)
             ElseIf .Contains(Clas_Objetos.CO_Btn_Manager_Previous) Then

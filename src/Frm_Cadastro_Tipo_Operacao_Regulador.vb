@@ -42,7 +42,7 @@ Partial Public Class Frm_Cadastro_Tipo_Operacao_Regulador
         InitializeComponent()
 
         'nome da Tabela
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
 
         'Identifica se possui tabela sql de suporte, visão
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -77,7 +77,7 @@ Partial Public Class Frm_Cadastro_Tipo_Operacao_Regulador
     ' Inicializa os Controles
     Private Sub Initialize_Controls()
         'retorna os objetos que são utilizados para leitura
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     'carrega formulário
@@ -367,7 +367,7 @@ Partial Public Class Frm_Cadastro_Tipo_Operacao_Regulador
 
         If cls_sender.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
             ' The search window is limited to the same owner criterion as this form.
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf cls_sender.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)
         ElseIf cls_sender.Contains(Clas_Objetos.CO_Btn_Manager_Previous) Then

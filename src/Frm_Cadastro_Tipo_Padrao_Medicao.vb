@@ -42,7 +42,7 @@ Partial Public Class  Frm_Cadastro_Tipo_Padrao_Medicao
         '-----------------------------------------------------------------------------
         '-- Atribui o nome da tabela do Form.
         '-----------------------------------------------------------------------------
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the table name, e.g. "`abc`" becomes "`vw_abc`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`" 
         ' When no such view exists the name is cleared, and both the field list and Search fall
@@ -71,7 +71,7 @@ Partial Public Class  Frm_Cadastro_Tipo_Padrao_Medicao
     Private Sub Initialize_Controls()
         ' The view is used when one exists, otherwise the table. Backticks are removed because
         ' this call takes the bare name.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Padrao_Medicao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -310,7 +310,7 @@ Partial Public Class  Frm_Cadastro_Tipo_Padrao_Medicao
         Dim strBtn_Name As String = sender.Name.ToString.ToLower
 
         If strBtn_Name.Contains(CO_Btn_Manager_Search) Then
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf strBtn_Name.Contains(CO_Btn_Manager_Next) Then
             Call Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)
@@ -424,7 +424,7 @@ Partial Public Class  Frm_Cadastro_Tipo_Padrao_Medicao
                 idbl_Ctrl_Ids = CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
             ElseIf intResult_Search = 0 Then
                 If Txt_Id.Enabled Then
-                    Txt_Id.Text = CStr(0)
+                    Txt_Id.Text = "0"
                     Txt_Id.Focus()
                 End If
             End If

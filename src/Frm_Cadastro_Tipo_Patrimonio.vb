@@ -46,7 +46,7 @@ Partial Public Class Frm_Cadastro_Tipo_Patrimonio
         InitializeComponent()
 
         ' Define a tabela e view
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' Wraps the bare table name in backticks with a "vw_" prefix, e.g. `abc` gives `vw_abc`.
         ' It is cleared below when no such view exists.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -97,7 +97,7 @@ Partial Public Class Frm_Cadastro_Tipo_Patrimonio
 
         ' Monta os objetos da pesquisa
         ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me,
-                                                                      IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+                                                                      IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 
@@ -483,7 +483,7 @@ Partial Public Class Frm_Cadastro_Tipo_Patrimonio
         If lstr_Obj_Name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
 
             ' Inicia a pesquisa
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
             ' Caso tenha clicado no botão próximo registro
         ElseIf lstr_Obj_Name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then

@@ -42,7 +42,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Causas
         ' The table name comes from the form's Name and is wrapped in backticks. The view name is
         ' "vw_" plus the same name. For example, if Normalize_Table_Name returns "abc", the table
         ' is `abc` and the view is `vw_abc`.
-        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        Me.istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         Me.istr_View_Name = "`vw_" & Me.istr_Table_Name.Replace("`", "") & "`"
 
         ' With no view, Initialize_Controls and Localizar read from the table instead.
@@ -70,7 +70,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Causas
 
     End Sub
     Private Sub Initialize_Controls()
-        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name.Replace("`", ""), Me.istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Pnt_Causas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -343,7 +343,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Causas
         Dim istr_name As String = sender.Name.ToString.ToLower
 
         If istr_name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_name.Contains(CO_Btn_Manager_Next) Then
             ' For Next a non-numeric Id counts as 0, and for Previous it counts as 1.
             Me.Localizar(Convert.ToDouble(IIf(IsNumeric(Me.Txt_Id.Text), Me.Txt_Id.Text, 0)), CO_Navigate_Next)

@@ -40,7 +40,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Mov_Clas
         Call InitializeComponent()
         ' The table name is wrapped in backticks here, so anything that needs the bare name must
         ' strip them, as the view name and field lookup do.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the bare table name, so "`abc`" gives "`vw_abc`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name means no view exists, and searches and the field list then use the
@@ -65,7 +65,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Mov_Clas
     Private Sub Initialize_Controls()
         ' The field list comes from the view when there is one, otherwise from the table, with
         ' backticks removed.
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Pnt_Mov_Clas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -301,7 +301,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Mov_Clas
         Dim ibtnName As String = sender.Name.ToString.ToLower
 
         If ibtnName.Contains(CO_Btn_Manager_Search) Then
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf ibtnName.Contains(CO_Btn_Manager_Next) Then
             Call Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)
         ElseIf ibtnName.Contains(CO_Btn_Manager_Previous) Then

@@ -54,7 +54,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Movimento
 
         'Inicialziação netidade.
         'Tabela de origem(nome do objeto).
-        istr_Table_Name = "`" + Mod_Head.Normalize_Table_Name(Me.Name.ToString) + "`"
+        istr_Table_Name = "`" + Mod_Head.Normalize_Table_Name(Me.Name) + "`"
         'Criação do nome da view.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         'Valdia a existência da view associada o diária já é garantida a camada de abstração.
@@ -91,7 +91,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Movimento
     ''' </summary>
     Private Sub Initialize_Controls()
         ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0,
-                                                                      istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+                                                                      istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     ''' <summary>
@@ -545,7 +545,7 @@ Partial Public Class Frm_Cadastro_Tipo_Pnt_Movimento
         Dim str_Btn_Action_Reference As String = sender.Name.ToString.ToLower
         If str_Btn_Action_Reference.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
             'Busca.
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Btn_Action_Reference.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             'Próximo.
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)

@@ -39,7 +39,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ponto_Notavel
         InitializeComponent()
 
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' Example: a table name of `abc` gives a view name of `vw_abc`. The backticks are stripped
         ' first so they are not doubled inside the new name.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -72,7 +72,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ponto_Notavel
 
     Private Sub Initialize_Controls()
         ' Backticks are stripped here, while Localizar passes the quoted name to Search.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Ponto_Notavel_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -365,7 +365,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ponto_Notavel
         Dim lstr_button_name As String = sender.Name.ToString.ToLower
 
         If lstr_button_name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_button_name.Contains(CO_Btn_Manager_Next) Then
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)
         ElseIf lstr_button_name.Contains(CO_Btn_Manager_Previous) Then
@@ -452,7 +452,7 @@ Partial Public Class Frm_Cadastro_Tipo_Ponto_Notavel
 
     Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress
         ' Filters keystrokes so only integer input reaches the Id field.
-        Integer_Only(e.KeyChar, ChrW(0))
+        Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id.KeyDown

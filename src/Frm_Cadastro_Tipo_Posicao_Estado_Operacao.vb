@@ -29,7 +29,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Estado_Operacao
 
         InitializeComponent()
 
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
 
         ' The view name is built from the table name, so a table `abc` gives `vw_abc`; it is
         ' cleared when no such view exists, and lookups then fall back to the table.
@@ -70,7 +70,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Estado_Operacao
 
         ' The field list comes from the view when one exists, otherwise from the table, always
         ' without backticks.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 
@@ -374,7 +374,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Estado_Operacao
         Dim Button_Name As String = sender.Name.ToString.ToLower
 
         If Button_Name.Contains(CO_Btn_Manager_Search) Then
-            Call Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf Button_Name.Contains(CO_Btn_Manager_Next) Then
             Call Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)
@@ -397,7 +397,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Estado_Operacao
 
     Private Sub Tsp_Barra_Opcoes_Tsb_Imprimir_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Imprimir.Click
 
-        Call Print_Cadastro_Falcon_Tipo_Modelo(Me, Mod_Head.Normalize_Table_Name(Me.Name.ToString), 1)
+        Call Print_Cadastro_Falcon_Tipo_Modelo(Me, Mod_Head.Normalize_Table_Name(Me.Name), 1)
 
     End Sub
 
@@ -414,7 +414,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Estado_Operacao
 
     Private Sub Sts_Barra_Situacao_DoubleClick(sender As Object, e As EventArgs) Handles Sts_Barra_Situacao.DoubleClick
 
-        Call Mod_Head.Visualize_Audit(Me, Mod_Head.Normalize_Table_Name(Me.Name.ToString), IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
+        Call Mod_Head.Visualize_Audit(Me, Mod_Head.Normalize_Table_Name(Me.Name), IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
 
     End Sub
 

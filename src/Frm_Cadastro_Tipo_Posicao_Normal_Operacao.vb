@@ -33,7 +33,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Normal_Operacao
 
         ' The table name comes from the form's Name and is wrapped in backticks. For a normalized
         ' name X, the table is `X` and the view is `vw_X`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' With no view, istr_View_Name stays empty, and every later lookup falls back to the table
         ' name.
@@ -58,7 +58,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Normal_Operacao
     Private Sub Initialize_Controls()
         ' Backticks are stripped because Get_Fields_Control takes the bare name. The view is used
         ' when it exists.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Posicao_Normal_Operacao_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -313,7 +313,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Normal_Operacao
         ' Dispatch depends on the lower-cased button Name containing each constant. Renaming a
         ' navigation button changes which branch runs.
         If str_sender_name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_sender_name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric Id counts as 0 for Next, so navigation starts from the beginning.
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)
@@ -375,7 +375,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posicao_Normal_Operacao
     End Sub
 
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Integer_Only(e.KeyChar, ChrW(0))
+        Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Txt_Id.KeyDown

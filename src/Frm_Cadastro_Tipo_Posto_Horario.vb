@@ -19,7 +19,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posto_Horario
         InitializeComponent()
         ' The table name comes from the form's own Name, so renaming the form changes which table
         ' it reads and writes. It is kept wrapped in backticks for use in SQL.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the bare table name with a "vw_" prefix. For example, a table of
         ' `tipo_posto_horario` gives `vw_tipo_posto_horario`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -47,7 +47,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posto_Horario
 
     Private Sub Initialize_Controls()
         ' Get_Fields_Control is given the bare name, so the backticks are stripped here.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Posto_Horario_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -301,7 +301,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posto_Horario
         ' button silently disconnects it.
         Dim Name_Control As String = sender.Name.ToString.ToLower()
         If Name_Control.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Name_Control.Contains(CO_Btn_Manager_Next) Then
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)
         ElseIf Name_Control.Contains(CO_Btn_Manager_Previous) Then

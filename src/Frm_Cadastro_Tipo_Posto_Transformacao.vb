@@ -24,7 +24,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posto_Transformacao
         InitializeComponent()
 
         ' Adicione qualquer inicialização depois da chamada InitializeComponent().
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`" '--> Tabela
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`" '--> Tabela
         ' The view name comes from the table name, for example "`t`" becomes "`vw_t`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`" '--> View
         ' An empty view name makes searches and the field list use the table instead.
@@ -56,7 +56,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posto_Transformacao
     Private Sub Initialize_Controls()
 
         ' The field lookup takes the name without backticks, while Localizar passes it with them.
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
     End Sub
 
@@ -423,7 +423,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posto_Transformacao
         Dim str_Bnt_Name As String = sender.Name.ToString.ToLower
         If str_Bnt_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
 
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf str_Bnt_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             ' Next starts from 0 when the code is not numeric.
@@ -517,7 +517,7 @@ Partial Public Class Frm_Cadastro_Tipo_Posto_Transformacao
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
 
         ' Passes each typed character to Integer_Only.
-        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
 
     End Sub
 

@@ -44,7 +44,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Aparente
         InitializeComponent()
 
         'Prepara o nome da tabela pertinente ao formulário
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
 
         'Prepara o nome da view
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -84,7 +84,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Aparente
     Private Sub Initialize_Controls()
 
         'Levanta os controles que devem ser controlados via procedimento
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
         'Seta parmteros da tabela que são de formatação
         Set_Format_Field_Decimal(Me, istr_Table_Name)
@@ -337,7 +337,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Aparente
         If str_Name.Contains(CO_Btn_Manager_Search) Then
 
             'Chama o formulário de pesquisa
-            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf str_Name.Contains(CO_Btn_Manager_Next) Then
             Call Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)
@@ -407,7 +407,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Aparente
     End Sub
 
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Integer_Only(e.KeyChar, Chr(0))
+        Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Txt_Id.KeyDown
@@ -484,7 +484,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Aparente
                 idbl_Ctrl_Ids = Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
             ElseIf int_Execute = 0 Then
                 If Txt_Id.Enabled Then
-                    Txt_Id.Text = CStr(0)
+                    Txt_Id.Text = "0"
                     Txt_Id.Focus()
                 End If
             End If

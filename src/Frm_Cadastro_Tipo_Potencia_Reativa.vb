@@ -35,7 +35,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Reativa
         InitializeComponent()
 
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name without backticks, prefixed with "vw_" and quoted again,
         ' so a table `x` gives `vw_x`. It is cleared when no such view exists, and every later
         ' choice between view and table tests for that empty name.
@@ -64,7 +64,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Reativa
 
     Private Sub Initialize_Controls()
         ' Carregar o mecanismo de busca
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, CStr(IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", ""))), SS_All, "", False)
 
         ' Formatar para monetário os controles desta tela
         Clas_Objetos.Set_Format_Field_Decimal(Me, istr_Table_Name)
@@ -330,7 +330,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Reativa
         Dim istr_Acao As String = sender.Name.ToString.ToLower
 
         If istr_Acao.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_Acao.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)
         ElseIf istr_Acao.Contains(Clas_Objetos.CO_Btn_Manager_Previous) Then
@@ -406,7 +406,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Reativa
     End Sub
 
     Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id.KeyDown

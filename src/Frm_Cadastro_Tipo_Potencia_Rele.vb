@@ -30,7 +30,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Rele
         InitializeComponent()
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
         ' Defini o Nome da Tabela com o mesmo do formulário
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' Defini o Nome da View com o mesmo do formulário
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' Verifica se esta View foi criada
@@ -58,7 +58,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Rele
     Private Sub Initialize_Controls()
         ' The view is preferred when it exists; backticks are stripped because the name is passed
         ' here bare.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
         Set_Format_Field_Decimal(Me, istr_Table_Name)
     End Sub
 
@@ -322,7 +322,7 @@ Partial Public Class Frm_Cadastro_Tipo_Potencia_Rele
     Private Sub Tsp_Barra_Opcoes_Tsb_Localizar_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Localizar.Click, Tsp_Barra_Opcoes_Tsb_Anterior.Click, Tsp_Barra_Opcoes_Tsb_Primeiro.Click, Tsp_Barra_Opcoes_Tsb_Proximo.Click, Tsp_Barra_Opcoes_Tsb_Ultimo.Click
         Dim str_Nome_Botao As String = sender.Name.ToString.ToLower
         If str_Nome_Botao.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_Nome_Botao.Contains(CO_Btn_Manager_Next) Then
             Me.Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)
         ElseIf str_Nome_Botao.Contains(CO_Btn_Manager_Previous) Then

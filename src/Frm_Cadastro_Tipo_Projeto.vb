@@ -54,7 +54,7 @@ Partial Public Class Frm_Cadastro_Tipo_Projeto
     Private Sub Initialize_Controls()
         ' The field list comes from the view when one exists, otherwise from the table, always
         ' without backticks.
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
 #End Region
@@ -289,7 +289,7 @@ Partial Public Class Frm_Cadastro_Tipo_Projeto
 
         If strCtrlName.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
 
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf strCtrlName.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric code falls back to 0 for Next and to 1 for Previous. First and Last
@@ -351,7 +351,7 @@ Partial Public Class Frm_Cadastro_Tipo_Projeto
     End Sub
 
     Private Sub Txt_Id_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Integer_Only(e.KeyChar, ChrW(0))
+        Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Txt_Id.KeyDown

@@ -20,7 +20,7 @@ Partial Public Class Frm_Cadastro_Tipo_Protecao
         InitializeComponent()
 
         'Add qualquer inicialização após a chamada InitializeComponent(). 
-        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' For example, "`abc`" gives "`vw_abc`". The backticks are stripped before the prefix is
         ' added and then put back around the whole name.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -48,7 +48,7 @@ Partial Public Class Frm_Cadastro_Tipo_Protecao
     End Sub
 
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Protecao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -326,7 +326,7 @@ Partial Public Class Frm_Cadastro_Tipo_Protecao
         ' The action is chosen by matching the lowercase button name against constants, so
         ' renaming a button changes which action it runs.
         If str_name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf str_name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Call Localizar(IIf(IsNumeric(Txt_Id.Text) = True, Txt_Id.Text, 0), Clas_Objetos.CO_Navigate_Next)
         ElseIf str_name.Contains(Clas_Objetos.CO_Btn_Manager_Previous) Then
@@ -386,7 +386,7 @@ Partial Public Class Frm_Cadastro_Tipo_Protecao
     End Sub
     Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress
         ' Only integer keystrokes reach the field.
-        Call Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Call Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
     Private Sub Txt_Id_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id.KeyDown
         If e.KeyCode = Keys.F3 Then

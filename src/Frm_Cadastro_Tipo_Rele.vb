@@ -33,7 +33,7 @@ Partial Public Class Frm_Cadastro_Tipo_Rele
 
         ' The table name comes from the form name and is wrapped in backticks. The view is the
         ' same name with a vw_ prefix, e.g. `abc` gives `vw_abc`.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & (istr_Table_Name.Replace("`", "")) & "`"
 
         ' An empty view name means "use the table" in Initialize_Controls and Localizar.
@@ -61,7 +61,7 @@ Partial Public Class Frm_Cadastro_Tipo_Rele
     End Sub
 
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Rele_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -310,7 +310,7 @@ Partial Public Class Frm_Cadastro_Tipo_Rele
             Rule_Button_Registration_Default(Me, Me.Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
         ElseIf Int_Result = 2 Then 'Se registro estiver desativado
             'Parte que verifica se o registro está desativado para listar o botao de localizar
-            If MessageBox.Show("Este registro está desativado." & Chr(13) & Chr(10) & "Deseja reativar este registro?",
+            If MessageBox.Show("Este registro está desativado." & vbCrLf & "Deseja reativar este registro?",
                                Falcon_Sup.Clas_Main.Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 ' Reactivation takes an array of table names, here holding only this form's table.
                 If Falcon_Dic.Mod_Query.Save_Reactivate({istr_Table_Name}, Id, "", "") = True Then
@@ -333,7 +333,7 @@ Partial Public Class Frm_Cadastro_Tipo_Rele
         Dim Obj_Button As String = sender.Name.ToString.ToLower
 
         If Obj_Button.Contains(CO_Btn_Manager_Search) = True Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Obj_Button.Contains(CO_Btn_Manager_Next) = True Then
             ' A non-numeric code makes Next start from 0, while Previous below starts from 1.
             Localizar(IIf(IsNumeric(Me.Txt_Id.Text) = True, Me.Txt_Id.Text, 0), CO_Navigate_Next)

@@ -40,7 +40,7 @@ Partial Public Class Frm_Cadastro_Tipo_Resistencia_Regulatoria
         InitializeComponent()
 
         'Parte QUE NÃO pode ser alterada
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is built from the table name without backticks; for example, "`tb_x`"
         ' gives "`vw_tb_x`". It is cleared when no such view exists, and an empty value makes
         ' reads fall back to the table.
@@ -78,7 +78,7 @@ Partial Public Class Frm_Cadastro_Tipo_Resistencia_Regulatoria
     ''' </summary>
     Private Sub Initialize_Controls()
         'Populando array de controles field para buscas
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
         'Formatar controle de valores decimal
         Call Clas_Objetos.Set_Format_Field_Decimal(Me, istr_Table_Name)
@@ -353,7 +353,7 @@ Partial Public Class Frm_Cadastro_Tipo_Resistencia_Regulatoria
             Call Clas_Objetos.Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
         ElseIf iint_result = 2 Then 'caso o registro desejado tenha sido desativado
             ' Reactivation happens only on an explicit Yes, because No is the default button.
-            If MessageBox.Show("Este registro está desativado." & Chr(13) & Chr(10) & "Deseja reativar este registro?", Clas_Main.Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+            If MessageBox.Show("Este registro está desativado." & vbCrLf & "Deseja reativar este registro?", Clas_Main.Default_MessageBox_System, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 If Save_Reactivate(New String() {istr_Table_Name}, idbl_Id, "", "") Then
                     Call Clas_Objetos.Rule_Button_Registration_Default(Me, Tsp_Barra_Opcoes, Tsp_Barra_Opcoes_Tsb_Salvar.Text, True)
                 End If
@@ -378,7 +378,7 @@ Partial Public Class Frm_Cadastro_Tipo_Resistencia_Regulatoria
 
         If istr_Caption.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then 'Pesquisa
 
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf istr_Caption.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             ' A non-numeric Id starts Next from 0 and Previous from 1.
@@ -461,7 +461,7 @@ Partial Public Class Frm_Cadastro_Tipo_Resistencia_Regulatoria
     End Sub
 
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Call Integer_Only(e.KeyChar, ChrW(0))
+        Call Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Txt_Id.KeyDown

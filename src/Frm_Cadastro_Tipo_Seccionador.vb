@@ -34,7 +34,7 @@ Partial Public Class Frm_Cadastro_Tipo_Seccionador
         InitializeComponent()
         ' The backticks are kept on the stored name. Code that needs the bare name strips them
         ' with Replace.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is "vw_" plus the bare table name, so a table `abc` gives `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         ' An empty view name means "no view". Searches then read the table instead.
@@ -56,7 +56,7 @@ Partial Public Class Frm_Cadastro_Tipo_Seccionador
         Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 #Region "System"
 #Region "From Form"
@@ -306,7 +306,7 @@ Partial Public Class Frm_Cadastro_Tipo_Seccionador
         ' the test order matters if names overlap.
         Dim lstr_Name As String = sender.Name.ToString.ToLower
         If lstr_Name.Contains(CO_Btn_Manager_Search) = True Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_Name.Contains(CO_Btn_Manager_Next) = True Then
             Call Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), CO_Navigate_Next)
         ElseIf lstr_Name.Contains(CO_Btn_Manager_Previous) = True Then
@@ -365,7 +365,7 @@ Partial Public Class Frm_Cadastro_Tipo_Seccionador
         End If
     End Sub
     Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Call Integer_Only(e.KeyChar, ChrW(0))
+        Call Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
     Private Sub Txt_Id_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Txt_Id.KeyDown
         If e.KeyCode = Keys.F3 Then

@@ -31,7 +31,7 @@ Partial Public Class Frm_Cadastro_Tipo_Sistema_Atendimento
         InitializeComponent()
         ' The table name is built from the form name and wrapped in backticks. A normalized name
         ' abc gives `abc` here and `vw_abc` on the next line.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' When the view does not exist its name is blanked, and searches fall back to the table
@@ -64,7 +64,7 @@ Partial Public Class Frm_Cadastro_Tipo_Sistema_Atendimento
 
     Private Sub Initialize_Controls()
         ' Uses the view when it exists, otherwise the table, with backticks stripped.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Sistema_Atendimento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -289,7 +289,7 @@ Partial Public Class Frm_Cadastro_Tipo_Sistema_Atendimento
 
         If lstr_Button_Name.Contains(CO_Btn_Manager_Search) Then
 
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
         ElseIf lstr_Button_Name.Contains(CO_Btn_Manager_Next) Then
 
@@ -371,7 +371,7 @@ Partial Public Class Frm_Cadastro_Tipo_Sistema_Atendimento
     End Sub
 
     Private Sub Txt_Id_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Integer_Only(e.KeyChar, ChrW(0))
+        Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Txt_Id.KeyDown

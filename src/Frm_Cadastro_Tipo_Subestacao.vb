@@ -45,7 +45,7 @@ Partial Public Class Frm_Cadastro_Tipo_Subestacao
         Call InitializeComponent()
 
         'Estabelecendo nomes de Tabela e View Referente ao Form
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with its backticks removed, prefixed with "vw_" and
         ' wrapped again, so "`abc`" becomes "`vw_abc`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -78,7 +78,7 @@ Partial Public Class Frm_Cadastro_Tipo_Subestacao
 
     Private Sub Initialize_Controls()
         'Buscar Controles Editáveis do Form, para controle futuro
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Private Sub Frm_Cadastro_Tipo_Subestacao_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -392,7 +392,7 @@ Partial Public Class Frm_Cadastro_Tipo_Subestacao
         ' The button is chosen by a substring of its lowercased name, and the first match wins, so
         ' the order of these tests matters.
         If lstr_Object_Name.Contains(CO_Btn_Manager_Search) Then
-            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf lstr_Object_Name.Contains(CO_Btn_Manager_Next) Then
             Call Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)
         ElseIf lstr_Object_Name.Contains(CO_Btn_Manager_Previous) Then

@@ -46,7 +46,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tap
         '/// Inicializa os componentes.
         InitializeComponent()
         '/// Obtém o modelo da tabela principal.
-        Me.istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        Me.istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name with its backticks removed, prefixed with vw_, and
         ' quoted again. A table `x` gives `vw_x`. It becomes an empty string when that view does
         ' not exist.
@@ -77,7 +77,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tap
     Private Sub Initialize_Controls()
         '/// Inicializacao de Objetos Controls 
         '/// Objeto que contém os campos da tabela principal
-        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, Me.istr_Table_Name.Replace("`", ""), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, Me.istr_Table_Name.Replace("`", ""), SS_All, "", False)
         '/// Formatação das caixas de Valor em Decimal(18, 2)
         Falcon_Dic.Clas_Objetos.Set_Format_Field_Decimal(Me, Me.istr_Table_Name)
     End Sub
@@ -370,7 +370,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tap
         '/// Personalizado...
         If istr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then
             '/// Pesquisa
-            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, CO_Method_Search_Default, Me.istr_Table_Name, Me.istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf istr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then
             '/// Próximo.
             Me.Localizar(CType(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), Double), Clas_Objetos.CO_Navigate_Next)
@@ -421,7 +421,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tap
                 If Not Me.idbl_Ctrl_Ids = CType(sender, System.Windows.Forms.Control).Text Then
                     Me.Localizar(CType(sender, System.Windows.Forms.Control).Text)
                 End If
-            ElseIf CType(sender, System.Windows.Forms.Control).Text.ToString.Trim.Length = 0 Then
+            ElseIf CType(sender, System.Windows.Forms.Control).Text.Trim.Length = 0 Then
                 ' An empty code box is reset to "0" so later numeric conversions of Txt_Id
                 ' succeed.
                 CType(sender, System.Windows.Forms.Control).Text = "0"
@@ -440,7 +440,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tap
     End Sub
 
     Private Sub Txt_Id_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Call Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Call Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Txt_Id.KeyDown
@@ -596,7 +596,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tap
             If Query_Consult(istr_Sql, rec_Dados, True, True) Then
                 With rec_Dados
                     ' In ADODB, a State of 1 means the recordset is open.
-                    If .State = 1 Then
+                    If .State = ADODB.ObjectStateEnum.adStateOpen Then
                         If .RecordCount > 0 Then
                             Do Until .EOF
                                 idtr_Registros("id") = IIf(IsDBNull(.Fields("id").Value), 0, .Fields("id").Value)

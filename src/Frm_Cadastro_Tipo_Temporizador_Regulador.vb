@@ -37,7 +37,7 @@ Partial Public Class Frm_Cadastro_Tipo_Temporizador_Regulador
         'Add any initialization after the InitializeComponent() call.
 
         'Get table name
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' Built from the table name without its backticks. For a table `abc` the view is `vw_abc`.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
@@ -67,7 +67,7 @@ Partial Public Class Frm_Cadastro_Tipo_Temporizador_Regulador
         Initialize_Controls()
     End Sub
     Private Sub Initialize_Controls()
-        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 #End Region
 
@@ -102,7 +102,7 @@ Partial Public Class Frm_Cadastro_Tipo_Temporizador_Regulador
         'bring parent to front when child form closes
         If Not Me.Owner Is Nothing Then
             ' The owner is brought back to the front before this form is disposed.
-            CType(Me.Owner, System.Windows.Forms.Form).BringToFront()
+            Me.Owner.BringToFront()
         End If
         ' Free up Me from memory
         Me.Dispose()
@@ -292,7 +292,7 @@ Partial Public Class Frm_Cadastro_Tipo_Temporizador_Regulador
         Dim lstr_Button_Name = sender.Name.ToString.ToLower
         'localizar padrão(default)
         If lstr_Button_Name.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
             'localizar próximo
         ElseIf lstr_Button_Name.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
             Call Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Clas_Objetos.CO_Navigate_Next)
@@ -349,7 +349,7 @@ Partial Public Class Frm_Cadastro_Tipo_Temporizador_Regulador
         End If
     End Sub
     Private Sub Txt_Id_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
-        Integer_Only(e.KeyChar, ChrW(0))
+        Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
     Private Sub Txt_Id_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Txt_Id.KeyDown
         If e.KeyCode = Keys.F3 Then

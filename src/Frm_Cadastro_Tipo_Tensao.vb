@@ -25,7 +25,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tensao
         Me.InitializeComponent()
 
         '//Construi o nome da tabela
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
 
         ' When no view named vw_<table> exists the name is cleared, and searches then fall back to
@@ -59,7 +59,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tensao
 
     Private Sub Initialize_Controls()
 
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim().Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
 
         Set_Format_Field_Decimal(Me, istr_Table_Name)
 
@@ -512,7 +512,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tensao
         '//Chamando pela função localizar
         If str_Calling_This_Subroutine.Contains(CO_Btn_Manager_Search) Then
 
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
 
             '//Chamando pela função localizar próximo registro
         ElseIf str_Calling_This_Subroutine.Contains(CO_Btn_Manager_Next) Then
@@ -612,7 +612,7 @@ Partial Public Class Frm_Cadastro_Tipo_Tensao
 
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
 
-        Integer_Only(e.KeyChar, ChrW(0))
+        Integer_Only(e.KeyChar, ControlChars.NullChar)
 
     End Sub
 

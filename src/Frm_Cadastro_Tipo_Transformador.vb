@@ -43,7 +43,7 @@ Partial Public Class Frm_Cadastro_Tipo_Transformador
         'Inicializa os componentes
         InitializeComponent()
         'Recupera o nome na tabela no banco de dados
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         'Nome da view da tabela
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
         'Verifica a existência da view na base
@@ -89,7 +89,7 @@ Partial Public Class Frm_Cadastro_Tipo_Transformador
 
         'Localiza os campos a serem pesquisados na tabela
         ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me,
-                                                                                 IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+                                                                                 IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
     '***
     '*** Eventos de inicialização/saída
@@ -381,7 +381,7 @@ Partial Public Class Frm_Cadastro_Tipo_Transformador
                                                           Falcon_Dic.Clas_Objetos.CO_Method_Search_Default,
                                                           istr_Table_Name,
                                                           istr_Criterion_Owner,
-                                                          "", Nothing, "", 0, False, False, False, "")
+                                                          "", Nothing, "", SS_All, False, False, False, "")
         ElseIf (lstr_Button_Name.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next)) Then
             'Localização por meio do status LOCALIZAR(próximo)
             Localizar(Convert.ToDouble(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)

@@ -20,7 +20,7 @@ Partial Public Class Frm_Cadastro_Tipo_Trecho_Segmento
     Private Sub Initialize_Controls()
         ' Uses the view when one was found in the constructor, otherwise the table, with backticks
         ' removed.
-        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     Public Sub New(Optional ByVal Parameters_Forms As Call_Forms = Nothing)
@@ -30,7 +30,7 @@ Partial Public Class Frm_Cadastro_Tipo_Trecho_Segmento
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call.
-        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Normalize_Table_Name(Me.Name) & "`"
         ' The view name is "vw_" plus the table name, for example `abc` gives `vw_abc`. It is
         ' cleared when the view does not exist, so lookups fall back to the table.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -276,7 +276,7 @@ Partial Public Class Frm_Cadastro_Tipo_Trecho_Segmento
         ' Buttons are told apart by a lower-case match of their name against the CO_Btn_Manager
         ' constants. Renaming a button changes which branch runs.
         If Istr_Button_Name.Contains(CO_Btn_Manager_Search) Then
-            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Search_Table_Dinamic(Me, CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf Istr_Button_Name.Contains(CO_Btn_Manager_Next) Then
             ' A non-numeric code makes Next start from 0 and Previous from 1.
             Localizar(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0), CO_Navigate_Next)
@@ -341,7 +341,7 @@ Partial Public Class Frm_Cadastro_Tipo_Trecho_Segmento
 
     Private Sub Txt_Id_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Id.KeyPress
         ' Integer_Only filters each key so Txt_Id gets integer input only.
-        Integer_Only(e.KeyChar, ChrW(0))
+        Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Txt_Id.KeyDown

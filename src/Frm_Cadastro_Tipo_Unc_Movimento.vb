@@ -33,7 +33,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unc_Movimento
         InitializeComponent()
 
         'Normalizar o Nome da tabela e View apartir do Nome do Formulario.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
         ' The view name is the table name without backticks, prefixed with "vw_" and wrapped
         ' again. A table "`t`" gives the view "`vw_t`".
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"
@@ -69,7 +69,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unc_Movimento
 
     Private Sub Initialize_Controls()
         ' Names are passed here without backticks, the view when it exists, otherwise the table.
-        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        ICtrl_Fields_Control_Search = Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
 #Region "Form Events"
@@ -375,7 +375,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unc_Movimento
         ' One handler serves five buttons and dispatches on substrings of the lowercased control
         ' name. A name containing more than one key takes the first branch that matches.
         If sender.Name.ToString.ToLower.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Search) Then                       '##> Botão Pesquisar
-            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Call Falcon_Dic.Clas_Pesquisa.Search_Table_Dinamic(Me, Falcon_Dic.Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         ElseIf sender.Name.ToString.ToLower.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Next) Then                     '##> Botão Proximo
             Call Localizar(CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0)), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
         ElseIf sender.Name.ToString.ToLower.Contains(Falcon_Dic.Clas_Objetos.CO_Btn_Manager_Previous) Then                 '##> Botão Anterior
@@ -434,7 +434,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unc_Movimento
 
     Private Sub Txt_Id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_Id.KeyPress
         ' Keystrokes in the code field are filtered here before they reach the text.
-        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ChrW(0))
+        Falcon_Sup.Mod_Head.Integer_Only(e.KeyChar, ControlChars.NullChar)
     End Sub
 
     Private Sub Txt_Id_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id.KeyDown

@@ -32,7 +32,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unidade_Consumidor
         InitializeComponent()
 
         'Inicialização da Tabela e View Relacionada
-        istr_Table_Name = "`" + Mod_Head.Normalize_Table_Name(Me.Name.ToString) + "`"
+        istr_Table_Name = "`" + Mod_Head.Normalize_Table_Name(Me.Name) + "`"
         ' The view name comes from the table name, so table `abc` gives `vw_abc`. It is blanked
         ' when no such view exists, and searches then use the table.
         istr_View_Name = "`vw_" + istr_Table_Name.Replace("`", "") + "`"
@@ -61,7 +61,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unidade_Consumidor
 
         ' The field list is read from the view when one exists and from the table otherwise, with
         ' the backquotes removed.
-        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), 0, "", False)
+        Me.ICtrl_Fields_Control_Search = Clas_Objetos.Get_Fields_Control(Me, IIf(istr_View_Name.Trim.Length = 0, istr_Table_Name.Replace("`", ""), istr_View_Name.Replace("`", "")), SS_All, "", False)
     End Sub
 
     '--------------------------------------------------------------------------------------------------------------------------------------------
@@ -294,7 +294,7 @@ Partial Public Class Frm_Cadastro_Tipo_Unidade_Consumidor
         'Ativar fluxo de rotinas específicas
         If str_Flow.Contains(Clas_Objetos.CO_Btn_Manager_Search) Then
 
-            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", 0, False, False, False, "")
+            Clas_Pesquisa.Search_Table_Dinamic(Me, Clas_Objetos.CO_Method_Search_Default, istr_Table_Name, istr_Criterion_Owner, "", Nothing, "", SS_All, False, False, False, "")
         Else
             If str_Flow.Contains(Clas_Objetos.CO_Btn_Manager_Next) Then
                 ' A non-numeric Id falls back to 0 for Next and 1 for Previous.
