@@ -1,2 +1,0 @@
-Friend Module Mod_Falcon_Dic_Assembly
-End Module

@@ -1,2 +1,0 @@
-Friend Module Mod_Falcon_Rel_Assembly
-End Module

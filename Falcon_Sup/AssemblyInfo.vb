@@ -1,2 +1,0 @@
-Friend Module Mod_Falcon_Sup_Assembly
-End Module

@@ -1,2 +1,0 @@
-Friend Module Mod_Falcon_Sys_Assembly
-End Module

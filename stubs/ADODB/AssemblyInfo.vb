@@ -1,2 +1,0 @@
-Friend Module Mod_ADODB_Assembly
-End Module
