@@ -185,10 +185,9 @@ Partial Public Module ModImportacao
 									'>>>> Prepara dados
 									id_material = Get_Conversao_Material_Almox(id_material)
 
-									' The mapped ids are declared outside the loop and these
-									' Select Case blocks have no Case Else. An unmatched code
-									' keeps the value from the previous row, and only rows before
-									' the first match keep 0, which is written as NULL.
+									' The mapped ids are declared outside the loop, so each Select
+									' Case block sets 0 for an unmatched code, which is written as
+									' NULL, instead of keeping the previous row's value.
 									Select Case classe
 										Case 1
 											' Classes 3, 4 and 6 share unit type 2 and differ only
@@ -210,6 +209,9 @@ Partial Public Module ModImportacao
 										Case 6
 											id_tipo_unidade = 2
 											id_tipo_eq_medidor = 5
+										Case Else
+											id_tipo_unidade = 0
+											id_tipo_eq_medidor = 0
 									End Select
 									'Tipo Marca
 									id_marca_eq_medidor = Get_Fabricante(ds_marca)
@@ -228,6 +230,8 @@ Partial Public Module ModImportacao
 											id_situacao_eq_medidor = 5
 										Case "M"
 											id_situacao_eq_medidor = 4
+										Case Else
+											id_situacao_eq_medidor = 0
 									End Select
 
 									'Tipo Fase Conexao
@@ -245,6 +249,8 @@ Partial Public Module ModImportacao
 											id_tipo_fase_polo = 3
 										Case 4
 											id_tipo_fase_polo = 4
+										Case Else
+											id_tipo_fase_polo = 0
 									End Select
 
 									'Grandeza Medida
@@ -260,6 +266,8 @@ Partial Public Module ModImportacao
 										' Legacy code 10 maps to 5. Codes 1 to 4 keep their value.
 										Case 10
 											id_grandeza_medida_eq_medidor = 5
+										Case Else
+											id_grandeza_medida_eq_medidor = 0
 									End Select
 
 									'Modulo Corte
@@ -274,6 +282,8 @@ Partial Public Module ModImportacao
 											id_modulo_corte_eq_medidor = 2
 										Case 9
 											id_modulo_corte_eq_medidor = 1
+										Case Else
+											id_modulo_corte_eq_medidor = 0
 									End Select
 
 									'Modulo Display
@@ -300,6 +310,8 @@ Partial Public Module ModImportacao
 											id_tipo_comunicacao_eq_medidor = 6
 										Case 9
 											id_tipo_comunicacao_eq_medidor = 7
+										Case Else
+											id_tipo_comunicacao_eq_medidor = 0
 									End Select
 
 									'Tipo Tensao

@@ -135,4 +135,17 @@ Public Class ImportTests
         Assert.Equal({"ABC", "ABC", "BCN"}, {"BCA", "BAC", "CBN"}.Select(Function(f) ModConversao.Ajusta_Fases_Padrao(f)).ToArray)
     End Sub
 
+    '// A meter whose class, location or other code is not in the map keeps NULL there, not the previous meter's value.
+    <Fact>
+    Public Sub Meters_With_Unmapped_Codes_Do_Not_Take_The_Previous_Meters_Types()
+        Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.MEDIDORES")
+        Clas_MySQL.Adodb_Connection.Execute("INSERT INTO E2.MEDIDORES (IDMEDIDOR, IDMARCA, CLASSE, LOCAL, NUMERO_FASES, GRANDEZA_MEDIDA, DISPOSITIVO, MEIO_COMUNICACAO) VALUES (3001, 'M', '2', 'A', 3, 1, '9', '1'), (3002, 'M', '8', 'X', 7, 6, '5', '11')")
+        Run_Step("chk_Importa_Eq_Medidor")
+        Dim ltbl = Rows("SELECT e.`id_tipo_unidade`, e.`id_tipo_eq_medidor`, e.`id_situacao_eq_medidor`, e.`id_grandeza_medida_eq_medidor`, e.`id_modulo_corte_eq_medidor`, e.`id_tipo_comunicacao_eq_medidor`, d.`id_tipo_fases_polos`" &
+                        " FROM `eq_medidor` e JOIN `eq_medidor_del` d ON d.`id` = e.`id` ORDER BY e.`id`")
+        Assert.Equal(2, ltbl.Rows.Count)
+        Assert.Equal({3, 1, 1, 1, 1, 5, 3}, ltbl.Rows(0).ItemArray.Select(Function(v) CInt(v)).ToArray)
+        Assert.All(ltbl.Rows(1).ItemArray, Sub(v) Assert.True(IsDBNull(v)))
+    End Sub
+
 End Class
