@@ -175,10 +175,10 @@ Partial Public Module ModImportacao
 									tensao_nominal = IIf(IsDBNull(.Fields("TENSAO_NOMINAL").Value()), "", .Fields("TENSAO_NOMINAL").Value())
 									corrente_nominal = IIf(IsDBNull(.Fields("CORRENTE_NOMINAL").Value()), "", .Fields("CORRENTE_NOMINAL").Value())
 									corrente_maxima = IIf(IsDBNull(.Fields("CORRENTE_MAXIMA").Value()), "", .Fields("CORRENTE_MAXIMA").Value())
-									dt_fabricacao = IIf(IsDBNull(.Fields("DATA_FABRICACAO").Value()), "#1/1/1900 12:00:00 AM#", .Fields("DATA_FABRICACAO").Value())
-									dt_cadastro = IIf(IsDBNull(.Fields("DATA_CADASTRO").Value()), "#1/1/1900 12:00:00 AM#", .Fields("DATA_CADASTRO").Value())
-									dt_desativacao = IIf(IsDBNull(.Fields("DATA_DESATIVACAO").Value()), "#1/1/1900 12:00:00 AM#", .Fields("DATA_DESATIVACAO").Value())
-									dt_ligacao_kwh = IIf(IsDBNull(.Fields("DT_LIGACAO_KWH").Value()), "#1/1/1900 12:00:00 AM#", .Fields("DT_LIGACAO_KWH").Value())
+									dt_fabricacao = IIf(IsDBNull(.Fields("DATA_FABRICACAO").Value()), Nothing, .Fields("DATA_FABRICACAO").Value())
+									dt_cadastro = IIf(IsDBNull(.Fields("DATA_CADASTRO").Value()), Nothing, .Fields("DATA_CADASTRO").Value())
+									dt_desativacao = IIf(IsDBNull(.Fields("DATA_DESATIVACAO").Value()), Nothing, .Fields("DATA_DESATIVACAO").Value())
+									dt_ligacao_kwh = IIf(IsDBNull(.Fields("DT_LIGACAO_KWH").Value()), Nothing, .Fields("DT_LIGACAO_KWH").Value())
 									id_material = IIf(IsDBNull(.Fields("IDMATERIAL").Value()), 0, .Fields("IDMATERIAL").Value())
 									contante = IIf(IsDBNull(.Fields("CONTANTE").Value()), 0, .Fields("CONTANTE").Value())
 
@@ -347,7 +347,7 @@ Partial Public Module ModImportacao
 									Str_Sql = Str_Sql & "'" & Set_String_MySql(CStr(id_medidor) & ds_marca, False) & "',"	'`id_antigo`, 
 									Str_Sql = Str_Sql & "0,"	'`id_medicao`, 
 									Str_Sql = Str_Sql & "0,1,"	'`padrao`, `ativo`, 
-									If Not IsNothing(dt_cadastro) Then
+									If dt_cadastro <> Nothing Then
 										Str_Sql = Str_Sql & "'" & Set_Date_MySql(dt_cadastro, True) & "'"	'`dt_cadastro`, 
 									Else
 										Str_Sql = Str_Sql & "CURRENT_TIMESTAMP()"	'`dt_cadastro`, 
@@ -401,27 +401,27 @@ Partial Public Module ModImportacao
 									Str_Sql = Str_Sql & CStr(digitos) & ","	'`nr_digitos`, 
 									' A material that converts to 0 or less is stored as NULL.
 									Str_Sql = Str_Sql & IIf(id_material > 0, id_material, "NULL") & ","	'`id_material_almox`, 
-									If Not IsNothing(dt_fabricacao) Then
+									If dt_fabricacao <> Nothing Then
 										Str_Sql = Str_Sql & "'" & Set_Date_MySql(dt_fabricacao, True) & "',"	'`dt_fabricacao`, 
 									Else
 										Str_Sql = Str_Sql & "NULL,"	'`dt_fabricacao`, 
 									End If
 									Str_Sql = Str_Sql & "NULL,"	'`dt_compra`, 
-									If Not IsNothing(dt_ligacao_kwh) Then
+									If dt_ligacao_kwh <> Nothing Then
 										Str_Sql = Str_Sql & "'" & Set_Date_MySql(dt_ligacao_kwh, True) & "',"	'`dt_instalacao`, 
 									Else
-										If Not IsNothing(dt_cadastro) Then
+										If dt_cadastro <> Nothing Then
 											Str_Sql = Str_Sql & "'" & Set_Date_MySql(dt_cadastro, True) & "',"	'`dt_instalacao`, 
 										Else
 											Str_Sql = Str_Sql & "NULL,"	'`dt_instalacao`, 
 										End If
 									End If
-									If Not IsNothing(dt_desativacao) Then
+									If dt_desativacao <> Nothing Then
 										Str_Sql = Str_Sql & "'" & Set_Date_MySql(dt_desativacao, True) & "',"	'`dt_retirado`, 
 									Else
 										Str_Sql = Str_Sql & "NULL,"	'`dt_retirado`, 
 									End If
-									If Not IsNothing(dt_cadastro) Then
+									If dt_cadastro <> Nothing Then
 										Str_Sql = Str_Sql & "'" & Set_Date_MySql(dt_cadastro, True) & "',"	'`dt_movimentacao`, 
 									Else
 										Str_Sql = Str_Sql & "NULL,"	'`dt_movimentacao`, 

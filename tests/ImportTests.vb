@@ -135,6 +135,22 @@ Public Class ImportTests
         Assert.Equal({"ABC", "ABC", "BCN"}, {"BCA", "BAC", "CBN"}.Select(Function(f) ModConversao.Ajusta_Fases_Padrao(f)).ToArray)
     End Sub
 
+    '// A meter takes the legacy dates it has; one that is missing stays NULL (or takes its fallback), not 1900.
+    <Fact>
+    Public Sub Meters_Without_A_Scrap_Log_Or_A_Consumer_Keep_Their_Missing_Dates_Null()
+        Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.MEDIDORES")
+        Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.MEDIDORES_SUCATA_LOG")
+        Clas_MySQL.Adodb_Connection.Execute("INSERT INTO E2.MEDIDORES (IDMEDIDOR, IDMARCA, DATA_FABRICACAO) VALUES (3001, 'M', '2019-01-02 00:00:00'), (3002, 'M', NULL)")
+        Clas_MySQL.Adodb_Connection.Execute("INSERT INTO E2.MEDIDORES_SUCATA_LOG (IDMEDIDOR, DATAHORA_ENVIO) VALUES (3001, '2020-05-06 07:08:09')")
+        Run_Step("chk_Importa_Eq_Medidor")
+        Dim ltbl = Rows("SELECT o.`dt_retirado`, o.`dt_instalacao`, o.`dt_fabricacao` FROM `eq_medidor` e JOIN `eq_medidor_dlo` o ON o.`id` = e.`id` ORDER BY e.`id`")
+        Assert.Equal(2, ltbl.Rows.Count)
+        Assert.Equal(#5/6/2020 7:08:09 AM#, CDate(ltbl.Rows(0)("dt_retirado")))
+        Assert.Equal(#1/2/2019#, CDate(ltbl.Rows(0)("dt_instalacao")))
+        Assert.True(IsDBNull(ltbl.Rows(1)("dt_retirado")))
+        Assert.True(IsDBNull(ltbl.Rows(1)("dt_fabricacao")))
+    End Sub
+
     '// A meter whose class, location or other code is not in the map keeps NULL there, not the previous meter's value.
     <Fact>
     Public Sub Meters_With_Unmapped_Codes_Do_Not_Take_The_Previous_Meters_Types()
