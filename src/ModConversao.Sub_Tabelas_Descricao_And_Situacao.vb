@@ -378,6 +378,18 @@ Partial Public Module ModConversao
         Adodb_Connection.Execute(pSQL)
     End Sub
 
+    Sub Atualiza_Sub_Tabela_Situacao_Ramal_Ligacao(ByRef txt_avisos As TextBox, pDataBase As String, pTabela As String)
+        Dim pSQL As String = String.Empty
+
+        Seta_Avisos(txt_avisos, "Atualizando dados da tabela " & CO_Table_Situacao_Ramal_Ligacao & " na tabela " & pTabela)
+
+        pSQL = "UPDATE " & pDataBase & "." & pTabela & " a, " & Falcon_Sup.Clas_Main.Integracao.BD_Falcon & "." & CO_Table_Situacao_Ramal_Ligacao & " b" &
+            " SET a.`sg_situacao_ramal_ligacao` = b.`sigla`, a.`ds_situacao_ramal_ligacao` = b.`descricao`" &
+            " WHERE a.`id_situacao_ramal_ligacao` = b.`id`;"
+
+        Adodb_Connection.Execute(pSQL)
+    End Sub
+
     Sub Atualiza_Sub_Tabela_Situacao_Subestacao(ByRef txt_avisos As TextBox, pDataBase As String, pTabela As String)
         Dim pSQL As String = String.Empty
 

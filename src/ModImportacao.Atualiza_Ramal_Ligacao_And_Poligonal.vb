@@ -42,6 +42,7 @@ Partial Public Module ModImportacao
         Progress_Bars(Barra_Progresso, Percentural, Informativo, 1, 0)
         Atualiza_Sub_Tabela_Tipo_Fase_Conexao(txt_avisos, Integracao.BD_Falcon, CO_Table_Ramal_Ligacao)
         Progress_Bars(Barra_Progresso, Percentural, Informativo, 1, 0)
+        Atualiza_Sub_Tabela_Situacao_Ramal_Ligacao(txt_avisos, Integracao.BD_Falcon, CO_Table_Ramal_Ligacao)
         Progress_Bars(Barra_Progresso, Percentural, Informativo, 1, 0)
         ' This refresh and the next two take only the notice box, and their database and table are
         ' fixed inside them.

@@ -164,4 +164,16 @@ Public Class ImportTests
         Assert.All(ltbl.Rows(1).ItemArray, Sub(v) Assert.True(IsDBNull(v)))
     End Sub
 
+    '// The service drop update fills the drop's situation code and name from its situation.
+    <Fact>
+    Public Sub Service_Drops_Take_Their_Situation_Code_From_The_Update()
+        Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.UC_MIG")
+        Clas_MySQL.Adodb_Connection.Execute("INSERT INTO E2.UC_MIG (IDUC, SEQUENCIAL, IDITRANSFOR, IDREGIAO, IDPONTOSC, POSICAO, FASE_RAMAL, QTDE_UC, DIST_RAMAL_LIG) VALUES (701, 1, 3, 1, 11, 1, 'AN', 1, 9)")
+        Run_Step("chk_Importa_Ramal_Ligacao")
+        Dim ltbl = Rows("SELECT r.`sg_situacao_ramal_ligacao`, r.`ds_situacao_ramal_ligacao`, s.`sigla`, s.`descricao` FROM `ramal_ligacao` r JOIN `situacao_ramal_ligacao` s ON s.`id` = r.`id_situacao_ramal_ligacao`")
+        Assert.Equal(1, ltbl.Rows.Count)
+        Assert.Equal(ltbl.Rows(0)("sigla"), ltbl.Rows(0)("sg_situacao_ramal_ligacao"))
+        Assert.Equal(ltbl.Rows(0)("descricao"), ltbl.Rows(0)("ds_situacao_ramal_ligacao"))
+    End Sub
+
 End Class
