@@ -55,6 +55,7 @@ Partial Module ModImportacao
         Dim _Id_Un_Transformador As Double = 0
         Dim _Id_Ponto_Notavel As Double = 0
         Dim _Id_Tipo_Sistema_Atendimento As Double = 0
+        Dim _Id_Proprietario As Double = 0
         Dim _Id_Regiao As Double = 0
         Dim _Id_Uf As Double = 0
         Dim _Id_Cidade As Double = 0
@@ -179,6 +180,7 @@ Partial Module ModImportacao
                                     _Id_Subestacao = Get_Id_Subestacao_Segmento_Baixa_Tensao(_Id_Ponto_Notavel, _Posicao)
                                     _Id_Alimentador = Get_id_alimentador_Segmento_Baixa_Tensao(_Id_Ponto_Notavel, _Posicao)
                                     _Id_Tipo_Sistema_Atendimento = 3
+                                    _Id_Proprietario = Get_Sub_Tabelas_Conversao(CO_Table_Proprietario, _Idproprietario, 1)
                                     _Id_Regiao = Get_Ponto_Notavel_Regiao(_Id_Ponto_Notavel)
                                     _Id_Uf = Get_Cep_Id_Uf_Ponto_Notavel(_Id_Ponto_Notavel)
                                     _Id_Cidade = Get_Cep_Id_Cidade_Ponto_Notavel(_Id_Ponto_Notavel)
@@ -269,7 +271,7 @@ Partial Module ModImportacao
                                     _Sql += IIf(_Id_Subestacao > 0, _Id_Subestacao, "NULL") & ","                           'id_subestacao
                                     _Sql += IIf(_Id_Alimentador > 0, _Id_Alimentador, "NULL") & ","                         'id_alimentador 
                                     _Sql += IIf(_Id_Un_Transformador > 0, _Id_Un_Transformador, "NULL") & ","               'id_un_transformador
-                                    _Sql += IIf(_Id_Tipo_Sistema_Atendimento > 0, _Id_Tipo_Sistema_Atendimento, "NULL") & "," 'id_proprietario 
+                                    _Sql += IIf(_Id_Proprietario > 0, _Id_Proprietario, "NULL") & ","                       'id_proprietario 
                                     _Sql += IIf(_Id_Regiao > 0, _Id_Regiao, "NULL") & ","                                   'id_regiao
                                     _Sql += IIf(_Id_Ponto_Notavel > 0, _Id_Ponto_Notavel, "NULL") & ","                     'id_ponto_notavel
                                     ' Posicao is passed through the MySQL double formatter like

@@ -254,4 +254,20 @@ Public Class ImportRepairTests
         Assert.Equal(#3/4/2015#, CDate(ltbl.Rows(1)("dt_instalacao")))
     End Sub
 
+    '// A lamp takes its owner through the owner code map, as the other network items do; an unmapped code takes owner 1.
+    <Fact>
+    Public Sub Light_Points_Take_Their_Owner_From_The_Owner_Code_Map()
+        Exec("DELETE FROM E2.LAMPADAS")
+        Exec("INSERT INTO E2.LAMPADAS (IDLAMPADA, IDPONTOSC, POSICAO, QTDE, IDTIPOLAMPADA, IDPROPRIETARIO) VALUES (1, 905, 1, 1, 'VS', 'PART'), (2, 905, 1, 1, 'VS', 'OUTRO')")
+        ImportTests.Map("proprietario", 2, "PART")
+        Try
+            ImportTests.Run_Step("chk_Importa_Ponto_Iluminacao")
+            ImportTests.Run_Step("chk_Importa_Ponto_Iluminacao")
+            Dim ltbl = Rows("SELECT o.`id_proprietario` FROM `ponto_iluminacao` p JOIN `ponto_iluminacao_dlo` o ON o.`id` = p.`id` ORDER BY p.`id_antigo`")
+            Assert.Equal({2, 1}, ltbl.Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray)
+        Finally
+            Exec("DROP TABLE IF EXISTS `conversao_nss`.`cv_proprietario_u`")
+        End Try
+    End Sub
+
 End Class
