@@ -138,8 +138,10 @@ Partial Public Module ModImportacao
                                     dbl_pn_nox = Get_Caracteristica_Seldavio(str_id_caracteristica_poste, 0)
                                     dbl_pn_noy = 1
                                     dbl_id_regiao_n = Get_Regiao(str_perimetro)
-                                    ' Region 3 gives situation 9, and every other region,
-                                    ' including an unresolved 0, gives 8.
+                                    ' Region 3 gives installation type 9, and every other region,
+                                    ' including an unresolved 0, gives 8; it goes to
+                                    ' id_tipo_instalacao, and the fixed 1 in dbl_pn_noy is the
+                                    ' situation.
                                     dbl_id_situacao_pn = IIf(dbl_id_regiao_n = 3, 9, 8)
                                     dbl_id_tipo_pn = Get_Sub_Tabelas_Conversao(CO_Table_Tipo_Ponto_Notavel, str_tipo_ponto_notavel, 1)
                                     dbl_id_proprietario = Get_Sub_Tabelas_Conversao(CO_Table_Proprietario, str_id_proprietario, 1)
