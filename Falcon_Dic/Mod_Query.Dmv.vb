@@ -114,12 +114,13 @@ Partial Public Module Mod_Query
         Return If(TypeOf pCell.Value Is String AndAlso CStr(pCell.Value).Trim = "", Nothing, pCell.Value)
     End Function
 
-    Private Sub Mv_Begin()
+    '// Transação que pode envolver outras: só a mais externa abre e termina (COMMIT ou ROLLBACK).
+    Public Sub Mv_Begin()
         If Mv_Transaction_Level = 0 Then Clas_MySQL.Adodb_Connection.Execute("START TRANSACTION")
         Mv_Transaction_Level += 1
     End Sub
 
-    Private Function Mv_End(ByVal pOk As Boolean) As Boolean
+    Public Function Mv_End(ByVal pOk As Boolean) As Boolean
         Mv_Transaction_Level -= 1
         If Mv_Transaction_Level = 0 Then Clas_MySQL.Adodb_Connection.Execute(If(pOk, "COMMIT", "ROLLBACK"))
         Return pOk

@@ -20,6 +20,7 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
 
         Dim Ocorrencia_Message_Box As String = String.Empty
         Dim Err_Ramal_Ligacao As Boolean
+        Dim Transacao_Aberta As Boolean
         ' Each of the three variables gets its own new Dmv_Parameters instance. Each one is filled
         ' and passed only to its matching Add call.
         Dim Ap_Dmv_Ramal_Ligacao, Ap_Dmv_Eq_Medidor, Ap_Dmv_Un_Consumidor As New Dmv_Parameters
@@ -163,6 +164,11 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
                             ' message was collected.
                             If Err_Ramal_Ligacao And Ocorrencia_Message_Box.Trim.Length = 0 Then
 
+                                ' The unit, connection and meter writes form one transaction, so a
+                                ' failed write also undoes the ones made before it.
+                                Call Mv_Begin()
+                                Transacao_Aberta = True
+
                                 ''''''''''''''''''''''''''''''''''''
                                 ' ADICIONANDO INFORMAÇÕES DA UNIDADE DO CONSUMIDOR
 
@@ -242,7 +248,8 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
 
                                     ' From here on, every write runs only while Err_Ramal_Ligacao
                                     ' is still True. The first call that returns False skips every
-                                    ' later write and leads to the failure message.
+                                    ' later write, undoes the earlier ones and leads to the failure
+                                    ' message.
                                     If Err_Ramal_Ligacao Then Err_Ramal_Ligacao = Add_Un_consumer_Dmv(Ap_Dmv_Un_Consumidor)
 
                                 End If
@@ -484,6 +491,8 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
 
                                 End If
 
+                                Transacao_Aberta = False
+                                Err_Ramal_Ligacao = Mv_End(Err_Ramal_Ligacao)
 
                                 If Err_Ramal_Ligacao Then
 
@@ -536,6 +545,9 @@ Partial Public Class Frm_Movimento_Ramal_Ligacao_Eq_Medidor_Dmv
             End If
 
         Catch ex As Exception
+
+            ' An error between the writes undoes the ones already made.
+            If Transacao_Aberta Then Call Mv_End(False)
 
             ' Whenever the ADODB connection holds errors, its last entry is shown instead of
             ' ex.Message. This happens even when the exception came from a conversion in this
