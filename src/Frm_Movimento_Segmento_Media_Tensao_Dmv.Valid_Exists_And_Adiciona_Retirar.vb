@@ -214,14 +214,14 @@ Partial Public Class Frm_Movimento_Segmento_Media_Tensao_Dmv
                                 ' 01/01/1900, are stored as "01/01/1900". For example, an entry of
                                 ' 15/05/1899 becomes 01/01/1900. A later valid date is kept as the
                                 ' typed text, not as a Date.
-                                If IsDate(Txt_Dt_Instalacao_New.Text) Then
-                                    .Rows(.NewRowIndex - 1).Cells("dt_instalacao").Value = IIf(CDate(Txt_Dt_Instalacao_New.Text).Date > CDate("01/01/1900"), Txt_Dt_Instalacao_New.Text, "01/01/1900")
+                                If IsDate(Txt_Dt_Instalacao_Old.Text) Then
+                                    .Rows(.NewRowIndex - 1).Cells("dt_instalacao").Value = IIf(CDate(Txt_Dt_Instalacao_Old.Text).Date > CDate("01/01/1900"), Txt_Dt_Instalacao_Old.Text, "01/01/1900")
                                 Else
                                     .Rows(.NewRowIndex - 1).Cells("dt_instalacao").Value = "01/01/1900"
                                 End If
                                 ' The removal date follows the same rule as the installation date.
-                                If IsDate(Txt_Dt_Retirado_New.Text) Then
-                                    .Rows(.NewRowIndex - 1).Cells("dt_retirado").Value = IIf(CDate(Txt_Dt_Retirado_New.Text).Date > CDate("01/01/1900"), Txt_Dt_Retirado_New.Text, "01/01/1900")
+                                If IsDate(Txt_Dt_Retirado_Old.Text) Then
+                                    .Rows(.NewRowIndex - 1).Cells("dt_retirado").Value = IIf(CDate(Txt_Dt_Retirado_Old.Text).Date > CDate("01/01/1900"), Txt_Dt_Retirado_Old.Text, "01/01/1900")
                                 Else
                                     .Rows(.NewRowIndex - 1).Cells("dt_retirado").Value = "01/01/1900"
                                 End If
