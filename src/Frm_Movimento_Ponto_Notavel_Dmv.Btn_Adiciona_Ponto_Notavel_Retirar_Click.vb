@@ -99,15 +99,15 @@ Partial Public Class Frm_Movimento_Ponto_Notavel_Dmv
                                 ' the parsed value. Example: "15/03/1899" becomes "01/01/1900",
                                 ' while "20/05/2010" stays "20/05/2010". IsDate and CDate follow
                                 ' the current culture.
-                                If IsDate(Txt_Dt_Instalacao_New.Text) = True Then
-                                    .Rows(.NewRowIndex - 1).Cells("dt_instalacao").Value = IIf(CDate(Txt_Dt_Instalacao_New.Text).Date > CDate("01/01/1900"), Txt_Dt_Instalacao_New.Text, "01/01/1900")
+                                If IsDate(Txt_Dt_Instalacao_Old.Text) = True Then
+                                    .Rows(.NewRowIndex - 1).Cells("dt_instalacao").Value = IIf(CDate(Txt_Dt_Instalacao_Old.Text).Date > CDate("01/01/1900"), Txt_Dt_Instalacao_Old.Text, "01/01/1900")
                                 Else
                                     .Rows(.NewRowIndex - 1).Cells("dt_instalacao").Value = "01/01/1900"
                                 End If
 
                                 ' Same rule as the installation date above.
-                                If IsDate(Txt_Dt_Retirado_New.Text) = True Then
-                                    .Rows(.NewRowIndex - 1).Cells("dt_retirado").Value = IIf(CDate(Txt_Dt_Retirado_New.Text).Date > CDate("01/01/1900"), Txt_Dt_Retirado_New.Text, "01/01/1900")
+                                If IsDate(Txt_Dt_Retirado_Old.Text) = True Then
+                                    .Rows(.NewRowIndex - 1).Cells("dt_retirado").Value = IIf(CDate(Txt_Dt_Retirado_Old.Text).Date > CDate("01/01/1900"), Txt_Dt_Retirado_Old.Text, "01/01/1900")
                                 Else
                                     .Rows(.NewRowIndex - 1).Cells("dt_retirado").Value = "01/01/1900"
                                 End If

@@ -158,21 +158,21 @@ Partial Public Class Frm_Movimento_Segmento_Baixa_Tensao_Dmv
                 'ds_situacao_segmento_baixa_tensao,
                 .Rows(.NewRowIndex - 1).Cells("ds_situacao_segmento_baixa_tensao").Value = Txt_Ds_Situacao_Segmento_Baixa_Tensao_Old.Text
                 'dt_instalacao,
-                If IsDate(Txt_Dt_Instalacao_New.Text) Then
+                If IsDate(Txt_Dt_Instalacao_Old.Text) Then
                     ' Only dates after 01/01/1900 are kept, and they are stored as the typed text,
                     ' not as a Date. Blank text, text that is not a date, and dates on or before
                     ' the floor all become "01/01/1900". For example, "31/12/1899" is stored as
                     ' "01/01/1900".
-                    .Rows(.NewRowIndex - 1).Cells("dt_instalacao").Value = IIf(CDate(Txt_Dt_Instalacao_New.Text).Date > CDate("01/01/1900"), Txt_Dt_Instalacao_New.Text, "01/01/1900")
+                    .Rows(.NewRowIndex - 1).Cells("dt_instalacao").Value = IIf(CDate(Txt_Dt_Instalacao_Old.Text).Date > CDate("01/01/1900"), Txt_Dt_Instalacao_Old.Text, "01/01/1900")
                 Else
                     .Rows(.NewRowIndex - 1).Cells("dt_instalacao").Value = "01/01/1900"
                 End If
 
                 'dt_retirado,
-                If IsDate(Txt_Dt_Retirado_New.Text) Then
+                If IsDate(Txt_Dt_Retirado_Old.Text) Then
                     ' Same floor as the installation date. Blank or earlier removal dates are
                     ' stored as "01/01/1900".
-                    .Rows(.NewRowIndex - 1).Cells("dt_retirado").Value = IIf(CDate(Txt_Dt_Retirado_New.Text).Date > CDate("01/01/1900"), Txt_Dt_Retirado_New.Text, "01/01/1900")
+                    .Rows(.NewRowIndex - 1).Cells("dt_retirado").Value = IIf(CDate(Txt_Dt_Retirado_Old.Text).Date > CDate("01/01/1900"), Txt_Dt_Retirado_Old.Text, "01/01/1900")
                 Else
                     .Rows(.NewRowIndex - 1).Cells("dt_retirado").Value = "01/01/1900"
                 End If

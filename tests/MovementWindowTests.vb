@@ -242,4 +242,36 @@ Public Class MovementWindowTests
         Assert.Equal("10/05/2020", lfrm.Dwg_Segmento_Media_Tensao_Retirar.Rows(0).Cells("dt_instalacao").Value)
     End Sub
 
+    '// O mesmo para o segmento de baixa tensão.
+    <Fact>
+    Public Sub Low_Voltage_Span_Added_To_The_Removal_List_Keeps_Its_Own_Dates()
+        Dim lSpan As Double = Add("segmento_baixa_tensao", "descricao", "vão datas", "id_situacao_segmento_baixa_tensao", Mod_Business_Rules.Id_Segment_Lower_Voltage_Situation_Installed,
+                                  "id_regiao", 1, "dt_instalacao", #5/10/2020#)
+        Mod_Forms.Call_Form_Mov(iobj_Owner, New ToolStripMenuItem With {.Name = "Tsp_Segmento_Baixa_Tensao_Dmv_Tsddb_Opcao_Tsmi_Retirar"},
+                                New Clas_Forms.Call_Forms With {.Id_Old = lSpan, .Rule_Mov = Clas_Objetos.CO_Rule_Mov_Pnt_Remove, .Id_Pat = Pat(), .Ds_Pat = "Período",
+                                                                .Dt_Pat_Start = Today.AddMonths(-1), .Dt_Pat_Finish = Today.AddMonths(1), .Dt_Movimento = Today})
+        Dim lfrm As Frm_Movimento_Segmento_Baixa_Tensao_Dmv = iobj_Owner.OwnedForms.Last
+        lfrm.Txt_Id_Tipo_Pnt_Movimento.Text = Mod_Business_Rules.Id_Type_Pnt_Moviment_Emergency
+        lfrm.Txt_Id_Tipo_Pnt_Mov_Clas.Text = "1" : lfrm.Txt_Id_Tipo_Pnt_Causas.Text = "1" : lfrm.Txt_Id_Tipo_Motivo_Movimento.Text = "1"
+        lfrm.Btn_Adiciona_Segmento_Baixa_Tensao_Retirar.PerformClick()
+
+        Assert.Equal("10/05/2020", lfrm.Dwg_Segmento_Baixa_Tensao_Retirar.Rows(0).Cells("dt_instalacao").Value)
+    End Sub
+
+    '// E para o ponto notável.
+    <Fact>
+    Public Sub Notable_Point_Added_To_The_Removal_List_Keeps_Its_Own_Dates()
+        Dim lPoint As Double = Add("ponto_notavel", "descricao", "ponto datas", "id_situacao_ponto_notavel", Mod_Business_Rules.Id_Notable_Point_Situation_Installed,
+                                   "id_regiao", 1, "dt_instalacao", #5/10/2020#)
+        Mod_Forms.Call_Form_Mov(iobj_Owner, New ToolStripMenuItem With {.Name = "Tsp_Ponto_Notavel_Dmv_Tsddb_Opcao_Tsmi_Retirar"},
+                                New Clas_Forms.Call_Forms With {.Id_Old = lPoint, .Rule_Mov = Clas_Objetos.CO_Rule_Mov_Pnt_Remove, .Id_Pat = Pat(), .Ds_Pat = "Período",
+                                                                .Dt_Pat_Start = Today.AddMonths(-1), .Dt_Pat_Finish = Today.AddMonths(1), .Dt_Movimento = Today})
+        Dim lfrm As Frm_Movimento_Ponto_Notavel_Dmv = iobj_Owner.OwnedForms.Last
+        lfrm.Txt_Id_Tipo_Pnt_Movimento.Text = Mod_Business_Rules.Id_Type_Pnt_Moviment_Emergency
+        lfrm.Txt_Id_Tipo_Pnt_Mov_Clas.Text = "1" : lfrm.Txt_Id_Tipo_Pnt_Causas.Text = "1"
+        lfrm.Btn_Adiciona_Ponto_Notavel_Retirar.PerformClick()
+
+        Assert.Equal("10/05/2020", lfrm.Dwg_Ponto_Notavel_Retirar.Rows(0).Cells("dt_instalacao").Value)
+    End Sub
+
 End Class
