@@ -40,19 +40,23 @@ Partial Public Class frm_Relacao_Tabelas
 
                         If .RecordCount > 0 Then
 
-                            ' The links are deleted before the metering systems they point to.
-                            SQL = "DELETE FROM " & BD_Falcon & ".`sistema_medicao_instalacao`" : Adodb_Connection.Execute(SQL)
-                            SQL = "DELETE FROM " & BD_Falcon & ".`sistema_medicao`" : Adodb_Connection.Execute(SQL)
-
-                            ' Resetting the counters restarts new ids at 1. For rows (5,11),
-                            ' (5,12), (9,13), connection 5 gets system 1, linked to units 11 and
-                            ' 12, and connection 9 gets system 2, linked to unit 13.
+                            ' The counters are reset before START TRANSACTION, because ALTER
+                            ' TABLE commits implicitly; the tables still hold their rows here, so
+                            ' new ids restart at 1 only when they are already empty. For rows
+                            ' (5,11), (5,12), (9,13), connection 5 gets a system linked to units
+                            ' 11 and 12, and connection 9 another one, linked to unit 13.
                             SQL = "ALTER TABLE " & BD_Falcon & ".`sistema_medicao_instalacao` AUTO_INCREMENT = 1" : Adodb_Connection.Execute(SQL)
                             SQL = "ALTER TABLE " & BD_Falcon & ".`sistema_medicao` AUTO_INCREMENT = 1" : Adodb_Connection.Execute(SQL)
 
                             Progress_Bars(pgb, tsslblPerc, tsslblInfo, 0, .RecordCount)
 
                             Adodb_Connection.Execute("START TRANSACTION")
+
+                            ' The links are deleted before the metering systems they point to,
+                            ' inside the transaction, so the ROLLBACK brings both back.
+                            SQL = "DELETE FROM " & BD_Falcon & ".`sistema_medicao_instalacao`" : Adodb_Connection.Execute(SQL)
+                            SQL = "DELETE FROM " & BD_Falcon & ".`sistema_medicao`" : Adodb_Connection.Execute(SQL)
+
                             Id_Sistema_Med = 0
 
                             Do Until .EOF

@@ -94,4 +94,21 @@ Public Class ImportRelationTests
         End Try
     End Sub
 
+    '// Building the metering systems again when a link cannot be written (a legacy consumer id past the column's
+    '// range) leaves the systems and links there were before.
+    <Fact>
+    Public Sub Metering_Systems_Stay_When_Building_Them_Again_Fails()
+        Dim lint_Sistema = CInt(Add("sistema_medicao", "descricao", "Antigo", "id_ramal", 1))
+        Add("sistema_medicao_instalacao", "id_sistema_medicao", lint_Sistema, "id_un_consumidor", 11)
+        Exec("INSERT INTO `ramal_ligacao_antigo` (`id_falcon`, `id_antigo`) VALUES (5, 12), (6, 3000000000)")
+        Try
+            Click("btn_Monta_Sistema_Medicao")
+            Assert.Equal(1, Rows("SELECT 1 FROM `sistema_medicao` s JOIN `sistema_medicao_instalacao` i ON i.`id_sistema_medicao` = s.`id` WHERE s.`descricao` = 'Antigo'").Rows.Count)
+        Finally
+            Exec("DELETE FROM `ramal_ligacao_antigo` WHERE `id_antigo` IN (12, 3000000000)")
+            Exec("DELETE FROM `sistema_medicao_instalacao`")
+            Exec("DELETE FROM `sistema_medicao`")
+        End Try
+    End Sub
+
 End Class
