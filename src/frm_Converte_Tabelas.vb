@@ -239,10 +239,12 @@ Partial Public Class frm_Converte_Tabelas
 
                     If lblnReturn Then
 
-                        lstr_Sql = "INSERT INTO `conversao_nss`.`cv_" & istr_Tabela_Falcon.ToLower & "_u` (`id_falcon`, `id_useall`) VALUES (" & ldbl_CodigoFalcon & ",'" & Set_String_MySql(lstr_CodigoU, False) & "');"
+                        ' A U code may appear in only one pair, so relating it again moves its
+                        ' pair to this Falcon id.
+                        lstr_Sql = "INSERT INTO `conversao_nss`.`cv_" & istr_Tabela_Falcon.ToLower & "_u` (`id_falcon`, `id_useall`) VALUES (" & ldbl_CodigoFalcon & ",'" & Set_String_MySql(lstr_CodigoU, False) & "') ON DUPLICATE KEY UPDATE `id_falcon` = VALUES(`id_falcon`);"
 
                         Adodb_Connection.Execute(lstr_Sql)
-                        ' Reloads the grid so that it shows the new pair with its generated id.
+                        ' Reloads the grid so that it shows the new or moved pair with its id.
                         Carrega_Tabela_Cv()
 
                     End If

@@ -111,4 +111,36 @@ Public Class ImportRelationTests
         End Try
     End Sub
 
+    '// On the import window's mapping screen (frm_Converte_Tabelas), a legacy code already related and related
+    '// again to another Falcon row, answering Yes to the question, moves to that row.
+    <Fact>
+    Public Sub Legacy_Code_Related_Again_Moves_To_The_New_Falcon_Row()
+        Using ltmr As New Timer With {.Interval = 100}, lfrm As New frm_Importa_Dados_Novo
+            AddHandler ltmr.Tick, Sub()
+                                      For Each lbox As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Name.Contains("MessageBox")).ToList
+                                          lbox.DialogResult = DialogResult.Yes
+                                      Next
+                                  End Sub
+            ltmr.Start()
+            lfrm.Show()
+            CType(lfrm.Controls.Find("btn_DePara_Situacao_Eq_Transformador", True)(0), Button).PerformClick()
+            Dim lfrm_Map = Assert.Single(lfrm.OwnedForms)
+            Try
+                CType(Fld(lfrm_Map, "btn_Carrega"), Button).PerformClick()
+                Dim lgrd_U = CType(Fld(lfrm_Map, "dwg_Tabela_U"), DataGridView), lgrd_Falcon = CType(Fld(lfrm_Map, "dwg_Tabela_Falcon"), DataGridView)
+                lgrd_U.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("IDITEM").Value) = "R").Selected = True
+                For Each lint_Row In {0, 1}
+                    lgrd_Falcon.Rows(lint_Row).Selected = True
+                    CType(Fld(lfrm_Map, "btn_Inclui"), Button).PerformClick()
+                Next
+                Dim ltbl = Rows("SELECT `id_falcon` FROM `conversao_nss`.`cv_situacao_eq_transformador_u` WHERE `id_useall` = 'R'")
+                Assert.Equal(1, ltbl.Rows.Count)
+                Assert.Equal(CInt(lgrd_Falcon.Rows(1).Cells("id").Value), CInt(ltbl.Rows(0)(0)))
+            Finally
+                lfrm_Map.Close()
+                Exec("DROP TABLE IF EXISTS `conversao_nss`.`cv_situacao_eq_transformador_u`")
+            End Try
+        End Using
+    End Sub
+
 End Class
