@@ -577,7 +577,7 @@ Partial Public Class frm_Importa_Dados_Novo
                 Seta_Avisos(txt_avisos, "Existe tipo de tensão primária que não foram mapeadas!")
             End If
             If Not Resultado And Controla_Import_Tabelas Then
-                Load_Converte_Tabelas(btn_DePara_Tipo_Tensao_Primaria, "")
+                Load_Converte_Tabelas(btn_DePara_Tipo_Tensao_Primaria, "tipo_tensao")
                 Controla_Import_Tabelas = Resultado
             End If
 
@@ -590,7 +590,7 @@ Partial Public Class frm_Importa_Dados_Novo
                 Seta_Avisos(txt_avisos, "Existe tipo de tensão secundária que não foram mapeadas!")
             End If
             If Not Resultado And Controla_Import_Tabelas Then
-                Load_Converte_Tabelas(btn_DePara_Tipo_Tensao_Secundaria, "")
+                Load_Converte_Tabelas(btn_DePara_Tipo_Tensao_Secundaria, "tipo_tensao")
                 Controla_Import_Tabelas = Resultado
             End If
 
@@ -857,7 +857,7 @@ Partial Public Class frm_Importa_Dados_Novo
                 Seta_Avisos(txt_avisos, "Existe potência aparente do equipamento regulador que não foram mapeadas!")
             End If
             If Not Resultado And Controla_Import_Tabelas Then
-                Load_Converte_Tabelas(btn_DePara_Relacao_Corrente_Eq_Regulador, "relacao_corrente")
+                Load_Converte_Tabelas(btn_DePara_Tipo_Potencia_Aparente_Eq_Regulador, "tipo_potencia_aparente")
                 Controla_Import_Tabelas = Resultado
             End If
 
@@ -940,7 +940,7 @@ Partial Public Class frm_Importa_Dados_Novo
                 Seta_Avisos(txt_avisos, "Existe relação de corrente primário do regulador que não foram mapeadas!")
             End If
             If Not Resultado And Controla_Import_Tabelas Then
-                Load_Converte_Tabelas(btn_DePara_Relacao_Corrente_Primario_Regulador, "")
+                Load_Converte_Tabelas(btn_DePara_Relacao_Corrente_Primario_Regulador, "relacao_corrente")
                 Controla_Import_Tabelas = Resultado
             End If
 
@@ -953,7 +953,7 @@ Partial Public Class frm_Importa_Dados_Novo
                 Seta_Avisos(txt_avisos, "Existe relação de corrente secundário do regulador que não foram mapeadas!")
             End If
             If Not Resultado And Controla_Import_Tabelas Then
-                Load_Converte_Tabelas(btn_DePara_Relacao_Corrente_Secundario_Regulador, "")
+                Load_Converte_Tabelas(btn_DePara_Relacao_Corrente_Secundario_Regulador, "relacao_corrente")
                 Controla_Import_Tabelas = Resultado
             End If
 
@@ -966,7 +966,7 @@ Partial Public Class frm_Importa_Dados_Novo
                 Seta_Avisos(txt_avisos, "Existe relação de potência primário do regulador que não foram mapeadas!")
             End If
             If Not Resultado And Controla_Import_Tabelas Then
-                Load_Converte_Tabelas(btn_DePara_Relacao_Potencia_Primario_Regulador, "")
+                Load_Converte_Tabelas(btn_DePara_Relacao_Potencia_Primario_Regulador, "relacao_potencia")
                 Controla_Import_Tabelas = Resultado
             End If
 
@@ -979,7 +979,7 @@ Partial Public Class frm_Importa_Dados_Novo
                 Seta_Avisos(txt_avisos, "Existe relação de potência secundário do regulador que não foram mapeadas!")
             End If
             If Not Resultado And Controla_Import_Tabelas Then
-                Load_Converte_Tabelas(btn_DePara_Relacao_Potencia_Secundario_Regulador, "")
+                Load_Converte_Tabelas(btn_DePara_Relacao_Potencia_Secundario_Regulador, "relacao_potencia")
                 Controla_Import_Tabelas = Resultado
             End If
 

@@ -143,4 +143,55 @@ Public Class ImportRelationTests
         End Using
     End Sub
 
+    '// The mapping check stops at each legacy code with no mapping and opens a screen that can relate it: a
+    '// regulator's apparent power opens the apparent power's screen, a transformer's tap or a regulator's TC/TP
+    '// value one listing the voltage types or ratios. The codes of each screen are mapped, as the user does, and
+    '// the check run again.
+    <Fact>
+    Public Sub Mapping_Check_Opens_A_Screen_That_Can_Relate_Each_Unmapped_Code()
+        Dim llst_Keys As New List(Of String)
+        Exec("DELETE FROM E2.RUAS")
+        Exec("DELETE FROM E2.EQ_REGULADOR")
+        Exec("DELETE FROM E2.IREGULADORA")
+        Exec("DELETE FROM E2.EQ_TRANSFORMADOR")
+        Exec("INSERT INTO E2.EQ_REGULADOR (IDEQREGULADOR, IDIREGULADORA, IDREGIAO, POTENCIA) VALUES (1, 7, 1, 150)")
+        Exec("INSERT INTO E2.IREGULADORA (IDIREGULADORA, IDREGIAO, TC_PRIMARIO, TC_SECUNDARIO, TP_PRIMARIO, TP_SECUNDARIO) VALUES (7, 1, 600, 5, 13800, 120)")
+        Exec("INSERT INTO E2.EQ_TRANSFORMADOR (IDEQTRANSFORMADOR, IDREGIAO, TAP_PRIMARIO, TAP_SECUNDARIO) VALUES (1, 1, 13800, 220)")
+        Exec("INSERT INTO `distribuidora` (`sigla`, `descricao`, `padrao`) SELECT `sigla`, ?, 1 FROM `empresa` LIMIT 1", "Padrão")
+        Try
+            Do
+                Using lfrm As New frm_Importa_Dados_Novo
+                    lfrm.Show()
+                    CType(lfrm.Controls.Find("chk_Marca_Desmarca_Todos", True)(0), CheckBox).Checked = False
+                    GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Fld(lfrm, "btn_Inicia_Importacao_Na_Sequencia"), {EventArgs.Empty})
+                    If lfrm.OwnedForms.Length = 0 Then Exit Do
+                    Dim lfrm_Map = Assert.Single(lfrm.OwnedForms)
+                    Dim lstr_Key = CStr(lfrm_Map.GetType.GetField("istr_Tabela_Falcon", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(lfrm_Map))
+                    Assert.True(CType(Fld(lfrm_Map, "dwg_Tabela_Falcon"), DataGridView).Columns.Contains("id"), lstr_Key)
+                    If Fld(lfrm, "txt_Erro_Importacao").Text.Contains("potência aparente do equipamento regulador") Then Assert.Equal("tipo_potencia_aparente_eq_regulador", lstr_Key)
+                    Assert.DoesNotContain(lstr_Key, llst_Keys)
+                    llst_Keys.Add(lstr_Key)
+                    Dim lrs As New ADODB.Recordset
+                    Assert.True(Clas_Oracle.Connect_Oracle(Clas_Oracle.Oracle_Driver, Clas_Oracle.Oracle_Tnsnames, Clas_Oracle.Oracle_User_Name, Clas_Oracle.Oracle_Password))
+                    Assert.True(Clas_Oracle.Query_Consult_Oracle(ModConversao.Get_Query_Converte_Tabelas(lstr_Key, ""), lrs, False, True))
+                    For Each lrow As DataRow In lrs.ToDataTable.Rows
+                        ImportTests.Map(lstr_Key, 1, CStr(lrow("IDITEM")))
+                    Next
+                    Clas_Oracle.Disconnect_Oracle()
+                    lfrm_Map.Close()
+                End Using
+            Loop
+            Assert.Contains("tipo_potencia_aparente_eq_regulador", llst_Keys)
+            Assert.Contains("relacao_potencia_secundario_regulador", llst_Keys)
+        Finally
+            For Each lstr_Key In llst_Keys
+                Exec("DROP TABLE IF EXISTS `conversao_nss`.`cv_" & lstr_Key & "_u`")
+            Next
+            Exec("DELETE FROM E2.EQ_REGULADOR")
+            Exec("DELETE FROM E2.IREGULADORA")
+            Exec("DELETE FROM E2.EQ_TRANSFORMADOR")
+            Exec("DELETE FROM `distribuidora` WHERE `padrao` = 1 AND `descricao` = ?", "Padrão")
+        End Try
+    End Sub
+
 End Class
