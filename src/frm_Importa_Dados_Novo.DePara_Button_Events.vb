@@ -288,7 +288,7 @@ Partial Public Class frm_Importa_Dados_Novo
     End Sub
 
     Private Sub btn_DePara_Tipo_Tensao_Consumidor_Click(sender As Object, e As EventArgs) Handles btn_DePara_Tipo_Tensao_Consumidor.Click
-        Load_Converte_Tabelas(sender, "")
+        Load_Converte_Tabelas(sender, istrTabela_Tipo_Tensao)
     End Sub
 
     Private Sub btn_DePara_Tipo_Classe_Click(sender As Object, e As EventArgs) Handles btn_DePara_Tipo_Classe.Click
