@@ -161,6 +161,7 @@ Partial Public Class Frm_Cadastro_Segmento_Baixa_Tensao
         Dim Call_Forms As Call_Forms
 
         Call_Forms.Rule_Mov = CO_Rule_Mov_Pnt_Remove
+        Call_Forms.Id_Old = CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
 
         If IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0) > 0 Then
             Dim Frm_Movimento_Segmento_Baixa_Tensao_Dmv = New Frm_Movimento_Segmento_Baixa_Tensao_Dmv(Call_Forms)

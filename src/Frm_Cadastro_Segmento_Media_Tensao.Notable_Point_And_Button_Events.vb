@@ -119,11 +119,12 @@ Partial Public Class Frm_Cadastro_Segmento_Media_Tensao
         Dim lstc_Parameters_Form As Call_Forms = Nothing
 
         lstc_Parameters_Form.Rule_Mov = CO_Rule_Mov_Pnt_Replace
+        lstc_Parameters_Form.Id_Old = CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
 
         'VERIFICA SE O CODIGO ESTA PREENCHIDO
         If IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0) > 0 Then
 
-            ' The dialog gets only the movement rule from this call, not the segment id.
+            ' The dialog gets the movement rule and the segment id from this call.
             Dim lfrm_Movimento_Segmento_Media_Tensao_apr_Element As New Frm_Movimento_Segmento_Media_Tensao_Dmv(lstc_Parameters_Form)
             lfrm_Movimento_Segmento_Media_Tensao_apr_Element.ShowDialog(Me)
 
@@ -150,6 +151,7 @@ Partial Public Class Frm_Cadastro_Segmento_Media_Tensao
         Dim lstc_Parameters_Form As Call_Forms = Nothing
 
         lstc_Parameters_Form.Rule_Mov = CO_Rule_Mov_Pnt_Remove
+        lstc_Parameters_Form.Id_Old = CDbl(IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0))
 
         'VERIFICA SE O CODIGO ESTA PREENCHIDO
         If IIf(IsNumeric(Txt_Id.Text), Txt_Id.Text, 0) > 0 Then

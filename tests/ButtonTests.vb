@@ -286,4 +286,35 @@ Public Class ButtonTests
         f.Close()
     End Sub
 
+    '// Trocar e Retirar do segmento abrem a movimentação já no segmento carregado na janela. A movimentação dá a vez ao
+    '// timer no seu Load (a janela de espera): o timer deste teste lê o segmento retirado e só a fecha depois de mostrada.
+    <Fact>
+    Public Sub Segment_Swap_And_Remove_Open_The_Movement_On_The_Loaded_Segment()
+        Dim lobj_Old As New List(Of String), lobj_Shown As New HashSet(Of Form)
+        itmr.Stop()
+        Dim ltmr As New Timer With {.Interval = 100}
+        AddHandler ltmr.Tick, Sub()
+                                  For Each lfrm As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
+                                      If Not lfrm.Name.StartsWith("Frm_Movimento_Segmento_") OrElse lobj_Shown.Contains(lfrm) Then
+                                          lfrm.DialogResult = DialogResult.OK
+                                      ElseIf lobj_Old.Count = lobj_Shown.Count Then
+                                          lobj_Old.Add(Fld(lfrm, lfrm.Name.Replace("Frm_Movimento", "Txt_Id").Replace("_Dmv", "_Old")).Text)
+                                          AddHandler lfrm.Shown, Sub() lobj_Shown.Add(lfrm)
+                                      End If
+                                  Next
+                              End Sub
+        ltmr.Start()
+        For Each lstr_Name As String In {"Segmento_Baixa_Tensao", "Segmento_Media_Tensao"}
+            Dim lId As Double = Add(lstr_Name.ToLower, "descricao", "Segmento movido", "id_situacao_" & lstr_Name.ToLower, 1, "ativo", 1)
+            Dim f As Form = Open(lstr_Name)
+            Type(Fld(f, "Txt_Id"), lId)
+            For Each lstr_Button As String In {"Btn_" & lstr_Name & "_Dmv", "Btn_Retirar_" & lstr_Name & "_Dmv"}
+                Raise(Fld(f, lstr_Button), "OnClick")
+                Assert.Equal(lstr_Button & ": " & lId, lstr_Button & ": " & lobj_Old.Last)
+            Next
+            f.Close()
+        Next
+        ltmr.Stop()
+    End Sub
+
 End Class
