@@ -175,20 +175,19 @@ Partial Public Module ModImportacao
 									tensao_nominal = IIf(IsDBNull(.Fields("TENSAO_NOMINAL").Value()), "", .Fields("TENSAO_NOMINAL").Value())
 									corrente_nominal = IIf(IsDBNull(.Fields("CORRENTE_NOMINAL").Value()), "", .Fields("CORRENTE_NOMINAL").Value())
 									corrente_maxima = IIf(IsDBNull(.Fields("CORRENTE_MAXIMA").Value()), "", .Fields("CORRENTE_MAXIMA").Value())
-									dt_fabricacao = IIf(IsDBNull(.Fields("DATA_FABRICACAO").Value()), "#1/1/1900 12:00:00 AM#", .Fields("DATA_FABRICACAO").Value())
-									dt_cadastro = IIf(IsDBNull(.Fields("DATA_CADASTRO").Value()), "#1/1/1900 12:00:00 AM#", .Fields("DATA_CADASTRO").Value())
-									dt_desativacao = IIf(IsDBNull(.Fields("DATA_DESATIVACAO").Value()), "#1/1/1900 12:00:00 AM#", .Fields("DATA_DESATIVACAO").Value())
-									dt_ligacao_kwh = IIf(IsDBNull(.Fields("DT_LIGACAO_KWH").Value()), "#1/1/1900 12:00:00 AM#", .Fields("DT_LIGACAO_KWH").Value())
+									dt_fabricacao = IIf(IsDBNull(.Fields("DATA_FABRICACAO").Value()), Nothing, .Fields("DATA_FABRICACAO").Value())
+									dt_cadastro = IIf(IsDBNull(.Fields("DATA_CADASTRO").Value()), Nothing, .Fields("DATA_CADASTRO").Value())
+									dt_desativacao = IIf(IsDBNull(.Fields("DATA_DESATIVACAO").Value()), Nothing, .Fields("DATA_DESATIVACAO").Value())
+									dt_ligacao_kwh = IIf(IsDBNull(.Fields("DT_LIGACAO_KWH").Value()), Nothing, .Fields("DT_LIGACAO_KWH").Value())
 									id_material = IIf(IsDBNull(.Fields("IDMATERIAL").Value()), 0, .Fields("IDMATERIAL").Value())
 									contante = IIf(IsDBNull(.Fields("CONTANTE").Value()), 0, .Fields("CONTANTE").Value())
 
 									'>>>> Prepara dados
 									id_material = Get_Conversao_Material_Almox(id_material)
 
-									' The mapped ids are declared outside the loop and these
-									' Select Case blocks have no Case Else. An unmatched code
-									' keeps the value from the previous row, and only rows before
-									' the first match keep 0, which is written as NULL.
+									' The mapped ids are declared outside the loop, so each Select
+									' Case block sets 0 for an unmatched code, which is written as
+									' NULL, instead of keeping the previous row's value.
 									Select Case classe
 										Case 1
 											' Classes 3, 4 and 6 share unit type 2 and differ only
@@ -210,6 +209,9 @@ Partial Public Module ModImportacao
 										Case 6
 											id_tipo_unidade = 2
 											id_tipo_eq_medidor = 5
+										Case Else
+											id_tipo_unidade = 0
+											id_tipo_eq_medidor = 0
 									End Select
 									'Tipo Marca
 									id_marca_eq_medidor = Get_Fabricante(ds_marca)
@@ -228,6 +230,8 @@ Partial Public Module ModImportacao
 											id_situacao_eq_medidor = 5
 										Case "M"
 											id_situacao_eq_medidor = 4
+										Case Else
+											id_situacao_eq_medidor = 0
 									End Select
 
 									'Tipo Fase Conexao
@@ -245,6 +249,8 @@ Partial Public Module ModImportacao
 											id_tipo_fase_polo = 3
 										Case 4
 											id_tipo_fase_polo = 4
+										Case Else
+											id_tipo_fase_polo = 0
 									End Select
 
 									'Grandeza Medida
@@ -260,6 +266,8 @@ Partial Public Module ModImportacao
 										' Legacy code 10 maps to 5. Codes 1 to 4 keep their value.
 										Case 10
 											id_grandeza_medida_eq_medidor = 5
+										Case Else
+											id_grandeza_medida_eq_medidor = 0
 									End Select
 
 									'Modulo Corte
@@ -274,6 +282,8 @@ Partial Public Module ModImportacao
 											id_modulo_corte_eq_medidor = 2
 										Case 9
 											id_modulo_corte_eq_medidor = 1
+										Case Else
+											id_modulo_corte_eq_medidor = 0
 									End Select
 
 									'Modulo Display
@@ -300,6 +310,8 @@ Partial Public Module ModImportacao
 											id_tipo_comunicacao_eq_medidor = 6
 										Case 9
 											id_tipo_comunicacao_eq_medidor = 7
+										Case Else
+											id_tipo_comunicacao_eq_medidor = 0
 									End Select
 
 									'Tipo Tensao
@@ -335,7 +347,7 @@ Partial Public Module ModImportacao
 									Str_Sql = Str_Sql & "'" & Set_String_MySql(CStr(id_medidor) & ds_marca, False) & "',"	'`id_antigo`, 
 									Str_Sql = Str_Sql & "0,"	'`id_medicao`, 
 									Str_Sql = Str_Sql & "0,1,"	'`padrao`, `ativo`, 
-									If Not IsNothing(dt_cadastro) Then
+									If dt_cadastro <> Nothing Then
 										Str_Sql = Str_Sql & "'" & Set_Date_MySql(dt_cadastro, True) & "'"	'`dt_cadastro`, 
 									Else
 										Str_Sql = Str_Sql & "CURRENT_TIMESTAMP()"	'`dt_cadastro`, 
@@ -389,27 +401,27 @@ Partial Public Module ModImportacao
 									Str_Sql = Str_Sql & CStr(digitos) & ","	'`nr_digitos`, 
 									' A material that converts to 0 or less is stored as NULL.
 									Str_Sql = Str_Sql & IIf(id_material > 0, id_material, "NULL") & ","	'`id_material_almox`, 
-									If Not IsNothing(dt_fabricacao) Then
+									If dt_fabricacao <> Nothing Then
 										Str_Sql = Str_Sql & "'" & Set_Date_MySql(dt_fabricacao, True) & "',"	'`dt_fabricacao`, 
 									Else
 										Str_Sql = Str_Sql & "NULL,"	'`dt_fabricacao`, 
 									End If
 									Str_Sql = Str_Sql & "NULL,"	'`dt_compra`, 
-									If Not IsNothing(dt_ligacao_kwh) Then
+									If dt_ligacao_kwh <> Nothing Then
 										Str_Sql = Str_Sql & "'" & Set_Date_MySql(dt_ligacao_kwh, True) & "',"	'`dt_instalacao`, 
 									Else
-										If Not IsNothing(dt_cadastro) Then
+										If dt_cadastro <> Nothing Then
 											Str_Sql = Str_Sql & "'" & Set_Date_MySql(dt_cadastro, True) & "',"	'`dt_instalacao`, 
 										Else
 											Str_Sql = Str_Sql & "NULL,"	'`dt_instalacao`, 
 										End If
 									End If
-									If Not IsNothing(dt_desativacao) Then
+									If dt_desativacao <> Nothing Then
 										Str_Sql = Str_Sql & "'" & Set_Date_MySql(dt_desativacao, True) & "',"	'`dt_retirado`, 
 									Else
 										Str_Sql = Str_Sql & "NULL,"	'`dt_retirado`, 
 									End If
-									If Not IsNothing(dt_cadastro) Then
+									If dt_cadastro <> Nothing Then
 										Str_Sql = Str_Sql & "'" & Set_Date_MySql(dt_cadastro, True) & "',"	'`dt_movimentacao`, 
 									Else
 										Str_Sql = Str_Sql & "NULL,"	'`dt_movimentacao`, 

@@ -135,4 +135,45 @@ Public Class ImportTests
         Assert.Equal({"ABC", "ABC", "BCN"}, {"BCA", "BAC", "CBN"}.Select(Function(f) ModConversao.Ajusta_Fases_Padrao(f)).ToArray)
     End Sub
 
+    '// A meter takes the legacy dates it has; one that is missing stays NULL (or takes its fallback), not 1900.
+    <Fact>
+    Public Sub Meters_Without_A_Scrap_Log_Or_A_Consumer_Keep_Their_Missing_Dates_Null()
+        Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.MEDIDORES")
+        Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.MEDIDORES_SUCATA_LOG")
+        Clas_MySQL.Adodb_Connection.Execute("INSERT INTO E2.MEDIDORES (IDMEDIDOR, IDMARCA, DATA_FABRICACAO) VALUES (3001, 'M', '2019-01-02 00:00:00'), (3002, 'M', NULL)")
+        Clas_MySQL.Adodb_Connection.Execute("INSERT INTO E2.MEDIDORES_SUCATA_LOG (IDMEDIDOR, DATAHORA_ENVIO) VALUES (3001, '2020-05-06 07:08:09')")
+        Run_Step("chk_Importa_Eq_Medidor")
+        Dim ltbl = Rows("SELECT o.`dt_retirado`, o.`dt_instalacao`, o.`dt_fabricacao` FROM `eq_medidor` e JOIN `eq_medidor_dlo` o ON o.`id` = e.`id` ORDER BY e.`id`")
+        Assert.Equal(2, ltbl.Rows.Count)
+        Assert.Equal(#5/6/2020 7:08:09 AM#, CDate(ltbl.Rows(0)("dt_retirado")))
+        Assert.Equal(#1/2/2019#, CDate(ltbl.Rows(0)("dt_instalacao")))
+        Assert.True(IsDBNull(ltbl.Rows(1)("dt_retirado")))
+        Assert.True(IsDBNull(ltbl.Rows(1)("dt_fabricacao")))
+    End Sub
+
+    '// A meter whose class, location or other code is not in the map keeps NULL there, not the previous meter's value.
+    <Fact>
+    Public Sub Meters_With_Unmapped_Codes_Do_Not_Take_The_Previous_Meters_Types()
+        Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.MEDIDORES")
+        Clas_MySQL.Adodb_Connection.Execute("INSERT INTO E2.MEDIDORES (IDMEDIDOR, IDMARCA, CLASSE, LOCAL, NUMERO_FASES, GRANDEZA_MEDIDA, DISPOSITIVO, MEIO_COMUNICACAO) VALUES (3001, 'M', '2', 'A', 3, 1, '9', '1'), (3002, 'M', '8', 'X', 7, 6, '5', '11')")
+        Run_Step("chk_Importa_Eq_Medidor")
+        Dim ltbl = Rows("SELECT e.`id_tipo_unidade`, e.`id_tipo_eq_medidor`, e.`id_situacao_eq_medidor`, e.`id_grandeza_medida_eq_medidor`, e.`id_modulo_corte_eq_medidor`, e.`id_tipo_comunicacao_eq_medidor`, d.`id_tipo_fases_polos`" &
+                        " FROM `eq_medidor` e JOIN `eq_medidor_del` d ON d.`id` = e.`id` ORDER BY e.`id`")
+        Assert.Equal(2, ltbl.Rows.Count)
+        Assert.Equal({3, 1, 1, 1, 1, 5, 3}, ltbl.Rows(0).ItemArray.Select(Function(v) CInt(v)).ToArray)
+        Assert.All(ltbl.Rows(1).ItemArray, Sub(v) Assert.True(IsDBNull(v)))
+    End Sub
+
+    '// The service drop update fills the drop's situation code and name from its situation.
+    <Fact>
+    Public Sub Service_Drops_Take_Their_Situation_Code_From_The_Update()
+        Clas_MySQL.Adodb_Connection.Execute("DELETE FROM E2.UC_MIG")
+        Clas_MySQL.Adodb_Connection.Execute("INSERT INTO E2.UC_MIG (IDUC, SEQUENCIAL, IDITRANSFOR, IDREGIAO, IDPONTOSC, POSICAO, FASE_RAMAL, QTDE_UC, DIST_RAMAL_LIG) VALUES (701, 1, 3, 1, 11, 1, 'AN', 1, 9)")
+        Run_Step("chk_Importa_Ramal_Ligacao")
+        Dim ltbl = Rows("SELECT r.`sg_situacao_ramal_ligacao`, r.`ds_situacao_ramal_ligacao`, s.`sigla`, s.`descricao` FROM `ramal_ligacao` r JOIN `situacao_ramal_ligacao` s ON s.`id` = r.`id_situacao_ramal_ligacao`")
+        Assert.Equal(1, ltbl.Rows.Count)
+        Assert.Equal(ltbl.Rows(0)("sigla"), ltbl.Rows(0)("sg_situacao_ramal_ligacao"))
+        Assert.Equal(ltbl.Rows(0)("descricao"), ltbl.Rows(0)("ds_situacao_ramal_ligacao"))
+    End Sub
+
 End Class
