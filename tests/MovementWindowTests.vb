@@ -226,52 +226,23 @@ Public Class MovementWindowTests
         Assert.Equal("", lfrm.Txt_Analise_Requisicao.Text)
     End Sub
 
-    '// O segmento de média tensão levado à lista de retirada leva a sua própria data de instalação, como os demais campos do lado retirado.
+    '// Um segmento ou ponto levado à lista de retirada leva a sua própria data de instalação, como os demais campos do lado retirado.
     <Fact>
-    Public Sub Medium_Voltage_Span_Added_To_The_Removal_List_Keeps_Its_Own_Dates()
-        Dim lSpan As Double = Add("segmento_media_tensao", "descricao", "vão datas", "id_situacao_segmento_media_tensao", Mod_Business_Rules.Id_Segment_Medium_Voltage_Situation_Installed,
-                                  "id_regiao", 1, "dt_instalacao", #5/10/2020#)
-        Mod_Forms.Call_Form_Mov(iobj_Owner, New ToolStripMenuItem With {.Name = "Tsp_Segmento_Media_Tensao_Dmv_Tsddb_Opcao_Tsmi_Retirar"},
-                                New Clas_Forms.Call_Forms With {.Id_Old = lSpan, .Rule_Mov = Clas_Objetos.CO_Rule_Mov_Pnt_Remove, .Id_Pat = Pat(), .Ds_Pat = "Período",
-                                                                .Dt_Pat_Start = Today.AddMonths(-1), .Dt_Pat_Finish = Today.AddMonths(1), .Dt_Movimento = Today})
-        Dim lfrm As Frm_Movimento_Segmento_Media_Tensao_Dmv = iobj_Owner.OwnedForms.Last
-        lfrm.Txt_Id_Tipo_Pnt_Movimento.Text = Mod_Business_Rules.Id_Type_Pnt_Moviment_Emergency
-        lfrm.Txt_Id_Tipo_Pnt_Mov_Clas.Text = "1" : lfrm.Txt_Id_Tipo_Pnt_Causas.Text = "1" : lfrm.Txt_Id_Tipo_Motivo_Movimento.Text = "1"
-        lfrm.Btn_Adiciona_Segmento_Media_Tensao_Retirar.PerformClick()
+    Public Sub Items_Added_To_The_Removal_List_Keep_Their_Own_Dates()
+        For Each lstr_Item As String In {"Segmento_Media_Tensao", "Segmento_Baixa_Tensao", "Ponto_Notavel"}
+            Dim lId As Double = Add(lstr_Item.ToLower, "descricao", "datas", "id_situacao_" & lstr_Item.ToLower, 1, "id_regiao", 1, "dt_instalacao", #5/10/2020#)
+            Mod_Forms.Call_Form_Mov(iobj_Owner, New ToolStripMenuItem With {.Name = "Tsp_" & lstr_Item & "_Dmv_Tsddb_Opcao_Tsmi_Retirar"},
+                                    New Clas_Forms.Call_Forms With {.Id_Old = lId, .Rule_Mov = Clas_Objetos.CO_Rule_Mov_Pnt_Remove, .Id_Pat = Pat(), .Ds_Pat = "Período",
+                                                                    .Dt_Pat_Start = Today.AddMonths(-1), .Dt_Pat_Finish = Today.AddMonths(1), .Dt_Movimento = Today})
+            Dim lfrm As Form = iobj_Owner.OwnedForms.Last
+            Fld(lfrm, "Txt_Id_Tipo_Pnt_Movimento").Text = Mod_Business_Rules.Id_Type_Pnt_Moviment_Emergency
+            For Each lctl As Control In {"Txt_Id_Tipo_Pnt_Mov_Clas", "Txt_Id_Tipo_Pnt_Causas", "Txt_Id_Tipo_Motivo_Movimento"}.SelectMany(Function(n) lfrm.Controls.Find(n, True))
+                lctl.Text = "1"
+            Next
+            CType(Fld(lfrm, "Btn_Adiciona_" & lstr_Item & "_Retirar"), Button).PerformClick()
 
-        Assert.Equal("10/05/2020", lfrm.Dwg_Segmento_Media_Tensao_Retirar.Rows(0).Cells("dt_instalacao").Value)
-    End Sub
-
-    '// O mesmo para o segmento de baixa tensão.
-    <Fact>
-    Public Sub Low_Voltage_Span_Added_To_The_Removal_List_Keeps_Its_Own_Dates()
-        Dim lSpan As Double = Add("segmento_baixa_tensao", "descricao", "vão datas", "id_situacao_segmento_baixa_tensao", Mod_Business_Rules.Id_Segment_Lower_Voltage_Situation_Installed,
-                                  "id_regiao", 1, "dt_instalacao", #5/10/2020#)
-        Mod_Forms.Call_Form_Mov(iobj_Owner, New ToolStripMenuItem With {.Name = "Tsp_Segmento_Baixa_Tensao_Dmv_Tsddb_Opcao_Tsmi_Retirar"},
-                                New Clas_Forms.Call_Forms With {.Id_Old = lSpan, .Rule_Mov = Clas_Objetos.CO_Rule_Mov_Pnt_Remove, .Id_Pat = Pat(), .Ds_Pat = "Período",
-                                                                .Dt_Pat_Start = Today.AddMonths(-1), .Dt_Pat_Finish = Today.AddMonths(1), .Dt_Movimento = Today})
-        Dim lfrm As Frm_Movimento_Segmento_Baixa_Tensao_Dmv = iobj_Owner.OwnedForms.Last
-        lfrm.Txt_Id_Tipo_Pnt_Movimento.Text = Mod_Business_Rules.Id_Type_Pnt_Moviment_Emergency
-        lfrm.Txt_Id_Tipo_Pnt_Mov_Clas.Text = "1" : lfrm.Txt_Id_Tipo_Pnt_Causas.Text = "1" : lfrm.Txt_Id_Tipo_Motivo_Movimento.Text = "1"
-        lfrm.Btn_Adiciona_Segmento_Baixa_Tensao_Retirar.PerformClick()
-
-        Assert.Equal("10/05/2020", lfrm.Dwg_Segmento_Baixa_Tensao_Retirar.Rows(0).Cells("dt_instalacao").Value)
-    End Sub
-
-    '// E para o ponto notável.
-    <Fact>
-    Public Sub Notable_Point_Added_To_The_Removal_List_Keeps_Its_Own_Dates()
-        Dim lPoint As Double = Add("ponto_notavel", "descricao", "ponto datas", "id_situacao_ponto_notavel", Mod_Business_Rules.Id_Notable_Point_Situation_Installed,
-                                   "id_regiao", 1, "dt_instalacao", #5/10/2020#)
-        Mod_Forms.Call_Form_Mov(iobj_Owner, New ToolStripMenuItem With {.Name = "Tsp_Ponto_Notavel_Dmv_Tsddb_Opcao_Tsmi_Retirar"},
-                                New Clas_Forms.Call_Forms With {.Id_Old = lPoint, .Rule_Mov = Clas_Objetos.CO_Rule_Mov_Pnt_Remove, .Id_Pat = Pat(), .Ds_Pat = "Período",
-                                                                .Dt_Pat_Start = Today.AddMonths(-1), .Dt_Pat_Finish = Today.AddMonths(1), .Dt_Movimento = Today})
-        Dim lfrm As Frm_Movimento_Ponto_Notavel_Dmv = iobj_Owner.OwnedForms.Last
-        lfrm.Txt_Id_Tipo_Pnt_Movimento.Text = Mod_Business_Rules.Id_Type_Pnt_Moviment_Emergency
-        lfrm.Txt_Id_Tipo_Pnt_Mov_Clas.Text = "1" : lfrm.Txt_Id_Tipo_Pnt_Causas.Text = "1"
-        lfrm.Btn_Adiciona_Ponto_Notavel_Retirar.PerformClick()
-
-        Assert.Equal("10/05/2020", lfrm.Dwg_Ponto_Notavel_Retirar.Rows(0).Cells("dt_instalacao").Value)
+            Assert.Equal("10/05/2020", CType(Fld(lfrm, "Dwg_" & lstr_Item & "_Retirar"), DataGridView).Rows(0).Cells("dt_instalacao").Value)
+        Next
     End Sub
 
 End Class
